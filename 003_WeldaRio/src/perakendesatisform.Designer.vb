@@ -1,0 +1,64 @@
+Partial Class perakendesatis
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents karttelno As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label7 As Label
+    Friend WithEvents kartadsoyadtext As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents kartbarkodTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents kartbonusTextEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GridColumn28 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colqaliq As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents MehsulqaliqBindingSource As BindingSource
+    Friend WithEvents MehsulqaliqTableAdapter As setperakendeTableAdapters.mehsulqaliqTableAdapter
+    Friend WithEvents FotoyaBaxmaqToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DemoqaimeTableAdapter As setsatisqaimeTableAdapters.DemoqaimeTableAdapter
+    Friend WithEvents TableAdapterManager5 As setsatisqaimeTableAdapters.TableAdapterManager
+    Friend WithEvents DemoqaimeBindingSource As BindingSource
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents Timer3 As Timer
+    Friend WithEvents GridColumn29 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SaticilarBindingSource As BindingSource
+    Friend WithEvents SaticilarTableAdapter As setperakendeTableAdapters.SaticilarTableAdapter
+    Friend WithEvents GridColumn30 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn31 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn32 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SpinEdit2 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents qeydtextedit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PerakendecailerBindingSource As BindingSource
+    Friend WithEvents PerakendecailerTableAdapter As setperakendeTableAdapters.PerakendecailerTableAdapter
+    Friend WithEvents Setbonuskartlar As Global.WeldaRio.setbonuskartlar
+    Friend WithEvents GridColumn33 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SatışQiymətləriToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SatışQiymət1ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SatışQiymət2ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Report1 As FastReport.Report
+    Friend WithEvents KreditSatışToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents kreditSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents txtqeyd As Guna.UI2.WinForms.Guna2TextBox
+    Friend WithEvents SatıcıSecimiAltCToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents colvattype As DevExpress.XtraGrid.Columns.GridColumn
+
+    Friend WithEvents short_document_idTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents shift_document_numberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents document_numberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents document_idTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents numberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents nagdbutton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents bankbutoon As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents ferqliButton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents imtinaButton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents mehsulbutton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents gozlebutton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents sebetbutton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents qaytarbutton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents tarixcebutton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents qiymetgorbutton As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents mendirimbutton As Guna.UI2.WinForms.Guna2Button
+End Class

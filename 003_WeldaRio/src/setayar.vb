@@ -1,0 +1,6 @@
+Partial Class setayar
+    Partial Class sirketDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class settarixce
+End Class

@@ -1,0 +1,11 @@
+using gallaro.Services;
+using Microsoft.AspNetCore.Mvc;
+using System.Globalization;
+
+namespace gallaro.Controllers;
+[ApiController,Route("{database}/GroupSales")] public sealed class GroupSalesController(ProfitReportDataService service):ControllerBase {
+ [HttpGet("groups")] public async Task<IActionResult> GetGroups([FromRoute]string database){ if(string.IsNullOrWhiteSpace(database))return BadRequest("Verilənlər bazası adı tələb olunur."); var result=await service.GetProductGroupsAsync(database,HttpContext.RequestAborted); return Ok(result); }
+ [HttpGet("summary")] public async Task<IActionResult> GetSummary([FromRoute]string database,string startDate,string endDate,bool allTime=false,int? groupId=null){ if(!TryPeriod(database,startDate,endDate,allTime,out var s,out var e,out var error))return BadRequest(error); var result=await service.GetGroupSalesSummaryAsync(database,s,e,allTime,groupId,HttpContext.RequestAborted); return Ok(result); }
+ [HttpGet("groups/{groupId:int}/products")] public async Task<IActionResult> GetProducts([FromRoute]string database,[FromRoute]int groupId,string startDate,string endDate,bool allTime=false,int page=1,int pageSize=100,string? search=null){ if(!TryPeriod(database,startDate,endDate,allTime,out var s,out var e,out var error))return BadRequest(error); var result=await service.GetGroupSalesProductsAsync(database,s,e,allTime,Math.Max(0,groupId),Math.Max(1,page),Math.Clamp(pageSize,20,500),search,HttpContext.RequestAborted); return Ok(result); }
+ private static bool TryPeriod(string? database,string? startDate,string? endDate,bool allTime,out DateTime start,out DateTime end,out string error){ start=DateTime.Today; end=DateTime.Today; error=string.Empty; if(string.IsNullOrWhiteSpace(database)){error="Verilənlər bazası adı tələb olunur.";return false;} if(allTime)return true; if(!DateTime.TryParseExact(startDate,"yyyy-MM-dd",CultureInfo.InvariantCulture,DateTimeStyles.None,out start)||!DateTime.TryParseExact(endDate,"yyyy-MM-dd",CultureInfo.InvariantCulture,DateTimeStyles.None,out end)) { error="Tarixlər yyyy-MM-dd formatında göndərilməlidir."; return false; } if(end<start){error="Son tarix ilk tarixdən əvvəl ola bilməz."; return false;} return true; }
+}

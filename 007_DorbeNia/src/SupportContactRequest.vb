@@ -1,0 +1,10 @@
+''' <summary>
+''' Sent as JSON as-is, so renaming a property renames its JSON key.
+''' </summary>
+Public Class SupportContactRequest
+    Public Property FullName As String
+    Public Property Phone As String
+    Public Property Email As String
+    Public Property Subject As String
+    Public Property Message As String
+End Class

@@ -1,0 +1,76 @@
+Partial Class homeusercontrol
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents tblRoot As TableLayoutPanel
+    Friend WithEvents pnlHeader As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblHeaderTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblHeaderSub As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblHeaderChip As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCurrencyRate As DevExpress.XtraEditors.LabelControl
+
+    Friend WithEvents tblKpi As TableLayoutPanel
+
+    Friend WithEvents Guna2CustomGradientPanel1 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Labelsales As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Guna2CustomGradientPanel2 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Labelnagdvalue As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Guna2CustomGradientPanel3 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Labelnagdsizvalue As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Guna2CustomGradientPanel4 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Labelbonusvalue As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Guna2CustomGradientPanel5 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Labelmustericount As Label
+    Friend WithEvents Labelmuster As Label
+    Friend WithEvents Guna2CustomGradientPanel6 As Guna.UI2.WinForms.Guna2CustomGradientPanel
+    Friend WithEvents Labelmenfetvalue As Label
+    Friend WithEvents Labelmenfetlabel As Label
+    Friend WithEvents Guna2AnimateWindow1 As Guna.UI2.WinForms.Guna2AnimateWindow
+    Friend WithEvents tblAdmin As TableLayoutPanel
+    Friend WithEvents tblAdminTop As TableLayoutPanel
+    Friend WithEvents tblAdminBottom As TableLayoutPanel
+    Friend WithEvents pnlRisk As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents tblRiskLayout As TableLayoutPanel
+    Friend WithEvents pnlAnalytics As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents tblAnalyticsLayout As TableLayoutPanel
+    Friend WithEvents tblAnalyticsGrid As TableLayoutPanel
+    Friend WithEvents flpA11 As FlowLayoutPanel
+    Friend WithEvents flpA21 As FlowLayoutPanel
+    Friend WithEvents flpA31 As FlowLayoutPanel
+    Friend WithEvents pnlTopProducts As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents tblTopProductsLayout As TableLayoutPanel
+    Friend WithEvents lblTopProductsTitle As Label
+    Friend WithEvents lbl2 As Label
+    Friend WithEvents lbl4 As Label
+    Friend WithEvents pnlWeakSold As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents tblWeakSoldLayout As TableLayoutPanel
+    Friend WithEvents lblWeakSoldTitle As Label
+    Friend WithEvents la1 As Label
+    Friend WithEvents la2 As Label
+    Friend WithEvents pnlStaffCash As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents tblStaffLayout As TableLayoutPanel
+    Friend WithEvents lblStaffTitle As Label
+    Friend WithEvents pnlSystem As Guna.UI2.WinForms.Guna2Panel
+    Friend WithEvents tblSystemLayout As TableLayoutPanel
+    Friend WithEvents lblSystemTitle As Label
+    Friend WithEvents flpSystemPrinter As FlowLayoutPanel
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbl1 As Label
+    Friend WithEvents lbl5 As Label
+    Friend WithEvents lbl3 As Label
+    Friend WithEvents la5 As Label
+    Friend WithEvents la4 As Label
+    Friend WithEvents la3 As Label
+    Friend WithEvents cq1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sq1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents aq1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Labelbuay As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Labelbuaymenfeet As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblA31Text As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents stokdeyerlbl As DevExpress.XtraEditors.LabelControl
+End Class

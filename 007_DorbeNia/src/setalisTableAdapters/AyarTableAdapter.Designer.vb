@@ -1,0 +1,837 @@
+Namespace setalisTableAdapters
+    
+    <System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.ComponentModel.ToolboxItem(true),  _
+     System.ComponentModel.DataObjectAttribute(true),  _
+     System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class AyarTableAdapter
+        Inherits System.ComponentModel.Component
+        
+        Private WithEvents _adapter As System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As System.Data.SqlClient.SqlConnection
+        
+        Private _transaction As System.Data.SqlClient.SqlTransaction
+        
+        Private _commandCollection() As System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Connection() As System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Property Transaction() As System.Data.SqlClient.SqlTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As System.Data.Common.DataTableMapping = New System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Ayar"
+            tableMapping.ColumnMappings.Add("id", "id")
+            tableMapping.ColumnMappings.Add("stokkod", "stokkod")
+            tableMapping.ColumnMappings.Add("ean13", "ean13")
+            tableMapping.ColumnMappings.Add("ean8", "ean8")
+            tableMapping.ColumnMappings.Add("kgdepartament", "kgdepartament")
+            tableMapping.ColumnMappings.Add("eddepartament", "eddepartament")
+            tableMapping.ColumnMappings.Add("sabitedv", "sabitedv")
+            tableMapping.ColumnMappings.Add("plu", "plu")
+            tableMapping.ColumnMappings.Add("alisno", "alisno")
+            tableMapping.ColumnMappings.Add("alisqaytar", "alisqaytar")
+            tableMapping.ColumnMappings.Add("satisno", "satisno")
+            tableMapping.ColumnMappings.Add("satisqaytar", "satisqaytar")
+            tableMapping.ColumnMappings.Add("medaxilno", "medaxilno")
+            tableMapping.ColumnMappings.Add("mexaricno", "mexaricno")
+            tableMapping.ColumnMappings.Add("carikodno", "carikodno")
+            tableMapping.ColumnMappings.Add("perakendetoplama", "perakendetoplama")
+            tableMapping.ColumnMappings.Add("perakendeqebzno", "perakendeqebzno")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New System.Data.SqlClient.SqlCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [Ayar] WHERE (([id] = @Original_id) AND ((@IsNull_stokkod = 1 AND [st"& _ 
+                "okkod] IS NULL) OR ([stokkod] = @Original_stokkod)) AND ((@IsNull_ean13 = 1 AND "& _ 
+                "[ean13] IS NULL) OR ([ean13] = @Original_ean13)) AND ((@IsNull_ean8 = 1 AND [ean"& _ 
+                "8] IS NULL) OR ([ean8] = @Original_ean8)) AND ((@IsNull_kgdepartament = 1 AND [k"& _ 
+                "gdepartament] IS NULL) OR ([kgdepartament] = @Original_kgdepartament)) AND ((@Is"& _ 
+                "Null_eddepartament = 1 AND [eddepartament] IS NULL) OR ([eddepartament] = @Origi"& _ 
+                "nal_eddepartament)) AND ((@IsNull_sabitedv = 1 AND [sabitedv] IS NULL) OR ([sabi"& _ 
+                "tedv] = @Original_sabitedv)) AND ((@IsNull_plu = 1 AND [plu] IS NULL) OR ([plu] "& _ 
+                "= @Original_plu)) AND ((@IsNull_alisno = 1 AND [alisno] IS NULL) OR ([alisno] = "& _ 
+                "@Original_alisno)) AND ((@IsNull_alisqaytar = 1 AND [alisqaytar] IS NULL) OR ([a"& _ 
+                "lisqaytar] = @Original_alisqaytar)) AND ((@IsNull_satisno = 1 AND [satisno] IS N"& _ 
+                "ULL) OR ([satisno] = @Original_satisno)) AND ((@IsNull_satisqaytar = 1 AND [sati"& _ 
+                "sqaytar] IS NULL) OR ([satisqaytar] = @Original_satisqaytar)) AND ((@IsNull_med"& _ 
+                "axilno = 1 AND [medaxilno] IS NULL) OR ([medaxilno] = @Original_medaxilno)) AND "& _ 
+                "((@IsNull_mexaricno = 1 AND [mexaricno] IS NULL) OR ([mexaricno] = @Original_me"& _ 
+                "xaricno)) AND ((@IsNull_carikodno = 1 AND [carikodno] IS NULL) OR ([carikodno] ="& _ 
+                " @Original_carikodno)) AND ((@IsNull_perakendetoplama = 1 AND [perakendetoplama"& _ 
+                "] IS NULL) OR ([perakendetoplama] = @Original_perakendetoplama)) AND ((@IsNull_p"& _ 
+                "erakendeqebzno = 1 AND [perakendeqebzno] IS NULL) OR ([perakendeqebzno] = @Origi"& _ 
+                "nal_perakendeqebzno)))"
+            Me._adapter.DeleteCommand.CommandType = System.Data.CommandType.Text
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_id", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "id", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_stokkod", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "stokkod", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_stokkod", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "stokkod", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_ean13", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "ean13", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_ean13", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean13", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_ean8", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "ean8", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_ean8", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean8", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_kgdepartament", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "kgdepartament", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_kgdepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "kgdepartament", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_eddepartament", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "eddepartament", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_eddepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "eddepartament", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_sabitedv", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "sabitedv", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_sabitedv", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "sabitedv", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_plu", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "plu", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_plu", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "plu", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_alisno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "alisno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_alisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_alisqaytar", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "alisqaytar", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_alisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisqaytar", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_satisno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "satisno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_satisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_satisqaytar", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "satisqaytar", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_satisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisqaytar", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_medaxilno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "medaxilno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_medaxilno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "medaxilno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_mexaricno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "mexaricno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_mexaricno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "mexaricno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_carikodno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "carikodno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_carikodno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "carikodno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_perakendetoplama", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendetoplama", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_perakendetoplama", System.Data.SqlDbType.Bit, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendetoplama", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_perakendeqebzno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendeqebzno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_perakendeqebzno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "perakendeqebzno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand = New System.Data.SqlClient.SqlCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Ayar] ([stokkod], [ean13], [ean8], [kgdepartament], [eddepartament]"& _ 
+                ", [sabitedv], [plu], [alisno], [alisqaytar], [satisno], [satisqaytar], [medaxilno"& _ 
+                "], [mexaricno], [carikodno], [perakendetoplama], [perakendeqebzno]) VALUES (@sto"& _ 
+                "kkod, @ean13, @ean8, @kgdepartament, @eddepartament, @sabitedv, @plu, @alisno, @"& _ 
+                "alisqaytar, @satisno, @satisqaytar, @medaxilno, @mexaricno, @carikodno, @perakend"& _ 
+                "etoplama, @perakendeqebzno);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, stokkod, ean13, ean8, kgdepartament, e"& _ 
+                "ddepartament, sabitedv, plu, alisno, alisqaytar, satisno, satisqaytar, medaxilno,"& _ 
+                " mexaricno, carikodno, perakendetoplama, perakendeqebzno FROM Ayar WHERE (id = S"& _ 
+                "COPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandType = System.Data.CommandType.Text
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@stokkod", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "stokkod", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@ean13", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean13", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@ean8", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean8", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@kgdepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "kgdepartament", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@eddepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "eddepartament", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@sabitedv", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "sabitedv", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@plu", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "plu", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@alisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@alisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisqaytar", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@satisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@satisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisqaytar", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@medaxilno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "medaxilno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@mexaricno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "mexaricno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@carikodno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "carikodno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@perakendetoplama", System.Data.SqlDbType.Bit, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendetoplama", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@perakendeqebzno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "perakendeqebzno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand = New System.Data.SqlClient.SqlCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [Ayar] SET [stokkod] = @stokkod, [ean13] = @ean13, [ean8] = @ean8, [kgdep"& _ 
+                "artament] = @kgdepartament, [eddepartament] = @eddepartament, [sabitedv] = @sabi"& _ 
+                "tedv, [plu] = @plu, [alisno] = @alisno, [alisqaytar] = @alisqaytar, [satisno] = "& _ 
+                "@satisno, [satisqaytar] = @satisqaytar, [medaxilno] = @medaxilno, [mexaricno] = "& _ 
+                "@mexaricno, [carikodno] = @carikodno, [perakendetoplama] = @perakendetoplama, [p"& _ 
+                "erakendeqebzno] = @perakendeqebzno WHERE (([id] = @Original_id) AND ((@IsNull_st"& _ 
+                "okkod = 1 AND [stokkod] IS NULL) OR ([stokkod] = @Original_stokkod)) AND ((@IsNu"& _ 
+                "ll_ean13 = 1 AND [ean13] IS NULL) OR ([ean13] = @Original_ean13)) AND ((@IsNull"& _ 
+                "_ean8 = 1 AND [ean8] IS NULL) OR ([ean8] = @Original_ean8)) AND ((@IsNull_kgdepa"& _ 
+                "rtament = 1 AND [kgdepartament] IS NULL) OR ([kgdepartament] = @Original_kgdepar"& _ 
+                "tament)) AND ((@IsNull_eddepartament = 1 AND [eddepartament] IS NULL) OR ([eddep"& _ 
+                "artament] = @Original_eddepartament)) AND ((@IsNull_sabitedv = 1 AND [sabitedv] "& _ 
+                "IS NULL) OR ([sabitedv] = @Original_sabitedv)) AND ((@IsNull_plu = 1 AND [plu] I"& _ 
+                "S NULL) OR ([plu] = @Original_plu)) AND ((@IsNull_alisno = 1 AND [alisno] IS NUL"& _ 
+                "L) OR ([alisno] = @Original_alisno)) AND ((@IsNull_alisqaytar = 1 AND [alisqaytar"& _ 
+                "] IS NULL) OR ([alisqaytar] = @Original_alisqaytar)) AND ((@IsNull_satisno = 1 AN"& _ 
+                "D [satisno] IS NULL) OR ([satisno] = @Original_satisno)) AND ((@IsNull_satisqayta"& _ 
+                "r = 1 AND [satisqaytar] IS NULL) OR ([satisqaytar] = @Original_satisqaytar)) AND "& _ 
+                "((@IsNull_medaxilno = 1 AND [medaxilno] IS NULL) OR ([medaxilno] = @Original_me"& _ 
+                "daxilno)) AND ((@IsNull_mexaricno = 1 AND [mexaricno] IS NULL) OR ([mexaricno] ="& _ 
+                " @Original_mexaricno)) AND ((@IsNull_carikodno = 1 AND [carikodno] IS NULL) OR ("& _ 
+                "[carikodno] = @Original_carikodno)) AND ((@IsNull_perakendetoplama = 1 AND [pera"& _ 
+                "kendetoplama] IS NULL) OR ([perakendetoplama] = @Original_perakendetoplama)) AND"& _ 
+                " ((@IsNull_perakendeqebzno = 1 AND [perakendeqebzno] IS NULL) OR ([perakendeqebz"& _ 
+                "no] = @Original_perakendeqebzno)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, stokkod, e"& _ 
+                "an13, ean8, kgdepartament, eddepartament, sabitedv, plu, alisno, alisqaytar, sati"& _ 
+                "sno, satisqaytar, medaxilno, mexaricno, carikodno, perakendetoplama, perakendeqe"& _ 
+                "bzno FROM Ayar WHERE (id = @id)"
+            Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@stokkod", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "stokkod", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@ean13", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean13", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@ean8", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean8", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@kgdepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "kgdepartament", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@eddepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "eddepartament", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@sabitedv", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "sabitedv", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@plu", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "plu", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@alisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@alisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisqaytar", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@satisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@satisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisqaytar", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@medaxilno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "medaxilno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@mexaricno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "mexaricno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@carikodno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "carikodno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@perakendetoplama", System.Data.SqlDbType.Bit, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendetoplama", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@perakendeqebzno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "perakendeqebzno", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_id", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "id", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_stokkod", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "stokkod", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_stokkod", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "stokkod", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_ean13", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "ean13", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_ean13", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean13", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_ean8", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "ean8", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_ean8", System.Data.SqlDbType.NVarChar, 0, System.Data.ParameterDirection.Input, 0, 0, "ean8", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_kgdepartament", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "kgdepartament", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_kgdepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "kgdepartament", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_eddepartament", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "eddepartament", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_eddepartament", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "eddepartament", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_sabitedv", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "sabitedv", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_sabitedv", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "sabitedv", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_plu", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "plu", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_plu", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "plu", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_alisno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "alisno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_alisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_alisqaytar", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "alisqaytar", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_alisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "alisqaytar", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_satisno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "satisno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_satisno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_satisqaytar", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "satisqaytar", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_satisqaytar", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "satisqaytar", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_medaxilno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "medaxilno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_medaxilno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "medaxilno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_mexaricno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "mexaricno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_mexaricno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "mexaricno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_carikodno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "carikodno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_carikodno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "carikodno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_perakendetoplama", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendetoplama", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_perakendetoplama", System.Data.SqlDbType.Bit, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendetoplama", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@IsNull_perakendeqebzno", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "perakendeqebzno", System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_perakendeqebzno", System.Data.SqlDbType.Decimal, 0, System.Data.ParameterDirection.Input, 18, 0, "perakendeqebzno", System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@id", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.Input, 0, 0, "id", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.datamagazaConnectionString
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT        Ayar.*"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Ayar"
+            Me._commandCollection(0).CommandType = System.Data.CommandType.Text
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As setalis.AyarDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As setalis.AyarDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As setalis.AyarDataTable = New setalis.AyarDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As setalis.AyarDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As setalis) As Integer
+            Return Me.Adapter.Update(dataSet, "Ayar")
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New System.Data.DataRow() {dataRow})
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete(ByVal Original_id As Integer, ByVal Original_stokkod As String, ByVal Original_ean13 As String, ByVal Original_ean8 As String, ByVal Original_kgdepartament As System.Nullable(Of Decimal), ByVal Original_eddepartament As System.Nullable(Of Decimal), ByVal Original_sabitedv As System.Nullable(Of Decimal), ByVal Original_plu As System.Nullable(Of Decimal), ByVal Original_alisno As System.Nullable(Of Decimal), ByVal Original_alisqaytar As System.Nullable(Of Decimal), ByVal Original_satisno As System.Nullable(Of Decimal), ByVal Original_satisqaytar As System.Nullable(Of Decimal), ByVal Original_medaxilno As System.Nullable(Of Decimal), ByVal Original_mexaricno As System.Nullable(Of Decimal), ByVal Original_carikodno As System.Nullable(Of Decimal), ByVal Original_perakendetoplama As System.Nullable(Of Boolean), ByVal Original_perakendeqebzno As System.Nullable(Of Decimal)) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_id,Integer)
+            If (Original_stokkod Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(2).Value = System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_stokkod,String)
+            End If
+            If (Original_ean13 Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_ean13,String)
+            End If
+            If (Original_ean8 Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(6).Value = System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_ean8,String)
+            End If
+            If (Original_kgdepartament.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(8).Value = CType(Original_kgdepartament.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(8).Value = System.DBNull.Value
+            End If
+            If (Original_eddepartament.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(9).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(10).Value = CType(Original_eddepartament.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(9).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(10).Value = System.DBNull.Value
+            End If
+            If (Original_sabitedv.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(11).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(12).Value = CType(Original_sabitedv.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(11).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(12).Value = System.DBNull.Value
+            End If
+            If (Original_plu.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(13).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(14).Value = CType(Original_plu.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(13).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(14).Value = System.DBNull.Value
+            End If
+            If (Original_alisno.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(15).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(16).Value = CType(Original_alisno.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(15).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(16).Value = System.DBNull.Value
+            End If
+            If (Original_alisqaytar.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(17).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(18).Value = CType(Original_alisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(17).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(18).Value = System.DBNull.Value
+            End If
+            If (Original_satisno.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(19).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(20).Value = CType(Original_satisno.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(19).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(20).Value = System.DBNull.Value
+            End If
+            If (Original_satisqaytar.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(21).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(22).Value = CType(Original_satisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(21).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(22).Value = System.DBNull.Value
+            End If
+            If (Original_medaxilno.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(23).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(24).Value = CType(Original_medaxilno.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(23).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(24).Value = System.DBNull.Value
+            End If
+            If (Original_mexaricno.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(25).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(26).Value = CType(Original_mexaricno.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(25).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(26).Value = System.DBNull.Value
+            End If
+            If (Original_carikodno.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(27).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(28).Value = CType(Original_carikodno.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(27).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(28).Value = System.DBNull.Value
+            End If
+            If (Original_perakendetoplama.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(29).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(30).Value = CType(Original_perakendetoplama.Value,Boolean)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(29).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(30).Value = System.DBNull.Value
+            End If
+            If (Original_perakendeqebzno.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(31).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(32).Value = CType(Original_perakendeqebzno.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(31).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(32).Value = System.DBNull.Value
+            End If
+            Dim previousConnectionState As System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And System.Data.ConnectionState.Open)  _
+                        <> System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal stokkod As String, ByVal ean13 As String, ByVal ean8 As String, ByVal kgdepartament As System.Nullable(Of Decimal), ByVal eddepartament As System.Nullable(Of Decimal), ByVal sabitedv As System.Nullable(Of Decimal), ByVal plu As System.Nullable(Of Decimal), ByVal alisno As System.Nullable(Of Decimal), ByVal alisqaytar As System.Nullable(Of Decimal), ByVal satisno As System.Nullable(Of Decimal), ByVal satisqaytar As System.Nullable(Of Decimal), ByVal medaxilno As System.Nullable(Of Decimal), ByVal mexaricno As System.Nullable(Of Decimal), ByVal carikodno As System.Nullable(Of Decimal), ByVal perakendetoplama As System.Nullable(Of Boolean), ByVal perakendeqebzno As System.Nullable(Of Decimal)) As Integer
+            If (stokkod Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(0).Value = System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(stokkod,String)
+            End If
+            If (ean13 Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(1).Value = System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(ean13,String)
+            End If
+            If (ean8 Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(2).Value = System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(ean8,String)
+            End If
+            If (kgdepartament.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(kgdepartament.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(3).Value = System.DBNull.Value
+            End If
+            If (eddepartament.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(4).Value = CType(eddepartament.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(4).Value = System.DBNull.Value
+            End If
+            If (sabitedv.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(5).Value = CType(sabitedv.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(5).Value = System.DBNull.Value
+            End If
+            If (plu.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(6).Value = CType(plu.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(6).Value = System.DBNull.Value
+            End If
+            If (alisno.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(7).Value = CType(alisno.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(7).Value = System.DBNull.Value
+            End If
+            If (alisqaytar.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(8).Value = CType(alisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(8).Value = System.DBNull.Value
+            End If
+            If (satisno.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(9).Value = CType(satisno.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(9).Value = System.DBNull.Value
+            End If
+            If (satisqaytar.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(10).Value = CType(satisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(10).Value = System.DBNull.Value
+            End If
+            If (medaxilno.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(11).Value = CType(medaxilno.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(11).Value = System.DBNull.Value
+            End If
+            If (mexaricno.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(12).Value = CType(mexaricno.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(12).Value = System.DBNull.Value
+            End If
+            If (carikodno.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(13).Value = CType(carikodno.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(13).Value = System.DBNull.Value
+            End If
+            If (perakendetoplama.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(14).Value = CType(perakendetoplama.Value,Boolean)
+            Else
+                Me.Adapter.InsertCommand.Parameters(14).Value = System.DBNull.Value
+            End If
+            If (perakendeqebzno.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(15).Value = CType(perakendeqebzno.Value,Decimal)
+            Else
+                Me.Adapter.InsertCommand.Parameters(15).Value = System.DBNull.Value
+            End If
+            Dim previousConnectionState As System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And System.Data.ConnectionState.Open)  _
+                        <> System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal stokkod As String, ByVal ean13 As String, ByVal ean8 As String, ByVal kgdepartament As System.Nullable(Of Decimal), ByVal eddepartament As System.Nullable(Of Decimal), ByVal sabitedv As System.Nullable(Of Decimal), ByVal plu As System.Nullable(Of Decimal), ByVal alisno As System.Nullable(Of Decimal), ByVal alisqaytar As System.Nullable(Of Decimal), ByVal satisno As System.Nullable(Of Decimal), ByVal satisqaytar As System.Nullable(Of Decimal), ByVal medaxilno As System.Nullable(Of Decimal), ByVal mexaricno As System.Nullable(Of Decimal), ByVal carikodno As System.Nullable(Of Decimal), ByVal perakendetoplama As System.Nullable(Of Boolean), ByVal perakendeqebzno As System.Nullable(Of Decimal), ByVal Original_id As Integer, ByVal Original_stokkod As String, ByVal Original_ean13 As String, ByVal Original_ean8 As String, ByVal Original_kgdepartament As System.Nullable(Of Decimal), ByVal Original_eddepartament As System.Nullable(Of Decimal), ByVal Original_sabitedv As System.Nullable(Of Decimal), ByVal Original_plu As System.Nullable(Of Decimal), ByVal Original_alisno As System.Nullable(Of Decimal), ByVal Original_alisqaytar As System.Nullable(Of Decimal), ByVal Original_satisno As System.Nullable(Of Decimal), ByVal Original_satisqaytar As System.Nullable(Of Decimal), ByVal Original_medaxilno As System.Nullable(Of Decimal), ByVal Original_mexaricno As System.Nullable(Of Decimal), ByVal Original_carikodno As System.Nullable(Of Decimal), ByVal Original_perakendetoplama As System.Nullable(Of Boolean), ByVal Original_perakendeqebzno As System.Nullable(Of Decimal), ByVal id As Integer) As Integer
+            If (stokkod Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(0).Value = System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(stokkod,String)
+            End If
+            If (ean13 Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(1).Value = System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(ean13,String)
+            End If
+            If (ean8 Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(2).Value = System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(ean8,String)
+            End If
+            If (kgdepartament.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(kgdepartament.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(3).Value = System.DBNull.Value
+            End If
+            If (eddepartament.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(eddepartament.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(4).Value = System.DBNull.Value
+            End If
+            If (sabitedv.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(sabitedv.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(5).Value = System.DBNull.Value
+            End If
+            If (plu.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(plu.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(6).Value = System.DBNull.Value
+            End If
+            If (alisno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(alisno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(7).Value = System.DBNull.Value
+            End If
+            If (alisqaytar.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(8).Value = CType(alisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(8).Value = System.DBNull.Value
+            End If
+            If (satisno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(satisno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(9).Value = System.DBNull.Value
+            End If
+            If (satisqaytar.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(10).Value = CType(satisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(10).Value = System.DBNull.Value
+            End If
+            If (medaxilno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(11).Value = CType(medaxilno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(11).Value = System.DBNull.Value
+            End If
+            If (mexaricno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(12).Value = CType(mexaricno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(12).Value = System.DBNull.Value
+            End If
+            If (carikodno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(carikodno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(13).Value = System.DBNull.Value
+            End If
+            If (perakendetoplama.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(14).Value = CType(perakendetoplama.Value,Boolean)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(14).Value = System.DBNull.Value
+            End If
+            If (perakendeqebzno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(15).Value = CType(perakendeqebzno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(15).Value = System.DBNull.Value
+            End If
+            Me.Adapter.UpdateCommand.Parameters(16).Value = CType(Original_id,Integer)
+            If (Original_stokkod Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(17).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(18).Value = System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(17).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_stokkod,String)
+            End If
+            If (Original_ean13 Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(19).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(20).Value = System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(19).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_ean13,String)
+            End If
+            If (Original_ean8 Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(21).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(22).Value = System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(21).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_ean8,String)
+            End If
+            If (Original_kgdepartament.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(23).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(24).Value = CType(Original_kgdepartament.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(23).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(24).Value = System.DBNull.Value
+            End If
+            If (Original_eddepartament.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(25).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(26).Value = CType(Original_eddepartament.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(25).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(26).Value = System.DBNull.Value
+            End If
+            If (Original_sabitedv.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(27).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(28).Value = CType(Original_sabitedv.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(27).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(28).Value = System.DBNull.Value
+            End If
+            If (Original_plu.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(29).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(30).Value = CType(Original_plu.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(29).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(30).Value = System.DBNull.Value
+            End If
+            If (Original_alisno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(31).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(32).Value = CType(Original_alisno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(31).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(32).Value = System.DBNull.Value
+            End If
+            If (Original_alisqaytar.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(33).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(34).Value = CType(Original_alisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(33).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(34).Value = System.DBNull.Value
+            End If
+            If (Original_satisno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(35).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(36).Value = CType(Original_satisno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(35).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(36).Value = System.DBNull.Value
+            End If
+            If (Original_satisqaytar.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(37).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(38).Value = CType(Original_satisqaytar.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(37).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(38).Value = System.DBNull.Value
+            End If
+            If (Original_medaxilno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(39).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(40).Value = CType(Original_medaxilno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(39).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(40).Value = System.DBNull.Value
+            End If
+            If (Original_mexaricno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(41).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(42).Value = CType(Original_mexaricno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(41).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(42).Value = System.DBNull.Value
+            End If
+            If (Original_carikodno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(43).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(44).Value = CType(Original_carikodno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(43).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(44).Value = System.DBNull.Value
+            End If
+            If (Original_perakendetoplama.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(45).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(46).Value = CType(Original_perakendetoplama.Value,Boolean)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(45).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(46).Value = System.DBNull.Value
+            End If
+            If (Original_perakendeqebzno.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(47).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(48).Value = CType(Original_perakendeqebzno.Value,Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(47).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(48).Value = System.DBNull.Value
+            End If
+            Me.Adapter.UpdateCommand.Parameters(49).Value = CType(id,Integer)
+            Dim previousConnectionState As System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And System.Data.ConnectionState.Open)  _
+                        <> System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal stokkod As String, ByVal ean13 As String, ByVal ean8 As String, ByVal kgdepartament As System.Nullable(Of Decimal), ByVal eddepartament As System.Nullable(Of Decimal), ByVal sabitedv As System.Nullable(Of Decimal), ByVal plu As System.Nullable(Of Decimal), ByVal alisno As System.Nullable(Of Decimal), ByVal alisqaytar As System.Nullable(Of Decimal), ByVal satisno As System.Nullable(Of Decimal), ByVal satisqaytar As System.Nullable(Of Decimal), ByVal medaxilno As System.Nullable(Of Decimal), ByVal mexaricno As System.Nullable(Of Decimal), ByVal carikodno As System.Nullable(Of Decimal), ByVal perakendetoplama As System.Nullable(Of Boolean), ByVal perakendeqebzno As System.Nullable(Of Decimal), ByVal Original_id As Integer, ByVal Original_stokkod As String, ByVal Original_ean13 As String, ByVal Original_ean8 As String, ByVal Original_kgdepartament As System.Nullable(Of Decimal), ByVal Original_eddepartament As System.Nullable(Of Decimal), ByVal Original_sabitedv As System.Nullable(Of Decimal), ByVal Original_plu As System.Nullable(Of Decimal), ByVal Original_alisno As System.Nullable(Of Decimal), ByVal Original_alisqaytar As System.Nullable(Of Decimal), ByVal Original_satisno As System.Nullable(Of Decimal), ByVal Original_satisqaytar As System.Nullable(Of Decimal), ByVal Original_medaxilno As System.Nullable(Of Decimal), ByVal Original_mexaricno As System.Nullable(Of Decimal), ByVal Original_carikodno As System.Nullable(Of Decimal), ByVal Original_perakendetoplama As System.Nullable(Of Boolean), ByVal Original_perakendeqebzno As System.Nullable(Of Decimal)) As Integer
+            Return Me.Update(stokkod, ean13, ean8, kgdepartament, eddepartament, sabitedv, plu, alisno, alisqaytar, satisno, satisqaytar, medaxilno, mexaricno, carikodno, perakendetoplama, perakendeqebzno, Original_id, Original_stokkod, Original_ean13, Original_ean8, Original_kgdepartament, Original_eddepartament, Original_sabitedv, Original_plu, Original_alisno, Original_alisqaytar, Original_satisno, Original_satisqaytar, Original_medaxilno, Original_mexaricno, Original_carikodno, Original_perakendetoplama, Original_perakendeqebzno, Original_id)
+        End Function
+    End Class
+    
+End Namespace

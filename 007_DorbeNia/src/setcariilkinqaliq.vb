@@ -1,0 +1,2 @@
+Partial Class setcariilkinqaliq
+End Class

@@ -1,0 +1,2 @@
+Partial Class setservis
+End Class
