@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Builds every project that is in the build (the README lists what is left out and why).
+set -euo pipefail
+cd "$(dirname "$0")"
+PROJECTS=(
+  # one line per project; each part adds its own when it compiles
+)
+for p in "${PROJECTS[@]}"; do
+  echo "== build $p"
+  dotnet build "$p" -c Release -nologo -v quiet -clp:ErrorsOnly
+done

@@ -1,0 +1,37 @@
+#!/usr/bin/env bash
+# The one test command: builds everything (build.sh), runs every test, ends with "N passed, N failed".
+set -uo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+# xunit projects on net10.0, run with dotnet test
+DOTNET_TESTS=(
+)
+# VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run
+MONO_TESTS=(
+)
+passed=0; failed=0; log=$(mktemp)
+if ! ./build.sh; then echo "0 passed, 1 failed"; exit 1; fi
+for p in "${DOTNET_TESTS[@]}"; do
+  echo "== dotnet test $p"
+  dotnet test "$p" -c Release -nologo 2>&1 | tee "$log"
+  line=$(grep -E "(Passed|Failed)! +- +Failed: +[0-9]+, Passed: +[0-9]+" "$log" | tail -1)
+  if [ -z "$line" ]; then failed=$((failed+1)); continue; fi
+  f=$(sed -E 's/.*Failed: +([0-9]+).*/\1/' <<<"$line"); s=$(sed -E 's/.*Passed: +([0-9]+).*/\1/' <<<"$line")
+  passed=$((passed+s)); failed=$((failed+f))
+done
+runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' 2>/dev/null | head -1)
+for p in "${MONO_TESTS[@]}"; do
+  echo "== mono xunit $p"
+  dotnet build "$p" -c Release -nologo -v quiet -clp:ErrorsOnly || { failed=$((failed+1)); continue; }
+  dir=$(dirname "$p"); name=$(basename "${p%.*}")
+  dll=$(find "$dir/bin/Release" -name "$name.dll" | head -1)
+  (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow) 2>&1 | tee "$log"
+  line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$log" | tail -1)
+  if [ -z "$line" ]; then failed=$((failed+1)); continue; fi
+  t=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line"); e=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
+  f=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line"); k=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
+  passed=$((passed+t-f-k)); failed=$((failed+f+e))
+done
+rm -f "$log"
+echo "$passed passed, $failed failed"
+[ "$failed" -eq 0 ]
