@@ -4,6 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 PROJECTS=(
   # one line per project; each part adds its own when it compiles
+  001_DbMigrationMigrations/src/DbMigration.csproj
 )
 for p in "${PROJECTS[@]}"; do
   echo "== build $p"

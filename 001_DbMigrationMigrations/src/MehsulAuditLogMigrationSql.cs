@@ -521,11 +521,13 @@ IF OBJECT_ID(N'dbo.MehsulAuditLog', N'U') IS NOT NULL
 ";
 
         /// <summary>
-        /// normalizeExistingInsertRows decides whether older INSERT log rows are merged. Every
-        /// other script runs each time and is written so that repeated runs leave the same schema.
+        /// installTriggers recreates trg_MehsulAuditLog. forceReapply recreates it over an earlier
+        /// install as well and merges older INSERT log rows. Every other script runs each time and
+        /// is written so that repeated runs leave the same schema.
         /// </summary>
-        public static void Apply(Migration migration, bool normalizeExistingInsertRows)
+        public static void Apply(Migration migration, bool installTriggers = false, bool forceReapply = false)
         {
+            bool normalizeExistingInsertRows = forceReapply;
             // Called before any script is queued.
             SqlServerCompatibilityMigrationSql.EnsureAtLeastSqlServer2008(migration);
             // Removed first so the older triggers do not fire alongside trg_MehsulAuditLog once it
@@ -545,6 +547,8 @@ IF OBJECT_ID(N'dbo.MehsulAuditLog', N'U') IS NOT NULL
                 migration.Execute.Sql(NormalizeExistingInsertRowsSql);
             migration.Execute.Sql(DropProcedureSql);
             migration.Execute.Sql(CreateProcedureSql);
+            if (!installTriggers && !forceReapply)
+                return;
             migration.Execute.Sql(DropTriggerSql);
             // Created last, so logging starts only once the table, its indexes and the procedure
             // are in place.
