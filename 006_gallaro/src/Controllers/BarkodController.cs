@@ -6,7 +6,6 @@ using System.Text.Json;
 using gallaro.Helper;
 using gallaro.Services;
 using Dapper;
-using SelviRo.PermissionCatalog;
 using Microsoft.AspNetCore.Mvc;
 using Microsoft.Extensions.Configuration;
 using Microsoft.Data.SqlClient;

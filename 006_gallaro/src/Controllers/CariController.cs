@@ -1,5 +1,4 @@
 using System.Data;
-using SelviRo.PermissionCatalog;
 using gallaro.Helper;
 using gallaro.Services;
 using Dapper;

@@ -4,7 +4,6 @@ using Dapper;
 using Microsoft.AspNetCore.DataProtection;
 using Microsoft.AspNetCore.Mvc;
 using Microsoft.Data.SqlClient;
-using gallaro.Authentication;
 using gallaro.Services;
 
 namespace gallaro.Controllers;

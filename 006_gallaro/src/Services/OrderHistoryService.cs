@@ -456,3 +456,44 @@ public sealed class OrderSaveItem
     /// </summary>
     public decimal? PurchasePrice { get; init; }
 }
+
+/// <summary>
+/// What SaveAsync wrote: the preparation header, one order id per supplier group, and the
+/// request's item count.
+/// </summary>
+public sealed record OrderSaveResult(
+    long PreparationId,
+    IReadOnlyList<long> OrderIds,
+    int ItemCount,
+    bool SavedAsTemplate);
+
+/// <summary>
+/// One page of a supplier's orders or templates as LoadAsync returns it.
+/// </summary>
+public sealed record OrderHistoryPage(
+    int Page,
+    int PageSize,
+    int TotalCount,
+    bool HasMore,
+    IReadOnlyList<OrderHistoryRow> Items);
+
+/// <summary>
+/// One order or template row of HistorySql, with its line count and totals.
+/// </summary>
+public sealed class OrderHistoryRow
+{
+    public long Id { get; init; }
+    public long IdHazirlama { get; init; }
+    public int SupplierId { get; init; }
+    public string? SupplierName { get; init; }
+    public int RecordType { get; init; }
+    public string? TemplateName { get; init; }
+    public int Status { get; init; }
+    public DateTime CreatedAt { get; init; }
+    public string? UserName { get; init; }
+    public string? Note { get; init; }
+    public int ProductCount { get; init; }
+    public decimal TotalQuantity { get; init; }
+    public decimal TotalValue { get; init; }
+    public int TotalCount { get; init; }
+}

@@ -9,7 +9,6 @@
  */
 using System.Collections.Concurrent;
 using System.Data;
-using SelviRo.PermissionCatalog;
 using gallaro.Helper;
 using Dapper;
 using Microsoft.Extensions.Caching.Memory;
@@ -160,7 +159,7 @@ public sealed class StoreAssistantAnalyticsDataService
             // only after every result set has been read.
             var deadProductsTask = _systemCheckService.GetDeadProductOverviewAsync(
                 database,
-                includeLifetimeReport: false,
+                forceRefresh: false,
                 cancellationToken);
             var supplierStocksTask = _stockBreakdownService.GetGroupsAsync(
                 database,
@@ -175,8 +174,8 @@ public sealed class StoreAssistantAnalyticsDataService
                 database,
                 recentStart,
                 analysisDate.AddDays(-1),
-                includeEmptyGroups: false,
-                productGroupId: null,
+                allTime: false,
+                groupId: null,
                 cancellationToken);
 
             // One connection is used for the whole batch. It is disposed when the method returns,
@@ -272,8 +271,8 @@ public sealed class StoreAssistantAnalyticsDataService
                     database,
                     recentStart,
                     analysisDate.AddDays(-1),
-                    includeEmptyProducts: false,
-                    productGroupId: strongestGroup.GroupId,
+                    allTime: false,
+                    groupId: strongestGroup.GroupId,
                     page: 1,
                     pageSize: 10,
                     search: null,

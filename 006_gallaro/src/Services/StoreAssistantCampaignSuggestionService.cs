@@ -9,6 +9,30 @@ namespace gallaro.Services;
 using System.Collections.Frozen;
 using Dapper;
 
+/// <summary>
+/// Builds the campaign suggestion report from the store's cached analytics snapshot for one
+/// database and date, through StoreAssistantCampaignSuggestionComposer.Build.
+/// </summary>
+public sealed class StoreAssistantCampaignSuggestionService
+{
+    private readonly StoreAssistantAnalyticsDataService _analytics;
+
+    public StoreAssistantCampaignSuggestionService(StoreAssistantAnalyticsDataService analytics)
+    {
+        _analytics = analytics;
+    }
+
+    public async Task<StoreAssistantCampaignSuggestionReport> GetAsync(
+        string database,
+        DateTime analysisDate,
+        bool forceRefresh,
+        CancellationToken cancellationToken)
+    {
+        var analytics = await _analytics.GetAsync(database, analysisDate, forceRefresh, cancellationToken);
+        return StoreAssistantCampaignSuggestionComposer.Build(analytics);
+    }
+}
+
 public sealed class StoreAssistantCampaignSuggestionReport
 {
     public DateTime AnalysisDate { get; init; }

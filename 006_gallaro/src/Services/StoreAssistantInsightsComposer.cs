@@ -8,7 +8,6 @@
  * result depends only on the arguments.
  */
 using System.Globalization;
-using gallaro.Repositories;
 
 namespace gallaro.Services;
 
