@@ -5,6 +5,8 @@ cd "$(dirname "$0")"
 export MONO_IOMAP=all
 # xunit projects on net10.0, run with dotnet test
 DOTNET_TESTS=(
+  tests/GalteLin.Core.Tests/GalteLin.Core.Tests.csproj
+  tests/gallaro.Services.Tests/gallaro.Services.Tests.csproj
 )
 # VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run
 MONO_TESTS=(

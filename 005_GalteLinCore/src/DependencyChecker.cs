@@ -23,7 +23,7 @@ public static class DependencyChecker
             var version = versions[0].ToString();
             return new DependencyCheckResult(
                 ".NET 8 ASP.NET Core Runtime / Hosting Bundle",
-                Installed: true,
+                IsInstalled: true,
                 Version: version,
                 Message: $"Installed ({version}).",
                 DownloadUrl: "https://dotnet.microsoft.com/en-us/download/dotnet/8.0");
@@ -31,7 +31,7 @@ public static class DependencyChecker
 
         return new DependencyCheckResult(
             ".NET 8 ASP.NET Core Runtime / Hosting Bundle",
-            Installed: false,
+            IsInstalled: false,
             Version: string.Empty,
             Message: ".NET 8 ASP.NET Core runtime tapilmadi. API host etmek ucun Hosting Bundle yukleyin.",
             DownloadUrl: "https://dotnet.microsoft.com/en-us/download/dotnet/8.0");

@@ -385,7 +385,7 @@ namespace gallaro.Services
             string description, int order, bool defaultAllowedWhenMissing = false, string? parentPermissionCode = null,
             string groupCode = MobileGroupCode)
             => new(code, column, title, description, groupCode, order, true, defaultAllowedWhenMissing,
-                parentPermissionCode: parentPermissionCode);
+                ParentPermissionCode: parentPermissionCode);
 
         /// <summary>
         /// Puts the entry in the sensitive group with no resource type, so it stays out of
@@ -425,6 +425,6 @@ namespace gallaro.Services
             string description, string resourceKey, string parentPermissionCode, int order,
             string groupCode = MobileOperationsGroupCode)
             => new(code, column, title, description, groupCode, order, true,
-                resourceType: ActionResourceType, resourceKey: resourceKey, parentPermissionCode: parentPermissionCode);
+                ResourceType: ActionResourceType, ResourceKey: resourceKey, ParentPermissionCode: parentPermissionCode);
     }
 }
