@@ -435,7 +435,7 @@ Public Class MailAgent
                 File.Copy(f, Path.Combine(DeployedDir, nameOnly), True)
             Next
 
-            For Each dir In Directory.GetDirectories(AppDir)
+            For Each dir As String In Directory.GetDirectories(AppDir)
                 Dim dName = Path.GetFileName(dir)
                 If String.Equals(dName, "Logs", StringComparison.OrdinalIgnoreCase) Then Continue For
                 CopyDirRecursive(dir, Path.Combine(DeployedDir, dName))

@@ -102,7 +102,7 @@ Public Class ReportQueries
     ' 2. Lisenziya Məlumatı
     Public Function GetLisenziyaHtml() As String
         Try
-            Dim data = Lisense.Classes.LicenceHelper.GetLicanceInfo()
+            Dim data = Foundation.Runtime.NodeVault.LoadSnapshot()
 
             If data Is Nothing Then
                 Return "<div style='max-width:500px;margin:auto;padding:20px;background:#fff3f3;border:1px solid #f5c2c2;border-radius:12px;text-align:center;'>
@@ -114,11 +114,11 @@ Public Class ReportQueries
                 </div>"
             End If
 
-            Dim firmaQisa As String = If(data.customer?.Title, "—")
-            Dim sahibi As String = If(data.customer?.CustromerName, "—")
-            Dim bitirmeTarix As String = If(data.ExprireDate = Nothing, "—", data.ExprireDate.ToString("dd.MM.yyyy"))
+            Dim firmaQisa As String = If(data.Account?.Title, "—")
+            Dim sahibi As String = If(data.Account?.CustromerName, "—")
+            Dim bitirmeTarix As String = If(data.ValidUntil = Nothing, "—", data.ValidUntil.ToString("dd.MM.yyyy"))
             Dim licenziyaTip As String = ""
-            Select Case data.licance?.idlisenziyatip
+            Select Case data.Policy?.ModeId
                 Case 2
                     licenziyaTip = "Daimi Lisenziya"
                 Case 3
@@ -129,7 +129,7 @@ Public Class ReportQueries
 
             ' Servis nömrəsi təyini
             Dim servisNomre As String = ""
-            Select Case data.customer?.CreateUserId
+            Select Case data.Account?.CreateUserId
                 Case 1
                     servisNomre = "+994000000001"
                 Case 2
@@ -159,8 +159,8 @@ Public Class ReportQueries
 
             Dim odenisBlok As String = ""
 
-            If data.customer?.CreateUserId = 1 OrElse data.customer?.CreateUserId = 8 Then
-                Dim odenisLink As String = If(data.licance?.Note2, "")
+            If data.Account?.CreateUserId = 1 OrElse data.Account?.CreateUserId = 8 Then
+                Dim odenisLink As String = If(data.Policy?.Note2, "")
                 If Not String.IsNullOrEmpty(odenisLink) Then
                     odenisBlok = $"<tr><td style='padding:10px;'><b>Ödəniş Linki</b></td><td style='padding:10px;'><a href='{odenisLink}' target='_blank' style='color:#2980b9;font-weight:bold;text-decoration:none;'>💳 Ödəniş Et</a></td></tr>"
                 End If

@@ -17,6 +17,9 @@ Partial Public Class mailsettings
             ' The argument match ignores case, so /AUTO also starts the silent run; Return keeps
             ' Load from filling a form that is closing.
             If Environment.GetCommandLineArgs().Any(Function(a) a.Equals("/auto", StringComparison.OrdinalIgnoreCase)) Then
+                ' Turning ShowInTaskbar off recreates the window, which raises Load once more; that
+                ' inner Load finds it already off and leaves the one send to this run.
+                If Not Me.ShowInTaskbar Then Return
                 Me.Opacity = 0
                 Me.ShowInTaskbar = False
                 Agent.Load()
