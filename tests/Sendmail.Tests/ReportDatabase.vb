@@ -1,0 +1,62 @@
+Imports System.Data
+Imports System.Data.SqlClient
+
+''' <summary>
+''' The database the report reads: made on the SQL Server stand-in by 001's own code, named in the
+''' connection file where the program looks for it (C:\Miterodb\miterodata.txt, under Mono a file of
+''' that name in the working folder), with today's movements written by the test.
+''' </summary>
+Friend Module ReportDatabase
+    Friend Const Name As String = "sendmail_tests"
+    Private ReadOnly Gate As New Object()
+    Private prepared As Boolean
+
+    Private Function ServerConnection() As String
+        Dim cs = Environment.GetEnvironmentVariable("STANDIN_SQL_CONNECTION")
+        Return If(String.IsNullOrWhiteSpace(cs), "Data Source=127.0.0.1,1433;User ID=sa;Password=standin;Encrypt=False;", cs)
+    End Function
+
+    Friend Sub Prepare()
+        SyncLock Gate
+            If prepared Then Return
+            Dim master As New SqlConnectionStringBuilder(ServerConnection()) With {.InitialCatalog = "master"}
+            If Not DbProcesses.SqlDbGenerator.IsDbExist(master, Name).Result Then
+                DbProcesses.SqlDbGenerator.CreateDatabaseIfNotExist(New SqlConnectionStringBuilder(master.ConnectionString), Name).Wait()
+            End If
+            Dim db As New SqlConnectionStringBuilder(ServerConnection()) With {.InitialCatalog = Name}
+            DbProcesses.DatabaseMigrationRunner.UpdateWithResult(db.ConnectionString)
+            File.WriteAllText("C:\Miterodb\miterodata.txt", db.ConnectionString)
+            WriteToday(db.ConnectionString)
+            prepared = True
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Today: a sale of 150, a return of 20, cash 100 and card 30 paid for it, and a utilities
+    ''' expense of 12.50 paid in cash (purpose 11, "Komunal Xərclər", from the seed data).
+    ''' </summary>
+    Private Sub WriteToday(connectionString As String)
+        Dim at = Date.Today.AddHours(10)
+        Using con As New SqlConnection(connectionString)
+            con.Open()
+            Using cmd As New SqlCommand("DELETE FROM hereketler WHERE tarix1 >= @bas", con)
+                cmd.Parameters.Add("@bas", SqlDbType.DateTime).Value = Date.Today
+                cmd.ExecuteNonQuery()
+            End Using
+            For Each row In {(2, 0D, 150D, 0, 0, ""), (1016, 20D, 0D, 0, 0, ""), (3, 100D, 0D, 1, 0, ""),
+                             (3, 30D, 0D, 2, 0, ""), (1012, 0D, 12.5D, 1, 11, "işıq pulu")}
+                Using cmd As New SqlCommand("INSERT INTO hereketler (idherekettip, medaxil, mexaric, idodeme, idteyinat, idkassa, idcari, qeydler, tarix1, saat) " &
+                                            "VALUES (@tip, @medaxil, @mexaric, @odeme, @teyinat, 1, 1, @qeyd, @tarix, @tarix)", con)
+                    cmd.Parameters.Add("@tip", SqlDbType.Int).Value = row.Item1
+                    cmd.Parameters.Add("@medaxil", SqlDbType.Decimal).Value = row.Item2
+                    cmd.Parameters.Add("@mexaric", SqlDbType.Decimal).Value = row.Item3
+                    cmd.Parameters.Add("@odeme", SqlDbType.Int).Value = row.Item4
+                    cmd.Parameters.Add("@teyinat", SqlDbType.Int).Value = row.Item5
+                    cmd.Parameters.Add("@qeyd", SqlDbType.NVarChar, 250).Value = row.Item6
+                    cmd.Parameters.Add("@tarix", SqlDbType.DateTime).Value = at
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+End Module
