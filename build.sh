@@ -5,6 +5,7 @@ cd "$(dirname "$0")"
 PROJECTS=(
   # one line per project; each part adds its own when it compiles
   001_DbMigrationMigrations/src/DbMigration.csproj
+  004_ExcelToSQL/src/ExcelToSQL.csproj
   002_Sendmail/src/Sendmail.vbproj
   005_GalteLinCore/src/GalteLin.Core.csproj
   008_gallaroServices/src/gallaro.Services.csproj
