@@ -9,6 +9,7 @@ PROJECTS=(
   002_Sendmail/src/Sendmail.vbproj
   005_GalteLinCore/src/GalteLin.Core.csproj
   008_gallaroServices/src/gallaro.Services.csproj
+  006_gallaro/src/gallaro.csproj
   examples/GalteLinCore.Example/GalteLinCore.Example.csproj
   examples/PermissionCatalog.Example/PermissionCatalog.Example.csproj
 )
