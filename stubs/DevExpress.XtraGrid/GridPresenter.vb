@@ -1,0 +1,731 @@
+' Stand-in for the DevExpress XtraGrid library (not the vendor's code): draws a GridControl's main view with a
+' System.Windows.Forms.DataGridView in virtual mode (rows = the view's row handles), a footer strip for the summaries
+' and a find box, and turns the DataGridView's mouse, key and edit events into the view's events.
+Imports System.ComponentModel
+Imports DevExpress.Utils
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
+
+Namespace DevExpress.XtraGrid
+
+    ''' <summary>The DataGridView the grid draws with: Enter does not jump a row unless the view asks for it.</summary>
+    Friend Class GridTable
+        Inherits DataGridView
+
+        Public Property EnterMovesNextColumn As Boolean
+
+        Public Sub New()
+            DoubleBuffered = True
+        End Sub
+
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            If e.KeyCode = Keys.Enter AndAlso Not e.Handled Then
+                If IsCurrentCellInEditMode Then EndEdit()
+                If EnterMovesNextColumn AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.ColumnIndex < ColumnCount - 1 Then
+                    CurrentCell = Rows(CurrentCell.RowIndex).Cells(CurrentCell.ColumnIndex + 1)
+                End If
+                Return True
+            End If
+            Return MyBase.ProcessDataGridViewKey(e)
+        End Function
+
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If (keyData And Keys.KeyCode) = Keys.Enter Then
+                OnKeyDown(New KeyEventArgs(keyData))
+                If IsCurrentCellInEditMode Then EndEdit()
+                If EnterMovesNextColumn AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.ColumnIndex < ColumnCount - 1 Then
+                    CurrentCell = Rows(CurrentCell.RowIndex).Cells(CurrentCell.ColumnIndex + 1)
+                End If
+                Return True
+            End If
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+    End Class
+
+    Friend Class GridPresenter
+        Private ReadOnly _grid As GridControl
+        Private _view As ColumnView
+        Private _syncing As Boolean
+        Private ReadOnly _footer As New Panel()
+        Private ReadOnly _findBox As New TextBox()
+        Private ReadOnly _columns As New List(Of GridColumn)
+
+        Public ReadOnly Property Table As New GridTable()
+
+        Public Sub New(grid As GridControl)
+            _grid = grid
+            With Table
+                .Dock = DockStyle.Fill
+                .VirtualMode = True
+                .AllowUserToAddRows = False
+                .AllowUserToDeleteRows = False
+                .AllowUserToResizeRows = False
+                .AutoGenerateColumns = False
+                .RowHeadersWidth = 24
+                .SelectionMode = DataGridViewSelectionMode.FullRowSelect
+                .MultiSelect = False
+                .BackgroundColor = SystemColors.Window
+                .BorderStyle = BorderStyle.None
+                .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+                .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+            End With
+            _footer.Dock = DockStyle.Bottom
+            _footer.Height = 22
+            _footer.Visible = False
+            _footer.BackColor = SystemColors.Control
+            _findBox.Dock = DockStyle.Top
+            _findBox.Visible = False
+            grid.Controls.Add(Table)
+            grid.Controls.Add(_footer)
+            grid.Controls.Add(_findBox)
+            AddHandler Table.CellValueNeeded, AddressOf OnCellValueNeeded
+            AddHandler Table.CellValuePushed, AddressOf OnCellValuePushed
+            AddHandler Table.CellFormatting, AddressOf OnCellFormatting
+            AddHandler Table.CellParsing, AddressOf OnCellParsing
+            AddHandler Table.CellBeginEdit, AddressOf OnCellBeginEdit
+            AddHandler Table.CellEndEdit, Sub(s, e) _view?.RaiseHiddenEditor()
+            AddHandler Table.EditingControlShowing, AddressOf OnEditingControlShowing
+            AddHandler Table.CellValidating, AddressOf OnCellValidating
+            AddHandler Table.CurrentCellChanged, AddressOf OnCurrentCellChanged
+            AddHandler Table.SelectionChanged, AddressOf OnSelectionChanged
+            AddHandler Table.CellMouseClick, AddressOf OnCellMouseClick
+            AddHandler Table.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
+            AddHandler Table.ColumnWidthChanged, AddressOf OnColumnWidthChanged
+            AddHandler Table.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
+            AddHandler Table.RowPostPaint, AddressOf OnRowPostPaint
+            AddHandler Table.Paint, AddressOf OnTablePaint
+            AddHandler Table.Scroll, Sub(s, e) _footer.Invalidate()
+            AddHandler Table.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler Table.CurrentCellDirtyStateChanged, AddressOf OnDirtyStateChanged
+            AddHandler Table.DoubleClick, Sub(s, e)
+                                              _view?.RaiseDoubleClick(e)
+                                              _grid.ForwardDoubleClick(e)
+                                          End Sub
+            AddHandler Table.Click, Sub(s, e)
+                                        _view?.RaiseClick(e)
+                                        _grid.ForwardClick(e)
+                                    End Sub
+            AddHandler Table.MouseClick, Sub(s, e) _grid.ForwardMouseClick(e)
+            AddHandler Table.MouseDown, Sub(s, e)
+                                            _view?.RaiseMouseDown(e)
+                                            _grid.ForwardMouseDown(e)
+                                        End Sub
+            AddHandler Table.MouseUp, Sub(s, e)
+                                          _view?.RaiseMouseUp(e)
+                                          _grid.ForwardMouseUp(e)
+                                      End Sub
+            AddHandler Table.KeyDown, Sub(s, e)
+                                          _view?.RaiseKeyDown(e)
+                                          If Not e.Handled Then _grid.ForwardKeyDown(e)
+                                      End Sub
+            AddHandler Table.KeyUp, Sub(s, e)
+                                        _view?.RaiseKeyUp(e)
+                                        If Not e.Handled Then _grid.ForwardKeyUp(e)
+                                    End Sub
+            AddHandler Table.KeyPress, Sub(s, e)
+                                           _view?.RaiseKeyPress(e)
+                                           If Not e.Handled Then _grid.ForwardKeyPress(e)
+                                       End Sub
+            AddHandler Table.GotFocus, Sub(s, e) _view?.RaiseGotFocus()
+            AddHandler Table.LostFocus, Sub(s, e) _view?.RaiseLostFocus()
+            AddHandler _footer.Paint, AddressOf OnFooterPaint
+            AddHandler _findBox.TextChanged, Sub(s, e)
+                                                 If _view IsNot Nothing AndAlso _view.FindFilterText <> _findBox.Text Then _view.FindFilterText = _findBox.Text
+                                             End Sub
+        End Sub
+
+        Private ReadOnly Property GridView As GridView
+            Get
+                Return TryCast(_view, GridView)
+            End Get
+        End Property
+
+        Public Sub Attach(view As ColumnView)
+            _view = view
+            ApplyLayout()
+        End Sub
+
+        ' ---------------- layout ----------------
+        Public Sub ApplyLayout()
+            If _view Is Nothing OrElse _view.IsInitializing OrElse _view._updateLock > 0 Then Return
+            _syncing = True
+            Try
+                If Table.IsCurrentCellInEditMode Then Table.CancelEdit()
+                Table.RowCount = 0
+                Table.Columns.Clear()
+                _columns.Clear()
+                Dim gv = GridView
+                For Each c In _view.VisibleColumnList()
+                    Dim col = CreateTableColumn(c)
+                    _columns.Add(c)
+                    Table.Columns.Add(col)
+                Next
+                If gv IsNot Nothing Then ApplyViewOptions(gv)
+                _findBox.Visible = _view.OptionsFind.AlwaysVisible
+                RowsChangedCore()
+            Finally
+                _syncing = False
+            End Try
+        End Sub
+
+        Private Function CreateTableColumn(c As GridColumn) As DataGridViewColumn
+            Dim type = _view.GetColumnType(c)
+            Dim edit = c.ColumnEdit
+            Dim col As DataGridViewColumn
+            If EditorSupport.IsCheck(edit) OrElse (edit Is Nothing AndAlso type Is GetType(Boolean)) Then
+                col = New DataGridViewCheckBoxColumn()
+            ElseIf EditorSupport.IsLookUp(edit) AndAlso EditorSupport.LookUpSource(edit) IsNot Nothing Then
+                Dim cb As New DataGridViewComboBoxColumn() With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, .FlatStyle = FlatStyle.Flat}
+                Try
+                    cb.DataSource = EditorSupport.LookUpSource(edit)
+                    cb.ValueMember = EditorSupport.Member(edit, "ValueMember")
+                    cb.DisplayMember = EditorSupport.Member(edit, "DisplayMember")
+                Catch ex As ArgumentException
+                End Try
+                col = cb
+            ElseIf EditorSupport.IsPicture(edit) OrElse type Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(type) Then
+                col = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
+            Else
+                col = New DataGridViewTextBoxColumn()
+            End If
+            col.Name = If(String.IsNullOrEmpty(c.Name), c.FieldName, c.Name)
+            col.HeaderText = c.GetCaption
+            col.Tag = c
+            col.SortMode = DataGridViewColumnSortMode.Programmatic
+            col.MinimumWidth = Math.Max(2, c.MinWidth)
+            col.Width = Math.Max(col.MinimumWidth, c.Width)
+            col.Frozen = c.Fixed = FixedStyle.Left
+            col.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse Not String.IsNullOrEmpty(c.UnboundExpression)
+            If Not String.IsNullOrEmpty(c.ToolTip) Then col.ToolTipText = c.ToolTip
+            Dim align = HAlign(c.AppearanceCell)
+            If align = HorzAlignment.Default AndAlso IsNumeric(type) AndAlso TypeOf col Is DataGridViewTextBoxColumn AndAlso c.ColumnEdit Is Nothing Then align = HorzAlignment.Far
+            If align <> HorzAlignment.Default Then col.DefaultCellStyle.Alignment = ToContent(align)
+            Dim hAlignHeader = HAlign(c.AppearanceHeader)
+            If hAlignHeader <> HorzAlignment.Default Then col.HeaderCell.Style.Alignment = ToContent(hAlignHeader)
+            ApplyAppearance(col.DefaultCellStyle, c.AppearanceCell)
+            ApplyAppearance(col.HeaderCell.Style, c.AppearanceHeader)
+            If c.SortOrder <> DevExpress.Data.ColumnSortOrder.None Then
+                col.HeaderCell.SortGlyphDirection = If(c.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.Ascending)
+            End If
+            Return col
+        End Function
+
+        Private Sub ApplyViewOptions(gv As GridView)
+            Dim editable = gv.OptionsBehavior.Editable AndAlso Not gv.OptionsBehavior.ReadOnly AndAlso gv.Editable
+            Table.ReadOnly = Not editable
+            Table.RowHeadersVisible = gv.OptionsView.ShowIndicator
+            If gv.IndicatorWidth > 0 Then Table.RowHeadersWidth = Math.Max(4, gv.IndicatorWidth)
+            Table.ColumnHeadersVisible = gv.OptionsView.ShowColumnHeaders
+            Table.MultiSelect = gv.OptionsSelection.MultiSelect
+            Table.SelectionMode = If(gv.OptionsSelection.MultiSelect AndAlso gv.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect,
+                                     DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
+            Table.AllowUserToResizeRows = gv.OptionsCustomization.AllowRowSizing
+            Table.AllowUserToOrderColumns = gv.OptionsCustomization.AllowColumnMoving
+            Table.AllowUserToResizeColumns = gv.OptionsCustomization.AllowColumnResizing
+            Table.AutoSizeColumnsMode = If(gv.OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            If gv.OptionsView.ColumnAutoWidth Then
+                For i = 0 To Table.Columns.Count - 1
+                    Table.Columns(i).FillWeight = Math.Max(1, _columns(i).Width)
+                    If _columns(i).OptionsColumn.FixedWidth Then Table.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
+                Next
+            End If
+            Table.AutoSizeRowsMode = If(gv.OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
+            If gv.RowHeight > 0 Then Table.RowTemplate.Height = gv.RowHeight
+            If gv.ColumnPanelRowHeight > 0 Then
+                Table.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+                Table.ColumnHeadersHeight = gv.ColumnPanelRowHeight
+            End If
+            Table.CellBorderStyle = If(gv.OptionsView.ShowVerticalLines = DefaultBoolean.False,
+                                       If(gv.OptionsView.ShowHorizontalLines = DefaultBoolean.False, DataGridViewCellBorderStyle.None, DataGridViewCellBorderStyle.SingleHorizontal),
+                                       If(gv.OptionsView.ShowHorizontalLines = DefaultBoolean.False, DataGridViewCellBorderStyle.SingleVertical, DataGridViewCellBorderStyle.Single))
+            Table.EnterMovesNextColumn = gv.OptionsNavigation.EnterMoveNextColumn
+            Table.EditMode = If(gv.OptionsBehavior.EditorShowMode IsNot Nothing AndAlso gv.OptionsBehavior.EditorShowMode.ToString() = "MouseDown",
+                                DataGridViewEditMode.EditOnEnter, DataGridViewEditMode.EditOnKeystrokeOrF2)
+            Dim ap = gv.Appearance
+            ApplyAppearance(Table.DefaultCellStyle, ap.Row)
+            ApplyAppearance(Table.ColumnHeadersDefaultCellStyle, ap.HeaderPanel)
+            If HAlign(ap.HeaderPanel) <> HorzAlignment.Default Then Table.ColumnHeadersDefaultCellStyle.Alignment = ToContent(HAlign(ap.HeaderPanel))
+            If ap.HeaderPanel IsNot Nothing AndAlso UsesBack(ap.HeaderPanel) Then Table.EnableHeadersVisualStyles = False
+            Dim focus = If(UsesBack(ap.FocusedRow), ap.FocusedRow, If(UsesBack(ap.SelectedRow), ap.SelectedRow, Nothing))
+            If focus IsNot Nothing Then
+                Table.DefaultCellStyle.SelectionBackColor = focus.BackColor
+                If UsesFore(focus) Then Table.DefaultCellStyle.SelectionForeColor = focus.ForeColor
+            End If
+            If gv.OptionsView.EnableAppearanceEvenRow AndAlso UsesBack(ap.EvenRow) Then
+                Table.AlternatingRowsDefaultCellStyle.BackColor = ap.EvenRow.BackColor
+            End If
+            If UsesBack(ap.Empty) Then Table.BackgroundColor = ap.Empty.BackColor
+            Dim footerItems = _view.Columns.Cast(Of GridColumn)().Any(Function(c) c.Summary.Count > 0)
+            _footer.Visible = gv.OptionsView.ShowFooter
+            If gv.FooterPanelHeight > 0 Then _footer.Height = gv.FooterPanelHeight
+            If ap.FooterPanel IsNot Nothing AndAlso UsesBack(ap.FooterPanel) Then _footer.BackColor = ap.FooterPanel.BackColor
+            If ap.FooterPanel IsNot Nothing AndAlso UsesFont(ap.FooterPanel) Then _footer.Font = ap.FooterPanel.Font
+        End Sub
+
+        ' ---- appearance helpers (AppearanceObject from the DevExpress stand-in) ----
+        Private Shared Function UsesBack(a As AppearanceObject) As Boolean
+            Return a IsNot Nothing AndAlso (a.Options.UseBackColor OrElse Not a.BackColor.IsEmpty) AndAlso Not a.BackColor.IsEmpty
+        End Function
+
+        Private Shared Function UsesFore(a As AppearanceObject) As Boolean
+            Return a IsNot Nothing AndAlso Not a.ForeColor.IsEmpty
+        End Function
+
+        Private Shared Function UsesFont(a As AppearanceObject) As Boolean
+            Return a IsNot Nothing AndAlso a.Options.UseFont AndAlso a.Font IsNot Nothing
+        End Function
+
+        Private Shared Function HAlign(a As AppearanceObject) As HorzAlignment
+            If a Is Nothing OrElse Not a.Options.UseTextOptions Then Return HorzAlignment.Default
+            Return a.TextOptions.HAlignment
+        End Function
+
+        Private Shared Function ToContent(h As HorzAlignment) As DataGridViewContentAlignment
+            Select Case h
+                Case HorzAlignment.Far : Return DataGridViewContentAlignment.MiddleRight
+                Case HorzAlignment.Center : Return DataGridViewContentAlignment.MiddleCenter
+                Case Else : Return DataGridViewContentAlignment.MiddleLeft
+            End Select
+        End Function
+
+        Friend Shared Sub ApplyAppearance(style As DataGridViewCellStyle, a As AppearanceObject)
+            If a Is Nothing Then Return
+            If UsesBack(a) Then style.BackColor = a.BackColor
+            If UsesFore(a) Then style.ForeColor = a.ForeColor
+            If UsesFont(a) Then style.Font = a.Font
+        End Sub
+
+        Private Shared Function IsNumeric(t As Type) As Boolean
+            Select Case Type.GetTypeCode(t)
+                Case TypeCode.Byte, TypeCode.Int16, TypeCode.Int32, TypeCode.Int64, TypeCode.Decimal, TypeCode.Double, TypeCode.Single,
+                     TypeCode.UInt16, TypeCode.UInt32, TypeCode.UInt64
+                    Return True
+            End Select
+            Return False
+        End Function
+
+        ' ---------------- rows ----------------
+        Public Sub RowsChanged()
+            If _view Is Nothing OrElse _view.IsInitializing Then Return
+            Dim wasSyncing = _syncing
+            _syncing = True
+            Try
+                RowsChangedCore()
+            Finally
+                _syncing = wasSyncing
+            End Try
+        End Sub
+
+        Private Sub RowsChangedCore()
+            If _view Is Nothing Then Return
+            If Table.Columns.Count <> _view.VisibleColumnList().Count Then
+                If Not _syncing OrElse Table.Columns.Count = 0 Then
+                    ' columns appear later than the rows (PopulateColumns); build them first
+                End If
+            End If
+            If Table.IsCurrentCellInEditMode Then Table.CancelEdit()
+            Dim n = _view.RowCount
+            If Table.Columns.Count = 0 Then n = 0
+            If Table.RowCount <> n Then
+                Table.RowCount = 0
+                Table.RowCount = n
+            End If
+            SyncCurrentCell()
+            SyncSelection()
+            Table.Invalidate()
+            _footer.Invalidate()
+        End Sub
+
+        Public Sub FocusChanged()
+            Dim wasSyncing = _syncing
+            _syncing = True
+            Try
+                SyncCurrentCell()
+                SyncSelection()
+            Finally
+                _syncing = wasSyncing
+            End Try
+        End Sub
+
+        Private Sub SyncCurrentCell()
+            Dim h = _view.FocusedRowHandle
+            If h < 0 OrElse h >= Table.RowCount OrElse Table.ColumnCount = 0 Then Return
+            Dim ci = Math.Max(0, _columns.IndexOf(_view.FocusedColumn))
+            If ci >= Table.ColumnCount Then ci = 0
+            If Not Table.Columns(ci).Visible Then Return
+            Try
+                If Table.CurrentCell Is Nothing OrElse Table.CurrentCell.RowIndex <> h OrElse Table.CurrentCell.ColumnIndex <> ci Then
+                    Table.CurrentCell = Table.Rows(h).Cells(ci)
+                End If
+            Catch ex As InvalidOperationException
+            End Try
+        End Sub
+
+        Private Sub SyncSelection()
+            If _view Is Nothing Then Return
+            Dim sel = _view.GetSelectedRows()
+            For Each r As DataGridViewRow In Table.SelectedRows
+                If Not sel.Contains(r.Index) Then r.Selected = False
+            Next
+            For Each h In sel
+                If h >= 0 AndAlso h < Table.RowCount AndAlso Not Table.Rows(h).Selected Then Table.Rows(h).Selected = True
+            Next
+        End Sub
+
+        Public Sub Redraw()
+            Table.Invalidate()
+            _footer.Invalidate()
+        End Sub
+
+        Public ReadOnly Property TopRow As Integer
+            Get
+                Return Math.Max(0, Table.FirstDisplayedScrollingRowIndex)
+            End Get
+        End Property
+
+        Public Sub ScrollTo(rowHandle As Integer)
+            If rowHandle >= 0 AndAlso rowHandle < Table.RowCount Then
+                Try
+                    Table.FirstDisplayedScrollingRowIndex = rowHandle
+                Catch ex As InvalidOperationException
+                End Try
+            End If
+        End Sub
+
+        Public Sub BestFit(column As GridColumn)
+            For i = 0 To _columns.Count - 1
+                If column Is Nothing OrElse _columns(i) Is column Then
+                    Table.AutoResizeColumn(i, DataGridViewAutoSizeColumnMode.AllCells)
+                    _columns(i).SetWidthSilently(Table.Columns(i).Width)
+                End If
+            Next
+        End Sub
+
+        Public Function CalcHitInfo(pt As Point) As GridHitInfo
+            Dim p = Table.PointToClient(_grid.PointToScreen(pt))
+            Dim ht = Table.HitTest(p.X, p.Y)
+            Dim info As New GridHitInfo() With {.HitPoint = pt, .View = GridView}
+            Select Case ht.Type
+                Case DataGridViewHitTestType.Cell
+                    info.HitTest = GridHitTest.RowCell
+                    info.RowHandle = ht.RowIndex
+                    info.Column = _columns(ht.ColumnIndex)
+                Case DataGridViewHitTestType.RowHeader
+                    info.HitTest = GridHitTest.RowIndicator
+                    info.RowHandle = ht.RowIndex
+                Case DataGridViewHitTestType.ColumnHeader
+                    info.HitTest = GridHitTest.Column
+                    info.Column = _columns(ht.ColumnIndex)
+                Case DataGridViewHitTestType.None
+                    info.HitTest = If(_footer.Visible AndAlso pt.Y >= _footer.Top, GridHitTest.Footer, GridHitTest.EmptyRow)
+                Case DataGridViewHitTestType.VerticalScrollBar
+                    info.HitTest = GridHitTest.VScrollBar
+                Case DataGridViewHitTestType.HorizontalScrollBar
+                    info.HitTest = GridHitTest.HScrollBar
+            End Select
+            Return info
+        End Function
+
+        ' ---------------- cells ----------------
+        Private Function ColumnAt(index As Integer) As GridColumn
+            Return If(index >= 0 AndAlso index < _columns.Count, _columns(index), Nothing)
+        End Function
+
+        Private Sub OnCellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
+            Dim c = ColumnAt(e.ColumnIndex)
+            If c Is Nothing OrElse _view Is Nothing Then Return
+            Dim v = _view.GetRowCellValue(e.RowIndex, c)
+            Dim col = Table.Columns(e.ColumnIndex)
+            If TypeOf col Is DataGridViewCheckBoxColumn Then
+                e.Value = EditorSupport.ToChecked(c.ColumnEdit, v)
+            ElseIf TypeOf col Is DataGridViewImageColumn Then
+                e.Value = EditorSupport.ToImage(v)
+            Else
+                e.Value = v
+            End If
+        End Sub
+
+        Private Sub OnCellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            Dim c = ColumnAt(e.ColumnIndex)
+            If c Is Nothing OrElse _view Is Nothing OrElse e.RowIndex < 0 Then Return
+            Dim li = _view.GetDataSourceRowIndex(e.RowIndex)
+            If li < 0 Then Return
+            Dim col = Table.Columns(e.ColumnIndex)
+            If TypeOf col Is DataGridViewTextBoxColumn Then
+                e.Value = _view.GetListSourceDisplayText(li, c)
+                e.FormattingApplied = True
+            End If
+            Dim gv = GridView
+            If gv Is Nothing Then Return
+            Dim value = _view.GetRowCellValue(e.RowIndex, c)
+            Dim look As New AppearanceObject()
+            For i = 0 To gv.FormatRules.Count - 1
+                Dim rule = gv.FormatRules(i)
+                If Not rule.Enabled OrElse rule.Rule Is Nothing Then Continue For
+                Dim target = If(rule.ColumnApplyTo, rule.Column)
+                If Not rule.ApplyToRow AndAlso target IsNot Nothing AndAlso target IsNot c Then Continue For
+                Dim testValue = If(rule.Column Is Nothing, value, _view.GetRowCellValue(e.RowIndex, rule.Column))
+                If rule.Rule.IsFit(testValue, Function(f) _view.GetListSourceRowCellValue(li, f)) Then
+                    MergeAppearance(look, rule.Rule.Appearance)
+                    If rule.StopIfTrue Then Exit For
+                End If
+            Next
+            Dim state = If(e.RowIndex = _view.FocusedRowHandle, GridRowCellState.Focused, GridRowCellState.Default)
+            If gv.HasRowStyle() Then gv.RaiseRowStyle(New RowStyleEventArgs(e.RowIndex, look, state))
+            If gv.HasRowCellStyle() Then gv.RaiseRowCellStyle(New RowCellStyleEventArgs(e.RowIndex, c, look, value, state))
+            If UsesBack(look) Then e.CellStyle.BackColor = look.BackColor
+            If UsesFore(look) Then e.CellStyle.ForeColor = look.ForeColor
+            If look.Font IsNot Nothing AndAlso look.Options.UseFont Then e.CellStyle.Font = look.Font
+        End Sub
+
+        Private Shared Sub MergeAppearance(target As AppearanceObject, source As AppearanceObject)
+            If UsesBack(source) Then target.BackColor = source.BackColor : target.Options.UseBackColor = True
+            If UsesFore(source) Then target.ForeColor = source.ForeColor : target.Options.UseForeColor = True
+            If UsesFont(source) Then target.Font = source.Font : target.Options.UseFont = True
+        End Sub
+
+        Private Sub OnCellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
+            If TypeOf Table.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then
+                e.ParsingApplied = True
+            End If
+        End Sub
+
+        Private Sub OnCellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
+            Dim c = ColumnAt(e.ColumnIndex)
+            If c Is Nothing OrElse _view Is Nothing Then Return
+            Dim v = e.Value
+            If TypeOf Table.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then v = EditorSupport.FromChecked(c.ColumnEdit, CBool(If(v, False)), _view.GetColumnType(c))
+            _view.SetRowCellValue(e.RowIndex, c, v)
+        End Sub
+
+        Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+            If _view Is Nothing Then Return
+            If Not _view.RaiseShowingEditor() Then e.Cancel = True
+        End Sub
+
+        Private _editControl As Control
+
+        Private Sub OnEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+            _editControl = e.Control
+            _view?.RaiseShownEditor()
+        End Sub
+
+        Private Sub OnDirtyStateChanged(sender As Object, e As EventArgs)
+            If _view Is Nothing OrElse Table.CurrentCell Is Nothing OrElse Not Table.IsCurrentCellDirty Then Return
+            Dim c = ColumnAt(Table.CurrentCell.ColumnIndex)
+            _view.RaiseCellValueChanging(Table.CurrentCell.RowIndex, c, EditingValue)
+            If TypeOf Table.CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf Table.CurrentCell Is DataGridViewComboBoxCell Then
+                Table.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            End If
+        End Sub
+
+        Private Sub OnCellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
+            If _view Is Nothing OrElse Not Table.IsCurrentCellInEditMode OrElse Not Table.IsCurrentCellDirty Then Return
+            Dim args As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(e.FormattedValue)
+            If Not _view.RaiseValidatingEditor(args) Then e.Cancel = True
+        End Sub
+
+        Public ReadOnly Property IsEditing As Boolean
+            Get
+                Return Table.IsCurrentCellInEditMode
+            End Get
+        End Property
+
+        Public ReadOnly Property EditingControl As Control
+            Get
+                Return If(Table.IsCurrentCellInEditMode, Table.EditingControl, Nothing)
+            End Get
+        End Property
+
+        Public ReadOnly Property EditingValue As Object
+            Get
+                If Table.IsCurrentCellInEditMode AndAlso Table.CurrentCell IsNot Nothing Then Return Table.CurrentCell.EditedFormattedValue
+                Return _view?.GetFocusedValue()
+            End Get
+        End Property
+
+        Public Sub SetEditingValue(value As Object)
+            If Table.IsCurrentCellInEditMode AndAlso Table.EditingControl IsNot Nothing Then
+                Table.EditingControl.Text = Convert.ToString(value)
+            Else
+                _view?.SetFocusedValue(value)
+            End If
+        End Sub
+
+        Public Function PostEditor() As Boolean
+            If Not Table.IsCurrentCellInEditMode Then Return True
+            Return Table.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Function
+
+        Public Sub CloseEditor()
+            If Table.IsCurrentCellInEditMode Then Table.EndEdit()
+        End Sub
+
+        Public Sub CancelEditor()
+            If Table.IsCurrentCellInEditMode Then Table.CancelEdit() : Table.EndEdit()
+        End Sub
+
+        Public Sub ShowEditor()
+            If Table.CurrentCell IsNot Nothing Then Table.BeginEdit(True)
+        End Sub
+
+        ' ---------------- focus and selection from the user ----------------
+        Private Sub OnCurrentCellChanged(sender As Object, e As EventArgs)
+            If _syncing OrElse _view Is Nothing OrElse Table.CurrentCell Is Nothing Then Return
+            _syncing = True
+            Try
+                _view.SetFocusedColumnFromUi(ColumnAt(Table.CurrentCell.ColumnIndex))
+                If Table.CurrentCell.RowIndex <> _view.FocusedRowHandle Then _view.SetFocusedRow(Table.CurrentCell.RowIndex, True)
+            Finally
+                _syncing = False
+            End Try
+        End Sub
+
+        Private Sub OnSelectionChanged(sender As Object, e As EventArgs)
+            If _syncing OrElse _view Is Nothing OrElse Not Table.MultiSelect Then Return
+            _view.SetSelectionFromUi(Table.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).ToList())
+        End Sub
+
+        Private Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim gv = GridView
+            If gv Is Nothing OrElse e.RowIndex < 0 Then Return
+            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0)
+            Dim c = ColumnAt(e.ColumnIndex)
+            gv.RaiseRowCellClick(New RowCellClickEventArgs(me2, e.RowIndex, c, If(c Is Nothing, Nothing, gv.GetRowCellValue(e.RowIndex, c))))
+            Dim hit As New GridHitInfo() With {.RowHandle = e.RowIndex, .Column = c, .View = gv,
+                .HitTest = If(e.ColumnIndex < 0, GridHitTest.RowIndicator, GridHitTest.RowCell)}
+            gv.RaiseRowClick(New RowClickEventArgs(me2, e.RowIndex, hit))
+            If e.Button = MouseButtons.Right Then ShowMenu(GridMenuType.Row, c, hit, e)
+        End Sub
+
+        Private Sub OnColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim gv = GridView
+            Dim c = ColumnAt(e.ColumnIndex)
+            If gv Is Nothing OrElse c Is Nothing Then Return
+            If e.Button = MouseButtons.Right Then
+                ShowMenu(GridMenuType.Column, c, New GridHitInfo() With {.Column = c, .View = gv, .HitTest = GridHitTest.Column}, e)
+                Return
+            End If
+            If e.Button <> MouseButtons.Left OrElse Not gv.OptionsCustomization.AllowSort OrElse c.OptionsColumn.AllowSort = DefaultBoolean.False Then Return
+            Dim order = If(c.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending, DevExpress.Data.ColumnSortOrder.Descending, DevExpress.Data.ColumnSortOrder.Ascending)
+            gv.BeginUpdate()
+            If (Control.ModifierKeys And Keys.Shift) = 0 Then gv.SortInfo.ClearSorting()
+            c.SortOrder = order
+            gv.EndUpdate()
+            gv.LayoutChanged()
+        End Sub
+
+        Private Sub ShowMenu(type As GridMenuType, column As GridColumn, hit As GridHitInfo, e As DataGridViewCellMouseEventArgs)
+            Dim gv = GridView
+            Dim menu As New GridViewMenu(type)
+            Dim pt = Table.PointToClient(Control.MousePosition)
+            If type = GridMenuType.Column AndAlso column IsNot Nothing AndAlso gv.OptionsMenu.EnableColumnMenu Then AddColumnMenu(menu, gv, column)
+            Dim args As New PopupMenuShowingEventArgs(type, menu, hit, pt)
+            gv.RaisePopupMenuShowing(args)
+            If Not args.Allow OrElse args.Menu Is Nothing OrElse args.Menu.Items.Count = 0 Then Return
+            Dim strip As New ContextMenuStrip()
+            For Each item In args.Menu.Items
+                If item.BeginGroup AndAlso strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator())
+                Dim mi = New ToolStripMenuItem(item.Caption) With {.Enabled = item.Enabled}
+                Dim captured = item
+                AddHandler mi.Click, Sub()
+                                         Dim ce As New GridMenuItemClickEventArgs(column, type, captured)
+                                         gv.RaiseGridMenuItemClick(ce)
+                                         If Not ce.Handled Then captured.PerformClick()
+                                     End Sub
+                strip.Items.Add(mi)
+            Next
+            strip.Show(Table, pt)
+        End Sub
+
+        ''' <summary>The column header menu: sorting, hide, column chooser, best fit.</summary>
+        Private Shared Sub AddColumnMenu(menu As GridViewMenu, gv As GridView, column As GridColumn)
+            Dim add = Sub(caption As String, id As Localization.GridStringId, action As Action)
+                          menu.Items.Add(New GridMenuItem(caption, Sub(s, e) action()) With {.Tag = id})
+                      End Sub
+            If gv.OptionsCustomization.AllowSort AndAlso column.OptionsColumn.AllowSort <> DefaultBoolean.False Then
+                add("Sort Ascending", Localization.GridStringId.MenuColumnSortAscending, Sub()
+                                                                                            gv.SortInfo.ClearSorting()
+                                                                                            column.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                                                                                            gv.LayoutChanged()
+                                                                                        End Sub)
+                add("Sort Descending", Localization.GridStringId.MenuColumnSortDescending, Sub()
+                                                                                              gv.SortInfo.ClearSorting()
+                                                                                              column.SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                                                                              gv.LayoutChanged()
+                                                                                          End Sub)
+                add("Clear Sorting", Localization.GridStringId.MenuColumnClearSorting, Sub()
+                                                                                          gv.ClearSorting()
+                                                                                          gv.LayoutChanged()
+                                                                                      End Sub)
+            End If
+            If column.OptionsColumn.AllowShowHide Then add("Hide This Column", Localization.GridStringId.MenuColumnRemoveColumn, Sub() column.Visible = False)
+            add("Column Chooser", Localization.GridStringId.MenuColumnColumnCustomization, Sub() gv.ShowCustomization())
+            add("Best Fit", Localization.GridStringId.MenuColumnBestFit, Sub() gv.BestFitColumns())
+        End Sub
+
+        Private Sub OnColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs)
+            If _syncing Then Return
+            Dim c = ColumnAt(e.Column.Index)
+            If c Is Nothing Then Return
+            c.SetWidthSilently(e.Column.Width)
+            _view.OnColumnWidthChangedByUser(c)
+            _footer.Invalidate()
+        End Sub
+
+        Private Sub OnColumnDisplayIndexChanged(sender As Object, e As DataGridViewColumnEventArgs)
+            If _syncing Then Return
+            Dim c = ColumnAt(e.Column.Index)
+            If c Is Nothing Then Return
+            c.SetVisibleIndexSilently(e.Column.DisplayIndex)
+            _view.RaiseColumnPositionChanged(c)
+            _footer.Invalidate()
+        End Sub
+
+        ' ---------------- painting ----------------
+        Private Sub OnRowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs)
+            Dim gv = GridView
+            If gv Is Nothing OrElse Not Table.RowHeadersVisible Then Return
+            Dim bounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, Table.RowHeadersWidth, e.RowBounds.Height)
+            Dim args As New RowIndicatorCustomDrawEventArgs(e.Graphics, bounds, e.RowIndex)
+            gv.RaiseCustomDrawRowIndicator(args)
+            If Not args.Handled AndAlso Not String.IsNullOrEmpty(args.Info.DisplayText) Then
+                TextRenderer.DrawText(e.Graphics, args.Info.DisplayText, Table.RowHeadersDefaultCellStyle.Font, bounds, Table.RowHeadersDefaultCellStyle.ForeColor,
+                                      TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+            End If
+        End Sub
+
+        Private Sub OnTablePaint(sender As Object, e As PaintEventArgs)
+            Dim gv = GridView
+            If gv Is Nothing OrElse Table.RowCount > 0 Then Return
+            Dim top = If(Table.ColumnHeadersVisible, Table.ColumnHeadersHeight, 0)
+            Dim bounds As New Rectangle(0, top, Table.ClientSize.Width, Math.Max(0, Table.ClientSize.Height - top))
+            gv.RaiseCustomDrawEmptyForeground(New CustomDrawEventArgs(e.Graphics, bounds))
+        End Sub
+
+        Private Sub OnFooterPaint(sender As Object, e As PaintEventArgs)
+            Dim gv = GridView
+            If gv Is Nothing Then Return
+            Dim font = _footer.Font
+            For i = 0 To _columns.Count - 1
+                Dim c = _columns(i)
+                If c.Summary.Count = 0 OrElse Not Table.Columns(i).Displayed Then Continue For
+                Dim r = Table.GetColumnDisplayRectangle(i, False)
+                Dim bounds As New Rectangle(r.X, 2, r.Width, _footer.Height - 4)
+                Dim text = String.Join("  ", Enumerable.Range(0, c.Summary.Count).Select(Function(k) c.Summary(k).GetDisplayText(c.Summary(k).SummaryValue, False)).Where(Function(t) t <> ""))
+                Dim args As New FooterCellCustomDrawEventArgs(e.Graphics, bounds, c, text, c.Summary(0).SummaryValue)
+                gv.RaiseCustomDrawFooterCell(args)
+                If args.Handled Then Continue For
+                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis
+                Dim align = HAlign(gv.Appearance.FooterPanel)
+                If align = HorzAlignment.Default Then align = HAlign(c.AppearanceCell)
+                flags = flags Or If(align = HorzAlignment.Center, TextFormatFlags.HorizontalCenter, If(align = HorzAlignment.Near, TextFormatFlags.Left, TextFormatFlags.Right))
+                ControlPaint.DrawBorder(e.Graphics, bounds, SystemColors.ControlDark, ButtonBorderStyle.Solid)
+                TextRenderer.DrawText(e.Graphics, args.Info.DisplayText, font, bounds,
+                                      If(UsesFore(gv.Appearance.FooterPanel), gv.Appearance.FooterPanel.ForeColor, SystemColors.ControlText), flags)
+            Next
+        End Sub
+    End Class
+End Namespace
