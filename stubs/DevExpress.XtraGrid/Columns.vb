@@ -472,7 +472,7 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
 
         Private Function GetTypedEnumerator() As IEnumerator(Of GridColumn) Implements IEnumerable(Of GridColumn).GetEnumerator
-            Return List.Cast(Of GridColumn)().ToList().GetEnumerator()
+            Return InnerList.Cast(Of GridColumn)().ToList().GetEnumerator()
         End Function
     End Class
 

@@ -1490,7 +1490,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                 SortInfo.ClearSorting()
                 Dim sorts As New List(Of Tuple(Of Integer, GridColumn, ColumnSortOrder))
                 For Each el As XmlElement In doc.SelectNodes("/GridLayout/Column")
-                    Dim c = If(Columns.ColumnByName(el.GetAttribute("Name")), Columns.ColumnByFieldName(el.GetAttribute("FieldName")))
+                    Dim name = el.GetAttribute("Name")
+                    Dim c = If(name = "", Nothing, Columns.ColumnByName(name))
+                    If c Is Nothing Then c = Columns.ColumnByFieldName(el.GetAttribute("FieldName"))
                     If c Is Nothing OrElse (c.Name = "" AndAlso c.FieldName = "") Then Continue For
                     c.VisibleIndex = CInt(el.GetAttribute("VisibleIndex"))
                     c.Width = CInt(el.GetAttribute("Width"))
