@@ -1,0 +1,263 @@
+-- SQL Server stand-in: compatibility layer run into every PostgreSQL database it makes (idempotent).
+-- T-SQL functions, operators and the catalog views that the suite's SQL uses, written in PostgreSQL.
+CREATE EXTENSION IF NOT EXISTS citext;
+
+-- bit columns are boolean: integers go into them, and compare with them, as in T-SQL
+UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND casttarget = 'boolean'::regtype AND castcontext = 'e';
+CREATE OR REPLACE FUNCTION standin_bool_eq_int(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1 = ($2 <> 0)';
+CREATE OR REPLACE FUNCTION standin_bool_ne_int(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1 <> ($2 <> 0)';
+CREATE OR REPLACE FUNCTION standin_int_eq_bool(integer, boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT ($1 <> 0) = $2';
+CREATE OR REPLACE FUNCTION standin_int_ne_bool(integer, boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT ($1 <> 0) <> $2';
+DO $$ BEGIN
+  IF NOT EXISTS (SELECT 1 FROM pg_operator WHERE oprname = '=' AND oprleft = 'boolean'::regtype AND oprright = 'integer'::regtype) THEN
+    CREATE OPERATOR = (LEFTARG = boolean, RIGHTARG = integer, FUNCTION = standin_bool_eq_int);
+    CREATE OPERATOR <> (LEFTARG = boolean, RIGHTARG = integer, FUNCTION = standin_bool_ne_int);
+    CREATE OPERATOR = (LEFTARG = integer, RIGHTARG = boolean, FUNCTION = standin_int_eq_bool);
+    CREATE OPERATOR <> (LEFTARG = integer, RIGHTARG = boolean, FUNCTION = standin_int_ne_bool);
+  END IF;
+END $$;
+
+-- '+' joins strings
+CREATE OR REPLACE FUNCTION standin_concat(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT $1 || $2';
+CREATE OR REPLACE FUNCTION standin_concat_ci(citext, citext) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT ($1::text || $2::text)::citext';
+-- datetime +/- number of days
+CREATE OR REPLACE FUNCTION standin_ts_add(timestamp, numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT $1 + $2 * interval ''1 day''';
+CREATE OR REPLACE FUNCTION standin_ts_sub(timestamp, numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT $1 - $2 * interval ''1 day''';
+DO $$ BEGIN
+  IF NOT EXISTS (SELECT 1 FROM pg_operator WHERE oprname = '+' AND oprleft = 'text'::regtype AND oprright = 'text'::regtype) THEN
+    CREATE OPERATOR + (LEFTARG = text, RIGHTARG = text, FUNCTION = standin_concat);
+    CREATE OPERATOR + (LEFTARG = citext, RIGHTARG = citext, FUNCTION = standin_concat_ci);
+    CREATE OPERATOR + (LEFTARG = timestamp, RIGHTARG = numeric, FUNCTION = standin_ts_add);
+    CREATE OPERATOR - (LEFTARG = timestamp, RIGHTARG = numeric, FUNCTION = standin_ts_sub);
+  END IF;
+END $$;
+
+-- ISNULL
+CREATE OR REPLACE FUNCTION isnull(anycompatible, anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2)';
+CREATE OR REPLACE FUNCTION isnull(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2 <> 0)';
+CREATE OR REPLACE FUNCTION isnull(integer, boolean) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2::int)';
+CREATE OR REPLACE FUNCTION isnull(citext, text) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2::citext)';
+
+-- dates
+CREATE OR REPLACE FUNCTION getdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS 'SELECT clock_timestamp()::timestamp(3)';
+CREATE OR REPLACE FUNCTION getutcdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS 'SELECT (clock_timestamp() AT TIME ZONE ''UTC'')::timestamp(3)';
+CREATE OR REPLACE FUNCTION standin_part(p text) RETURNS text LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE lower(p)
+    WHEN 'yy' THEN 'year' WHEN 'yyyy' THEN 'year' WHEN 'year' THEN 'year'
+    WHEN 'qq' THEN 'quarter' WHEN 'q' THEN 'quarter' WHEN 'quarter' THEN 'quarter'
+    WHEN 'mm' THEN 'month' WHEN 'm' THEN 'month' WHEN 'month' THEN 'month'
+    WHEN 'dy' THEN 'dayofyear' WHEN 'y' THEN 'dayofyear' WHEN 'dayofyear' THEN 'dayofyear'
+    WHEN 'dd' THEN 'day' WHEN 'd' THEN 'day' WHEN 'day' THEN 'day'
+    WHEN 'wk' THEN 'week' WHEN 'ww' THEN 'week' WHEN 'week' THEN 'week'
+    WHEN 'dw' THEN 'weekday' WHEN 'w' THEN 'weekday' WHEN 'weekday' THEN 'weekday'
+    WHEN 'hh' THEN 'hour' WHEN 'hour' THEN 'hour'
+    WHEN 'mi' THEN 'minute' WHEN 'n' THEN 'minute' WHEN 'minute' THEN 'minute'
+    WHEN 'ss' THEN 'second' WHEN 's' THEN 'second' WHEN 'second' THEN 'second'
+    WHEN 'ms' THEN 'millisecond' WHEN 'millisecond' THEN 'millisecond'
+    WHEN 'iso_week' THEN 'isoweek' WHEN 'isowk' THEN 'isoweek' WHEN 'isoww' THEN 'isoweek'
+    ELSE lower(p) END $f$;
+CREATE OR REPLACE FUNCTION dateadd(p text, n numeric, d timestamp) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE standin_part(p)
+    WHEN 'year' THEN d + make_interval(years => trunc(n)::int)
+    WHEN 'quarter' THEN d + make_interval(months => 3 * trunc(n)::int)
+    WHEN 'month' THEN d + make_interval(months => trunc(n)::int)
+    WHEN 'week' THEN d + make_interval(days => 7 * trunc(n)::int)
+    WHEN 'hour' THEN d + trunc(n) * interval '1 hour'
+    WHEN 'minute' THEN d + trunc(n) * interval '1 minute'
+    WHEN 'second' THEN d + trunc(n) * interval '1 second'
+    WHEN 'millisecond' THEN d + trunc(n) * interval '1 millisecond'
+    ELSE d + make_interval(days => trunc(n)::int) END $f$;
+CREATE OR REPLACE FUNCTION datediff(p text, a timestamp, b timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE standin_part(p)
+    WHEN 'year' THEN (extract(year FROM b) - extract(year FROM a))::int
+    WHEN 'quarter' THEN ((extract(year FROM b) * 4 + extract(quarter FROM b)) - (extract(year FROM a) * 4 + extract(quarter FROM a)))::int
+    WHEN 'month' THEN ((extract(year FROM b) * 12 + extract(month FROM b)) - (extract(year FROM a) * 12 + extract(month FROM a)))::int
+    WHEN 'week' THEN ((b::date - extract(dow FROM b)::int) - (a::date - extract(dow FROM a)::int)) / 7
+    WHEN 'hour' THEN (extract(epoch FROM date_trunc('hour', b) - date_trunc('hour', a)) / 3600)::int
+    WHEN 'minute' THEN (extract(epoch FROM date_trunc('minute', b) - date_trunc('minute', a)) / 60)::int
+    WHEN 'second' THEN extract(epoch FROM date_trunc('second', b) - date_trunc('second', a))::int
+    WHEN 'millisecond' THEN (extract(epoch FROM b - a) * 1000)::int
+    ELSE (b::date - a::date) END $f$;
+CREATE OR REPLACE FUNCTION datepart(p text, d timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE standin_part(p)
+    WHEN 'weekday' THEN extract(dow FROM d)::int + 1
+    WHEN 'dayofyear' THEN extract(doy FROM d)::int
+    WHEN 'week' THEN ((extract(doy FROM d)::int + extract(dow FROM date_trunc('year', d))::int - 1) / 7 + 1)
+    WHEN 'isoweek' THEN extract(week FROM d)::int
+    WHEN 'millisecond' THEN (extract(milliseconds FROM d)::int % 1000)
+    WHEN 'second' THEN floor(extract(second FROM d))::int
+    ELSE date_part(standin_part(p), d)::int END $f$;
+CREATE OR REPLACE FUNCTION datename(p text, d timestamp) RETURNS text LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE standin_part(p)
+    WHEN 'month' THEN trim(to_char(d, 'Month'))
+    WHEN 'weekday' THEN trim(to_char(d, 'Day'))
+    ELSE datepart(p, d)::text END $f$;
+CREATE OR REPLACE FUNCTION year(d timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT extract(year FROM d)::int';
+CREATE OR REPLACE FUNCTION month(d timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT extract(month FROM d)::int';
+CREATE OR REPLACE FUNCTION day(d timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT extract(day FROM d)::int';
+CREATE OR REPLACE FUNCTION eomonth(d timestamp) RETURNS date LANGUAGE sql IMMUTABLE AS 'SELECT (date_trunc(''month'', d) + interval ''1 month - 1 day'')::date';
+CREATE OR REPLACE FUNCTION eomonth(d timestamp, n integer) RETURNS date LANGUAGE sql IMMUTABLE AS 'SELECT (date_trunc(''month'', d) + make_interval(months => n + 1) - interval ''1 day'')::date';
+CREATE OR REPLACE FUNCTION datefromparts(y integer, m integer, d integer) RETURNS date LANGUAGE sql IMMUTABLE AS 'SELECT make_date(y, m, d)';
+CREATE OR REPLACE FUNCTION isdate(text) RETURNS integer LANGUAGE plpgsql IMMUTABLE AS $f$ BEGIN PERFORM $1::timestamp; RETURN 1; EXCEPTION WHEN others THEN RETURN 0; END $f$;
+
+-- CONVERT(varchar, value, style) and CONVERT(datetime, text, style)
+CREATE OR REPLACE FUNCTION tsql_convert_text(v timestamp, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE style
+    WHEN 1 THEN to_char(v, 'MM/DD/YY') WHEN 101 THEN to_char(v, 'MM/DD/YYYY')
+    WHEN 2 THEN to_char(v, 'YY.MM.DD') WHEN 102 THEN to_char(v, 'YYYY.MM.DD')
+    WHEN 3 THEN to_char(v, 'DD/MM/YY') WHEN 103 THEN to_char(v, 'DD/MM/YYYY')
+    WHEN 4 THEN to_char(v, 'DD.MM.YY') WHEN 104 THEN to_char(v, 'DD.MM.YYYY')
+    WHEN 5 THEN to_char(v, 'DD-MM-YY') WHEN 105 THEN to_char(v, 'DD-MM-YYYY')
+    WHEN 6 THEN to_char(v, 'DD Mon YY') WHEN 106 THEN to_char(v, 'DD Mon YYYY')
+    WHEN 7 THEN to_char(v, 'Mon DD, YY') WHEN 107 THEN to_char(v, 'Mon DD, YYYY')
+    WHEN 8 THEN to_char(v, 'HH24:MI:SS') WHEN 108 THEN to_char(v, 'HH24:MI:SS') WHEN 24 THEN to_char(v, 'HH24:MI:SS')
+    WHEN 10 THEN to_char(v, 'MM-DD-YY') WHEN 110 THEN to_char(v, 'MM-DD-YYYY')
+    WHEN 11 THEN to_char(v, 'YY/MM/DD') WHEN 111 THEN to_char(v, 'YYYY/MM/DD')
+    WHEN 12 THEN to_char(v, 'YYMMDD') WHEN 112 THEN to_char(v, 'YYYYMMDD')
+    WHEN 14 THEN to_char(v, 'HH24:MI:SS:MS') WHEN 114 THEN to_char(v, 'HH24:MI:SS:MS')
+    WHEN 20 THEN to_char(v, 'YYYY-MM-DD HH24:MI:SS') WHEN 120 THEN to_char(v, 'YYYY-MM-DD HH24:MI:SS')
+    WHEN 21 THEN to_char(v, 'YYYY-MM-DD HH24:MI:SS.MS') WHEN 121 THEN to_char(v, 'YYYY-MM-DD HH24:MI:SS.MS') WHEN 25 THEN to_char(v, 'YYYY-MM-DD HH24:MI:SS.MS')
+    WHEN 23 THEN to_char(v, 'YYYY-MM-DD')
+    WHEN 126 THEN to_char(v, 'YYYY-MM-DD"T"HH24:MI:SS.MS') WHEN 127 THEN to_char(v, 'YYYY-MM-DD"T"HH24:MI:SS.MS')
+    ELSE to_char(v, 'Mon FMDD YYYY FMHH12:MIAM') END $f$;
+CREATE OR REPLACE FUNCTION tsql_convert_text(v date, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN style IN (0, 100) THEN to_char(v, ''YYYY-MM-DD'') ELSE tsql_convert_text(v::timestamp, style) END';
+CREATE OR REPLACE FUNCTION tsql_convert_text(v time, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN style IN (0, 100) THEN v::text ELSE tsql_convert_text(''1900-01-01''::date + v, style) END';
+CREATE OR REPLACE FUNCTION tsql_convert_text(v boolean, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN v THEN ''1'' ELSE ''0'' END';
+CREATE OR REPLACE FUNCTION tsql_convert_text(v text, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT v';
+CREATE OR REPLACE FUNCTION tsql_convert_text(v numeric, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT v::text';
+CREATE OR REPLACE FUNCTION tsql_convert_text(v double precision, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT v::text';
+CREATE OR REPLACE FUNCTION tsql_convert_text(v uuid, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT upper(v::text)';
+CREATE OR REPLACE FUNCTION tsql_convert_text(v bytea, style integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN style = 1 THEN ''0x'' || upper(encode(v, ''hex'')) WHEN style = 2 THEN upper(encode(v, ''hex'')) ELSE convert_from(v, ''UTF8'') END';
+CREATE OR REPLACE FUNCTION tsql_convert_date(v timestamp, style integer) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT v';
+CREATE OR REPLACE FUNCTION tsql_convert_date(v text, style integer) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE
+    WHEN style IN (3, 103, 4, 104, 5, 105) THEN to_timestamp(regexp_replace(trim(v), '[./-]', '/', 'g'), CASE WHEN style < 100 THEN 'DD/MM/YY HH24:MI:SS' ELSE 'DD/MM/YYYY HH24:MI:SS' END)::timestamp
+    WHEN style IN (1, 101, 10, 110) THEN to_timestamp(regexp_replace(trim(v), '[./-]', '/', 'g'), CASE WHEN style < 100 THEN 'MM/DD/YY HH24:MI:SS' ELSE 'MM/DD/YYYY HH24:MI:SS' END)::timestamp
+    WHEN style IN (12, 112) THEN to_timestamp(trim(v), CASE WHEN style = 12 THEN 'YYMMDD' ELSE 'YYYYMMDD' END)::timestamp
+    ELSE trim(v)::timestamp END $f$;
+
+-- strings
+CREATE OR REPLACE FUNCTION len(text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT length(rtrim($1))';
+CREATE OR REPLACE FUNCTION len(numeric) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT length($1::text)';
+CREATE OR REPLACE FUNCTION datalength(text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT octet_length(convert_to($1, ''UTF8'')) * 0 + length($1) * 2';
+CREATE OR REPLACE FUNCTION datalength(bytea) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT length($1)';
+CREATE OR REPLACE FUNCTION datalength(numeric) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT 9';
+CREATE OR REPLACE FUNCTION charindex(needle text, hay text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT strpos(lower(hay), lower(needle))';
+CREATE OR REPLACE FUNCTION charindex(needle text, hay text, start integer) RETURNS integer LANGUAGE sql IMMUTABLE AS
+  'SELECT CASE WHEN strpos(lower(substr(hay, greatest(start, 1))), lower(needle)) = 0 THEN 0 ELSE strpos(lower(substr(hay, greatest(start, 1))), lower(needle)) + greatest(start, 1) - 1 END';
+CREATE OR REPLACE FUNCTION patindex(pattern text, hay text) RETURNS integer LANGUAGE sql IMMUTABLE AS $f$
+  SELECT COALESCE((SELECT i FROM generate_series(1, length(hay)) i WHERE substr(hay, i) ILIKE trim(leading '%' FROM pattern) ORDER BY i LIMIT 1), 0) $f$;
+CREATE OR REPLACE FUNCTION space(integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT repeat('' '', $1)';
+CREATE OR REPLACE FUNCTION replicate(text, integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT repeat($1, $2)';
+CREATE OR REPLACE FUNCTION stuff(text, integer, integer, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT overlay($1 placing COALESCE($4, '''') from $2 for $3)';
+CREATE OR REPLACE FUNCTION quotename(text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT ''['' || replace($1, '']'', '']]'') || '']''';
+CREATE OR REPLACE FUNCTION quotename(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS
+  'SELECT CASE WHEN $2 = '''''''' THEN '''''''' || replace($1, '''''''', '''''''''''') || '''''''' WHEN $2 = ''"'' THEN ''"'' || replace($1, ''"'', ''""'') || ''"'' ELSE quotename($1) END';
+CREATE OR REPLACE FUNCTION str(double precision) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT lpad(round($1)::text, 10)';
+CREATE OR REPLACE FUNCTION str(double precision, integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT lpad(round($1)::text, $2)';
+CREATE OR REPLACE FUNCTION str(double precision, integer, integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT lpad(round($1::numeric, $3)::text, $2)';
+CREATE OR REPLACE FUNCTION isnumeric(text) RETURNS integer LANGUAGE sql IMMUTABLE AS $f$ SELECT CASE WHEN $1 ~ '^\s*[-+]?(\d+\.?\d*|\.\d+)([eE][-+]?\d+)?\s*$' THEN 1 ELSE 0 END $f$;
+CREATE OR REPLACE FUNCTION isnumeric(numeric) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT 1';
+CREATE OR REPLACE FUNCTION parsename(text, integer) RETURNS text LANGUAGE sql IMMUTABLE AS
+  'SELECT NULLIF((string_to_array($1, ''.''))[array_length(string_to_array($1, ''.''), 1) - $2 + 1], '''')';
+CREATE OR REPLACE FUNCTION unicode(text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT ascii($1)';
+
+-- numbers
+CREATE OR REPLACE FUNCTION round(double precision, integer) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT round($1::numeric, $2)::double precision';
+CREATE OR REPLACE FUNCTION round(numeric, integer, integer) RETURNS numeric LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN $3 <> 0 THEN trunc($1, $2) ELSE round($1, $2) END';
+CREATE OR REPLACE FUNCTION square(double precision) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT $1 * $1';
+CREATE OR REPLACE FUNCTION atn2(double precision, double precision) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT atan2($1, $2)';
+CREATE OR REPLACE FUNCTION rand() RETURNS double precision LANGUAGE sql VOLATILE AS 'SELECT random()';
+
+-- session and server
+CREATE OR REPLACE FUNCTION suser_sname() RETURNS text LANGUAGE sql STABLE AS 'SELECT ''sa''::text';
+CREATE OR REPLACE FUNCTION host_name() RETURNS text LANGUAGE sql STABLE AS 'SELECT ''STANDIN''::text';
+CREATE OR REPLACE FUNCTION app_name() RETURNS text LANGUAGE sql STABLE AS $f$ SELECT COALESCE(NULLIF(current_setting('standin.app', true), ''), 'standin') $f$;
+CREATE OR REPLACE FUNCTION serverproperty(p text) RETURNS text LANGUAGE sql STABLE AS $f$
+  SELECT CASE lower(p)
+    WHEN 'productversion' THEN '15.0.2000.5' WHEN 'productmajorversion' THEN '15' WHEN 'productminorversion' THEN '0'
+    WHEN 'productlevel' THEN 'RTM' WHEN 'edition' THEN 'Developer Edition (64-bit)' WHEN 'engineedition' THEN '3'
+    WHEN 'machinename' THEN 'STANDIN' WHEN 'servername' THEN 'STANDIN' WHEN 'instancename' THEN NULL
+    WHEN 'collation' THEN 'SQL_Latin1_General_CP1_CI_AS' WHEN 'isfulltextinstalled' THEN '0' WHEN 'isintegratedsecurityonly' THEN '0'
+    WHEN 'issingleuser' THEN '0' WHEN 'isclustered' THEN '0' WHEN 'ishadrenabled' THEN '0'
+    ELSE NULL END $f$;
+CREATE OR REPLACE FUNCTION db_id() RETURNS integer LANGUAGE sql STABLE AS 'SELECT oid::int FROM pg_database WHERE datname = current_database()';
+CREATE OR REPLACE FUNCTION db_id(n text) RETURNS integer LANGUAGE sql STABLE AS 'SELECT oid::int FROM pg_database WHERE datname = lower(n) AND NOT datistemplate AND datname <> ''postgres''';
+CREATE OR REPLACE FUNCTION db_name() RETURNS text LANGUAGE sql STABLE AS
+  'SELECT COALESCE(NULLIF(shobj_description(oid, ''pg_database''), ''''), datname::text) FROM pg_database WHERE datname = current_database()';
+CREATE OR REPLACE FUNCTION db_name(i integer) RETURNS text LANGUAGE sql STABLE AS
+  'SELECT COALESCE(NULLIF(shobj_description(oid, ''pg_database''), ''''), datname::text) FROM pg_database WHERE oid = i';
+
+-- T-SQL modules (procedures, functions, triggers, views, table types) and named defaults
+CREATE SEQUENCE IF NOT EXISTS standin_object_id START WITH 1000000000;
+CREATE TABLE IF NOT EXISTS standin_modules (
+  name citext PRIMARY KEY, type text NOT NULL, parent citext, events text, definition text NOT NULL,
+  enabled boolean NOT NULL DEFAULT true, object_id integer NOT NULL DEFAULT nextval('standin_object_id'),
+  created timestamp NOT NULL DEFAULT now(), modified timestamp NOT NULL DEFAULT now());
+CREATE TABLE IF NOT EXISTS standin_defaults (name citext PRIMARY KEY, tbl citext NOT NULL, col citext NOT NULL,
+  object_id integer NOT NULL DEFAULT nextval('standin_object_id'));
+
+-- copies the rows of a statement into the stand-in's inserted / deleted tables (AFTER triggers run in the stand-in)
+CREATE OR REPLACE FUNCTION standin_capture() RETURNS trigger LANGUAGE plpgsql AS $f$
+DECLARE n text := current_setting('standin.ins', true); o text := current_setting('standin.del', true); tb text := current_setting('standin.tbl', true);
+BEGIN
+  IF n IS NULL OR n = '' OR tb IS DISTINCT FROM TG_TABLE_NAME::text THEN RETURN NULL; END IF;
+  PERFORM set_config('standin.tbl', '', false);
+  IF TG_OP IN ('INSERT', 'UPDATE') THEN EXECUTE format('INSERT INTO pg_temp.%I SELECT * FROM standin_new', n); END IF;
+  IF TG_OP IN ('DELETE', 'UPDATE') THEN EXECUTE format('INSERT INTO pg_temp.%I SELECT * FROM standin_old', o); END IF;
+  RETURN NULL;
+END $f$;
+
+-- OBJECT_ID and friends
+CREATE OR REPLACE FUNCTION standin_objname(n text) RETURNS text LANGUAGE sql IMMUTABLE AS $f$
+  SELECT lower(replace(replace(replace((string_to_array(regexp_replace(n, '^tempdb\.[^.]*\.', '', 'i'), '.'))[array_length(string_to_array(regexp_replace(n, '^tempdb\.[^.]*\.', '', 'i'), '.'), 1)], '[', ''), ']', ''), '"', '')) $f$;
+CREATE OR REPLACE FUNCTION object_id(n text, t text DEFAULT NULL) RETURNS integer LANGUAGE sql STABLE AS $f$
+  SELECT COALESCE(
+    (SELECT c.oid::int FROM pg_class c WHERE c.relname = standin_objname(n)
+       AND (c.relnamespace = 'public'::regnamespace OR c.relnamespace = pg_my_temp_schema())
+       AND ((t IS NULL AND c.relkind IN ('r', 'v', 'p')) OR (upper(t) = 'U' AND c.relkind IN ('r', 'p')) OR (upper(t) = 'V' AND c.relkind = 'v'))
+       AND (standin_objname(n) LIKE '#%' OR c.relnamespace = 'public'::regnamespace) LIMIT 1),
+    (SELECT m.object_id FROM standin_modules m WHERE lower(m.name) = standin_objname(n) AND m.type <> 'V' AND m.type NOT IN ('TT', 'T')
+       AND (t IS NULL OR upper(t) = m.type OR (upper(t) IN ('FN', 'IF', 'TF') AND m.type IN ('FN', 'IF', 'TF')))),
+    (SELECT k.oid::int FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid AND c.relnamespace = 'public'::regnamespace
+       WHERE k.conname = standin_objname(n) AND (t IS NULL OR upper(t) = CASE k.contype WHEN 'p' THEN 'PK' WHEN 'f' THEN 'F' WHEN 'c' THEN 'C' WHEN 'u' THEN 'UQ' END) LIMIT 1),
+    (SELECT d.object_id FROM standin_defaults d WHERE lower(d.name) = standin_objname(n) AND (t IS NULL OR upper(t) = 'D'))) $f$;
+CREATE OR REPLACE FUNCTION col_length(t text, c text) RETURNS integer LANGUAGE sql STABLE AS $f$
+  SELECT CASE WHEN a.atttypid IN ('citext'::regtype, 'text'::regtype, 'bytea'::regtype) THEN -1
+              WHEN a.atttypid = 'character varying'::regtype THEN (a.atttypmod - 4) * 2
+              WHEN a.atttypid = 'numeric'::regtype THEN 9 WHEN a.atttypid = 'boolean'::regtype THEN 1
+              WHEN a.atttypid = 'timestamp'::regtype THEN 8 ELSE a.attlen END
+  FROM pg_attribute a WHERE a.attrelid = object_id(t) AND a.attname = lower(c) AND NOT a.attisdropped AND a.attnum > 0 $f$;
+CREATE OR REPLACE FUNCTION object_name(i integer) RETURNS text LANGUAGE sql STABLE AS $f$
+  SELECT COALESCE((SELECT relname::text FROM pg_class WHERE oid = i), (SELECT name::text FROM standin_modules WHERE object_id = i),
+                  (SELECT conname::text FROM pg_constraint WHERE oid = i), (SELECT name::text FROM standin_defaults WHERE object_id = i)) $f$;
+CREATE OR REPLACE FUNCTION object_name(i integer, d integer) RETURNS text LANGUAGE sql STABLE AS 'SELECT object_name(i)';
+CREATE OR REPLACE FUNCTION schema_id() RETURNS integer LANGUAGE sql STABLE AS 'SELECT 1';
+CREATE OR REPLACE FUNCTION schema_id(text) RETURNS integer LANGUAGE sql STABLE AS 'SELECT CASE lower($1) WHEN ''dbo'' THEN 1 WHEN ''sys'' THEN 4 END';
+CREATE OR REPLACE FUNCTION schema_name() RETURNS text LANGUAGE sql STABLE AS 'SELECT ''dbo''::text';
+CREATE OR REPLACE FUNCTION schema_name(integer) RETURNS text LANGUAGE sql STABLE AS 'SELECT CASE $1 WHEN 1 THEN ''dbo'' WHEN 4 THEN ''sys'' END';
+CREATE OR REPLACE FUNCTION objectproperty(i integer, p text) RETURNS integer LANGUAGE sql STABLE AS $f$
+  SELECT CASE lower(p)
+    WHEN 'isusertable' THEN (SELECT CASE WHEN relkind IN ('r', 'p') THEN 1 ELSE 0 END FROM pg_class WHERE oid = i)
+    WHEN 'isview' THEN (SELECT CASE WHEN relkind = 'v' THEN 1 ELSE 0 END FROM pg_class WHERE oid = i)
+    WHEN 'istable' THEN (SELECT CASE WHEN relkind IN ('r', 'p') THEN 1 ELSE 0 END FROM pg_class WHERE oid = i)
+    WHEN 'isprocedure' THEN (SELECT CASE WHEN type = 'P' THEN 1 ELSE 0 END FROM standin_modules WHERE object_id = i)
+    WHEN 'istrigger' THEN (SELECT CASE WHEN type = 'TR' THEN 1 ELSE 0 END FROM standin_modules WHERE object_id = i)
+    WHEN 'isscalarfunction' THEN (SELECT CASE WHEN type = 'FN' THEN 1 ELSE 0 END FROM standin_modules WHERE object_id = i)
+    WHEN 'execistriggerdisabled' THEN (SELECT CASE WHEN enabled THEN 0 ELSE 1 END FROM standin_modules WHERE object_id = i AND type = 'TR')
+    WHEN 'ismsshipped' THEN 0
+    WHEN 'tablehasidentity' THEN (SELECT CASE WHEN EXISTS (SELECT 1 FROM pg_attribute WHERE attrelid = i AND attidentity <> '') THEN 1 ELSE 0 END)
+    ELSE NULL END $f$;
+CREATE OR REPLACE FUNCTION columnproperty(i integer, c text, p text) RETURNS integer LANGUAGE sql STABLE AS $f$
+  SELECT CASE lower(p)
+    WHEN 'isidentity' THEN (SELECT CASE WHEN attidentity <> '' THEN 1 ELSE 0 END FROM pg_attribute WHERE attrelid = i AND attname = lower(c) AND NOT attisdropped)
+    WHEN 'allowsnull' THEN (SELECT CASE WHEN attnotnull THEN 0 ELSE 1 END FROM pg_attribute WHERE attrelid = i AND attname = lower(c) AND NOT attisdropped)
+    WHEN 'iscomputed' THEN (SELECT CASE WHEN attgenerated <> '' THEN 1 ELSE 0 END FROM pg_attribute WHERE attrelid = i AND attname = lower(c) AND NOT attisdropped)
+    WHEN 'precision' THEN (SELECT CASE WHEN atttypid = 'numeric'::regtype THEN ((atttypmod - 4) >> 16) ELSE NULL END FROM pg_attribute WHERE attrelid = i AND attname = lower(c))
+    WHEN 'scale' THEN (SELECT CASE WHEN atttypid = 'numeric'::regtype THEN ((atttypmod - 4) & 65535) ELSE NULL END FROM pg_attribute WHERE attrelid = i AND attname = lower(c))
+    ELSE NULL END $f$;
+CREATE OR REPLACE FUNCTION type_id(text) RETURNS integer LANGUAGE sql STABLE AS
+  'SELECT COALESCE((SELECT object_id FROM standin_modules WHERE lower(name) = standin_objname($1) AND type IN (''TT'', ''T'')), (SELECT oid::int FROM pg_type WHERE typname = standin_objname($1) LIMIT 1))';
+CREATE OR REPLACE FUNCTION ident_current(text) RETURNS numeric LANGUAGE sql VOLATILE AS $f$
+  SELECT (SELECT last_value FROM pg_sequences WHERE schemaname || '.' || sequencename = pg_get_serial_sequence(quote_ident(standin_objname($1)),
+     (SELECT attname FROM pg_attribute WHERE attrelid = object_id($1) AND attidentity <> '' LIMIT 1)))::numeric $f$;
