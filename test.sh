@@ -10,6 +10,7 @@ DOTNET_TESTS=(
 )
 # VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run
 MONO_TESTS=(
+  tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj
 )
 passed=0; failed=0; log=$(mktemp)
 if ! ./build.sh; then echo "0 passed, 1 failed"; exit 1; fi
