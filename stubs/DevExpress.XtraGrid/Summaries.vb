@@ -21,6 +21,10 @@ Namespace DevExpress.XtraGrid
         Public Sub New()
         End Sub
 
+        Public Sub New(summaryType As SummaryItemType)
+            Me.SummaryType = summaryType
+        End Sub
+
         Public Sub New(summaryType As SummaryItemType, fieldName As String, displayFormat As String)
             Me.SummaryType = summaryType
             Me.FieldName = If(fieldName, "")
@@ -74,6 +78,10 @@ Namespace DevExpress.XtraGrid
         Inherits GridSummaryItem
 
         Public Sub New()
+        End Sub
+
+        Public Sub New(summaryType As SummaryItemType)
+            MyBase.New(summaryType)
         End Sub
 
         Public Sub New(summaryType As SummaryItemType, fieldName As String, displayFormat As String)

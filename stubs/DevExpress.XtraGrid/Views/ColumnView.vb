@@ -1527,8 +1527,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
     End Class
 
-    Public Delegate Sub BaseContainerValidateEditorEventHandler(sender As Object, e As BaseContainerValidateEditorEventArgs)
-
     ''' <summary>The view's active filter (ActiveFilter.Clear / NonColumnFilter).</summary>
     Public Class ViewFilter
         Private ReadOnly _view As ColumnView

@@ -459,23 +459,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Enum
 End Namespace
 
-Namespace DevExpress.XtraEditors.Controls
-    Public Class BaseContainerValidateEditorEventArgs
-        Inherits EventArgs
-        Public Property Value As Object
-        Public Property Valid As Boolean = True
-        Public Property ErrorText As String = ""
-        Public Sub New(value As Object)
-            Me.Value = value
-        End Sub
-    End Class
-
-    Public Enum FilterButtonShowMode
-        [Default]
-        Button
-        SmartTag
-    End Enum
-End Namespace
 
 Namespace DevExpress.XtraGrid.Localization
     ''' <summary>Ids of the grid's own menu items (the Tag of the column header menu items).</summary>
