@@ -7,7 +7,7 @@ Namespace DevExpress.XtraGrid
 
     <ToolboxItem(True), DefaultEvent("Click")>
     Public Class GridControl
-        Inherits UserControl
+        Inherits Control
         Implements ISupportInitialize
 
         Public Const InvalidRowHandle As Integer = Integer.MinValue
@@ -39,6 +39,12 @@ Namespace DevExpress.XtraGrid
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _initializing += 1
         End Sub
+
+        Friend ReadOnly Property IsInitializing As Boolean
+            Get
+                Return _initializing > 0
+            End Get
+        End Property
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = Math.Max(0, _initializing - 1)

@@ -327,11 +327,13 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Called by the GridControl when DataSource / DataMember changes.</summary>
         Friend Sub OnDataSourceChanged()
+            If IsInitializing OrElse (GridControl IsNot Nothing AndAlso GridControl.IsInitializing) Then Return
             Detach()
             Dim g = GridControl
             If g IsNot Nothing AndAlso g.DataSource IsNot Nothing Then
                 Try
-                    _manager = TryCast(g.BindingContext(g.DataSource, If(g.DataMember, "")), CurrencyManager)
+                    ' the form's BindingContext, so the grid moves with the other controls bound to the same list
+                    _manager = If(g.BindingContext Is Nothing, Nothing, TryCast(g.BindingContext(g.DataSource, If(g.DataMember, "")), CurrencyManager))
                 Catch ex As ArgumentException
                     _manager = Nothing
                 End Try
@@ -472,8 +474,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Protected Overrides Sub OnEndInit()
-            _dirty = True
-            OnRowsChanged(False)
+            OnDataSourceChanged()
+            LayoutChanged()
         End Sub
 
         Public Overrides Sub EndUpdate()
