@@ -1,5 +1,6 @@
 ' Stand-in for FastReport's report engine (not the vendor's code): lays a report's bands out into
 ' prepared pages and fills the text from the registered data, parameters and totals.
+Imports System.Data
 Imports System.Globalization
 Imports System.IO
 Imports FastReport.Data
@@ -30,10 +31,7 @@ Namespace FastReport
             For Each template In _report.Pages
                 If Not template.Visible Then Continue For
                 _template = template
-                StartPage()
-                For Each band In template.Bands.OfType(Of ReportTitleBand)()
-                    Emit(band)
-                Next
+                StartPage(True)
                 For Each band In template.Bands
                     If Not band.Visible Then Continue For
                     If TypeOf band Is DataBand Then
@@ -63,11 +61,17 @@ Namespace FastReport
             End Get
         End Property
 
-        Private Sub StartPage()
+        ''' <summary>Opens a page: the report title first (on the report's first page), then the page headers.</summary>
+        Private Sub StartPage(Optional withTitle As Boolean = False)
             _pageNumber += 1
             _page = New PreparedPage With {.Width = _template.PaperWidth * MmToUnits, .Height = _template.PaperHeight * MmToUnits}
             _report.PreparedPages.Pages.Add(_page)
             _y = _template.TopMargin * MmToUnits
+            If withTitle Then
+                For Each band In _template.Bands.OfType(Of ReportTitleBand)()
+                    If band.Visible Then Place(band, Layout(band))
+                Next
+            End If
             For Each band In _template.Bands
                 If band.Visible AndAlso (TypeOf band Is PageHeaderBand OrElse TypeOf band Is ColumnHeaderBand) Then Place(band, Layout(band))
             Next
@@ -237,6 +241,7 @@ Namespace FastReport
         ''' <summary>Value of one expression: a system variable, total, parameter or Source.Column.</summary>
         Friend Function EvalValue(expr As String) As Object
             expr = Unbracket(expr)
+            If expr.Contains("[") Then Return Arithmetic(expr)
             Select Case expr
                 Case "Page#", "Page" : Return _pageNumber
                 Case "TotalPages#", "TotalPages" : Return TotalPagesMark
@@ -260,6 +265,38 @@ Namespace FastReport
                 If parts.Length >= 3 Then Return EvalValue(String.Join(".", parts.Skip(1)))
             End If
             Return Nothing
+        End Function
+
+        ''' <summary>An expression over [values], numbers and + - * / ( ): each value is put in as
+        ''' an invariant number (or quoted text) and the whole is computed by DataTable.Compute.</summary>
+        Private Function Arithmetic(expr As String) As Object
+            Dim sb As New Text.StringBuilder()
+            Dim i = 0
+            While i < expr.Length
+                If expr(i) = "["c Then
+                    Dim close = MatchingBracket(expr, i)
+                    If close < 0 Then Exit While
+                    Dim v = EvalValue(expr.Substring(i + 1, close - i - 1))
+                    If v Is Nothing Then
+                        sb.Append("0")
+                    ElseIf IsNumeric(v) AndAlso Not TypeOf v Is String Then
+                        sb.Append(Convert.ToDecimal(v).ToString(CultureInfo.InvariantCulture))
+                    Else
+                        sb.Append("'" & Convert.ToString(v, CultureInfo.CurrentCulture).Replace("'", "''") & "'")
+                    End If
+                    i = close + 1
+                Else
+                    sb.Append(expr(i))
+                    i += 1
+                End If
+            End While
+            Try
+                Using t As New DataTable()
+                    Return t.Compute(sb.ToString(), "")
+                End Using
+            Catch ex As Exception
+                Return Nothing
+            End Try
         End Function
 
         Private Shared Function FormatValue(value As Object, owner As TextObject) As String

@@ -67,7 +67,7 @@ Namespace FastReport
                     End If
                 Case ItemKind.Barcode
                     If it.Bars IsNot Nothing AndAlso it.Bars.Length > 0 Then
-                        Dim textH = If(it.Text <> "", it.Font.GetHeight(96.0F), 0)
+                        Dim textH = If(it.Text <> "", it.Font.SizeInPoints * 96.0F / 72.0F * 1.4F, 0.0F)
                         Dim w = r.Width / it.Bars.Length
                         For i = 0 To it.Bars.Length - 1
                             If it.Bars(i) Then g.FillRectangle(Brushes.Black, r.X + i * w, r.Y, w, r.Height - textH)
