@@ -12,6 +12,10 @@ PROJECTS=(
   006_gallaro/src/gallaro.csproj
   examples/GalteLinCore.Example/GalteLinCore.Example.csproj
   examples/PermissionCatalog.Example/PermissionCatalog.Example.csproj
+  stubs/Guna/Guna.vbproj
+  stubs/DotNetBar/DotNetBar.vbproj
+  stubs/ZeroMQ/ZeroMQ.vbproj
+  stubs/FastReport/FastReport.vbproj
 )
 for p in "${PROJECTS[@]}"; do
   echo "== build $p"
