@@ -261,3 +261,155 @@ CREATE OR REPLACE FUNCTION type_id(text) RETURNS integer LANGUAGE sql STABLE AS
 CREATE OR REPLACE FUNCTION ident_current(text) RETURNS numeric LANGUAGE sql VOLATILE AS $f$
   SELECT (SELECT last_value FROM pg_sequences WHERE schemaname || '.' || sequencename = pg_get_serial_sequence(quote_ident(standin_objname($1)),
      (SELECT attname FROM pg_attribute WHERE attrelid = object_id($1) AND attidentity <> '' LIMIT 1)))::numeric $f$;
+
+-- the sys catalog and INFORMATION_SCHEMA as SQL Server shows them (names compare without case)
+CREATE SCHEMA IF NOT EXISTS sys;
+CREATE SCHEMA IF NOT EXISTS standin_is;
+CREATE OR REPLACE FUNCTION sys.standin_type_id(t oid) RETURNS integer LANGUAGE sql IMMUTABLE AS $f$
+  SELECT CASE t WHEN 'integer'::regtype THEN 56 WHEN 'bigint'::regtype THEN 127 WHEN 'smallint'::regtype THEN 52 WHEN 'boolean'::regtype THEN 104
+    WHEN 'numeric'::regtype THEN 106 WHEN 'double precision'::regtype THEN 62 WHEN 'real'::regtype THEN 59 WHEN 'timestamp'::regtype THEN 61
+    WHEN 'timestamptz'::regtype THEN 43 WHEN 'date'::regtype THEN 40 WHEN 'time'::regtype THEN 41 WHEN 'uuid'::regtype THEN 36 WHEN 'bytea'::regtype THEN 165
+    ELSE 231 END $f$;
+CREATE OR REPLACE FUNCTION sys.standin_max_length(t oid, m integer, l smallint) RETURNS smallint LANGUAGE sql IMMUTABLE AS $f$
+  SELECT (CASE WHEN t = 'character varying'::regtype AND m > 4 THEN (m - 4) * 2 WHEN t IN ('citext'::regtype, 'text'::regtype, 'bytea'::regtype, 'character varying'::regtype) THEN -1
+    WHEN t = 'numeric'::regtype THEN 9 WHEN t = 'boolean'::regtype THEN 1 WHEN t = 'timestamp'::regtype THEN 8 WHEN t = 'date'::regtype THEN 3 WHEN t = 'time'::regtype THEN 5
+    ELSE l END)::smallint $f$;
+CREATE OR REPLACE VIEW sys.schemas AS SELECT 'dbo'::citext AS name, 1 AS schema_id, 1 AS principal_id UNION ALL SELECT 'sys'::citext, 4, 4;
+CREATE OR REPLACE VIEW sys.tables AS
+  SELECT c.relname::citext AS name, c.oid::int AS object_id, 1 AS schema_id, 0 AS principal_id, 0 AS parent_object_id, 'U'::citext AS type,
+         'USER_TABLE'::citext AS type_desc, now()::timestamp AS create_date, now()::timestamp AS modify_date, false AS is_ms_shipped, 0 AS max_column_id_used,
+         false AS is_memory_optimized, 0 AS temporal_type
+  FROM pg_class c WHERE c.relnamespace = 'public'::regnamespace AND c.relkind IN ('r', 'p') AND c.relname NOT LIKE 'standin\_%';
+CREATE OR REPLACE VIEW sys.views AS
+  SELECT c.relname::citext AS name, c.oid::int AS object_id, 1 AS schema_id, 'V'::citext AS type, 'VIEW'::citext AS type_desc, now()::timestamp AS create_date, now()::timestamp AS modify_date
+  FROM pg_class c WHERE c.relnamespace = 'public'::regnamespace AND c.relkind = 'v';
+CREATE OR REPLACE VIEW sys.objects AS
+  SELECT name, object_id, NULL::int AS principal_id, schema_id, parent_object_id, type, type_desc, create_date, modify_date, false AS is_ms_shipped, false AS is_published, false AS is_schema_published FROM sys.tables
+  UNION ALL SELECT name, object_id, NULL, schema_id, 0, type, type_desc, create_date, modify_date, false, false, false FROM sys.views
+  UNION ALL SELECT m.name, m.object_id, NULL, 1, COALESCE(object_id(m.parent), 0), m.type::citext,
+         (CASE m.type WHEN 'P' THEN 'SQL_STORED_PROCEDURE' WHEN 'TR' THEN 'SQL_TRIGGER' WHEN 'FN' THEN 'SQL_SCALAR_FUNCTION' WHEN 'IF' THEN 'SQL_INLINE_TABLE_VALUED_FUNCTION' ELSE 'SQL_TABLE_VALUED_FUNCTION' END)::citext,
+         m.created, m.modified, false, false, false FROM standin_modules m WHERE m.type IN ('P', 'TR', 'FN', 'IF', 'TF')
+  UNION ALL SELECT k.conname::citext, k.oid::int, NULL, 1, k.conrelid::int,
+         (CASE k.contype WHEN 'p' THEN 'PK' WHEN 'f' THEN 'F' WHEN 'c' THEN 'C' ELSE 'UQ' END)::citext,
+         (CASE k.contype WHEN 'p' THEN 'PRIMARY_KEY_CONSTRAINT' WHEN 'f' THEN 'FOREIGN_KEY_CONSTRAINT' WHEN 'c' THEN 'CHECK_CONSTRAINT' ELSE 'UNIQUE_CONSTRAINT' END)::citext,
+         now()::timestamp, now()::timestamp, false, false, false
+    FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid AND c.relnamespace = 'public'::regnamespace WHERE k.contype IN ('p', 'f', 'c', 'u')
+  UNION ALL SELECT d.name, d.object_id, NULL, 1, object_id(d.tbl), 'D'::citext, 'DEFAULT_CONSTRAINT'::citext, now()::timestamp, now()::timestamp, false, false, false FROM standin_defaults d;
+CREATE OR REPLACE VIEW sys.all_objects AS SELECT * FROM sys.objects;
+CREATE OR REPLACE VIEW sys.procedures AS SELECT name, object_id, principal_id, schema_id, parent_object_id, type, type_desc, create_date, modify_date, is_ms_shipped FROM sys.objects WHERE type = 'P';
+CREATE OR REPLACE VIEW sys.triggers AS
+  SELECT m.name, m.object_id, 1 AS parent_class, 'OBJECT_OR_COLUMN'::citext AS parent_class_desc, COALESCE(object_id(m.parent), 0) AS parent_id, 'TR'::citext AS type,
+         'SQL_TRIGGER'::citext AS type_desc, m.created AS create_date, m.modified AS modify_date, false AS is_ms_shipped, NOT m.enabled AS is_disabled, false AS is_not_for_replication, false AS is_instead_of_trigger
+  FROM standin_modules m WHERE m.type = 'TR';
+CREATE OR REPLACE VIEW sys.sql_modules AS SELECT m.object_id, m.definition::citext AS definition, true AS uses_ansi_nulls, true AS uses_quoted_identifier FROM standin_modules m;
+CREATE OR REPLACE VIEW sys.columns AS
+  SELECT a.attrelid::int AS object_id, a.attname::citext AS name, a.attnum::int AS column_id, sys.standin_type_id(a.atttypid) AS system_type_id,
+         sys.standin_type_id(a.atttypid) AS user_type_id, sys.standin_max_length(a.atttypid, a.atttypmod, a.attlen) AS max_length,
+         (CASE WHEN a.atttypid = 'numeric'::regtype AND a.atttypmod > 4 THEN ((a.atttypmod - 4) >> 16) WHEN a.atttypid = 'integer'::regtype THEN 10 WHEN a.atttypid = 'bigint'::regtype THEN 19 ELSE 0 END)::smallint AS precision,
+         (CASE WHEN a.atttypid = 'numeric'::regtype AND a.atttypmod > 4 THEN ((a.atttypmod - 4) & 65535) ELSE 0 END)::smallint AS scale,
+         NOT a.attnotnull AS is_nullable, a.attidentity <> '' AS is_identity, a.attgenerated <> '' AS is_computed, false AS is_rowguidcol, false AS is_sparse,
+         COALESCE((SELECT d.object_id FROM standin_defaults d WHERE lower(d.tbl) = c.relname AND lower(d.col) = a.attname), 0) AS default_object_id,
+         'SQL_Latin1_General_CP1_CI_AS'::citext AS collation_name
+  FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid
+  WHERE a.attnum > 0 AND NOT a.attisdropped AND c.relkind IN ('r', 'v', 'p') AND (c.relnamespace = 'public'::regnamespace OR c.relnamespace = pg_my_temp_schema());
+CREATE OR REPLACE VIEW sys.all_columns AS SELECT * FROM sys.columns;
+CREATE OR REPLACE VIEW sys.identity_columns AS SELECT *, 1::numeric AS seed_value, 1::numeric AS increment_value FROM sys.columns WHERE is_identity;
+CREATE OR REPLACE VIEW sys.computed_columns AS SELECT *, NULL::citext AS definition, true AS is_persisted FROM sys.columns WHERE is_computed;
+CREATE OR REPLACE VIEW sys.types AS
+  SELECT x.name::citext AS name, x.id AS system_type_id, x.id AS user_type_id, 4 AS schema_id, 1 AS principal_id, x.len::smallint AS max_length,
+         0::smallint AS precision, 0::smallint AS scale, NULL::citext AS collation_name, true AS is_nullable, false AS is_user_defined, false AS is_assembly_type, 0 AS default_object_id, 0 AS rule_object_id, false AS is_table_type
+  FROM (VALUES ('int', 56, 4), ('bigint', 127, 8), ('smallint', 52, 2), ('tinyint', 48, 1), ('bit', 104, 1), ('decimal', 106, 17), ('numeric', 108, 17),
+               ('money', 60, 8), ('float', 62, 8), ('real', 59, 4), ('datetime', 61, 8), ('datetime2', 42, 8), ('date', 40, 3), ('time', 41, 5), ('datetimeoffset', 43, 10),
+               ('nvarchar', 231, 8000), ('varchar', 167, 8000), ('nchar', 239, 8000), ('char', 175, 8000), ('ntext', 99, 16), ('text', 35, 16),
+               ('uniqueidentifier', 36, 16), ('varbinary', 165, 8000), ('image', 34, 16)) AS x(name, id, len)
+  UNION ALL SELECT m.name, 243, m.object_id, 1, 1, -1, 0, 0, NULL, false, true, false, 0, 0, true FROM standin_modules m WHERE m.type = 'TT';
+CREATE OR REPLACE VIEW sys.table_types AS SELECT name, system_type_id, user_type_id, schema_id, is_user_defined, is_table_type, user_type_id AS type_table_object_id FROM sys.types WHERE is_table_type;
+CREATE OR REPLACE VIEW sys.indexes AS
+  SELECT i.indrelid::int AS object_id, c.relname::citext AS name, (CASE WHEN i.indisprimary THEN 1 ELSE i.indexrelid::int END) AS index_id,
+         (CASE WHEN i.indisprimary THEN 1 ELSE 2 END)::smallint AS type, (CASE WHEN i.indisprimary THEN 'CLUSTERED' ELSE 'NONCLUSTERED' END)::citext AS type_desc,
+         i.indisunique AS is_unique, i.indisprimary AS is_primary_key, EXISTS (SELECT 1 FROM pg_constraint k WHERE k.conindid = i.indexrelid AND k.contype = 'u') AS is_unique_constraint,
+         false AS is_disabled, false AS is_hypothetical, i.indpred IS NOT NULL AS has_filter, pg_get_expr(i.indpred, i.indrelid)::citext AS filter_definition, 1 AS data_space_id, false AS ignore_dup_key
+  FROM pg_index i JOIN pg_class c ON c.oid = i.indexrelid JOIN pg_class t ON t.oid = i.indrelid
+  WHERE (t.relnamespace = 'public'::regnamespace OR t.relnamespace = pg_my_temp_schema()) AND t.relname NOT LIKE 'standin\_%';
+CREATE OR REPLACE VIEW sys.index_columns AS
+  SELECT i.indrelid::int AS object_id, (CASE WHEN i.indisprimary THEN 1 ELSE i.indexrelid::int END) AS index_id, k.n::int AS index_column_id, i.indkey[k.n - 1]::int AS column_id,
+         (CASE WHEN k.n <= i.indnkeyatts THEN k.n ELSE 0 END)::smallint AS key_ordinal, false AS is_descending_key, k.n > i.indnkeyatts AS is_included_column, 0::smallint AS partition_ordinal
+  FROM pg_index i JOIN pg_class t ON t.oid = i.indrelid CROSS JOIN LATERAL generate_series(1, i.indnatts) AS k(n)
+  WHERE t.relnamespace = 'public'::regnamespace;
+CREATE OR REPLACE VIEW sys.default_constraints AS
+  SELECT d.name, d.object_id, NULL::int AS principal_id, 1 AS schema_id, object_id(d.tbl) AS parent_object_id, 'D'::citext AS type, 'DEFAULT_CONSTRAINT'::citext AS type_desc,
+         (SELECT a.attnum::int FROM pg_attribute a WHERE a.attrelid = object_id(d.tbl) AND a.attname = lower(d.col)) AS parent_column_id,
+         ('(' || COALESCE((SELECT pg_get_expr(ad.adbin, ad.adrelid) FROM pg_attrdef ad JOIN pg_attribute a ON a.attrelid = ad.adrelid AND a.attnum = ad.adnum
+                           WHERE ad.adrelid = object_id(d.tbl) AND a.attname = lower(d.col)), '') || ')')::citext AS definition,
+         false AS is_system_named, false AS is_ms_shipped
+  FROM standin_defaults d WHERE object_id(d.tbl) IS NOT NULL;
+CREATE OR REPLACE VIEW sys.check_constraints AS
+  SELECT k.conname::citext AS name, k.oid::int AS object_id, 1 AS schema_id, k.conrelid::int AS parent_object_id, 'C'::citext AS type, 'CHECK_CONSTRAINT'::citext AS type_desc,
+         0 AS parent_column_id, pg_get_constraintdef(k.oid)::citext AS definition, NOT k.convalidated AS is_not_trusted, false AS is_disabled, false AS is_system_named
+  FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid AND c.relnamespace = 'public'::regnamespace WHERE k.contype = 'c';
+CREATE OR REPLACE VIEW sys.key_constraints AS
+  SELECT k.conname::citext AS name, k.oid::int AS object_id, 1 AS schema_id, k.conrelid::int AS parent_object_id, (CASE k.contype WHEN 'p' THEN 'PK' ELSE 'UQ' END)::citext AS type,
+         (CASE k.contype WHEN 'p' THEN 'PRIMARY_KEY_CONSTRAINT' ELSE 'UNIQUE_CONSTRAINT' END)::citext AS type_desc, (CASE WHEN k.contype = 'p' THEN 1 ELSE k.conindid::int END) AS unique_index_id
+  FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid AND c.relnamespace = 'public'::regnamespace WHERE k.contype IN ('p', 'u');
+CREATE OR REPLACE VIEW sys.foreign_keys AS
+  SELECT k.conname::citext AS name, k.oid::int AS object_id, 1 AS schema_id, k.conrelid::int AS parent_object_id, k.confrelid::int AS referenced_object_id, 'F'::citext AS type,
+         'FOREIGN_KEY_CONSTRAINT'::citext AS type_desc, false AS is_disabled, NOT k.convalidated AS is_not_trusted, 0 AS delete_referential_action, 0 AS update_referential_action
+  FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid AND c.relnamespace = 'public'::regnamespace WHERE k.contype = 'f';
+CREATE OR REPLACE VIEW sys.foreign_key_columns AS
+  SELECT k.oid::int AS constraint_object_id, n.i::int AS constraint_column_id, k.conrelid::int AS parent_object_id, k.conkey[n.i]::int AS parent_column_id,
+         k.confrelid::int AS referenced_object_id, k.confkey[n.i]::int AS referenced_column_id
+  FROM pg_constraint k CROSS JOIN LATERAL generate_series(1, array_length(k.conkey, 1)) AS n(i) WHERE k.contype = 'f';
+CREATE OR REPLACE VIEW sys.databases AS
+  SELECT COALESCE(NULLIF(shobj_description(d.oid, 'pg_database'), ''), d.datname::text)::citext AS name, d.oid::int AS database_id, 120::smallint AS compatibility_level,
+         'ONLINE'::citext AS state_desc, 0::smallint AS state, 'SQL_Latin1_General_CP1_CI_AS'::citext AS collation_name, 'FULL'::citext AS recovery_model_desc,
+         'MULTI_USER'::citext AS user_access_desc, false AS is_read_only, now()::timestamp AS create_date
+  FROM pg_database d WHERE NOT d.datistemplate AND d.datname <> 'postgres';
+CREATE OR REPLACE VIEW sys.master_files AS
+  SELECT d.database_id, 1 AS file_id, d.name AS name, ('/var/opt/mssql/data/' || d.name || '.mdf')::citext AS physical_name, 0::smallint AS type, 'ROWS'::citext AS type_desc,
+         (pg_database_size(d.database_id::oid) / 8192)::int AS size, 'ONLINE'::citext AS state_desc
+  FROM sys.databases d
+  UNION ALL SELECT d.database_id, 2, (d.name || '_log')::citext, ('/var/opt/mssql/data/' || d.name || '_log.ldf')::citext, 1::smallint, 'LOG'::citext, 128, 'ONLINE'::citext FROM sys.databases d;
+CREATE OR REPLACE VIEW sys.sysprocesses AS
+  SELECT a.pid::smallint AS spid, COALESCE((SELECT oid::int::smallint FROM pg_database WHERE datname = a.datname), 0::smallint) AS dbid, a.application_name::citext AS program_name,
+         'sa'::citext AS loginame, a.state::citext AS status, a.client_addr::text::citext AS hostname
+  FROM pg_stat_activity a WHERE a.datname IS NOT NULL;
+CREATE OR REPLACE VIEW sys.dm_exec_sessions AS
+  SELECT a.pid AS session_id, COALESCE((SELECT oid::int FROM pg_database WHERE datname = a.datname), 0) AS database_id, a.application_name::citext AS program_name,
+         'sa'::citext AS login_name, true AS is_user_process, a.state::citext AS status
+  FROM pg_stat_activity a WHERE a.datname IS NOT NULL;
+CREATE OR REPLACE VIEW sys.parameters AS SELECT 0 AS object_id, NULL::citext AS name, 0 AS parameter_id WHERE false;
+CREATE OR REPLACE VIEW sys.extended_properties AS SELECT 0 AS major_id, 0 AS minor_id, NULL::citext AS name, NULL::text AS value WHERE false;
+
+CREATE OR REPLACE VIEW standin_is.tables AS
+  SELECT current_database()::citext AS table_catalog, 'dbo'::citext AS table_schema, c.relname::citext AS table_name,
+         (CASE WHEN c.relkind = 'v' THEN 'VIEW' ELSE 'BASE TABLE' END)::citext AS table_type
+  FROM pg_class c WHERE c.relnamespace = 'public'::regnamespace AND c.relkind IN ('r', 'v', 'p') AND c.relname NOT LIKE 'standin\_%';
+CREATE OR REPLACE VIEW standin_is.views AS SELECT table_catalog, table_schema, table_name, NULL::citext AS view_definition FROM standin_is.tables WHERE table_type = 'VIEW';
+CREATE OR REPLACE VIEW standin_is.columns AS
+  SELECT current_database()::citext AS table_catalog, 'dbo'::citext AS table_schema, c.relname::citext AS table_name, a.attname::citext AS column_name,
+         a.attnum::int AS ordinal_position, pg_get_expr(ad.adbin, ad.adrelid)::citext AS column_default,
+         (CASE WHEN a.attnotnull THEN 'NO' ELSE 'YES' END)::citext AS is_nullable,
+         (SELECT t.name FROM sys.types t WHERE t.system_type_id = sys.standin_type_id(a.atttypid) LIMIT 1) AS data_type,
+         (CASE WHEN sys.standin_type_id(a.atttypid) IN (231, 165) THEN (CASE WHEN sys.standin_max_length(a.atttypid, a.atttypmod, a.attlen) < 0 THEN -1 ELSE sys.standin_max_length(a.atttypid, a.atttypmod, a.attlen) / 2 END) END)::int AS character_maximum_length,
+         (CASE WHEN a.atttypid = 'numeric'::regtype AND a.atttypmod > 4 THEN ((a.atttypmod - 4) >> 16) WHEN a.atttypid = 'integer'::regtype THEN 10 END)::smallint AS numeric_precision,
+         (CASE WHEN a.atttypid = 'numeric'::regtype AND a.atttypmod > 4 THEN ((a.atttypmod - 4) & 65535) WHEN a.atttypid = 'integer'::regtype THEN 0 END)::int AS numeric_scale,
+         NULL::citext AS collation_name
+  FROM pg_attribute a JOIN pg_class c ON c.oid = a.attrelid LEFT JOIN pg_attrdef ad ON ad.adrelid = a.attrelid AND ad.adnum = a.attnum
+  WHERE a.attnum > 0 AND NOT a.attisdropped AND c.relkind IN ('r', 'v', 'p') AND c.relnamespace = 'public'::regnamespace AND c.relname NOT LIKE 'standin\_%';
+CREATE OR REPLACE VIEW standin_is.routines AS
+  SELECT current_database()::citext AS specific_catalog, 'dbo'::citext AS specific_schema, m.name AS specific_name, current_database()::citext AS routine_catalog,
+         'dbo'::citext AS routine_schema, m.name AS routine_name, (CASE WHEN m.type = 'P' THEN 'PROCEDURE' ELSE 'FUNCTION' END)::citext AS routine_type, m.definition::citext AS routine_definition
+  FROM standin_modules m WHERE m.type IN ('P', 'FN', 'IF', 'TF');
+CREATE OR REPLACE VIEW standin_is.table_constraints AS
+  SELECT current_database()::citext AS constraint_catalog, 'dbo'::citext AS constraint_schema, k.conname::citext AS constraint_name, current_database()::citext AS table_catalog,
+         'dbo'::citext AS table_schema, c.relname::citext AS table_name,
+         (CASE k.contype WHEN 'p' THEN 'PRIMARY KEY' WHEN 'f' THEN 'FOREIGN KEY' WHEN 'c' THEN 'CHECK' ELSE 'UNIQUE' END)::citext AS constraint_type
+  FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid AND c.relnamespace = 'public'::regnamespace WHERE k.contype IN ('p', 'f', 'c', 'u');
+CREATE OR REPLACE VIEW standin_is.key_column_usage AS
+  SELECT current_database()::citext AS constraint_catalog, 'dbo'::citext AS constraint_schema, k.conname::citext AS constraint_name, current_database()::citext AS table_catalog,
+         'dbo'::citext AS table_schema, c.relname::citext AS table_name, a.attname::citext AS column_name, n.i::int AS ordinal_position
+  FROM pg_constraint k JOIN pg_class c ON c.oid = k.conrelid AND c.relnamespace = 'public'::regnamespace
+  CROSS JOIN LATERAL generate_series(1, array_length(k.conkey, 1)) AS n(i) JOIN pg_attribute a ON a.attrelid = k.conrelid AND a.attnum = k.conkey[n.i]
+  WHERE k.contype IN ('p', 'f', 'u');
+-- CHAR(n) / NCHAR(n); PostgreSQL text holds no NUL, so CHAR(0) is the empty string
+CREATE OR REPLACE FUNCTION standin_chr(integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN $1 = 0 THEN '''' ELSE chr($1) END';

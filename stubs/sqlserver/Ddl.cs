@@ -574,6 +574,7 @@ namespace SqlServerStandIn
         async Task<string> TableTypeColumns(Session s, string type)
         {
             var name = type.Contains('.') ? type.Split('.').Last() : type;
+            if (BuiltinTypes.Contains(name.Split('(')[0].Trim())) return null;
             var def = await Scalar(s, $"SELECT definition FROM standin_modules WHERE type = 'TT' AND name = {Translator.Lit(name)}") as string;
             if (def == null) return null;
             var t = Translator.Clean(Lexer.Lex(def));
@@ -581,6 +582,13 @@ namespace SqlServerStandIn
             int close = MatchParen(t, open);
             return TranslateColumnDefs(s, t, open + 1, close, new Frame(s), null, null);
         }
+
+        static readonly HashSet<string> BuiltinTypes = new(StringComparer.OrdinalIgnoreCase)
+        {
+            "int", "integer", "bigint", "smallint", "tinyint", "bit", "decimal", "numeric", "money", "smallmoney", "float", "real", "datetime", "datetime2",
+            "smalldatetime", "date", "time", "datetimeoffset", "nvarchar", "varchar", "nchar", "char", "ntext", "text", "sysname", "uniqueidentifier",
+            "varbinary", "binary", "image", "xml", "sql_variant", "rowversion", "timestamp"
+        };
 
         async Task DropDatabase(Session s, List<Token> t)
         {
@@ -620,7 +628,7 @@ namespace SqlServerStandIn
                 {
                     case "TABLE":
                         {
-                            bool exists = !(await Scalar(s, $"SELECT to_regclass({Translator.Lit(q)})") is DBNull);
+                            bool exists = !(await Scalar(s, $"SELECT to_regclass({Translator.Lit(q)})::text") is DBNull);
                             if (!exists) { if (ifExists) break; throw new TdsException(3701, $"Cannot drop the table '{name}', because it does not exist or you do not have permission.", 11); }
                             bool dropped = await DropDependentViews(s, q);
                             await Exec(s, $"DROP TABLE {q}", ct);
@@ -631,14 +639,14 @@ namespace SqlServerStandIn
                         }
                     case "VIEW":
                         {
-                            bool exists = !(await Scalar(s, $"SELECT to_regclass({Translator.Lit(q)})") is DBNull);
+                            bool exists = !(await Scalar(s, $"SELECT to_regclass({Translator.Lit(q)})::text") is DBNull);
                             if (!exists) { if (ifExists) break; throw new TdsException(3701, $"Cannot drop the view '{name}', because it does not exist or you do not have permission.", 11); }
                             await Exec(s, $"DROP VIEW {q} CASCADE; DELETE FROM standin_modules WHERE name = {Translator.Lit(name)}", ct);
                             break;
                         }
                     case "INDEX":
                         {
-                            bool exists = !(await Scalar(s, $"SELECT to_regclass({Translator.Lit(q)})") is DBNull);
+                            bool exists = !(await Scalar(s, $"SELECT to_regclass({Translator.Lit(q)})::text") is DBNull);
                             if (!exists) { if (ifExists) break; throw new TdsException(3701, $"Cannot drop the index '{(table != null ? table + "." : "")}{name}', because it does not exist or you do not have permission.", 11); }
                             await Exec(s, $"DROP INDEX {q}", ct);
                             break;

@@ -199,7 +199,7 @@ namespace SqlServerStandIn
                 {
                     // target is one of the FROM items: self-join on ctid
                     alias = al ?? real;
-                    table = Translator.QuoteIdent(real);
+                    table = real.StartsWith("@") ? f.TableVar(real) : Translator.QuoteIdent(real);
                     fromSql = Translator.Translate(t.GetRange(p + 1, we - p - 1), f);
                     whereSql = $"standin_t.ctid = {Translator.QuoteIdent(alias)}.ctid";
                 }
@@ -246,7 +246,7 @@ namespace SqlServerStandIn
                 var (real, al) = ResolveTarget(t, i + 1, we, targetName);
                 if (real != null)
                 {
-                    table = Translator.QuoteIdent(real);
+                    table = real.StartsWith("@") ? f.TableVar(real) : Translator.QuoteIdent(real);
                     usingSql = Translator.Translate(t.GetRange(i + 1, we - i - 1), f);
                     whereSql = $"standin_t.ctid = {Translator.QuoteIdent(al ?? real)}.ctid";
                     selfJoin = true;
@@ -336,6 +336,7 @@ namespace SqlServerStandIn
                 {
                     s.TriggerDepth--; s.TriggerStack.RemoveAt(s.TriggerStack.Count - 1);
                     s.NoCount = saveNoCount; s.LastIdentity = saveIdent;
+                    tf.TableVars.Remove("inserted"); tf.TableVars.Remove("deleted");
                     await DropTableVars(s, tf);
                 }
             }

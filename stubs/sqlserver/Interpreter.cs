@@ -92,7 +92,7 @@ namespace SqlServerStandIn
                 if (pgName == "master" || pgName == "tempdb") await CreateDatabase("master".Equals(pgName) ? "master" : pgName);
                 else throw new TdsException(911, $"Database '{name}' does not exist. Make sure that the name is entered correctly.");
             }
-            var cs = new NpgsqlConnectionStringBuilder(_pgBase) { Database = pgName, ApplicationName = "standin" };
+            var cs = new NpgsqlConnectionStringBuilder(_pgBase) { Database = pgName, ApplicationName = "standin", SearchPath = "public,sys" };
             var conn = new NpgsqlConnection(cs.ConnectionString);
             await conn.OpenAsync();
             bool fresh;

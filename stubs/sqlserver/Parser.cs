@@ -158,6 +158,7 @@ namespace SqlServerStandIn
                     else if (u == "FETCH" && (prev.Is("ROWS") || prev.Is("ROW") || prev.Is("FIRST"))) split = false;
                     else if ((u == "ENABLE" || u == "DISABLE" || u == "SET") && k == "ALTER") split = false;
                     else if (u == "DROP" && k == "ALTER") split = false;
+                    else if (u == "ALTER" && k == "ALTER" && PeekIs("COLUMN", 1)) split = false;
                     else if (u == "IF" && (k == "DROP" || k == "CREATE")) split = false;
                     else if (u == "WITH" && (k == "ALTER" || k == "CREATE" || k == "BACKUP" || k == "RESTORE" || k == "RAISERROR" || k == "DBCC")) split = false;
                     else if ((u == "INSERT" || u == "UPDATE" || u == "DELETE") && (prev.Is(",") || prev.Is("GRANT") || prev.Is("DENY"))) split = false;

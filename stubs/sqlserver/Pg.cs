@@ -66,6 +66,7 @@ namespace SqlServerStandIn
                             if (rd.IsDBNull(i)) { row[i] = DBNull.Value; continue; }
                             try { row[i] = r.Columns[i].Type == "nvarchar" && rd.GetFieldType(i) != typeof(string) ? rd.GetValue(i)?.ToString() : rd.GetValue(i); }
                             catch (InvalidCastException) { row[i] = rd.GetFieldValue<string>(i); }
+                            catch (NotSupportedException) { row[i] = DBNull.Value; }
                             catch (OverflowException) { row[i] = (decimal)rd.GetFieldValue<double>(i); }
                         }
                         r.Rows.Add(row);

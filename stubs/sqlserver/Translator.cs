@@ -47,7 +47,8 @@ namespace SqlServerStandIn
             {
                 var k = t[i];
                 // db..name  /  db.dbo.name  /  dbo.name
-                if (k.IsName && i + 2 < t.Count && t[i + 1].Is(".") && t[i + 2].Is(".") && i + 3 < t.Count && t[i + 3].IsName) { i += 1; continue; }
+                if (k.IsName && i + 2 < t.Count && t[i + 1].Is(".") && t[i + 2].Is(".") && i + 3 < t.Count && t[i + 3].IsName) { i += 2; continue; }
+                if (k.IsName && k.Up == "INFORMATION_SCHEMA") { r.Add(new Token(Tk.Ident, "standin_is", k.Line)); continue; }
                 if (k.IsName && i + 3 < t.Count && t[i + 1].Is(".") && t[i + 2].IsName && (t[i + 2].Up == "DBO" || t[i + 2].Up == "SYS") && t[i + 3].Is(".") && !(i > 0 && t[i - 1].Is(".")) && k.Up != "DBO" && k.Up != "SYS" && k.Up != "INFORMATION_SCHEMA")
                 {
                     if (t[i + 2].Up == "DBO") { i += 3; continue; }
@@ -207,8 +208,9 @@ namespace SqlServerStandIn
                 {
                     W(u.ToLowerInvariant() + "(" + Lit(T[i + 2].Text.ToLowerInvariant())); return i + 3;
                 }
-                if (u.StartsWith("ERROR_") || u is "XACT_STATE" or "TRIGGER_NESTLEVEL" or "CONTEXT_INFO" or "IDENT_CURRENT" && false)
+                if (u.StartsWith("ERROR_") || u is "XACT_STATE" or "TRIGGER_NESTLEVEL" or "CONTEXT_INFO")
                 { int e = Match(i + 1); W(S?.SysVar(u + "()") ?? "NULL"); return e + 1; }
+                if (u is "NCHAR" or "CHAR") { W("standin_chr"); return i + 1; }
                 if (FuncMap.TryGetValue(u, out var fn)) { W(fn); return i + 1; }
                 if (u == "CROSS" || u == "OUTER") { }
                 else { W(IsKnownWord(u) ? u.ToLowerInvariant() : Q(t.Text)); return i + 1; }
