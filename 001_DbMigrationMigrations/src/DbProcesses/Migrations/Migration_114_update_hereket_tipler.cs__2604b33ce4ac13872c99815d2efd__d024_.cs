@@ -11,16 +11,16 @@ namespace DbProcesses.Migrations
     {
         public override void Up()
         {
-            Update.Table("herekettipler").Set(new { tipadi = "Ödəniş Mədaxil" }).Where(new { id = 1009 });
-            Update.Table("herekettipler").Set(new { tipadi = "Ödəniş Məxaric" }).Where(new { id = 1010 });
+            Update.Table("herekettipler").Set(new { herekettip = "Ödəniş Mədaxil" }).Where(new { id = 1009 });
+            Update.Table("herekettipler").Set(new { herekettip = "Ödəniş Məxaric" }).Where(new { id = 1010 });
         }
         /// <summary>
         /// Each update matches a single id, so a missing row changes nothing and raises no error.
         /// </summary>
         public override void Down()
         {
-            Update.Table("herekettipler").Set(new { tipadi = "Partnyordan Mədaxil" }).Where(new { id = 1009 });
-            Update.Table("herekettipler").Set(new { tipadi = "Partnyora ödəniş" }).Where(new { id = 1010 });
+            Update.Table("herekettipler").Set(new { herekettip = "Partnyordan Mədaxil" }).Where(new { id = 1009 });
+            Update.Table("herekettipler").Set(new { herekettip = "Partnyora ödəniş" }).Where(new { id = 1010 });
         }
     }
 }
