@@ -184,8 +184,9 @@ Namespace FastReport
         End Sub
     End Class
 
-    Public Class ReportComponentCollection
-        Inherits Collection(Of ReportComponentBase)
+    ''' <summary>Children of one component; each added item gets it as its parent.</summary>
+    Public Class OwnedCollection(Of T As ComponentBase)
+        Inherits Collection(Of T)
 
         Private ReadOnly _owner As ComponentBase
 
@@ -193,9 +194,17 @@ Namespace FastReport
             _owner = owner
         End Sub
 
-        Protected Overrides Sub InsertItem(index As Integer, item As ReportComponentBase)
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
             item.Parent = _owner
             MyBase.InsertItem(index, item)
+        End Sub
+    End Class
+
+    Public Class ReportComponentCollection
+        Inherits OwnedCollection(Of ReportComponentBase)
+
+        Friend Sub New(owner As ComponentBase)
+            MyBase.New(owner)
         End Sub
     End Class
 
@@ -293,17 +302,10 @@ Namespace FastReport
     End Class
 
     Public Class BandCollection
-        Inherits Collection(Of BandBase)
-
-        Private ReadOnly _owner As ReportPage
+        Inherits OwnedCollection(Of BandBase)
 
         Friend Sub New(owner As ReportPage)
-            _owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As BandBase)
-            item.Parent = _owner
-            MyBase.InsertItem(index, item)
+            MyBase.New(owner)
         End Sub
     End Class
 
@@ -377,17 +379,10 @@ Namespace FastReport
     End Class
 
     Public Class PageCollection
-        Inherits Collection(Of ReportPage)
-
-        Private ReadOnly _owner As Report
+        Inherits OwnedCollection(Of ReportPage)
 
         Friend Sub New(owner As Report)
-            _owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As ReportPage)
-            item.Parent = _owner.Root
-            MyBase.InsertItem(index, item)
+            MyBase.New(owner.Root)
         End Sub
     End Class
 

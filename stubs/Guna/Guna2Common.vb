@@ -116,6 +116,17 @@ Namespace Guna.UI2.WinForms
             End Using
         End Sub
 
+        ''' <summary>Bands of colour along the edges, as wide as the padding says.</summary>
+        Friend Sub CustomBorder(g As Graphics, size As Size, c As Color, p As Padding)
+            If c.IsEmpty OrElse p = Padding.Empty Then Return
+            Using b As New SolidBrush(c)
+                g.FillRectangle(b, 0, 0, size.Width, p.Top)
+                g.FillRectangle(b, 0, size.Height - p.Bottom, size.Width, p.Bottom)
+                g.FillRectangle(b, 0, 0, p.Left, size.Height)
+                g.FillRectangle(b, size.Width - p.Right, 0, p.Right, size.Height)
+            End Using
+        End Sub
+
         Friend Function Pick(preferred As Color, normal As Color) As Color
             Return If(preferred.IsEmpty, normal, preferred)
         End Function

@@ -31,15 +31,10 @@ Namespace Guna.UI2.WinForms
 
         Public Event CheckedChanged As EventHandler
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property HoverState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property CheckedState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property DisabledState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property CustomImages As CustomImages
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
 
         Public Property FillColor As Color = Color.FromArgb(94, 148, 255)
@@ -139,15 +134,7 @@ Namespace Guna.UI2.WinForms
             If _pressed AndAlso PressedDepth > 0 Then r.Inflate(-1, -1)
             Painter.Fill(g, r, BorderRadius, fill, fill2)
             Painter.Border(g, r, BorderRadius, border, BorderThickness, BorderStyle)
-            If Not CustomBorderColor.IsEmpty AndAlso CustomBorderThickness <> Padding.Empty Then
-                Using b As New SolidBrush(CustomBorderColor)
-                    Dim p = CustomBorderThickness
-                    g.FillRectangle(b, 0, 0, Width, p.Top)
-                    g.FillRectangle(b, 0, Height - p.Bottom, Width, p.Bottom)
-                    g.FillRectangle(b, 0, 0, p.Left, Height)
-                    g.FillRectangle(b, Width - p.Right, 0, p.Right, Height)
-                End Using
-            End If
+            Painter.CustomBorder(g, Size, CustomBorderColor, CustomBorderThickness)
 
             Dim textRect = r
             If img IsNot Nothing Then
@@ -199,7 +186,6 @@ Namespace Guna.UI2.WinForms
             ShadowDecoration = New ShadowDecoration With {.Parent = Me}
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
         Public Property FillColor As Color = Color.Transparent
         Public Property BorderColor As Color = Color.Empty
@@ -218,15 +204,7 @@ Namespace Guna.UI2.WinForms
             e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
             FillPanel(e.Graphics, ClientRectangle)
             Painter.Border(e.Graphics, ClientRectangle, BorderRadius, BorderColor, BorderThickness)
-            If Not CustomBorderColor.IsEmpty AndAlso CustomBorderThickness <> Padding.Empty Then
-                Using b As New SolidBrush(CustomBorderColor)
-                    Dim p = CustomBorderThickness
-                    e.Graphics.FillRectangle(b, 0, 0, Width, p.Top)
-                    e.Graphics.FillRectangle(b, 0, Height - p.Bottom, Width, p.Bottom)
-                    e.Graphics.FillRectangle(b, 0, 0, p.Left, Height)
-                    e.Graphics.FillRectangle(b, Width - p.Right, 0, p.Right, Height)
-                End Using
-            End If
+            Painter.CustomBorder(e.Graphics, Size, CustomBorderColor, CustomBorderThickness)
         End Sub
     End Class
 
@@ -265,9 +243,7 @@ Namespace Guna.UI2.WinForms
             UncheckedState = New StateAppearance With {.FillColor = Color.FromArgb(125, 137, 149)}
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property CheckedState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property UncheckedState As StateAppearance
         Public Property Animated As Boolean
     End Class
@@ -283,13 +259,9 @@ Namespace Guna.UI2.WinForms
             ShadowDecoration = New ShadowDecoration With {.Parent = Me}
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property HoverState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property FocusedState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property DisabledState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
         Public Property BorderColor As Color = Color.FromArgb(213, 218, 223)
         Public Property BorderRadius As Integer
@@ -352,9 +324,7 @@ Namespace Guna.UI2.WinForms
             ShadowDecoration = New ShadowDecoration With {.Parent = Me}
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property HoverState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
         Public Property ControlBoxType As Enums.ControlBoxType = Enums.ControlBoxType.CloseBox
         Public Property FillColor As Color = Color.FromArgb(139, 152, 166)
@@ -422,7 +392,6 @@ Namespace Guna.UI2.WinForms
             ShadowDecoration = New ShadowDecoration With {.Parent = Me}
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
         Public Property BorderRadius As Integer
         Public Property FillColor As Color
@@ -440,8 +409,7 @@ Namespace Guna.UI2.WinForms
     Public Class Guna2CircleProgressBar
         Inherits Control
 
-        Private _value, _minimum As Integer
-        Private _maximum As Integer = 100
+        Private _value As Integer
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.ResizeRedraw, True)
@@ -449,7 +417,6 @@ Namespace Guna.UI2.WinForms
             Size = New Size(130, 130)
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
         Public Property FillColor As Color = Color.FromArgb(200, 213, 218, 223)
         Public Property ProgressColor As Color = Color.FromArgb(94, 148, 255)
@@ -466,29 +433,14 @@ Namespace Guna.UI2.WinForms
         Public Property TextRenderingHint As System.Drawing.Text.TextRenderingHint = System.Drawing.Text.TextRenderingHint.SystemDefault
 
         Public Property Minimum As Integer
-            Get
-                Return _minimum
-            End Get
-            Set(v As Integer)
-                _minimum = v : Invalidate()
-            End Set
-        End Property
-
-        Public Property Maximum As Integer
-            Get
-                Return _maximum
-            End Get
-            Set(v As Integer)
-                _maximum = v : Invalidate()
-            End Set
-        End Property
+        Public Property Maximum As Integer = 100
 
         Public Property Value As Integer
             Get
                 Return _value
             End Get
             Set(v As Integer)
-                _value = Math.Max(_minimum, Math.Min(_maximum, v))
+                _value = Math.Max(Minimum, Math.Min(Maximum, v))
                 Invalidate()
             End Set
         End Property
@@ -504,8 +456,8 @@ Namespace Guna.UI2.WinForms
             Using p As New Pen(FillColor, FillThickness)
                 g.DrawEllipse(p, r)
             End Using
-            Dim span = Math.Max(1, _maximum - _minimum)
-            Dim sweep = CSng(360.0 * (_value - _minimum) / span)
+            Dim span = Math.Max(1, Maximum - Minimum)
+            Dim sweep = CSng(360.0 * (_value - Minimum) / span)
             If sweep > 0 Then
                 Using b As Brush = If(ProgressBrushMode = Enums.BrushMode.Gradient,
                                       CType(New LinearGradientBrush(ClientRectangle, ProgressColor, ProgressColor2, LinearGradientMode.ForwardDiagonal), Brush),
@@ -515,7 +467,7 @@ Namespace Guna.UI2.WinForms
                     g.DrawArc(p, r, -90, sweep)
                 End Using
             End If
-            Dim label = If(ShowPercentage, CInt(100.0 * (_value - _minimum) / span).ToString() & "%", Text)
+            Dim label = If(ShowPercentage, CInt(100.0 * (_value - Minimum) / span).ToString() & "%", Text)
             TextRenderer.DrawText(g, label, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
         End Sub
     End Class
@@ -529,11 +481,8 @@ Namespace Guna.UI2.WinForms
             ShadowDecoration = New ShadowDecoration With {.Parent = Me}
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property HoverState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property CheckedState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
         Public Property FillColor As Color = Color.White
         Public Property BorderRadius As Integer
@@ -552,13 +501,9 @@ Namespace Guna.UI2.WinForms
             ShadowDecoration = New ShadowDecoration With {.Parent = Me}
         End Sub
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property HoverState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property FocusedState As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ItemsAppearance As StateAppearance
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Property ShadowDecoration As ShadowDecoration
         Public Property FocusedColor As Color = Color.Empty
         Public Property BorderRadius As Integer
