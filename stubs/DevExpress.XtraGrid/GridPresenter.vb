@@ -32,6 +32,7 @@ Namespace DevExpress.XtraGrid
         End Function
 
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If keyData = Keys.Escape AndAlso TypeOf EditingControl Is RepositoryEditorHost Then DirectCast(EditingControl, RepositoryEditorHost).Cancelled = True
             If (keyData And Keys.KeyCode) = Keys.Enter Then
                 OnKeyDown(New KeyEventArgs(keyData))
                 If IsCurrentCellInEditMode Then EndEdit()
@@ -91,6 +92,12 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler Table.SelectionChanged, AddressOf OnSelectionChanged
             AddHandler Table.CellMouseClick, AddressOf OnCellMouseClick
+            AddHandler Table.CellClick, Sub(s, e)
+                                            ' a click on an editable cell opens its editor, as the grid does
+                                            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso Not Table.ReadOnly AndAlso Not Table.Columns(e.ColumnIndex).ReadOnly AndAlso
+                                               Not Table.IsCurrentCellInEditMode AndAlso Table.CurrentCell IsNot Nothing AndAlso Table.CurrentCell.RowIndex = e.RowIndex AndAlso
+                                               Table.CurrentCell.ColumnIndex = e.ColumnIndex Then Table.BeginEdit(True)
+                                        End Sub
             AddHandler Table.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
             AddHandler Table.ColumnWidthChanged, AddressOf OnColumnWidthChanged
             AddHandler Table.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
@@ -176,17 +183,10 @@ Namespace DevExpress.XtraGrid
             Dim col As DataGridViewColumn
             If EditorSupport.IsCheck(edit) OrElse (edit Is Nothing AndAlso type Is GetType(Boolean)) Then
                 col = New DataGridViewCheckBoxColumn()
-            ElseIf EditorSupport.IsLookUp(edit) AndAlso EditorSupport.LookUpSource(edit) IsNot Nothing Then
-                Dim cb As New DataGridViewComboBoxColumn() With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, .FlatStyle = FlatStyle.Flat}
-                Try
-                    cb.DataSource = EditorSupport.LookUpSource(edit)
-                    cb.ValueMember = EditorSupport.Member(edit, "ValueMember")
-                    cb.DisplayMember = EditorSupport.Member(edit, "DisplayMember")
-                Catch ex As ArgumentException
-                End Try
-                col = cb
             ElseIf EditorSupport.IsPicture(edit) OrElse type Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(type) Then
                 col = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
+            ElseIf edit IsNot Nothing Then
+                col = New DataGridViewTextBoxColumn() With {.CellTemplate = New RepositoryEditorCell()}
             Else
                 col = New DataGridViewTextBoxColumn()
             End If
@@ -241,8 +241,7 @@ Namespace DevExpress.XtraGrid
                                        If(gv.OptionsView.ShowHorizontalLines = DefaultBoolean.False, DataGridViewCellBorderStyle.None, DataGridViewCellBorderStyle.SingleHorizontal),
                                        If(gv.OptionsView.ShowHorizontalLines = DefaultBoolean.False, DataGridViewCellBorderStyle.SingleVertical, DataGridViewCellBorderStyle.Single))
             Table.EnterMovesNextColumn = gv.OptionsNavigation.EnterMoveNextColumn
-            Table.EditMode = If(gv.OptionsBehavior.EditorShowMode IsNot Nothing AndAlso gv.OptionsBehavior.EditorShowMode.ToString() = "MouseDown",
-                                DataGridViewEditMode.EditOnEnter, DataGridViewEditMode.EditOnKeystrokeOrF2)
+            Table.EditMode = If(editable, DataGridViewEditMode.EditOnKeystrokeOrF2, DataGridViewEditMode.EditProgrammatically)
             Dim ap = gv.Appearance
             ApplyAppearance(Table.DefaultCellStyle, ap.Row)
             ApplyAppearance(Table.ColumnHeadersDefaultCellStyle, ap.HeaderPanel)
@@ -496,6 +495,12 @@ Namespace DevExpress.XtraGrid
             Dim c = ColumnAt(e.ColumnIndex)
             If c Is Nothing OrElse _view Is Nothing Then Return
             Dim v = e.Value
+            Dim host = TryCast(Table.EditingControl, RepositoryEditorHost)
+            If host IsNot Nothing Then
+                ' the grid commits the editor's value itself on some runtimes; post it once, and only when it changed
+                If Not host.EditingControlValueChanged OrElse host.Cancelled Then Return
+                host.EditingControlValueChanged = False
+            End If
             If TypeOf Table.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then v = EditorSupport.FromChecked(c.ColumnEdit, CBool(If(v, False)), _view.GetColumnType(c))
             _view.SetRowCellValue(e.RowIndex, c, v)
         End Sub
@@ -535,7 +540,9 @@ Namespace DevExpress.XtraGrid
 
         Public ReadOnly Property EditingControl As Control
             Get
-                Return If(Table.IsCurrentCellInEditMode, Table.EditingControl, Nothing)
+                If Not Table.IsCurrentCellInEditMode Then Return Nothing
+                Dim host = TryCast(Table.EditingControl, RepositoryEditorHost)
+                Return If(host IsNot Nothing, host.Editor, Table.EditingControl)
             End Get
         End Property
 
@@ -556,14 +563,24 @@ Namespace DevExpress.XtraGrid
 
         Public Function PostEditor() As Boolean
             If Not Table.IsCurrentCellInEditMode Then Return True
+            Dim host = TryCast(Table.EditingControl, RepositoryEditorHost)
+            Dim c = If(Table.CurrentCell Is Nothing, Nothing, ColumnAt(Table.CurrentCell.ColumnIndex))
+            If host IsNot Nothing AndAlso c IsNot Nothing AndAlso host.EditingControlValueChanged Then
+                host.EditingControlValueChanged = False
+                _view.SetRowCellValue(Table.CurrentCell.RowIndex, c, host.Editor.EditValue)
+                Return True
+            End If
             Return Table.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Function
 
         Public Sub CloseEditor()
+            PostEditor()
             If Table.IsCurrentCellInEditMode Then Table.EndEdit()
         End Sub
 
         Public Sub CancelEditor()
+            Dim host = TryCast(Table.EditingControl, RepositoryEditorHost)
+            If host IsNot Nothing Then host.Cancelled = True
             If Table.IsCurrentCellInEditMode Then Table.CancelEdit() : Table.EndEdit()
         End Sub
 
@@ -727,5 +744,140 @@ Namespace DevExpress.XtraGrid
                                       If(UsesFore(gv.Appearance.FooterPanel), gv.Appearance.FooterPanel.ForeColor, SystemColors.ControlText), flags)
             Next
         End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraGrid
+
+    ''' <summary>A cell edited with its column's repository item: the editor the item makes (CreateEditor) is put in the cell.</summary>
+    Friend Class RepositoryEditorCell
+        Inherits DataGridViewTextBoxCell
+
+        Private _host As RepositoryEditorHost
+
+        Public Overrides ReadOnly Property EditType As Type
+            Get
+                Return GetType(RepositoryEditorHost)
+            End Get
+        End Property
+
+        Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
+            ' Mono's text box cell puts its own TextBox in the edit slot here; its base cell only checks the slot
+            If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+            Dim host = TryCast(DataGridView.EditingControl, RepositoryEditorHost)
+            Dim column = TryCast(OwningColumn.Tag, GridColumn)
+            If host Is Nothing OrElse column Is Nothing OrElse column.View Is Nothing Then Return
+            _host = host
+            host.Bind(column.ColumnEdit, column.View.GetRowCellValue(rowIndex, column))
+        End Sub
+
+        ''' <summary>The editor hands over a value, not text.</summary>
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            Return formattedValue
+        End Function
+
+        ''' <summary>Closing the editor posts its value to the view (unless the edit was cancelled).</summary>
+        Public Overrides Sub DetachEditingControl()
+            Dim host = _host
+            _host = Nothing
+            Dim column = TryCast(OwningColumn?.Tag, GridColumn)
+            If host IsNot Nothing AndAlso column IsNot Nothing AndAlso column.View IsNot Nothing AndAlso host.EditingControlValueChanged AndAlso Not host.Cancelled Then
+                host.EditingControlValueChanged = False
+                column.View.SetRowCellValue(RowIndex, column, host.Editor.EditValue)
+            End If
+            If host IsNot Nothing Then host.Cancelled = False
+            MyBase.DetachEditingControl()
+        End Sub
+    End Class
+
+    ''' <summary>Holds the in-place editor in the DataGridView's edit slot; its EditValue is the cell's new value.</summary>
+    Friend Class RepositoryEditorHost
+        Inherits Panel
+        Implements IDataGridViewEditingControl
+
+        Private _editor As DevExpress.XtraEditors.BaseEdit
+        Private _item As DevExpress.XtraEditors.Repository.RepositoryItem
+        Private _binding As Boolean
+
+        Public Property EditingControlDataGridView As DataGridView Implements IDataGridViewEditingControl.EditingControlDataGridView
+        Public Property EditingControlRowIndex As Integer Implements IDataGridViewEditingControl.EditingControlRowIndex
+        Public Property EditingControlValueChanged As Boolean Implements IDataGridViewEditingControl.EditingControlValueChanged
+
+        Public Sub Bind(item As DevExpress.XtraEditors.Repository.RepositoryItem, value As Object)
+            If item IsNot _item OrElse _editor Is Nothing Then
+                If _editor IsNot Nothing Then
+                    Controls.Remove(_editor)
+                    _editor.Dispose()
+                End If
+                _item = item
+                _editor = item.CreateEditor()
+                _editor.Dock = DockStyle.Fill
+                Controls.Add(_editor)
+                AddHandler _editor.EditValueChanged, Sub()
+                                                         If _binding Then Return
+                                                         EditingControlValueChanged = True
+                                                     End Sub
+            End If
+            _binding = True
+            Try
+                _editor.EditValue = value
+            Finally
+                _binding = False
+            End Try
+            EditingControlValueChanged = False
+        End Sub
+
+        Public Property EditingControlFormattedValue As Object Implements IDataGridViewEditingControl.EditingControlFormattedValue
+            Get
+                Return _editor?.EditValue
+            End Get
+            Set(value As Object)
+                If _editor IsNot Nothing Then _editor.EditValue = value
+            End Set
+        End Property
+
+        Public Function GetEditingControlFormattedValue(context As DataGridViewDataErrorContexts) As Object Implements IDataGridViewEditingControl.GetEditingControlFormattedValue
+            Return _editor?.EditValue
+        End Function
+
+        Public Sub ApplyCellStyleToEditingControl(dataGridViewCellStyle As DataGridViewCellStyle) Implements IDataGridViewEditingControl.ApplyCellStyleToEditingControl
+            Font = dataGridViewCellStyle.Font
+        End Sub
+
+        Public Function EditingControlWantsInputKey(keyData As Keys, dataGridViewWantsInputKey As Boolean) As Boolean Implements IDataGridViewEditingControl.EditingControlWantsInputKey
+            Select Case keyData And Keys.KeyCode
+                Case Keys.Left, Keys.Right, Keys.Home, Keys.End, Keys.Delete, Keys.Back
+                    Return True
+                Case Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Tab, Keys.Enter, Keys.Escape
+                    Return False
+            End Select
+            Return Not dataGridViewWantsInputKey
+        End Function
+
+        Public Sub PrepareEditingControlForEdit(selectAll As Boolean) Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
+            _editor?.Focus()
+        End Sub
+
+        Public ReadOnly Property RepositionEditingControlOnValueChange As Boolean Implements IDataGridViewEditingControl.RepositionEditingControlOnValueChange
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public ReadOnly Property EditingPanelCursor As Cursor Implements IDataGridViewEditingControl.EditingPanelCursor
+            Get
+                Return Cursors.Default
+            End Get
+        End Property
+
+        ''' <summary>Set when the edit is cancelled, so closing does not post the value.</summary>
+        Public Property Cancelled As Boolean
+
+        ''' <summary>The editor in the cell (the view's ActiveEditor).</summary>
+        Public ReadOnly Property Editor As DevExpress.XtraEditors.BaseEdit
+            Get
+                Return _editor
+            End Get
+        End Property
     End Class
 End Namespace

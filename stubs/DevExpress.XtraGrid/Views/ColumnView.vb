@@ -822,13 +822,17 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return ""
             End If
             If column IsNot Nothing Then
-                If column.ColumnEdit IsNot Nothing Then
+                If EditorSupport.IsLookUp(column.ColumnEdit) Then
                     Dim t = EditorSupport.DisplayText(column.ColumnEdit, value)
                     If t IsNot Nothing Then Return t
                 End If
                 Dim fmt = column.DisplayFormat
                 If fmt IsNot Nothing AndAlso fmt.FormatType <> FormatType.None AndAlso Not String.IsNullOrEmpty(fmt.FormatString) Then
                     Return ApplyFormat(value, fmt.FormatString)
+                End If
+                If column.ColumnEdit IsNot Nothing Then
+                    Dim t = EditorSupport.DisplayText(column.ColumnEdit, value)
+                    If t IsNot Nothing Then Return t
                 End If
             End If
             If TypeOf value Is DateTime Then
