@@ -259,9 +259,21 @@ Namespace DevComponents.DotNetBar
             _strip.Relayout()
         End Sub
 
+        Private _stripHeight As Integer
+
         Friend Sub StripHeightChanged(height As Integer)
-            Padding = New Padding(0, height, 0, 0)
+            If height = _stripHeight Then Return
+            _stripHeight = height
+            PerformLayout()
         End Sub
+
+        ''' <summary>The panels dock into the area below the tab strip.</summary>
+        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
+            Get
+                Dim r = ClientRectangle
+                Return New Rectangle(r.X, r.Y + _stripHeight, r.Width, Math.Max(0, r.Height - _stripHeight))
+            End Get
+        End Property
 
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
             MyBase.OnSizeChanged(e)
