@@ -51,6 +51,8 @@ Namespace DevExpress.XtraGrid
         Private _syncing As Boolean
         Private ReadOnly _footer As New Panel()
         Private ReadOnly _findBox As New TextBox()
+        Private ReadOnly _filterRow As New Panel()
+        Private ReadOnly _filterTexts As New Dictionary(Of GridColumn, String)
         Private ReadOnly _columns As New List(Of GridColumn)
 
         Public ReadOnly Property Table As New GridTable()
@@ -78,8 +80,12 @@ Namespace DevExpress.XtraGrid
             _footer.BackColor = SystemColors.Control
             _findBox.Dock = DockStyle.Top
             _findBox.Visible = False
+            _filterRow.Dock = DockStyle.Top
+            _filterRow.Height = 22
+            _filterRow.Visible = False
             grid.Controls.Add(Table)
             grid.Controls.Add(_footer)
+            grid.Controls.Add(_filterRow)
             grid.Controls.Add(_findBox)
             AddHandler Table.CellValueNeeded, AddressOf OnCellValueNeeded
             AddHandler Table.CellValuePushed, AddressOf OnCellValuePushed
@@ -103,7 +109,11 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
             AddHandler Table.RowPostPaint, AddressOf OnRowPostPaint
             AddHandler Table.Paint, AddressOf OnTablePaint
-            AddHandler Table.Scroll, Sub(s, e) _footer.Invalidate()
+            AddHandler Table.Scroll, Sub(s, e)
+                                         _footer.Invalidate()
+                                         PlaceFilterBoxes()
+                                     End Sub
+            AddHandler Table.Resize, Sub(s, e) PlaceFilterBoxes()
             AddHandler Table.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Table.CurrentCellDirtyStateChanged, AddressOf OnDirtyStateChanged
             AddHandler Table.DoubleClick, Sub(s, e)
@@ -171,6 +181,7 @@ Namespace DevExpress.XtraGrid
                 Next
                 If gv IsNot Nothing Then ApplyViewOptions(gv)
                 _findBox.Visible = _view.OptionsFind.AlwaysVisible
+                BuildFilterRow(gv)
                 RowsChangedCore()
             Finally
                 _syncing = False
@@ -261,6 +272,60 @@ Namespace DevExpress.XtraGrid
             If gv.FooterPanelHeight > 0 Then _footer.Height = gv.FooterPanelHeight
             If ap.FooterPanel IsNot Nothing AndAlso UsesBack(ap.FooterPanel) Then _footer.BackColor = ap.FooterPanel.BackColor
             If ap.FooterPanel IsNot Nothing AndAlso UsesFont(ap.FooterPanel) Then _footer.Font = ap.FooterPanel.Font
+        End Sub
+
+        ' ---- auto filter row: one box per column; typing filters the column ----
+        Private Sub BuildFilterRow(gv As GridView)
+            For Each c As Control In _filterRow.Controls.Cast(Of Control)().ToList()
+                c.Dispose()
+            Next
+            _filterRow.Controls.Clear()
+            _filterRow.Visible = gv IsNot Nothing AndAlso gv.OptionsView.ShowAutoFilterRow
+            If Not _filterRow.Visible Then Return
+            For i = 0 To _columns.Count - 1
+                Dim c = _columns(i)
+                Dim box As New TextBox() With {.Tag = c, .BorderStyle = BorderStyle.FixedSingle,
+                    .Enabled = c.OptionsFilter.AllowFilter AndAlso c.OptionsFilter.AllowAutoFilter}
+                Dim kept As String = Nothing
+                If _filterTexts.TryGetValue(c, kept) Then box.Text = kept
+                AddHandler box.TextChanged, Sub(s, e)
+                                                _filterTexts(c) = box.Text
+                                                _view.SetColumnFilterInfo(c, New ColumnFilterInfo(AutoFilterCriteria(c, box.Text)))
+                                            End Sub
+                _filterRow.Controls.Add(box)
+            Next
+            PlaceFilterBoxes()
+        End Sub
+
+        Public Sub ClearFilterTexts()
+            _filterTexts.Clear()
+            For Each box As Control In _filterRow.Controls
+                box.Text = ""
+            Next
+        End Sub
+
+        Private Shared Function AutoFilterCriteria(c As GridColumn, text As String) As String
+            If String.IsNullOrEmpty(text) Then Return ""
+            Dim field = "[" & c.FieldName & "]"
+            Dim literal = "'" & text.Replace("'", "''") & "'"
+            Select Case c.OptionsFilter.AutoFilterCondition
+                Case AutoFilterCondition.Contains : Return "Contains(" & field & ", " & literal & ")"
+                Case AutoFilterCondition.Equals : Return field & " = " & literal
+                Case AutoFilterCondition.EndsWith : Return "EndsWith(" & field & ", " & literal & ")"
+                Case AutoFilterCondition.DoesNotContain : Return "Not Contains(" & field & ", " & literal & ")"
+                Case Else : Return "StartsWith(" & field & ", " & literal & ")"
+            End Select
+        End Function
+
+        Private Sub PlaceFilterBoxes()
+            If Not _filterRow.Visible Then Return
+            Dim offset = Table.Left
+            For i = 0 To Math.Min(_filterRow.Controls.Count, Table.ColumnCount) - 1
+                Dim r = Table.GetColumnDisplayRectangle(i, False)
+                Dim box = _filterRow.Controls(i)
+                box.Visible = r.Width > 0
+                box.SetBounds(offset + r.X, 0, r.Width, _filterRow.Height)
+            Next
         End Sub
 
         ' ---- appearance helpers (AppearanceObject from the DevExpress stand-in) ----
@@ -690,6 +755,7 @@ Namespace DevExpress.XtraGrid
             c.SetWidthSilently(e.Column.Width)
             _view.OnColumnWidthChangedByUser(c)
             _footer.Invalidate()
+            PlaceFilterBoxes()
         End Sub
 
         Private Sub OnColumnDisplayIndexChanged(sender As Object, e As DataGridViewColumnEventArgs)

@@ -1317,6 +1317,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub ClearColumnsFilter()
+            Presenter?.ClearFilterTexts()
             _columnFilters.Clear()
             _activeFilterString = ""
             FilterChanged()
