@@ -90,6 +90,19 @@ Namespace FastReport
             End If
         End Sub
 
+        ''' <summary>The page as a picture at the given resolution (the PDF export and the printer use it,
+        ''' so they show what the preview shows).</summary>
+        Friend Function ToBitmap(dpi As Single) As Bitmap
+            Dim bmp As New Bitmap(Math.Max(1, CInt(Width * dpi / 96.0F)), Math.Max(1, CInt(Height * dpi / 96.0F)))
+            bmp.SetResolution(dpi, dpi)
+            Using g = Graphics.FromImage(bmp)
+                g.PageUnit = GraphicsUnit.Pixel
+                g.ScaleTransform(dpi / 96.0F, dpi / 96.0F)
+                Draw(g)
+            End Using
+            Return bmp
+        End Function
+
         Friend Shared Function Format(h As HorzAlign, v As VertAlign, wrap As Boolean) As StringFormat
             Dim sf As New StringFormat(StringFormat.GenericTypographic)
             sf.FormatFlags = sf.FormatFlags Or StringFormatFlags.MeasureTrailingSpaces
@@ -132,15 +145,7 @@ Namespace FastReport
 
         ''' <summary>Draws a page to a bitmap at the given resolution.</summary>
         Friend Function Render(index As Integer, dpi As Single) As Bitmap
-            Dim p = Pages(index)
-            Dim bmp As New Bitmap(Math.Max(1, CInt(p.Width * dpi / 96.0F)), Math.Max(1, CInt(p.Height * dpi / 96.0F)))
-            bmp.SetResolution(dpi, dpi)
-            Using g = Graphics.FromImage(bmp)
-                g.PageUnit = GraphicsUnit.Pixel
-                g.ScaleTransform(dpi / 96.0F, dpi / 96.0F)
-                p.Draw(g)
-            End Using
-            Return bmp
+            Return Pages(index).ToBitmap(dpi)
         End Function
     End Class
 

@@ -360,9 +360,11 @@ Namespace FastReport
                     End Sub
                 AddHandler doc.PrintPage,
                     Sub(s, e)
-                        e.Graphics.PageUnit = GraphicsUnit.Display
-                        e.Graphics.ScaleTransform(100.0F / 96.0F, 100.0F / 96.0F)
-                        pages(index).Draw(e.Graphics)
+                        Dim p = pages(index)
+                        Using bmp = p.ToBitmap(300.0F)
+                            e.Graphics.PageUnit = GraphicsUnit.Display
+                            e.Graphics.DrawImage(bmp, 0.0F, 0.0F, p.Width / 96.0F * 100.0F, p.Height / 96.0F * 100.0F)
+                        End Using
                         index += 1
                         e.HasMorePages = index < pages.Count
                     End Sub
