@@ -7,9 +7,11 @@ export MONO_IOMAP=all
 DOTNET_TESTS=(
   tests/GalteLin.Core.Tests/GalteLin.Core.Tests.csproj
   tests/gallaro.Services.Tests/gallaro.Services.Tests.csproj
+  tests/DbProcesses.Tests/DbProcesses.Tests.csproj
 )
 # VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run
 MONO_TESTS=(
+  tests/ExcelToSQL.Tests/ExcelToSQL.Tests.csproj
   tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj
 )
 passed=0; failed=0; log=$(mktemp)
