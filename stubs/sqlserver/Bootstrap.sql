@@ -263,8 +263,10 @@ CREATE OR REPLACE FUNCTION ident_current(text) RETURNS numeric LANGUAGE sql VOLA
      (SELECT attname FROM pg_attribute WHERE attrelid = object_id($1) AND attidentity <> '' LIMIT 1)))::numeric $f$;
 
 -- the sys catalog and INFORMATION_SCHEMA as SQL Server shows them (names compare without case)
-CREATE SCHEMA IF NOT EXISTS sys;
-CREATE SCHEMA IF NOT EXISTS standin_is;
+DROP SCHEMA IF EXISTS sys CASCADE;
+DROP SCHEMA IF EXISTS standin_is CASCADE;
+CREATE SCHEMA sys;
+CREATE SCHEMA standin_is;
 CREATE OR REPLACE FUNCTION sys.standin_type_id(t oid) RETURNS integer LANGUAGE sql IMMUTABLE AS $f$
   SELECT CASE t WHEN 'integer'::regtype THEN 56 WHEN 'bigint'::regtype THEN 127 WHEN 'smallint'::regtype THEN 52 WHEN 'boolean'::regtype THEN 104
     WHEN 'numeric'::regtype THEN 106 WHEN 'double precision'::regtype THEN 62 WHEN 'real'::regtype THEN 59 WHEN 'timestamp'::regtype THEN 61
@@ -370,7 +372,7 @@ CREATE OR REPLACE VIEW sys.master_files AS
   FROM sys.databases d
   UNION ALL SELECT d.database_id, 2, (d.name || '_log')::citext, ('/var/opt/mssql/data/' || d.name || '_log.ldf')::citext, 1::smallint, 'LOG'::citext, 128, 'ONLINE'::citext FROM sys.databases d;
 CREATE OR REPLACE VIEW sys.sysprocesses AS
-  SELECT a.pid::smallint AS spid, COALESCE((SELECT oid::int::smallint FROM pg_database WHERE datname = a.datname), 0::smallint) AS dbid, a.application_name::citext AS program_name,
+  SELECT a.pid AS spid, COALESCE((SELECT oid::int FROM pg_database WHERE datname = a.datname), 0) AS dbid, a.application_name::citext AS program_name,
          'sa'::citext AS loginame, a.state::citext AS status, a.client_addr::text::citext AS hostname
   FROM pg_stat_activity a WHERE a.datname IS NOT NULL;
 CREATE OR REPLACE VIEW sys.dm_exec_sessions AS
@@ -413,3 +415,7 @@ CREATE OR REPLACE VIEW standin_is.key_column_usage AS
   WHERE k.contype IN ('p', 'f', 'u');
 -- CHAR(n) / NCHAR(n); PostgreSQL text holds no NUL, so CHAR(0) is the empty string
 CREATE OR REPLACE FUNCTION standin_chr(integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN $1 = 0 THEN '''' ELSE chr($1) END';
+-- the integer 0 stands for 1900-01-01 in date arithmetic (DATEADD(day, DATEDIFF(day, 0, @d), 0))
+CREATE OR REPLACE FUNCTION datediff(p text, a integer, b timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT datediff(p, ''1900-01-01''::timestamp + a * interval ''1 day'', b)';
+CREATE OR REPLACE FUNCTION datediff(p text, a timestamp, b integer) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT datediff(p, a, ''1900-01-01''::timestamp + b * interval ''1 day'')';
+CREATE OR REPLACE FUNCTION dateadd(p text, n numeric, d integer) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT dateadd(p, n, ''1900-01-01''::timestamp + d * interval ''1 day'')';

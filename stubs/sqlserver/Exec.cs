@@ -348,11 +348,5 @@ namespace SqlServerStandIn
         }
 
         static string DollarQuote(string s) => "$standin$" + s + "$standin$";
-
-        // ---------- BACKUP / RESTORE ----------
-        async Task RunBackup(Session s, Frame f, List<Token> t, CancellationToken ct)
-        {
-            await Backup.Run(this, s, f, t, ct);
-        }
     }
 }

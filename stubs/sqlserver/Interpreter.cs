@@ -45,7 +45,7 @@ namespace SqlServerStandIn
             "@@ERROR" => S.LastError.ToString(CultureInfo.InvariantCulture),
             "@@IDENTITY" => S.LastIdentity?.ToString(CultureInfo.InvariantCulture) ?? "NULL::numeric",
             "@@TRANCOUNT" => S.TranCount.ToString(CultureInfo.InvariantCulture),
-            "@@SPID" => S.Spid.ToString(CultureInfo.InvariantCulture),
+            "@@SPID" => (S.Pg?.ProcessID ?? S.Spid).ToString(CultureInfo.InvariantCulture),
             "@@VERSION" => Translator.Lit("Microsoft SQL Server 2019 (RTM) - 15.0.2000.5 (X64) (stand-in on PostgreSQL)"),
             "@@SERVERNAME" => "'STANDIN'",
             "@@FETCH_STATUS" => S.FetchStatus.ToString(CultureInfo.InvariantCulture),
@@ -95,12 +95,17 @@ namespace SqlServerStandIn
             var cs = new NpgsqlConnectionStringBuilder(_pgBase) { Database = pgName, ApplicationName = "standin", SearchPath = "public,sys" };
             var conn = new NpgsqlConnection(cs.ConnectionString);
             await conn.OpenAsync();
-            bool fresh;
-            lock (Bootstrapped) fresh = Bootstrapped.Add(pgName);
+            bool fresh, reload;
+            lock (Bootstrapped) { fresh = Bootstrapped.Add(pgName); reload = Remade.Remove(pgName); }
+            if (reload) await conn.ReloadTypesAsync(); // the database was made again: its type ids changed
             if (fresh)
             {
-                using var bc = new NpgsqlCommand(Bootstrap.Sql, conn);
-                await bc.ExecuteNonQueryAsync();
+                try
+                {
+                    using var bc = new NpgsqlCommand(Bootstrap.Sql, conn);
+                    await bc.ExecuteNonQueryAsync();
+                }
+                catch (PostgresException e) { Console.Error.WriteLine($"bootstrap of {pgName}: {e.MessageText}"); }
             }
             if (s.TranCount > 0) await RollbackTran(s);
             var old = s.Database;
@@ -140,6 +145,7 @@ namespace SqlServerStandIn
         }
 
         static readonly HashSet<string> Bootstrapped = new HashSet<string>();
+        static readonly HashSet<string> Remade = new HashSet<string>();
         static readonly SemaphoreSlim CreateLock = new SemaphoreSlim(1, 1);
 
         public async Task CreateDatabase(string name)
@@ -162,7 +168,7 @@ namespace SqlServerStandIn
                     await c.OpenAsync();
                     using var cmd = new NpgsqlCommand(Bootstrap.Sql, c);
                     await cmd.ExecuteNonQueryAsync();
-                    lock (Bootstrapped) Bootstrapped.Add(pgName);
+                    lock (Bootstrapped) { Bootstrapped.Add(pgName); Remade.Add(pgName); }
                 }
             }
             finally { CreateLock.Release(); }
@@ -429,7 +435,16 @@ namespace SqlServerStandIn
                 case "EXEC": case "EXECUTE": await RunExec(s, f, t, ct); return;
                 case "GOTO": throw new TdsException(50000, "GOTO is not supported by the stand-in.");
                 case "WAITFOR": return;
-                case "GRANT": case "DENY": case "REVOKE": case "CHECKPOINT": case "KILL": return;
+                case "GRANT": case "DENY": case "REVOKE": case "CHECKPOINT": return;
+                case "KILL":
+                    {
+                        int pid = Convert.ToInt32(await Scalar(s, "SELECT " + Translator.Translate(t.GetRange(1, t.Count - 1), f)));
+                        if (s.Pg.ProcessID == pid) throw new TdsException(6104, "Cannot use KILL to kill your own process.");
+                        var victim = Session.All.Keys.FirstOrDefault(x => x.Pg != null && x.Pg.ProcessID == pid);
+                        if (victim != null) victim.Kill();
+                        else if (await Scalar(s, $"SELECT pg_terminate_backend({pid})") is not true) throw new TdsException(6106, $"Process ID {pid} is not an active process ID.");
+                        return;
+                    }
                 case "DBCC": await RunDbcc(s, f, t); return;
                 case "OPEN": case "FETCH": case "CLOSE": case "DEALLOCATE": await RunCursor(s, f, t, ct); return;
                 case "CREATE": case "ALTER": case "DROP": case "TRUNCATE": case "ENABLE": case "DISABLE":

@@ -11,7 +11,7 @@ namespace SqlServerStandIn
         {
             int port = args.Length > 0 ? int.Parse(args[0]) : 1433;
             var pg = Environment.GetEnvironmentVariable("STANDIN_PG") ?? "Host=127.0.0.1;Port=55432;Username=postgres";
-            var interp = new Interpreter(pg + ";Maximum Pool Size=200;Include Error Detail=true");
+            var interp = new Interpreter(pg + ";Pooling=false;Include Error Detail=true");
             var listener = new TcpListener(IPAddress.Loopback, port);
             listener.Start(200);
             Console.WriteLine($"SQL Server stand-in listening on 127.0.0.1:{port}, PostgreSQL: {pg}");

@@ -20,7 +20,15 @@ namespace SqlServerStandIn
         CancellationTokenSource _running;
         volatile bool _attention;
 
-        public Session(TcpClient c) { _client = c; _ns = c.GetStream(); }
+        public Session(TcpClient c) { _client = c; _ns = c.GetStream(); All[this] = 0; }
+
+        /// <summary>Open sessions, for KILL.</summary>
+        public static readonly System.Collections.Concurrent.ConcurrentDictionary<Session, byte> All = new();
+
+        public void Kill()
+        {
+            try { _client.Close(); } catch { }
+        }
 
         public async Task RunAsync()
         {
@@ -75,6 +83,7 @@ namespace SqlServerStandIn
                 try { await Interp.EndSession(this); } catch { }
                 try { Pg?.Dispose(); } catch { }
                 _client.Dispose();
+                All.TryRemove(this, out _);
             }
         }
 

@@ -216,6 +216,14 @@ namespace SqlServerStandIn
                 else { W(IsKnownWord(u) ? u.ToLowerInvariant() : Q(t.Text)); return i + 1; }
             }
             if (u == "CURRENT_TIMESTAMP") { W("getdate()"); return i + 1; }
+            if (u == "LIKE" && i + 1 < to && T[i + 1].Kind == Tk.Str && T[i + 1].Text.Contains('['))
+            {
+                // T-SQL LIKE has [..] character classes: SIMILAR TO has them too (other regex signs are escaped)
+                var sb = new StringBuilder();
+                foreach (var ch in T[i + 1].Text) { if ("|*+?{}()\\".IndexOf(ch) >= 0) sb.Append('\\'); sb.Append(ch); }
+                W("SIMILAR TO " + Lit(sb.ToString()));
+                return i + 2;
+            }
             if (u == "TOP") return SkipTop(i);
             if ((u == "CROSS" || u == "OUTER") && i + 1 < to && T[i + 1].Is("APPLY"))
             {

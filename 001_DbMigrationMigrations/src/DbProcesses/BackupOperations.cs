@@ -258,7 +258,7 @@ namespace DbProcesses
                                  
                                  WHILE @spid IS NOT NULL
                                  BEGIN
-                                     EXEC ('KILL ' + @spid);
+                                     EXEC ('KILL ' + CAST(@spid AS varchar(10)));
                                      SELECT @spid = MIN(spid) FROM master.dbo.sysprocesses WHERE dbid = DB_ID(@dbname) AND spid > @spid;
                                  END";
                     using (SqlCommand command = new SqlCommand(cmd, conn))

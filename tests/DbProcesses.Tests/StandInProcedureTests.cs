@@ -1,0 +1,90 @@
+using System.Data;
+using System.Data.SqlClient;
+
+namespace DbProcesses.Tests;
+
+// Run-time procedures and triggers of the schema that 001 builds, on data the tests write: the base script's trigger
+// chain on a new database, the report procedures on a database migrated by DatabaseMigrationRunner.
+public class StandInProcedureTests : IClassFixture<StandInProcedureTests.MigratedDatabase>
+{
+    public sealed class MigratedDatabase
+    {
+        public readonly string Name;
+        public MigratedDatabase()
+        {
+            Name = StandInDatabase.CreateAsync("procs").GetAwaiter().GetResult();
+            try { DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(Name)); }
+            catch (DatabaseMigrationException ex) when (ex.CurrentVersion == 176) { } // scripts of 177 on are missing
+        }
+    }
+
+    private readonly string _migrated;
+    public StandInProcedureTests(MigratedDatabase db) { _migrated = db.Name; }
+
+    [Fact]
+    public async Task A_sale_files_its_movements_and_cash_totals_through_the_base_triggers()
+    {
+        var database = await StandInDatabase.CreateAsync("chain");
+        var id = Convert.ToInt32(StandInDatabase.Scalar(database,
+            "INSERT INTO Qaimeler (idqaimetip, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, tarix1, tarix2, saat, idcari, idistifadeci, idkassa) " +
+            "VALUES (5, @m, @m, @nagd, @kart, 0, @t, @t, @t, 1, 1, 1); SELECT SCOPE_IDENTITY()",
+            ("@m", 100m), ("@nagd", 60m), ("@kart", 40m), ("@t", new DateTime(2024, 1, 5, 10, 0, 0))));
+
+        Assert.Equal(3, Convert.ToInt32(StandInDatabase.Scalar(database, "SELECT COUNT(*) FROM hereketler WHERE idqaime = @id", ("@id", id))));
+        Assert.Equal(100m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT mexaric FROM hereketler WHERE idqaime = @id AND idherekettip = 2", ("@id", id))));
+        const string totals = "SELECT SUM({0}) FROM herekettoplam WHERE idhereket IN (SELECT id FROM hereketler WHERE idqaime = @id)";
+        Assert.Equal(60m, Convert.ToDecimal(StandInDatabase.Scalar(database, string.Format(totals, "nagdmedaxil"), ("@id", id))));
+        Assert.Equal(40m, Convert.ToDecimal(StandInDatabase.Scalar(database, string.Format(totals, "kartmedaxil"), ("@id", id))));
+    }
+
+    [Fact]
+    public void YuruyenBakiye_gives_the_running_balance_of_a_customer()
+    {
+        var cari = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO cariler (cariad) VALUES (@ad); SELECT SCOPE_IDENTITY()", ("@ad", "Balans")));
+        StandInDatabase.Scalar(_migrated, "INSERT INTO hereketler (idcari, tarix1, medaxil, mexaric) VALUES (@c, @d1, 100, 0), (@c, @d2, 0, 30)",
+            ("@c", cari), ("@d1", new DateTime(2024, 2, 1)), ("@d2", new DateTime(2024, 2, 2)));
+
+        var rows = Procedure(_migrated, "YuruyenBakiye", ("@cariId", cari));
+
+        Assert.Equal(new[] { 100m, 70m }, rows.Rows.Cast<DataRow>().Select(r => Convert.ToDecimal(r["bakiye"])));
+        Assert.Equal("Balans", rows.Rows[0]["cariad"]);
+    }
+
+    [Fact]
+    public void Pmenfeet_lifo_reports_the_profit_of_a_sale_line()
+    {
+        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @barkod); SELECT SCOPE_IDENTITY()", ("@ad", "Menfeet"), ("@barkod", "MNF-1")));
+        StandInDatabase.Scalar(_migrated, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, qiymet, setirtoplam, menfetqiymet) VALUES (@m, 5, @d, 2, 15, 30, 10)",
+            ("@m", product), ("@d", new DateTime(2024, 3, 1)));
+
+        var rows = Procedure(_migrated, "dbo.pmenfeet_lifo", ("@ilktarix", new DateTime(2024, 3, 1)), ("@sontarix", new DateTime(2024, 3, 1)));
+
+        var line = rows.Rows.Cast<DataRow>().Single(r => Convert.ToInt32(r["idmal"]) == product);
+        Assert.Equal(15m, Convert.ToDecimal(line["Net Qiymet"]));
+        Assert.Equal(Convert.ToDecimal(line["Cixan"]) * (15m - Convert.ToDecimal(line["Satis Oncesi Alis Qiymet"])), Convert.ToDecimal(line["Kar-Zarar"]));
+    }
+
+    [Fact]
+    public void P_MehsulAuditLog_lists_the_changes_the_audit_trigger_recorded()
+    {
+        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod, sqiymet) VALUES (@ad, @barkod, 5); SELECT SCOPE_IDENTITY()", ("@ad", "Audit"), ("@barkod", "AUD-1")));
+        StandInDatabase.Scalar(_migrated, "UPDATE mehsul SET sqiymet = 7 WHERE id = @id", ("@id", product));
+
+        var rows = Procedure(_migrated, "dbo.p_MehsulAuditLog", ("@IdMehsul", product)).Rows.Cast<DataRow>().ToList();
+
+        Assert.Contains(rows, r => (string)r["Emeliyyat"] == "Yeni stok yaradıldı");
+        var change = Assert.Single(rows, r => (string)r["Sahe"] == "sqiymet");
+        Assert.Equal(5m, decimal.Parse((string)change["EvvelkiDeyer"], System.Globalization.CultureInfo.InvariantCulture));
+        Assert.Equal(7m, decimal.Parse((string)change["YeniDeyer"], System.Globalization.CultureInfo.InvariantCulture));
+    }
+
+    private static DataTable Procedure(string database, string name, params (string name, object value)[] parameters)
+    {
+        using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
+        using var command = new SqlCommand(name, connection) { CommandType = CommandType.StoredProcedure };
+        foreach (var (p, v) in parameters) command.Parameters.AddWithValue(p, v);
+        var table = new DataTable();
+        new SqlDataAdapter(command).Fill(table);
+        return table;
+    }
+}
