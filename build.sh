@@ -12,6 +12,7 @@ PROJECTS=(
   006_gallaro/src/gallaro.csproj
   examples/GalteLinCore.Example/GalteLinCore.Example.csproj
   examples/PermissionCatalog.Example/PermissionCatalog.Example.csproj
+  examples/DbProcesses.Example/DbProcesses.Example.csproj
   stubs/Guna/Guna.vbproj
   stubs/DotNetBar/DotNetBar.vbproj
   stubs/ZeroMQ/ZeroMQ.vbproj
