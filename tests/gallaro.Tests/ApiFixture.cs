@@ -94,8 +94,11 @@ public sealed class ApiFixture : IAsyncLifetime
         return created.GetProperty("productId").GetInt32();
     }
 
-    /// <summary>Sells lines through Satis/satis (a cash sale, type 5) and returns the invoice id.</summary>
-    public async Task<int> SellAsync(int productId, decimal quantity, decimal price, int customerId = 1)
+    /// <summary>
+    /// Sells one line through Satis/satis (a cash sale, type 5) and returns the invoice id; with
+    /// campaigns the sale goes through the campaign basket as the app sends it after its check.
+    /// </summary>
+    public async Task<int> SellAsync(int productId, decimal quantity, decimal price, int customerId = 1, bool campaigns = false)
     {
         var sale = await SendJsonAsync(HttpMethod.Post, "Satis/satis", new
         {
@@ -104,7 +107,7 @@ public sealed class ApiFixture : IAsyncLifetime
             IdIstifadeci = 1,
             IdQaimetip = 5,
             NagdOdeme = quantity * price,
-            CampaignsChecked = true,
+            CampaignsChecked = campaigns,
             ClientRequestId = Guid.NewGuid().ToString("N"),
             Items = new[] { new { IdMal = productId, Miqdar = quantity, Qiymet = price } }
         });

@@ -77,10 +77,10 @@ public class JobTests(ApiFixture api)
     [Fact]
     public async Task J07_HereketHesabat_gives_the_customer_and_stock_ledgers()
     {
-        var created = await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = ApiFixture.Unique("Led"), IlkinBorc = 7.5m, IdIstifadeci = 1 });
-        var customerId = created.GetProperty("id").GetInt32();
+        var customerId = (await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = ApiFixture.Unique("Led"), IdIstifadeci = 1 })).GetProperty("id").GetInt32();
+        await api.SendJsonAsync(HttpMethod.Post, "Cari/odenis", new { Tip = "medaxil", IdCari = customerId, IdKassa = 1, IdOdeme = 1, IdIstifadeci = 1, Mebleg = 7.5m });
         var ledger = await api.GetJsonAsync($"HereketHesabat/cari-hereketleri?idcari={customerId}&hamisi=true");
-        Assert.Equal(7.5m, ledger.GetProperty("totals").GetProperty("mexaric").GetDecimal());
+        Assert.Equal(7.5m, ledger.GetProperty("totals").GetProperty("medaxil").GetDecimal());
 
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Stk"), ApiFixture.Unique("23"));
         await api.SellAsync(productId, 3, 10m);
@@ -164,7 +164,7 @@ public class JobTests(ApiFixture api)
         Assert.Equal(JsonValueKind.Object, choices.ValueKind);
         var name = ApiFixture.Unique("Sale");
         var productId = await api.CreateProductAsync(name, ApiFixture.Unique("28"));
-        var invoiceId = await api.SellAsync(productId, 2, 10m);
+        var invoiceId = await api.SellAsync(productId, 2, 10m, campaigns: true);
         Assert.Contains(name, (await api.GetJsonAsync($"Satis/detallar?idQaime={invoiceId}")).GetRawText());
         Assert.Contains("20", (await api.GetJsonAsync($"Satis/emeliyyat/{invoiceId}")).GetRawText());
     }
@@ -189,6 +189,8 @@ public class JobTests(ApiFixture api)
         StartsAt = DateTime.Now.AddHours(-1),
         EndsAt = DateTime.Now.AddDays(7),
         WeekDays = 127,
+        DailyStartTime = "00:00:00",
+        DailyEndTime = "23:59:59",
         Priority = 1,
         TargetKeys = new[] { productId.ToString() }
     };
@@ -225,7 +227,7 @@ public class JobTests(ApiFixture api)
     public async Task J19_StockBreakdown_totals_stock_by_group()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Brk"), ApiFixture.Unique("32"));
-        await api.SqlAsync<int>("UPDATE dbo.mehsul SET qalan = 3 WHERE id = @Id;", new { Id = productId });
+        await api.SqlAsync<int>("UPDATE dbo.mehsul SET giren = 3 WHERE id = @Id;", new { Id = productId });
         var groups = await api.GetJsonAsync("StockBreakdown/groups?balance=positive");
         Assert.True(groups.GetProperty("totalRemainingQty").GetDecimal() >= 3m);
         var products = await api.GetJsonAsync("StockBreakdown/groups/1/products?balance=positive");
@@ -254,8 +256,8 @@ public class JobTests(ApiFixture api)
         var name = ApiFixture.Unique("Ted");
         var supplierId = (await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = name, IdIstifadeci = 1 })).GetProperty("id").GetInt32();
         var productId = await api.CreateProductAsync(ApiFixture.Unique("TedP"), ApiFixture.Unique("33"));
-        await api.SqlAsync<int>("UPDATE dbo.mehsul SET idtedaukcu = @Supplier, qalan = 2 WHERE id = @Id;", new { Supplier = supplierId, Id = productId });
-        var report = await api.GetJsonAsync($"TedarukcuHesabat/AlimSatis?butunDovr=true&idTedarukcu={supplierId}");
+        await api.SqlAsync<int>("UPDATE dbo.mehsul SET idtedaukcu = @Supplier, giren = 2 WHERE id = @Id;", new { Supplier = supplierId, Id = productId });
+        var report = await api.GetJsonAsync($"TedarukcuHesabat/AlimSatis?ilktarix={Today}&sontarix={Today}&butunDovr=true&idTedarukcu={supplierId}");
         var row = report.GetProperty("items")[0];
         Assert.Equal(12m, row.GetProperty("qalanMalDeyeri").GetDecimal());
         Assert.True(row.GetProperty("hesabaTesirYoxlanildi").GetBoolean());
