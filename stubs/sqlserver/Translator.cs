@@ -68,6 +68,13 @@ namespace SqlServerStandIn
                     i = j; continue;
                 }
                 if (k.Is("COLLATE") && i + 1 < t.Count) { i++; continue; }
+                // query hints: OPTION (RECOMPILE), OPTION (MAXRECURSION n), ...
+                if (k.Is("OPTION") && i + 1 < t.Count && t[i + 1].Is("("))
+                {
+                    int d = 0, j = i + 1;
+                    for (; j < t.Count; j++) { if (t[j].Is("(")) d++; else if (t[j].Is(")")) { d--; if (d == 0) break; } }
+                    i = j; continue;
+                }
                 r.Add(k);
             }
             return r;
