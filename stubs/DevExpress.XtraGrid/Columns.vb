@@ -39,26 +39,15 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowShowHide As Boolean = True
         Public Property AllowIncrementalSearch As Boolean = True
         Public Property AllowMerge As DefaultBoolean = DefaultBoolean.Default
-        Public Property FixedWidth As Boolean
-        Public Property ShowCaption As Boolean = True
         Public Property ShowInCustomizationForm As Boolean = True
-        Public Property ShowInExpressionEditor As Boolean = True
-        Public Property TabStop As Boolean = True
         Public Property Printable As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowCellMerge As DefaultBoolean = DefaultBoolean.Default
-        Public Property ImmediateUpdateRowPosition As DefaultBoolean = DefaultBoolean.Default
     End Class
 
     Public Class OptionsColumnFilter
         Public Property AllowFilter As Boolean = True
         Public Property AllowAutoFilter As Boolean = True
         Public Property AutoFilterCondition As AutoFilterCondition
-        Public Property ImmediateUpdateAutoFilter As Boolean = True
-        Public Property ShowEmptyDateFilter As Boolean
         Public Property AllowFilterModeChanging As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowBlanksFilterItems As DefaultBoolean = DefaultBoolean.Default
-        Public Property FilterBySortField As DefaultBoolean = DefaultBoolean.Default
-        Public Property PopupExcelFilterGrouping As String = ""
     End Class
 
     ''' <summary>One column of a view: the field it shows, how it looks and how it is edited.</summary>
@@ -76,30 +65,22 @@ Namespace DevExpress.XtraGrid.Columns
         Private _unboundExpression As String = ""
         Private _columnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
 
-        Public Property View As ColumnView
+        Friend Property View As ColumnView
         Public Property Name As String = ""
-        Public Property Tag As Object
-        Public Property ToolTip As String = ""
         Public Property MinWidth As Integer = 20
-        Public Property MaxWidth As Integer
         Public Property Fixed As FixedStyle
         Public Property UnboundType As UnboundColumnType = UnboundColumnType.Bound
         Public Property UnboundDataType As Type
         Public Property ShowUnboundExpressionMenu As Boolean
         Public Property SortMode As DevExpress.XtraGrid.ColumnSortMode
-        Public Property FieldNameSortGroup As String = ""
-        Public Property GroupInterval As ColumnGroupInterval
         Public Property CustomizationCaption As String = ""
-        Public Property ImageIndex As Integer = -1
         Public Property ShowButtonMode As Views.Base.ShowButtonModeEnum
         Public ReadOnly Property DisplayFormat As New FormatInfo()
-        Public ReadOnly Property GroupFormat As New FormatInfo()
         Public ReadOnly Property OptionsColumn As New OptionsColumn()
         Public ReadOnly Property OptionsFilter As New OptionsColumnFilter()
         Public ReadOnly Property OptionsEditForm As New OptionsColumnEditForm()
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
         Public ReadOnly Property AppearanceHeader As New AppearanceObject()
-        Public ReadOnly Property ImageOptions As New GridColumnImageOptions()
         Public ReadOnly Property Summary As GridColumnSummaryItemCollection
 
         Public Sub New()
@@ -117,7 +98,7 @@ Namespace DevExpress.XtraGrid.Columns
         End Property
 
         ''' <summary>The header text: the caption, or the field name when there is none.</summary>
-        Public ReadOnly Property GetCaption As String
+        Friend ReadOnly Property GetCaption As String
             Get
                 Return If(String.IsNullOrEmpty(_caption), _fieldName, _caption)
             End Get
@@ -178,12 +159,6 @@ Namespace DevExpress.XtraGrid.Columns
                 _columnEdit = value
                 Changed()
             End Set
-        End Property
-
-        Public ReadOnly Property RealColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
-            Get
-                Return _columnEdit
-            End Get
         End Property
 
         Public Property UnboundExpression As String
@@ -254,12 +229,6 @@ Namespace DevExpress.XtraGrid.Columns
             _sortOrder = value
         End Sub
 
-        Public ReadOnly Property IsUnbound As Boolean
-            Get
-                Return UnboundType <> UnboundColumnType.Bound OrElse Not String.IsNullOrEmpty(_unboundExpression)
-            End Get
-        End Property
-
         ''' <summary>The first summary item of the column (the footer cell).</summary>
         Public ReadOnly Property SummaryItem As GridColumnSummaryItem
             Get
@@ -270,91 +239,22 @@ Namespace DevExpress.XtraGrid.Columns
 
         Public ReadOnly Property SummaryText As String
             Get
-                Return If(Summary.Count = 0, "", Summary(0).GetDisplayText(Summary(0).SummaryValue, False))
+                Return If(Summary.Count = 0, "", Summary(0).GetDisplayText(Summary(0).SummaryValue))
             End Get
         End Property
-
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                Return If(View Is Nothing, -1, View.Columns.IndexOf(Me))
-            End Get
-        End Property
-
-        Public ReadOnly Property ColumnHandle As Integer
-            Get
-                Return AbsoluteIndex
-            End Get
-        End Property
-
-        Public ReadOnly Property ColumnType As Type
-            Get
-                Return If(View Is Nothing, GetType(Object), View.GetColumnType(Me))
-            End Get
-        End Property
-
-        Public Property FilterInfo As ColumnFilterInfo
-            Get
-                Return If(View Is Nothing, New ColumnFilterInfo(), View.GetColumnFilterInfo(Me))
-            End Get
-            Set(value As ColumnFilterInfo)
-                View?.SetColumnFilterInfo(Me, value)
-            End Set
-        End Property
-
-        Public Sub ClearFilter()
-            View?.SetColumnFilterInfo(Me, Nothing)
-        End Sub
-
-        Public Sub BestFit()
-            View?.BestFitColumn(Me)
-        End Sub
-
-        Public Sub Assign(source As GridColumn)
-            Caption = source.Caption
-            FieldName = source.FieldName
-            Width = source.Width
-            VisibleIndex = source.VisibleIndex
-            ColumnEdit = source.ColumnEdit
-            DisplayFormat.FormatType = source.DisplayFormat.FormatType
-            DisplayFormat.FormatString = source.DisplayFormat.FormatString
-        End Sub
 
         Protected Sub Changed()
             View?.OnColumnsChanged()
         End Sub
 
-        Public Overrides Function ToString() As String
-            Return GetCaption
-        End Function
     End Class
-
-    Public Enum ColumnGroupInterval
-        [Default]
-        Value
-        [Date]
-        DateMonth
-        DateYear
-        DateRange
-        Alphabetical
-        DisplayText
-    End Enum
 
     Public Class OptionsColumnEditForm
-        Public Property Visible As DefaultBoolean = DefaultBoolean.Default
-        Public Property StartNewRow As Boolean
         Public Property RowSpan As Integer = 1
         Public Property ColumnSpan As Integer = 1
-        Public Property UseEditorColRowSpan As Boolean = True
-        Public Property Caption As String = ""
     End Class
 
-    Public Class GridColumnImageOptions
-        Public Property Image As Image
-        Public Property ImageIndex As Integer = -1
-        Public Property Alignment As StringAlignment
-    End Class
-
-    Public Class ColumnFilterInfo
+    Friend Class ColumnFilterInfo
         Public Property FilterString As String = ""
         Public Property Value As Object
         Public Sub New()
@@ -398,7 +298,7 @@ Namespace DevExpress.XtraGrid.Columns
             Return Nothing
         End Function
 
-        Public Function ColumnByName(name As String) As GridColumn
+        Friend Function ColumnByName(name As String) As GridColumn
             For Each c As GridColumn In List
                 If String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase) Then Return c
             Next
@@ -438,18 +338,6 @@ Namespace DevExpress.XtraGrid.Columns
                 Add(c)
             Next
         End Sub
-
-        Public Sub Remove(column As GridColumn)
-            List.Remove(column)
-        End Sub
-
-        Public Function IndexOf(column As GridColumn) As Integer
-            Return List.IndexOf(column)
-        End Function
-
-        Public Function Contains(column As GridColumn) As Boolean
-            Return List.Contains(column)
-        End Function
 
         Protected Overrides Sub OnInsertComplete(index As Integer, value As Object)
             Dim c = DirectCast(value, GridColumn)
@@ -497,14 +385,6 @@ Namespace DevExpress.XtraGrid.Columns
                 Return _items.Count
             End Get
         End Property
-
-        Public Function IndexOf(column As GridColumn) As Integer
-            Return _items.IndexOf(column)
-        End Function
-
-        Public Function Contains(column As GridColumn) As Boolean
-            Return _items.Contains(column)
-        End Function
 
         Public Function GetEnumerator() As IEnumerator(Of GridColumn) Implements IEnumerable(Of GridColumn).GetEnumerator
             Return _items.GetEnumerator()
@@ -583,22 +463,17 @@ Namespace DevExpress.XtraGrid.Columns
             Return -1
         End Function
 
-        Public Function Contains(column As GridColumn) As Boolean
+        Friend Function Contains(column As GridColumn) As Boolean
             Return IndexOfColumn(column) >= 0
         End Function
 
-        Public Sub ClearSorting()
+        Friend Sub ClearSorting()
             For Each i As GridColumnSortInfo In List
                 i.Column.SetSortOrderSilently(ColumnSortOrder.None)
             Next
             List.Clear()
         End Sub
 
-        Public ReadOnly Property GroupCount As Integer
-            Get
-                Return _view.Columns.Cast(Of GridColumn)().Count(Function(c) c.GroupIndex >= 0)
-            End Get
-        End Property
     End Class
 
 
@@ -641,7 +516,6 @@ Namespace DevExpress.XtraGrid.Columns
         Protected Overrides Sub OnValidate(value As Object)
             If TypeOf value Is GridSummaryItem Then
                 Dim s = DirectCast(value, GridSummaryItem)
-                s.Column = _column
                 If String.IsNullOrEmpty(s.FieldName) Then s.FieldName = _column.FieldName
             End If
         End Sub

@@ -7,7 +7,7 @@ Imports System.Text
 Namespace DevExpress.XtraGrid.Internal
 
     ''' <summary>A parsed expression; Evaluate takes a function that gives a field's value by name.</summary>
-    Public NotInheritable Class CriteriaExpression
+    Friend NotInheritable Class CriteriaExpression
         Private ReadOnly _root As Func(Of Func(Of String, Object), Object)
         Public ReadOnly Property Fields As New List(Of String)
 

@@ -11,8 +11,6 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         Public Const InvalidRowHandle As Integer = Integer.MinValue
-        Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
-        Public Const AutoFilterRowHandle As Integer = Integer.MinValue + 2
 
         Private _dataSource As Object
         Private _dataMember As String = ""
@@ -22,21 +20,17 @@ Namespace DevExpress.XtraGrid
 
         Public ReadOnly Property ViewCollection As New ViewRepositoryCollection(Me)
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
-        Public ReadOnly Property ExternalRepository As Object = Nothing
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property LevelTree As New GridLevelTree()
         Public ReadOnly Property EmbeddedNavigator As New GridEmbeddedNavigator()
-        Public Property UseEmbeddedNavigator As Boolean
         Public Property UseDirectXPaint As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property ShowOnlyPredefinedDetails As Boolean
-        Public Property AutoPopulateColumns As Boolean = True
 
         Public Sub New()
             SetStyle(ControlStyles.Selectable, True)
             _presenter = New GridPresenter(Me)
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Private Sub BeginInit() Implements ISupportInitialize.BeginInit
             _initializing += 1
         End Sub
 
@@ -46,7 +40,7 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Private Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = Math.Max(0, _initializing - 1)
             If _initializing = 0 Then Rebind()
         End Sub
@@ -61,7 +55,6 @@ Namespace DevExpress.XtraGrid
                 If value Is _dataSource Then Return
                 _dataSource = value
                 Rebind()
-                OnDataSourceChanged(EventArgs.Empty)
             End Set
         End Property
 
@@ -75,12 +68,6 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        Public Event DataSourceChanged As EventHandler
-
-        Protected Overridable Sub OnDataSourceChanged(e As EventArgs)
-            RaiseEvent DataSourceChanged(Me, e)
-        End Sub
-
         Public Property MainView As BaseView
             Get
                 Return _mainView
@@ -91,7 +78,7 @@ Namespace DevExpress.XtraGrid
                 If old IsNot Nothing Then old.Presenter = Nothing
                 _mainView = value
                 If value IsNot Nothing Then
-                    If Not ViewCollection.Contains(value) Then ViewCollection.Add(value)
+                    ViewCollection.Add(value)
                     If value.GridControl IsNot Me Then value.GridControl = Me
                 End If
                 Dim cv = TryCast(value, ColumnView)
@@ -99,26 +86,6 @@ Namespace DevExpress.XtraGrid
                 _presenter.Attach(cv)
                 Rebind()
             End Set
-        End Property
-
-        Public ReadOnly Property DefaultView As BaseView
-            Get
-                Return _mainView
-            End Get
-        End Property
-
-        Public Property FocusedView As BaseView
-            Get
-                Return _mainView
-            End Get
-            Set(value As BaseView)
-            End Set
-        End Property
-
-        Public ReadOnly Property Views As ViewRepositoryCollection
-            Get
-                Return ViewCollection
-            End Get
         End Property
 
         Private Sub Rebind()
@@ -140,78 +107,8 @@ Namespace DevExpress.XtraGrid
             Rebind()
         End Sub
 
-        Public Sub RefreshDataSource()
-            For Each v As BaseView In ViewCollection
-                v.RefreshData()
-            Next
-        End Sub
-
-        Public Sub BeginUpdate()
-            _mainView?.BeginUpdate()
-        End Sub
-
-        Public Sub EndUpdate()
-            _mainView?.EndUpdate()
-        End Sub
-
-        Public Function CreateView(name As String) As BaseView
-            Dim v As BaseView
-            Select Case name
-                Case "BandedGridView" : v = New Views.BandedGrid.BandedGridView()
-                Case "AdvBandedGridView" : v = New Views.BandedGrid.AdvBandedGridView()
-                Case "TileView" : v = New Views.Tile.TileView()
-                Case "LayoutView" : v = New Views.Layout.LayoutView()
-                Case "CardView" : v = New Views.Card.CardView()
-                Case Else : v = New Views.Grid.GridView()
-            End Select
-            v.GridControl = Me
-            Return v
-        End Function
-
-        Public ReadOnly Property IsPrintingAvailable As Boolean
-            Get
-                Return True
-            End Get
-        End Property
-
         Public Sub ShowPrintPreview()
             _mainView?.ShowPrintPreview()
-        End Sub
-
-        Public Sub ShowRibbonPrintPreview()
-            ShowPrintPreview()
-        End Sub
-
-        Public Sub Print()
-            _mainView?.Print()
-        End Sub
-
-        Public Sub PrintDialog()
-            _mainView?.Print()
-        End Sub
-
-        Public Sub ExportToXlsx(filePath As String)
-            _mainView?.ExportToXlsx(filePath)
-        End Sub
-
-        Public Sub ExportToXlsx(filePath As String, options As Object)
-            _mainView?.ExportToXlsx(filePath)
-        End Sub
-
-        Public Sub ExportToXls(filePath As String)
-            _mainView?.ExportToXls(filePath)
-        End Sub
-
-        Public Sub ExportToPdf(filePath As String)
-            _mainView?.ExportToPdf(filePath)
-        End Sub
-
-        Public Sub ExportToCsv(filePath As String)
-            _mainView?.ExportToCsv(filePath)
-        End Sub
-
-        Public Sub ExportToText(filePath As String)
-            _mainView?.ExportToText(filePath)
         End Sub
 
         ''' <summary>The grid on screen (a DataGridView) that shows the main view.</summary>
@@ -300,14 +197,6 @@ Namespace DevExpress.XtraGrid
             Next
         End Sub
 
-        Public Function Contains(view As BaseView) As Boolean
-            Return List.Contains(view)
-        End Function
-
-        Public Sub Remove(view As BaseView)
-            List.Remove(view)
-        End Sub
-
         Protected Overrides Sub OnInsertComplete(index As Integer, value As Object)
             Dim v = DirectCast(value, BaseView)
             If v.GridControl Is Nothing Then v.GridControl = _grid
@@ -317,7 +206,6 @@ Namespace DevExpress.XtraGrid
     ''' <summary>A detail level (master-detail relation name and the view that shows it).</summary>
     Public Class GridLevelNode
         Public Property RelationName As String = ""
-        Public Property LevelTemplate As BaseView
         Public ReadOnly Property Nodes As New GridLevelNodeCollection()
     End Class
 
@@ -329,10 +217,6 @@ Namespace DevExpress.XtraGrid
                 Return DirectCast(List(index), GridLevelNode)
             End Get
         End Property
-
-        Public Function Add(node As GridLevelNode) As Integer
-            Return List.Add(node)
-        End Function
 
         Public Sub AddRange(nodes As GridLevelNode())
             For Each n In nodes
@@ -347,8 +231,6 @@ Namespace DevExpress.XtraGrid
 
     Public Class GridEmbeddedNavigator
         Public Property ButtonStyle As Object
-        Public Property TextStringFormat As String = ""
-        Public ReadOnly Property Buttons As New Object()
     End Class
 
     Public Enum ColumnSortMode

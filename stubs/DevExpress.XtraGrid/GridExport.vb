@@ -29,7 +29,7 @@ Namespace DevExpress.XtraGrid
                                      End Function).ToArray())
             Next
             If cols.Any(Function(c) c.Summary.Count > 0) Then
-                rows.Add(cols.Select(Function(c) CObj(If(c.Summary.Count = 0, "", c.Summary(0).GetDisplayText(c.Summary(0).SummaryValue, False)))).ToArray())
+                rows.Add(cols.Select(Function(c) CObj(If(c.Summary.Count = 0, "", c.Summary(0).GetDisplayText(c.Summary(0).SummaryValue)))).ToArray())
             End If
             numeric = Nothing
             Return rows

@@ -91,9 +91,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.CellValuePushed, AddressOf OnCellValuePushed
             AddHandler Table.CellFormatting, AddressOf OnCellFormatting
             AddHandler Table.CellParsing, AddressOf OnCellParsing
-            AddHandler Table.CellBeginEdit, AddressOf OnCellBeginEdit
             AddHandler Table.CellEndEdit, Sub(s, e) _view?.RaiseHiddenEditor()
-            AddHandler Table.EditingControlShowing, AddressOf OnEditingControlShowing
             AddHandler Table.CellValidating, AddressOf OnCellValidating
             AddHandler Table.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler Table.SelectionChanged, AddressOf OnSelectionChanged
@@ -125,28 +123,14 @@ Namespace DevExpress.XtraGrid
                                         _grid.ForwardClick(e)
                                     End Sub
             AddHandler Table.MouseClick, Sub(s, e) _grid.ForwardMouseClick(e)
-            AddHandler Table.MouseDown, Sub(s, e)
-                                            _view?.RaiseMouseDown(e)
-                                            _grid.ForwardMouseDown(e)
-                                        End Sub
-            AddHandler Table.MouseUp, Sub(s, e)
-                                          _view?.RaiseMouseUp(e)
-                                          _grid.ForwardMouseUp(e)
-                                      End Sub
+            AddHandler Table.MouseDown, Sub(s, e) _grid.ForwardMouseDown(e)
+            AddHandler Table.MouseUp, Sub(s, e) _grid.ForwardMouseUp(e)
             AddHandler Table.KeyDown, Sub(s, e)
                                           _view?.RaiseKeyDown(e)
                                           If Not e.Handled Then _grid.ForwardKeyDown(e)
                                       End Sub
-            AddHandler Table.KeyUp, Sub(s, e)
-                                        _view?.RaiseKeyUp(e)
-                                        If Not e.Handled Then _grid.ForwardKeyUp(e)
-                                    End Sub
-            AddHandler Table.KeyPress, Sub(s, e)
-                                           _view?.RaiseKeyPress(e)
-                                           If Not e.Handled Then _grid.ForwardKeyPress(e)
-                                       End Sub
-            AddHandler Table.GotFocus, Sub(s, e) _view?.RaiseGotFocus()
-            AddHandler Table.LostFocus, Sub(s, e) _view?.RaiseLostFocus()
+            AddHandler Table.KeyUp, Sub(s, e) _grid.ForwardKeyUp(e)
+            AddHandler Table.KeyPress, Sub(s, e) _grid.ForwardKeyPress(e)
             AddHandler _footer.Paint, AddressOf OnFooterPaint
             AddHandler _findBox.TextChanged, Sub(s, e)
                                                  If _view IsNot Nothing AndAlso _view.FindFilterText <> _findBox.Text Then _view.FindFilterText = _findBox.Text
@@ -209,7 +193,6 @@ Namespace DevExpress.XtraGrid
             col.Width = Math.Max(col.MinimumWidth, c.Width)
             col.Frozen = c.Fixed = FixedStyle.Left
             col.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse Not String.IsNullOrEmpty(c.UnboundExpression)
-            If Not String.IsNullOrEmpty(c.ToolTip) Then col.ToolTipText = c.ToolTip
             Dim align = HAlign(c.AppearanceCell)
             If align = HorzAlignment.Default AndAlso IsNumeric(type) AndAlso TypeOf col Is DataGridViewTextBoxColumn AndAlso c.ColumnEdit Is Nothing Then align = HorzAlignment.Far
             If align <> HorzAlignment.Default Then col.DefaultCellStyle.Alignment = ToContent(align)
@@ -224,14 +207,12 @@ Namespace DevExpress.XtraGrid
         End Function
 
         Private Sub ApplyViewOptions(gv As GridView)
-            Dim editable = gv.OptionsBehavior.Editable AndAlso Not gv.OptionsBehavior.ReadOnly AndAlso gv.Editable
+            Dim editable = gv.OptionsBehavior.Editable AndAlso Not gv.OptionsBehavior.ReadOnly
             Table.ReadOnly = Not editable
             Table.RowHeadersVisible = gv.OptionsView.ShowIndicator
             If gv.IndicatorWidth > 0 Then Table.RowHeadersWidth = Math.Max(4, gv.IndicatorWidth)
             Table.ColumnHeadersVisible = gv.OptionsView.ShowColumnHeaders
             Table.MultiSelect = gv.OptionsSelection.MultiSelect
-            Table.SelectionMode = If(gv.OptionsSelection.MultiSelect AndAlso gv.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect,
-                                     DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
             Table.AllowUserToResizeRows = gv.OptionsCustomization.AllowRowSizing
             Table.AllowUserToOrderColumns = gv.OptionsCustomization.AllowColumnMoving
             Table.AllowUserToResizeColumns = gv.OptionsCustomization.AllowColumnResizing
@@ -239,7 +220,6 @@ Namespace DevExpress.XtraGrid
             If gv.OptionsView.ColumnAutoWidth Then
                 For i = 0 To Table.Columns.Count - 1
                     Table.Columns(i).FillWeight = Math.Max(1, _columns(i).Width)
-                    If _columns(i).OptionsColumn.FixedWidth Then Table.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 Next
             End If
             Table.AutoSizeRowsMode = If(gv.OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
@@ -258,7 +238,7 @@ Namespace DevExpress.XtraGrid
             ApplyAppearance(Table.ColumnHeadersDefaultCellStyle, ap.HeaderPanel)
             If HAlign(ap.HeaderPanel) <> HorzAlignment.Default Then Table.ColumnHeadersDefaultCellStyle.Alignment = ToContent(HAlign(ap.HeaderPanel))
             If ap.HeaderPanel IsNot Nothing AndAlso UsesBack(ap.HeaderPanel) Then Table.EnableHeadersVisualStyles = False
-            Dim focus = If(UsesBack(ap.FocusedRow), ap.FocusedRow, If(UsesBack(ap.SelectedRow), ap.SelectedRow, Nothing))
+            Dim focus = If(UsesBack(ap.FocusedRow), ap.FocusedRow, If(UsesBack(ap.HideSelectionRow), ap.HideSelectionRow, Nothing))
             If focus IsNot Nothing Then
                 Table.DefaultCellStyle.SelectionBackColor = focus.BackColor
                 If UsesFore(focus) Then Table.DefaultCellStyle.SelectionForeColor = focus.ForeColor
@@ -267,7 +247,6 @@ Namespace DevExpress.XtraGrid
                 Table.AlternatingRowsDefaultCellStyle.BackColor = ap.EvenRow.BackColor
             End If
             If UsesBack(ap.Empty) Then Table.BackgroundColor = ap.Empty.BackColor
-            Dim footerItems = _view.Columns.Cast(Of GridColumn)().Any(Function(c) c.Summary.Count > 0)
             _footer.Visible = gv.OptionsView.ShowFooter
             If gv.FooterPanelHeight > 0 Then _footer.Height = gv.FooterPanelHeight
             If ap.FooterPanel IsNot Nothing AndAlso UsesBack(ap.FooterPanel) Then _footer.BackColor = ap.FooterPanel.BackColor
@@ -467,31 +446,6 @@ Namespace DevExpress.XtraGrid
             Next
         End Sub
 
-        Public Function CalcHitInfo(pt As Point) As GridHitInfo
-            Dim p = Table.PointToClient(_grid.PointToScreen(pt))
-            Dim ht = Table.HitTest(p.X, p.Y)
-            Dim info As New GridHitInfo() With {.HitPoint = pt, .View = GridView}
-            Select Case ht.Type
-                Case DataGridViewHitTestType.Cell
-                    info.HitTest = GridHitTest.RowCell
-                    info.RowHandle = ht.RowIndex
-                    info.Column = _columns(ht.ColumnIndex)
-                Case DataGridViewHitTestType.RowHeader
-                    info.HitTest = GridHitTest.RowIndicator
-                    info.RowHandle = ht.RowIndex
-                Case DataGridViewHitTestType.ColumnHeader
-                    info.HitTest = GridHitTest.Column
-                    info.Column = _columns(ht.ColumnIndex)
-                Case DataGridViewHitTestType.None
-                    info.HitTest = If(_footer.Visible AndAlso pt.Y >= _footer.Top, GridHitTest.Footer, GridHitTest.EmptyRow)
-                Case DataGridViewHitTestType.VerticalScrollBar
-                    info.HitTest = GridHitTest.VScrollBar
-                Case DataGridViewHitTestType.HorizontalScrollBar
-                    info.HitTest = GridHitTest.HScrollBar
-            End Select
-            Return info
-        End Function
-
         ' ---------------- cells ----------------
         Private Function ColumnAt(index As Integer) As GridColumn
             Return If(index >= 0 AndAlso index < _columns.Count, _columns(index), Nothing)
@@ -527,18 +481,11 @@ Namespace DevExpress.XtraGrid
             Dim look As New AppearanceObject()
             For i = 0 To gv.FormatRules.Count - 1
                 Dim rule = gv.FormatRules(i)
-                If Not rule.Enabled OrElse rule.Rule Is Nothing Then Continue For
-                Dim target = If(rule.ColumnApplyTo, rule.Column)
-                If Not rule.ApplyToRow AndAlso target IsNot Nothing AndAlso target IsNot c Then Continue For
-                Dim testValue = If(rule.Column Is Nothing, value, _view.GetRowCellValue(e.RowIndex, rule.Column))
-                If rule.Rule.IsFit(testValue, Function(f) _view.GetListSourceRowCellValue(li, f)) Then
-                    MergeAppearance(look, rule.Rule.Appearance)
-                    If rule.StopIfTrue Then Exit For
-                End If
+                If rule.Rule Is Nothing OrElse (rule.Column IsNot Nothing AndAlso rule.Column IsNot c) Then Continue For
+                If rule.Rule.IsFit(value) Then MergeAppearance(look, rule.Rule.Appearance)
             Next
-            Dim state = If(e.RowIndex = _view.FocusedRowHandle, GridRowCellState.Focused, GridRowCellState.Default)
-            If gv.HasRowStyle() Then gv.RaiseRowStyle(New RowStyleEventArgs(e.RowIndex, look, state))
-            If gv.HasRowCellStyle() Then gv.RaiseRowCellStyle(New RowCellStyleEventArgs(e.RowIndex, c, look, value, state))
+            If gv.HasRowStyle() Then gv.RaiseRowStyle(New RowStyleEventArgs(e.RowIndex, look))
+            If gv.HasRowCellStyle() Then gv.RaiseRowCellStyle(New RowCellStyleEventArgs(e.RowIndex, c, look))
             If UsesBack(look) Then e.CellStyle.BackColor = look.BackColor
             If UsesFore(look) Then e.CellStyle.ForeColor = look.ForeColor
             If look.Font IsNot Nothing AndAlso look.Options.UseFont Then e.CellStyle.Font = look.Font
@@ -570,22 +517,11 @@ Namespace DevExpress.XtraGrid
             _view.SetRowCellValue(e.RowIndex, c, v)
         End Sub
 
-        Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
-            If _view Is Nothing Then Return
-            If Not _view.RaiseShowingEditor() Then e.Cancel = True
-        End Sub
-
-        Private _editControl As Control
-
-        Private Sub OnEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
-            _editControl = e.Control
-            _view?.RaiseShownEditor()
-        End Sub
 
         Private Sub OnDirtyStateChanged(sender As Object, e As EventArgs)
             If _view Is Nothing OrElse Table.CurrentCell Is Nothing OrElse Not Table.IsCurrentCellDirty Then Return
             Dim c = ColumnAt(Table.CurrentCell.ColumnIndex)
-            _view.RaiseCellValueChanging(Table.CurrentCell.RowIndex, c, EditingValue)
+            _view.RaiseCellValueChanging(Table.CurrentCell.RowIndex, c)
             If TypeOf Table.CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf Table.CurrentCell Is DataGridViewComboBoxCell Then
                 Table.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
@@ -611,21 +547,6 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        Public ReadOnly Property EditingValue As Object
-            Get
-                If Table.IsCurrentCellInEditMode AndAlso Table.CurrentCell IsNot Nothing Then Return Table.CurrentCell.EditedFormattedValue
-                Return _view?.GetFocusedValue()
-            End Get
-        End Property
-
-        Public Sub SetEditingValue(value As Object)
-            If Table.IsCurrentCellInEditMode AndAlso Table.EditingControl IsNot Nothing Then
-                Table.EditingControl.Text = Convert.ToString(value)
-            Else
-                _view?.SetFocusedValue(value)
-            End If
-        End Sub
-
         Public Function PostEditor() As Boolean
             If Not Table.IsCurrentCellInEditMode Then Return True
             Dim host = TryCast(Table.EditingControl, RepositoryEditorHost)
@@ -649,10 +570,6 @@ Namespace DevExpress.XtraGrid
             If Table.IsCurrentCellInEditMode Then Table.CancelEdit() : Table.EndEdit()
         End Sub
 
-        Public Sub ShowEditor()
-            If Table.CurrentCell IsNot Nothing Then Table.BeginEdit(True)
-        End Sub
-
         ' ---------------- focus and selection from the user ----------------
         Private Sub OnCurrentCellChanged(sender As Object, e As EventArgs)
             If _syncing OrElse _view Is Nothing OrElse Table.CurrentCell Is Nothing Then Return
@@ -673,13 +590,7 @@ Namespace DevExpress.XtraGrid
         Private Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             Dim gv = GridView
             If gv Is Nothing OrElse e.RowIndex < 0 Then Return
-            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0)
-            Dim c = ColumnAt(e.ColumnIndex)
-            gv.RaiseRowCellClick(New RowCellClickEventArgs(me2, e.RowIndex, c, If(c Is Nothing, Nothing, gv.GetRowCellValue(e.RowIndex, c))))
-            Dim hit As New GridHitInfo() With {.RowHandle = e.RowIndex, .Column = c, .View = gv,
-                .HitTest = If(e.ColumnIndex < 0, GridHitTest.RowIndicator, GridHitTest.RowCell)}
-            gv.RaiseRowClick(New RowClickEventArgs(me2, e.RowIndex, hit))
-            If e.Button = MouseButtons.Right Then ShowMenu(GridMenuType.Row, c, hit, e)
+            gv.RaiseRowClick(New RowClickEventArgs(New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0), e.RowIndex))
         End Sub
 
         Private Sub OnColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
@@ -687,7 +598,7 @@ Namespace DevExpress.XtraGrid
             Dim c = ColumnAt(e.ColumnIndex)
             If gv Is Nothing OrElse c Is Nothing Then Return
             If e.Button = MouseButtons.Right Then
-                ShowMenu(GridMenuType.Column, c, New GridHitInfo() With {.Column = c, .View = gv, .HitTest = GridHitTest.Column}, e)
+                If gv.OptionsMenu.EnableColumnMenu Then ShowColumnMenu(gv, c)
                 Return
             End If
             If e.Button <> MouseButtons.Left OrElse Not gv.OptionsCustomization.AllowSort OrElse c.OptionsColumn.AllowSort = DefaultBoolean.False Then Return
@@ -699,53 +610,38 @@ Namespace DevExpress.XtraGrid
             gv.LayoutChanged()
         End Sub
 
-        Private Sub ShowMenu(type As GridMenuType, column As GridColumn, hit As GridHitInfo, e As DataGridViewCellMouseEventArgs)
-            Dim gv = GridView
-            Dim menu As New GridViewMenu(type)
-            Dim pt = Table.PointToClient(Control.MousePosition)
-            If type = GridMenuType.Column AndAlso column IsNot Nothing AndAlso gv.OptionsMenu.EnableColumnMenu Then AddColumnMenu(menu, gv, column)
-            Dim args As New PopupMenuShowingEventArgs(type, menu, hit, pt)
-            gv.RaisePopupMenuShowing(args)
-            If Not args.Allow OrElse args.Menu Is Nothing OrElse args.Menu.Items.Count = 0 Then Return
-            Dim strip As New ContextMenuStrip()
-            For Each item In args.Menu.Items
-                If item.BeginGroup AndAlso strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator())
-                Dim mi = New ToolStripMenuItem(item.Caption) With {.Enabled = item.Enabled}
-                Dim captured = item
-                AddHandler mi.Click, Sub()
-                                         Dim ce As New GridMenuItemClickEventArgs(column, type, captured)
-                                         gv.RaiseGridMenuItemClick(ce)
-                                         If Not ce.Handled Then captured.PerformClick()
-                                     End Sub
-                strip.Items.Add(mi)
-            Next
-            strip.Show(Table, pt)
-        End Sub
-
-        ''' <summary>The column header menu: sorting, hide, column chooser, best fit.</summary>
-        Private Shared Sub AddColumnMenu(menu As GridViewMenu, gv As GridView, column As GridColumn)
-            Dim add = Sub(caption As String, id As Localization.GridStringId, action As Action)
-                          menu.Items.Add(New GridMenuItem(caption, Sub(s, e) action()) With {.Tag = id})
-                      End Sub
+        ''' <summary>The column header menu (sorting, hide, column chooser, best fit); GridMenuItemClick may cancel an item.</summary>
+        Private Sub ShowColumnMenu(gv As GridView, column As GridColumn)
+            Dim items As New List(Of GridMenuItem)
+            Dim add = Sub(caption As String, id As Localization.GridStringId, action As Action) items.Add(New GridMenuItem(caption, id, action))
             If gv.OptionsCustomization.AllowSort AndAlso column.OptionsColumn.AllowSort <> DefaultBoolean.False Then
-                add("Sort Ascending", Localization.GridStringId.MenuColumnSortAscending, Sub()
-                                                                                            gv.SortInfo.ClearSorting()
-                                                                                            column.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
-                                                                                            gv.LayoutChanged()
-                                                                                        End Sub)
-                add("Sort Descending", Localization.GridStringId.MenuColumnSortDescending, Sub()
-                                                                                              gv.SortInfo.ClearSorting()
-                                                                                              column.SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                                                                                              gv.LayoutChanged()
-                                                                                          End Sub)
-                add("Clear Sorting", Localization.GridStringId.MenuColumnClearSorting, Sub()
-                                                                                          gv.ClearSorting()
-                                                                                          gv.LayoutChanged()
-                                                                                      End Sub)
+                add("Sort Ascending", Localization.GridStringId.MenuColumnSortAscending, Sub() SortBy(gv, column, DevExpress.Data.ColumnSortOrder.Ascending))
+                add("Sort Descending", Localization.GridStringId.MenuColumnSortDescending, Sub() SortBy(gv, column, DevExpress.Data.ColumnSortOrder.Descending))
+                add("Clear Sorting", Localization.GridStringId.MenuColumnClearSorting, Sub() SortBy(gv, column, DevExpress.Data.ColumnSortOrder.None))
             End If
             If column.OptionsColumn.AllowShowHide Then add("Hide This Column", Localization.GridStringId.MenuColumnRemoveColumn, Sub() column.Visible = False)
             add("Column Chooser", Localization.GridStringId.MenuColumnColumnCustomization, Sub() gv.ShowCustomization())
             add("Best Fit", Localization.GridStringId.MenuColumnBestFit, Sub() gv.BestFitColumns())
+            Dim strip As New ContextMenuStrip()
+            For Each item In items
+                Dim captured = item
+                Dim mi = New ToolStripMenuItem(item.Caption)
+                AddHandler mi.Click, Sub()
+                                         Dim ce As New GridMenuItemClickEventArgs(GridMenuType.Column, captured)
+                                         gv.RaiseGridMenuItemClick(ce)
+                                         If Not ce.Handled Then captured.Action.Invoke()
+                                     End Sub
+                strip.Items.Add(mi)
+            Next
+            strip.Show(Table, Table.PointToClient(Control.MousePosition))
+        End Sub
+
+        Private Shared Sub SortBy(gv As GridView, column As GridColumn, order As DevExpress.Data.ColumnSortOrder)
+            gv.BeginUpdate()
+            gv.SortInfo.ClearSorting()
+            If order <> DevExpress.Data.ColumnSortOrder.None Then column.SortOrder = order
+            gv.EndUpdate()
+            gv.LayoutChanged()
         End Sub
 
         Private Sub OnColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs)
@@ -797,8 +693,8 @@ Namespace DevExpress.XtraGrid
                 If c.Summary.Count = 0 OrElse Not Table.Columns(i).Displayed Then Continue For
                 Dim r = Table.GetColumnDisplayRectangle(i, False)
                 Dim bounds As New Rectangle(r.X, 2, r.Width, _footer.Height - 4)
-                Dim text = String.Join("  ", Enumerable.Range(0, c.Summary.Count).Select(Function(k) c.Summary(k).GetDisplayText(c.Summary(k).SummaryValue, False)).Where(Function(t) t <> ""))
-                Dim args As New FooterCellCustomDrawEventArgs(e.Graphics, bounds, c, text, c.Summary(0).SummaryValue)
+                Dim text = String.Join("  ", Enumerable.Range(0, c.Summary.Count).Select(Function(k) c.Summary(k).GetDisplayText(c.Summary(k).SummaryValue)).Where(Function(t) t <> ""))
+                Dim args As New FooterCellCustomDrawEventArgs(e.Graphics, bounds, c, text)
                 gv.RaiseCustomDrawFooterCell(args)
                 If args.Handled Then Continue For
                 Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis
@@ -834,7 +730,7 @@ Namespace DevExpress.XtraGrid
             Dim column = TryCast(OwningColumn.Tag, GridColumn)
             If host Is Nothing OrElse column Is Nothing OrElse column.View Is Nothing Then Return
             _host = host
-            host.Bind(column.ColumnEdit, column.View.GetRowCellValue(rowIndex, column))
+            host.Bind(column, rowIndex)
         End Sub
 
         ''' <summary>The editor hands over a value, not text.</summary>
@@ -864,12 +760,17 @@ Namespace DevExpress.XtraGrid
         Private _editor As DevExpress.XtraEditors.BaseEdit
         Private _item As DevExpress.XtraEditors.Repository.RepositoryItem
         Private _binding As Boolean
+        Private _column As GridColumn
+        Private _row As Integer
 
         Public Property EditingControlDataGridView As DataGridView Implements IDataGridViewEditingControl.EditingControlDataGridView
         Public Property EditingControlRowIndex As Integer Implements IDataGridViewEditingControl.EditingControlRowIndex
         Public Property EditingControlValueChanged As Boolean Implements IDataGridViewEditingControl.EditingControlValueChanged
 
-        Public Sub Bind(item As DevExpress.XtraEditors.Repository.RepositoryItem, value As Object)
+        Public Sub Bind(column As GridColumn, rowIndex As Integer)
+            Dim item = column.ColumnEdit
+            _column = column
+            _row = rowIndex
             If item IsNot _item OrElse _editor Is Nothing Then
                 If _editor IsNot Nothing Then
                     Controls.Remove(_editor)
@@ -882,11 +783,12 @@ Namespace DevExpress.XtraGrid
                 AddHandler _editor.EditValueChanged, Sub()
                                                          If _binding Then Return
                                                          EditingControlValueChanged = True
+                                                         _column?.View?.RaiseCellValueChanging(_row, _column)
                                                      End Sub
             End If
             _binding = True
             Try
-                _editor.EditValue = value
+                _editor.EditValue = column.View.GetRowCellValue(rowIndex, column)
             Finally
                 _binding = False
             End Try

@@ -23,27 +23,15 @@ Namespace DevExpress.XtraGrid.Views.Base
         Protected Friend _updateLock As Integer
 
         Public Property Name As String = ""
-        Public Property Tag As Object
         Public Property PaintStyleName As String = ""
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property DetailHeight As Integer = 350
         Public Property LevelIndent As Integer
         Public Property PreviewIndent As Integer
-        Public Property ViewCaption As String = ""
-        Public Property Editable As Boolean = True
 
         Public Event DoubleClick As EventHandler
         Public Event Click As EventHandler
         Public Event KeyDown As KeyEventHandler
-        Public Event KeyUp As KeyEventHandler
-        Public Event KeyPress As KeyPressEventHandler
-        Public Event MouseDown As MouseEventHandler
-        Public Event MouseUp As MouseEventHandler
-        Public Event MouseMove As MouseEventHandler
-        Public Event GotFocus As EventHandler
-        Public Event LostFocus As EventHandler
-        Public Event Layout As EventHandler
-        Public Event DataSourceChanged As EventHandler
 
         Public Overridable Property GridControl As GridControl
             Get
@@ -59,11 +47,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         Protected Overridable Sub OnGridControlChanged()
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Private Sub BeginInit() Implements ISupportInitialize.BeginInit
             _initializing += 1
         End Sub
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Private Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = Math.Max(0, _initializing - 1)
             If _initializing = 0 Then OnEndInit()
         End Sub
@@ -71,7 +59,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Protected Overridable Sub OnEndInit()
         End Sub
 
-        Public ReadOnly Property IsInitializing As Boolean
+        Friend ReadOnly Property IsInitializing As Boolean
             Get
                 Return _initializing > 0
             End Get
@@ -84,10 +72,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overridable Sub EndUpdate()
             _updateLock = Math.Max(0, _updateLock - 1)
             If _updateLock = 0 Then LayoutChanged()
-        End Sub
-
-        Public Sub CancelUpdate()
-            _updateLock = Math.Max(0, _updateLock - 1)
         End Sub
 
         Public Sub BeginDataUpdate()
@@ -107,28 +91,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overridable Sub RefreshData()
         End Sub
 
-        Public Overridable Sub Focus()
-            _grid?.Focus()
-        End Sub
-
-        Public ReadOnly Property IsFocusedView As Boolean
-            Get
-                Return _grid IsNot Nothing AndAlso _grid.FocusedView Is Me
-            End Get
-        End Property
-
-        Public ReadOnly Property IsVisible As Boolean
-            Get
-                Return _grid IsNot Nothing AndAlso _grid.Visible
-            End Get
-        End Property
-
-        Public Overridable ReadOnly Property DataSource As Object
-            Get
-                Return If(_grid Is Nothing, Nothing, _grid.DataSource)
-            End Get
-        End Property
-
         Friend Sub RaiseDoubleClick(e As EventArgs)
             RaiseEvent DoubleClick(Me, e)
         End Sub
@@ -139,42 +101,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub RaiseKeyDown(e As KeyEventArgs)
             RaiseEvent KeyDown(Me, e)
-        End Sub
-
-        Friend Sub RaiseKeyUp(e As KeyEventArgs)
-            RaiseEvent KeyUp(Me, e)
-        End Sub
-
-        Friend Sub RaiseKeyPress(e As KeyPressEventArgs)
-            RaiseEvent KeyPress(Me, e)
-        End Sub
-
-        Friend Sub RaiseMouseDown(e As MouseEventArgs)
-            RaiseEvent MouseDown(Me, e)
-        End Sub
-
-        Friend Sub RaiseMouseUp(e As MouseEventArgs)
-            RaiseEvent MouseUp(Me, e)
-        End Sub
-
-        Friend Sub RaiseMouseMove(e As MouseEventArgs)
-            RaiseEvent MouseMove(Me, e)
-        End Sub
-
-        Friend Sub RaiseGotFocus()
-            RaiseEvent GotFocus(Me, EventArgs.Empty)
-        End Sub
-
-        Friend Sub RaiseLostFocus()
-            RaiseEvent LostFocus(Me, EventArgs.Empty)
-        End Sub
-
-        Friend Sub RaiseLayout()
-            RaiseEvent Layout(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Sub RaiseDataSourceChanged()
-            RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
         End Sub
 
         ' ---- layout (ColumnView writes and reads its columns) ----
@@ -226,10 +152,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             GridExport.ToPdf(TryCast(Me, ColumnView), filePath)
         End Sub
 
-        Public Sub ExportToCsv(filePath As String)
-            GridExport.ToText(TryCast(Me, ColumnView), filePath, ",")
-        End Sub
-
         Public Sub ExportToText(filePath As String)
             GridExport.ToText(TryCast(Me, ColumnView), filePath, vbTab)
         End Sub
@@ -242,17 +164,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             GridExport.ShowPreview(TryCast(Me, ColumnView))
         End Sub
 
-        Public Sub ShowRibbonPrintPreview()
-            ShowPrintPreview()
-        End Sub
-
-        Public Sub Print()
-            GridExport.Print(TryCast(Me, ColumnView))
-        End Sub
-
-        Public Sub PrintDialog()
-            GridExport.Print(TryCast(Me, ColumnView))
-        End Sub
     End Class
 
     ''' <summary>A view of rows and columns over the bound list.</summary>
@@ -284,30 +195,20 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property OptionsFilter As New ColumnViewOptionsFilter()
         Public ReadOnly Property OptionsLayout As New OptionsLayoutGrid()
         Public ReadOnly Property OptionsEditForm As New OptionsEditForm()
-        Public ReadOnly Property OptionsImageLoad As New OptionsImageLoad()
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
-        Public Event FocusedColumnChanged As FocusedColumnChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
         Public Event CellValueChanging As CellValueChangedEventHandler
         Public Event CustomColumnDisplayText As CustomColumnDisplayTextEventHandler
         Public Event CustomUnboundColumnData As CustomColumnDataEventHandler
-        Public Event ShowingEditor As CancelEventHandler
-        Public Event ShownEditor As EventHandler
         Public Event HiddenEditor As EventHandler
         Public Event ValidatingEditor As BaseContainerValidateEditorEventHandler
-        Public Event InvalidValueException As InvalidValueExceptionEventHandler
-        Public Event ValidateRow As ValidateRowEventHandler
-        Public Event InvalidRowException As InvalidRowExceptionEventHandler
         Public Event RowUpdated As RowObjectEventHandler
         Public Event InitNewRow As Grid.InitNewRowEventHandler
-        Public Event ColumnFilterChanged As EventHandler
         Public Event SelectionChanged As SelectionChangedEventHandler
         Public Event RowCountChanged As EventHandler
         Public Event ColumnWidthChanged As ColumnEventHandler
         Public Event ColumnPositionChanged As EventHandler
-        Public Event EndSorting As EventHandler
-        Public Event StartSorting As EventHandler
 
         Protected Sub New()
             Columns = New GridColumnCollection(Me)
@@ -352,12 +253,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             _unbound.Clear()
             _selected.Clear()
             _newItem = Nothing
-            If Columns.Count = 0 AndAlso _props IsNot Nothing AndAlso GridControl IsNot Nothing AndAlso GridControl.AutoPopulateColumns Then PopulateColumns()
+            If Columns.Count = 0 AndAlso _props IsNot Nothing Then PopulateColumns()
             _dirty = True
             EnsureRows()
             _focused = If(_rows.Count > 0, If(_manager IsNot Nothing, Math.Max(0, GetRowHandle(_manager.Position)), 0), GridControl.InvalidRowHandle)
             OnRowsChanged(True)
-            RaiseDataSourceChanged()
         End Sub
 
         Private Sub Detach()
@@ -396,13 +296,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = GetRowHandle(_manager.Position)
             If h >= 0 AndAlso h <> _focused Then SetFocusedRow(h, False)
         End Sub
-
-        ''' <summary>The list the view reads (a DataView for tables, the BindingSource itself for binding sources).</summary>
-        Public ReadOnly Property DataList As IList
-            Get
-                Return _list
-            End Get
-        End Property
 
         Friend Function GetProperty(fieldName As String) As PropertyDescriptor
             If _props Is Nothing OrElse String.IsNullOrEmpty(fieldName) Then Return Nothing
@@ -461,12 +354,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Friend Overridable Sub OnColumnWidthChanged(column As GridColumn)
-            RaiseEvent ColumnWidthChanged(Me, New ColumnEventArgs(column))
+            RaiseEvent ColumnWidthChanged(Me, New ColumnEventArgs())
             If Not IsInitializing AndAlso _updateLock = 0 Then LayoutChanged()
         End Sub
 
         Friend Sub OnColumnWidthChangedByUser(column As GridColumn)
-            RaiseEvent ColumnWidthChanged(Me, New ColumnEventArgs(column))
+            RaiseEvent ColumnWidthChanged(Me, New ColumnEventArgs())
         End Sub
 
         Friend Sub RaiseColumnPositionChanged(column As GridColumn)
@@ -587,7 +480,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Overrides Sub LayoutChanged()
             Presenter?.ApplyLayout()
-            RaiseLayout()
         End Sub
 
         Public Overrides Sub Invalidate()
@@ -609,10 +501,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Invalidate()
         End Sub
 
-        Public Sub UpdateTotalSummary()
-            UpdateSummary()
-        End Sub
-
         Public ReadOnly Property RowCount As Integer
             Get
                 EnsureRows()
@@ -630,41 +518,28 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return IsValidRowHandle(rowHandle)
         End Function
 
-        Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
+        Friend Function IsValidRowHandle(rowHandle As Integer) As Boolean
             EnsureRows()
             Return rowHandle >= 0 AndAlso rowHandle < _rows.Count
         End Function
 
-        Public Function IsNewItemRow(rowHandle As Integer) As Boolean
+        Friend Function IsNewItemRow(rowHandle As Integer) As Boolean
             Return IsValidRowHandle(rowHandle) AndAlso _newItem IsNot Nothing AndAlso _list(_rows(rowHandle)) Is _newItem
         End Function
 
-        Public Function IsGroupRow(rowHandle As Integer) As Boolean
-            Return False
-        End Function
-
-        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
+        Friend Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
             If Not IsValidRowHandle(rowHandle) Then Return -1
             Return _rows(rowHandle)
         End Function
 
-        Public Function GetRowHandle(dataSourceIndex As Integer) As Integer
+        Friend Function GetRowHandle(dataSourceIndex As Integer) As Integer
             EnsureRows()
             Dim h = _rows.IndexOf(dataSourceIndex)
             Return If(h < 0, GridControl.InvalidRowHandle, h)
         End Function
 
-        Public Function GetVisibleIndex(rowHandle As Integer) As Integer
-            Return If(IsValidRowHandle(rowHandle), rowHandle, -1)
-        End Function
-
         Public Function GetVisibleRowHandle(rowVisibleIndex As Integer) As Integer
             Return If(IsValidRowHandle(rowVisibleIndex), rowVisibleIndex, GridControl.InvalidRowHandle)
-        End Function
-
-        Public Function FindRow(row As Object) As Integer
-            If _list Is Nothing Then Return GridControl.InvalidRowHandle
-            Return GetRowHandle(_list.IndexOf(row))
         End Function
 
         Public Function LocateByValue(fieldName As String, value As Object) As Integer
@@ -731,7 +606,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim store As Dictionary(Of GridColumn, Object) = Nothing
                 Dim stored As Object = Nothing
                 If _unbound.TryGetValue(RowKey(item), store) Then store.TryGetValue(column, stored)
-                Dim e As New CustomColumnDataEventArgs(column, listSourceRowIndex, item, stored, True)
+                Dim e As New CustomColumnDataEventArgs(column, listSourceRowIndex, stored, True)
                 RaiseEvent CustomUnboundColumnData(Me, e)
                 Return e.Value
             End If
@@ -777,10 +652,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(FocusedRowHandle, fieldName)
         End Function
 
-        Public Function GetFocusedValue() As Object
-            Return GetFocusedRowCellValue(FocusedColumn)
-        End Function
-
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
             If Not IsValidRowHandle(rowHandle) OrElse column Is Nothing Then Return ""
             Return GetListSourceDisplayText(_rows(rowHandle), column)
@@ -798,10 +669,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Function GetFocusedRowCellDisplayText(fieldName As String) As String
             Return GetRowCellDisplayText(FocusedRowHandle, fieldName)
-        End Function
-
-        Public Function GetFocusedDisplayText() As String
-            Return GetFocusedRowCellDisplayText(FocusedColumn)
         End Function
 
         Friend Function GetListSourceDisplayText(listIndex As Integer, column As GridColumn) As String
@@ -869,13 +736,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                     _unbound(RowKey(item)) = store
                 End If
                 store(column) = value
-                RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(column, li, item, value, False))
+                RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(column, li, value, False))
                 RecalcSummaries()
                 Invalidate()
             Else
                 p.SetValue(item, ToFieldValue(value, p.PropertyType, item))
             End If
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column))
         End Sub
 
         Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
@@ -897,10 +764,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
             SetRowCellValue(FocusedRowHandle, fieldName, value)
-        End Sub
-
-        Public Sub SetFocusedValue(value As Object)
-            SetFocusedRowCellValue(FocusedColumn, value)
         End Sub
 
         Friend Shared Function ToFieldValue(value As Object, fieldType As Type, item As Object) As Object
@@ -968,18 +831,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
             Set(value As GridColumn)
                 If value Is _focusedColumn Then Return
-                Dim prev = _focusedColumn
                 _focusedColumn = value
                 OnFocusedRowMoved()
-                RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(prev, value))
             End Set
         End Property
 
         Friend Sub SetFocusedColumnFromUi(value As GridColumn)
-            If value Is _focusedColumn Then Return
-            Dim prev = _focusedColumn
             _focusedColumn = value
-            RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(prev, value))
         End Sub
 
         Public Sub MoveNext()
@@ -988,22 +846,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Sub MovePrev()
             If IsValidRowHandle(_focused - 1) Then FocusedRowHandle = _focused - 1
-        End Sub
-
-        Public Sub MoveFirst()
-            If RowCount > 0 Then FocusedRowHandle = 0
-        End Sub
-
-        Public Sub MoveLast()
-            If RowCount > 0 Then FocusedRowHandle = RowCount - 1
-        End Sub
-
-        Public Sub MoveLastVisible()
-            MoveLast()
-        End Sub
-
-        Public Sub MoveBy(delta As Integer)
-            If RowCount > 0 Then FocusedRowHandle = Math.Max(0, Math.Min(RowCount - 1, _focused + delta))
         End Sub
 
         Public Overridable Property TopRowIndex As Integer
@@ -1017,10 +859,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Overridable Sub MakeRowVisible(rowHandle As Integer)
             Presenter?.ScrollTo(rowHandle)
-        End Sub
-
-        Public Sub MakeRowVisible(rowHandle As Integer, invalidate As Boolean)
-            MakeRowVisible(rowHandle)
         End Sub
 
         ' ---------------- selection ----------------
@@ -1039,12 +877,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private _selectionCleared As Boolean
 
-        Public ReadOnly Property SelectedRowsCount As Integer
-            Get
-                Return GetSelectedRows().Length
-            End Get
-        End Property
-
         Public Function IsRowSelected(rowHandle As Integer) As Boolean
             Return GetSelectedRows().Contains(rowHandle)
         End Function
@@ -1056,22 +888,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return
             End If
             If _selected.Add(RowKey(_list(_rows(rowHandle)))) Then OnSelectionChanged(CollectionChangeAction.Add, rowHandle)
-        End Sub
-
-        Public Sub UnselectRow(rowHandle As Integer)
-            If Not IsValidRowHandle(rowHandle) Then Return
-            If _selected.Remove(RowKey(_list(_rows(rowHandle)))) Then OnSelectionChanged(CollectionChangeAction.Remove, rowHandle)
-        End Sub
-
-        Public Sub SelectRange(startRowHandle As Integer, endRowHandle As Integer)
-            For h = Math.Min(startRowHandle, endRowHandle) To Math.Max(startRowHandle, endRowHandle)
-                If IsValidRowHandle(h) Then _selected.Add(RowKey(_list(_rows(h))))
-            Next
-            OnSelectionChanged(CollectionChangeAction.Refresh, GridControl.InvalidRowHandle)
-        End Sub
-
-        Public Sub SelectRows(startRowHandle As Integer, endRowHandle As Integer)
-            SelectRange(startRowHandle, endRowHandle)
         End Sub
 
         Public Sub SelectAll()
@@ -1132,20 +948,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent InitNewRow(Me, New Grid.InitNewRowEventArgs(_focused))
         End Sub
 
-        ''' <summary>Ends the edit of a row (the new row is committed to the list); false when ValidateRow refuses it.</summary>
+        ''' <summary>Ends the edit of a row (the new row is committed to the list).</summary>
         Friend Function CommitRow(rowHandle As Integer) As Boolean
             If Not IsValidRowHandle(rowHandle) Then Return True
             Dim item = _list(_rows(rowHandle))
-            Dim e As New ValidateRowEventArgs(rowHandle, item)
-            RaiseEvent ValidateRow(Me, e)
-            If Not e.Valid Then
-                Dim ex As New InvalidRowExceptionEventArgs(rowHandle, item, e.ErrorText)
-                RaiseEvent InvalidRowException(Me, ex)
-                If ex.ExceptionMode = ExceptionMode.DisplayError AndAlso Not String.IsNullOrEmpty(ex.ErrorText) Then
-                    MessageBox.Show(ex.ErrorText, ex.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                End If
-                If ex.ExceptionMode <> ExceptionMode.Ignore Then Return False
-            End If
             Dim wasNew = item Is _newItem
             If wasNew Then _newItem = Nothing
             Dim editable = TryCast(item, IEditableObject)
@@ -1158,7 +964,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _dirty = True
                 OnRowsChanged(False)
             End If
-            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(rowHandle, item))
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(rowHandle))
             Return True
         End Function
 
@@ -1166,19 +972,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             PostEditor()
             Return CommitRow(FocusedRowHandle)
         End Function
-
-        Public Sub CancelUpdateCurrentRow()
-            If Not IsValidRowHandle(_focused) Then Return
-            Dim item = _list(_rows(_focused))
-            If item Is _newItem Then _newItem = Nothing
-            TryCast(item, IEditableObject)?.CancelEdit()
-            RefreshData()
-        End Sub
-
-        Public Sub DeleteRow(rowHandle As Integer)
-            If Not IsValidRowHandle(rowHandle) Then Return
-            RemoveItems({_list(_rows(rowHandle))})
-        End Sub
 
         Public Sub DeleteSelectedRows()
             Dim items = GetSelectedRows().Where(Function(h) IsValidRowHandle(h)).Select(Function(h) _list(_rows(h))).ToList()
@@ -1206,12 +999,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Presenter?.CloseEditor()
         End Sub
 
-        Public Overridable Sub HideEditor()
+        Friend Sub HideEditor()
             Presenter?.CancelEditor()
-        End Sub
-
-        Public Overridable Sub ShowEditor()
-            Presenter?.ShowEditor()
         End Sub
 
         Public Overridable ReadOnly Property IsEditing As Boolean
@@ -1227,44 +1016,20 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        Public Overridable Property EditingValue As Object
-            Get
-                Return Presenter?.EditingValue
-            End Get
-            Set(value As Object)
-                Presenter?.SetEditingValue(value)
-            End Set
-        End Property
-
-        Friend Function RaiseShowingEditor() As Boolean
-            Dim e As New CancelEventArgs()
-            RaiseEvent ShowingEditor(Me, e)
-            Return Not e.Cancel
-        End Function
-
-        Friend Sub RaiseShownEditor()
-            RaiseEvent ShownEditor(Me, EventArgs.Empty)
-        End Sub
-
         Friend Sub RaiseHiddenEditor()
             RaiseEvent HiddenEditor(Me, EventArgs.Empty)
         End Sub
 
         Friend Function RaiseValidatingEditor(e As BaseContainerValidateEditorEventArgs) As Boolean
             RaiseEvent ValidatingEditor(Me, e)
-            If Not e.Valid Then
-                Dim ex As New InvalidValueExceptionEventArgs(e.ErrorText, e.Value)
-                RaiseEvent InvalidValueException(Me, ex)
-                If ex.ExceptionMode = ExceptionMode.DisplayError AndAlso Not String.IsNullOrEmpty(ex.ErrorText) Then
-                    MessageBox.Show(ex.ErrorText, ex.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                End If
-                Return ex.ExceptionMode = ExceptionMode.Ignore
+            If Not e.Valid AndAlso Not String.IsNullOrEmpty(e.ErrorText) Then
+                MessageBox.Show(e.ErrorText, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-            Return True
+            Return e.Valid
         End Function
 
-        Friend Sub RaiseCellValueChanging(rowHandle As Integer, column As GridColumn, value As Object)
-            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(rowHandle, column, value))
+        Friend Sub RaiseCellValueChanging(rowHandle As Integer, column As GridColumn)
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(rowHandle, column))
         End Sub
 
         ' ---------------- filter / find ----------------
@@ -1289,15 +1054,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Set
         End Property
 
-        Public Property ActiveFilterCriteria As Object
-            Get
-                Return _activeFilterString
-            End Get
-            Set(value As Object)
-                ActiveFilterString = If(value Is Nothing, "", value.ToString())
-            End Set
-        End Property
-
         Public Property FindFilterText As String
             Get
                 Return _findFilterText
@@ -1307,10 +1063,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 FilterChanged()
             End Set
         End Property
-
-        Public Sub ApplyFindFilter(text As String)
-            FindFilterText = text
-        End Sub
 
         Public Sub ClearFindFilter()
             FindFilterText = ""
@@ -1340,7 +1092,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub FilterChanged()
             _dirty = True
             If _updateLock = 0 AndAlso Not IsInitializing Then OnRowsChanged(False)
-            RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
         End Sub
 
         Public Sub ClearSorting()
@@ -1361,18 +1112,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        Public ReadOnly Property GroupedColumns As GridColumnReadOnlyCollection
-            Get
-                Return New GridColumnReadOnlyCollection(Columns.Cast(Of GridColumn)().Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex))
-            End Get
-        End Property
-
-        Public ReadOnly Property GroupCount As Integer
-            Get
-                Return GroupedColumns.Count
-            End Get
-        End Property
-
         ' ---------------- columns ----------------
         Friend Function VisibleColumnList() As List(Of GridColumn)
             Return Columns.Cast(Of GridColumn)().Where(Function(c) c.Visible AndAlso c.VisibleIndex >= 0).
@@ -1384,11 +1123,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return New GridColumnReadOnlyCollection(VisibleColumnList())
             End Get
         End Property
-
-        Public Function GetVisibleColumn(visibleIndex As Integer) As GridColumn
-            Dim list = VisibleColumnList()
-            Return If(visibleIndex >= 0 AndAlso visibleIndex < list.Count, list(visibleIndex), Nothing)
-        End Function
 
         Friend Overridable Sub BestFitColumn(column As GridColumn)
             Presenter?.BestFit(column)
@@ -1423,10 +1157,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Function ComputeSummary(item As GridSummaryItem, fieldName As String) As Object
             Dim rows As IEnumerable(Of Integer) = _rows.Where(Function(li) _list(li) IsNot _newItem).ToList()
-            If item.Mode = SummaryMode.Selection Then
-                Dim sel = GetSelectedRows().Select(Function(h) _rows(h)).ToList()
-                rows = sel
-            End If
             Dim getValue = Function(li As Integer) GetListSourceRowCellValue(li, fieldName)
             Select Case item.SummaryType
                 Case SummaryItemType.Count
@@ -1522,12 +1252,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             RestoreLayoutFromStream(stream)
         End Sub
 
-        Public Sub SaveLayoutToRegistry(path As String)
-        End Sub
-
-        Public Sub RestoreLayoutFromRegistry(path As String)
-        End Sub
-
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then Detach()
             MyBase.Dispose(disposing)
@@ -1572,31 +1296,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property FindFilterColumns As String = "*"
         Public Property FindDelay As Integer = 1000
         Public Property FindNullPrompt As String = ""
-        Public Property FindMode As FindMode
-        Public Property HighlightFindResults As Boolean = True
         Public Property ShowCloseButton As Boolean = True
         Public Property ShowClearButton As Boolean = True
         Public Property ShowFindButton As Boolean = True
         Public Property ShowSearchNavButtons As Boolean = True
         Public Property AllowMruItems As Boolean = True
-        Public Property ClearFindOnClose As Boolean = True
-        Public Property SearchInPreview As Boolean
         Public Property ParserKind As DevExpress.Data.Filtering.FindPanelParserKind
         Public Property Condition As DevExpress.Data.Filtering.FilterCondition
-        Public Property Behavior As FindPanelBehavior
     End Class
-
-    Public Enum FindMode
-        [Default]
-        Always
-        FindClick
-    End Enum
-
-    Public Enum FindPanelBehavior
-        [Default]
-        Filter
-        Search
-    End Enum
 
     Public Class ColumnViewOptionsFilter
         Public Property AllowFilterEditor As Boolean = True
@@ -1606,42 +1313,22 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property AllowMultiSelectInCheckedFilterPopup As Boolean = True
         Public Property AllowAutoFilterConditionChange As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowCustomFunctions As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowAllTableValuesInFilterPopup As Boolean
-        Public Property ShowAllTableValuesInCheckedFilterPopup As Boolean = True
-        Public Property DefaultFilterEditorView As Object
-        Public Property FilterEditorUseMenuForOperandsAndOperators As Boolean = True
-        Public Property ColumnFilterPopupMode As Object
-        Public Property InHeaderSearchMode As Object
     End Class
 
     Public Class OptionsLayoutGrid
         Public Property StoreAllOptions As Boolean
         Public Property StoreAppearance As Boolean
         Public Property StoreDataSettings As Boolean = True
-        Public Property StoreVisualOptions As Boolean = True
         Public Property StoreFormatRules As Boolean
         Public ReadOnly Property Columns As New OptionsColumnLayout()
     End Class
 
     Public Class OptionsColumnLayout
         Public Property AddNewColumns As Boolean = True
-        Public Property RemoveOldColumns As Boolean = True
-        Public Property StoreAllOptions As Boolean
-        Public Property StoreAppearance As Boolean
-        Public Property StoreLayout As Boolean = True
     End Class
 
     Public Class OptionsEditForm
-        Public Property ShowOnDoubleClick As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowOnEnterKey As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowOnF2Key As DefaultBoolean = DefaultBoolean.Default
-        Public Property EditFormColumnCount As Integer = 3
-        Public Property PopupEditFormWidth As Integer = 600
     End Class
 
-    Public Class OptionsImageLoad
-        Public Property AsyncLoad As Boolean
-        Public Property AnimationType As Object
-        Public Property DesiredThumbnailSize As Size
-    End Class
 End Namespace
