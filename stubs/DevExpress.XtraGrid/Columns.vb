@@ -15,17 +15,9 @@ Namespace DevExpress.XtraGrid.Columns
 
     Public Enum AutoFilterCondition
         [Default]
-        [Like]
         Equals
         Contains
         BeginsWith
-        EndsWith
-        DoesNotContain
-        DoesNotEqual
-        Greater
-        GreaterOrEqual
-        Less
-        LessOrEqual
     End Enum
 
     Public Class OptionsColumn

@@ -1,6 +1,7 @@
-' Stand-in for the DevExpress XtraGrid library (not the vendor's code): a small evaluator of the criteria language the
-' callers write in UnboundExpression, ActiveFilterString and FormatConditionRuleExpression ("[qiymet] * [miqdar]",
-' "Iif([a] = 0 Or [b] = 0, 0, [b] / [a])", "Contains([ad], 'x')", "[qaliq] < 0").
+' Stand-in for the DevExpress XtraGrid library (not the vendor's code): a small evaluator of the criteria the callers
+' write in UnboundExpression and ActiveFilterString ("[qiymet] * [miqdar]", "Iif([miqdar] * [qiymet] * 100 % 1 >= 0.5,
+' Ceiling(...), Floor(...))", "[qaliq] < 0", "[InsightTopProfit] = True") and that the find box and auto filter row
+' build (Contains, StartsWith).
 Imports System.Globalization
 Imports System.Text
 
@@ -148,40 +149,10 @@ Namespace DevExpress.XtraGrid.Internal
                         If Truth(a(i)) Then Return a(i + 1)
                     Next
                     Return If(a.Length Mod 2 = 1, a(a.Length - 1), Nothing)
-                Case "isnull"
-                    If a.Length = 1 Then Return IsNull(a(0))
-                    Return If(IsNull(a(0)), a(1), a(0))
-                Case "isnullorempty" : Return IsNull(a(0)) OrElse Str(a(0)) = ""
                 Case "ceiling" : Return If(IsNull(a(0)), Nothing, CObj(Math.Ceiling(ToNumber(a(0)))))
                 Case "floor" : Return If(IsNull(a(0)), Nothing, CObj(Math.Floor(ToNumber(a(0)))))
-                Case "abs" : Return If(IsNull(a(0)), Nothing, CObj(Math.Abs(ToNumber(a(0)))))
-                Case "round"
-                    If IsNull(a(0)) Then Return Nothing
-                    Return Math.Round(ToNumber(a(0)), If(a.Length > 1, CInt(ToNumber(a(1))), 0), MidpointRounding.AwayFromZero)
                 Case "contains" : Return Str(a(0)) IsNot Nothing AndAlso Str(a(0)).IndexOf(If(Str(a(1)), ""), StringComparison.CurrentCultureIgnoreCase) >= 0
                 Case "startswith" : Return Str(a(0)) IsNot Nothing AndAlso Str(a(0)).StartsWith(If(Str(a(1)), ""), StringComparison.CurrentCultureIgnoreCase)
-                Case "endswith" : Return Str(a(0)) IsNot Nothing AndAlso Str(a(0)).EndsWith(If(Str(a(1)), ""), StringComparison.CurrentCultureIgnoreCase)
-                Case "lower" : Return Str(a(0))?.ToLower()
-                Case "upper" : Return Str(a(0))?.ToUpper()
-                Case "trim" : Return Str(a(0))?.Trim()
-                Case "len" : Return If(Str(a(0)), "").Length
-                Case "tostr" : Return If(Str(a(0)), "")
-                Case "concat" : Return String.Concat(a.Select(Function(x) If(Str(x), "")))
-                Case "substring"
-                    Dim s = If(Str(a(0)), "")
-                    Dim st = Math.Min(CInt(ToNumber(a(1))), s.Length)
-                    Return If(a.Length > 2, s.Substring(st, Math.Min(CInt(ToNumber(a(2))), s.Length - st)), s.Substring(st))
-                Case "max" : Return If(CompareValues(a(0), a(1)) >= 0, a(0), a(1))
-                Case "min" : Return If(CompareValues(a(0), a(1)) <= 0, a(0), a(1))
-                Case "now" : Return DateTime.Now
-                Case "today", "localdatetimetoday" : Return DateTime.Today
-                Case "getdate" : Return If(IsNull(a(0)), Nothing, CObj(Convert.ToDateTime(a(0)).Date))
-                Case "getyear" : Return Convert.ToDateTime(a(0)).Year
-                Case "getmonth" : Return Convert.ToDateTime(a(0)).Month
-                Case "getday" : Return Convert.ToDateTime(a(0)).Day
-                Case "todecimal" : Return If(IsNull(a(0)), Nothing, CObj(ToNumber(a(0))))
-                Case "toint" : Return If(IsNull(a(0)), Nothing, CObj(CInt(ToNumber(a(0)))))
-                Case "todouble" : Return If(IsNull(a(0)), Nothing, CObj(Convert.ToDouble(a(0))))
             End Select
             Throw New FormatException("Unknown function " & name)
         End Function
@@ -276,22 +247,13 @@ Namespace DevExpress.XtraGrid.Internal
             End Function
 
             Private Function ParseAnd() As Func(Of Func(Of String, Object), Object)
-                Dim l = ParseNot()
+                Dim l = ParseCompare()
                 While PeekIs("and", "&&")
                     Take()
-                    Dim a = l, b = ParseNot()
+                    Dim a = l, b = ParseCompare()
                     l = Function(g) Truth(a(g)) AndAlso Truth(b(g))
                 End While
                 Return l
-            End Function
-
-            Private Function ParseNot() As Func(Of Func(Of String, Object), Object)
-                If PeekIs("not", "!") Then
-                    Take()
-                    Dim a = ParseNot()
-                    Return Function(g) Not Truth(a(g))
-                End If
-                Return ParseCompare()
             End Function
 
             Private Function ParseCompare() As Func(Of Func(Of String, Object), Object)
@@ -315,50 +277,6 @@ Namespace DevExpress.XtraGrid.Internal
                                    Case ">" : Return c > 0
                                    Case Else : Return c >= 0
                                End Select
-                           End Function
-                End If
-                If PeekIs("is") Then
-                    Take()
-                    Dim negate = PeekIs("not")
-                    If negate Then Take()
-                    Expect("null")
-                    Return Function(g) IsNull(l(g)) Xor negate
-                End If
-                Dim notIn = False
-                If PeekIs("not") AndAlso _pos + 1 < _tokens.Count AndAlso String.Equals(_tokens(_pos + 1), "in", StringComparison.OrdinalIgnoreCase) Then
-                    Take() : notIn = True
-                End If
-                If PeekIs("in") Then
-                    Take() : Expect("(")
-                    Dim items As New List(Of Func(Of Func(Of String, Object), Object))
-                    If Not PeekIs(")") Then
-                        Do
-                            items.Add(ParseOr())
-                        Loop While PeekIs(",") AndAlso Take() = ","
-                    End If
-                    Expect(")")
-                    Return Function(g)
-                               Dim v = l(g)
-                               Return items.Any(Function(i) CompareValues(v, i(g)) = 0) Xor notIn
-                           End Function
-                End If
-                If PeekIs("between") Then
-                    Take() : Expect("(")
-                    Dim lo = ParseOr() : Expect(",")
-                    Dim hi = ParseOr() : Expect(")")
-                    Return Function(g)
-                               Dim v = l(g)
-                               Return Not IsNull(v) AndAlso CompareValues(v, lo(g)) >= 0 AndAlso CompareValues(v, hi(g)) <= 0
-                           End Function
-                End If
-                If PeekIs("like") Then
-                    Take()
-                    Dim r = ParseAdd()
-                    Return Function(g)
-                               Dim s = Str(l(g)), pattern = Str(r(g))
-                               If s Is Nothing OrElse pattern Is Nothing Then Return False
-                               Dim rx = "^" & System.Text.RegularExpressions.Regex.Escape(pattern).Replace("%", ".*").Replace("_", ".") & "$"
-                               Return System.Text.RegularExpressions.Regex.IsMatch(s, rx, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                            End Function
                 End If
                 Return l

@@ -290,8 +290,6 @@ Namespace DevExpress.XtraGrid
             Select Case c.OptionsFilter.AutoFilterCondition
                 Case AutoFilterCondition.Contains : Return "Contains(" & field & ", " & literal & ")"
                 Case AutoFilterCondition.Equals : Return field & " = " & literal
-                Case AutoFilterCondition.EndsWith : Return "EndsWith(" & field & ", " & literal & ")"
-                Case AutoFilterCondition.DoesNotContain : Return "Not Contains(" & field & ", " & literal & ")"
                 Case Else : Return "StartsWith(" & field & ", " & literal & ")"
             End Select
         End Function

@@ -1269,25 +1269,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub Clear()
             _view.ClearColumnsFilter()
         End Sub
-
-        Public Property NonColumnFilter As String
-            Get
-                Return _view.ActiveFilterString
-            End Get
-            Set(value As String)
-                _view.ActiveFilterString = value
-            End Set
-        End Property
-
-        Public ReadOnly Property IsEmpty As Boolean
-            Get
-                Return String.IsNullOrEmpty(_view.ActiveFilterString)
-            End Get
-        End Property
-
-        Public Overrides Function ToString() As String
-            Return _view.ActiveFilterString
-        End Function
     End Class
 
     Public Class ColumnViewOptionsFind
