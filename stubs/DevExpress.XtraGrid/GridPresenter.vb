@@ -34,11 +34,8 @@ Namespace DevExpress.XtraGrid
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             If keyData = Keys.Escape AndAlso TypeOf EditingControl Is RepositoryEditorHost Then DirectCast(EditingControl, RepositoryEditorHost).Cancelled = True
             If (keyData And Keys.KeyCode) = Keys.Enter Then
+                ' Enter reaches the KeyDown handlers (the grid does not treat it as a dialog key)
                 OnKeyDown(New KeyEventArgs(keyData))
-                If IsCurrentCellInEditMode Then EndEdit()
-                If EnterMovesNextColumn AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.ColumnIndex < ColumnCount - 1 Then
-                    CurrentCell = Rows(CurrentCell.RowIndex).Cells(CurrentCell.ColumnIndex + 1)
-                End If
                 Return True
             End If
             Return MyBase.ProcessDialogKey(keyData)
