@@ -416,6 +416,7 @@ CREATE OR REPLACE VIEW standin_is.key_column_usage AS
 -- CHAR(n) / NCHAR(n); PostgreSQL text holds no NUL, so CHAR(0) is the empty string
 CREATE OR REPLACE FUNCTION standin_chr(integer) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN $1 = 0 THEN '''' ELSE chr($1) END';
 -- the integer 0 stands for 1900-01-01 in date arithmetic (DATEADD(day, DATEDIFF(day, 0, @d), 0))
-CREATE OR REPLACE FUNCTION datediff(p text, a integer, b timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT datediff(p, ''1900-01-01''::timestamp + a * interval ''1 day'', b)';
-CREATE OR REPLACE FUNCTION datediff(p text, a timestamp, b integer) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT datediff(p, a, ''1900-01-01''::timestamp + b * interval ''1 day'')';
-CREATE OR REPLACE FUNCTION dateadd(p text, n numeric, d integer) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT dateadd(p, n, ''1900-01-01''::timestamp + d * interval ''1 day'')';
+DROP FUNCTION IF EXISTS datediff(text, integer, timestamp);
+DROP FUNCTION IF EXISTS datediff(text, timestamp, integer);
+DROP FUNCTION IF EXISTS dateadd(text, numeric, integer);
+CREATE OR REPLACE FUNCTION standin_day(n numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT ''1900-01-01''::timestamp + n * interval ''1 day''';

@@ -20,10 +20,11 @@ namespace SqlServerStandIn
             string kind = t[b].Up;
             int cmd = kind == "INSERT" ? CmdInsert : kind == "UPDATE" ? CmdUpdate : kind == "DELETE" ? CmdDelete : 0x117;
             var body = t.GetRange(b, t.Count - b);
+            HashSet<string> setCols = null; // columns an UPDATE sets, for UPDATE(col) in its triggers
             var (sql, target, output, outputInto, identity) = kind switch
             {
                 "INSERT" => await RewriteInsert(s, f, body),
-                "UPDATE" => RewriteUpdate(f, body),
+                "UPDATE" => RewriteUpdate(f, body, setCols = new HashSet<string>(StringComparer.OrdinalIgnoreCase)),
                 "DELETE" => RewriteDelete(f, body),
                 _ => RewriteMerge(f, body),
             };
@@ -52,7 +53,7 @@ namespace SqlServerStandIn
             s.RowCount = affected;
             if (ins != null)
             {
-                try { await FireTriggers(s, f, triggers, ins, del, ct); }
+                try { await FireTriggers(s, f, triggers, ins, del, setCols, ct); }
                 finally { await Exec(s, $"DROP TABLE IF EXISTS \"{ins}\", \"{del}\""); }
                 s.RowCount = affected;
             }
@@ -161,7 +162,7 @@ namespace SqlServerStandIn
             return (null, null);
         }
 
-        (string, string, Dictionary<string, string>, string, bool) RewriteUpdate(Frame f, List<Token> t)
+        (string, string, Dictionary<string, string>, string, bool) RewriteUpdate(Frame f, List<Token> t, HashSet<string> setCols = null)
         {
             int i = 1;
             if (t[i].Is("TOP")) { i++; i = t[i].Is("(") ? MatchParen(t, i) + 1 : i + 1; }
@@ -181,6 +182,7 @@ namespace SqlServerStandIn
                 if (set.Length > 0) set.Append(", ");
                 if (col.Kind == Tk.Var) throw new TdsException(50000, "UPDATE ... SET @variable is not supported by the stand-in.");
                 var qc = Translator.QuoteIdent(col.Text);
+                setCols?.Add(col.Text);
                 var rhs = Translator.Translate(item.GetRange(eq + 1, item.Count - eq - 1), f);
                 var op = item[eq].Text;
                 set.Append(qc + " = " + (op == "=" ? rhs : $"{qc} {op[0]} ({rhs})"));
@@ -314,7 +316,7 @@ namespace SqlServerStandIn
             return list.Count == 0 ? null : list;
         }
 
-        async Task FireTriggers(Session s, Frame f, List<(string name, string events, string def)> triggers, string ins, string del, CancellationToken ct)
+        async Task FireTriggers(Session s, Frame f, List<(string name, string events, string def)> triggers, string ins, string del, HashSet<string> setCols, CancellationToken ct)
         {
             foreach (var (name, _, def) in triggers)
             {
@@ -323,7 +325,7 @@ namespace SqlServerStandIn
                 var toks = Lexer.Lex(def);
                 int asAt = FindAs(toks);
                 var body = toks.GetRange(asAt + 1, toks.Count - asAt - 1);
-                var tf = new Frame(s) { ProcName = name, InProc = true, Depth = f.Depth + 1 };
+                var tf = new Frame(s) { ProcName = name, InProc = true, Depth = f.Depth + 1, UpdatedColumns = setCols };
                 tf.TableVars["inserted"] = $"\"{ins}\""; tf.TableVars["deleted"] = $"\"{del}\"";
                 s.TriggerDepth++; s.TriggerStack.Add(name);
                 var saveNoCount = s.NoCount; var saveIdent = s.LastIdentity;

@@ -33,6 +33,7 @@ namespace SqlServerStandIn
         public bool InProc;
         public int? ReturnValue;
         public TdsException CaughtError;
+        public HashSet<string> UpdatedColumns; // in a trigger of an UPDATE: the columns it set (null: every column)
         public int Depth;
         public Frame(Session s) { S = s; }
 
@@ -63,6 +64,7 @@ namespace SqlServerStandIn
             "ERROR_PROCEDURE()" => CaughtError == null ? "NULL::text" : Translator.Lit(ProcName ?? ""),
             "XACT_STATE()" => S.TranCount > 0 ? "1" : "0",
             "TRIGGER_NESTLEVEL()" => S.TriggerDepth.ToString(CultureInfo.InvariantCulture),
+            _ when up.StartsWith("UPDATE(") => UpdatedColumns == null || UpdatedColumns.Contains(up.Substring(7).TrimEnd(')')) ? "true" : "false",
             "CONTEXT_INFO()" => S.ContextInfo == null ? "NULL::bytea" : "'\\x" + Convert.ToHexString(S.ContextInfo) + "'::bytea",
             _ => "NULL"
         };
@@ -469,19 +471,23 @@ namespace SqlServerStandIn
         // ---------- SELECT ----------
         async Task RunSelect(Session s, Frame f, List<Token> t, CancellationToken ct)
         {
+            if (t.Any(x => x.Kind == Tk.Word && x.Up == "PIVOT")) t = await RewritePivot(s, f, t, ct);
             var sql = Translator.Translate(t, f, out var tr);
             if (tr.AssignTargets != null)
             {
                 var res = await Query(s, sql, ct);
-                if (res.Rows.Count > 0)
+                // each row assigns in turn: "=" keeps the last row, "+=" / "-=" add up over the rows
+                foreach (var row in res.Rows)
                 {
-                    var row = res.Rows[^1];
                     for (int i = 0; i < tr.AssignTargets.Count; i++)
                     {
                         var name = tr.AssignTargets[i];
                         object val = row[i];
-                        if (tr.AssignOps[i] != "=" && f.Vars.TryGetValue(name, out var cur) && !cur.IsNull && !(val is DBNull))
-                            val = tr.AssignOps[i] == "+=" ? (cur.Value is string cs ? cs + TdsWriter.ToText(val) : (object)(Convert.ToDecimal(cur.Value) + Convert.ToDecimal(val))) : Convert.ToDecimal(cur.Value) - Convert.ToDecimal(val);
+                        if (tr.AssignOps[i] != "=" && f.Vars.TryGetValue(name, out var cur))
+                        {
+                            if (cur.IsNull || val is DBNull) val = DBNull.Value;
+                            else val = tr.AssignOps[i] == "+=" ? (cur.Value is string cs ? cs + TdsWriter.ToText(val) : (object)(Convert.ToDecimal(cur.Value) + Convert.ToDecimal(val))) : Convert.ToDecimal(cur.Value) - Convert.ToDecimal(val);
+                        }
                         Assign(f, name, val);
                     }
                 }

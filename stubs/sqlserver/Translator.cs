@@ -68,6 +68,12 @@ namespace SqlServerStandIn
                     i = j; continue;
                 }
                 if (k.Is("COLLATE") && i + 1 < t.Count) { i++; continue; }
+                if (k.Is(".") && r.Count > 0 && r[^1].Is(")") && i + 2 < t.Count && t[i + 1].IsName && t[i + 1].Up == "VALUE" && t[i + 2].Is("("))
+                {
+                    int d = 0, j = i + 2;
+                    for (; j < t.Count; j++) { if (t[j].Is("(")) d++; else if (t[j].Is(")")) { d--; if (d == 0) break; } }
+                    i = j; continue;
+                }
                 // query hints: OPTION (RECOMPILE), OPTION (MAXRECURSION n), ...
                 if (k.Is("OPTION") && i + 1 < t.Count && t[i + 1].Is("("))
                 {
@@ -213,11 +219,22 @@ namespace SqlServerStandIn
                 if (u == "SCOPE_IDENTITY" || u == "IDENT_CURRENT" && false) { int e = Match(i + 1); W(S?.ScopeIdentity?.ToString(CultureInfo.InvariantCulture) ?? "NULL::numeric"); return e + 1; }
                 if (DateParts.Contains(u) && i + 2 < to && (T[i + 2].IsName || T[i + 2].Kind == Tk.Str))
                 {
+                    int e = Match(i + 1);
+                    var args = SplitTop(i + 2, e);
+                    if (args.Count == 3)
+                    {
+                        // the integer 0 stands for 1900-01-01 (DATEADD(day, DATEDIFF(day, 0, @d), 0))
+                        string Arg(int k) => args[k].e - args[k].s == 1 && T[args[k].s].Kind == Tk.Num && !(u == "DATEADD" && k == 1)
+                            ? "standin_day(" + T[args[k].s].Text + ")" : Sub(args[k].s, args[k].e);
+                        W(u.ToLowerInvariant() + "(" + Lit(T[i + 2].Text.ToLowerInvariant()) + ", " + Arg(1) + ", " + Arg(2) + ")");
+                        return e + 1;
+                    }
                     W(u.ToLowerInvariant() + "(" + Lit(T[i + 2].Text.ToLowerInvariant())); return i + 3;
                 }
                 if (u.StartsWith("ERROR_") || u is "XACT_STATE" or "TRIGGER_NESTLEVEL" or "CONTEXT_INFO")
                 { int e = Match(i + 1); W(S?.SysVar(u + "()") ?? "NULL"); return e + 1; }
                 if (u is "NCHAR" or "CHAR") { W("standin_chr"); return i + 1; }
+                if (u == "UPDATE" && i + 3 < to && T[i + 2].IsName && T[i + 3].Is(")")) { W(S?.SysVar("UPDATE(" + T[i + 2].Text.ToUpperInvariant() + ")") ?? "true"); return i + 4; }
                 if (FuncMap.TryGetValue(u, out var fn)) { W(fn); return i + 1; }
                 if (u == "CROSS" || u == "OUTER") { }
                 else { W(IsKnownWord(u) ? u.ToLowerInvariant() : Q(t.Text)); return i + 1; }
@@ -307,6 +324,8 @@ namespace SqlServerStandIn
             // select list
             int listEnd = scopeEnd;
             { int d2 = 0, cs = 0; for (int j = p; j < scopeEnd; j++) { var t = T[j]; if (t.Is("(")) d2++; else if (t.Is(")")) d2--; else if (d2 == 0 && t.Is("CASE")) cs++; else if (d2 == 0 && t.Is("END") && cs > 0) cs--; else if (d2 == 0 && cs == 0 && t.Kind == Tk.Word && SelectEnd.Contains(t.Up)) { listEnd = j; break; } } }
+            int forXml = FindTop(p, scopeEnd, "FOR");
+            if (forXml >= 0 && forXml + 1 < scopeEnd && T[forXml + 1].Is("XML")) return EmitForXml(p, listEnd, forXml, scopeEnd);
             var items = SplitTop(p, listEnd);
             bool assign = AssignTargets == null && items.Count > 0 && T[items[0].s].Kind == Tk.Var && !T[items[0].s].Text.StartsWith("@@") && items[0].e > items[0].s + 1 && T[items[0].s + 1].Kind == Tk.Op && T[items[0].s + 1].Text is "=" or "+=" or "-=" && S?.TableVar(T[items[0].s].Text) == null;
             if (assign) { AssignTargets = new List<string>(); AssignOps = new List<string>(); }
@@ -316,6 +335,9 @@ namespace SqlServerStandIn
                 if (k > 0) W(",");
                 if (assign && T[s].Kind == Tk.Var && s + 1 < e && T[s + 1].Kind == Tk.Op)
                 {
+                    // SELECT @v = @v + expr FROM ... adds up over the rows, like @v += expr
+                    if (T[s + 1].Text == "=" && s + 3 < e && T[s + 2].Kind == Tk.Var && string.Equals(T[s + 2].Text, T[s].Text, StringComparison.OrdinalIgnoreCase) && T[s + 3].Is("+"))
+                    { AssignTargets.Add(T[s].Text); AssignOps.Add("+="); Emit(s + 4, e); W("AS c" + (AssignTargets.Count - 1)); continue; }
                     AssignTargets.Add(T[s].Text); AssignOps.Add(T[s + 1].Text);
                     Emit(s + 2, e); W("AS c" + (AssignTargets.Count - 1)); continue;
                 }
@@ -344,6 +366,22 @@ namespace SqlServerStandIn
             }
             Emit(q, scopeEnd);
             if (limit != null) W("LIMIT " + limit);
+            return scopeEnd;
+        }
+
+        /// <summary>SELECT a + b FROM ... [ORDER BY ...] FOR XML PATH('') joins the values into one string.</summary>
+        int EmitForXml(int p, int listEnd, int forXml, int scopeEnd)
+        {
+            var items = SplitTop(p, listEnd);
+            int orderAt = FindTop(listEnd, forXml, "ORDER");
+            var parts = items.Select(it =>
+            {
+                int e = it.e;
+                if (e - it.s >= 2 && T[e - 2].Is("AS")) e -= 2;
+                return "COALESCE(CAST((" + Sub(it.s, e) + ") AS text), '')";
+            });
+            W("string_agg(" + string.Join(" || ", parts) + ", ''" + (orderAt >= 0 ? " ORDER BY " + Sub(orderAt + 2, forXml) : "") + ")");
+            Emit(listEnd, orderAt >= 0 ? orderAt : forXml);
             return scopeEnd;
         }
 
