@@ -28,7 +28,7 @@ Namespace DevExpress.XtraGrid
             Return Kind(item) = "RepositoryItemPictureEdit" OrElse Kind(item) = "RepositoryItemImageEdit"
         End Function
 
-        Private Shared Function Prop(item As Object, name As String) As Object
+        Friend Shared Function Prop(item As Object, name As String) As Object
             If item Is Nothing Then Return Nothing
             Dim p = TypeDescriptor.GetProperties(item).Find(name, False)
             Return If(p Is Nothing, Nothing, p.GetValue(item))

@@ -140,25 +140,10 @@ Namespace DevExpress.XtraGrid
             OnMouseClick(e)
         End Sub
 
-        Friend Sub ForwardMouseDown(e As MouseEventArgs)
-            OnMouseDown(e)
-        End Sub
-
-        Friend Sub ForwardMouseUp(e As MouseEventArgs)
-            OnMouseUp(e)
-        End Sub
-
         Friend Sub ForwardKeyDown(e As KeyEventArgs)
             OnKeyDown(e)
         End Sub
 
-        Friend Sub ForwardKeyUp(e As KeyEventArgs)
-            OnKeyUp(e)
-        End Sub
-
-        Friend Sub ForwardKeyPress(e As KeyPressEventArgs)
-            OnKeyPress(e)
-        End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then

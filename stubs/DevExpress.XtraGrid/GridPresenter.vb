@@ -120,14 +120,10 @@ Namespace DevExpress.XtraGrid
                                         _grid.ForwardClick(e)
                                     End Sub
             AddHandler Table.MouseClick, Sub(s, e) _grid.ForwardMouseClick(e)
-            AddHandler Table.MouseDown, Sub(s, e) _grid.ForwardMouseDown(e)
-            AddHandler Table.MouseUp, Sub(s, e) _grid.ForwardMouseUp(e)
             AddHandler Table.KeyDown, Sub(s, e)
                                           _view?.RaiseKeyDown(e)
                                           If Not e.Handled Then _grid.ForwardKeyDown(e)
                                       End Sub
-            AddHandler Table.KeyUp, Sub(s, e) _grid.ForwardKeyUp(e)
-            AddHandler Table.KeyPress, Sub(s, e) _grid.ForwardKeyPress(e)
             AddHandler _footer.Paint, AddressOf OnFooterPaint
             AddHandler _findBox.TextChanged, Sub(s, e)
                                                  If _view IsNot Nothing AndAlso _view.FindFilterText <> _findBox.Text Then _view.FindFilterText = _findBox.Text

@@ -156,8 +156,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             GridExport.ToText(TryCast(Me, ColumnView), filePath, vbTab)
         End Sub
 
+        ''' <summary>Text export with the options' Separator between the cells.</summary>
         Public Sub ExportToText(filePath As String, options As Object)
-            ExportToText(filePath)
+            GridExport.ToText(TryCast(Me, ColumnView), filePath, If(TryCast(EditorSupport.Prop(options, "Separator"), String), vbTab))
         End Sub
 
         Public Sub ShowPrintPreview()
