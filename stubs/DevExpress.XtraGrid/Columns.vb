@@ -508,6 +508,7 @@ Namespace DevExpress.XtraGrid.Columns
         Protected Overrides Sub OnValidate(value As Object)
             If TypeOf value Is GridSummaryItem Then
                 Dim s = DirectCast(value, GridSummaryItem)
+                s.Owner = _column
                 If String.IsNullOrEmpty(s.FieldName) Then s.FieldName = _column.FieldName
             End If
         End Sub

@@ -109,6 +109,7 @@ Namespace DevExpress.XtraGrid
                                          PlaceFilterBoxes()
                                      End Sub
             AddHandler Table.Resize, Sub(s, e) PlaceFilterBoxes()
+            AddHandler Table.HandleCreated, Sub(s, e) RowsChanged()
             AddHandler Table.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Table.CurrentCellDirtyStateChanged, AddressOf OnDirtyStateChanged
             AddHandler Table.DoubleClick, Sub(s, e)
@@ -354,16 +355,9 @@ Namespace DevExpress.XtraGrid
 
         Private Sub RowsChangedCore()
             If _view Is Nothing Then Return
-            If Table.Columns.Count <> _view.VisibleColumnList().Count Then
-                If Not _syncing OrElse Table.Columns.Count = 0 Then
-                    ' columns appear later than the rows (PopulateColumns); build them first
-                End If
-            End If
-            If Table.IsCurrentCellInEditMode Then Table.CancelEdit()
-            Dim n = _view.RowCount
-            If Table.Columns.Count = 0 Then n = 0
+            Dim n = If(Table.Columns.Count = 0, 0, _view.RowCount)
             If Table.RowCount <> n Then
-                Table.RowCount = 0
+                If Table.IsCurrentCellInEditMode Then Table.CancelEdit()
                 Table.RowCount = n
             End If
             SyncCurrentCell()
@@ -384,6 +378,8 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub SyncCurrentCell()
+            ' a grid not yet on screen takes the focused cell when its handle is made (HandleCreated)
+            If Not Table.IsHandleCreated Then Return
             Dim h = _view.FocusedRowHandle
             If h < 0 OrElse h >= Table.RowCount OrElse Table.ColumnCount = 0 Then Return
             Dim ci = Math.Max(0, _columns.IndexOf(_view.FocusedColumn))

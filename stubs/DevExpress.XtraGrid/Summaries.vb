@@ -28,9 +28,13 @@ Namespace DevExpress.XtraGrid
             Me.DisplayFormat = If(displayFormat, "")
         End Sub
 
-        ''' <summary>The value computed at the last refresh of the view.</summary>
+        ''' <summary>The column the item belongs to (its view computes the value).</summary>
+        Friend Property Owner As GridColumn
+
+        ''' <summary>The value over the rows the view shows now.</summary>
         Public ReadOnly Property SummaryValue As Object
             Get
+                Owner?.View?.EnsureSummaries()
                 Return _value
             End Get
         End Property

@@ -185,6 +185,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _activeFilterEnabled As Boolean = True
         Private _newItem As Object
         Private _dirty As Boolean = True
+        Private _summariesDirty As Boolean = True
+        Private _refreshPending As Boolean
+        Private _reportedFocus As Integer = GridControl.InvalidRowHandle
         Private _syncingPosition As Boolean
         Private _evalDepth As Integer
 
@@ -277,13 +280,29 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _props = ListBindingHelper.GetListItemProperties(_list)
             End If
             If e.ListChangedType = ListChangedType.ItemChanged AndAlso Not NeedsReorder() Then
-                RecalcSummaries()
+                InvalidateSummaries()
                 Invalidate()
                 Return
             End If
             If e.ListChangedType = ListChangedType.Reset Then _unbound.Clear()
             _dirty = True
-            If _updateLock = 0 Then OnRowsChanged(False)
+            RequestRefresh()
+        End Sub
+
+        ''' <summary>Many list changes in a row (a fill, a loop of adds) are shown once, when the UI thread is free.</summary>
+        Private Sub RequestRefresh()
+            If _updateLock > 0 Then Return
+            Dim g = GridControl
+            If g IsNot Nothing AndAlso g.IsHandleCreated Then
+                If _refreshPending Then Return
+                _refreshPending = True
+                g.BeginInvoke(New MethodInvoker(Sub()
+                                                    _refreshPending = False
+                                                    OnRowsChanged(False)
+                                                End Sub))
+            Else
+                OnRowsChanged(False)
+            End If
         End Sub
 
         Private Function NeedsReorder() As Boolean
@@ -383,6 +402,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub EnsureRows()
             If Not _dirty Then Return
             _dirty = False
+            _summariesDirty = True
             Dim focusedItem = If(_focused >= 0 AndAlso _focused < _rows.Count AndAlso _list IsNot Nothing AndAlso _rows(_focused) < _list.Count, _list(_rows(_focused)), Nothing)
             _rows.Clear()
             If _list Is Nothing Then Return
@@ -458,17 +478,23 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Rows or their order changed: rebuild, recompute summaries, redraw, tell the handlers.</summary>
         Protected Friend Overridable Sub OnRowsChanged(dataSourceSwitched As Boolean)
             If IsInitializing Then Return
-            Dim prevFocused = _focused
             EnsureRows()
-            RecalcSummaries()
+            InvalidateSummaries()
             OnRowsRebuilt()
             If _rows.Count <> _lastRowCount Then
                 _lastRowCount = _rows.Count
                 RaiseEvent RowCountChanged(Me, EventArgs.Empty)
             End If
-            If prevFocused <> _focused OrElse dataSourceSwitched Then
-                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(If(dataSourceSwitched, GridControl.InvalidRowHandle, prevFocused), _focused))
-            End If
+            If dataSourceSwitched Then _reportedFocus = GridControl.InvalidRowHandle
+            ReportFocus()
+        End Sub
+
+        ''' <summary>Raises FocusedRowChanged when the focused row differs from the one last reported.</summary>
+        Private Sub ReportFocus()
+            If _focused = _reportedFocus Then Return
+            Dim prev = _reportedFocus
+            _reportedFocus = _focused
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
         End Sub
 
         ''' <summary>The grid on screen that draws this view (set while it is the GridControl's main view).</summary>
@@ -493,12 +519,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub RefreshRow(rowHandle As Integer)
-            RecalcSummaries()
+            InvalidateSummaries()
             Invalidate()
         End Sub
 
         Public Sub UpdateSummary()
-            RecalcSummaries()
+            InvalidateSummaries()
             Invalidate()
         End Sub
 
@@ -738,7 +764,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
                 store(column) = value
                 RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(column, li, value, False))
-                RecalcSummaries()
+                InvalidateSummaries()
                 Invalidate()
             Else
                 p.SetValue(item, ToFieldValue(value, p.PropertyType, item))
@@ -800,7 +826,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
 
         Friend Sub SetFocusedRow(handle As Integer, syncManager As Boolean)
-            If handle = _focused Then Return
+            If handle = _focused Then
+                ReportFocus()
+                Return
+            End If
             Dim prev = _focused
             If _newItem IsNot Nothing AndAlso prev >= 0 AndAlso Not IsNewItemRow(handle) Then
                 If Not CommitRow(prev) Then Return
@@ -815,7 +844,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End Try
             End If
             OnFocusedRowMoved()
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
+            ReportFocus()
         End Sub
 
         ''' <summary>Presentation hook: the focused row moved.</summary>
@@ -912,12 +941,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             For Each h In rowHandles
                 If IsValidRowHandle(h) Then _selected.Add(RowKey(_list(_rows(h))))
             Next
-            RecalcSummaries()
+            InvalidateSummaries()
             RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs())
         End Sub
 
         Protected Overridable Sub OnSelectionChanged(action As CollectionChangeAction, rowHandle As Integer)
-            RecalcSummaries()
+            InvalidateSummaries()
             Invalidate()
             RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(action, rowHandle))
         End Sub
@@ -927,7 +956,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim bl = TryCast(_list, IBindingList)
             If bl Is Nothing OrElse Not bl.AllowNew Then Return
             If _newItem IsNot Nothing AndAlso IsValidRowHandle(_focused) Then CommitRow(_focused)
-            Dim prev = _focused
             Dim item = bl.AddNew()
             _newItem = item
             _dirty = True
@@ -945,7 +973,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
             End If
             OnRowsChanged(False)
-            If prev <> _focused Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
+            ReportFocus()
             RaiseEvent InitNewRow(Me, New Grid.InitNewRowEventArgs(_focused))
         End Sub
 
@@ -1131,7 +1159,14 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ' ---------------- summaries ----------------
         ''' <summary>Footer summaries (the columns' Summary items) over the rows shown.</summary>
-        Friend Sub RecalcSummaries()
+        ''' <summary>The rows or values changed: summaries are computed again when next read.</summary>
+        Friend Sub InvalidateSummaries()
+            _summariesDirty = True
+        End Sub
+
+        Friend Sub EnsureSummaries()
+            If Not _summariesDirty Then Return
+            _summariesDirty = False
             If _list Is Nothing Then
                 For Each c As GridColumn In Columns
                     For i = 0 To c.Summary.Count - 1
@@ -1147,10 +1182,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                     s.SetValue(ComputeSummary(s, If(String.IsNullOrEmpty(s.FieldName), c.FieldName, s.FieldName)))
                 Next
             Next
-            OnSummariesComputed()
-        End Sub
-
-        Protected Overridable Sub OnSummariesComputed()
         End Sub
 
         Protected Overridable Sub RaiseCustomSummary(item As GridSummaryItem, rows As IEnumerable(Of Integer), ByRef value As Object)
