@@ -93,12 +93,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler Table.SelectionChanged, AddressOf OnSelectionChanged
             AddHandler Table.CellMouseClick, AddressOf OnCellMouseClick
-            AddHandler Table.CellClick, Sub(s, e)
-                                            ' a click on an editable cell opens its editor, as the grid does
-                                            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso Not Table.ReadOnly AndAlso Not Table.Columns(e.ColumnIndex).ReadOnly AndAlso
-                                               Not Table.IsCurrentCellInEditMode AndAlso Table.CurrentCell IsNot Nothing AndAlso Table.CurrentCell.RowIndex = e.RowIndex AndAlso
-                                               Table.CurrentCell.ColumnIndex = e.ColumnIndex Then Table.BeginEdit(True)
-                                        End Sub
+            AddHandler Table.CellClick, AddressOf OnCellClick
             AddHandler Table.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
             AddHandler Table.ColumnWidthChanged, AddressOf OnColumnWidthChanged
             AddHandler Table.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
@@ -572,6 +567,21 @@ Namespace DevExpress.XtraGrid
         Private Sub OnSelectionChanged(sender As Object, e As EventArgs)
             If _syncing OrElse _view Is Nothing OrElse Not Table.MultiSelect Then Return
             _view.SetSelectionFromUi(Table.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).ToList())
+        End Sub
+
+        ''' <summary>A click on an editable cell opens its editor, as the grid does; a cell that is only a button
+        ''' (ButtonEdit without text) presses its first button at once.</summary>
+        Private Sub OnCellClick(sender As Object, e As DataGridViewCellEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Table.ReadOnly OrElse Table.Columns(e.ColumnIndex).ReadOnly OrElse Table.IsCurrentCellInEditMode Then Return
+            If Table.CurrentCell Is Nothing OrElse Table.CurrentCell.RowIndex <> e.RowIndex OrElse Table.CurrentCell.ColumnIndex <> e.ColumnIndex Then Return
+            Dim buttons = TryCast(ColumnAt(e.ColumnIndex)?.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+            If buttons IsNot Nothing AndAlso buttons.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor AndAlso buttons.Buttons.Count > 0 Then
+                Using editor = DirectCast(buttons.CreateEditor(), DevExpress.XtraEditors.ButtonEdit)
+                    editor.PerformClick(editor.Properties.Buttons(0))
+                End Using
+                Return
+            End If
+            Table.BeginEdit(True)
         End Sub
 
         Private Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
