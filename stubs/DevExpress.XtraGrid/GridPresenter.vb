@@ -183,7 +183,7 @@ Namespace DevExpress.XtraGrid
             col.Frozen = c.Fixed = FixedStyle.Left
             col.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse Not String.IsNullOrEmpty(c.UnboundExpression)
             Dim align = HAlign(c.AppearanceCell)
-            If align = HorzAlignment.Default AndAlso IsNumeric(type) AndAlso TypeOf col Is DataGridViewTextBoxColumn AndAlso c.ColumnEdit Is Nothing Then align = HorzAlignment.Far
+            If align = HorzAlignment.Default AndAlso IsNumeric(type) AndAlso TypeOf col Is DataGridViewTextBoxColumn AndAlso Not EditorSupport.IsLookUp(c.ColumnEdit) Then align = HorzAlignment.Far
             If align <> HorzAlignment.Default Then col.DefaultCellStyle.Alignment = ToContent(align)
             Dim hAlignHeader = HAlign(c.AppearanceHeader)
             If hAlignHeader <> HorzAlignment.Default Then col.HeaderCell.Style.Alignment = ToContent(hAlignHeader)
