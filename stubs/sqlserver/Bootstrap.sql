@@ -420,3 +420,11 @@ DROP FUNCTION IF EXISTS datediff(text, integer, timestamp);
 DROP FUNCTION IF EXISTS datediff(text, timestamp, integer);
 DROP FUNCTION IF EXISTS dateadd(text, numeric, integer);
 CREATE OR REPLACE FUNCTION standin_day(n numeric) RETURNS timestamp LANGUAGE sql IMMUTABLE AS 'SELECT ''1900-01-01''::timestamp + n * interval ''1 day''';
+-- rowversion: 8 bytes from one counter per database, renewed on every update of the row
+CREATE SEQUENCE IF NOT EXISTS standin_rowversion_seq;
+CREATE OR REPLACE FUNCTION standin_rowversion() RETURNS bytea LANGUAGE sql VOLATILE AS 'SELECT int8send(nextval(''standin_rowversion_seq''))';
+CREATE OR REPLACE FUNCTION standin_rowversion_trigger() RETURNS trigger LANGUAGE plpgsql AS $f$
+BEGIN
+  NEW := jsonb_populate_record(NEW, jsonb_build_object(TG_ARGV[0], standin_rowversion()));
+  RETURN NEW;
+END $f$;

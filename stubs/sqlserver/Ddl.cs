@@ -80,7 +80,21 @@ namespace SqlServerStandIn
             foreach (var x in extra) await Exec(s, x, ct);
             foreach (var (col, name) in defaults) await RecordDefault(s, table, col, name);
             ClearCaches();
+            await RowversionTriggers(s, table);
             if (!temp) await RestoreViews(s);
+        }
+
+        /// <summary>A rowversion column gets a new value on every update of its row.</summary>
+        async Task RowversionTriggers(Session s, string table)
+        {
+            var r = await Query(s, $@"SELECT a.attname::text FROM pg_attribute a JOIN pg_attrdef d ON d.adrelid = a.attrelid AND d.adnum = a.attnum
+                WHERE a.attrelid = to_regclass({Translator.Lit(table)}) AND pg_get_expr(d.adbin, d.adrelid) LIKE '%standin_rowversion()%'
+                  AND NOT EXISTS (SELECT 1 FROM pg_trigger g WHERE g.tgrelid = a.attrelid AND g.tgname = 'standin_rv_' || a.attname)");
+            foreach (var row in r.Rows)
+            {
+                var col = (string)row[0];
+                await Exec(s, $"CREATE TRIGGER {Translator.QuoteIdent("standin_rv_" + col)} BEFORE UPDATE ON {table} FOR EACH ROW EXECUTE FUNCTION standin_rowversion_trigger({Translator.Lit(col)})");
+            }
         }
 
         async Task RecordDefault(Session s, string table, string col, string name)
@@ -292,6 +306,7 @@ namespace SqlServerStandIn
                 await Exec(s, $"ALTER TABLE {table} {string.Join(", ", alters)}", ct);
                 foreach (var (col, name) in defaults) await RecordDefault(s, table, col, name);
                 ClearCaches();
+                await RowversionTriggers(s, table);
                 return;
             }
             if (k == "DROP")

@@ -11,6 +11,7 @@ namespace SqlServerStandIn
             var t = Translator.Clean(t0);
             int b = 0;
             string prefix = "";
+            if (t[0].Is("WITH")) t = CteTarget(t);
             if (t[0].Is("WITH"))
             {
                 b = FindCteBody(t);
@@ -283,6 +284,45 @@ namespace SqlServerStandIn
                     r.RemoveRange(j + 1, 2);
             }
             return (Translator.Translate(r, f), target != null && target.StartsWith("\"@") ? null : target, null, null, false);
+        }
+
+        /// <summary>WITH c AS (SELECT ... FROM t ...) DELETE FROM c WHERE ...: the rows of c are rows of t, found by ctid.</summary>
+        static List<Token> CteTarget(List<Token> t)
+        {
+            int b = FindCteBody(t);
+            if (b < 0 || t[b].Up != "DELETE") return t;
+            int ti = b + 1;
+            if (ti < t.Count && t[ti].Is("FROM")) ti++;
+            if (ti >= t.Count || !t[ti].IsName) return t;
+            var cte = t[ti].Text;
+            // find "cte [(cols)] AS ( SELECT ..." in the WITH list
+            int at = -1;
+            for (int j = 1; j < b; j++)
+                if (t[j].IsName && string.Equals(t[j].Text, cte, StringComparison.OrdinalIgnoreCase) && (j == 1 || t[j - 1].Is(","))) { at = j; break; }
+            if (at < 0) return t;
+            int k = at + 1;
+            if (t[k].Is("(")) return t;
+            if (!t[k].Is("AS") || !t[k + 1].Is("(") || !t[k + 2].Is("SELECT")) return t;
+            int close = MatchParen(t, k + 1);
+            int from = FindTopWord(t.GetRange(0, close), k + 3, "FROM");
+            if (from < 0 || !t[from + 1].IsName) return t;
+            var table = t[from + 1];
+            string alias = from + 2 < close && t[from + 2].IsName && !Translator.IsKnownWord(t[from + 2].Up) ? t[from + 2].Text
+                : from + 3 < close && t[from + 2].Is("AS") ? t[from + 3].Text : table.Text;
+            int line = t[0].Line;
+            Token W(string x) => new Token(Tk.Word, x, line);
+            Token I(string x) => new Token(Tk.Ident, x, line);
+            var r = t.GetRange(0, k + 3);
+            int sel = k + 3;
+            if (t[sel].Is("DISTINCT")) return t;
+            r.AddRange(new[] { I(alias), W("."), I("ctid"), W("AS"), I("standin_ctid"), W(",") });
+            r.AddRange(t.GetRange(sel, b - sel));
+            // DELETE FROM table WHERE ctid IN (SELECT standin_ctid FROM cte [WHERE ...])
+            r.AddRange(new[] { W("DELETE"), W("FROM"), table, W("WHERE"), I("ctid"), W("IN"), W("("), W("SELECT"), I("standin_ctid"), W("FROM"), t[ti] });
+            r.AddRange(t.GetRange(ti + 1, t.Count - ti - 1));
+            r.Add(W(")"));
+            foreach (var x in r) if (x.Kind == Tk.Word && (x.Text is "." or "," or "(" or ")")) x.Kind = Tk.Op;
+            return r;
         }
 
         static int FindTopWord(List<Token> t, int from, params string[] words)

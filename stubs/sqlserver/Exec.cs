@@ -325,12 +325,15 @@ namespace SqlServerStandIn
                 int te = Translator.TypeEnd(part, j, part.Count);
                 var pn = "p_" + part[0].Text.TrimStart('@').ToLowerInvariant();
                 sc.Params[part[0].Text] = pn;
-                ps.Add(pn + " " + Translator.MapType(part, j, te, false, out _).Replace("varchar", "text").Split('(')[0]);
+                // parameters take the widest type of their kind: PostgreSQL casts no integer to smallint for a call
+                var pt = Translator.MapType(part, j, te, false, out _).Replace("varchar", "text").Split('(')[0];
+                ps.Add(pn + " " + (pt == "smallint" ? "integer" : pt));
             }
             int rte = Translator.TypeEnd(t, ret + 1, t.Count);
             var rtype = Translator.MapType(t, ret + 1, rte, false, out _);
             var body = t.GetRange(asAt, t.Count - asAt);
             if (body[0].Is("AS")) body.RemoveAt(0);
+            while (body.Count > 0 && body[^1].Is(";")) body.RemoveAt(body.Count - 1);
             if (body.Count > 0 && body[0].Is("BEGIN") && body[^1].Is("END")) body = body.GetRange(1, body.Count - 2);
             var stmts = Parser.Parse(body).OfType<SqlStmt>().ToList();
             string sel = null;

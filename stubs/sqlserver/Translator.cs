@@ -184,7 +184,7 @@ namespace SqlServerStandIn
 
         static readonly Dictionary<string, string> FuncMap = new Dictionary<string, string>
         {
-            ["GETDATE"] = "getdate", ["SYSDATETIME"] = "getdate", ["CURRENT_TIMESTAMP"] = "getdate", ["GETUTCDATE"] = "getutcdate",
+            ["GETDATE"] = "getdate", ["SYSDATETIME"] = "getdate", ["CURRENT_TIMESTAMP"] = "getdate", ["GETUTCDATE"] = "getutcdate", ["SYSUTCDATETIME"] = "getutcdate", ["SYSDATETIMEOFFSET"] = "getdate",
             ["NEWID"] = "gen_random_uuid", ["COUNT_BIG"] = "count", ["CEILING"] = "ceiling", ["LEN"] = "len", ["ISNULL"] = "isnull",
             ["SUSER_SNAME"] = "suser_sname", ["SUSER_NAME"] = "suser_sname", ["USER_NAME"] = "suser_sname", ["HOST_NAME"] = "host_name", ["APP_NAME"] = "app_name",
             ["STDEV"] = "stddev_samp", ["STDEVP"] = "stddev_pop", ["VAR"] = "var_samp", ["VARP"] = "var_pop",
@@ -464,7 +464,8 @@ namespace SqlServerStandIn
                 case "date": return "date";
                 case "time": return "time";
                 case "uniqueidentifier": return "uuid";
-                case "varbinary": case "binary": case "image": case "rowversion": case "timestamp": return "bytea";
+                case "rowversion": case "timestamp": return ddl ? "bytea DEFAULT standin_rowversion()" : "bytea";
+                case "varbinary": case "binary": case "image": return "bytea";
                 case "nvarchar": case "varchar": case "nchar": case "char": case "ntext": case "text": case "sysname": case "xml": case "sql_variant":
                     if (ddl) return "citext";
                     if (args.Count == 1 && int.TryParse(args[0], out var n)) return $"varchar({n})";
@@ -492,7 +493,7 @@ namespace SqlServerStandIn
             "DEFAULT","DELETE","DESC","DISTINCT","DROP","ELSE","END","ESCAPE","EXCEPT","EXISTS","FOREIGN","FROM","FULL","GROUP","HAVING","IN","INDEX","INNER",
             "INSERT","INTERSECT","INTO","IS","JOIN","KEY","LEFT","LIKE","NOT","NULL","ON","OR","ORDER","OUTER","OVER","PARTITION","PRIMARY","REFERENCES","RIGHT",
             "ROWS","RANGE","PRECEDING","FOLLOWING","UNBOUNDED","ROW","SELECT","SET","TABLE","THEN","TO","UNION","UNIQUE","UPDATE","VALUES","VIEW","WHEN","WHERE","WITH",
-            "NO","ACTION","USING","MATCHED","MERGE","TRUNCATE","IF","TEMP","LATERAL","TRUE","FALSE","INCLUDE","RETURNING","CONFLICT","DO","NOTHING","FIRST","NEXT","ONLY","OFFSET","FETCH","LIMIT",
+            "NO","ACTION","USING","MATCHED","MERGE","TRUNCATE","IF","TRUE","FALSE","INCLUDE","FIRST","NEXT","ONLY","OFFSET","FETCH",
             "COUNT","SUM","MIN","MAX","AVG","COALESCE","NULLIF","ABS","ROUND","FLOOR","CEILING","POWER","SQRT","UPPER","LOWER","LTRIM","RTRIM","TRIM","REPLACE","SUBSTRING","LEFT","RIGHT",
             "CHARINDEX","PATINDEX","REVERSE","CONCAT","ROW_NUMBER","RANK","DENSE_RANK","NTILE","LAG","LEAD","FIRST_VALUE","LAST_VALUE","STRING_AGG","EXP","LOG","LOG10","SIGN","PI","RAND",
             "YEAR","MONTH","DAY","EOMONTH","DATEFROMPARTS","ISNUMERIC","SPACE","REPLICATE","STUFF","STR","FORMAT","QUOTENAME","OBJECT_ID","OBJECT_NAME","COL_LENGTH","DB_ID","DB_NAME",
@@ -500,11 +501,11 @@ namespace SqlServerStandIn
             "XACT_STATE","TRIGGER_NESTLEVEL","PARSENAME","DATALENGTH","ASCII","CHAR","NCHAR","UNICODE","SQUARE","ATN2","ATAN","SIN","COS","TAN","DEGREES","RADIANS","TRY_PARSE","PARSE","CHOOSE",
             "GREATEST","LEAST","ISDATE","GETDATE","EXEC","EXECUTE","CURSOR","OPEN","CLOSE","DEALLOCATE","PROCEDURE","PROC","FUNCTION","TRIGGER","RETURNS","RETURN","DECLARE","PRINT",
             "IDENTITY","NOCHECK","ENABLE","DISABLE","TRAN","TRANSACTION","ROLLBACK","SAVE","DATABASE","USE","GO","OUTPUT","INSERTED","DELETED","PIVOT","UNPIVOT","APPLY","TIES","PERCENT",
-            "CLUSTERED","NONCLUSTERED","WHILE","BREAK","CONTINUE","TRY","CATCH","THROW","RAISERROR","WITHIN","FILTER","NULLS","LAST","SOME","SIMILAR","ILIKE","COLLATE","AT","ZONE","INTERVAL","EXTRACT",
+            "CLUSTERED","NONCLUSTERED","WHILE","BREAK","CONTINUE","TRY","CATCH","THROW","RAISERROR","WITHIN","LAST","SOME","COLLATE","AT","ZONE",
             "CAST","CONVERT","BIT","INT","BIGINT","SMALLINT","TINYINT","DECIMAL","NUMERIC","FLOAT","REAL","MONEY","DATETIME","DATETIME2","DATE","TIME","NVARCHAR","VARCHAR","NCHAR","CHAR","TEXT","NTEXT",
-            "UNIQUEIDENTIFIER","VARBINARY","BINARY","IMAGE","BOOLEAN","INTEGER","CITEXT","BYTEA","TIMESTAMP","UUID","SYSNAME","MAX","STDEV","VAR","LEN","ISNULL","NEWID","IIF","SCOPE_IDENTITY",
+            "UNIQUEIDENTIFIER","VARBINARY","BINARY","IMAGE","INTEGER","TIMESTAMP","SYSNAME","MAX","STDEV","VAR","LEN","ISNULL","NEWID","IIF","SCOPE_IDENTITY",
             "GEN_RANDOM_UUID","GETUTCDATE","SYSDATETIME","SUSER_SNAME","HOST_NAME","APP_NAME","COUNT_BIG","DATEADD","DATEDIFF","DATEPART","DATENAME","TSQL_CONVERT_TEXT","TSQL_CONVERT_DATE",
-            "RECURSIVE","NATURAL","SESSION_USER","SYSTEM_USER","CURRENT_USER","USER","ARRAY","ANY","EVERY","BOOL_OR","BOOL_AND","ARRAY_AGG","UNNEST","GENERATE_SERIES","NOW","EXCLUDE","GROUPING","CUBE","ROLLUP","SETS",
+            "RECURSIVE","NATURAL","SESSION_USER","SYSTEM_USER","CURRENT_USER","USER","ANY","GROUPING","CUBE","ROLLUP","SETS",
         };
 
         public static bool IsKnownWord(string up) => Known.Contains(up);

@@ -1,11 +1,13 @@
 namespace DbProcesses.Tests;
 
-// 001-2 and 001-3 through DatabaseMigrationRunner on the SQL Server stand-in. The scripts of migrations 177, 178,
-// 185 and 186 are not in the repository, so a run stops after 176 with DatabaseMigrationException(176); once they
-// exist the expected version is 193.
+// 001-2 and 001-3 through DatabaseMigrationRunner on the SQL Server stand-in. Without the scripts of migrations 177,
+// 178, 185 and 186 (embedded .sql files) a run stops after 176 with DatabaseMigrationException(176); with them it
+// reaches 193.
 public class DatabaseMigrationRunnerTests
 {
-    private const long LastReachable = 176;
+    private static readonly bool ScriptsPresent = typeof(DatabaseMigrationRunner).Assembly.GetManifestResourceNames()
+        .Any(n => n.EndsWith("Migration_177_Mobile_Order_History_Up.sql", StringComparison.Ordinal));
+    private static readonly long LastReachable = ScriptsPresent ? 193 : 176;
 
     [Fact]
     public async Task Two_runs_at_once_migrate_a_new_database_once_and_a_third_changes_nothing()
@@ -44,7 +46,7 @@ public class DatabaseMigrationRunnerTests
         {
             return DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion;
         }
-        catch (DatabaseMigrationException ex)
+        catch (DatabaseMigrationException ex) when (!ScriptsPresent)
         {
             Assert.Contains("Migration_177", ex.Message);
             return ex.CurrentVersion;

@@ -14,7 +14,7 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         {
             Name = StandInDatabase.CreateAsync("procs").GetAwaiter().GetResult();
             try { DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(Name)); }
-            catch (DatabaseMigrationException ex) when (ex.CurrentVersion == 176) { } // scripts of 177 on are missing
+            catch (DatabaseMigrationException ex) when (ex.CurrentVersion == 176) { } // without the scripts of 177, 178, 185 and 186
         }
     }
 
