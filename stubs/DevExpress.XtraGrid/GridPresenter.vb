@@ -153,6 +153,8 @@ Namespace DevExpress.XtraGrid
                     Table.Columns.Add(col)
                 Next
                 If gv IsNot Nothing Then ApplyViewOptions(gv)
+                Dim tiles = TryCast(_view, Views.Tile.TileView)
+                If tiles IsNot Nothing Then ApplyTileOptions(tiles)
                 _findBox.Visible = _view.OptionsFind.AlwaysVisible
                 BuildFilterRow(gv)
                 RowsChangedCore()
@@ -240,6 +242,18 @@ Namespace DevExpress.XtraGrid
             If gv.FooterPanelHeight > 0 Then _footer.Height = gv.FooterPanelHeight
             If ap.FooterPanel IsNot Nothing AndAlso UsesBack(ap.FooterPanel) Then _footer.BackColor = ap.FooterPanel.BackColor
             If ap.FooterPanel IsNot Nothing AndAlso UsesFont(ap.FooterPanel) Then _footer.Font = ap.FooterPanel.Font
+        End Sub
+
+        ''' <summary>A tile view is shown as one read-only row per tile, in the tiles' colours and height.</summary>
+        Private Sub ApplyTileOptions(tiles As Views.Tile.TileView)
+            Table.ReadOnly = True
+            Table.RowHeadersVisible = False
+            Table.ColumnHeadersVisible = False
+            Table.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+            If tiles.OptionsTiles.ItemSize.Height > 0 Then Table.RowTemplate.Height = tiles.OptionsTiles.ItemSize.Height
+            ApplyAppearance(Table.DefaultCellStyle, tiles.Appearance.ItemNormal)
+            If HAlign(tiles.Appearance.ItemNormal) <> HorzAlignment.Default Then Table.DefaultCellStyle.Alignment = ToContent(HAlign(tiles.Appearance.ItemNormal))
+            Table.DefaultCellStyle.WrapMode = DataGridViewTriState.True
         End Sub
 
         ' ---- auto filter row: one box per column; typing filters the column ----
