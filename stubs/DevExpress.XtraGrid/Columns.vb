@@ -206,6 +206,7 @@ Namespace DevExpress.XtraGrid.Columns
                 _groupIndex = value
                 If value >= 0 AndAlso _sortOrder = ColumnSortOrder.None Then _sortOrder = ColumnSortOrder.Ascending
                 View?.OnDataShapeChanged()
+                Changed()
             End Set
         End Property
 

@@ -98,6 +98,8 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.ColumnWidthChanged, AddressOf OnColumnWidthChanged
             AddHandler Table.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
             AddHandler Table.RowPostPaint, AddressOf OnRowPostPaint
+            AddHandler Table.RowPrePaint, AddressOf OnRowPrePaint
+            AddHandler Table.CellBeginEdit, Sub(s, e) e.Cancel = HandleAt(e.RowIndex) < 0
             AddHandler Table.Paint, AddressOf OnTablePaint
             AddHandler Table.Scroll, Sub(s, e)
                                          _footer.Invalidate()
@@ -148,6 +150,7 @@ Namespace DevExpress.XtraGrid
                 _columns.Clear()
                 Dim gv = GridView
                 For Each c In _view.VisibleColumnList()
+                    If c.GroupIndex >= 0 AndAlso gv IsNot Nothing AndAlso Not gv.OptionsView.ShowGroupedColumns Then Continue For
                     Dim col = CreateTableColumn(c)
                     _columns.Add(c)
                     Table.Columns.Add(col)
@@ -364,7 +367,8 @@ Namespace DevExpress.XtraGrid
 
         Private Sub RowsChangedCore()
             If _view Is Nothing Then Return
-            Dim n = If(Table.Columns.Count = 0, 0, _view.RowCount)
+            BuildDisplay()
+            Dim n = If(Table.Columns.Count = 0, 0, If(_grouped, _display.Count, _view.RowCount))
             If Table.RowCount <> n Then
                 If Table.IsCurrentCellInEditMode Then Table.CancelEdit()
                 Table.RowCount = n
@@ -389,7 +393,7 @@ Namespace DevExpress.XtraGrid
         Private Sub SyncCurrentCell()
             ' a grid not yet on screen takes the focused cell when its handle is made (HandleCreated)
             If Not Table.IsHandleCreated Then Return
-            Dim h = _view.FocusedRowHandle
+            Dim h = RowOf(_view.FocusedRowHandle)
             If h < 0 OrElse h >= Table.RowCount OrElse Table.ColumnCount = 0 Then Return
             Dim ci = Math.Max(0, _columns.IndexOf(_view.FocusedColumn))
             If ci >= Table.ColumnCount Then ci = 0
@@ -406,9 +410,10 @@ Namespace DevExpress.XtraGrid
             If _view Is Nothing Then Return
             Dim sel = _view.GetSelectedRows()
             For Each r As DataGridViewRow In Table.SelectedRows
-                If Not sel.Contains(r.Index) Then r.Selected = False
+                If Not sel.Contains(HandleAt(r.Index)) Then r.Selected = False
             Next
-            For Each h In sel
+            For Each handle In sel
+                Dim h = RowOf(handle)
                 If h >= 0 AndAlso h < Table.RowCount AndAlso Not Table.Rows(h).Selected Then Table.Rows(h).Selected = True
             Next
         End Sub
@@ -420,14 +425,15 @@ Namespace DevExpress.XtraGrid
 
         Public ReadOnly Property TopRow As Integer
             Get
-                Return Math.Max(0, Table.FirstDisplayedScrollingRowIndex)
+                Return Math.Max(0, HandleAt(Math.Max(0, Table.FirstDisplayedScrollingRowIndex)))
             End Get
         End Property
 
         Public Sub ScrollTo(rowHandle As Integer)
-            If rowHandle >= 0 AndAlso rowHandle < Table.RowCount Then
+            Dim row = RowOf(rowHandle)
+            If row >= 0 AndAlso row < Table.RowCount Then
                 Try
-                    Table.FirstDisplayedScrollingRowIndex = rowHandle
+                    Table.FirstDisplayedScrollingRowIndex = row
                 Catch ex As InvalidOperationException
                 End Try
             End If
@@ -442,6 +448,116 @@ Namespace DevExpress.XtraGrid
             Next
         End Sub
 
+        ' ---------------- group rows ----------------
+        ' The table shows data rows and, when columns are grouped, a header row before each group. _display maps a
+        ' table row to a row handle (>= 0) or to a group header (-1 - index into _groups).
+        Private Class GroupRow
+            Public Level As Integer
+            Public Column As GridColumn
+            Public Value As Object
+            Public Key As String
+            Public Count As Integer
+        End Class
+
+        Private ReadOnly _display As New List(Of Integer)
+        Private ReadOnly _groups As New List(Of GroupRow)
+        Private ReadOnly _expanded As New HashSet(Of String)
+        Private _grouped As Boolean
+
+        ''' <summary>The row handle a table row shows, or -1 for a group header.</summary>
+        Friend Function HandleAt(tableRow As Integer) As Integer
+            If Not _grouped Then Return tableRow
+            If tableRow < 0 OrElse tableRow >= _display.Count Then Return -1
+            Return Math.Max(-1, _display(tableRow))
+        End Function
+
+        ''' <summary>The table row that shows a row handle, -1 when it is hidden in a collapsed group.</summary>
+        Private Function RowOf(handle As Integer) As Integer
+            If Not _grouped Then Return handle
+            Return _display.IndexOf(handle)
+        End Function
+
+        Private Function GroupAt(tableRow As Integer) As GroupRow
+            If Not _grouped OrElse tableRow < 0 OrElse tableRow >= _display.Count OrElse _display(tableRow) >= 0 Then Return Nothing
+            Return _groups(-1 - _display(tableRow))
+        End Function
+
+        Private Sub BuildDisplay()
+            _display.Clear()
+            _groups.Clear()
+            Dim gv = GridView
+            Dim levels = If(gv Is Nothing, New List(Of GridColumn), _view.Columns.Cast(Of GridColumn)().Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).ToList())
+            _grouped = levels.Count > 0
+            If Not _grouped Then Return
+            Dim open(levels.Count - 1) As GroupRow
+            Dim prevKeys(levels.Count - 1) As String
+            For h = 0 To _view.RowCount - 1
+                Dim path = ""
+                Dim changed = False
+                For l = 0 To levels.Count - 1
+                    Dim value = _view.GetRowCellValue(h, levels(l))
+                    path &= "/" & Convert.ToString(value)
+                    If changed OrElse path <> prevKeys(l) Then
+                        changed = True
+                        prevKeys(l) = path
+                        open(l) = New GroupRow With {.Level = l, .Column = levels(l), .Value = value, .Key = path}
+                        _groups.Add(open(l))
+                        If AllOpen(open, l - 1, gv) Then _display.Add(-_groups.Count)
+                    End If
+                    open(l).Count += 1
+                Next
+                If AllOpen(open, levels.Count - 1, gv) Then _display.Add(h)
+            Next
+        End Sub
+
+        Private Function AllOpen(open As GroupRow(), upToLevel As Integer, gv As GridView) As Boolean
+            For l = 0 To upToLevel
+                If Not IsExpanded(open(l), gv) Then Return False
+            Next
+            Return True
+        End Function
+
+        Private Function IsExpanded(g As GroupRow, gv As GridView) As Boolean
+            Return _expanded.Contains(g.Key) Xor gv.OptionsBehavior.AutoExpandAllGroups
+        End Function
+
+        ''' <summary>Opens or closes every group (ExpandAllGroups / CollapseAllGroups).</summary>
+        Public Sub SetAllGroupsExpanded(expanded As Boolean)
+            Dim gv = GridView
+            If gv Is Nothing Then Return
+            _expanded.Clear()
+            If expanded <> gv.OptionsBehavior.AutoExpandAllGroups Then
+                BuildDisplay()
+                For Each g In _groups
+                    _expanded.Add(g.Key)
+                Next
+            End If
+            RowsChanged()
+        End Sub
+
+        Private Sub ToggleGroup(g As GroupRow)
+            If Not _expanded.Remove(g.Key) Then _expanded.Add(g.Key)
+            RowsChanged()
+        End Sub
+
+        Private Sub OnRowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs)
+            Dim g = GroupAt(e.RowIndex)
+            If g Is Nothing Then Return
+            Dim gv = GridView
+            Dim bounds = e.RowBounds
+            Dim look = gv.Appearance.GroupRow
+            Using back As New SolidBrush(If(UsesBack(look), look.BackColor, SystemColors.Control))
+                e.Graphics.FillRectangle(back, bounds)
+            End Using
+            Dim sign = If(IsExpanded(g, gv), "▾ ", "▸ ")
+            Dim text = sign & g.Column.GetCaption & ": " & ColumnView.FormatValue(g.Value, g.Column) & " (" & g.Count & ")"
+            Dim left = bounds.Left + If(Table.RowHeadersVisible, Table.RowHeadersWidth, 0) + 4 + g.Level * 16
+            TextRenderer.DrawText(e.Graphics, text, If(UsesFont(look), look.Font, New Font(Table.Font, FontStyle.Bold)),
+                                  New Rectangle(left, bounds.Top, Math.Max(0, bounds.Right - left), bounds.Height),
+                                  If(UsesFore(look), look.ForeColor, SystemColors.ControlText), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            e.Handled = True
+        End Sub
+
         ' ---------------- cells ----------------
         Private Function ColumnAt(index As Integer) As GridColumn
             Return If(index >= 0 AndAlso index < _columns.Count, _columns(index), Nothing)
@@ -450,7 +566,9 @@ Namespace DevExpress.XtraGrid
         Private Sub OnCellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim c = ColumnAt(e.ColumnIndex)
             If c Is Nothing OrElse _view Is Nothing Then Return
-            Dim v = _view.GetRowCellValue(e.RowIndex, c)
+            Dim h = HandleAt(e.RowIndex)
+            If h < 0 Then Return
+            Dim v = _view.GetRowCellValue(h, c)
             Dim col = Table.Columns(e.ColumnIndex)
             If TypeOf col Is DataGridViewCheckBoxColumn Then
                 e.Value = EditorSupport.ToChecked(c.ColumnEdit, v)
@@ -464,7 +582,8 @@ Namespace DevExpress.XtraGrid
         Private Sub OnCellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             Dim c = ColumnAt(e.ColumnIndex)
             If c Is Nothing OrElse _view Is Nothing OrElse e.RowIndex < 0 Then Return
-            Dim li = _view.GetDataSourceRowIndex(e.RowIndex)
+            Dim handle = HandleAt(e.RowIndex)
+            Dim li = _view.GetDataSourceRowIndex(handle)
             If li < 0 Then Return
             Dim col = Table.Columns(e.ColumnIndex)
             If TypeOf col Is DataGridViewTextBoxColumn Then
@@ -473,15 +592,15 @@ Namespace DevExpress.XtraGrid
             End If
             Dim gv = GridView
             If gv Is Nothing Then Return
-            Dim value = _view.GetRowCellValue(e.RowIndex, c)
+            Dim value = _view.GetRowCellValue(handle, c)
             Dim look As New AppearanceObject()
             For i = 0 To gv.FormatRules.Count - 1
                 Dim rule = gv.FormatRules(i)
                 If rule.Rule Is Nothing OrElse (rule.Column IsNot Nothing AndAlso rule.Column IsNot c) Then Continue For
                 If rule.Rule.IsFit(value) Then MergeAppearance(look, rule.Rule.Appearance)
             Next
-            If gv.HasRowStyle() Then gv.RaiseRowStyle(New RowStyleEventArgs(e.RowIndex, look))
-            If gv.HasRowCellStyle() Then gv.RaiseRowCellStyle(New RowCellStyleEventArgs(e.RowIndex, c, look))
+            If gv.HasRowStyle() Then gv.RaiseRowStyle(New RowStyleEventArgs(handle, look))
+            If gv.HasRowCellStyle() Then gv.RaiseRowCellStyle(New RowCellStyleEventArgs(handle, c, look))
             If UsesBack(look) Then e.CellStyle.BackColor = look.BackColor
             If UsesFore(look) Then e.CellStyle.ForeColor = look.ForeColor
             If look.Font IsNot Nothing AndAlso look.Options.UseFont Then e.CellStyle.Font = look.Font
@@ -510,14 +629,14 @@ Namespace DevExpress.XtraGrid
                 host.EditingControlValueChanged = False
             End If
             If TypeOf Table.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then v = EditorSupport.FromChecked(c.ColumnEdit, CBool(If(v, False)), _view.GetColumnType(c))
-            _view.SetRowCellValue(e.RowIndex, c, v)
+            _view.SetRowCellValue(HandleAt(e.RowIndex), c, v)
         End Sub
 
 
         Private Sub OnDirtyStateChanged(sender As Object, e As EventArgs)
             If _view Is Nothing OrElse Table.CurrentCell Is Nothing OrElse Not Table.IsCurrentCellDirty Then Return
             Dim c = ColumnAt(Table.CurrentCell.ColumnIndex)
-            _view.RaiseCellValueChanging(Table.CurrentCell.RowIndex, c)
+            _view.RaiseCellValueChanging(HandleAt(Table.CurrentCell.RowIndex), c)
             If TypeOf Table.CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf Table.CurrentCell Is DataGridViewComboBoxCell Then
                 Table.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
@@ -549,7 +668,7 @@ Namespace DevExpress.XtraGrid
             Dim c = If(Table.CurrentCell Is Nothing, Nothing, ColumnAt(Table.CurrentCell.ColumnIndex))
             If host IsNot Nothing AndAlso c IsNot Nothing AndAlso host.EditingControlValueChanged Then
                 host.EditingControlValueChanged = False
-                _view.SetRowCellValue(Table.CurrentCell.RowIndex, c, host.Editor.EditValue)
+                _view.SetRowCellValue(HandleAt(Table.CurrentCell.RowIndex), c, host.Editor.EditValue)
                 Return True
             End If
             Return Table.CommitEdit(DataGridViewDataErrorContexts.Commit)
@@ -572,7 +691,8 @@ Namespace DevExpress.XtraGrid
             _syncing = True
             Try
                 _view.SetFocusedColumnFromUi(ColumnAt(Table.CurrentCell.ColumnIndex))
-                If Table.CurrentCell.RowIndex <> _view.FocusedRowHandle Then _view.SetFocusedRow(Table.CurrentCell.RowIndex, True)
+                Dim h = HandleAt(Table.CurrentCell.RowIndex)
+                If h >= 0 AndAlso h <> _view.FocusedRowHandle Then _view.SetFocusedRow(h, True)
             Finally
                 _syncing = False
             End Try
@@ -580,12 +700,17 @@ Namespace DevExpress.XtraGrid
 
         Private Sub OnSelectionChanged(sender As Object, e As EventArgs)
             If _syncing OrElse _view Is Nothing OrElse Not Table.MultiSelect Then Return
-            _view.SetSelectionFromUi(Table.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).ToList())
+            _view.SetSelectionFromUi(Table.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) HandleAt(r.Index)).Where(Function(h) h >= 0).ToList())
         End Sub
 
         ''' <summary>A click on an editable cell opens its editor, as the grid does; a cell that is only a button
         ''' (ButtonEdit without text) presses its first button at once.</summary>
         Private Sub OnCellClick(sender As Object, e As DataGridViewCellEventArgs)
+            Dim g = GroupAt(e.RowIndex)
+            If g IsNot Nothing Then
+                ToggleGroup(g)
+                Return
+            End If
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Table.ReadOnly OrElse Table.Columns(e.ColumnIndex).ReadOnly OrElse Table.IsCurrentCellInEditMode Then Return
             If Table.CurrentCell Is Nothing OrElse Table.CurrentCell.RowIndex <> e.RowIndex OrElse Table.CurrentCell.ColumnIndex <> e.ColumnIndex Then Return
             Dim buttons = TryCast(ColumnAt(e.ColumnIndex)?.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
@@ -600,8 +725,8 @@ Namespace DevExpress.XtraGrid
 
         Private Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             Dim gv = GridView
-            If gv Is Nothing OrElse e.RowIndex < 0 Then Return
-            gv.RaiseRowClick(New RowClickEventArgs(New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0), e.RowIndex))
+            If gv Is Nothing OrElse HandleAt(e.RowIndex) < 0 Then Return
+            gv.RaiseRowClick(New RowClickEventArgs(New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0), HandleAt(e.RowIndex)))
         End Sub
 
         Private Sub OnColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
@@ -679,7 +804,8 @@ Namespace DevExpress.XtraGrid
             Dim gv = GridView
             If gv Is Nothing OrElse Not Table.RowHeadersVisible Then Return
             Dim bounds As New Rectangle(e.RowBounds.Left, e.RowBounds.Top, Table.RowHeadersWidth, e.RowBounds.Height)
-            Dim args As New RowIndicatorCustomDrawEventArgs(e.Graphics, bounds, e.RowIndex)
+            If HandleAt(e.RowIndex) < 0 Then Return
+            Dim args As New RowIndicatorCustomDrawEventArgs(e.Graphics, bounds, HandleAt(e.RowIndex))
             gv.RaiseCustomDrawRowIndicator(args)
             If Not args.Handled AndAlso Not String.IsNullOrEmpty(args.Info.DisplayText) Then
                 TextRenderer.DrawText(e.Graphics, args.Info.DisplayText, Table.RowHeadersDefaultCellStyle.Font, bounds, Table.RowHeadersDefaultCellStyle.ForeColor,
@@ -741,7 +867,7 @@ Namespace DevExpress.XtraGrid
             Dim column = TryCast(OwningColumn.Tag, GridColumn)
             If host Is Nothing OrElse column Is Nothing OrElse column.View Is Nothing Then Return
             _host = host
-            host.Bind(column, rowIndex)
+            host.Bind(column, If(column.View.Presenter Is Nothing, rowIndex, column.View.Presenter.HandleAt(rowIndex)))
         End Sub
 
         ''' <summary>The editor hands over a value, not text.</summary>
@@ -756,7 +882,7 @@ Namespace DevExpress.XtraGrid
             Dim column = TryCast(OwningColumn?.Tag, GridColumn)
             If host IsNot Nothing AndAlso column IsNot Nothing AndAlso column.View IsNot Nothing AndAlso host.EditingControlValueChanged AndAlso Not host.Cancelled Then
                 host.EditingControlValueChanged = False
-                column.View.SetRowCellValue(RowIndex, column, host.Editor.EditValue)
+                column.View.SetRowCellValue(If(column.View.Presenter Is Nothing, RowIndex, column.View.Presenter.HandleAt(RowIndex)), column, host.Editor.EditValue)
             End If
             If host IsNot Nothing Then host.Cancelled = False
             MyBase.DetachEditingControl()

@@ -89,11 +89,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent GridMenuItemClick(Me, e)
         End Sub
 
-        ''' <summary>Rows are kept in group order; group rows are not drawn, so all groups stay open.</summary>
         Public Sub ExpandAllGroups()
+            Presenter?.SetAllGroupsExpanded(True)
         End Sub
 
         Public Sub CollapseAllGroups()
+            Presenter?.SetAllGroupsExpanded(False)
         End Sub
 
         Public Sub BestFitColumns()
