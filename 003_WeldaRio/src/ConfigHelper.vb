@@ -116,9 +116,9 @@ Friend Module ConfigHelper
 
             ' LocalMachine scope lets any account on this machine decrypt the data. No extra
             ' entropy is used, so Unprotect must also pass Nothing.
-            Dim protectedData = ProtectedData.Protect(bytes, Nothing, DataProtectionScope.LocalMachine)
+            Dim protectedBytes = ProtectedData.Protect(bytes, Nothing, DataProtectionScope.LocalMachine)
             ' The whole file is replaced on every save.
-            File.WriteAllBytes(ConfigPath, protectedData)
+            File.WriteAllBytes(ConfigPath, protectedBytes)
         Catch ex As UnauthorizedAccessException
             ' already mapped in EnsureDirAndAcl; rethrow so callers can show prompt
             Throw

@@ -400,7 +400,7 @@ Friend Class DataPayCashRegister
                     ' After clearing the token and logging in again, the request is resent once
                     ' with retryUnauthorized False, so a second 401 goes to BuildException instead
                     ' of looping.
-                    If response.StatusCode = Net.HttpStatusCode.Unauthorized AndAlso requiresAuth AndAlso retryUnauthorized Then
+                    If response.StatusCode = Global.System.Net.HttpStatusCode.Unauthorized AndAlso requiresAuth AndAlso retryUnauthorized Then
                         _accessToken = Nothing
                         Await LoginAsync()
                         Return Await SendAsync(Of TRequest, TResponse)(method, endpoint, requestData, True, False)

@@ -426,7 +426,7 @@ Public Class Lisencemesage
 
             ' The QR and layout are refreshed after these two calls, so the snapshot is read again
             ' once they have run.
-            FrmRegisters.yoxlasave(cr)
+            register.yoxlasave(cr)
             giris.lisenziyakontrolayliq()
             ShowPaymentQrIfAvailable()
         Catch

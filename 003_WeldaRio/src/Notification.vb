@@ -127,8 +127,8 @@ Public Class Notification
     Private Sub LabelControl3_Click(sender As Object, e As EventArgs) Handles LabelControl3.Click
         Try
             ' Shows the default instance modally and disposes of it after it closes.
-            My.Forms.destekforum.ShowDialog()
-            My.Forms.destekforum.Dispose()
+            My.Forms.SupportContactForm.ShowDialog()
+            My.Forms.SupportContactForm.Dispose()
         Catch ex As Exception
 
         End Try

@@ -26,21 +26,8 @@ Partial Public Class PerakendeAyarControl
 
             ' Task.Run keeps the blocking send off the UI thread. After Await, the code goes on in
             ' the UI context, so the label can be set.
-            Dim status As String = Await Task.Run(Of String)(Function()
-                                                                 Dim testLog As New PerakendeEmailLogEntry With {
-                                                                     .UstEmail = testEmail,
-                                                                     .LogStartTime = DateTime.Now.AddMinutes(-PerakendeSatisLogger.LogWindowMinutes),
-                                                                     .LogEndTime = DateTime.Now,
-                                                                     .ErrorCode = "TEST",
-                                                                     .ErrorMessage = "Logging test emaili",
-                                                                     .EventDescription = "Manual test",
-                                                                     .ExceptionDetails = "PerakendeAyarControl.SimpleButtonLogTest_Click",
-                                                                     .FilePath = "perakendeayar.vb",
-                                                                     .LineNumber = "0"
-                                                                 }
-                                                                 Return PerakendeSatisLogger.SendEmailNow(testLog)
-                                                             End Function)
-            ' Shows whatever text SendEmailNow returned, whether the send succeeded or not.
+            Dim status As String = Await Task.Run(Of String)(Function() PerakendeLogEmailService.SendTestEmail(testEmail))
+            ' Shows whatever text SendTestEmail returned, whether the send succeeded or not.
             LabelControlLogStatus.Text = status
         Catch ex As Exception
             ' Any exception, from saving or from sending, is written through the logger and its

@@ -23,9 +23,9 @@ Public NotInheritable Class SatisKampaniyaService
             Throw New ArgumentException("Verilənlər bazası bağlantısı boşdur.", NameOf(connectionString))
         End If
 
-        Using connection As New Data.SqlClient.SqlConnection(connectionString)
+        Using connection As New Global.System.Data.SqlClient.SqlConnection(connectionString)
             connection.Open()
-            Using existsCommand As New Data.SqlClient.SqlCommand(
+            Using existsCommand As New Global.System.Data.SqlClient.SqlCommand(
                 "SELECT CASE WHEN OBJECT_ID(N'dbo.SatisKampaniyasi', N'U') IS NULL THEN 0 ELSE 1 END;",
                 connection)
                 ' If the promotions table does not exist, the method reports no active promotion
@@ -33,11 +33,11 @@ Public NotInheritable Class SatisKampaniyaService
                 If Convert.ToInt32(existsCommand.ExecuteScalar()) = 0 Then Return False
             End Using
 
-            Using command As New Data.SqlClient.SqlCommand(
+            Using command As New Global.System.Data.SqlClient.SqlCommand(
                 "SELECT CASE WHEN EXISTS (SELECT 1 FROM dbo.SatisKampaniyasi WHERE Veziyyet = 1 AND BaslamaVaxti <= @YoxlamaVaxti AND BitmeVaxti > @YoxlamaVaxti) THEN 1 ELSE 0 END;",
                 connection)
                 command.CommandTimeout = 10
-                command.Parameters.Add("@YoxlamaVaxti", Data.SqlDbType.DateTime2).Value = yoxlamaVaxti
+                command.Parameters.Add("@YoxlamaVaxti", Global.System.Data.SqlDbType.DateTime2).Value = yoxlamaVaxti
                 Return Convert.ToInt32(command.ExecuteScalar()) = 1
             End Using
         End Using
@@ -48,8 +48,8 @@ Public NotInheritable Class SatisKampaniyaService
     ''' roll back together with the rest of the sale. The caller owns both objects and keeps them
     ''' alive until commit.
     ''' </summary>
-    Public Sub TetbiqiYaddaSaxla(connection As Data.SqlClient.SqlConnection,
-                                   transaction As Data.SqlClient.SqlTransaction,
+    Public Sub TetbiqiYaddaSaxla(connection As Global.System.Data.SqlClient.SqlConnection,
+                                   transaction As Global.System.Data.SqlClient.SqlTransaction,
                                    idempotencyKey As Guid,
                                    qaimeId As Integer,
                                    emeliyyatNovu As Byte,
@@ -68,18 +68,18 @@ Public NotInheritable Class SatisKampaniyaService
         If setirler Is Nothing OrElse setirler.Count = 0 Then Return
 
         Try
-            Using command As New Data.SqlClient.SqlCommand(YaddaSaxlamaProcedure, connection, transaction)
-                command.CommandType = Data.CommandType.StoredProcedure
+            Using command As New Global.System.Data.SqlClient.SqlCommand(YaddaSaxlamaProcedure, connection, transaction)
+                command.CommandType = Global.System.Data.CommandType.StoredProcedure
                 command.CommandTimeout = 15
-                command.Parameters.Add("@IdempotencyKey", Data.SqlDbType.UniqueIdentifier).Value = idempotencyKey
-                command.Parameters.Add("@QaimeId", Data.SqlDbType.Int).Value = qaimeId
+                command.Parameters.Add("@IdempotencyKey", Global.System.Data.SqlDbType.UniqueIdentifier).Value = idempotencyKey
+                command.Parameters.Add("@QaimeId", Global.System.Data.SqlDbType.Int).Value = qaimeId
                 ' The channel is always sent as 1 from this service.
-                command.Parameters.Add("@Kanal", Data.SqlDbType.TinyInt).Value = 1
-                command.Parameters.Add("@EmeliyyatNovu", Data.SqlDbType.TinyInt).Value = emeliyyatNovu
-                command.Parameters.Add("@IstifadeciId", Data.SqlDbType.Int).Value =
+                command.Parameters.Add("@Kanal", Global.System.Data.SqlDbType.TinyInt).Value = 1
+                command.Parameters.Add("@EmeliyyatNovu", Global.System.Data.SqlDbType.TinyInt).Value = emeliyyatNovu
+                command.Parameters.Add("@IstifadeciId", Global.System.Data.SqlDbType.Int).Value =
                     If(istifadeciId.HasValue, CType(istifadeciId.Value, Object), DBNull.Value)
 
-                Dim tableParameter = command.Parameters.Add("@Setirler", Data.SqlDbType.Structured)
+                Dim tableParameter = command.Parameters.Add("@Setirler", Global.System.Data.SqlDbType.Structured)
                 tableParameter.TypeName = TetbiqTypeName
                 tableParameter.Value = CreateApplicationTable(setirler)
 
@@ -90,7 +90,7 @@ Public NotInheritable Class SatisKampaniyaService
                     End While
                 End Using
             End Using
-        Catch ex As Data.SqlClient.SqlException When IsQuantityLimitConflict(ex)
+        Catch ex As Global.System.Data.SqlClient.SqlException When IsQuantityLimitConflict(ex)
             Throw New SatisKampaniyaLimitDeyisdiException(ex)
         End Try
     End Sub
@@ -114,17 +114,17 @@ Public NotInheritable Class SatisKampaniyaService
         Dim basketByLineNo = sebet.ToDictionary(Function(setir) setir.SetirNo)
         Dim hesab As New SatisKampaniyaHesabi()
 
-        Using connection As New Data.SqlClient.SqlConnection(connectionString)
+        Using connection As New Global.System.Data.SqlClient.SqlConnection(connectionString)
             Await connection.OpenAsync().ConfigureAwait(False)
-            Using command As New Data.SqlClient.SqlCommand(HesablamaProcedure, connection)
-                command.CommandType = Data.CommandType.StoredProcedure
+            Using command As New Global.System.Data.SqlClient.SqlCommand(HesablamaProcedure, connection)
+                command.CommandType = Global.System.Data.CommandType.StoredProcedure
                 command.CommandTimeout = 15
-                Dim tableParameter = command.Parameters.Add("@Setirler", Data.SqlDbType.Structured)
+                Dim tableParameter = command.Parameters.Add("@Setirler", Global.System.Data.SqlDbType.Structured)
                 tableParameter.TypeName = SebetTypeName
                 tableParameter.Value = CreateBasketTable(sebet)
                 ' No pricing time is sent, so the procedure decides which moment it prices
                 ' against.
-                command.Parameters.Add("@HesablamaVaxti", Data.SqlDbType.DateTime2).Value = DBNull.Value
+                command.Parameters.Add("@HesablamaVaxti", Global.System.Data.SqlDbType.DateTime2).Value = DBNull.Value
 
                 Using reader = Await command.ExecuteReaderAsync().ConfigureAwait(False)
                     While Await reader.ReadAsync().ConfigureAwait(False)
@@ -237,8 +237,8 @@ Public NotInheritable Class SatisKampaniyaService
     ''' Only line number, product, quantity and unit price go to the database. The manual discount,
     ''' name and barcode stay local and are used only when building the result.
     ''' </summary>
-    Private Shared Function CreateBasketTable(sebet As IEnumerable(Of SatisKampaniyaSebetSetri)) As Data.DataTable
-        Dim table As New Data.DataTable()
+    Private Shared Function CreateBasketTable(sebet As IEnumerable(Of SatisKampaniyaSebetSetri)) As Global.System.Data.DataTable
+        Dim table As New Global.System.Data.DataTable()
         table.Columns.Add("SetirNo", GetType(Integer))
         table.Columns.Add("MehsulId", GetType(Integer))
         table.Columns.Add("Miqdar", GetType(Decimal))
@@ -253,8 +253,8 @@ Public NotInheritable Class SatisKampaniyaService
     ''' Missing MalHereketId and OriginalTetbiqId values become DBNull. Name and barcode are trimmed
     ''' and cut to 200 and 100 characters by DbText.
     ''' </summary>
-    Private Shared Function CreateApplicationTable(setirler As IEnumerable(Of SatisKampaniyaYaddaSaxlamaSetri)) As Data.DataTable
-        Dim table As New Data.DataTable()
+    Private Shared Function CreateApplicationTable(setirler As IEnumerable(Of SatisKampaniyaYaddaSaxlamaSetri)) As Global.System.Data.DataTable
+        Dim table As New Global.System.Data.DataTable()
         table.Columns.Add("SetirNo", GetType(Integer))
         table.Columns.Add("MalHereketId", GetType(Integer))
         table.Columns.Add("KampaniyaId", GetType(Integer))
@@ -292,7 +292,7 @@ Public NotInheritable Class SatisKampaniyaService
         Return Math.Max(0D, Math.Min(100D, value))
     End Function
 
-    Private Shared Function ReadNullableDecimal(reader As Data.SqlClient.SqlDataReader, ordinal As Integer) As Decimal?
+    Private Shared Function ReadNullableDecimal(reader As Global.System.Data.SqlClient.SqlDataReader, ordinal As Integer) As Decimal?
         If reader.IsDBNull(ordinal) Then Return Nothing
         Return reader.GetDecimal(ordinal)
     End Function
@@ -302,7 +302,7 @@ Public NotInheritable Class SatisKampaniyaService
     ''' spelling regardless of case. If the procedure's message wording changes, these errors are no
     ''' longer translated.
     ''' </summary>
-    Private Shared Function IsQuantityLimitConflict(ex As Data.SqlClient.SqlException) As Boolean
+    Private Shared Function IsQuantityLimitConflict(ex As Global.System.Data.SqlClient.SqlException) As Boolean
         If ex Is Nothing Then Return False
         Return ex.Message.IndexOf("Mehsul uzre kampaniya miqdar limiti", StringComparison.OrdinalIgnoreCase) >= 0 OrElse
                ex.Message.IndexOf("Məhsul üzrə kampaniya miqdar limiti", StringComparison.OrdinalIgnoreCase) >= 0

@@ -319,7 +319,7 @@ Public Class SplashForm
                                       Dim p As String = Nothing
                                       If ConfigHelper.TryGetCredentials(u, p) Then
                                           Dim req = New ConnectRequest With {.UserName = u, .Password = p}
-                                          FrmRegisters.yoxlasave(req)
+                                          register.yoxlasave(req)
                                       End If
                                   Catch
                                   End Try

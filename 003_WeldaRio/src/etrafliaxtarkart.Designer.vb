@@ -38,9 +38,9 @@ Partial Class etrafliaxtarkart
         Me.colcixan = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colqaliq = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colqeydtari = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.Setbonuskartlar = New WeldaRio.setbonuskartlar()
+        Me.Setbonuskartlar = New WeldaRio.setbonuskart()
         Me.KartbonusqaliqBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.KartbonusqaliqTableAdapter = New WeldaRio.setbonuskartlarTableAdapters.KartbonusqaliqTableAdapter()
+        Me.KartbonusqaliqTableAdapter = New WeldaRio.setbonuskartTableAdapters.KartbonusqaliqTableAdapter()
         CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelControl1.SuspendLayout()
         CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -345,6 +345,6 @@ Partial Class etrafliaxtarkart
     Friend WithEvents colqaliq As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colqeydtari As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents KartbonusqaliqBindingSource As BindingSource
-    Friend WithEvents Setbonuskartlar As setbonuskartlar
-    Friend WithEvents KartbonusqaliqTableAdapter As setbonuskartlarTableAdapters.KartbonusqaliqTableAdapter
+    Friend WithEvents Setbonuskartlar As setbonuskart
+    Friend WithEvents KartbonusqaliqTableAdapter As setbonuskartTableAdapters.KartbonusqaliqTableAdapter
 End Class

@@ -14,7 +14,7 @@ Partial Public Class giris
 
     Private Async Function IsHostReachableAsync(host As String, Optional port As Integer = 443) As Task(Of Boolean)
         Try
-            Using client As New Net.Sockets.TcpClient()
+            Using client As New Global.System.Net.Sockets.TcpClient()
                 Dim connectionTask As Task = client.ConnectAsync(host, port)
                 If Await Task.WhenAny(connectionTask, Task.Delay(1500)) Is connectionTask AndAlso client.Connected Then
                     Return True
@@ -43,7 +43,7 @@ Partial Public Class giris
             UpdateStatusWyUpdatePath = probe.ExecutablePath
             SetUpdateStatus("Yeniləmə yoxlanılır", "Yoxlanılır: " & probe.DisplayPath, False)
 
-            Dim result As WyUpdateProbeResult = Await Task.Run(Function() RunWyUpdateProbe(probe))
+            Dim result As WyUpdateProbeResult = Await Task.Run(Function() RunWyUpdateQuickCheck(probe))
             UpdateStatusCheckInProgress = False
 
             Select Case result.ExitCode

@@ -96,6 +96,8 @@ Partial Public Class giris
     ''' The in-progress flag and the available-update flag are plain Booleans, so both start False.
     ''' </summary>
     Private UpdateStatusCheckInProgress As Boolean
+    ''' <summary>An unforced update check runs at most this often.</summary>
+    Private Shared ReadOnly UpdateStatusCheckInterval As TimeSpan = TimeSpan.FromMinutes(30)
     Private UpdateStatusWyUpdatePath As String
     ''' <summary>
     ''' Starts as Nothing, which is different from an empty message.

@@ -23,13 +23,13 @@ Partial Class kartaxtar
         Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
         Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
-        Me.Setbonuskartlar = New WeldaRio.setbonuskartlar()
-        Me.TableAdapterManager = New WeldaRio.setbonuskartlarTableAdapters.TableAdapterManager()
+        Me.Setbonuskartlar = New WeldaRio.setbonuskart()
+        Me.TableAdapterManager = New WeldaRio.setbonuskartTableAdapters.TableAdapterManager()
         Me.KartbonusqaliqBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.KartbonusqaliqTableAdapter = New WeldaRio.setbonuskartlarTableAdapters.KartbonusqaliqTableAdapter()
+        Me.KartbonusqaliqTableAdapter = New WeldaRio.setbonuskartTableAdapters.KartbonusqaliqTableAdapter()
         Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
         Me.KartlarBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.KartlarTableAdapter = New WeldaRio.setbonuskartlarTableAdapters.KartlarTableAdapter()
+        Me.KartlarTableAdapter = New WeldaRio.setbonuskartTableAdapters.KartlarTableAdapter()
         CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Setbonuskartlar, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.KartbonusqaliqBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -81,7 +81,7 @@ Partial Class kartaxtar
         Me.TableAdapterManager.Connection = Nothing
         Me.TableAdapterManager.KartlarTableAdapter = Nothing
         Me.TableAdapterManager.KatbonushereketTableAdapter = Nothing
-        Me.TableAdapterManager.UpdateOrder = WeldaRio.setbonuskartlarTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = WeldaRio.setbonuskartTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'KartbonusqaliqBindingSource
         '
@@ -145,12 +145,12 @@ Partial Class kartaxtar
 
     Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Setbonuskartlar As WeldaRio.setbonuskartlar
-    Friend WithEvents TableAdapterManager As WeldaRio.setbonuskartlarTableAdapters.TableAdapterManager
+    Friend WithEvents Setbonuskartlar As WeldaRio.setbonuskart
+    Friend WithEvents TableAdapterManager As WeldaRio.setbonuskartTableAdapters.TableAdapterManager
     Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents KartbonusqaliqBindingSource As BindingSource
-    Friend WithEvents KartbonusqaliqTableAdapter As WeldaRio.setbonuskartlarTableAdapters.KartbonusqaliqTableAdapter
+    Friend WithEvents KartbonusqaliqTableAdapter As WeldaRio.setbonuskartTableAdapters.KartbonusqaliqTableAdapter
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents KartlarBindingSource As BindingSource
-    Friend WithEvents KartlarTableAdapter As WeldaRio.setbonuskartlarTableAdapters.KartlarTableAdapter
+    Friend WithEvents KartlarTableAdapter As WeldaRio.setbonuskartTableAdapters.KartlarTableAdapter
 End Class

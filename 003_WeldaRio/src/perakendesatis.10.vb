@@ -121,7 +121,7 @@ Partial Public Class perakendesatis
             GridView1.BeginUpdate()
             handlesLocked = True
 
-            For Each handle In SaleRowHandles()
+            For Each handle As Integer In SaleRowHandles()
                 GridView1.SetRowCellValue(handle, "idqaime", qaimedeyer("id"))
                 GridView1.SetRowCellValue(handle, "idqaimetipi", qaimetip)
                 GridView1.SetRowCellValue(handle, "nomre", qaimedeyer("nomre"))

@@ -15,12 +15,12 @@ Partial Public Class perakendesatis
 
     Public Async Function wizarpos_sale() As Task(Of KasSaleResponse)
 
-        Dim loadingForm As Loadingforum = Nothing
+        Dim loadingForm As LoadingForm = Nothing
         Try
             ' Input is disabled for the whole register round trip and turned back on only in the
             ' inner Finally, which runs on success, rethrow or error.
             Me.Enabled = False
-            loadingForm = New Loadingforum()
+            loadingForm = New LoadingForm()
             loadingForm.Show()
             Try
                 ' Runs before any row or label is read, so the amounts sent and later stored are
@@ -197,10 +197,10 @@ Partial Public Class perakendesatis
     ''' to the user and also rethrown.
     ''' </summary>
     Public Async Function datapay_sale() As Task
-        Dim loadingForm As Loadingforum = Nothing
+        Dim loadingForm As LoadingForm = Nothing
         Try
             Me.Enabled = False
-            loadingForm = New Loadingforum()
+            loadingForm = New LoadingForm()
             loadingForm.Show()
             SyncSaleTotals(True)
             Dim request = BuildFiscalSaleDocument(Nothing)
@@ -232,7 +232,7 @@ Partial Public Class perakendesatis
     ''' same build, login and shift steps as a sale.
     ''' </summary>
     Public Async Function datapay_moneyback() As Task
-        Dim loadingForm As Loadingforum = Nothing
+        Dim loadingForm As LoadingForm = Nothing
         Try
             ' An empty documentid throws before the form is disabled. It still passes through the
             ' Catch, so it is logged, shown and rethrown, and Finally skips closing the unset
@@ -241,7 +241,7 @@ Partial Public Class perakendesatis
                 Throw New InvalidOperationException("DataPay qaytarma ucun ana documentId bosdur.")
             End If
             Me.Enabled = False
-            loadingForm = New Loadingforum()
+            loadingForm = New LoadingForm()
             loadingForm.Show()
             SyncSaleTotals(True)
             ' Passing documentid, rather than Nothing as a sale does, ties the built document to

@@ -8,7 +8,7 @@ Partial Public Class perakendesatis
     ''' <summary>
     ''' Sends the current sale or refund to one of two fiscal cash register services, Omnitech or
     ''' NBA, and saves the returned document result. All four public flows follow the same order.
-    ''' Each one disables the form and shows a Loadingforum window. It then syncs totals, builds the
+    ''' Each one disables the form and shows a LoadingForm window. It then syncs totals, builds the
     ''' fiscal document, submits it and calls SaveFiscalDocumentResult with a label and a refund
     ''' flag. Refunds pass the documentid field into the document builder and need it to be
     ''' non-blank. NBA calls also get a cached login token and fail unless the register reports an
@@ -16,13 +16,13 @@ Partial Public Class perakendesatis
     ''' is rethrown.
     ''' </summary>
     Public Async Function omnitech_sale() As Task
-        Dim loading As Loadingforum = Nothing
+        Dim loading As LoadingForm = Nothing
         Try
             ' The form is disabled before the first await, so the cashier cannot start a second
             ' submission while this one is pending; Finally re-enables it on every path, the
             ' rethrow included.
             Me.Enabled = False
-            loading = New Loadingforum
+            loading = New LoadingForm
             loading.Show()
             ' Totals are synced before the document is built, so the document carries the synced
             ' figures; Nothing means the document has no parent document.
@@ -46,7 +46,7 @@ Partial Public Class perakendesatis
     End Function
 
     Public Async Function omnitech_moneyback() As Task
-        Dim loading As Loadingforum = Nothing
+        Dim loading As LoadingForm = Nothing
         Try
             ' The check runs before the form is disabled, so a missing parent id fails before any
             ' loading window appears.
@@ -54,7 +54,7 @@ Partial Public Class perakendesatis
                 Throw New InvalidOperationException("Omnitech qaytarma üçün ana documentId boşdur.")
             End If
             Me.Enabled = False
-            loading = New Loadingforum
+            loading = New LoadingForm
             loading.Show()
             SyncSaleTotals(True)
             Dim document = BuildFiscalSaleDocument(documentid)
@@ -90,10 +90,10 @@ Partial Public Class perakendesatis
     End Function
 
     Public Async Function nba_sale() As Task
-        Dim loading As Loadingforum = Nothing
+        Dim loading As LoadingForm = Nothing
         Try
             Me.Enabled = False
-            loading = New Loadingforum
+            loading = New LoadingForm
             loading.Show()
             SyncSaleTotals(True)
             Dim document = BuildFiscalSaleDocument(Nothing)
@@ -119,13 +119,13 @@ Partial Public Class perakendesatis
     End Function
 
     Public Async Function nba_moneyback() As Task
-        Dim loading As Loadingforum = Nothing
+        Dim loading As LoadingForm = Nothing
         Try
             If String.IsNullOrWhiteSpace(documentid) Then
                 Throw New InvalidOperationException("NBA qaytarma üçün əsas fiskal sənəd ID-si yoxdur.")
             End If
             Me.Enabled = False
-            loading = New Loadingforum
+            loading = New LoadingForm
             loading.Show()
             SyncSaleTotals(True)
             Dim document = BuildFiscalSaleDocument(documentid)

@@ -414,7 +414,7 @@ Partial Class perakendesatis
         Me.TableAdapterManager2.Connection = Nothing
         Me.TableAdapterManager2.KartlarTableAdapter = Nothing
         Me.TableAdapterManager2.KatbonushereketTableAdapter = Nothing
-        Me.TableAdapterManager2.UpdateOrder = WeldaRio.setbonuskartlarTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager2.UpdateOrder = WeldaRio.setbonuskartTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'QaimelerTableAdapter
         '

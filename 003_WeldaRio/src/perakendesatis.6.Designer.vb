@@ -63,7 +63,7 @@ Partial Class perakendesatis
     Friend WithEvents QebznomreBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents QebznomreTableAdapter As WeldaRio.setperakendeTableAdapters.QebznomreTableAdapter
     Friend WithEvents QebznomreTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents TableAdapterManager2 As WeldaRio.setbonuskartlarTableAdapters.TableAdapterManager
+    Friend WithEvents TableAdapterManager2 As WeldaRio.setbonuskartTableAdapters.TableAdapterManager
     Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents Setsatisqaime As WeldaRio.setsatisqaime
 End Class

@@ -37,7 +37,7 @@ Partial Class perakendesatis
     Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
     Friend WithEvents KartbonusqaliqBindingSource As BindingSource
-    Friend WithEvents KartbonusqaliqTableAdapter As setbonuskartlarTableAdapters.KartbonusqaliqTableAdapter
+    Friend WithEvents KartbonusqaliqTableAdapter As setbonuskartTableAdapters.KartbonusqaliqTableAdapter
     Friend WithEvents IdqaimeSpinEdit As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents SirketBindingSource As BindingSource

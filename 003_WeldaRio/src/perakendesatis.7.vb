@@ -318,10 +318,10 @@ Partial Public Class perakendesatis
                 Dim subj As String = subject
                 Dim bodyHtml As String = html
 
-                ' The tasks are not awaited, so exceptions raised inside SendReturnMailFromDB
+                ' The tasks are not awaited, so exceptions raised inside SendReturnReportEmailAsync
                 ' never reach the Catch below, and the method returns before any mail is sent.
                 Task.Run(Sub()
-                             SendReturnMailFromDB(email, subj, bodyHtml)
+                             SendReturnReportEmailAsync(email, subj, bodyHtml)
                          End Sub)
 
             Next

@@ -544,7 +544,7 @@ WHERE id = @targetId;", baglanti, trn)
         Dim outlineRect As New RectangleF(centerX - 34, centerY - 42 - 30, 68, 46)
 
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
-        e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
+        e.Graphics.TextRenderingHint = Global.System.Drawing.Text.TextRenderingHint.ClearTypeGridFit
 
         Using outlinePath As GraphicsPath = SplashSurfacePanel.CreateRoundedPath(outlineRect, 10)
             Using borderPen As New Pen(borderColor, 1.6F)

@@ -110,7 +110,6 @@ Partial Public Class perakendesatis
     ''' </summary>
     Private _selectedSaleDate As Nullable(Of DateTime)
     Private _embeddedQuickMenuHost As Panel
-    Private _embeddedQuickMenu As SelviRo.Shared.QuickMenu.QuickMenuGridControl
     Private _embeddedQuickMenuPreviousColumnAutoWidth As Boolean
     Private _embeddedQuickMenuChangedColumnAutoWidth As Boolean
     Private osk As String

@@ -32,7 +32,7 @@ Partial Class perakendesatis
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PerakendecailerBindingSource As BindingSource
     Friend WithEvents PerakendecailerTableAdapter As setperakendeTableAdapters.PerakendecailerTableAdapter
-    Friend WithEvents Setbonuskartlar As Global.WeldaRio.setbonuskartlar
+    Friend WithEvents Setbonuskartlar As Global.WeldaRio.setbonuskart
     Friend WithEvents GridColumn33 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents SatışQiymətləriToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SatışQiymət1ToolStripMenuItem As ToolStripMenuItem

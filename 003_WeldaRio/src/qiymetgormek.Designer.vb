@@ -34,10 +34,10 @@ Partial Class qiymetgormek
         Me.AyarBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
         Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
-        Me.Setqiymetgor = New WeldaRio.setqiymetgor()
+        Me.Setqiymetgor = New WeldaRio.setqiymetgore()
         Me.MehsulsiyahiBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.MehsulsiyahiTableAdapter = New WeldaRio.setqiymetgorTableAdapters.MehsulsiyahiTableAdapter()
-        Me.TableAdapterManager1 = New WeldaRio.setqiymetgorTableAdapters.TableAdapterManager()
+        Me.MehsulsiyahiTableAdapter = New WeldaRio.setqiymetgoreTableAdapters.MehsulsiyahiTableAdapter()
+        Me.TableAdapterManager1 = New WeldaRio.setqiymetgoreTableAdapters.TableAdapterManager()
         Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit4 = New DevExpress.XtraEditors.TextEdit()
         CType(Me.Setperakende, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -203,7 +203,7 @@ Partial Class qiymetgormek
         '
         Me.TableAdapterManager1.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager1.Connection = Nothing
-        Me.TableAdapterManager1.UpdateOrder = WeldaRio.setqiymetgorTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager1.UpdateOrder = WeldaRio.setqiymetgoreTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'LabelControl5
         '
@@ -283,10 +283,10 @@ Partial Class qiymetgormek
     Friend WithEvents AyarBindingSource As BindingSource
     Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Setqiymetgor As setqiymetgor
+    Friend WithEvents Setqiymetgor As setqiymetgore
     Friend WithEvents MehsulsiyahiBindingSource As BindingSource
-    Friend WithEvents MehsulsiyahiTableAdapter As setqiymetgorTableAdapters.MehsulsiyahiTableAdapter
-    Friend WithEvents TableAdapterManager1 As setqiymetgorTableAdapters.TableAdapterManager
+    Friend WithEvents MehsulsiyahiTableAdapter As setqiymetgoreTableAdapters.MehsulsiyahiTableAdapter
+    Friend WithEvents TableAdapterManager1 As setqiymetgoreTableAdapters.TableAdapterManager
     Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit4 As DevExpress.XtraEditors.TextEdit
 End Class

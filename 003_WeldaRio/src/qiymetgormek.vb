@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Imports DevExpress.XtraEditors
-Imports WeldaRio.setqiymetgorTableAdapters
+Imports WeldaRio.setqiymetgoreTableAdapters
 
 Public Class qiymetgormek
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)

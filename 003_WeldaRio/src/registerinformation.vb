@@ -95,8 +95,8 @@ Public Class registerinformation
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
-            FrmRegisters.ShowDialog()
-            FrmRegisters.Dispose()
+            register.ShowDialog()
+            register.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -298,7 +298,7 @@ Public Class reportsusercontrol
             ' Opening a folder path through Process.Start shows it in the shell's file browser.
             Dim klasorYolu As String = Path.Combine("Raportlar\zet")
             ' Klasörü açmak için Process.Start kullan
-            Diagnostics.Process.Start(klasorYolu)
+            Global.System.Diagnostics.Process.Start(klasorYolu)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -31,7 +31,7 @@ Partial Class yenikart
         Me.FormAssistant1 = New DevExpress.XtraBars.FormAssistant()
         Me.AdsoyadTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.KartlarBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Setbonuskartlar = New WeldaRio.setbonuskartlar()
+        Me.Setbonuskartlar = New WeldaRio.setbonuskart()
         Me.qaytarbutton = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -40,9 +40,9 @@ Partial Class yenikart
         Me.Tel1TextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.FaizSpinEdit = New DevExpress.XtraEditors.SpinEdit()
         Me.QeydtariDateEdit = New DevExpress.XtraEditors.DateEdit()
-        Me.KartlarTableAdapter = New WeldaRio.setbonuskartlarTableAdapters.KartlarTableAdapter()
-        Me.TableAdapterManager = New WeldaRio.setbonuskartlarTableAdapters.TableAdapterManager()
-        Me.KartlarTableAdapter1 = New WeldaRio.setbonuskartlarTableAdapters.KartlarTableAdapter()
+        Me.KartlarTableAdapter = New WeldaRio.setbonuskartTableAdapters.KartlarTableAdapter()
+        Me.TableAdapterManager = New WeldaRio.setbonuskartTableAdapters.TableAdapterManager()
+        Me.KartlarTableAdapter1 = New WeldaRio.setbonuskartTableAdapters.KartlarTableAdapter()
         AdsoyadLabel = New System.Windows.Forms.Label()
         KartnoLabel = New System.Windows.Forms.Label()
         Tel1Label = New System.Windows.Forms.Label()
@@ -240,7 +240,7 @@ Partial Class yenikart
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.KartlarTableAdapter = Me.KartlarTableAdapter
         Me.TableAdapterManager.KatbonushereketTableAdapter = Nothing
-        Me.TableAdapterManager.UpdateOrder = WeldaRio.setbonuskartlarTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = WeldaRio.setbonuskartTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'KartlarTableAdapter1
         '
@@ -290,10 +290,10 @@ Partial Class yenikart
 
     End Sub
     Friend WithEvents FormAssistant1 As DevExpress.XtraBars.FormAssistant
-    Friend WithEvents Setbonuskartlar As setbonuskartlar
+    Friend WithEvents Setbonuskartlar As setbonuskart
     Friend WithEvents KartlarBindingSource As BindingSource
-    Friend WithEvents KartlarTableAdapter As setbonuskartlarTableAdapters.KartlarTableAdapter
-    Friend WithEvents TableAdapterManager As setbonuskartlarTableAdapters.TableAdapterManager
+    Friend WithEvents KartlarTableAdapter As setbonuskartTableAdapters.KartlarTableAdapter
+    Friend WithEvents TableAdapterManager As setbonuskartTableAdapters.TableAdapterManager
     Friend WithEvents AdsoyadTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents qaytarbutton As Button
     Friend WithEvents Button1 As Button
@@ -303,5 +303,5 @@ Partial Class yenikart
     Friend WithEvents Tel1TextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FaizSpinEdit As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents QeydtariDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents KartlarTableAdapter1 As setbonuskartlarTableAdapters.KartlarTableAdapter
+    Friend WithEvents KartlarTableAdapter1 As setbonuskartTableAdapters.KartlarTableAdapter
 End Class

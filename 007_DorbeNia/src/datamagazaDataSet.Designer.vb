@@ -402,6 +402,11 @@ Partial Public Class datamagazaDataSet
         MyBase.Tables.Add(Me.tablecariler)
         Me.tablepmenfeet_lifo_idcari = New pmenfeet_lifo_idcariDataTable()
         MyBase.Tables.Add(Me.tablepmenfeet_lifo_idcari)
+        Me.InitOtherProgramTables()
+    End Sub
+    
+    '''<summary>Tables another program that links this DataSet adds (003 WeldaRio: Kartbonusqaliq / cariqrublar).</summary>
+    Partial Private Sub InitOtherProgramTables()
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -26,12 +26,12 @@ Partial Class kassasiyahi
         Me.YeniKassaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DüzəlişEtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KassalarBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Setkassa = New DorbeNia.setkassa()
+        Me.Setkassa = New setkassa()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colid = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colkassaad = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colqeydler = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.KassalarTableAdapter = New DorbeNia.setkassaTableAdapters.kassalarTableAdapter()
+        Me.KassalarTableAdapter = New setkassaTableAdapters.kassalarTableAdapter()
         CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
@@ -181,6 +181,6 @@ Partial Class kassasiyahi
     Friend WithEvents YeniKassaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DüzəlişEtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KassalarBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Setkassa As DorbeNia.setkassa
-    Friend WithEvents KassalarTableAdapter As DorbeNia.setkassaTableAdapters.kassalarTableAdapter
+    Friend WithEvents Setkassa As setkassa
+    Friend WithEvents KassalarTableAdapter As setkassaTableAdapters.kassalarTableAdapter
 End Class

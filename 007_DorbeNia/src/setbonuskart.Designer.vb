@@ -243,6 +243,11 @@ Public Class setbonuskart
         MyBase.Tables.Add(Me.tableKartlarsiyahi)
         Me.tableKatbonushereket = New KatbonushereketDataTable()
         MyBase.Tables.Add(Me.tableKatbonushereket)
+        Me.InitOtherProgramTables()
+    End Sub
+    
+    '''<summary>Tables another program that links this DataSet adds (003 WeldaRio: Kartbonusqaliq / cariqrublar).</summary>
+    Partial Private Sub InitOtherProgramTables()
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -27,10 +27,10 @@ Partial Class yenikassa
         Dim QeydlerLabel As System.Windows.Forms.Label
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Setkassa = New DorbeNia.setkassa()
+        Me.Setkassa = New setkassa()
         Me.KassalarBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.KassalarTableAdapter = New DorbeNia.setkassaTableAdapters.kassalarTableAdapter()
-        Me.TableAdapterManager = New DorbeNia.setkassaTableAdapters.TableAdapterManager()
+        Me.KassalarTableAdapter = New setkassaTableAdapters.kassalarTableAdapter()
+        Me.TableAdapterManager = New setkassaTableAdapters.TableAdapterManager()
         Me.KassaadTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.QeydlerTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.FormAssistant1 = New DevExpress.XtraBars.FormAssistant()
@@ -96,7 +96,7 @@ Partial Class yenikassa
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.kassalarTableAdapter = Me.KassalarTableAdapter
-        Me.TableAdapterManager.UpdateOrder = DorbeNia.setkassaTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = setkassaTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'KassaadTextEdit
         '

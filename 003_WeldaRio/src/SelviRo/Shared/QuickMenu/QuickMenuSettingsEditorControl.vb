@@ -277,7 +277,7 @@ Public Class QuickMenuSettingsEditorControl
         If ConnectionStringProvider Is Nothing Then
             Throw New InvalidOperationException("Verilənlər bazası bağlantısı təyin edilməyib.")
         End If
-        Return New QuickMenuDataService(ConnectionStringProvider())
+        Return New QuickMenuDataService(ConnectionStringProvider.Invoke())
     End Function
 
     ''' <summary>
