@@ -51,6 +51,7 @@ Namespace DevExpress.XtraGrid
         Private ReadOnly _filterRow As New Panel()
         Private ReadOnly _filterTexts As New Dictionary(Of GridColumn, String)
         Private ReadOnly _columns As New List(Of GridColumn)
+        Private _checkSelect As Boolean
 
         Public ReadOnly Property Table As New GridTable()
 
@@ -149,6 +150,13 @@ Namespace DevExpress.XtraGrid
                 Table.Columns.Clear()
                 _columns.Clear()
                 Dim gv = GridView
+                _checkSelect = gv IsNot Nothing AndAlso gv.OptionsSelection.MultiSelect AndAlso gv.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
+                If _checkSelect Then
+                    ' CheckBoxRowSelect: a first column of check boxes shows and sets the selected rows
+                    _columns.Add(Nothing)
+                    Table.Columns.Add(New DataGridViewCheckBoxColumn() With {.Name = "", .HeaderText = "", .Width = 30, .ReadOnly = True,
+                                                                             .AutoSizeMode = DataGridViewAutoSizeColumnMode.None, .Frozen = True})
+                End If
                 For Each c In _view.VisibleColumnList()
                     If c.GroupIndex >= 0 AndAlso gv IsNot Nothing AndAlso Not gv.OptionsView.ShowGroupedColumns Then Continue For
                     Dim col = CreateTableColumn(c)
@@ -206,14 +214,14 @@ Namespace DevExpress.XtraGrid
             Table.RowHeadersVisible = gv.OptionsView.ShowIndicator
             If gv.IndicatorWidth > 0 Then Table.RowHeadersWidth = Math.Max(4, gv.IndicatorWidth)
             Table.ColumnHeadersVisible = gv.OptionsView.ShowColumnHeaders
-            Table.MultiSelect = gv.OptionsSelection.MultiSelect
+            Table.MultiSelect = gv.OptionsSelection.MultiSelect AndAlso Not _checkSelect
             Table.AllowUserToResizeRows = gv.OptionsCustomization.AllowRowSizing
             Table.AllowUserToOrderColumns = gv.OptionsCustomization.AllowColumnMoving
             Table.AllowUserToResizeColumns = gv.OptionsCustomization.AllowColumnResizing
             Table.AutoSizeColumnsMode = If(gv.OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             If gv.OptionsView.ColumnAutoWidth Then
                 For i = 0 To Table.Columns.Count - 1
-                    Table.Columns(i).FillWeight = Math.Max(1, _columns(i).Width)
+                    If _columns(i) IsNot Nothing Then Table.Columns(i).FillWeight = Math.Max(1, _columns(i).Width)
                 Next
             End If
             Table.AutoSizeRowsMode = If(gv.OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
@@ -269,6 +277,10 @@ Namespace DevExpress.XtraGrid
             If Not _filterRow.Visible Then Return
             For i = 0 To _columns.Count - 1
                 Dim c = _columns(i)
+                If c Is Nothing Then
+                    _filterRow.Controls.Add(New Label())
+                    Continue For
+                End If
                 Dim box As New TextBox() With {.Tag = c, .BorderStyle = BorderStyle.FixedSingle,
                     .Enabled = c.OptionsFilter.AllowFilter AndAlso c.OptionsFilter.AllowAutoFilter}
                 Dim kept As String = Nothing
@@ -408,6 +420,10 @@ Namespace DevExpress.XtraGrid
 
         Private Sub SyncSelection()
             If _view Is Nothing Then Return
+            If _checkSelect Then
+                Table.InvalidateColumn(0)
+                Return
+            End If
             Dim sel = _view.GetSelectedRows()
             For Each r As DataGridViewRow In Table.SelectedRows
                 If Not sel.Contains(HandleAt(r.Index)) Then r.Selected = False
@@ -441,7 +457,7 @@ Namespace DevExpress.XtraGrid
 
         Public Sub BestFit(column As GridColumn)
             For i = 0 To _columns.Count - 1
-                If column Is Nothing OrElse _columns(i) Is column Then
+                If _columns(i) IsNot Nothing AndAlso (column Is Nothing OrElse _columns(i) Is column) Then
                     Table.AutoResizeColumn(i, DataGridViewAutoSizeColumnMode.AllCells)
                     _columns(i).SetWidthSilently(Table.Columns(i).Width)
                 End If
@@ -565,9 +581,12 @@ Namespace DevExpress.XtraGrid
 
         Private Sub OnCellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim c = ColumnAt(e.ColumnIndex)
-            If c Is Nothing OrElse _view Is Nothing Then Return
             Dim h = HandleAt(e.RowIndex)
-            If h < 0 Then Return
+            If _view Is Nothing OrElse h < 0 Then Return
+            If c Is Nothing Then
+                If _checkSelect AndAlso e.ColumnIndex = 0 Then e.Value = _view.IsRowSelected(h)
+                Return
+            End If
             Dim v = _view.GetRowCellValue(h, c)
             Dim col = Table.Columns(e.ColumnIndex)
             If TypeOf col Is DataGridViewCheckBoxColumn Then
@@ -726,6 +745,10 @@ Namespace DevExpress.XtraGrid
         Private Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             Dim gv = GridView
             If gv Is Nothing OrElse HandleAt(e.RowIndex) < 0 Then Return
+            If _checkSelect AndAlso e.ColumnIndex = 0 AndAlso e.Button = MouseButtons.Left Then
+                Dim h = HandleAt(e.RowIndex)
+                If gv.IsRowSelected(h) Then gv.UnselectRow(h) Else gv.SelectRow(h)
+            End If
             gv.RaiseRowClick(New RowClickEventArgs(New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0), HandleAt(e.RowIndex)))
         End Sub
 
@@ -827,7 +850,7 @@ Namespace DevExpress.XtraGrid
             Dim font = _footer.Font
             For i = 0 To _columns.Count - 1
                 Dim c = _columns(i)
-                If c.Summary.Count = 0 OrElse Not Table.Columns(i).Displayed Then Continue For
+                If c Is Nothing OrElse c.Summary.Count = 0 OrElse Not Table.Columns(i).Displayed Then Continue For
                 Dim r = Table.GetColumnDisplayRectangle(i, False)
                 Dim bounds As New Rectangle(r.X, 2, r.Width, _footer.Height - 4)
                 Dim text = String.Join("  ", Enumerable.Range(0, c.Summary.Count).Select(Function(k) c.Summary(k).GetDisplayText(c.Summary(k).SummaryValue)).Where(Function(t) t <> ""))

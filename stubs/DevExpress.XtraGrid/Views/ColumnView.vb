@@ -894,6 +894,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         ' ---------------- selection ----------------
         Protected MustOverride ReadOnly Property IsMultiSelect As Boolean
 
+        ''' <summary>With nothing selected, the focused row counts as selected (not with check-box selection).</summary>
+        Protected Overridable ReadOnly Property SelectsFocusedRow As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
         Public Function GetSelectedRows() As Integer()
             EnsureRows()
             If Not IsMultiSelect Then Return If(IsValidRowHandle(_focused), {_focused}, New Integer() {})
@@ -901,7 +908,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             For h = 0 To _rows.Count - 1
                 If _selected.Contains(RowKey(_list(_rows(h)))) Then result.Add(h)
             Next
-            If result.Count = 0 AndAlso IsValidRowHandle(_focused) AndAlso Not _selectionCleared Then result.Add(_focused)
+            If result.Count = 0 AndAlso IsValidRowHandle(_focused) AndAlso Not _selectionCleared AndAlso SelectsFocusedRow Then result.Add(_focused)
             Return result.ToArray()
         End Function
 
@@ -918,6 +925,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return
             End If
             If _selected.Add(RowKey(_list(_rows(rowHandle)))) Then OnSelectionChanged(CollectionChangeAction.Add, rowHandle)
+        End Sub
+
+        Friend Sub UnselectRow(rowHandle As Integer)
+            If IsValidRowHandle(rowHandle) AndAlso _selected.Remove(RowKey(_list(_rows(rowHandle)))) Then OnSelectionChanged(CollectionChangeAction.Remove, rowHandle)
         End Sub
 
         Public Sub SelectAll()

@@ -52,6 +52,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
+        Protected Overrides ReadOnly Property SelectsFocusedRow As Boolean
+            Get
+                Return OptionsSelection.MultiSelectMode <> GridMultiSelectMode.CheckBoxRowSelect
+            End Get
+        End Property
+
         ' ---- hooks the presenter calls ----
         Friend Function HasRowStyle() As Boolean
             Return RowStyleEvent IsNot Nothing
