@@ -284,7 +284,20 @@ namespace SqlServerStandIn
                         s.Out.Message(false, 15477, 1, 10, "Caution: Changing any part of an object name could break scripts and stored procedures.", "", 1);
                         return 0;
                     }
-                case "sp_addextendedproperty": case "sp_updateextendedproperty": case "sp_dropextendedproperty": case "sp_refreshview": case "sp_recompile":
+                case "sp_refreshview": case "sp_refreshsqlmodule":
+                    {
+                        // the view is made again from its T-SQL, so that "*" takes in columns added since
+                        var view = BareName(Arg("@viewname", 0) as string ?? Arg("@name", 0) as string ?? "");
+                        if (await Scalar(s, $"SELECT 1 FROM standin_modules WHERE type = 'V' AND name = {Translator.Lit(view)}") is DBNull)
+                        {
+                            if (name.Equals("sp_refreshview", StringComparison.OrdinalIgnoreCase)) throw new TdsException(15165, $"Could not find object '{view}' or you do not have permission.", 11);
+                            return 0;
+                        }
+                        await Exec(s, $"DROP VIEW IF EXISTS {Translator.QuoteIdent(view)} CASCADE");
+                        await RestoreViews(s);
+                        return 0;
+                    }
+                case "sp_addextendedproperty": case "sp_updateextendedproperty": case "sp_dropextendedproperty": case "sp_recompile":
                 case "sp_set_session_context": case "sp_configure": case "sp_settriggerorder":
                     return 0;
             }
