@@ -17,6 +17,7 @@ PROJECTS=(
   stubs/DotNetBar/DotNetBar.vbproj
   stubs/ZeroMQ/ZeroMQ.vbproj
   stubs/FastReport/FastReport.vbproj
+  stubs/DevExpress/DevExpress.vbproj
   stubs/DevExpress.XtraGrid/DevExpress.XtraGrid.vbproj
 )
 for p in "${PROJECTS[@]}"; do

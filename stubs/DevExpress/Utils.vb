@@ -22,6 +22,7 @@ Namespace DevExpress.Utils
         Top = 1
         Center = 2
         Bottom = 3
+        Far = 3
     End Enum
 
     Public Enum WordWrap
@@ -582,6 +583,12 @@ Namespace DevExpress.Utils.Svg
         End Function
     End Class
 
+End Namespace
+
+Namespace DevExpress.Utils.Animation
+    ''' <summary>A page-change fade (tab pages switch at once here).</summary>
+    Public Class FadeTransition
+    End Class
 End Namespace
 
 Namespace DevExpress.Utils.Drawing

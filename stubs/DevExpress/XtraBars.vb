@@ -235,6 +235,7 @@ Namespace DevExpress.XtraBars
         Public Property MergeOrder As Integer
         Public Property MergeType As Integer
         Public Property AllowHtmlText As DefaultBoolean
+        Public Property AllowFocus As DefaultBoolean
         Public Property ShowItemShortcut As DefaultBoolean
         Public Property LargeWidth As Integer
         Public Property SmallWithoutTextWidth As Integer
@@ -531,6 +532,9 @@ Namespace DevExpress.XtraBars
         End Property
         Public ReadOnly Property MenuAppearance As New BarSubItemMenuAppearance()
         Public Property MenuDrawMode As Integer
+        Public Property PopupMinWidth As Integer
+        Public Property DrawMenuSideStrip As DefaultBoolean
+        Public Property DrawMenuRightIndent As DefaultBoolean
         Public Property AllowSerializeChildren As DefaultBoolean
         Public Function AddItem(item As BarItem) As BarItemLink
             Return _links.Add(item)
@@ -561,11 +565,19 @@ Namespace DevExpress.XtraBars
             Next
             v.DropDownItems.Clear()
             BarManager.AddLinks(v.DropDownItems, _links, True)
+            If PopupMinWidth > 0 Then v.DropDown.MinimumSize = New Size(PopupMinWidth, 0)
+            Dim normal = MenuAppearance.AppearanceMenu.Normal
+            If Not normal.BackColor.IsEmpty Then v.DropDown.BackColor = normal.BackColor
+            For Each child As ToolStripItem In v.DropDownItems
+                If normal.FontSet Then child.Font = normal.Font
+                If Not normal.ForeColor.IsEmpty Then child.ForeColor = normal.ForeColor
+            Next
             If v.DropDownItems.Count = 0 Then v.DropDownItems.Add(New ToolStripMenuItem("") With {.Visible = False})
         End Sub
     End Class
 
     Public Class BarSubItemMenuAppearance
+        Public ReadOnly Property AppearanceMenu As New BarItemAppearance()
         Public ReadOnly Property HeaderItemAppearance As New AppearanceObject()
         Public ReadOnly Property Menu As New AppearanceObject()
         Public ReadOnly Property SideStrip As New AppearanceObject()
@@ -857,6 +869,11 @@ Namespace DevExpress.XtraBars
     ''' <summary>A context menu of bar items (a ContextMenuStrip built from its links when shown).</summary>
     Public Class PopupMenu
         Inherits Component
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly _links As New BarItemLinkCollection()
         Private ReadOnly _info As LinksInfo
         Private _menu As ContextMenuStrip

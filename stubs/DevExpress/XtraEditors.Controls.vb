@@ -277,10 +277,14 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Width = width
         End Sub
         Public Sub New(fieldName As String, caption As String, width As Integer, formatType As FormatType, formatString As String, visible As Boolean,
-                       alignment As HorzAlignment, sortOrder As Data.ColumnSortOrder, allowSort As DefaultBoolean)
+                       alignment As HorzAlignment)
             Me.New(fieldName, caption, width)
-            Me.FormatType = formatType : Me.FormatString = formatString : Me.Visible = visible
-            Me.Alignment = alignment : Me.SortOrder = sortOrder : Me.AllowSort = allowSort
+            Me.FormatType = formatType : Me.FormatString = formatString : Me.Visible = visible : Me.Alignment = alignment
+        End Sub
+        Public Sub New(fieldName As String, caption As String, width As Integer, formatType As FormatType, formatString As String, visible As Boolean,
+                       alignment As HorzAlignment, sortOrder As Data.ColumnSortOrder, allowSort As DefaultBoolean)
+            Me.New(fieldName, caption, width, formatType, formatString, visible, alignment)
+            Me.SortOrder = sortOrder : Me.AllowSort = allowSort
         End Sub
         Public Sub New(fieldName As String, width As Integer)
             Me.New(fieldName, fieldName, width)

@@ -96,7 +96,7 @@ Namespace DevExpress.XtraEditors
                 Dim tb = TryCast(Inner, TextBox)
                 If tb IsNot Nothing Then
                     If app.Options.UseTextOptions OrElse app.TextOptions.HAlignment <> HorzAlignment.Default Then tb.TextAlign = app.TextOptions.ToHorizontalAlignment()
-                    tb.BorderStyle = If(_props.BorderStyle = BorderStyles.NoBorder, BorderStyle.None, BorderStyle.Fixed3D)
+                    tb.BorderStyle = If(_props.BorderStyle = BorderStyles.NoBorder, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.Fixed3D)
                 End If
             End If
         End Sub
@@ -169,6 +169,15 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property IsModified As Boolean
+        Public Property BorderStyle As BorderStyles
+            Get
+                Return _props.BorderStyle
+            End Get
+            Set(value As BorderStyles)
+                _props.BorderStyle = value
+                ApplyProperties()
+            End Set
+        End Property
         Public Property EnterMoveNextControl As Boolean
         Public Property MenuManager As Object
         Public Property StyleController As Object
@@ -421,6 +430,9 @@ Namespace DevExpress.XtraEditors
             tb.ScrollBars = Properties.ScrollBars
             tb.WordWrap = Properties.WordWrap
             tb.AcceptsTab = Properties.AcceptsTab
+        End Sub
+        Public Sub AppendText(text As String)
+            TextBox.AppendText(text)
         End Sub
         Public ReadOnly Property Lines As String()
             Get
@@ -714,7 +726,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Function CreatePopupControl() As Control
-            _list = New ListBox With {.IntegralHeight = False, .BorderStyle = BorderStyle.FixedSingle, .Font = Font}
+            _list = New ListBox With {.IntegralHeight = False, .BorderStyle = Windows.Forms.BorderStyle.FixedSingle, .Font = Font}
             For Each it In Properties.Items
                 _list.Items.Add(ItemText(it))
             Next

@@ -479,6 +479,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public Property StyleController As Object
         Public Property AllowHtmlString As Boolean
+        Public Property AllowHtmlTextInToolTip As DefaultBoolean
         Public Property ImageAlignToText As ImageAlignToText
         Public Property LineVisible As Boolean
         Public Property LineStyle As Drawing2D.DashStyle
@@ -558,6 +559,11 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A panel (System.Windows.Forms.Panel) with DX border styles and appearance.</summary>
     Public Class PanelControl
         Inherits Panel
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly _appearance As New AppearanceObject()
         Private _border As BorderStyles = BorderStyles.Default
 
@@ -753,6 +759,102 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Property ShowSplitGlyph As DefaultBoolean
         Public Property IsSplitterFixed2 As Boolean
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors
+
+    ''' <summary>A list box (System.Windows.Forms.ListBox) with DX appearance and border settings.</summary>
+    Public Class ListBoxControl
+        Inherits ListBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+        Private ReadOnly _appearance As New AppearanceObject()
+        Private _border As BorderStyles = BorderStyles.Default
+        Public Sub New()
+            AppearanceHook.Attach(_appearance, Me)
+            IntegralHeight = False
+        End Sub
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return _appearance
+            End Get
+        End Property
+        Public ReadOnly Property AppearanceSelected As New AppearanceObject()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public Property ItemAutoHeight As Boolean
+        Public Property HotTrackItems As Boolean
+        Public Property HotTrackSelectMode As HotTrackSelectMode
+        Public Property HighlightedItemStyle As HighlightStyle
+        Public Property StyleController As Object
+        Public Property SortOrder As SortOrder
+            Get
+                Return If(Sorted, SortOrder.Ascending, SortOrder.None)
+            End Get
+            Set(value As SortOrder)
+                Sorted = value <> SortOrder.None
+            End Set
+        End Property
+        Public ReadOnly Property ItemCount As Integer
+            Get
+                Return Items.Count
+            End Get
+        End Property
+        Public Shadows Property BorderStyle As BorderStyles
+            Get
+                Return _border
+            End Get
+            Set(value As BorderStyles)
+                _border = value
+                MyBase.BorderStyle = If(value = BorderStyles.NoBorder, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
+            End Set
+        End Property
+        Public Function GetItemText2(index As Integer) As String
+            Return GetItemText(Items(index))
+        End Function
+    End Class
+
+    ''' <summary>A checked list box (System.Windows.Forms.CheckedListBox).</summary>
+    Public Class CheckedListBoxControl
+        Inherits CheckedListBox
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property ItemCount As Integer
+            Get
+                Return Items.Count
+            End Get
+        End Property
+        Public Sub CheckAll()
+            For i = 0 To Items.Count - 1
+                SetItemChecked(i, True)
+            Next
+        End Sub
+        Public Sub UnCheckAll()
+            For i = 0 To Items.Count - 1
+                SetItemChecked(i, False)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>Shows an HTML template's text (tags are not rendered).</summary>
+    Public Class HtmlContentControl
+        Inherits Control
+        Implements ISupportInitialize
+        Private ReadOnly _label As New Label With {.Dock = DockStyle.Fill, .AutoSize = False}
+        Public Sub New()
+            Controls.Add(_label)
+        End Sub
+        Public ReadOnly Property HtmlTemplate As New HtmlTemplate()
+        Public Property DataContext As Object
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _label.Text = System.Text.RegularExpressions.Regex.Replace(If(HtmlTemplate.Template, ""), "<[^>]+>", " ").Trim()
+        End Sub
     End Class
 
 End Namespace

@@ -36,6 +36,7 @@ Namespace DevExpress.XtraEditors.Repository
     ''' <summary>Settings of an editor; an editor shows them, a grid column uses them to edit and show its cells.</summary>
     Public Class RepositoryItem
         Inherits Component
+        Implements ISupportInitialize
         Friend OwnerEdit As BaseEdit
         Private _readOnly As Boolean
         Public Event PropertiesChanged As EventHandler
@@ -170,9 +171,9 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub EndUpdate()
             OnPropertiesChanged()
         End Sub
-        Public Sub BeginInit()
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
-        Public Sub EndInit()
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
             OnPropertiesChanged()
         End Sub
     End Class
@@ -292,6 +293,20 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
         ''' <summary>The item whose ButtonClick handlers an editor made from it also calls.</summary>
         Friend Property ButtonClickSource As RepositoryItemButtonEdit
+    End Class
+
+    ''' <summary>Lookup settings whose drop-down is a grid view (the view is the grid stand-in's).</summary>
+    Public Class RepositoryItemGridLookUpEdit
+        Inherits RepositoryItemLookUpEditBase
+        Public Property PopupView As Object
+        Public Property View As Object
+            Get
+                Return PopupView
+            End Get
+            Set(value As Object)
+                PopupView = value
+            End Set
+        End Property
     End Class
 
     Public Class RepositoryItemHyperLinkEdit
@@ -830,6 +845,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property GlyphVAlignment As VertAlignment
         Public Property ImageOptions As New ImageOptions()
         Public Property NullStyle As Integer
+        Public Property AutoWidth As Boolean
+        Public Property ContentAlignment As HorzAlignment
         Public Property FullFocusRect As Boolean
         Friend Sub RaiseCheckedChanged(sender As Object)
             RaiseEvent CheckedChanged(sender, EventArgs.Empty)
