@@ -13,6 +13,7 @@ PROJECTS=(
   examples/GalteLinCore.Example/GalteLinCore.Example.csproj
   examples/PermissionCatalog.Example/PermissionCatalog.Example.csproj
   examples/DbProcesses.Example/DbProcesses.Example.csproj
+  stubs/sqlserver/SqlServerStandIn.csproj
   stubs/Guna/Guna.vbproj
   stubs/DotNetBar/DotNetBar.vbproj
   stubs/ZeroMQ/ZeroMQ.vbproj
