@@ -236,24 +236,23 @@ Namespace DevExpress.XtraGrid.Internal
                 Return e
             End Function
 
-            Private Function ParseOr() As Func(Of Func(Of String, Object), Object)
-                Dim l = ParseAnd()
-                While PeekIs("or", "||")
-                    Take()
-                    Dim a = l, b = ParseAnd()
-                    l = Function(g) Truth(a(g)) OrElse Truth(b(g))
+            ''' <summary>Operands joined left to right by any of the operators.</summary>
+            Private Function Chain(operand As Func(Of Func(Of Func(Of String, Object), Object)), ops As String(), join As Func(Of String, Object, Object, Object)) As Func(Of Func(Of String, Object), Object)
+                Dim l = operand()
+                While PeekIs(ops)
+                    Dim op = Take()
+                    Dim a = l, b = operand()
+                    l = Function(g) join(op, a(g), b(g))
                 End While
                 Return l
             End Function
 
+            Private Function ParseOr() As Func(Of Func(Of String, Object), Object)
+                Return Chain(AddressOf ParseAnd, {"or", "||"}, Function(op, a, b) Truth(a) OrElse Truth(b))
+            End Function
+
             Private Function ParseAnd() As Func(Of Func(Of String, Object), Object)
-                Dim l = ParseCompare()
-                While PeekIs("and", "&&")
-                    Take()
-                    Dim a = l, b = ParseCompare()
-                    l = Function(g) Truth(a(g)) AndAlso Truth(b(g))
-                End While
-                Return l
+                Return Chain(AddressOf ParseCompare, {"and", "&&"}, Function(op, a, b) Truth(a) AndAlso Truth(b))
             End Function
 
             Private Function ParseCompare() As Func(Of Func(Of String, Object), Object)
@@ -283,23 +282,11 @@ Namespace DevExpress.XtraGrid.Internal
             End Function
 
             Private Function ParseAdd() As Func(Of Func(Of String, Object), Object)
-                Dim l = ParseMul()
-                While PeekIs("+", "-")
-                    Dim op = Take()
-                    Dim a = l, b = ParseMul()
-                    l = Function(g) Arith(op, a(g), b(g))
-                End While
-                Return l
+                Return Chain(AddressOf ParseMul, {"+", "-"}, AddressOf Arith)
             End Function
 
             Private Function ParseMul() As Func(Of Func(Of String, Object), Object)
-                Dim l = ParseUnary()
-                While PeekIs("*", "/", "%")
-                    Dim op = Take()
-                    Dim a = l, b = ParseUnary()
-                    l = Function(g) Arith(op, a(g), b(g))
-                End While
-                Return l
+                Return Chain(AddressOf ParseUnary, {"*", "/", "%"}, AddressOf Arith)
             End Function
 
             Private Function ParseUnary() As Func(Of Func(Of String, Object), Object)
