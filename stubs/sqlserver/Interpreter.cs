@@ -230,6 +230,12 @@ namespace SqlServerStandIn
                 s.Out.Message(true, e.Number, e.State, e.Class, e.Message, f.ProcName ?? "", 1);
                 return false;
             }
+            catch (ArgumentOutOfRangeException)
+            {
+                // a statement that ends before its parts do
+                s.Out.Message(true, 102, 1, 15, "Incorrect syntax near the end of the batch.", f.ProcName ?? "", 1);
+                return false;
+            }
             finally { await DropTableVars(s, f); }
         }
 

@@ -167,8 +167,15 @@ namespace SqlServerStandIn
             if (Environment.GetEnvironmentVariable("STANDIN_TRACE") == "2") Console.Error.WriteLine($"PGERR {e.SqlState} {e.MessageText}\n  {sql}");
             switch (e.SqlState)
             {
-                case "42P01": return new TdsException(208, $"Invalid object name '{Quoted()}'.");
-                case "42703": return new TdsException(207, $"Invalid column name '{Quoted().Split('.').Last()}'.");
+                case "42P01":
+                    return e.MessageText.StartsWith("missing FROM-clause")
+                        ? new TdsException(4104, $"The multi-part identifier \"{Quoted()}\" could not be bound.")
+                        : new TdsException(208, $"Invalid object name '{Quoted()}'.");
+                case "42703":
+                    {
+                        var m = System.Text.RegularExpressions.Regex.Match(e.MessageText, "column \"?([^\" ]+)\"? ");
+                        return new TdsException(207, $"Invalid column name '{(m.Success ? m.Groups[1].Value : Quoted()).Split('.').Last()}'.");
+                    }
                 case "23505":
                     return e.ConstraintName != null && e.ConstraintName.StartsWith("pk", StringComparison.OrdinalIgnoreCase)
                         ? new TdsException(2627, $"Violation of PRIMARY KEY constraint '{e.ConstraintName}'. Cannot insert duplicate key in object 'dbo.{obj}'. The duplicate key value is {e.Detail}.", 14)
