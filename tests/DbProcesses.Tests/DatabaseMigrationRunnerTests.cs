@@ -1,13 +1,10 @@
 namespace DbProcesses.Tests;
 
-// 001-2 and 001-3 through DatabaseMigrationRunner on the SQL Server stand-in. Without the scripts of migrations 177,
-// 178, 185 and 186 (embedded .sql files) a run stops after 176 with DatabaseMigrationException(176); with them it
-// reaches 193.
+// 001-2 and 001-3 through DatabaseMigrationRunner on the SQL Server stand-in: a new database reaches 193, the last
+// migration.
 public class DatabaseMigrationRunnerTests
 {
-    private static readonly bool ScriptsPresent = typeof(DatabaseMigrationRunner).Assembly.GetManifestResourceNames()
-        .Any(n => n.EndsWith("Migration_177_Mobile_Order_History_Up.sql", StringComparison.Ordinal));
-    private static readonly long LastReachable = ScriptsPresent ? 193 : 176;
+    private const long LastReachable = 193;
 
     [Fact]
     public async Task Two_runs_at_once_migrate_a_new_database_once_and_a_third_changes_nothing()
@@ -40,16 +37,5 @@ public class DatabaseMigrationRunnerTests
         Assert.Equal(DBNull.Value, StandInDatabase.Scalar(database, "SELECT COL_LENGTH(N'dbo.Ayar', N'mehsulauditlogaktiv')"));
     }
 
-    private static long Run(string connectionString)
-    {
-        try
-        {
-            return DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion;
-        }
-        catch (DatabaseMigrationException ex) when (!ScriptsPresent)
-        {
-            Assert.Contains("Migration_177", ex.Message);
-            return ex.CurrentVersion;
-        }
-    }
+    private static long Run(string connectionString) => DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion;
 }

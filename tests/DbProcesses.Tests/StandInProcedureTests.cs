@@ -13,8 +13,7 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         public MigratedDatabase()
         {
             Name = StandInDatabase.CreateAsync("procs").GetAwaiter().GetResult();
-            try { DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(Name)); }
-            catch (DatabaseMigrationException ex) when (ex.CurrentVersion == 176) { } // without the scripts of 177, 178, 185 and 186
+            DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(Name));
         }
     }
 
