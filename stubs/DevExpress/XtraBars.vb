@@ -25,6 +25,14 @@ Namespace DevExpress.XtraBars
         Right = 2
     End Enum
 
+    Public Enum BarItemImageToTextAlignment
+        None = 0
+        BeforeText = 1
+        AfterText = 2
+        AboveText = 3
+        BelowText = 4
+    End Enum
+
     <Flags>
     Public Enum BarLinkUserDefines
         None = 0
@@ -242,8 +250,8 @@ Namespace DevExpress.XtraBars
         Public Property RibbonStyle As Integer
         Public Property ImageIndex As Integer = -1
         Public Property AccessibleName As String
-        Public Property ImageToTextAlignment As Integer
-        Public Property ShowImageInToolbar As DefaultBoolean
+        Public Property ImageToTextAlignment As BarItemImageToTextAlignment
+        Public Property ShowImageInToolbar As Boolean = True
         Public ReadOnly Property ImageOptions As New BarItemImageOptions()
         Public ReadOnly Property ItemAppearance As New BarItemAppearance()
         Public ReadOnly Property ItemInMenuAppearance As New BarItemAppearance()
@@ -336,7 +344,10 @@ Namespace DevExpress.XtraBars
             v.Enabled = _enabled
             v.Visible = IsShown
             v.ToolTipText = Hint
-            If ImageOptions.Image IsNot Nothing Then v.Image = ImageOptions.Image
+            If ImageOptions.Image IsNot Nothing AndAlso ShowImageInToolbar Then v.Image = ImageOptions.Image
+            If ImageToTextAlignment = BarItemImageToTextAlignment.AfterText Then v.TextImageRelation = TextImageRelation.TextBeforeImage
+            If ImageToTextAlignment = BarItemImageToTextAlignment.AboveText Then v.TextImageRelation = TextImageRelation.ImageAboveText
+            If ImageToTextAlignment = BarItemImageToTextAlignment.BelowText Then v.TextImageRelation = TextImageRelation.TextAboveImage
             If ItemAppearance.Normal.FontSet Then v.Font = ItemAppearance.Normal.Font
             If Not ItemAppearance.Normal.ForeColor.IsEmpty Then v.ForeColor = ItemAppearance.Normal.ForeColor
             If Not ItemAppearance.Normal.BackColor.IsEmpty Then v.BackColor = ItemAppearance.Normal.BackColor

@@ -293,6 +293,23 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
+    ''' <summary>Asks for one line of text; returns Nothing when cancelled.</summary>
+    Public NotInheritable Class XtraInputBox
+        Public Shared Function Show(prompt As String, title As String, defaultResponse As String) As String
+            Using f As New Form With {.Text = title, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent,
+                                      .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False, .ClientSize = New Size(380, 120)}
+                Dim l As New Label With {.Text = prompt, .Location = New Point(10, 10), .Size = New Size(360, 36)}
+                Dim t As New TextBox With {.Text = defaultResponse, .Location = New Point(10, 50), .Width = 360}
+                Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(214, 84)}
+                Dim cancel As New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel, .Location = New Point(295, 84)}
+                f.Controls.AddRange({l, t, ok, cancel})
+                f.AcceptButton = ok
+                f.CancelButton = cancel
+                Return If(f.ShowDialog(Form.ActiveForm) = DialogResult.OK, t.Text, Nothing)
+            End Using
+        End Function
+    End Class
+
     Public Class XtraMessageBoxArgs
         Public Property Owner As IWin32Window
         Public Property Text As String = ""
