@@ -30,9 +30,12 @@ public class MigrationScriptTests : IClassFixture<MigrationScriptTests.MigratedD
         var database = await StandInDatabase.CreateAsync("roundtrip");
         var connectionString = StandInDatabase.ConnectionString(database);
         Assert.Equal(193L, DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion);
+        const string limitInView = "SELECT COL_LENGTH(N'dbo.v_SatisKampaniyaCariVeziyyet', N'MehsulUzreMiqdarLimiti')";
+        Assert.NotEqual(DBNull.Value, StandInDatabase.Scalar(database, limitInView));
 
         DatabaseMigrationRunner.Downgrade(connectionString, 185);
         Assert.Equal(DBNull.Value, StandInDatabase.Scalar(database, "SELECT COL_LENGTH(N'dbo.SatisKampaniyasi', N'MehsulUzreMiqdarLimiti')"));
+        Assert.Equal(DBNull.Value, StandInDatabase.Scalar(database, limitInView));
         Assert.Equal(1, Convert.ToInt32(StandInDatabase.Scalar(database, "SELECT CASE WHEN OBJECT_ID(N'dbo.v_SatisKampaniyaCariVeziyyet', N'V') IS NOT NULL THEN 1 ELSE 0 END")));
 
         DatabaseMigrationRunner.Downgrade(connectionString, 176);

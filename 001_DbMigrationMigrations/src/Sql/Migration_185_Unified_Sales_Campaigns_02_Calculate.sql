@@ -150,7 +150,7 @@ BEGIN
     WHERE n.KampaniyaId IS NOT NULL;
 
     -- Without a limit the whole line is at the campaign price; with one, what the limit leaves
-    -- after earlier sales and the product's earlier lines of this basket, between 0 and the line.
+    -- after earlier sales and earlier lines of the product of this basket, between 0 and the line.
     UPDATE @Netice
     SET KampaniyaliMiqdar =
         CASE
