@@ -20,6 +20,7 @@ PROJECTS=(
   stubs/FastReport/FastReport.vbproj
   stubs/DevExpress/DevExpress.vbproj
   stubs/DevExpress.XtraGrid/DevExpress.XtraGrid.vbproj
+  007_DorbeNia/src/DorbeNia.vbproj
 )
 for p in "${PROJECTS[@]}"; do
   echo "== build $p"

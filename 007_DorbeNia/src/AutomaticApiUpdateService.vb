@@ -535,7 +535,7 @@ Public NotInheritable Class AutomaticApiUpdateService
       For attempt = 1 To 5
         Try
           Using stream As New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.Read)
-            Using sha256 = SHA256.Create()
+            Using sha256 = Security.Cryptography.SHA256.Create()
               digest = BitConverter.ToString(sha256.ComputeHash(stream)).Replace("-", "").ToLowerInvariant()
             End Using
           End Using
@@ -556,7 +556,7 @@ Public NotInheritable Class AutomaticApiUpdateService
       manifest.Append(relativePath).Append("|").Append(New FileInfo(file).Length).Append("|").Append(digest).AppendLine()
     Next
 
-    Using sha256 = SHA256.Create()
+    Using sha256 = Security.Cryptography.SHA256.Create()
       Dim manifestBytes = JsonEncoding.GetBytes(manifest.ToString())
       Return BitConverter.ToString(sha256.ComputeHash(manifestBytes)).Replace("-", "").ToLowerInvariant()
     End Using

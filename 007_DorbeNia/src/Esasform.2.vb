@@ -24,6 +24,7 @@ Partial Public Class Esasform
     ''' </summary>
     Private ReadOnly StoreAssistantWindows As New StoreAssistantWindowController(Nothing)
     Private LastUpdateStatusCheckUtc As DateTime = DateTime.MinValue
+    Private Shared ReadOnly UpdateStatusCheckInterval As TimeSpan = TimeSpan.FromMinutes(30)
     Private paymentSuppressed As Boolean = False
     Private restarting As Boolean = False
 

@@ -27,6 +27,38 @@ Friend NotInheritable Class ExcelImportFileSnapshot
     Public ReadOnly Property LocalPath As String
 
     ''' <summary>
+    ''' Copies the workbook to a temporary file so it can be read while Excel still holds it open.
+    ''' A sharing violation is retried up to MaximumAttempts times; what still fails is raised as
+    ''' ExcelImportFileAccessException with its cause.
+    ''' </summary>
+    Public Shared Function Create(sourceFilePath As String) As ExcelImportFileSnapshot
+        If Not File.Exists(sourceFilePath) Then
+            Throw New ExcelImportFileAccessException("Fayl tapılmadı: " & sourceFilePath, ExcelImportFileAccessFailure.NotFound)
+        End If
+
+        Dim localFilePath = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & Path.GetExtension(sourceFilePath))
+        For attempt = 1 To MaximumAttempts
+            Try
+                Using source = OpenSourceStream(sourceFilePath),
+                      target = New FileStream(localFilePath, FileMode.Create, FileAccess.Write, FileShare.None, CopyBufferSize)
+                    source.CopyTo(target, CopyBufferSize)
+                End Using
+                Return New ExcelImportFileSnapshot(sourceFilePath, localFilePath)
+            Catch ex As UnauthorizedAccessException
+                SafeDelete(localFilePath)
+                Throw New ExcelImportFileAccessException("Fayla giriş icazəsi yoxdur: " & sourceFilePath, ExcelImportFileAccessFailure.AccessDenied, ex)
+            Catch ex As IOException When IsSharingViolation(ex) AndAlso attempt < MaximumAttempts
+                SafeDelete(localFilePath)
+                Threading.Thread.Sleep(250 * attempt)
+            Catch ex As IOException When IsSharingViolation(ex)
+                SafeDelete(localFilePath)
+                Throw New ExcelImportFileAccessException("Fayl başqa proqram tərəfindən istifadə olunur. Faylı bağlayıb yenidən cəhd edin.", ExcelImportFileAccessFailure.Locked, ex)
+            End Try
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' Tries the path as given, and on an IOException retries once in extended-length form; if that
     ''' form equals the input, the first exception is rethrown, and otherwise a failure of the retry
     ''' propagates.

@@ -499,7 +499,7 @@ Public NotInheritable Class InvoiceLineSummaryPresenter
         End If
 
         ' The property lookup ignores case, so a plain object exposing IdMal still matches idmal.
-        Dim descriptor = ComponentModel.TypeDescriptor.GetProperties(item).Find(fieldName, True)
+        Dim descriptor = System.ComponentModel.TypeDescriptor.GetProperties(item).Find(fieldName, True)
         If descriptor Is Nothing Then Return Nothing
         Return descriptor.GetValue(item)
     End Function
@@ -533,7 +533,7 @@ Public NotInheritable Class InvoiceLineSummaryPresenter
     ''' <summary>
     ''' Adds, removals and committed edits in the binding source all trigger a full recalculation.
     ''' </summary>
-    Private Sub Source_ListChanged(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs)
+    Private Sub Source_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Refresh()
     End Sub
 

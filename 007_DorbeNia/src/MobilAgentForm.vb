@@ -15,7 +15,7 @@ Public Class MobilAgentForm
 
     Private Sub MobilAgentForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ApiSettingsSyncService.SyncFromDefaultConnectionStore()
+            HostingApiSettingsSyncService.SyncFromMiteroStore(New HostingSettingsStore(New HostingPaths()).Load().ContentRootPath)
         Catch
         End Try
     End Sub

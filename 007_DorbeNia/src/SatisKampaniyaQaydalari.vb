@@ -125,7 +125,7 @@ Public Module SatisKampaniyaQaydalari
         Dim birinciAraliqlar = IslemeAraliqlari(yoxlamaBaslangici, yoxlamaSonu, birinciBaslama, birinciBitme, birinciGunler, birinciGunBaslama, birinciGunBitme)
         Dim ikinciAraliqlar = IslemeAraliqlari(yoxlamaBaslangici, yoxlamaSonu, ikinciBaslama, ikinciBitme, ikinciGunler, ikinciGunBaslama, ikinciGunBitme)
         For Each first In birinciAraliqlar
-            For Each second In ikinciAraliqlar
+            For Each second As IslemeVaxtAraligi In ikinciAraliqlar
                 If first.Baslama < second.Bitme AndAlso first.Bitme > second.Baslama Then Return True
             Next
         Next

@@ -7,7 +7,7 @@ Public NotInheritable Class SatisKampaniyaService
     Private ReadOnly _repository As SatisKampaniyaRepository
 
     Public Sub New()
-        Me.New(New SatisKampaniyaRepository())
+        Me.New(New SatisKampaniyaRepository(Function() DbConnectionStore.ReadConnectionString(Nothing, False)))
     End Sub
 
     ''' <summary>

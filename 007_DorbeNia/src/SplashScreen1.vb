@@ -243,6 +243,9 @@ Public Class SplashScreen1
 
             Await DbInternetGuard.StartFromSplashAsync(ConnectionStringFilePath)
 
+            ' A catalog the connection file names but the server lacks is created with the base schema.
+            If Not DemoEnvironment.IsDemoConnectionString(conStringBuilder.ConnectionString) Then Await DatabaseConnectionConfiguration.PrepareDatabaseAsync(conStringBuilder.ConnectionString)
+
             Await InitializeAsync()
 
 

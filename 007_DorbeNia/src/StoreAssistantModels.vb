@@ -40,6 +40,11 @@ Public Enum StoreAssistantPermission
     ViewProductBuyPrice1AndPercent
     ViewOnPageProductBalanceQuantity
     SalesTotalExpense
+    Products
+    StockBalance
+    ProductPrices
+    Sales
+    Customers
 End Enum
 
 ''' <summary>
@@ -86,7 +91,7 @@ End Class
 ''' value and the default risk.
 ''' </summary>
 Public Enum StoreAssistantToolRisk
-    [ReadOnly]
+    ReadOperation
     AskUser
     DangerousManualOnly
 End Enum

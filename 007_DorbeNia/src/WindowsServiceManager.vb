@@ -9,7 +9,7 @@ Public NotInheritable Class WindowsServiceManager
 
     Public Function IsInstalled() As Boolean
         Dim services = ServiceController.GetServices()
-        Return services.Any(Function(service) String.Equals(service.ServiceName, HostingDefaults.ServiceName, StringComparison.OrdinalIgnoreCase))
+        Return services.Any(Function(service) String.Equals(service.ServiceName, HostingProductInfo.ServiceName, StringComparison.OrdinalIgnoreCase))
     End Function
 
     ''' <summary>
@@ -51,14 +51,14 @@ Public NotInheritable Class WindowsServiceManager
         ' created again.
         If IsInstalled() Then
             script = String.Join(Environment.NewLine, New String() {
-                $"sc.exe config {HostingDefaults.ServiceName} binPath= {binPathArgument} start= auto",
-                $"sc.exe description {HostingDefaults.ServiceName} ""Runs local hosting for GalteLin.""",
+                $"sc.exe config {HostingProductInfo.ServiceName} binPath= {binPathArgument} start= auto",
+                $"sc.exe description {HostingProductInfo.ServiceName} ""Runs local hosting for GalteLin.""",
                 "exit $LASTEXITCODE"
             })
         Else
             script = String.Join(Environment.NewLine, New String() {
-                $"sc.exe create {HostingDefaults.ServiceName} binPath= {binPathArgument} start= auto DisplayName= '{safeDisplayName}'",
-                $"sc.exe description {HostingDefaults.ServiceName} ""Runs local hosting for GalteLin.""",
+                $"sc.exe create {HostingProductInfo.ServiceName} binPath= {binPathArgument} start= auto DisplayName= '{safeDisplayName}'",
+                $"sc.exe description {HostingProductInfo.ServiceName} ""Runs local hosting for GalteLin.""",
                 "exit $LASTEXITCODE"
             })
         End If
@@ -82,11 +82,11 @@ Public NotInheritable Class WindowsServiceManager
         ' The script accepts exit code 1056 alongside 0, then polls once a second for up to 30
         ' seconds and exits 1 if the service never reports Running.
         Dim script = String.Join(Environment.NewLine, New String() {
-            $"sc.exe start {HostingDefaults.ServiceName}",
+            $"sc.exe start {HostingProductInfo.ServiceName}",
             "if ($LASTEXITCODE -ne 0 -and $LASTEXITCODE -ne 1056) { exit $LASTEXITCODE }",
             "$deadline = (Get-Date).AddSeconds(30)",
             "while ((Get-Date) -lt $deadline) {",
-            $"    $service = Get-Service -Name {HostingDefaults.ServiceName} -ErrorAction SilentlyContinue",
+            $"    $service = Get-Service -Name {HostingProductInfo.ServiceName} -ErrorAction SilentlyContinue",
             "    if ($service -and $service.Status -eq 'Running') { exit 0 }",
             "    Start-Sleep -Seconds 1",
             "}",
@@ -162,7 +162,7 @@ Public NotInheritable Class WindowsServiceManager
             Return
         End If
 
-        Dim serviceName = HostingDefaults.ServiceName
+        Dim serviceName = HostingProductInfo.ServiceName
         Dim scriptBuilder As New StringBuilder()
         scriptBuilder.AppendLine($"$service = Get-Service -Name {serviceName} -ErrorAction SilentlyContinue")
         ' The status is read again inside the script, so a service that stopped in the meantime
@@ -225,7 +225,7 @@ Public NotInheritable Class WindowsServiceManager
             Return
         End If
 
-        Dim serviceName = HostingDefaults.ServiceName
+        Dim serviceName = HostingProductInfo.ServiceName
         ' sc.exe delete can leave the service registered until open handles close, so the script
         ' polls Get-Service for up to 30 seconds; if the service remains, it exits with delete's
         ' nonzero code, or 42 when delete reported 0.
@@ -256,7 +256,7 @@ Public NotInheritable Class WindowsServiceManager
     Private Shared Function TryGetController() As ServiceController
         Try
             Dim services = ServiceController.GetServices()
-            Return services.FirstOrDefault(Function(service) String.Equals(service.ServiceName, HostingDefaults.ServiceName, StringComparison.OrdinalIgnoreCase))
+            Return services.FirstOrDefault(Function(service) String.Equals(service.ServiceName, HostingProductInfo.ServiceName, StringComparison.OrdinalIgnoreCase))
         Catch
             Return Nothing
         End Try
@@ -306,7 +306,7 @@ Public NotInheritable Class WindowsServiceManager
     ''' </summary>
     Private Shared Function HasExpectedConfiguration(serviceExecutablePath As String) As Boolean
         Try
-            Using key = Registry.LocalMachine.OpenSubKey(ServicesRegistryRoot & HostingDefaults.ServiceName, False)
+            Using key = Registry.LocalMachine.OpenSubKey(ServicesRegistryRoot & HostingProductInfo.ServiceName, False)
                 If key Is Nothing Then
                     Return False
                 End If

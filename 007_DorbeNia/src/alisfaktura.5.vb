@@ -25,13 +25,13 @@ Partial Public Class alisfaktura
                         ElseIf TextEdit1.Text.Length > 7 Then
                             ' Only the first seven characters are kept as the lookup code; the
                             ' last six carry the price.
-                            Dim barkodHissesi As String = Left(TextEdit1.EditValue, 7)
-                            Dim qiymetHissesi As String = Right(TextEdit1.EditValue, 6)
+                            Dim barkodHissesi As String = Strings.Left(TextEdit1.EditValue, 7)
+                            Dim qiymetHissesi As String = Strings.Right(TextEdit1.EditValue, 6)
                             ' The first five of the six price digits get a comma at index 2,
                             ' because the six-character length minus 4 gives 2. For example,
                             ' "2700123001250" gives code "2700123", price part "001250" and value
                             ' "00,125"; the final digit is dropped.
-                            Dim moneyValueWithComma As String = Left(qiymetHissesi, 5).Insert(CInt(CDbl(qiymetHissesi.Length.ToString()) - 4), ",")
+                            Dim moneyValueWithComma As String = Strings.Left(qiymetHissesi, 5).Insert(CInt(CDbl(qiymetHissesi.Length.ToString()) - 4), ",")
 
                             ' The box is rewritten to the short code before kgaxtaris runs, so the
                             ' lookup sees seven characters and the price already sits in

@@ -61,104 +61,17 @@ Partial Public Class alisfaktura
                     Dim startRow = 2 : Dim endRow = ws.Dimension.End.Row
                     Dim insertedCount = 0 : Dim updatedCount = 0 : Dim skippedCount = 0
 
-                    ' The work lambda runs on the UI thread from the dialog's Shown event and
-                    ' captures the counters, so they are final once ShowDialog below returns.
-                    Using prg As New ImportProgressAlisForm(endRow - startRow + 1, "Alış idxalı gedir...",
-                            Sub(dlg)
-                                Try
-                                    For r As Integer = startRow To endRow
-                                        ' Cancel only sets a flag, so it is polled at the top of
-                                        ' each row; the row already in progress always finishes
-                                        ' first.
-                                        If dlg.Cancelled Then Exit For
-                                        Dim barcode = Convert.ToString(ws.Cells(r, barkodCol).Value)?.Trim()
-                                        ' Empty barcodes are logged, counted as skipped and still
-                                        ' move the progress bar, so the bar reaches the end even
-                                        ' when many rows are skipped.
-                                        If String.IsNullOrWhiteSpace(barcode) Then dlg.StepLog("Sətir " & r & ": Barkod boş, atlandı.") : dlg.SetProgress(r - 1) : skippedCount += 1 : Continue For
-                                        ' Commas become dots before parsing with the invariant
-                                        ' culture, so "12,5" reads as 12.5; a cell that still
-                                        ' fails to parse leaves the value at 0.
-                                        Dim newPrice = 0.0 : If qiymetCol > 0 Then Double.TryParse(Convert.ToString(ws.Cells(r, qiymetCol).Value)?.Replace(",", "."), NumberStyles.Any, CultureInfo.InvariantCulture, newPrice)
-                                        Dim newSale = 0.0 : If satisCol > 0 Then Double.TryParse(Convert.ToString(ws.Cells(r, satisCol).Value)?.Replace(",", "."), NumberStyles.Any, CultureInfo.InvariantCulture, newSale)
-                                        Dim newEdv = 0.0 : If edvCol > 0 Then Double.TryParse(Convert.ToString(ws.Cells(r, edvCol).Value)?.Replace(",", "."), NumberStyles.Any, CultureInfo.InvariantCulture, newEdv)
-                                        Dim newMiqdar = 0.0 : If miqdarCol > 0 Then Double.TryParse(Convert.ToString(ws.Cells(r, miqdarCol).Value)?.Replace(",", "."), NumberStyles.Any, CultureInfo.InvariantCulture, newMiqdar)
-
-                                        ' Linear search of the grid for a row whose trimmed
-                                        ' ProductCode equals the raw trimmed barcode; the match is
-                                        ' exact and case-sensitive, and it runs before the code is
-                                        ' resolved below.
-                                        Dim existingRowIndex = -1
-                                        For i As Integer = 0 To GridView1.RowCount - 1
-                                            If GridView1.GetRowCellValue(i, "ProductCode").ToString().Trim() = barcode Then existingRowIndex = i : Exit For
-                                        Next
-
-                                        ' The code passed to the services and caches from here on
-                                        ' is the resolved one, which may differ from the barcode
-                                        ' used for the grid search above.
-                                        Dim productCode = barcode : productCode = _productCodeService.ResolveOrCreate(productCode)
-                                        ' A matched grid row supplies its own Teqdimci group;
-                                        ' unmatched barcodes go to the "Baza" group.
-                                        Dim group = If(existingRowIndex >= 0, Convert.ToString(GridView1.GetRowCellValue(existingRowIndex, "Teqdimci")), "Baza")
-                                        ' _productIdList works as a lookup cache: a miss leaves
-                                        ' Guid.Empty, so the service is asked, and the result is
-                                        ' written back so later rows with the same code skip the
-                                        ' service call.
-                                        Dim productId = Guid.Empty : _productIdList.TryGetValue(productCode, productId)
-                                        If productId = Guid.Empty Then productId = _productIdService.GetProductId(group, productCode)
-                                        If _productIdList.ContainsKey(productCode) Then _productIdList(productCode) = productId Else _productIdList.Add(productCode, productId)
-                                        ' Only barcodes with no grid row get a placeholder product
-                                        ' record saved under the id obtained above.
-                                        If existingRowIndex < 0 Then
-                                            Dim newProduct = New ProductModel() With {.Aktiv = True, .productname = "Temp Məhsul", .ProductCode = productCode, .Teqdimci = group, .brend = "Temp Brend", .milliget = "ədəd"}
-                                            _productService.Save(newProduct, productId)
-                                        End If
-                                        ' Unmapped price, sale or VAT columns arrive here as 0, so
-                                        ' they are sent as zeros rather than left out.
-                                        Dim updateResult = _productService.UpdatePriceSale(productId, newPrice, newSale, newEdv, 0, group, enqiymet:=1, enqiymetmedaxil:=1, editqiymet:=1, editqiymetmedaxil:=1)
-                                        ' The first two items of the update result feed the price
-                                        ' cache mapping for this code and group.
-                                        ProductCacheManager.UpdateMapping(_cacheQiymetse, productCode, group, updateResult.Item1, updateResult.Item2)
-
-                                        ' A blank supplier box is stored under the key "Default"
-                                        ' so the per-supplier map always has a key.
-                                        Dim normalizedSupplier = If(String.IsNullOrWhiteSpace(cmbMusteri.Text), "Default", cmbMusteri.Text)
-                                        ' A case-insensitive code set is created the first time a
-                                        ' supplier is seen in this run.
-                                        If Not _supplierProductSupplierCode.TryGetValue(normalizedSupplier, Nothing) Then _supplierProductSupplierCode(normalizedSupplier) = New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
-                                        Dim supplierMap = _supplierProductSupplierCode(normalizedSupplier)
-                                        ' The supplier–product link is upserted unless that
-                                        ' supplier's set already holds the code.
-                                        If Not supplierMap.Contains(productCode) Then _productService.UpsertSupplierProduct(normalizedSupplier, productCode, productId)
-
-                                        ' For matched rows only Miqdar is written back to the
-                                        ' grid; new products are counted and logged, and this loop
-                                        ' makes no grid change for them.
-                                        If existingRowIndex >= 0 Then
-                                            GridView1.SetRowCellValue(existingRowIndex, "Miqdar", newMiqdar) : updatedCount += 1
-                                        Else
-                                            insertedCount += 1
-                                            dlg.StepLog("Sətir " & r & ": Yeni məhsul əlavə edildi (" & productCode & ")")
-                                        End If
-                                        dlg.SetProgress(r - 1)
-                                        ' Lets the dialog repaint and process a Cancel click
-                                        ' between rows, since the loop holds the UI thread.
-                                        Application.DoEvents()
-                                    Next
-                                Catch ex As Exception
-                                    ' Any exception ends the loop, and its message is logged in
-                                    ' the dialog's memo; the rows before it stay imported.
-                                    dlg.memo.AppendText("Xəta: " & ex.Message & Environment.NewLine)
-                                Finally
-                                    ' Closing the dialog here lets ShowDialog return; the guard
-                                    ' covers a form that has already been disposed.
-                                    If Not dlg.IsDisposed Then dlg.Close()
-                                End Try
-                            End Sub)
-                        ' Blocks until the work lambda closes the dialog; the summary below then
-                        ' reads the counters it filled.
+                    ' The row loop (u.yy) runs on the UI thread from the dialog's Shown event and
+                    ' fills the counters, so they are final once ShowDialog below returns.
+                    Dim state As New u With {.ye = hBarkod, .yf = hQiymet, .yg = hSatis, .yh = hEdv,
+                                             .yi = startRow, .yj = endRow, .yk = barkodCol,
+                                             .ym = qiymetCol, .yn = satisCol, .yo = edvCol, .yp = miqdarCol,
+                                             .ys = New z(Nothing) With {.yz = ws, .za = Me}}
+                    Using prg As New ImportProgressAlisForm(endRow - startRow + 1, "Alış idxalı gedir...", AddressOf state.yy)
+                        ' Blocks until the loop has run and the dialog closed.
                         prg.ShowDialog(Me)
                     End Using
+                    insertedCount = state.yq : updatedCount = state.yr : skippedCount = state.yl
 
                     MessageBox.Show($"İdxal tamamlandı.{Environment.NewLine}Əlavə: {insertedCount}{Environment.NewLine}Yenilənən: {updatedCount}{Environment.NewLine}Atlanan: {skippedCount}",
                                     "Alış idxalı", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -479,7 +392,7 @@ Partial Public Class alisfaktura
     ''' Modal progress window that runs the work it was given once it is on screen, logging lines
     ''' into a memo while the work checks Cancelled after each step.
     ''' </summary>
-    Private Class ImportProgressAlisForm
+    Friend Class ImportProgressAlisForm
         Inherits XtraForm
 
         ''' <summary>

@@ -67,7 +67,7 @@ Partial Public Class alisfaktura
         ''' yy walks the row range and checks for cancellation before each row, so rows already
         ''' imported stay in the grid when the user cancels.
         ''' </summary>
-        Private Sub yy(progressForm As ImportProgressAlisForm)
+        Friend Sub yy(progressForm As ImportProgressAlisForm)
             Dim firstRow As Integer = yi
             Dim lastRow As Integer = yj
             For rowIndex As Integer = firstRow To lastRow

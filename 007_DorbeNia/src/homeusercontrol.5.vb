@@ -36,8 +36,8 @@ Partial Public Class homeusercontrol
 
             ' The token only stops the task from starting if it is already canceled; the running
             ' query itself is not given the token and runs to completion.
-            Dim menfeetTaskCur As Task(Of Decimal) = Task.Run(Function() _svc.GetNetProfit(currentMonthStart, selectedMonthEnd), ct)
-            Dim menfeetTaskPrev As Task(Of Decimal) = Task.Run(Function() _svc.GetNetProfit(lastMonthStart, lastSamePeriodEnd), ct)
+            Dim menfeetTaskCur As Task(Of Decimal) = Task.Run(Function() _svc.GetProfitTotal(currentMonthStart, selectedMonthEnd), ct)
+            Dim menfeetTaskPrev As Task(Of Decimal) = Task.Run(Function() _svc.GetProfitTotal(lastMonthStart, lastSamePeriodEnd), ct)
 
             ' Without animation the final today values are written at once, but the month
             ' comparison still waits for both queries.
@@ -120,8 +120,8 @@ Partial Public Class homeusercontrol
         ' Ends at today's midnight, while the profit comparison ends at today's last tick.
         Dim dateEnd As DateTime = DateTime.Today
         Try
-            Dim topProductsTask = Task.Run(Function() _svc.GetTopProducts(monthStart, dateEnd, 8), ct)
-            Dim weakProductsTask = Task.Run(Function() _svc.GetWeakProducts(monthStart, dateEnd, 8), ct)
+            Dim topProductsTask = Task.Run(Function() _svc.GetTopSoldProductSales(monthStart, dateEnd, 8), ct)
+            Dim weakProductsTask = Task.Run(Function() _svc.GetWeakSoldProductSales(monthStart, dateEnd, 8), ct)
             Dim recentOperationsTask = Task.Run(Function() _svc.GetRecentOperations(5), ct)
             Await Task.WhenAll(topProductsTask, weakProductsTask, recentOperationsTask)
             ct.ThrowIfCancellationRequested()

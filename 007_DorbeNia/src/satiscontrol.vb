@@ -387,13 +387,11 @@ Public Class satiscontrol
     End Sub
 
     ''' <summary>
-    ''' Opens the refused-sales list as a modal dialog and disposes it, so the next open starts
-    ''' fresh.
+    ''' Opens the refused-sales list: the audit centre's cancelled-sales section.
     ''' </summary>
     Private Sub İmtinaSatışlarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles İmtinaSatışlarToolStripMenuItem.Click
         Try
-            kassaekranimtinalar.ShowDialog()
-            kassaekranimtinalar.Dispose()
+            AuditCenterForm.ShowAudit(FindForm(), AuditCenterSection.CancelledSales)
         Catch ex As Exception
 
         End Try

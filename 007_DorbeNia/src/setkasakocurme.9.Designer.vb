@@ -1,21 +1,6 @@
 Partial Public Class setkasakocurme
     Inherits Global.System.Data.DataSet
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Delegate Sub gonderenkassaRowChangeEventHandler(ByVal sender As Object, ByVal e As gonderenkassaRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Delegate Sub qebuledenkassaRowChangeEventHandler(ByVal sender As Object, ByVal e As qebuledenkassaRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Delegate Sub QebulkassahereketRowChangeEventHandler(ByVal sender As Object, ByVal e As QebulkassahereketRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Delegate Sub GonderenkasahereketRowChangeEventHandler(ByVal sender As Object, ByVal e As GonderenkasahereketRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Delegate Sub ilkinqaliqRowChangeEventHandler(ByVal sender As Object, ByVal e As ilkinqaliqRowChangeEvent)
-    
     Partial Public Class ilkinqaliqRow
         Inherits Global.System.Data.DataRow
         

@@ -1156,9 +1156,9 @@ Public Class stoklarcontrol
 
     Private Sub QiymətGörEkranıToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QiymətGörEkranıToolStripMenuItem.Click
         Try
-
-            qiymetgormek.ShowDialog()
-            qiymetgormek.Dispose()
+            ' The price-check screen of this program (003's qiymetgormek needs its POS form).
+            qiymetgore.ShowDialog()
+            qiymetgore.Dispose()
         Catch ex As Exception
         End Try
     End Sub

@@ -8,7 +8,11 @@ Public Class tereziaclas
     ''' </summary>
     Dim aclass As String = "Terezi\mallaraclass.txp"
     Dim aclassexcel As String = "Terezi\mallaraclass.xls"
-    Dim aclasstxt As String = "Terezi\mallaraclass.plu"
+    Protected aclasstxt As String = "Terezi\mallaraclass.plu"
+    ''' <summary>
+    ''' File that keeps the path of the scale's loader program.
+    ''' </summary>
+    Protected tereziProgramFile As String = "ayarlar\aclas.txt"
 
     Private Sub ButtonEdit1_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles ButtonEdit1.ButtonClick
         Try
@@ -29,7 +33,7 @@ Public Class tereziaclas
             ' (possibly empty) overwrites the stored setting.
             Dim clientıd1 As IO.StreamWriter
 
-                clientıd1 = My.Computer.FileSystem.OpenTextFileWriter("ayarlar\aclas.txt", False)
+                clientıd1 = My.Computer.FileSystem.OpenTextFileWriter(tereziProgramFile, False)
 
 
             ' WriteLine adds a line break after the path; the load handler reads it back with that
@@ -49,7 +53,7 @@ Public Class tereziaclas
             ' source. Errors here, or a missing settings file, are ignored, so the path box simply
             ' stays empty.
             MehsulTableAdapter.Fillkg(Setterezi.mehsul)
-            ButtonEdit1.Text = My.Computer.FileSystem.ReadAllText("ayarlar\aclas.txt".Trim)
+            ButtonEdit1.Text = My.Computer.FileSystem.ReadAllText(tereziProgramFile.Trim)
 
         Catch ex As Exception
 

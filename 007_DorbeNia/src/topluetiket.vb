@@ -322,7 +322,7 @@ Public Class topluetiket
 
                                                          count += 1
                                                          ' Hər 200 sətirdən bir progress report
-                                                         If count Mod 200 = 0 Then prog.Report(count)
+                                                         If count Mod 200 = 0 Then CType(prog, IProgress(Of Integer)).Report(count)
                                                      Next
 
                                                      Return temp

@@ -312,7 +312,7 @@ Namespace Global.SelviRo.Shared.QuickMenu
 
         Private Function CreateService() As QuickMenuDataService
             If ConnectionStringProvider Is Nothing Then Throw New InvalidOperationException("Verilənlər bazası bağlantısı təyin edilməyib.")
-            Return New QuickMenuDataService(ConnectionStringProvider())
+            Return New QuickMenuDataService(ConnectionStringProvider.Invoke())
         End Function
 
         ''' <summary>
