@@ -8,6 +8,7 @@ DOTNET_TESTS=(
   tests/GalteLin.Core.Tests/GalteLin.Core.Tests.csproj
   tests/gallaro.Services.Tests/gallaro.Services.Tests.csproj
   tests/DbProcesses.Tests/DbProcesses.Tests.csproj
+  tests/gallaro.Tests/gallaro.Tests.csproj
 )
 # VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run
 MONO_TESTS=(
