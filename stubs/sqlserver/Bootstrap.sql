@@ -428,3 +428,6 @@ BEGIN
   NEW := jsonb_populate_record(NEW, jsonb_build_object(TG_ARGV[0], standin_rowversion()));
   RETURN NEW;
 END $f$;
+-- ISNULL(number, '') takes '' as 0, as T-SQL converts it
+CREATE OR REPLACE FUNCTION isnull(integer, text) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, CASE WHEN trim($2) = '''' THEN 0 ELSE $2::integer END)';
+CREATE OR REPLACE FUNCTION isnull(numeric, text) RETURNS numeric LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, CASE WHEN trim($2) = '''' THEN 0 ELSE $2::numeric END)';

@@ -113,7 +113,18 @@ namespace SqlServerStandIn
         public static string Literal(SqlValue v)
         {
             if (v != null && v.Type == "__raw") return (string)v.Value;
-            if (v == null || v.IsNull) return "NULL";
+            if (v == null || v.IsNull)
+                // a typed NULL keeps arithmetic on NULL variables resolvable (NULL * NULL / 100)
+                return v?.Type?.Split('(')[0].Trim() switch
+                {
+                    "int" or "smallint" or "tinyint" => "NULL::int",
+                    "bigint" => "NULL::bigint",
+                    "decimal" or "numeric" or "money" or "smallmoney" => "NULL::numeric",
+                    "float" or "real" => "NULL::float8",
+                    "datetime" or "datetime2" or "smalldatetime" => "NULL::timestamp",
+                    "date" => "NULL::date",
+                    _ => "NULL"
+                };
             object o = v.Value;
             switch (o)
             {
