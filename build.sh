@@ -17,6 +17,7 @@ PROJECTS=(
   stubs/Guna/Guna.vbproj
   stubs/DotNetBar/DotNetBar.vbproj
   stubs/ZeroMQ/ZeroMQ.vbproj
+  stubs/fiscal/fiscal.vbproj
   stubs/FastReport/FastReport.vbproj
   stubs/DevExpress/DevExpress.vbproj
   stubs/DevExpress.XtraGrid/DevExpress.XtraGrid.vbproj
