@@ -2,9 +2,11 @@ Imports System.Data
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' The database the report reads: made on the SQL Server stand-in by 001's own code, named in the
-''' connection file where the program looks for it (C:\Miterodb\miterodata.txt, under Mono a file of
-''' that name in the working folder), with today's movements written by the test.
+''' The database the report reads: made and migrated on the SQL Server stand-in by 001's example
+''' (001's net48 migration runner opens its connections with Microsoft.Data.SqlClient, which does not
+''' load under Mono; build.sh builds the example), named in the connection file where the program
+''' looks for it (C:\Miterodb\miterodata.txt, under Mono a file of that name in the working folder),
+''' with today's movements written by the test.
 ''' </summary>
 Friend Module ReportDatabase
     Friend Const Name As String = "sendmail_tests"
@@ -19,12 +21,16 @@ Friend Module ReportDatabase
     Friend Sub Prepare()
         SyncLock Gate
             If prepared Then Return
-            Dim master As New SqlConnectionStringBuilder(ServerConnection()) With {.InitialCatalog = "master"}
-            If Not DbProcesses.SqlDbGenerator.IsDbExist(master, Name).Result Then
-                DbProcesses.SqlDbGenerator.CreateDatabaseIfNotExist(New SqlConnectionStringBuilder(master.ConnectionString), Name).Wait()
-            End If
+            Dim example = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..",
+                                           "examples", "DbProcesses.Example", "bin", "Release", "net10.0", "DbProcesses.Example.dll"))
+            Dim start As New ProcessStartInfo("dotnet", """" & example & """ " & Name) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            start.EnvironmentVariables("STANDIN_SQL_CONNECTION") = ServerConnection()
+            Using maker = Process.Start(start)
+                maker.StandardOutput.ReadToEnd()
+                maker.WaitForExit()
+            End Using
             Dim db As New SqlConnectionStringBuilder(ServerConnection()) With {.InitialCatalog = Name}
-            DbProcesses.DatabaseMigrationRunner.UpdateWithResult(db.ConnectionString)
+            Directory.CreateDirectory("C:/Miterodb") ' with MONO_IOMAP=all (test.sh) the file is C:/Miterodb/miterodata.txt
             File.WriteAllText("C:\Miterodb\miterodata.txt", db.ConnectionString)
             WriteToday(db.ConnectionString)
             prepared = True
