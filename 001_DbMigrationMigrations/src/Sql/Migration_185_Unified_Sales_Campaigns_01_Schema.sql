@@ -45,53 +45,27 @@ BEGIN
     CREATE INDEX IX_SatisKampaniyasi_Veziyyet_Vaxt ON dbo.SatisKampaniyasi (Veziyyet, BaslamaVaxti, BitmeVaxti);
 END;
 
-IF OBJECT_ID(N'dbo.SatisKampaniyaMehsul', N'U') IS NULL
-    CREATE TABLE dbo.SatisKampaniyaMehsul
-    (
-        KampaniyaId int NOT NULL CONSTRAINT FK_SatisKampaniyaMehsul_Kampaniya REFERENCES dbo.SatisKampaniyasi (Id) ON DELETE CASCADE,
-        MehsulId int NOT NULL,
-        CONSTRAINT PK_SatisKampaniyaMehsul PRIMARY KEY (KampaniyaId, MehsulId)
-    );
+-- One key table per target type 2..7, each (KampaniyaId, key) and emptied with its campaign.
+DECLARE @HedefCedvelleri TABLE (Cedvel sysname NOT NULL, Sutun sysname NOT NULL, Tip nvarchar(20) NOT NULL);
+INSERT INTO @HedefCedvelleri (Cedvel, Sutun, Tip)
+VALUES
+    (N'SatisKampaniyaMehsul', N'MehsulId', N'int'),
+    (N'SatisKampaniyaMehsulQrupu', N'MehsulQrupuId', N'int'),
+    (N'SatisKampaniyaKateqoriya', N'KateqoriyaId', N'int'),
+    (N'SatisKampaniyaTedarukcu', N'TedarukcuId', N'int'),
+    (N'SatisKampaniyaTedarukcuQrupu', N'TedarukcuQrupuId', N'int'),
+    (N'SatisKampaniyaMarka', N'Marka', N'nvarchar(50)');
 
-IF OBJECT_ID(N'dbo.SatisKampaniyaMehsulQrupu', N'U') IS NULL
-    CREATE TABLE dbo.SatisKampaniyaMehsulQrupu
-    (
-        KampaniyaId int NOT NULL CONSTRAINT FK_SatisKampaniyaMehsulQrupu_Kampaniya REFERENCES dbo.SatisKampaniyasi (Id) ON DELETE CASCADE,
-        MehsulQrupuId int NOT NULL,
-        CONSTRAINT PK_SatisKampaniyaMehsulQrupu PRIMARY KEY (KampaniyaId, MehsulQrupuId)
-    );
+DECLARE @HedefSql nvarchar(max) = N'';
+SELECT @HedefSql = @HedefSql
+    + N'CREATE TABLE dbo.' + QUOTENAME(Cedvel) + N' (KampaniyaId int NOT NULL CONSTRAINT ' + QUOTENAME(N'FK_' + Cedvel + N'_Kampaniya')
+    + N' REFERENCES dbo.SatisKampaniyasi (Id) ON DELETE CASCADE, ' + QUOTENAME(Sutun) + N' ' + Tip + N' NOT NULL, CONSTRAINT '
+    + QUOTENAME(N'PK_' + Cedvel) + N' PRIMARY KEY (KampaniyaId, ' + QUOTENAME(Sutun) + N'));'
+FROM @HedefCedvelleri
+WHERE OBJECT_ID(N'dbo.' + Cedvel, N'U') IS NULL;
 
-IF OBJECT_ID(N'dbo.SatisKampaniyaKateqoriya', N'U') IS NULL
-    CREATE TABLE dbo.SatisKampaniyaKateqoriya
-    (
-        KampaniyaId int NOT NULL CONSTRAINT FK_SatisKampaniyaKateqoriya_Kampaniya REFERENCES dbo.SatisKampaniyasi (Id) ON DELETE CASCADE,
-        KateqoriyaId int NOT NULL,
-        CONSTRAINT PK_SatisKampaniyaKateqoriya PRIMARY KEY (KampaniyaId, KateqoriyaId)
-    );
-
-IF OBJECT_ID(N'dbo.SatisKampaniyaTedarukcu', N'U') IS NULL
-    CREATE TABLE dbo.SatisKampaniyaTedarukcu
-    (
-        KampaniyaId int NOT NULL CONSTRAINT FK_SatisKampaniyaTedarukcu_Kampaniya REFERENCES dbo.SatisKampaniyasi (Id) ON DELETE CASCADE,
-        TedarukcuId int NOT NULL,
-        CONSTRAINT PK_SatisKampaniyaTedarukcu PRIMARY KEY (KampaniyaId, TedarukcuId)
-    );
-
-IF OBJECT_ID(N'dbo.SatisKampaniyaTedarukcuQrupu', N'U') IS NULL
-    CREATE TABLE dbo.SatisKampaniyaTedarukcuQrupu
-    (
-        KampaniyaId int NOT NULL CONSTRAINT FK_SatisKampaniyaTedarukcuQrupu_Kampaniya REFERENCES dbo.SatisKampaniyasi (Id) ON DELETE CASCADE,
-        TedarukcuQrupuId int NOT NULL,
-        CONSTRAINT PK_SatisKampaniyaTedarukcuQrupu PRIMARY KEY (KampaniyaId, TedarukcuQrupuId)
-    );
-
-IF OBJECT_ID(N'dbo.SatisKampaniyaMarka', N'U') IS NULL
-    CREATE TABLE dbo.SatisKampaniyaMarka
-    (
-        KampaniyaId int NOT NULL CONSTRAINT FK_SatisKampaniyaMarka_Kampaniya REFERENCES dbo.SatisKampaniyasi (Id) ON DELETE CASCADE,
-        Marka nvarchar(50) NOT NULL,
-        CONSTRAINT PK_SatisKampaniyaMarka PRIMARY KEY (KampaniyaId, Marka)
-    );
+IF @HedefSql <> N''
+    EXEC(@HedefSql);
 
 IF OBJECT_ID(N'dbo.SatisKampaniyaTetbiqi', N'U') IS NULL
 BEGIN
