@@ -442,7 +442,14 @@ namespace SqlServerStandIn
                 case "USE": await UseDatabase(s, t[1].Text, true); return;
                 case "EXEC": case "EXECUTE": await RunExec(s, f, t, ct); return;
                 case "GOTO": throw new TdsException(50000, "GOTO is not supported by the stand-in.");
-                case "WAITFOR": return;
+                case "WAITFOR":
+                    {
+                        // WAITFOR DELAY 'hh:mm:ss[.fff]' waits (an attention ends it); WAITFOR TIME is not kept
+                        if (t.Count > 2 && t[1].Up == "DELAY" && await Scalar(s, "SELECT CAST(" + Translator.Translate(t.GetRange(2, t.Count - 2), f) + " AS text)") is string d
+                            && TimeSpan.TryParse(d, CultureInfo.InvariantCulture, out var span))
+                            await Task.Delay(span, ct);
+                        return;
+                    }
                 case "GRANT": case "DENY": case "REVOKE": case "CHECKPOINT": return;
                 case "KILL":
                     {
