@@ -121,7 +121,7 @@ namespace SqlServerStandIn
             {
                 int e = MatchParen(t, i);
                 var sql = await Scalar(s, "SELECT CAST(" + Translator.Translate(t.GetRange(i + 1, e - i - 1), f) + " AS text)") as string;
-                var df = new Frame(s) { InProc = f.InProc, Depth = f.Depth + 1, Pseudo = f.Pseudo };
+                var df = new Frame(s) { InProc = f.InProc, Depth = f.Depth + 1 };
                 foreach (var kv in f.TableVars) df.TableVars[kv.Key] = kv.Value;
                 var stmts = Parser.Parse(Lexer.Lex(sql ?? ""));
                 try { await RunList(s, df, stmts, ct); } catch (ReturnSignal) { }

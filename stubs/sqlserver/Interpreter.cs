@@ -28,7 +28,6 @@ namespace SqlServerStandIn
         public readonly Dictionary<string, string> VarTypes = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
         public readonly Dictionary<string, string> TableVars = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
         public readonly Dictionary<string, Cursor> Cursors = new Dictionary<string, Cursor>(StringComparer.OrdinalIgnoreCase);
-        public Dictionary<string, string> Pseudo;  // inserted/deleted of a trigger -> temp table
         public string ProcName;
         public bool InProc;
         public int? ReturnValue;
@@ -241,7 +240,7 @@ namespace SqlServerStandIn
 
         public async Task RunExecuteSql(Session s, string sql, string decl, List<Session.RpcParam> ps, CancellationToken ct, bool rpc)
         {
-            var f = new Frame(s) { InProc = !rpc ? true : true };
+            var f = new Frame(s) { InProc = true };
             var outs = BindDeclared(f, decl, ps);
             bool ok = await RunTop(s, f, sql, ct);
             if (rpc)

@@ -108,7 +108,6 @@ namespace SqlServerStandIn
 
         async Task Login(byte[] d)
         {
-            var r = new TdsReader(d);
             int requestedPacket = BinaryPrimitives.ReadInt32LittleEndian(d.AsSpan(8));
             string Str(int at)
             {

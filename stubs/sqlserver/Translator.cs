@@ -92,7 +92,7 @@ namespace SqlServerStandIn
             if (O.Length > 0 && s.Length > 0)
             {
                 char last = O[O.Length - 1];
-                if (!(last == '(' || last == '.' || s[0] == ')' || s[0] == ',' || s[0] == '.' || (s[0] == '(' && last != ' ' && char.IsLetterOrDigit(last) && false)))
+                if (!(last == '(' || last == '.' || s[0] == ')' || s[0] == ',' || s[0] == '.'))
                     O.Append(' ');
             }
             O.Append(s);
@@ -211,7 +211,7 @@ namespace SqlServerStandIn
                 case Tk.Bin: W("'\\x" + t.Text + "'::bytea"); return i + 1;
                 case Tk.Var: return EmitVar(i);
                 case Tk.Ident:
-                    if (i + 1 < to && T[i + 1].Is("(") && !(i > 0 && (T[i - 1].Is("INTO") || T[i - 1].Is("TABLE") || T[i - 1].Is("REFERENCES") || T[i - 1].Is("ON") || T[i - 1].Is("VIEW") || T[i - 1].Is("INDEX"))) && !InsertColumnList(i))
+                    if (i + 1 < to && T[i + 1].Is("(") && !(i > 0 && (T[i - 1].Is("INTO") || T[i - 1].Is("TABLE") || T[i - 1].Is("REFERENCES") || T[i - 1].Is("ON") || T[i - 1].Is("VIEW") || T[i - 1].Is("INDEX"))))
                     { W(Q(t.Text)); return i + 1; }
                     Ident(t); return i + 1;
                 case Tk.Op:
@@ -227,7 +227,7 @@ namespace SqlServerStandIn
                 if (u == "CAST" || u == "TRY_CAST") return EmitCast(i);
                 if (u == "CONVERT" || u == "TRY_CONVERT") return EmitConvert(i);
                 if (u == "IIF") { int e = Match(i + 1); var parts = SplitTop(i + 2, e); if (parts.Count == 3) { W("CASE WHEN"); Emit(parts[0].s, parts[0].e); W("THEN"); Emit(parts[1].s, parts[1].e); W("ELSE"); Emit(parts[2].s, parts[2].e); W("END"); return e + 1; } }
-                if (u == "SCOPE_IDENTITY" || u == "IDENT_CURRENT" && false) { int e = Match(i + 1); W(S?.ScopeIdentity?.ToString(CultureInfo.InvariantCulture) ?? "NULL::numeric"); return e + 1; }
+                if (u == "SCOPE_IDENTITY") { int e = Match(i + 1); W(S?.ScopeIdentity?.ToString(CultureInfo.InvariantCulture) ?? "NULL::numeric"); return e + 1; }
                 if (DateParts.Contains(u) && i + 2 < to && (T[i + 2].IsName || T[i + 2].Kind == Tk.Str))
                 {
                     int e = Match(i + 1);
@@ -247,8 +247,7 @@ namespace SqlServerStandIn
                 if (u is "NCHAR" or "CHAR") { W("standin_chr"); return i + 1; }
                 if (u == "UPDATE" && i + 3 < to && T[i + 2].IsName && T[i + 3].Is(")")) { W(S?.SysVar("UPDATE(" + T[i + 2].Text.ToUpperInvariant() + ")") ?? "true"); return i + 4; }
                 if (FuncMap.TryGetValue(u, out var fn)) { W(fn); return i + 1; }
-                if (u == "CROSS" || u == "OUTER") { }
-                else { W(IsKnownWord(u) ? u.ToLowerInvariant() : Q(t.Text)); return i + 1; }
+                if (!(u == "CROSS" || u == "OUTER")) { W(IsKnownWord(u) ? u.ToLowerInvariant() : Q(t.Text)); return i + 1; }
             }
             if (u == "CURRENT_TIMESTAMP") { W("getdate()"); return i + 1; }
             if (u == "LIKE" && i + 1 < to && T[i + 1].Kind == Tk.Str && T[i + 1].Text.Contains('['))
@@ -275,13 +274,10 @@ namespace SqlServerStandIn
                 W("ON true");
                 return end;
             }
-            if (u == "NVARCHAR" || u == "VARCHAR") { }
             if (t.Kind == Tk.Word && !IsKnownWord(u)) { Ident(t); return i + 1; }
             W(u);
             return i + 1;
         }
-
-        bool InsertColumnList(int i) => false;
 
         static bool IsClauseWord(string u) => u is "WHERE" or "GROUP" or "ORDER" or "HAVING" or "ON" or "JOIN" or "INNER" or "LEFT" or "RIGHT" or "FULL" or "CROSS" or "OUTER" or "UNION" or "EXCEPT" or "INTERSECT" or "OPTION" or "FOR" or "INTO" or "FROM" or "SET" or "WHEN" or "THEN" or "ELSE" or "END" or "OUTPUT" or "VALUES" or "AND" or "OR" or "PIVOT" or "UNPIVOT" or "WITH";
 
@@ -325,7 +321,6 @@ namespace SqlServerStandIn
             if (T[p].Is("TOP"))
             {
                 int j = p + 1;
-                var sb = new Translator(null, S);
                 if (T[j].Is("(")) { int e = Match(j); limit = "(" + Sub(j + 1, e) + ")"; j = e + 1; }
                 else { limit = T[j].Kind == Tk.Var ? Sub(j, j + 1) : T[j].Text; j++; }
                 if (j < T.Count && T[j].Is("PERCENT")) { limit = null; j++; }
