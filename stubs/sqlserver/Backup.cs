@@ -52,6 +52,7 @@ namespace SqlServerStandIn
                 var dir = Path.GetDirectoryName(Path.GetFullPath(file));
                 if (!Directory.Exists(dir)) throw new TdsException(3201, $"Cannot open backup device '{file}'. Operating system error 3(The system cannot find the path specified.).");
                 await RunTool("pg_dump", $"-Fc -h {cs.Host} -p {cs.Port} -U {cs.Username} -d {pg} -f \"{file}\"", ct);
+                s.Out.Message(false, 3211, 1, 0, "100 percent processed.", "", 1);
                 s.Out.Message(false, 3014, 1, 0, $"BACKUP DATABASE successfully processed.", "", 1);
                 return;
             }
