@@ -35,7 +35,7 @@ Friend NotInheritable Class OmnitechRequestMapper
             {"items", items},
             {"sum", RoundMoney(document.Sum)},
             {"cashSum", RoundMoney(document.CashSum)},
-            {"cashlessSum", RoundMoney(document.CashlessSum + document.CardSum)},
+            {"cashlessSum", RoundMoney(document.CashlessSum)},
             {"prepaymentSum", RoundMoney(document.PrepaymentSum)},
             {"creditSum", RoundMoney(document.CreditSum)},
             {"bonusSum", RoundMoney(document.BonusSum)},
