@@ -41,13 +41,15 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Puts a real control inside the editor and forwards its events as the editor's own.</summary>
         Protected Sub SetInner(c As Control)
             Inner = c
+            c.TabStop = MyBase.TabStop
+            MyBase.TabStop = False
             c.Dock = DockStyle.Fill
             Controls.Add(c)
             AddHandler c.KeyDown, Sub(s, e)
                                       OnKeyDown(e)
                                       _props.RaiseKeyDown(Me, e)
-                                      If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso Parent IsNot Nothing Then
-                                          Parent.SelectNextControl(Me, Not e.Shift, True, True, True)
+                                      If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso FindForm() IsNot Nothing Then
+                                          FindForm().SelectNextControl(c, Not e.Shift, True, True, True)
                                           e.Handled = True
                                       End If
                                   End Sub
@@ -169,6 +171,15 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property IsModified As Boolean
+        ''' <summary>Tab stops on the inner control, so Tab and Shift+Tab pass through the editor once.</summary>
+        Public Shadows Property TabStop As Boolean
+            Get
+                Return If(Inner Is Nothing, MyBase.TabStop, Inner.TabStop)
+            End Get
+            Set(value As Boolean)
+                If Inner Is Nothing Then MyBase.TabStop = value Else Inner.TabStop = value
+            End Set
+        End Property
         Public Property BorderStyle As BorderStyles
             Get
                 Return _props.BorderStyle
