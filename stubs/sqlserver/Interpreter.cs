@@ -650,7 +650,15 @@ namespace SqlServerStandIn
                         s.ContextInfo = v as byte[];
                         return;
                     }
-                default: return; // ANSI_NULLS, QUOTED_IDENTIFIER, DATEFORMAT, TRANSACTION ISOLATION LEVEL, ...
+                case "DATEFORMAT":
+                    {
+                        // the order of day, month and year in date strings
+                        var fmt = (t.Count > 2 ? t[2].Text : "mdy").ToLowerInvariant();
+                        var order = fmt.StartsWith("d") ? "DMY" : fmt.StartsWith("y") ? "YMD" : "MDY";
+                        await Exec(s, $"SET DateStyle = 'ISO, {order}'");
+                        return;
+                    }
+                default: return; // ANSI_NULLS, QUOTED_IDENTIFIER, TRANSACTION ISOLATION LEVEL, ...
             }
         }
 

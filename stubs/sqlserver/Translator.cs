@@ -245,6 +245,14 @@ namespace SqlServerStandIn
                 if (u.StartsWith("ERROR_") || u is "XACT_STATE" or "TRIGGER_NESTLEVEL" or "CONTEXT_INFO")
                 { int e = Match(i + 1); W(S?.SysVar(u + "()") ?? "NULL"); return e + 1; }
                 if (u is "NCHAR" or "CHAR") { W("standin_chr"); return i + 1; }
+                if (u == "COUNT")
+                {
+                    // COUNT is int in SQL Server (COUNT_BIG is the bigint one)
+                    int e = Match(i + 1), end = e + 1;
+                    if (end < to && T[end].Is("OVER") && end + 1 < to && T[end + 1].Is("(")) end = Match(end + 1) + 1;
+                    W("CAST(count(" + Sub(i + 2, e) + ")" + (end > e + 1 ? " " + Sub(e + 1, end) : "") + " AS int)");
+                    return end;
+                }
                 if (u == "UPDATE" && i + 3 < to && T[i + 2].IsName && T[i + 3].Is(")")) { W(S?.SysVar("UPDATE(" + T[i + 2].Text.ToUpperInvariant() + ")") ?? "true"); return i + 4; }
                 if (FuncMap.TryGetValue(u, out var fn)) { W(fn); return i + 1; }
                 if (!(u == "CROSS" || u == "OUTER")) { W(IsKnownWord(u) ? u.ToLowerInvariant() : Q(t.Text)); return i + 1; }
@@ -358,6 +366,8 @@ namespace SqlServerStandIn
                     Emit(s, T[e - 2].Is("AS") ? e - 2 : e - 1); W("AS"); Alias(T[e - 1]); continue;
                 }
                 Emit(s, e);
+                // an expression without an alias has no column name in SQL Server (PostgreSQL would name it after a function)
+                if (!IsColumnRef(s, e)) W("AS \"?column?\"");
             }
             // INTO #t / INTO @t / INTO t
             int q = listEnd;
@@ -389,6 +399,16 @@ namespace SqlServerStandIn
             W("string_agg(" + string.Join(" || ", parts) + ", ''" + (orderAt >= 0 ? " ORDER BY " + Sub(orderAt + 2, forXml) : "") + ")");
             Emit(listEnd, orderAt >= 0 ? orderAt : forXml);
             return scopeEnd;
+        }
+
+        bool IsColumnRef(int s, int e)
+        {
+            for (int j = s; j < e; j++)
+            {
+                bool name = T[j].IsName || T[j].Is("*") || (T[j].Kind == Tk.Var && S?.TableVar(T[j].Text) != null);
+                if ((j - s) % 2 == 0 ? !name : !T[j].Is(".")) return false;
+            }
+            return (e - s) % 2 == 1 && !(T[e - 1].Kind == Tk.Word && IsKnownWord(T[e - 1].Up) && !T[e - 1].Is("*"));
         }
 
         static bool EndsExpr(Token t) => t.Kind is Tk.Ident or Tk.Str or Tk.Num or Tk.Var || t.Is(")") || (t.Kind == Tk.Word && !IsKnownWord(t.Up)) || t.Is("END") || t.Is("NULL");
