@@ -136,6 +136,8 @@ Namespace My
                 Return False ' Prevent the application from running
             Else
                 messageWnd = New MessageWindow()
+                ' Warns about a key held down (a stuck key or an object on the keyboard) while the program runs.
+                KeyboardHoldGuard.Start()
                 Return MyBase.OnStartup(eventArgs)
             End If
         End Function
