@@ -61,7 +61,8 @@ public class JobTests(ApiFixture api)
         var lines = await api.GetJsonAsync($"Emeliyyatlar/Emeliyatdetallar?idQaime={invoiceId}");
         Assert.Contains(name, lines.GetRawText());
         var dashboard = await api.GetJsonAsync($"Emeliyyatlar/Emeliyatlar?startDate={Today}&endDate={Today}");
-        Assert.True(dashboard.GetProperty("gunlukToplamSatis").GetDecimal() >= 20m);
+        Assert.True(dashboard.GetProperty("musteriSayi").GetInt32() >= 1);
+        Assert.True(dashboard.GetProperty("kassaStatus").GetProperty("kassa_nagd").GetDecimal() >= 20m);
     }
 
     [Fact]
@@ -145,7 +146,8 @@ public class JobTests(ApiFixture api)
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Acc"), ApiFixture.Unique("26"));
         await api.SellAsync(productId, 1, 10m);
         var summary = await api.GetJsonAsync($"MuhasibatXulasesi?startDate={Today}&endDate={Today}");
-        Assert.Contains("10", summary.GetRawText());
+        Assert.True(summary.GetProperty("saleCount").GetInt32() >= 1);
+        Assert.True(summary.GetProperty("cashSales").GetDecimal() >= 10m);
     }
 
     [Fact]
