@@ -353,6 +353,7 @@ Namespace DevExpress.XtraBars.FluentDesignSystem
         Public Property FluentDesignFormControl As FluentDesignFormControl
         Public Property NavigationControl As Control
         Public Property FluentDesignFormContainer As FluentDesignFormContainer
+        Public Property ShowText As Boolean = True
         Public Property ControlContainer As FluentDesignFormContainer
             Get
                 Return FluentDesignFormContainer
