@@ -149,7 +149,7 @@ namespace SqlServerStandIn
         static readonly HashSet<string> Remade = new HashSet<string>();
         static readonly SemaphoreSlim CreateLock = new SemaphoreSlim(1, 1);
 
-        public async Task CreateDatabase(string name)
+        async Task CreateDatabase(string name)
         {
             var pgName = PgName(name);
             await CreateLock.WaitAsync();
@@ -170,6 +170,8 @@ namespace SqlServerStandIn
                     using var cmd = new NpgsqlCommand(Bootstrap.Sql, c);
                     await cmd.ExecuteNonQueryAsync();
                     lock (Bootstrapped) { Bootstrapped.Add(pgName); Remade.Add(pgName); }
+                    ClearCaches(); // a database of this name may have been dropped before
+                    lock (_procCache) _procCache.Clear();
                 }
             }
             finally { CreateLock.Release(); }
