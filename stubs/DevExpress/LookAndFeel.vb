@@ -42,14 +42,7 @@ Namespace DevExpress.LookAndFeel
         Public Property UseWindowsXPTheme As Boolean
         Public Property TouchUIMode As TouchUIMode
         Public Property TouchScaleFactor As Single = 1
-        Public Property SkinMaskColor As Color
-        Public Property SkinMaskColor2 As Color
         Public Property ActiveSvgPaletteName As String = ""
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                Return If(UseDefaultLookAndFeel AndAlso Me IsNot [Default], [Default].SkinName, SkinName)
-            End Get
-        End Property
         Public Sub SetSkinStyle(skinName As String)
             Me.SkinName = skinName
             UseDefaultLookAndFeel = False
@@ -60,9 +53,6 @@ Namespace DevExpress.LookAndFeel
         End Sub
         Public Sub SetSkinStyle(skin As SkinStyle)
             SetSkinStyle(skin.Name)
-        End Sub
-        Public Sub SetFlatStyle()
-            Style = LookAndFeelStyle.Flat
         End Sub
         Public Sub SetStyle(style As LookAndFeelStyle, useWindowsXPTheme As Boolean, useDefaultLookAndFeel As Boolean)
             Me.Style = style : Me.UseWindowsXPTheme = useWindowsXPTheme : Me.UseDefaultLookAndFeel = useDefaultLookAndFeel
@@ -77,7 +67,6 @@ Namespace DevExpress.LookAndFeel
         End Sub
         Public Shared ReadOnly Property WXI As New SkinStyle("WXI")
         Public Shared ReadOnly Property Basic As New SkinStyle("Basic")
-        Public Shared ReadOnly Property Office2019Colorful As New SkinStyle("Office 2019 Colorful")
         Public Shared ReadOnly Property Bezier As New SkinStyle("The Bezier")
     End Class
 
@@ -98,23 +87,7 @@ Namespace DevExpress.LookAndFeel
             Public Shared ReadOnly Property Warning As Color = Color.FromArgb(202, 80, 16)
             Public Shared ReadOnly Property ControlText As Color = SystemColors.ControlText
             Public Shared ReadOnly Property WindowText As Color = SystemColors.WindowText
-            Public Shared ReadOnly Property DisabledText As Color = SystemColors.GrayText
         End Class
-    End Class
-
-    ''' <summary>Application-wide look-and-feel component (designer-placed).</summary>
-    Public Class DefaultLookAndFeel
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            container?.Add(Me)
-        End Sub
-        Public ReadOnly Property LookAndFeel As UserLookAndFeel
-            Get
-                Return UserLookAndFeel.Default
-            End Get
-        End Property
     End Class
 
 End Namespace
@@ -123,22 +96,10 @@ Namespace DevExpress.Skins
     ''' <summary>Skin registration: kept as names only.</summary>
     Public NotInheritable Class SkinManager
         Public Shared ReadOnly Property [Default] As New SkinManager()
-        Public Shared Sub EnableFormSkins()
-        End Sub
-        Public Shared Sub EnableMdiFormSkins()
-        End Sub
-        Public Shared Sub DisableFormSkins()
-        End Sub
-        Public Sub RegisterAssembly(asm As Reflection.Assembly)
-        End Sub
     End Class
 End Namespace
 
 Namespace DevExpress.UserSkins
-    Public NotInheritable Class BonusSkins
-        Public Shared Sub Register()
-        End Sub
-    End Class
 End Namespace
 
 Namespace DevExpress.Data

@@ -93,14 +93,6 @@ Namespace DevExpress.Utils
         Once = 2
     End Enum
 
-    Public Enum Locations
-        [Default] = 0
-        Top = 1
-        Bottom = 2
-        Left = 3
-        Right = 4
-    End Enum
-
     ''' <summary>Which parts of an appearance are in force.</summary>
     Public Class AppearanceOptions
         Public Property UseFont As Boolean
@@ -108,7 +100,6 @@ Namespace DevExpress.Utils
         Public Property UseBackColor As Boolean
         Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     ''' <summary>Text layout of an appearance; turns into a StringFormat / ContentAlignment.</summary>
@@ -206,14 +197,6 @@ Namespace DevExpress.Utils
                 _back = value : OnChanged()
             End Set
         End Property
-        Public Property BackColor2 As Color
-            Get
-                Return _back2
-            End Get
-            Set(value As Color)
-                _back2 = value : OnChanged()
-            End Set
-        End Property
         Public Property BorderColor As Color
             Get
                 Return _border
@@ -231,7 +214,6 @@ Namespace DevExpress.Utils
             End Set
         End Property
         Public Property GradientMode As LinearGradientMode
-        Public Property FontSizeDelta As Integer
         Public Property FontStyleDelta As FontStyle
         Public ReadOnly Property Options As AppearanceOptions
             Get
@@ -244,14 +226,8 @@ Namespace DevExpress.Utils
             End Get
         End Property
 
-        Public Function GetFont() As Font
-            Return Font
-        End Function
         Public Function GetForeColor() As Color
             Return If(_fore.IsEmpty, SystemColors.ControlText, _fore)
-        End Function
-        Public Function GetBackColor() As Color
-            Return _back
         End Function
 
         Public Sub Assign(source As AppearanceObject)
@@ -308,10 +284,6 @@ Namespace DevExpress.Utils
         Inherits AppearanceObject
     End Class
 
-    Public Class AppearanceDefault
-        Inherits AppearanceObject
-    End Class
-
     ''' <summary>Number/date format of a value: turns a value into display text.</summary>
     Public Class FormatInfo
         Public Property FormatType As FormatType
@@ -333,14 +305,6 @@ Namespace DevExpress.Utils
         End Function
     End Class
 
-    Public Class ToolTipControllerShowEventArgs
-        Inherits EventArgs
-        Public Property ToolTip As String
-        Public Property Title As String
-        Public Property SelectedControl As Control
-        Public Property ToolTipType As ToolTipType
-    End Class
-
     Public Enum ToolTipType
         [Default] = 0
         Standard = 1
@@ -352,16 +316,12 @@ Namespace DevExpress.Utils
     Public Class ToolTipController
         Inherits Component
         Private ReadOnly _tip As New ToolTip()
-        Public Shared ReadOnly Property DefaultController As New ToolTipController()
         Public Property Rounded As Boolean
-        Public Property ShowBeak As Boolean
         Public Property ToolTipType As ToolTipType
         Public Property ToolTipAnchor As ToolTipAnchor
         Public Property ToolTipLocation As ToolTipLocation
         Public Property AllowHtmlText As Boolean
-        Public Property IconType As ToolTipIconType
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property AppearanceTitle As New AppearanceObject()
         Public Property InitialDelay As Integer
             Get
                 Return _tip.InitialDelay
@@ -378,7 +338,6 @@ Namespace DevExpress.Utils
                 _tip.AutoPopDelay = value
             End Set
         End Property
-        Public Property KeepWhileHovered As Boolean
 
         Public Sub New()
         End Sub
@@ -388,12 +347,6 @@ Namespace DevExpress.Utils
 
         Public Sub SetToolTip(c As Control, text As String)
             _tip.SetToolTip(c, text)
-        End Sub
-        Public Sub SetTitle(c As Control, title As String)
-            _tip.ToolTipTitle = title
-        End Sub
-        Public Sub SetSuperTip(c As Control, tip As SuperToolTip)
-            If tip IsNot Nothing Then _tip.SetToolTip(c, tip.ToString())
         End Sub
         Public Sub ShowHint(text As String, title As String, c As Control)
             If c Is Nothing Then Return
@@ -406,11 +359,6 @@ Namespace DevExpress.Utils
         Public Sub ShowHint(text As String, location As Point)
             Dim f = Form.ActiveForm
             If f IsNot Nothing Then _tip.Show(text, f, f.PointToClient(location))
-        End Sub
-        Public Sub HideHint()
-            For Each f As Form In Application.OpenForms
-                _tip.Hide(f)
-            Next
         End Sub
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then _tip.Dispose()
@@ -435,9 +383,6 @@ Namespace DevExpress.Utils
         Public Property Appearance As New AppearanceObject()
         Public Property ImageOptions As New ImageOptions()
     End Class
-    Public Class ToolTipTitleItem
-        Inherits ToolTipItem
-    End Class
     Public Class ToolTipSeparatorItem
         Inherits ToolTipItem
     End Class
@@ -446,21 +391,9 @@ Namespace DevExpress.Utils
     Public Class SuperToolTip
         Public ReadOnly Property Items As New List(Of ToolTipItem)
         Public Property AllowHtmlText As DefaultBoolean
-        Public Property MaxWidth As Integer
-        Public Sub Setup(args As SuperToolTipSetupArgs)
-            Items.Clear()
-            If Not String.IsNullOrEmpty(args.Title.Text) Then Items.Add(New ToolTipTitleItem With {.Text = args.Title.Text})
-            If Not String.IsNullOrEmpty(args.Contents.Text) Then Items.Add(New ToolTipItem With {.Text = args.Contents.Text})
-        End Sub
         Public Overrides Function ToString() As String
             Return String.Join(Environment.NewLine, Items.Where(Function(i) Not TypeOf i Is ToolTipSeparatorItem).Select(Function(i) i.Text))
         End Function
-    End Class
-
-    Public Class SuperToolTipSetupArgs
-        Public ReadOnly Property Title As New ToolTipItem()
-        Public ReadOnly Property Contents As New ToolTipItem()
-        Public ReadOnly Property Footer As New ToolTipItem()
     End Class
 
     ''' <summary>Images of a control (image, svg, size); the image is what is shown.</summary>
@@ -486,7 +419,6 @@ Namespace DevExpress.Utils
         Public Property SvgImageSize As Size
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
         Public Property ImageIndex As Integer = -1
-        Public Property ImageUri As Object
         Public Property Images As Object
         Public Property ImageToTextAlignment As Object
         Public Property ImageToTextIndent As Integer

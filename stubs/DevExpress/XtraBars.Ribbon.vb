@@ -59,8 +59,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
-        Public Property AllowTextClipping As Boolean
-        Public Property ShowCaptionButton As Boolean
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property ImageOptions As New ImageOptions()
     End Class
@@ -165,10 +163,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowQatLocationSelector As Boolean
         Public Property ShowToolbarCustomizeItem As Boolean
         Public Property SearchItemPosition As SearchItemPosition
-        Public Property ApplicationButtonDropDownControl As Object
         Public Property StatusBar As RibbonStatusBar
         Public Property Minimized As Boolean
-        Public Property OptionsPageCategories As Object
         Private _visibility As RibbonVisibility
         Public Property RibbonVisibility As RibbonVisibility
             Get
@@ -279,7 +275,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
         Public Property RibbonVisibility As RibbonVisibility
-        Public Property AllowRibbonFormAnimation As Boolean
     End Class
 
 End Namespace
@@ -362,15 +357,6 @@ Namespace DevExpress.XtraBars.FluentDesignSystem
                 FluentDesignFormContainer = value
             End Set
         End Property
-    End Class
-
-    Public Class FluentFormDefaultManager
-        Inherits BarManager
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            MyBase.New(container)
-        End Sub
     End Class
 
 End Namespace
@@ -458,7 +444,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property Expanded As Boolean
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
-        Public Property HeaderVisible As Boolean = True
         Public ReadOnly Property Elements As New AccordionControlElementCollection()
         Public ReadOnly Property ImageOptions As New ImageOptions()
         Public ReadOnly Property Appearance As New AccordionElementStateAppearances()
@@ -504,8 +489,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property ShowFilterControl As ShowFilterControl
         Public Property ExpandElementMode As ExpandElementMode
         Public Property AnimationType As AnimationType
-        Public Property AllowItemSelection As Boolean
-        Public Property SelectedElement As AccordionControlElement
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -540,12 +523,8 @@ Namespace DevExpress.XtraBars.Alerter
             container?.Add(Me)
         End Sub
         Public Property AutoFormDelay As Integer = 7000
-        Public Property FormShowingEffect As Integer
-        Public Property FormLocation As Integer
         Public Property AllowHtmlText As Boolean
-        Public Property ShowPinButton As Boolean
         Public ReadOnly Property AppearanceCaption As New AppearanceObject()
-        Public ReadOnly Property AppearanceText As New AppearanceObject()
         Public Event AlertClick As EventHandler
 
         Public Sub Show(owner As Form, caption As String, text As String)

@@ -93,8 +93,6 @@ Namespace DevExpress.XtraBars
                 _large = value
             End Set
         End Property
-        Public Property LargeImageIndex As Integer = -1
-        Public Property LargeImageUri As Object
     End Class
 
     ''' <summary>One place an item is shown (a bar, a sub menu, a ribbon group).</summary>
@@ -237,11 +235,7 @@ Namespace DevExpress.XtraBars
         Public Property SuperTip As SuperToolTip
         Public Property PaintStyle As BarItemPaintStyle
         Public Property Alignment As BarItemLinkAlignment
-        Public Property ItemShortcut As BarShortcut
-        Public Property ShortcutKeyDisplayString As String
-        Public Property CategoryGuid As Guid
         Public Property MergeOrder As Integer
-        Public Property MergeType As Integer
         Public Property AllowHtmlText As DefaultBoolean
         Public Property AllowFocus As DefaultBoolean
         Public Property ShowItemShortcut As DefaultBoolean
@@ -262,15 +256,6 @@ Namespace DevExpress.XtraBars
             End Get
             Set(value As Image)
                 ImageOptions.Image = value
-            End Set
-        End Property
-        Public Property LargeGlyph As Image
-            Get
-                Return ImageOptions.LargeImage
-            End Get
-            Set(value As Image)
-                ImageOptions.LargeImage = value
-                UpdateViews()
             End Set
         End Property
 
@@ -387,18 +372,6 @@ Namespace DevExpress.XtraBars
             RaiseItemClick(New BarItemLink(Me))
         End Sub
 
-        Public Sub ResetAppearance()
-        End Sub
-    End Class
-
-    Public Class BarShortcut
-        Public ReadOnly Property Key As Keys
-        Public Sub New(key As Keys)
-            Me.Key = key
-        End Sub
-        Public Sub New(k1 As Keys, k2 As Keys)
-            Key = k1 Or k2
-        End Sub
     End Class
 
     Public Class BarButtonItem
@@ -418,8 +391,6 @@ Namespace DevExpress.XtraBars
         Public Property ActAsDropDown As Boolean
         Public Property AllowAllUp As Boolean
         Public Property GroupIndex As Integer
-        Public Property RememberLastCommand As Boolean
-        Public Property DropDownEnabled As Boolean = True
         Public ReadOnly Property LinksPersistInfo As New LinksInfo(New BarItemLinkCollection())
         Public Property Down As Boolean
             Get
@@ -447,39 +418,6 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    Public Class BarLargeButtonItem
-        Inherits BarButtonItem
-    End Class
-
-    Public Class BarCheckItem
-        Inherits BarItem
-        Private _checked As Boolean
-        Public Event CheckedChanged As ItemClickEventHandler
-        Public Property CheckBoxVisibility As Integer
-        Public Property GroupIndex As Integer
-        Public Property Checked As Boolean
-            Get
-                Return _checked
-            End Get
-            Set(value As Boolean)
-                If _checked = value Then Return
-                _checked = value
-                UpdateViews()
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
-            End Set
-        End Property
-        Protected Overrides Sub OnClick(link As BarItemLink)
-            Checked = Not _checked
-        End Sub
-        Protected Overrides Sub ApplyTo(v As ToolStripItem)
-            MyBase.ApplyTo(v)
-            Dim b = TryCast(v, ToolStripButton)
-            If b IsNot Nothing Then b.Checked = _checked
-            Dim m = TryCast(v, ToolStripMenuItem)
-            If m IsNot Nothing Then m.Checked = _checked
-        End Sub
-    End Class
-
     ''' <summary>A text shown on a bar (ToolStripLabel / status label).</summary>
     Public Class BarStaticItem
         Inherits BarItem
@@ -489,7 +427,6 @@ Namespace DevExpress.XtraBars
         Public Property AutoSize As BarStaticItemSize = BarStaticItemSize.Content
         Public Property Width As Integer
         Public Property Border As Integer
-        Public Property AllowRightClickInMenu As Boolean
         Protected Overrides Function CreateViewCore(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim v As ToolStripItem = If(inMenu, New ToolStripMenuItem(), CType(New ToolStripStatusLabel(), ToolStripItem))
             AddHandler v.Click, Sub() RaiseItemClick(link)
@@ -542,7 +479,6 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
         Public ReadOnly Property MenuAppearance As New BarSubItemMenuAppearance()
-        Public Property MenuDrawMode As Integer
         Public Property PopupMinWidth As Integer
         Public Property DrawMenuSideStrip As DefaultBoolean
         Public Property DrawMenuRightIndent As DefaultBoolean
@@ -591,7 +527,6 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property AppearanceMenu As New BarItemAppearance()
         Public ReadOnly Property HeaderItemAppearance As New AppearanceObject()
         Public ReadOnly Property Menu As New AppearanceObject()
-        Public ReadOnly Property SideStrip As New AppearanceObject()
     End Class
 
     Public Class SkinBarSubItem
@@ -602,59 +537,6 @@ Namespace DevExpress.XtraBars
     End Class
     Public Class SkinPaletteDropDownButtonItem
         Inherits BarButtonItem
-    End Class
-
-    ''' <summary>An editor shown on a bar (the repository item's editor in a ToolStripControlHost).</summary>
-    Public Class BarEditItem
-        Inherits BarItem
-        Private _value As Object
-        Public Event EditValueChanged As EventHandler
-        Public Event ShownEditor As ItemClickEventHandler
-        Public Property Edit As XtraEditors.Repository.RepositoryItem
-        Public Property EditWidth As Integer = 100
-        Public Property EditHeight As Integer
-        Public Property CanOpenEdit As Boolean = True
-        Public Property EditValue As Object
-            Get
-                Return _value
-            End Get
-            Set(value As Object)
-                _value = value
-                For Each v In Links.OfType(Of ToolStripControlHost)()
-                    Dim ed = TryCast(v.Control, XtraEditors.BaseEdit)
-                    If ed IsNot Nothing Then ed.EditValue = value
-                Next
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-        Protected Overrides Function CreateViewCore(link As BarItemLink, inMenu As Boolean) As ToolStripItem
-            Dim ed = If(Edit?.CreateEditor(), New XtraEditors.TextEdit())
-            ed.Width = EditWidth
-            ed.EditValue = _value
-            AddHandler ed.EditValueChanged, Sub()
-                                                If ListSource.SameValue(_value, ed.EditValue) Then Return
-                                                _value = ed.EditValue
-                                                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-                                            End Sub
-            Return New ToolStripControlHost(ed) With {.AutoSize = False, .Width = EditWidth}
-        End Function
-        Protected Overrides Sub ApplyTo(v As ToolStripItem)
-            v.Enabled = Enabled
-            v.Visible = IsShown
-            v.ToolTipText = Hint
-        End Sub
-    End Class
-
-    Public Class BarOptions
-        Public Property MultiLine As Boolean
-        Public Property UseWholeRow As Boolean
-        Public Property DrawDragBorder As Boolean = True
-        Public Property DrawBorder As Boolean = True
-        Public Property AllowQuickCustomization As Boolean = True
-        Public Property DrawSizeGrip As Boolean
-        Public Property AllowRename As Boolean
-        Public Property DisableClose As Boolean
-        Public Property DisableCustomization As Boolean
     End Class
 
     ''' <summary>A toolbar, main menu or status bar of a BarManager.</summary>
@@ -674,17 +556,9 @@ Namespace DevExpress.XtraBars
         Public Property Manager As BarManager
         Public Property BarName As String = ""
         Public Property Text As String = ""
-        Public Property DockCol As Integer
-        Public Property DockRow As Integer
         Public Property DockStyle As BarDockStyle = BarDockStyle.Top
-        Public Property FloatLocation As Point
-        Public Property FloatSize As Size
-        Public Property Offset As Integer
         Public Property Visible As Boolean = True
-        Public Property CanDockStyle As Integer
         Public Property StandaloneBarDockControl As Control
-        Public ReadOnly Property OptionsBar As New BarOptions()
-        Public ReadOnly Property BarAppearance As New BarItemAppearance()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property ItemLinks As BarItemLinkCollection
             Get
@@ -703,8 +577,6 @@ Namespace DevExpress.XtraBars
             For Each i In items
                 _links.Add(i)
             Next
-        End Sub
-        Public Sub ApplyDockRowCol()
         End Sub
     End Class
 
@@ -764,7 +636,6 @@ Namespace DevExpress.XtraBars
         Private _form As Control
         Private _initializing As Integer
         Public Event ItemClick As ItemClickEventHandler
-        Public Event HighlightedLinkChanged As EventHandler
 
         Public Sub New()
             Bars.Owner = Me
@@ -786,13 +657,7 @@ Namespace DevExpress.XtraBars
         Public Property LargeImages As Object
         Public Property AllowCustomization As Boolean
         Public Property AllowQuickCustomization As Boolean
-        Public Property AllowShowToolbarsPopup As Boolean
-        Public Property ShowFullMenus As Boolean
-        Public Property ShowScreenTipsInMenus As Boolean
-        Public Property Controller As Object
         Public Property ToolTipController As ToolTipController
-        Public Property TransparentEditorsMode As DefaultBoolean
-        Public Property ShowShortcutInScreenTips As Boolean
         Public Property Form As Control
             Get
                 Return _form
@@ -867,14 +732,6 @@ Namespace DevExpress.XtraBars
             Next
         End Sub
 
-        Public Function GetPopupContextMenu(c As Control) As PopupMenu
-            Return Nothing
-        End Function
-        Public Sub SetPopupContextMenu(c As Control, menu As PopupMenu)
-            If c Is Nothing Then Return
-            If menu Is Nothing Then c.ContextMenuStrip = Nothing : Return
-            c.ContextMenuStrip = menu.BuildMenu()
-        End Sub
     End Class
 
     ''' <summary>A context menu of bar items (a ContextMenuStrip built from its links when shown).</summary>
@@ -905,7 +762,6 @@ Namespace DevExpress.XtraBars
         Public Property Name As String = ""
         Public Property Manager As BarManager
         Public Property Ribbon As Object
-        Public Property MenuCaption As String
         Public Property ShowCaption As Boolean
         Public Property DrawMenuSideStrip As DefaultBoolean
         Public Property MinWidth As Integer
@@ -958,9 +814,6 @@ Namespace DevExpress.XtraBars
         End Sub
         Public Sub ShowPopup(manager As BarManager, p As Point)
             ShowPopup(p)
-        End Sub
-        Public Sub HidePopup()
-            _menu?.Close()
         End Sub
         Public ReadOnly Property Visible As Boolean
             Get

@@ -106,11 +106,6 @@ Namespace DevExpress.XtraEditors.Controls
         Never = 2
     End Enum
 
-    Public Enum CheckStyles
-        Standard = 0
-        Radio = 1
-    End Enum
-
     Public Enum BestFitMode
         None = 0
         BestFit = 1
@@ -506,12 +501,6 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
     Public Delegate Sub CustomDisplayTextEventHandler(sender As Object, e As CustomDisplayTextEventArgs)
 
-    Public Class InvalidValueExceptionEventArgs
-        Inherits EventArgs
-        Public Property ErrorText As String
-        Public Property ExceptionMode As ExceptionMode
-        Public Property Value As Object
-    End Class
     Public Enum ExceptionMode
         [Default] = 0
         DisplayError = 1
@@ -570,17 +559,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Shared Function CreateDefaultLocalizer() As Localizer
             Return New Localizer()
         End Function
-        Public Overridable Function GetLocalizedString(id As StringId) As String
-            Return id.ToString()
-        End Function
     End Class
-    Public Enum StringId
-        OK = 0
-        Cancel = 1
-        XtraMessageBoxYesButtonText = 2
-        XtraMessageBoxNoButtonText = 3
-        XtraMessageBoxOkButtonText = 4
-        XtraMessageBoxCancelButtonText = 5
-    End Enum
 
 End Namespace

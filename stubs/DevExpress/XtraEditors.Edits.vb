@@ -18,7 +18,6 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanging As ChangingEventHandler
         Public Event Modified As EventHandler
         Public Event CustomDisplayText As CustomDisplayTextEventHandler
-        Public Event InvalidValue As EventHandler
 
         Public Sub New()
             _props = CreateRepositoryItem()
@@ -198,19 +197,10 @@ Namespace DevExpress.XtraEditors
         Public Property SuperTip As SuperToolTip
         Public Property ToolTipController As ToolTipController
         Public Property ErrorText As String = ""
-        Public Property ErrorIcon As Image
-        Public Property ErrorImageOptions As New ImageOptions()
-        Public Property InplaceType As Integer
-        Public Property CausesValidation2 As Boolean
         Public Property ShadowDecoration As Object
         Public ReadOnly Property LookAndFeel As LookAndFeel.UserLookAndFeel
             Get
                 Return _props.LookAndFeel
-            End Get
-        End Property
-        Public ReadOnly Property EditorTypeName As String
-            Get
-                Return Me.GetType().Name
             End Get
         End Property
         Public Property [ReadOnly] As Boolean
@@ -228,17 +218,6 @@ Namespace DevExpress.XtraEditors
         Public Overridable Sub Reset()
             EditValue = Nothing
         End Sub
-        Public Function DoValidate() As Boolean
-            Dim e As New CancelEventArgs()
-            OnValidating(e)
-            If Not e.Cancel Then OnValidated(EventArgs.Empty)
-            Return Not e.Cancel
-        End Function
-        Public Sub SendKey(e As KeyEventArgs)
-            OnKeyDown(e)
-        End Sub
-        Public Sub ClosePopup2()
-        End Sub
         Public Sub ForceInitialize()
             ApplyProperties()
         End Sub
@@ -247,9 +226,6 @@ Namespace DevExpress.XtraEditors
         Public Sub EndInit()
             ApplyProperties()
         End Sub
-        Public Function IsEditorActive() As Boolean
-            Return ContainsFocus
-        End Function
     End Class
 
     ''' <summary>A one-line text editor over a TextBox; a numeric mask makes EditValue a Decimal.</summary>
@@ -388,11 +364,6 @@ Namespace DevExpress.XtraEditors
             Set(value As String)
                 TextBox.SelectedText = value
             End Set
-        End Property
-        Public ReadOnly Property MaskBox As TextBox
-            Get
-                Return TextBox
-            End Get
         End Property
         Public Sub Clear()
             TextBox.Clear()
@@ -537,34 +508,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Class HyperLinkEdit
-        Inherits ButtonEdit
-        Public Event OpenLink As OpenLinkEventHandler
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemHyperLinkEdit()
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemHyperLinkEdit
-            Get
-                Return CType(MyBase.Properties, RepositoryItemHyperLinkEdit)
-            End Get
-        End Property
-        Protected Overrides Sub OnDoubleClick(e As EventArgs)
-            MyBase.OnDoubleClick(e)
-            ShowBrowser()
-        End Sub
-        Public Sub ShowBrowser()
-            Dim a As New OpenLinkEventArgs(EditValue)
-            RaiseEvent OpenLink(Me, a)
-            Properties.RaiseOpenLink(Me, a)
-            If Not a.Handled AndAlso a.EditValue IsNot Nothing Then
-                Try
-                    Process.Start(Convert.ToString(a.EditValue))
-                Catch ex As Exception
-                End Try
-            End If
-        End Sub
-    End Class
-
     ''' <summary>A button editor with a drop-down shown under it.</summary>
     Public Class PopupBaseEdit
         Inherits ButtonEdit
@@ -663,9 +606,6 @@ Namespace DevExpress.XtraEditors
             FinishPopup(False)
         End Sub
 
-        Public Sub RefreshEditValue()
-            UpdateDisplay()
-        End Sub
     End Class
 
     ''' <summary>A text editor with a list of items in its drop-down.</summary>
@@ -853,9 +793,6 @@ Namespace DevExpress.XtraEditors
         Public Sub SetEditValue(value As Object)
             EditValue = value
         End Sub
-        Public Sub RefreshEditValue2()
-            UpdateDisplay()
-        End Sub
     End Class
 
     ''' <summary>Lookup editor: EditValue is the ValueMember of a DataSource row, the box shows its DisplayMember;
@@ -946,11 +883,6 @@ Namespace DevExpress.XtraEditors
             Return If(r Is Nothing, Nothing, ListSource.GetValue(r, fieldName))
         End Function
 
-        Public ReadOnly Property SelectedText2 As String
-            Get
-                Return Text
-            End Get
-        End Property
     End Class
 
     Public Class LookUpEdit
@@ -1597,14 +1529,8 @@ Namespace DevExpress.XtraEditors
                 EditValue = value
             End Set
         End Property
-        Public Sub PerformStep()
-            Position = Math.Min(Properties.Maximum, Position + Properties.Step)
-        End Sub
         Public Sub Increment(value As Integer)
             Position = Math.Min(Properties.Maximum, Position + value)
-        End Sub
-        Public Sub Decrement(value As Integer)
-            Position = Math.Max(Properties.Minimum, Position - value)
         End Sub
     End Class
 

@@ -189,22 +189,8 @@ Namespace DevExpress.XtraEditors
         End Property
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public Property FormBorderEffect As FormBorderEffect
-        Public Property AllowFormSkin As Boolean = True
         Public Property ActiveGlowColor As Color
-        Public Property InactiveGlowColor As Color
-        Public Property ShowMdiChildCaptionInParentTitle As Boolean
-        Public Property HtmlText As String
-            Get
-                Return Text
-            End Get
-            Set(value As String)
-                Text = value
-            End Set
-        End Property
-        Public Property AllowMdiBar As Boolean
-        Public Property FormBorderColor As Color
 
-        Public Shared Property SuppressDeactivation As Boolean
     End Class
 
     ''' <summary>A user control with the appearance and look-and-feel settings the designer writes.</summary>
@@ -226,8 +212,6 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Message box: shows a real MessageBox and returns the button pressed.</summary>
     Public NotInheritable Class XtraMessageBox
         Public Shared Property AllowHtmlText As Boolean
-        Public Shared Property SmartTextWrap As Boolean
-        Public Shared Property AllowCustomLookAndFeel As Boolean
 
         Private Shared Function Plain(text As String) As String
             If text Is Nothing Then Return ""
@@ -327,7 +311,6 @@ Namespace DevExpress.XtraEditors
     End Class
     Public Class AutoCloseOptions
         Public Property Delay As Integer
-        Public Property ShowTimerOnDefaultButton As Boolean
     End Class
 
     ''' <summary>Shared look for several controls (kept; each control paints itself).</summary>
@@ -400,8 +383,6 @@ Namespace DevExpress.XtraEditors
         Public Property ButtonStyle As BorderStyles
         Public Property AllowFocus As Boolean = True
         Public Property AllowGlyphSkinning As DefaultBoolean
-        Public Property AutoWidthInLayoutControl As Boolean
-        Public Property ShowFocusRectangle As DefaultBoolean
         Public Property AllowHtmlDraw As DefaultBoolean
         Public Property ToolTip As String = ""
         Public Property ToolTipTitle As String = ""
@@ -502,7 +483,6 @@ Namespace DevExpress.XtraEditors
         Public Property LineStyle As Drawing2D.DashStyle
         Public Property LineLocation As LineLocation
         Public Property LineOrientation As LabelLineOrientation
-        Public Property ShowLineShadow As Boolean
         Public Property ToolTip As String = ""
         Public Property ToolTipTitle As String = ""
         Public Property ToolTipIconType As ToolTipIconType
@@ -555,7 +535,6 @@ Namespace DevExpress.XtraEditors
         Inherits EventArgs
         Public Property Link As String
         Public Property Text As String
-        Public Property MouseArgs As MouseEventArgs
     End Class
     Public Delegate Sub HyperlinkClickEventHandler(sender As Object, e As HyperlinkClickEventArgs)
 
@@ -594,16 +573,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
-        Public Property ContentImage As Image
-            Get
-                Return BackgroundImage
-            End Get
-            Set(value As Image)
-                BackgroundImage = value
-            End Set
-        End Property
-        Public Property ContentImageAlignment As ContentAlignment
-        Public Property AutoSizeMode2 As AutoSizeMode
         Public Shadows Property BorderStyle As BorderStyles
             Get
                 Return _border
@@ -623,8 +592,6 @@ Namespace DevExpress.XtraEditors
             UpdatePadding()
         End Sub
         Public ReadOnly Property AppearanceCaption As New AppearanceObject()
-        Public Property CaptionImageOptions As New ImageOptions()
-        Public Property CaptionLocation As Locations
         Public Property GroupStyle As GroupStyle
         Public Property ShowCaption As Boolean
             Get
@@ -671,41 +638,6 @@ Namespace DevExpress.XtraEditors
         Card = 3
     End Enum
 
-    ''' <summary>A scrolling panel.</summary>
-    Public Class XtraScrollableControl
-        Inherits Panel
-        Public Sub New()
-            AutoScroll = True
-        End Sub
-        Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
-        Public Property AlwaysScrollActiveControlIntoView As Boolean = True
-    End Class
-
-    ''' <summary>A thin line across its width.</summary>
-    Public Class SeparatorControl
-        Inherits Control
-        Public Property LineColor As Color = SystemColors.ControlDark
-        Public Property LineThickness As Integer = 1
-        Public Property LineOrientation As Orientation = Orientation.Horizontal
-        Public Property LineAlignment As Alignment
-        Public Property AutoSizeMode As LabelAutoSizeMode
-        Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.ResizeRedraw, True)
-            Size = New Size(100, 20)
-        End Sub
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            Using p As New Pen(LineColor, LineThickness)
-                If LineOrientation = Orientation.Horizontal Then
-                    e.Graphics.DrawLine(p, Padding.Left, Height \ 2, Width - Padding.Right, Height \ 2)
-                Else
-                    e.Graphics.DrawLine(p, Width \ 2, Padding.Top, Width \ 2, Height - Padding.Bottom)
-                End If
-            End Using
-        End Sub
-    End Class
-
     Public Enum Alignment
         [Default] = 0
         Near = 1
@@ -713,20 +645,8 @@ Namespace DevExpress.XtraEditors
         Far = 3
     End Enum
 
-    Public Class SplitGroupPanel
-        Inherits Panel
-        Public Property ShowCaption As Boolean
-        Public ReadOnly Property Appearance As New AppearanceObject()
-    End Class
-
     Public Enum SplitFixedPanel
         None = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
-
-    Public Enum SplitPanelVisibility
-        Both = 0
         Panel1 = 1
         Panel2 = 2
     End Enum
@@ -765,17 +685,6 @@ Namespace DevExpress.XtraEditors
                 MyBase.FixedPanel = CType(value, FixedPanel)
             End Set
         End Property
-        Public Property PanelVisibility As SplitPanelVisibility
-            Get
-                Return If(Panel1Collapsed, SplitPanelVisibility.Panel2, If(Panel2Collapsed, SplitPanelVisibility.Panel1, SplitPanelVisibility.Both))
-            End Get
-            Set(value As SplitPanelVisibility)
-                Panel1Collapsed = (value = SplitPanelVisibility.Panel2)
-                Panel2Collapsed = (value = SplitPanelVisibility.Panel1)
-            End Set
-        End Property
-        Public Property ShowSplitGlyph As DefaultBoolean
-        Public Property IsSplitterFixed2 As Boolean
     End Class
 
 End Namespace
@@ -804,7 +713,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceSelected As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
         Public Property ItemAutoHeight As Boolean
-        Public Property HotTrackItems As Boolean
         Public Property HotTrackSelectMode As HotTrackSelectMode
         Public Property HighlightedItemStyle As HighlightStyle
         Public Property StyleController As Object
@@ -830,9 +738,6 @@ Namespace DevExpress.XtraEditors
                 MyBase.BorderStyle = If(value = BorderStyles.NoBorder, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
             End Set
         End Property
-        Public Function GetItemText2(index As Integer) As String
-            Return GetItemText(Items(index))
-        End Function
     End Class
 
     ''' <summary>A checked list box (System.Windows.Forms.CheckedListBox).</summary>
@@ -850,11 +755,6 @@ Namespace DevExpress.XtraEditors
                 SetItemChecked(i, True)
             Next
         End Sub
-        Public Sub UnCheckAll()
-            For i = 0 To Items.Count - 1
-                SetItemChecked(i, False)
-            Next
-        End Sub
     End Class
 
     ''' <summary>Shows an HTML template's text (tags are not rendered).</summary>
@@ -866,7 +766,6 @@ Namespace DevExpress.XtraEditors
             Controls.Add(_label)
         End Sub
         Public ReadOnly Property HtmlTemplate As New HtmlTemplate()
-        Public Property DataContext As Object
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

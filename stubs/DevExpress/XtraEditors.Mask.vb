@@ -26,10 +26,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property MaskType As MaskType
         Public Property EditMask As String = ""
         Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property PlaceHolder As Char = "_"c
-        Public Property SaveLiteral As Boolean = True
-        Public Property IgnoreMaskBlank As Boolean = True
         Public Property BeepOnError As Boolean
         Public Property AutoComplete As AutoCompleteType
         Public Property Culture As Globalization.CultureInfo

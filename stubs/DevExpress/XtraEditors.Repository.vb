@@ -28,11 +28,6 @@ Namespace DevExpress.XtraEditors.Repository
         Overzoom = 4
     End Enum
 
-    Public Enum SpinStyles
-        Vertical = 0
-        Horizontal = 1
-    End Enum
-
     ''' <summary>Settings of an editor; an editor shows them, a grid column uses them to edit and show its cells.</summary>
     Public Class RepositoryItem
         Inherits Component
@@ -51,7 +46,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event Validating As CancelEventHandler
         Public Event CustomDisplayText As CustomDisplayTextEventHandler
         Public Event ParseEditValue As ConvertEditValueEventHandler
-        Public Event FormatEditValue As ConvertEditValueEventHandler
 
         Public Sub New()
             For Each a In {Appearance, AppearanceDisabled, AppearanceReadOnly, AppearanceFocused}
@@ -78,7 +72,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AllowMouseWheel As Boolean = True
         Public Property BorderStyle As BorderStyles
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
-        Public Property EditValueChangedDelay As Integer
         Public Property ExportMode As ExportMode
         Public Property NullText As String = ""
         Public Property ContextMenuStrip As ContextMenuStrip
@@ -92,12 +85,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        ''' <summary>The editor control these settings belong to (Nothing for a grid column's item).</summary>
-        Public ReadOnly Property OwnerEditControl As BaseEdit
-            Get
-                Return OwnerEdit
-            End Get
-        End Property
 
         ''' <summary>Makes a new editor that edits with these settings (used for in-place editing).</summary>
         Public Overridable Function CreateEditor() As BaseEdit
@@ -186,7 +173,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property NullValuePrompt As String = ""
         Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property ShowNullValuePrompt As ShowNullValuePromptOptions
-        Public Property ValidateOnEnterKey As Boolean
         Public Property AutoSelectAllOnFocus As Boolean
         Public Property HideSelection As Boolean = True
         Public Property BeepOnError As Boolean
@@ -337,14 +323,10 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event CloseUp As CloseUpEventHandler
         Public Event Closed As ClosedEventHandler
         Public Property PopupSizeable As Boolean = True
-        Public Property PopupFormSize As Size
-        Public Property PopupFormMinSize As Size
         Public Property PopupWidth As Integer
-        Public Property ShowPopupShadow As Boolean = True
         Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
         Public Property PopupBorderStyle As PopupBorderStyles
         Public Property CloseUpKey As KeyShortcut = KeyShortcut.Empty
-        Public Property ImmediatePopup As Boolean
         Public ReadOnly Property AppearanceDropDown As New AppearanceObject()
         Public Sub New()
             Buttons.Add(New EditorButton(ButtonPredefines.Combo))
@@ -374,7 +356,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private ReadOnly _items As ComboBoxItemCollection
         Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
-        Public Event DrawItem As ListBoxDrawItemEventHandler
         Public Sub New()
             _items = CreateItemCollection()
             AddHandler _items.CollectionChanged, Sub() OnPropertiesChanged()
@@ -389,8 +370,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property DropDownRows As Integer = 7
         Public Property Sorted As Boolean
-        Public Property CycleOnDblClick As Boolean = True
-        Public Property UseCtrlScroll As Boolean
         Public Property HighlightedItemStyle As HighlightStyle
         Public Property DropDownItemHeight As Integer
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
@@ -425,7 +404,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Appearance As New AppearanceObject()
         Public Property Handled As Boolean
     End Class
-    Public Delegate Sub ListBoxDrawItemEventHandler(sender As Object, e As ListBoxDrawItemEventArgs)
 
     Public Class RepositoryItemImageComboBox
         Inherits RepositoryItemComboBox
@@ -437,7 +415,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Return CType(MyBase.Items, ImageComboBoxItemCollection)
             End Get
         End Property
-        Public Property SmallImages As Object
         Public Property LargeImages As Object
         Public Property GlyphAlignment As HorzAlignment
         Public Overrides Function GetDisplayText(editValue As Object) As String
@@ -468,18 +445,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DataSource As Object
         Public Property DisplayMember As String = ""
         Public Property ValueMember As String = ""
-        Public Property SelectAllItemVisible As Boolean = True
-        Public Property SelectAllItemCaption As String = ""
         Public Property DropDownRows As Integer = 7
-        Public Property EditValueType As EditValueTypeCollection
-        Public Property IncrementalSearch As Boolean
-        Public Property AllowMultiSelect As Boolean
-        Public Sub SetFlags(t As Type)
-            Items.Clear()
-            For Each v In [Enum].GetValues(t)
-                Items.Add(New CheckedListBoxItem(v, v.ToString()))
-            Next
-        End Sub
         ''' <summary>Items from DataSource (DisplayMember / ValueMember) or the Items list.</summary>
         Friend Function EffectiveItems() As List(Of CheckedListBoxItem)
             If DataSource Is Nothing Then Return Items.OfType(Of CheckedListBoxItem)().ToList()
@@ -498,10 +464,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return e
         End Function
     End Class
-    Public Enum EditValueTypeCollection
-        CSV = 0
-        List = 1
-    End Enum
 
     ''' <summary>Lookup settings: rows of DataSource, key ValueMember, shown DisplayMember.</summary>
     Public Class RepositoryItemLookUpEditBase
@@ -540,9 +502,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property SearchMode As SearchMode
         Public Property PopupFilterMode As PopupFilterMode
         Public Property AutoComplete As Boolean = True
-        Public Property CaseSensitiveSearch As Boolean
-        Public Property ImmediatePopupEx As Boolean
-        Public Property AcceptEditorTextAsNewValue As DefaultBoolean
 
         Private _hooked As IBindingList
         Private Sub HookList()
@@ -596,25 +555,13 @@ Namespace DevExpress.XtraEditors.Repository
             Return Nothing
         End Function
 
-        Public Function GetDisplayValueByKeyValue(keyValue As Object) As Object
-            Dim r = GetDataSourceRowByKeyValue(keyValue)
-            Return If(r Is Nothing, Nothing, ListSource.GetValue(r, ShownMember))
-        End Function
 
         Public Function GetKeyValueByDisplayValue(displayValue As Object) As Object
             Dim r = GetDataSourceRowByDisplayValue(displayValue)
             Return If(r Is Nothing, Nothing, ListSource.GetValue(r, KeyMember))
         End Function
 
-        Public Function GetKeyValueByDisplayText(displayText As String) As Object
-            Return GetKeyValueByDisplayValue(displayText)
-        End Function
 
-        Public Function GetDataSourceValue(fieldName As String, rowIndex As Integer) As Object
-            Dim rows = GetRows()
-            If rowIndex < 0 OrElse rowIndex >= rows.Count Then Return Nothing
-            Return ListSource.GetValue(rows(rowIndex), fieldName)
-        End Function
 
         Public Function GetDataSourceRowIndex(fieldName As String, value As Object) As Integer
             Dim rows = GetRows()
@@ -658,8 +605,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property AutoSearchColumnIndex As Integer
         Public Property BestFitMode As BestFitMode
-        Public Property HeaderClickMode As Integer
-        Public Property SortColumnIndex As Integer
         Public Property DropDownItemHeight As Integer
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
         Public Sub PopulateColumns()
@@ -690,20 +635,13 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemPopupBase
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit()
         Public Property VistaDisplayMode As DefaultBoolean
-        Public Property VistaEditTime As DefaultBoolean
         Public Property CalendarView As CalendarView
         Public Property CalendarTimeEditing As DefaultBoolean
         Public Property VistaCalendarViewStyle As VistaCalendarViewStyle
         Public Property VistaCalendarInitialViewStyle As VistaCalendarInitialViewStyle
         Public Property MinValue As DateTime
         Public Property MaxValue As DateTime
-        Public Property NullDate As Object
         Public Property NullDateCalendarValue As DateTime
-        Public Property ShowToday As Boolean = True
-        Public Property ShowClear As Boolean = True
-        Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
-        Public Property ShowWeekNumbers As Boolean
-        Public Property DateTimeChangingMode As Integer
 
         ''' <summary>The .NET format the editor shows: EditMask / DisplayFormat, else the short date.</summary>
         Friend Function ShownFormat() As String
@@ -728,10 +666,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemButtonEdit
-        Public Property TimeEditStyle As Integer
-        Public Property ShowMeridian As Boolean
-        Public Property TouchUIMinTimeStep As Integer
-        Public Property TouchUIMaxValue As DateTime
         Public Property PopupBorderStyle As PopupBorderStyles
         Public Property SuppressMouseEventOnOuterMouseClick As Boolean
         Public Property DisplayMode As Integer
@@ -777,8 +711,6 @@ Namespace DevExpress.XtraEditors.Repository
                 _float = value : OnPropertiesChanged()
             End Set
         End Property
-        Public Property SpinStyle As SpinStyles
-        Public Property AllowNullInput As DefaultBoolean
         ''' <summary>Keeps a number within MinValue..MaxValue (no limits when both are 0).</summary>
         Public Function CheckValue(v As Decimal) As Decimal
             If _min = 0D AndAlso _max = 0D Then Return v
@@ -814,7 +746,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property WordWrap As Boolean = True
         Public Property AcceptsTab As Boolean
         Public Property AcceptsReturn As Boolean = True
-        Public Property LinesCount As Integer
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New MemoEdit()
             e.Properties.Assign(Me)
@@ -826,7 +757,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Private _caption As String = ""
         Public Event CheckedChanged As EventHandler
-        Public Event QueryCheckStateByValue As EventHandler
         Public Property Caption As String
             Get
                 Return _caption
@@ -839,15 +769,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueUnchecked As Object = False
         Public Property ValueGrayed As Object
         Public Property AllowGrayed As Boolean
-        Public Property CheckStyle As CheckStyles
         Public Property CheckBoxOptions As New CheckBoxOptions()
         Public Property GlyphAlignment As HorzAlignment
-        Public Property GlyphVAlignment As VertAlignment
         Public Property ImageOptions As New ImageOptions()
-        Public Property NullStyle As Integer
         Public Property AutoWidth As Boolean
         Public Property ContentAlignment As HorzAlignment
-        Public Property FullFocusRect As Boolean
         Friend Sub RaiseCheckedChanged(sender As Object)
             RaiseEvent CheckedChanged(sender, EventArgs.Empty)
         End Sub
@@ -877,8 +803,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class CheckBoxOptions
         Public Property Style As CheckBoxStyle
-        Public Property SvgColorChecked As Color
-        Public Property SvgColorUnchecked As Color
     End Class
     Public Enum CheckBoxStyle
         [Default] = 0
@@ -904,9 +828,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event SelectedIndexChanged As EventHandler
         Public ReadOnly Property Items As New RadioGroupItemCollection()
         Public Property Columns As Integer
-        Public Property ItemsLayout As Integer
         Public Property GlyphAlignment As HorzAlignment
-        Public Property EnableFocusRect As Boolean
         Public ReadOnly Property ItemHorzAlignment As ItemHorzAlignment
         Public Sub New()
             AddHandler Items.CollectionChanged, Sub() OnPropertiesChanged()
@@ -946,7 +868,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
         Public Property PictureStoreMode As PictureStoreMode
-        Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
         Public Property ShowMenu As Boolean = True
         Public Property ShowZoomSubMenu As DefaultBoolean
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
@@ -955,13 +876,9 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property EnableLODImages As Boolean
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
         Public Property ShowScrollBars As Boolean
-        Public Property AllowScrollViaMouseDrag As Boolean
-        Public Property ZoomPercent As Double = 100
-        Public Property CustomHeight As Integer
         Public Property ContextButtonOptions As New ContextButtonOptions()
         Public Property OptionsMask As New OptionsMask()
         Public Property AnimatedImageLoopMode As AnimatedImageLoopMode
-        Public Property ReadOnlyIcon As Boolean
         Public Overrides Function GetDisplayText(editValue As Object) As String
             Return ""
         End Function
@@ -980,7 +897,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class ContextButtonOptions
         Public Property FarPanelColor As Color
-        Public Property NearPanelColor As Color
         Public Property AnimationType As ContextAnimationType
         Public Property AllowHtmlText As Boolean
         Public Property AllowGlyphSkinning As Boolean
@@ -992,7 +908,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ProgressViewStyle As ProgressViewStyle
         Public Property StartColor As Color
         Public Property EndColor As Color
-        Public Property ProgressKind As Integer
     End Class
 
     Public Class RepositoryItemProgressBar
@@ -1016,7 +931,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property [Step] As Integer = 10
         Public Property PercentView As Boolean = True
-        Public Property FlowAnimationEnabled As Boolean
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New ProgressBarControl()
             e.Properties.Assign(Me)
@@ -1030,7 +944,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MarqueeAnimationSpeed As Integer = 100
         Public Property ProgressAnimationMode As Drawing.ProgressAnimationMode
         Public Property Paused As Boolean
-        Public Property MarqueeWidth As Integer
         Public Overrides Function CreateEditor() As BaseEdit
             Return New MarqueeProgressBarControl()
         End Function
@@ -1042,17 +955,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function GetDisplayText(editValue As Object) As String
             Return System.Text.RegularExpressions.Regex.Replace(MyBase.GetDisplayText(editValue), "<[^>]+>", "")
         End Function
-    End Class
-
-    ''' <summary>A designer-placed store of repository items.</summary>
-    Public Class PersistentRepository
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            container?.Add(Me)
-        End Sub
-        Public ReadOnly Property Items As New RepositoryItemCollection()
     End Class
 
     Public Class RepositoryItemCollection

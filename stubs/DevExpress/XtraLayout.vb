@@ -10,9 +10,6 @@ Namespace DevExpress.XtraLayout.Utils
         OnlyInCustomization = 2
         OnlyInRuntime = 3
     End Enum
-    Public Enum Padding2
-        None = 0
-    End Enum
 End Namespace
 
 Namespace DevExpress.XtraLayout
@@ -31,15 +28,8 @@ Namespace DevExpress.XtraLayout
         Bottom = 4
     End Enum
 
-    Public Enum TextAlignModeItem
-        UseParentOptions = 0
-        AutoSize = 1
-        CustomSize = 2
-    End Enum
-
     Public Class OptionsItemText
         Public Property TextToControlDistance As Integer = 5
-        Public Property TextAlignMode As Integer
     End Class
 
     ''' <summary>An item of a layout: its place (Location, Size) inside its group.</summary>
@@ -61,16 +51,12 @@ Namespace DevExpress.XtraLayout
         Public Property Location As Point
         Public Property Size As Size
         Public Property MinSize As Size
-        Public Property MaxSize As Size
         Public Property SizeConstraintsType As SizeConstraintsType
         Public Property AllowHotTrack As Boolean
         Public Property Padding As Padding
-        Public Property Spacing As Padding
         Public Property Tag As Object
-        Public Property CustomizationFormText As String
         Public Property Parent As LayoutControlGroup
         Public ReadOnly Property AppearanceItemCaption As New AppearanceObject()
-        Public ReadOnly Property OptionsToolTip As New BaseLayoutItemOptionsToolTip()
         Public Property Visibility As Utils.LayoutVisibility
             Get
                 Return _visibility
@@ -112,11 +98,6 @@ Namespace DevExpress.XtraLayout
         ''' <summary>Places what this item shows; r is its rectangle in the layout control.</summary>
         Friend Overridable Sub Arrange(r As Rectangle, shown As Boolean)
         End Sub
-    End Class
-
-    Public Class BaseLayoutItemOptionsToolTip
-        Public Property ToolTip As String
-        Public Property ToolTipTitle As String
     End Class
 
     ''' <summary>An item holding one control, with its caption label at the left (or top).</summary>
@@ -163,18 +144,6 @@ Namespace DevExpress.XtraLayout
         Inherits BaseLayoutItem
     End Class
 
-    Public Class SimpleSeparator
-        Inherits BaseLayoutItem
-    End Class
-
-    Public Class SplitterItem
-        Inherits BaseLayoutItem
-    End Class
-
-    Public Class SimpleLabelItem
-        Inherits LayoutControlItem
-    End Class
-
     Public Class LayoutItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of BaseLayoutItem)
         Friend Group As LayoutControlGroup
@@ -204,11 +173,9 @@ Namespace DevExpress.XtraLayout
         End Property
         Public Property GroupBordersVisible As Boolean = True
         Public Property EnableIndentsWithoutBorders As DefaultBoolean
-        Public Property ExpandButtonVisible As Boolean
         Public Property Expanded As Boolean = True
         Public ReadOnly Property AppearanceGroup As New AppearanceObject()
         Public ReadOnly Property OptionsItemText As New OptionsItemText()
-        Public Property DefaultLayoutType As Integer
         Public Function AddItem() As LayoutControlItem
             Dim i As New LayoutControlItem()
             _items.Add(i)
@@ -218,11 +185,6 @@ Namespace DevExpress.XtraLayout
             Dim i As New LayoutControlItem With {.Text = text, .Control = control}
             _items.Add(i)
             Return i
-        End Function
-        Public Function AddGroup() As LayoutControlGroup
-            Dim g As New LayoutControlGroup()
-            _items.Add(g)
-            Return g
         End Function
         Friend Overrides Sub Arrange(r As Rectangle, shown As Boolean)
             Dim inner = r
@@ -234,10 +196,6 @@ Namespace DevExpress.XtraLayout
                 i.Arrange(ir, shown AndAlso i.Visible)
             Next
         End Sub
-    End Class
-
-    Public Class TabbedControlGroup
-        Inherits LayoutControlGroup
     End Class
 
     ''' <summary>A panel that places its controls as the items of its Root group say.</summary>
@@ -270,9 +228,7 @@ Namespace DevExpress.XtraLayout
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property OptionsCustomizationForm As New OptionsCustomizationForm()
         Public ReadOnly Property OptionsView As New LayoutOptionsView()
-        Public ReadOnly Property OptionsFocus As New LayoutOptionsFocus()
         Public Property AllowCustomization As Boolean
-        Public Property HiddenItems As New LayoutItemCollection()
         Public Property MenuManager As Object
         Public Property StyleController As Object
 
@@ -289,9 +245,6 @@ Namespace DevExpress.XtraLayout
         Public Sub EndUpdate()
             ResumeLayout(True)
         End Sub
-        Public Function GetItemByControl(c As Control) As LayoutControlItem
-            Return FindItem(_root, c)
-        End Function
         Private Function FindItem(g As LayoutControlGroup, c As Control) As LayoutControlItem
             For Each i In g.Items
                 Dim li = TryCast(i, LayoutControlItem)
@@ -308,14 +261,9 @@ Namespace DevExpress.XtraLayout
 
     Public Class OptionsCustomizationForm
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle?
-        Public Property ShowPropertyGrid As Boolean
     End Class
     Public Class LayoutOptionsView
-        Public Property UseDefaultDragAndDropRendering As Boolean
         Public Property AlwaysScrollActiveControlIntoView As Boolean
-    End Class
-    Public Class LayoutOptionsFocus
-        Public Property EnableAutoTabOrder As Boolean
     End Class
 
 End Namespace

@@ -30,7 +30,6 @@ Namespace DevExpress.XtraPrinting
         Inherits ExportOptionsBase
         Public Property Separator As String = vbTab
         Public Property Encoding As Text.Encoding = Text.Encoding.UTF8
-        Public Property QuoteStringsWithSeparators As Boolean
         Public Sub New()
             TextExportMode = TextExportMode.Text
         End Sub
@@ -43,12 +42,6 @@ Namespace DevExpress.XtraPrinting
     Public Class XlsxExportOptions
         Inherits ExportOptionsBase
         Public Property ExportMode As XlsxExportMode
-        Public Property SheetName As String = "Sheet"
-        Public Property ShowGridLines As Boolean = True
-    End Class
-
-    Public Class XlsExportOptions
-        Inherits ExportOptionsBase
         Public Property SheetName As String = "Sheet"
     End Class
 
@@ -77,10 +70,6 @@ Namespace DevExpress.XtraPrinting
             If content IsNot Nothing Then Me.Content.AddRange(content)
             Me.Font = font : Me.LineAlignment = lineAlignment
         End Sub
-    End Class
-
-    Public Class PageFooterArea
-        Inherits PageHeaderArea
     End Class
 
     Public Class PageHeaderFooter
@@ -153,9 +142,6 @@ Namespace DevExpress.XtraPrinting
         Public Sub ShowPreview()
             Dim c As Object = Target()
             c.ShowPrintPreview()
-        End Sub
-        Public Sub ShowPreviewDialog()
-            ShowPreview()
         End Sub
     End Class
 

@@ -43,7 +43,6 @@ Namespace DevExpress.XtraSplashScreen
 
         Public Property ClosingDelay As Integer
         Public Property SplashFormStartPosition As SplashFormStartPosition
-        Public Property SplashFormLocation As Point
         Public Property ActiveGlowColor As Color
 
         ''' <summary>True while a wait/splash form is open.</summary>
@@ -106,19 +105,6 @@ Namespace DevExpress.XtraSplashScreen
         Public Sub ShowWaitForm()
             ShowForm(_owner, If(_formType, GetType(XtraWaitForm.WaitForm)), True, True, False)
         End Sub
-        Public Sub CloseWaitForm()
-            CloseForm(False)
-        End Sub
-        Public Sub SetWaitFormCaption(caption As String)
-            TryCast(_current, XtraWaitForm.WaitForm)?.SetCaption(caption)
-        End Sub
-        Public Sub SetWaitFormDescription(description As String)
-            TryCast(_current, XtraWaitForm.WaitForm)?.SetDescription(description)
-        End Sub
-        Public Sub SendCommand(cmd As [Enum], arg As Object)
-            TryCast(_current, XtraWaitForm.WaitForm)?.ProcessCommand(cmd, arg)
-            TryCast(_current, SplashScreen)?.ProcessCommand(cmd, arg)
-        End Sub
     End Class
 
 End Namespace
@@ -171,12 +157,7 @@ Namespace DevExpress.XtraWaitForm
         End Property
         Public ReadOnly Property Appearance As New Utils.AppearanceObject()
         Public ReadOnly Property AppearanceCaption As New Utils.AppearanceObject()
-        Public ReadOnly Property AppearanceDescription As New Utils.AppearanceObject()
         Public Property ShowCaption As Boolean = True
-        Public Property ShowDescription As Boolean = True
-        Public Property AnimationToTextDistance As Integer
-        Public Property ImageHorzOffset As Integer
-        Public Property BarAnimationElementThickness As Integer
     End Class
 
 End Namespace

@@ -7,8 +7,6 @@ Namespace DevExpress.XtraTab
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject()
         Public ReadOnly Property HeaderActive As New AppearanceObject()
-        Public ReadOnly Property HeaderHotTracked As New AppearanceObject()
-        Public ReadOnly Property HeaderDisabled As New AppearanceObject()
         Public ReadOnly Property PageClient As New AppearanceObject()
     End Class
 
@@ -28,33 +26,9 @@ Namespace DevExpress.XtraTab
                 Return _appearance
             End Get
         End Property
-        Public Property PageVisible As Boolean
-            Get
-                Return Parent IsNot Nothing
-            End Get
-            Set(value As Boolean)
-                Dim tc = TryCast(_owner, TabControl)
-                If tc Is Nothing Then Return
-                If value AndAlso Not tc.TabPages.Contains(Me) Then tc.TabPages.Add(Me)
-                If Not value AndAlso tc.TabPages.Contains(Me) Then tc.TabPages.Remove(Me)
-            End Set
-        End Property
-        Public Property PageEnabled As Boolean
-            Get
-                Return Enabled
-            End Get
-            Set(value As Boolean)
-                Enabled = value
-            End Set
-        End Property
         Public Property ShowCloseButton As DefaultBoolean
         Public Property ImageOptions As New ImageOptions()
         Public Property Tooltip As String
-        Private _owner As Control
-        Protected Overrides Sub OnParentChanged(e As EventArgs)
-            MyBase.OnParentChanged(e)
-            If Parent IsNot Nothing Then _owner = Parent
-        End Sub
     End Class
 
     Public Class TabPageChangedEventArgs
@@ -97,11 +71,6 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property Transition As New TabTransition()
         Public Property BorderStyle As XtraEditors.Controls.BorderStyles
-        Public Property BorderStylePage As XtraEditors.Controls.BorderStyles
-        Public Property HeaderLocation As Integer
-        Public Property HeaderOrientation As Integer
-        Public Property ClosePageButtonShowMode As Integer
-        Public Property MultiLine2 As DefaultBoolean
         Private _showHeader As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowTabHeader As DefaultBoolean
             Get
@@ -132,14 +101,6 @@ Namespace DevExpress.XtraTab
                 SelectedTab = value
             End Set
         End Property
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
-            End Set
-        End Property
         Protected Overrides Sub OnSelecting(e As TabControlCancelEventArgs)
             MyBase.OnSelecting(e)
             Dim c As New TabPageChangingEventArgs(_prev, TryCast(e.TabPage, XtraTabPage))
@@ -161,9 +122,4 @@ Namespace DevExpress.XtraTab
 End Namespace
 
 Namespace DevExpress.XtraTab.ViewInfo
-    Public Class ClosePageButtonEventArgs
-        Inherits EventArgs
-        Public Property Page As Object
-        Public Property PrevPage As Object
-    End Class
 End Namespace

@@ -25,7 +25,6 @@ Namespace DevExpress.XtraWizard
         Public Property AllowNext As Boolean = True
         Public Property AllowFinish As Boolean = True
         Public Property AllowCancel As Boolean = True
-        Public Property Visible2 As Boolean = True
         Friend Function Validate(d As Direction) As Boolean
             Dim e As New WizardPageValidatingEventArgs(d)
             RaiseEvent PageValidating(Me, e)
@@ -42,24 +41,11 @@ Namespace DevExpress.XtraWizard
         Public Property DescriptionText As String = ""
     End Class
 
-    Public Class WelcomeWizardPage
-        Inherits BaseWizardPage
-        Public Property IntroductionText As String = ""
-        Public Property ProceedText As String = ""
-    End Class
-
-    Public Class CompletionWizardPage
-        Inherits BaseWizardPage
-        Public Property FinishText As String = ""
-        Public Property ProceedText As String = ""
-    End Class
-
     Public Class WizardPageValidatingEventArgs
         Inherits EventArgs
         Public ReadOnly Property Direction As Direction
         Public Property Valid As Boolean = True
         Public Property ErrorText As String
-        Public Property ErrorIconType As ToolTipIconType
         Public Sub New(d As Direction)
             Direction = d
         End Sub
@@ -262,14 +248,6 @@ Namespace DevExpress.XtraWizard
                 _cancelBtn.Text = value
             End Set
         End Property
-        Public Property HelpText As String
-            Get
-                Return _helpBtn.Text
-            End Get
-            Set(value As String)
-                _helpBtn.Text = value
-            End Set
-        End Property
         Public Property HelpVisible As Boolean
         Public Property ShowBackButton As Boolean
             Get
@@ -280,7 +258,6 @@ Namespace DevExpress.XtraWizard
             End Set
         End Property
         Public Property Image As Image
-        Public Property TitleImage As Image
 
         Public Property SelectedPage As BaseWizardPage
             Get
@@ -288,14 +265,6 @@ Namespace DevExpress.XtraWizard
             End Get
             Set(value As BaseWizardPage)
                 SelectPage(value, If(_pages.IndexOf(value) < _pages.IndexOf(_selected), Direction.Backward, Direction.Forward))
-            End Set
-        End Property
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return _pages.IndexOf(_selected)
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < _pages.Count Then SelectedPage = _pages(value)
             End Set
         End Property
 
