@@ -157,7 +157,6 @@ Namespace DevExpress.Utils
     Public Class AppearanceObject
         Public Event Changed As EventHandler
         Private _font As Font, _fore As Color, _back As Color, _back2 As Color, _border As Color, _image As Image
-        Private ReadOnly _options As New AppearanceOptions()
         Private ReadOnly _text As New TextOptions()
 
         Public Sub New()
@@ -215,11 +214,7 @@ Namespace DevExpress.Utils
         End Property
         Public Property GradientMode As LinearGradientMode
         Public Property FontStyleDelta As FontStyle
-        Public ReadOnly Property Options As AppearanceOptions
-            Get
-                Return _options
-            End Get
-        End Property
+        Public ReadOnly Property Options As New AppearanceOptions()
         Public ReadOnly Property TextOptions As TextOptions
             Get
                 Return _text
@@ -234,8 +229,8 @@ Namespace DevExpress.Utils
             If source Is Nothing Then Return
             _font = source._font : _fore = source._fore : _back = source._back : _back2 = source._back2
             _border = source._border : _image = source._image
-            _options.UseFont = source._options.UseFont : _options.UseForeColor = source._options.UseForeColor
-            _options.UseBackColor = source._options.UseBackColor : _options.UseTextOptions = source._options.UseTextOptions
+            Options.UseFont = source.Options.UseFont : Options.UseForeColor = source.Options.UseForeColor
+            Options.UseBackColor = source.Options.UseBackColor : Options.UseTextOptions = source.Options.UseTextOptions
             _text.HAlignment = source._text.HAlignment : _text.VAlignment = source._text.VAlignment : _text.WordWrap = source._text.WordWrap
             OnChanged()
         End Sub
@@ -416,12 +411,10 @@ Namespace DevExpress.Utils
                 _svg = value : RaiseEvent Changed(Me, EventArgs.Empty)
             End Set
         End Property
-        Public Property SvgImageSize As Size
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
         Public Property ImageIndex As Integer = -1
         Public Property Images As Object
         Public Property ImageToTextAlignment As Object
-        Public Property ImageToTextIndent As Integer
         Public Property Location As Object
         Public Property AllowGlyphSkinning As DefaultBoolean
     End Class
@@ -456,12 +449,6 @@ Namespace DevExpress.Utils
                 _list.ImageStream = value
             End Set
         End Property
-        Public Sub AddImage(img As Image)
-            _list.Images.Add(img)
-        End Sub
-        Public Sub AddImage(img As Image, key As String)
-            _list.Images.Add(key, img)
-        End Sub
         Public Function GetImage(index As Integer) As Image
             Return If(index >= 0 AndAlso index < _list.Images.Count, _list.Images(index), Nothing)
         End Function

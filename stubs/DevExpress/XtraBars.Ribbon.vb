@@ -205,11 +205,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private Sub Rebuild()
             If _init > 0 Then Return
-            For Each old In _strip.Items.Cast(Of ToolStripItem)().ToArray()
-                old.Dispose()
-            Next
-            _strip.Items.Clear()
-            BarManager.AddLinks(_strip.Items, _qat, False)
+            BarManager.Refill(_strip.Items, _qat, False)
             _strip.Visible = _qat.Count > 0
             Dim shownPages = Pages.Where(Function(p) p.Visible).ToList()
             If shownPages.Count > 0 Then
@@ -261,11 +257,7 @@ Namespace DevExpress.XtraBars.Ribbon
             End Get
         End Property
         Private Sub Rebuild()
-            For Each old In Items.Cast(Of ToolStripItem)().ToArray()
-                old.Dispose()
-            Next
-            Items.Clear()
-            BarManager.AddLinks(Items, _links, False)
+            BarManager.Refill(Items, _links, False)
         End Sub
     End Class
 
@@ -334,11 +326,7 @@ Namespace DevExpress.XtraBars.FluentDesignSystem
         End Sub
         Private Sub Rebuild()
             If _init > 0 Then Return
-            For Each old In _strip.Items.Cast(Of ToolStripItem)().ToArray()
-                old.Dispose()
-            Next
-            _strip.Items.Clear()
-            BarManager.AddLinks(_strip.Items, _links, False)
+            BarManager.Refill(_strip.Items, _links, False)
         End Sub
     End Class
 
@@ -390,7 +378,6 @@ Namespace DevExpress.XtraBars.Navigation
     Public Class AccordionElementStateAppearances
         Public ReadOnly Property Normal As New AppearanceObject()
         Public ReadOnly Property Hovered As New AppearanceObject()
-        Public ReadOnly Property Pressed As New AppearanceObject()
         Public ReadOnly Property Disabled As New AppearanceObject()
         Public ReadOnly Property [Default] As New AppearanceObject()
     End Class
@@ -410,7 +397,6 @@ Namespace DevExpress.XtraBars.Navigation
 
     Public Class OptionsHamburgerMenu
         Public Property HighlightRootElements As DefaultBoolean
-        Public Property DisplayMode As Integer
     End Class
 
     Public Class AccordionControlElementCollection

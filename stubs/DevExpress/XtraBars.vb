@@ -78,7 +78,6 @@ Namespace DevExpress.XtraBars
     Public Class BarItemAppearance
         Public ReadOnly Property Normal As New AppearanceObject()
         Public ReadOnly Property Hovered As New AppearanceObject()
-        Public ReadOnly Property Pressed As New AppearanceObject()
         Public ReadOnly Property Disabled As New AppearanceObject()
     End Class
 
@@ -486,14 +485,6 @@ Namespace DevExpress.XtraBars
         Public Function AddItem(item As BarItem) As BarItemLink
             Return _links.Add(item)
         End Function
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                _links.Add(i)
-            Next
-        End Sub
-        Public Sub ClearLinks()
-            _links.Clear()
-        End Sub
 
         Protected Overrides Function CreateViewCore(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim v As ToolStripDropDownItem = If(inMenu, New ToolStripMenuItem(), CType(New ToolStripDropDownButton(), ToolStripDropDownItem))
@@ -507,11 +498,7 @@ Namespace DevExpress.XtraBars
         End Function
 
         Private Sub FillDropDown(v As ToolStripDropDownItem)
-            For Each old In v.DropDownItems.Cast(Of ToolStripItem)().ToArray()
-                old.Dispose()
-            Next
-            v.DropDownItems.Clear()
-            BarManager.AddLinks(v.DropDownItems, _links, True)
+            BarManager.Refill(v.DropDownItems, _links, True)
             If PopupMinWidth > 0 Then v.DropDown.MinimumSize = New Size(PopupMinWidth, 0)
             Dim normal = MenuAppearance.AppearanceMenu.Normal
             If Not normal.BackColor.IsEmpty Then v.DropDown.BackColor = normal.BackColor
@@ -573,11 +560,6 @@ Namespace DevExpress.XtraBars
         Public Function AddItem(item As BarItem) As BarItemLink
             Return _links.Add(item)
         End Function
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                _links.Add(i)
-            Next
-        End Sub
     End Class
 
     Public Class BarCollection
@@ -654,9 +636,6 @@ Namespace DevExpress.XtraBars
         Public Property MainMenu As Bar
         Public Property StatusBar As Bar
         Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property AllowCustomization As Boolean
-        Public Property AllowQuickCustomization As Boolean
         Public Property ToolTipController As ToolTipController
         Public Property Form As Control
             Get
@@ -716,11 +695,16 @@ Namespace DevExpress.XtraBars
                 host.Controls.Add(b.Strip)
             End If
             b.Strip.Visible = b.Visible
-            For Each old In b.Strip.Items.Cast(Of ToolStripItem)().ToArray()
+            BarManager.Refill(b.Strip.Items, b.ItemLinks, b Is MainMenu)
+        End Sub
+
+        ''' <summary>Puts a fresh ToolStripItem per link in place of what the strip held.</summary>
+        Friend Shared Sub Refill(target As ToolStripItemCollection, links As BarItemLinkCollection, inMenu As Boolean)
+            For Each old In target.Cast(Of ToolStripItem)().ToArray()
                 old.Dispose()
             Next
-            b.Strip.Items.Clear()
-            AddLinks(b.Strip.Items, b.ItemLinks, b Is MainMenu)
+            target.Clear()
+            AddLinks(target, links, inMenu)
         End Sub
 
         ''' <summary>Adds a ToolStripItem per link (with separators for BeginGroup).</summary>
@@ -779,14 +763,6 @@ Namespace DevExpress.XtraBars
         Public Function AddItem(item As BarItem) As BarItemLink
             Return _links.Add(item)
         End Function
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                _links.Add(i)
-            Next
-        End Sub
-        Public Sub ClearLinks()
-            _links.Clear()
-        End Sub
 
         ''' <summary>A ContextMenuStrip showing the links as they are now.</summary>
         Friend Function BuildMenu() As ContextMenuStrip
@@ -795,11 +771,7 @@ Namespace DevExpress.XtraBars
                                       Dim c As New CancelEventArgs()
                                       RaiseEvent BeforePopup(Me, c)
                                       If c.Cancel Then e.Cancel = True : Return
-                                      For Each old In m.Items.Cast(Of ToolStripItem)().ToArray()
-                                          old.Dispose()
-                                      Next
-                                      m.Items.Clear()
-                                      BarManager.AddLinks(m.Items, _links, True)
+                                      BarManager.Refill(m.Items, _links, True)
                                       RaiseEvent Popup(Me, EventArgs.Empty)
                                   End Sub
             AddHandler m.Closed, Sub() RaiseEvent CloseUp(Me, EventArgs.Empty)

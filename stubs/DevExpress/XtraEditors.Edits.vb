@@ -787,9 +787,6 @@ Namespace DevExpress.XtraEditors
             Next
             Return String.Join(Sep(), vals)
         End Function
-        Public Sub CheckAll()
-            EditValue = String.Join(Sep(), Properties.EffectiveItems().Select(Function(i) Convert.ToString(i.Value)))
-        End Sub
         Public Sub SetEditValue(value As Object)
             EditValue = value
         End Sub

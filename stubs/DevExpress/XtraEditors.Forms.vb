@@ -162,7 +162,6 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Property Image As Image
         Public Property SvgImage As Svg.SvgImage
-        Public Property SvgImageSize As Size
         Public Property LargeImage As Image
     End Class
 
@@ -189,7 +188,6 @@ Namespace DevExpress.XtraEditors
         End Property
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public Property FormBorderEffect As FormBorderEffect
-        Public Property ActiveGlowColor As Color
 
     End Class
 
@@ -333,7 +331,6 @@ Namespace DevExpress.XtraEditors
         Inherits ImageOptions
         Public Shadows Property Location As ImageLocation
         Public Shadows Property ImageToTextAlignment As ImageAlignToText
-        Public Property ImageToTextIndent As Integer
     End Class
 
     ''' <summary>A push button (System.Windows.Forms.Button) with the appearances and image options the designer writes.</summary>
@@ -482,7 +479,6 @@ Namespace DevExpress.XtraEditors
         Public Property LineVisible As Boolean
         Public Property LineStyle As Drawing2D.DashStyle
         Public Property LineLocation As LineLocation
-        Public Property LineOrientation As LabelLineOrientation
         Public Property ToolTip As String = ""
         Public Property ToolTipTitle As String = ""
         Public Property ToolTipIconType As ToolTipIconType
@@ -750,11 +746,6 @@ Namespace DevExpress.XtraEditors
                 Return Items.Count
             End Get
         End Property
-        Public Sub CheckAll()
-            For i = 0 To Items.Count - 1
-                SetItemChecked(i, True)
-            Next
-        End Sub
     End Class
 
     ''' <summary>Shows an HTML template's text (tags are not rendered).</summary>

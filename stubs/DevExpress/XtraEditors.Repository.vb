@@ -371,7 +371,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property Sorted As Boolean
         Public Property HighlightedItemStyle As HighlightStyle
-        Public Property DropDownItemHeight As Integer
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
         Friend Sub RaiseSelectedIndexChanged(sender As Object)
             RaiseEvent SelectedIndexChanged(sender, EventArgs.Empty)
@@ -415,7 +414,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Return CType(MyBase.Items, ImageComboBoxItemCollection)
             End Get
         End Property
-        Public Property LargeImages As Object
         Public Property GlyphAlignment As HorzAlignment
         Public Overrides Function GetDisplayText(editValue As Object) As String
             Dim i = Items.GetItem(editValue)
@@ -556,10 +554,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
 
 
-        Public Function GetKeyValueByDisplayValue(displayValue As Object) As Object
-            Dim r = GetDataSourceRowByDisplayValue(displayValue)
-            Return If(r Is Nothing, Nothing, ListSource.GetValue(r, KeyMember))
-        End Function
 
 
 
@@ -605,7 +599,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property AutoSearchColumnIndex As Integer
         Public Property BestFitMode As BestFitMode
-        Public Property DropDownItemHeight As Integer
         Public ReadOnly Property AppearanceDropDownHeader As New AppearanceObject()
         Public Sub PopulateColumns()
             Columns.Clear()
@@ -668,7 +661,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Public Property PopupBorderStyle As PopupBorderStyles
         Public Property SuppressMouseEventOnOuterMouseClick As Boolean
-        Public Property DisplayMode As Integer
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New TimeEdit()
             e.Properties.Assign(Me)

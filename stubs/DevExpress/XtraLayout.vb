@@ -162,15 +162,10 @@ Namespace DevExpress.XtraLayout
     ''' <summary>A group of items; with borders it shows its caption above them.</summary>
     Public Class LayoutControlGroup
         Inherits BaseLayoutItem
-        Private ReadOnly _items As New LayoutItemCollection()
         Public Sub New()
-            _items.Group = Me
+            Items.Group = Me
         End Sub
-        Public ReadOnly Property Items As LayoutItemCollection
-            Get
-                Return _items
-            End Get
-        End Property
+        Public ReadOnly Property Items As New LayoutItemCollection()
         Public Property GroupBordersVisible As Boolean = True
         Public Property EnableIndentsWithoutBorders As DefaultBoolean
         Public Property Expanded As Boolean = True
@@ -178,12 +173,12 @@ Namespace DevExpress.XtraLayout
         Public ReadOnly Property OptionsItemText As New OptionsItemText()
         Public Function AddItem() As LayoutControlItem
             Dim i As New LayoutControlItem()
-            _items.Add(i)
+            Items.Add(i)
             Return i
         End Function
         Public Function AddItem(text As String, control As Control) As LayoutControlItem
             Dim i As New LayoutControlItem With {.Text = text, .Control = control}
-            _items.Add(i)
+            Items.Add(i)
             Return i
         End Function
         Friend Overrides Sub Arrange(r As Rectangle, shown As Boolean)
@@ -191,7 +186,7 @@ Namespace DevExpress.XtraLayout
             Dim captionH = If(GroupBordersVisible AndAlso TextVisible AndAlso Parent IsNot Nothing, AppearanceGroup.Font.Height + 8, 0)
             inner = New Rectangle(r.X, r.Y + captionH, r.Width, r.Height - captionH)
             Dim sx = If(Size.Width > 0, inner.Width / CDbl(Size.Width), 1.0)
-            For Each i In _items
+            For Each i In Items
                 Dim ir As New Rectangle(inner.X + CInt(i.Location.X * sx), inner.Y + i.Location.Y, CInt(i.Size.Width * sx), i.Size.Height)
                 i.Arrange(ir, shown AndAlso i.Visible)
             Next
@@ -228,7 +223,6 @@ Namespace DevExpress.XtraLayout
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property OptionsCustomizationForm As New OptionsCustomizationForm()
         Public ReadOnly Property OptionsView As New LayoutOptionsView()
-        Public Property AllowCustomization As Boolean
         Public Property MenuManager As Object
         Public Property StyleController As Object
 
@@ -263,7 +257,6 @@ Namespace DevExpress.XtraLayout
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle?
     End Class
     Public Class LayoutOptionsView
-        Public Property AlwaysScrollActiveControlIntoView As Boolean
     End Class
 
 End Namespace

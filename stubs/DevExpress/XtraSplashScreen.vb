@@ -12,8 +12,6 @@ Namespace DevExpress.XtraSplashScreen
             StartPosition = FormStartPosition.CenterScreen
             ShowInTaskbar = False
         End Sub
-        Public Overridable Sub ProcessCommand(cmd As [Enum], arg As Object)
-        End Sub
     End Class
 
     Public Enum SplashFormStartPosition
@@ -43,7 +41,6 @@ Namespace DevExpress.XtraSplashScreen
 
         Public Property ClosingDelay As Integer
         Public Property SplashFormStartPosition As SplashFormStartPosition
-        Public Property ActiveGlowColor As Color
 
         ''' <summary>True while a wait/splash form is open.</summary>
         Public Shared ReadOnly Property IsSplashFormVisible As Boolean
@@ -123,8 +120,6 @@ Namespace DevExpress.XtraWaitForm
             Text = caption
         End Sub
         Public Overridable Sub SetDescription(description As String)
-        End Sub
-        Public Overridable Sub ProcessCommand(cmd As [Enum], arg As Object)
         End Sub
     End Class
 

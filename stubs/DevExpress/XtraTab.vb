@@ -12,20 +12,15 @@ Namespace DevExpress.XtraTab
 
     Public Class XtraTabPage
         Inherits TabPage
-        Private ReadOnly _appearance As New PageAppearance()
         Public Sub New()
-            AddHandler _appearance.PageClient.Changed, Sub() _appearance.PageClient.ApplyTo(Me)
+            AddHandler Appearance.PageClient.Changed, Sub() Appearance.PageClient.ApplyTo(Me)
             UseVisualStyleBackColor = True
         End Sub
         Public Sub New(text As String)
             Me.New()
             Me.Text = text
         End Sub
-        Public ReadOnly Property Appearance As PageAppearance
-            Get
-                Return _appearance
-            End Get
-        End Property
+        Public ReadOnly Property Appearance As New PageAppearance()
         Public Property ShowCloseButton As DefaultBoolean
         Public Property ImageOptions As New ImageOptions()
         Public Property Tooltip As String

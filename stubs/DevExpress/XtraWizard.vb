@@ -165,7 +165,6 @@ Namespace DevExpress.XtraWizard
     ''' <summary>Shows one page at a time with title, description and navigation buttons.</summary>
     Public Class WizardControl
         Inherits Control
-        Private ReadOnly _pages As New WizardPageCollection()
         Private ReadOnly _header As New Panel With {.Dock = DockStyle.Top, .Height = 64, .Padding = New Padding(16, 8, 16, 4)}
         Private ReadOnly _title As New Label With {.Dock = DockStyle.Top, .AutoSize = False, .Height = 28}
         Private ReadOnly _desc As New Label With {.Dock = DockStyle.Fill, .AutoSize = False}
@@ -188,7 +187,7 @@ Namespace DevExpress.XtraWizard
         Public Event CustomizeCommandButtons As CustomizeCommandButtonsEventHandler
 
         Public Sub New()
-            _pages.Owner = Me
+            Pages.Owner = Me
             _header.Controls.Add(_desc)
             _header.Controls.Add(_title)
             _footer.Controls.AddRange({_helpBtn, _prevBtn, _nextBtn, _finishBtn, _cancelBtn})
@@ -207,11 +206,7 @@ Namespace DevExpress.XtraWizard
             Size = New Size(600, 400)
         End Sub
 
-        Public ReadOnly Property Pages As WizardPageCollection
-            Get
-                Return _pages
-            End Get
-        End Property
+        Public ReadOnly Property Pages As New WizardPageCollection()
         Public ReadOnly Property Appearance As New WizardAppearanceCollection()
         Public Property WizardStyle As WizardStyle
         Public Property AllowTransitionAnimation As Boolean
@@ -264,7 +259,7 @@ Namespace DevExpress.XtraWizard
                 Return _selected
             End Get
             Set(value As BaseWizardPage)
-                SelectPage(value, If(_pages.IndexOf(value) < _pages.IndexOf(_selected), Direction.Backward, Direction.Forward))
+                SelectPage(value, If(Pages.IndexOf(value) < Pages.IndexOf(_selected), Direction.Backward, Direction.Forward))
             End Set
         End Property
 
@@ -282,7 +277,7 @@ Namespace DevExpress.XtraWizard
             If chg.Cancel Then Return
             Dim prev = _selected
             _selected = p
-            For Each other In _pages
+            For Each other In Pages
                 other.Visible = other Is p
             Next
             p.RaiseInit()
@@ -296,8 +291,8 @@ Namespace DevExpress.XtraWizard
             Dim p = _selected
             _title.Text = If(p?.Text, Text)
             _desc.Text = If(TryCast(p, WizardPage)?.DescriptionText, "")
-            Dim i = _pages.IndexOf(p)
-            Dim isLast = i = _pages.Count - 1
+            Dim i = Pages.IndexOf(p)
+            Dim isLast = i = Pages.Count - 1
             _prevBtn.Visible = i > 0
             _prevBtn.Enabled = p IsNot Nothing AndAlso p.AllowBack
             _nextBtn.Visible = Not isLast
@@ -340,8 +335,8 @@ Namespace DevExpress.XtraWizard
             Dim e As New WizardCommandButtonClickEventArgs(_selected)
             RaiseEvent NextClick(Me, e)
             If e.Handled OrElse Not _selected.Validate(Direction.Forward) Then Return
-            Dim i = _pages.IndexOf(e.Page)
-            If i >= 0 AndAlso i < _pages.Count - 1 AndAlso _selected Is e.Page Then SelectPage(_pages(i + 1), Direction.Forward)
+            Dim i = Pages.IndexOf(e.Page)
+            If i >= 0 AndAlso i < Pages.Count - 1 AndAlso _selected Is e.Page Then SelectPage(Pages(i + 1), Direction.Forward)
         End Sub
 
         Public Sub GoBack()
@@ -349,8 +344,8 @@ Namespace DevExpress.XtraWizard
             Dim e As New WizardCommandButtonClickEventArgs(_selected)
             RaiseEvent PrevClick(Me, e)
             If e.Handled Then Return
-            Dim i = _pages.IndexOf(e.Page)
-            If i > 0 AndAlso _selected Is e.Page Then SelectPage(_pages(i - 1), Direction.Backward)
+            Dim i = Pages.IndexOf(e.Page)
+            If i > 0 AndAlso _selected Is e.Page Then SelectPage(Pages(i - 1), Direction.Backward)
         End Sub
 
         Private Sub RaiseCloseButton(finish As Boolean)
