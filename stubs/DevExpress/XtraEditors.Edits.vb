@@ -71,6 +71,11 @@ Namespace DevExpress.XtraEditors
             ApplyProperties()
         End Sub
 
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            UpdateDisplay()
+        End Sub
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             If Inner IsNot Nothing AndAlso Inner.CanFocus Then Inner.Focus()

@@ -140,6 +140,18 @@ Namespace DevExpress.Utils
             Return String.Equals(Convert.ToString(a), Convert.ToString(b), StringComparison.Ordinal)
         End Function
 
+        ''' <summary>A key under which values that SameValue holds equal fall together.</summary>
+        Friend Function KeyOf(v As Object) As String
+            If v Is Nothing OrElse TypeOf v Is DBNull Then Return Nothing
+            If IsNumber(v) Then
+                Try
+                    Return "n:" & (Convert.ToDecimal(v) / 1.0000000000000000000000000000D).ToString(Globalization.CultureInfo.InvariantCulture)
+                Catch ex As OverflowException
+                End Try
+            End If
+            Return "s:" & Convert.ToString(v)
+        End Function
+
         Private Function IsNumber(v As Object) As Boolean
             Select Case Type.GetTypeCode(v.GetType())
                 Case TypeCode.Byte, TypeCode.SByte, TypeCode.Int16, TypeCode.UInt16, TypeCode.Int32, TypeCode.UInt32, TypeCode.Int64, TypeCode.UInt64, TypeCode.Decimal, TypeCode.Double, TypeCode.Single

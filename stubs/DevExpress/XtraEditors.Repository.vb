@@ -473,6 +473,7 @@ Namespace DevExpress.XtraEditors.Repository
                 Return _ds
             End Get
             Set(value As Object)
+                _index = Nothing
                 If _ds IsNot value Then
                     UnhookList()
                     _ds = value
@@ -486,7 +487,7 @@ Namespace DevExpress.XtraEditors.Repository
                 Return _display
             End Get
             Set(value As String)
-                _display = If(value, "") : OnPropertiesChanged()
+                _display = If(value, "") : _index = Nothing : OnPropertiesChanged()
             End Set
         End Property
         Public Property ValueMember As String
@@ -494,7 +495,7 @@ Namespace DevExpress.XtraEditors.Repository
                 Return _value
             End Get
             Set(value As String)
-                _value = If(value, "") : OnPropertiesChanged()
+                _value = If(value, "") : _index = Nothing : OnPropertiesChanged()
             End Set
         End Property
         Public Property SearchMode As SearchMode
@@ -511,8 +512,20 @@ Namespace DevExpress.XtraEditors.Repository
             If _hooked IsNot Nothing Then RemoveHandler _hooked.ListChanged, AddressOf OnListChanged
             _hooked = Nothing
         End Sub
+        Private _index As Dictionary(Of String, Integer)
+        Private _refreshPending As Boolean
+
+        ''' <summary>Rows changed: the key index is made again when next needed and the editor shows the
+        ''' change once per UI turn (a Fill adds rows one by one).</summary>
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
-            OnPropertiesChanged()
+            _index = Nothing
+            Dim owner = OwnerEdit
+            If owner Is Nothing OrElse Not owner.IsHandleCreated OrElse _refreshPending Then Return
+            _refreshPending = True
+            owner.BeginInvoke(New Action(Sub()
+                                             _refreshPending = False
+                                             OnPropertiesChanged()
+                                         End Sub))
         End Sub
 
         ''' <summary>The rows of the data source.</summary>
@@ -521,12 +534,20 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
 
         Public Function GetIndexByKeyValue(keyValue As Object) As Integer
-            If keyValue Is Nothing OrElse TypeOf keyValue Is DBNull Then Return -1
-            Dim rows = GetRows()
-            For i = 0 To rows.Count - 1
-                If ListSource.SameValue(ListSource.GetValue(rows(i), KeyMember), keyValue) Then Return i
-            Next
-            Return -1
+            Dim key = ListSource.KeyOf(keyValue)
+            If key Is Nothing Then Return -1
+            If _hooked Is Nothing Then _index = Nothing
+            If _index Is Nothing Then
+                Dim index As New Dictionary(Of String, Integer)
+                Dim rows = GetRows()
+                For i = 0 To rows.Count - 1
+                    Dim k = ListSource.KeyOf(ListSource.GetValue(rows(i), KeyMember))
+                    If k IsNot Nothing AndAlso Not index.ContainsKey(k) Then index(k) = i
+                Next
+                _index = index
+            End If
+            Dim found As Integer
+            Return If(_index.TryGetValue(key, found), found, -1)
         End Function
 
         Friend ReadOnly Property KeyMember As String
