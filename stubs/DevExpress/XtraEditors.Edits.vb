@@ -543,6 +543,12 @@ Namespace DevExpress.XtraEditors
             If (e.KeyCode = Keys.Down AndAlso e.Alt) OrElse e.KeyCode = Keys.F4 Then ShowPopup() : e.Handled = True
         End Sub
 
+        ''' <summary>A click on text that cannot be typed opens the drop-down.</summary>
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            If TextBox.ReadOnly AndAlso Not Properties.ReadOnly AndAlso Not IsPopupOpen Then ShowPopup()
+        End Sub
+
         ''' <summary>The control shown in the drop-down (Nothing: no drop-down).</summary>
         Protected Overridable Function CreatePopupControl() As Control
             Return Nothing
