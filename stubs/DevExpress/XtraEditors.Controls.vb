@@ -183,16 +183,24 @@ Namespace DevExpress.XtraEditors.Controls
             End Get
         End Property
 
+        ''' <summary>1 for an up arrow, -1 for a down arrow, 0 for none (when it has no caption).</summary>
+        Friend Function ArrowDirection() As Integer
+            If _caption <> "" Then Return 0
+            Select Case Kind
+                Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down, ButtonPredefines.SpinDown : Return -1
+                Case ButtonPredefines.Up, ButtonPredefines.SpinUp : Return 1
+                Case Else : Return 0
+            End Select
+        End Function
+
         ''' <summary>What the button shows when it has no image.</summary>
         Friend Function GlyphText() As String
             If _caption <> "" Then Return _caption
             Select Case Kind
-                Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down : Return "▼"
-                Case ButtonPredefines.Up : Return "▲"
                 Case ButtonPredefines.Close, ButtonPredefines.Delete, ButtonPredefines.Clear : Return "✕"
                 Case ButtonPredefines.OK : Return "✓"
-                Case ButtonPredefines.Plus, ButtonPredefines.SpinUp : Return "+"
-                Case ButtonPredefines.Minus, ButtonPredefines.SpinDown : Return "-"
+                Case ButtonPredefines.Plus : Return "+"
+                Case ButtonPredefines.Minus : Return "-"
                 Case ButtonPredefines.Search : Return "🔍"
                 Case ButtonPredefines.Left, ButtonPredefines.SpinLeft : Return "<"
                 Case ButtonPredefines.Right, ButtonPredefines.SpinRight : Return ">"

@@ -457,8 +457,9 @@ Namespace DevExpress.XtraEditors
             If _buttonPanel Is Nothing Then Return
             RebuildButtons()
             If Inner IsNot Nothing Then
-                Inner.Visible = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
-                _buttonPanel.Dock = If(Inner.Visible, DockStyle.Right, DockStyle.Fill)
+                Dim showText = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
+                Inner.Visible = showText
+                _buttonPanel.Dock = If(showText, DockStyle.Right, DockStyle.Fill)
             End If
         End Sub
 
@@ -480,16 +481,30 @@ Namespace DevExpress.XtraEditors
             _shown = wanted
             _buttonPanel.Controls.Clear()
             For Each eb In wanted
-                Dim b As New Button With {.Margin = Padding.Empty, .Tag = eb, .Enabled = eb.Enabled, .TabStop = False, .FlatStyle = FlatStyle.Flat}
-                b.FlatAppearance.BorderSize = 0
+                Dim b As New Button With {.Margin = Padding.Empty, .Tag = eb, .Enabled = eb.Enabled, .TabStop = False}
                 Dim img = eb.ImageOptions?.Image
-                If img IsNot Nothing Then b.Image = img Else b.Text = eb.GlyphText()
+                Dim arrow = eb.ArrowDirection()
+                If img IsNot Nothing Then
+                    b.Image = img
+                ElseIf arrow <> 0 Then
+                    AddHandler b.Paint, Sub(s, pe) DrawArrow(pe.Graphics, b.ClientRectangle, arrow, b.Enabled)
+                Else
+                    b.Text = eb.GlyphText()
+                End If
                 b.Width = If(eb.Width > 0, eb.Width, If(eb.Caption <> "", TextRenderer.MeasureText(eb.Caption, Font).Width + 10, 20))
                 b.Height = Math.Max(16, Height - 2)
                 Dim captured = eb
                 AddHandler b.Click, Sub() PerformClick(captured)
                 _buttonPanel.Controls.Add(b)
             Next
+        End Sub
+
+        ''' <summary>A small filled triangle: up (1) or down (-1).</summary>
+        Private Shared Sub DrawArrow(g As Graphics, r As Rectangle, direction As Integer, enabled As Boolean)
+            Dim cx = r.Left + r.Width \ 2, cy = r.Top + r.Height \ 2
+            Dim pts = If(direction > 0, {New Point(cx - 4, cy + 2), New Point(cx + 4, cy + 2), New Point(cx, cy - 2)},
+                                        {New Point(cx - 4, cy - 2), New Point(cx + 4, cy - 2), New Point(cx, cy + 2)})
+            g.FillPolygon(If(enabled, SystemBrushes.ControlText, SystemBrushes.GrayText), pts)
         End Sub
 
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
@@ -530,6 +545,13 @@ Namespace DevExpress.XtraEditors
                 Return CType(MyBase.Properties, RepositoryItemPopupBase)
             End Get
         End Property
+
+        Private ReadOnly _defaultButtons As New List(Of EditorButton) From {New EditorButton(ButtonPredefines.Combo)}
+        ''' <summary>With no buttons given, the editor shows its drop-down button.</summary>
+        Protected Overrides Function ShownButtons() As IEnumerable(Of EditorButton)
+            If Properties.Buttons.Count = 0 AndAlso _defaultButtons IsNot Nothing Then Return _defaultButtons
+            Return Properties.Buttons
+        End Function
 
         Protected Overrides Sub OnButtonClick(button As EditorButton)
             If button.Kind = ButtonPredefines.Combo OrElse button.Kind = ButtonPredefines.DropDown Then
@@ -1063,7 +1085,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A number editor with up/down buttons, Up/Down keys and the mouse wheel; EditValue is a Decimal.</summary>
     Public Class SpinEdit
         Inherits ButtonEdit
-        Private ReadOnly _spin As New List(Of EditorButton) From {New EditorButton(ButtonPredefines.SpinUp) With {.Caption = "▲"}, New EditorButton(ButtonPredefines.SpinDown) With {.Caption = "▼"}}
+        Private ReadOnly _spin As New List(Of EditorButton) From {New EditorButton(ButtonPredefines.SpinUp), New EditorButton(ButtonPredefines.SpinDown)}
         Public Sub New()
             EditValue = 0D
         End Sub

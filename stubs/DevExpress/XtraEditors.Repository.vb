@@ -328,9 +328,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PopupBorderStyle As PopupBorderStyles
         Public Property CloseUpKey As KeyShortcut = KeyShortcut.Empty
         Public ReadOnly Property AppearanceDropDown As New AppearanceObject()
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-        End Sub
         Friend Function RaiseQueryPopUp(sender As Object) As Boolean
             Dim e As New CancelEventArgs()
             RaiseEvent QueryPopUp(sender, e)
