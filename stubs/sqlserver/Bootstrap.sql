@@ -2,6 +2,11 @@
 -- T-SQL functions, operators and the catalog views that the suite's SQL uses, written in PostgreSQL.
 CREATE EXTENSION IF NOT EXISTS citext;
 
+-- tinyint columns: a domain over smallint, so result columns read from them go to the client as tinyint
+DO $$ BEGIN
+  IF to_regtype('public.tinyint') IS NULL THEN CREATE DOMAIN public.tinyint AS smallint; END IF;
+END $$;
+
 -- bit columns are boolean: integers go into them, and compare with them, as in T-SQL
 UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND casttarget = 'boolean'::regtype AND castcontext = 'e';
 CREATE OR REPLACE FUNCTION standin_bool_eq_int(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1 = ($2 <> 0)';
@@ -268,13 +273,13 @@ DROP SCHEMA IF EXISTS standin_is CASCADE;
 CREATE SCHEMA sys;
 CREATE SCHEMA standin_is;
 CREATE OR REPLACE FUNCTION sys.standin_type_id(t oid) RETURNS integer LANGUAGE sql IMMUTABLE AS $f$
-  SELECT CASE t WHEN 'integer'::regtype THEN 56 WHEN 'bigint'::regtype THEN 127 WHEN 'smallint'::regtype THEN 52 WHEN 'boolean'::regtype THEN 104
+  SELECT CASE t WHEN 'integer'::regtype THEN 56 WHEN 'bigint'::regtype THEN 127 WHEN 'smallint'::regtype THEN 52 WHEN 'public.tinyint'::regtype THEN 48 WHEN 'boolean'::regtype THEN 104
     WHEN 'numeric'::regtype THEN 106 WHEN 'double precision'::regtype THEN 62 WHEN 'real'::regtype THEN 59 WHEN 'timestamp'::regtype THEN 61
     WHEN 'timestamptz'::regtype THEN 43 WHEN 'date'::regtype THEN 40 WHEN 'time'::regtype THEN 41 WHEN 'uuid'::regtype THEN 36 WHEN 'bytea'::regtype THEN 165
     ELSE 231 END $f$;
 CREATE OR REPLACE FUNCTION sys.standin_max_length(t oid, m integer, l smallint) RETURNS smallint LANGUAGE sql IMMUTABLE AS $f$
   SELECT (CASE WHEN t = 'character varying'::regtype AND m > 4 THEN (m - 4) * 2 WHEN t IN ('citext'::regtype, 'text'::regtype, 'bytea'::regtype, 'character varying'::regtype) THEN -1
-    WHEN t = 'numeric'::regtype THEN 9 WHEN t = 'boolean'::regtype THEN 1 WHEN t = 'timestamp'::regtype THEN 8 WHEN t = 'date'::regtype THEN 3 WHEN t = 'time'::regtype THEN 5
+    WHEN t = 'numeric'::regtype THEN 9 WHEN t IN ('boolean'::regtype, 'public.tinyint'::regtype) THEN 1 WHEN t = 'timestamp'::regtype THEN 8 WHEN t = 'date'::regtype THEN 3 WHEN t = 'time'::regtype THEN 5
     ELSE l END)::smallint $f$;
 CREATE OR REPLACE VIEW sys.schemas AS SELECT 'dbo'::citext AS name, 1 AS schema_id, 1 AS principal_id UNION ALL SELECT 'sys'::citext, 4, 4;
 CREATE OR REPLACE VIEW sys.tables AS

@@ -98,7 +98,6 @@ namespace SqlServerStandIn
             await conn.OpenAsync();
             bool fresh, reload;
             lock (Bootstrapped) { fresh = Bootstrapped.Add(pgName); reload = Remade.Remove(pgName); }
-            if (reload) await conn.ReloadTypesAsync(); // the database was made again: its type ids changed
             if (fresh)
             {
                 try
@@ -108,6 +107,7 @@ namespace SqlServerStandIn
                 }
                 catch (PostgresException e) { Console.Error.WriteLine($"bootstrap of {pgName}: {e.MessageText}"); }
             }
+            if (reload || fresh) await conn.ReloadTypesAsync(); // the database was made again (its type ids changed) or got its types now
             if (s.TranCount > 0) await RollbackTran(s);
             var old = s.Database;
             if (s.Pg != null) { await EndSession(s); s.Pg.Dispose(); }

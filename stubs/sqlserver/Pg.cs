@@ -50,6 +50,7 @@ namespace SqlServerStandIn
             using var reg = ct.Register(() => { try { cmd.Cancel(); } catch { } });
             using var rd = await cmd.ExecuteReaderAsync(ct);
             PgResult first = null, cur = null;
+            List<(TdsWriter.Column col, uint table, short attnum)> smallCols = null;
             do
             {
                 var r = new PgResult();
@@ -57,7 +58,12 @@ namespace SqlServerStandIn
                 {
                     r.Columns = new List<TdsWriter.Column>();
                     var schema = rd.GetColumnSchema();
-                    for (int i = 0; i < rd.FieldCount; i++) r.Columns.Add(ColumnOf(rd, schema[i], i));
+                    for (int i = 0; i < rd.FieldCount; i++)
+                    {
+                        r.Columns.Add(ColumnOf(rd, schema[i], i));
+                        if (r.Columns[i].Type == "smallint" && schema[i] is Npgsql.Schema.NpgsqlDbColumn nc && nc.TableOID != 0 && nc.ColumnAttributeNumber is short an)
+                            (smallCols ??= new()).Add((r.Columns[i], nc.TableOID, an));
+                    }
                     while (await rd.ReadAsync(ct))
                     {
                         var row = new object[rd.FieldCount];
@@ -75,6 +81,8 @@ namespace SqlServerStandIn
                 if (first == null) first = cur = r; else { (first.More ??= new List<PgResult>()).Add(r); cur = r; }
             } while (await rd.NextResultAsync(ct));
             first.Affected = rd.RecordsAffected;
+            await rd.DisposeAsync();
+            if (smallCols != null) await MarkTinyint(s, smallCols, ct);
             // numeric without a declared scale: take the largest scale of the values
             foreach (var r in first.More == null ? new[] { first } : new[] { first }.Concat(first.More))
             {
@@ -97,6 +105,18 @@ namespace SqlServerStandIn
                 }
             }
             return first;
+        }
+
+        /// <summary>smallint result columns read straight from a column of the domain tinyint go to the client as tinyint
+        /// (PostgreSQL describes a domain's values by its base type).</summary>
+        static async Task MarkTinyint(Session s, List<(TdsWriter.Column col, uint table, short attnum)> cols, CancellationToken ct)
+        {
+            var keys = string.Join(",", cols.Select(x => $"({x.table}::oid,{x.attnum}::smallint)").Distinct());
+            using var cmd = new NpgsqlCommand($"SELECT attrelid::bigint, attnum FROM pg_attribute WHERE atttypid = to_regtype('public.tinyint') AND (attrelid, attnum) IN ({keys})", s.Pg);
+            var tiny = new HashSet<(long, short)>();
+            using (var rd = await cmd.ExecuteReaderAsync(ct))
+                while (await rd.ReadAsync(ct)) tiny.Add((rd.GetInt64(0), rd.GetInt16(1)));
+            foreach (var x in cols) if (tiny.Contains((x.table, x.attnum))) x.col.Type = "tinyint";
         }
 
         static TdsWriter.Column ColumnOf(NpgsqlDataReader rd, System.Data.Common.DbColumn sc, int i)

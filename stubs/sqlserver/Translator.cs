@@ -476,7 +476,8 @@ namespace SqlServerStandIn
             {
                 case "int": case "integer": return "integer";
                 case "bigint": return "bigint";
-                case "smallint": case "tinyint": return "smallint";
+                case "smallint": return "smallint";
+                case "tinyint": return ddl ? "tinyint" : "smallint"; // columns: the domain tinyint, so results show them as tinyint
                 case "bit": return "boolean";
                 case "decimal": case "numeric": case "dec":
                     return args.Count == 0 ? "numeric(18,0)" : args.Count == 1 ? $"numeric({args[0]},0)" : $"numeric({args[0]},{args[1]})";
