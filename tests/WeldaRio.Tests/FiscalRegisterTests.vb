@@ -24,7 +24,10 @@ Public Class FiscalStandIn
         _process = Process.Start(New ProcessStartInfo("mono", $"""{exe}"" {provider} {Port} {String.Join(" ", settings)}") With {
             .UseShellExecute = False, .RedirectStandardOutput = True})
         Dim line = _process.StandardOutput.ReadLine()
-        If line Is Nothing OrElse Not line.StartsWith("listening") Then Throw New InvalidOperationException("fiscal stand-in did not start: " & line)
+        If line Is Nothing OrElse Not line.StartsWith("listening") Then
+            Dispose()
+            Throw New InvalidOperationException("fiscal stand-in did not start: " & line)
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
