@@ -155,6 +155,8 @@ Public Class perakendecari
             TextEdit1.Text = ""
             yenicari.DatamagazaDataSet.cariler.qeydtarixColumn.DefaultValue = DateTime.Now
             yenicari.DatamagazaDataSet.cariler.idqrubColumn.DefaultValue = 1
+            yenicari.DatamagazaDataSet.cariler.satisqiymet2Column.DefaultValue = 1
+            yenicari.DatamagazaDataSet.cariler.ilkqaliqColumn.DefaultValue = 0
             yenicari.CarilerBindingSource.AddNew()
             yenicari.ShowDialog()
             ' Disposing the default instance means the next use of yenicari gets a fresh form.

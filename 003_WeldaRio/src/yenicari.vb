@@ -50,9 +50,11 @@ Public Class yenicari
             SimpleButton6.Enabled = False
             CariadTextEdit.Focus()
             ' Defaults are set before AddNew so the new row starts with the current time and group
-            ' 1.
+            ' 1, and with the database's defaults for the two columns the DataSet requires.
             DatamagazaDataSet.cariler.qeydtarixColumn.DefaultValue = DateTime.Now
             DatamagazaDataSet.cariler.idqrubColumn.DefaultValue = 1
+            DatamagazaDataSet.cariler.satisqiymet2Column.DefaultValue = 1
+            DatamagazaDataSet.cariler.ilkqaliqColumn.DefaultValue = 0
             Me.CarilerBindingSource.AddNew()
         Catch ex As Exception
 

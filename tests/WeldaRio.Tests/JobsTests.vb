@@ -1,0 +1,92 @@
+Imports System.Data
+
+''' <summary>
+''' Jobs 003-2 to 003-9 from behind the login (which cannot complete under Mono): each test calls
+''' the class the logged-in screen calls, against the migrated database on the SQL Server stand-in.
+''' </summary>
+<Collection("jobs")>
+Public Class JobsTests
+
+    ''' <summary>
+    ''' 003-9: the settings tab's central flags (PerakendeAyarControl.3) are saved to dbo.Ayar;
+    ''' a flag another till changed meanwhile is kept, and a save without loaded settings is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub Settings_CentralFlagsSavedToAyar_OtherTillsChangeKept()
+        Dim cs = JobsDatabase.Prepare()
+        Dim repository As New WeldaRio.PerakendeCentralSettingsRepository(cs)
+        Dim id = CInt(JobsDatabase.Scalar("SELECT TOP (1) id FROM dbo.Ayar ORDER BY id"))
+        JobsDatabase.Scalar("UPDATE dbo.Ayar SET perakendetoplama = 0, ferqliodemeaktiv = 0 WHERE id = @p0", id)
+        Dim original = repository.Load()
+        Assert.False(original.CombineProducts)
+
+        ' Another till turns split payment on; this one turns product combining on.
+        JobsDatabase.Scalar("UPDATE dbo.Ayar SET ferqliodemeaktiv = 1 WHERE id = @p0", id)
+        Dim saved = repository.Save(original, True, False)
+
+        Assert.True(saved.CombineProducts)
+        Assert.True(saved.DifferentPaymentEnabled)
+        Assert.True(CBool(JobsDatabase.Scalar("SELECT perakendetoplama FROM dbo.Ayar WHERE id = @p0", id)))
+        Assert.Throws(Of InvalidOperationException)(Function() repository.Save(Nothing, False, False))
+    End Sub
+
+    ''' <summary>
+    ''' 003-7: the reports tab's discounted sales (DiscountedSalesReportService): of one retail
+    ''' receipt's lines only the discounted one counts, a deleted line and another day's do not.
+    ''' </summary>
+    <Fact>
+    Public Sub Reports_DiscountedSales_CountsOnlyDiscountedLinesOfTheDay()
+        Dim cs = JobsDatabase.Prepare()
+        Dim day = New Date(2031, 3, 15, 14, 30, 0)
+        JobsDatabase.Scalar("DELETE FROM dbo.malhereket WHERE idqaime IN (SELECT id FROM dbo.Qaimeler WHERE saat >= @p0 AND saat < @p1)", day.Date, day.Date.AddDays(2))
+        JobsDatabase.Scalar("DELETE FROM dbo.Qaimeler WHERE saat >= @p0 AND saat < @p1", day.Date, day.Date.AddDays(2))
+        Dim qaime = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idkassa, idistifadeci, qaimeno, saat) OUTPUT INSERTED.id VALUES (5, 1, 1, N'R-7001', @p0)", day))
+        Dim other = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idkassa, idistifadeci, qaimeno, saat) OUTPUT INSERTED.id VALUES (5, 1, 1, N'R-7002', @p0)", day.AddDays(1)))
+        ' quantity, price, line total, deleted
+        For Each line In {(qaime, 2D, 10D, 16D, 0), (qaime, 1D, 5D, 5D, 0), (qaime, 3D, 4D, 9D, 1), (other, 1D, 10D, 8D, 0)}
+            JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, mehsulad, miqdar, qiymet, setirtoplam, silinme, idistifadeci) VALUES (@p0, 5, 1, N'Çay', @p1, @p2, @p3, @p4, 1)",
+                                line.Item1, line.Item2, line.Item3, line.Item4, line.Item5)
+        Next
+
+        Dim report = WeldaRio.DiscountedSalesReportService.Load(cs, day.Date, day.Date)
+
+        Dim items = report.Tables(WeldaRio.DiscountedSalesReportService.ItemsTableName)
+        Assert.Equal(1, items.Rows.Count)
+        Assert.Equal("R-7001", items.Rows(0)("InvoiceNumber"))
+        Assert.Equal(4D, CDec(items.Rows(0)("DiscountAmount")))
+        Assert.Equal(20D, CDec(items.Rows(0)("DiscountPercent")))
+        Assert.Equal("Kassa 1", items.Rows(0)("CashRegisterName"))
+        Dim summary = report.Tables(WeldaRio.DiscountedSalesReportService.SummaryTableName).Rows(0)
+        Assert.Equal(20D, CDec(summary("TotalGrossAmount")))
+        Assert.Equal(16D, CDec(summary("TotalNetAmount")))
+    End Sub
+
+    ''' <summary>
+    ''' 003-5: a new customer from the sale screen's customer list (yenicari): a nameless one is
+    ''' refused with the form's message, a named one is saved to cariler with its phone.
+    ''' </summary>
+    <Fact>
+    Public Sub Customer_NewCustomerSaved_NamelessRefused()
+        JobsDatabase.Prepare()
+        Dim name = "Müştəri " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using form As New WeldaRio.yenicari()
+            ' perakendecari's "new customer" button: defaults, a new row, then the form.
+            form.DatamagazaDataSet.cariler.qeydtarixColumn.DefaultValue = DateTime.Now
+            form.DatamagazaDataSet.cariler.idqrubColumn.DefaultValue = 1
+            form.DatamagazaDataSet.cariler.satisqiymet2Column.DefaultValue = 1
+            form.DatamagazaDataSet.cariler.ilkqaliqColumn.DefaultValue = 0
+            form.CarilerBindingSource.AddNew()
+            form.Show()
+            Dim said = JobsDatabase.Answering(Sub() form.SimpleButton5.PerformClick())
+            Assert.Equal({"Cari hesab adı qeyd olunmuyub"}, said)
+
+            form.CariadTextEdit.EditValue = name
+            form.Tel1TextEdit.EditValue = "0501234567"
+            form.ValidateChildren() ' as the focus leaving the editors for the button would
+            said = JobsDatabase.Answering(Sub() form.SimpleButton5.PerformClick())
+            Assert.Empty(said)
+            form.Close()
+        End Using
+        Assert.Equal("0501234567", JobsDatabase.Scalar("SELECT tel1 FROM dbo.cariler WHERE cariad = @p0", name))
+    End Sub
+End Class
