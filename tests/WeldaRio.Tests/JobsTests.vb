@@ -44,7 +44,7 @@ Public Class JobsTests
         Dim other = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idkassa, idistifadeci, qaimeno, saat) OUTPUT INSERTED.id VALUES (5, 1, 1, N'R-7002', @p0)", day.AddDays(1)))
         ' quantity, price, line total, deleted
         For Each line In {(qaime, 2D, 10D, 16D, 0), (qaime, 1D, 5D, 5D, 0), (qaime, 3D, 4D, 9D, 1), (other, 1D, 10D, 8D, 0)}
-            JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, mehsulad, miqdar, qiymet, setirtoplam, silinme, idistifadeci) VALUES (@p0, 5, 1, N'Çay', @p1, @p2, @p3, @p4, 1)",
+            JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, mehsulad, miqdar, qiymet, setirtoplam, silinme, idistifadeci) VALUES (@p0, 5, 0, N'Çay', @p1, @p2, @p3, @p4, 1)",
                                 line.Item1, line.Item2, line.Item3, line.Item4, line.Item5)
         Next
 
@@ -88,5 +88,31 @@ Public Class JobsTests
             form.Close()
         End Using
         Assert.Equal("0501234567", JobsDatabase.Scalar("SELECT tel1 FROM dbo.cariler WHERE cariad = @p0", name))
+    End Sub
+
+    ''' <summary>
+    ''' 003-4: the sale screen's price check (qiymetgormek) shows a scanned product's name, price and
+    ''' stock (in 10, out 3); an unknown barcode clears the fields and says so.
+    ''' </summary>
+    <Fact>
+    Public Sub PriceCheck_ShowsPriceAndStock_UnknownBarcodeSaysSo()
+        JobsDatabase.Prepare()
+        Dim barcode = "469" & DateTime.UtcNow.Ticks.ToString().Substring(8)
+        Dim product = CInt(JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv) OUTPUT INSERTED.id VALUES (N'Süd 1L', @p0, 2.40, 1)", barcode))
+        JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idmal, giren, cixan) VALUES (@p0, 10, 0)", product)
+        JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idmal, giren, cixan) VALUES (@p0, 0, 3)", product)
+        WeldaRio.My.MySettings.Default.ses = False
+        Using form As New WeldaRio.qiymetgormek()
+            form.TextEdit1.Text = barcode
+            form.axtaris()
+            Assert.Equal("Süd 1L", form.TextEdit2.Text)
+            Assert.Equal(2.4D, CDec(form.TextEdit3.Text))
+            Assert.Equal(7D, CDec(form.TextEdit4.Text))
+
+            form.TextEdit1.Text = barcode & "9"
+            form.axtaris()
+            Assert.Equal("Barkod tapılmadı", form.LabelControl4.Text)
+            Assert.Equal("", form.TextEdit2.Text)
+        End Using
     End Sub
 End Class
