@@ -115,4 +115,53 @@ Public Class JobsTests
             Assert.Equal("", form.TextEdit2.Text)
         End Using
     End Sub
+
+    ''' <summary>The login's user (giris.istifadeciid), as the logged-in screens read it from giris's default instance.</summary>
+    Private Shared Sub LoggedInAs(userId As String)
+        If WeldaRio.My.MyProject.Forms.m_giris Is Nothing Then
+            WeldaRio.My.MyProject.Forms.m_giris = CType(Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(WeldaRio.giris)), WeldaRio.giris)
+        End If
+        WeldaRio.My.MyProject.Forms.m_giris.istifadeciid = userId
+    End Sub
+
+    ''' <summary>
+    ''' 003-5: cash in (medaxil, type 1009) and cash out (mexaric1, type 1010) for a customer, as
+    ''' perakendecari opens them: a zero amount is refused, an amount is saved to hereketler with the
+    ''' next number from dbo.Ayar.
+    ''' </summary>
+    <Fact>
+    Public Sub Customer_CashInAndOut_SavedWithNextNumber_ZeroRefused()
+        JobsDatabase.Prepare()
+        LoggedInAs("1")
+        Dim customer = CInt(JobsDatabase.Scalar("INSERT INTO dbo.cariler (cariad) OUTPUT INSERTED.id VALUES (N'Kassa müştərisi')"))
+        Using cashIn As New WeldaRio.medaxil()
+            cashIn.Setodemeler.hereketler.idcariColumn.DefaultValue = customer
+            CashOperation(cashIn, AddressOf cashIn.yeni, cashIn.MedaxilSpinEdit, cashIn.QeydlerTextEdit, cashIn.Button3, customer, 1009, "medaxil", "medaxilno", 25D)
+        End Using
+        Using cashOut As New WeldaRio.mexaric1()
+            cashOut.Setodemeler.hereketler.idcariColumn.DefaultValue = customer
+            CashOperation(cashOut, AddressOf cashOut.yeni, cashOut.MexaricSpinEdit, cashOut.QeydlerTextEdit, cashOut.Button3, customer, 1010, "mexaric", "mexaricno", 7.5D)
+        End Using
+    End Sub
+
+    Private Shared Sub CashOperation(form As Windows.Forms.Form, yeni As Action, amount As DevExpress.XtraEditors.BaseEdit, noteEdit As DevExpress.XtraEditors.BaseEdit,
+                                     save As Windows.Forms.Button, customer As Integer, kind As Integer, column As String, counter As String, value As Decimal)
+        Dim before = CDec(JobsDatabase.Scalar("SELECT TOP (1) ISNULL(" & counter & ", 0) FROM dbo.Ayar ORDER BY id"))
+        Dim note = "kassa " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        yeni()
+        form.Show()
+        Windows.Forms.Application.DoEvents() ' the lookups show their rows' text
+        amount.EditValue = 0D
+        form.ValidateChildren()
+        Assert.Equal({"Məbləğ 0 ola bilməz"}, JobsDatabase.Answering(Sub() save.PerformClick()))
+
+        amount.EditValue = value
+        noteEdit.EditValue = note
+        form.ValidateChildren()
+        Assert.Empty(JobsDatabase.Answering(Sub() save.PerformClick()))
+        form.Close()
+        Assert.Equal(value, CDec(JobsDatabase.Scalar("SELECT " & column & " FROM dbo.hereketler WHERE qeydler = @p0 AND idherekettip = @p1 AND idcari = @p2", note, kind, customer)))
+        Assert.Equal(before + 1, CDec(JobsDatabase.Scalar("SELECT nomre FROM dbo.hereketler WHERE qeydler = @p0", note)))
+        Assert.Equal(before + 1, CDec(JobsDatabase.Scalar("SELECT TOP (1) " & counter & " FROM dbo.Ayar ORDER BY id")))
+    End Sub
 End Class
