@@ -164,4 +164,29 @@ Public Class JobsTests
         Assert.Equal(before + 1, CDec(JobsDatabase.Scalar("SELECT nomre FROM dbo.hereketler WHERE qeydler = @p0", note)))
         Assert.Equal(before + 1, CDec(JobsDatabase.Scalar("SELECT TOP (1) " & counter & " FROM dbo.Ayar ORDER BY id")))
     End Sub
+
+    ''' <summary>
+    ''' 003-6: the history of receipts (tarixce, all registers) lists the day's sale and return with
+    ''' their customer, user and register, and not another day's receipt.
+    ''' </summary>
+    <Fact>
+    Public Sub History_ListsTheDaysSaleAndReturn()
+        JobsDatabase.Prepare()
+        Dim day = New Date(2031, 4, 10)
+        JobsDatabase.Scalar("DELETE FROM dbo.Qaimeler WHERE tarix1 >= @p0 AND tarix1 < @p1", day, day.AddDays(2))
+        For Each receipt In {(5, "H-1", day), (6, "H-2", day.AddHours(15)), (5, "H-3", day.AddDays(1))}
+            JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idcari, idistifadeci, idkassa, nomre, tarix1, saat, yekunmebleg) VALUES (@p0, 1, 1, 1, @p1, @p2, @p2, 12.5)",
+                                receipt.Item1, receipt.Item2, receipt.Item3)
+        Next
+        Using form As New WeldaRio.tarixce()
+            form.DateEdit1.EditValue = day
+            form.DateEdit2.EditValue = day
+            form.butunkasayukle()
+            Dim listed = form.Settarixce.Qebzbasliq.Select(Function(r) r.nomre & " " & r.qaimetipi & " " & r.kassaad & " " & r.istifadeci).OrderBy(Function(s) s).ToList()
+            Assert.Equal(2, listed.Count)
+            Assert.StartsWith("H-1 ", listed(0))
+            Assert.StartsWith("H-2 ", listed(1))
+            Assert.EndsWith("Kassa 1 Admin", listed(0))
+        End Using
+    End Sub
 End Class
