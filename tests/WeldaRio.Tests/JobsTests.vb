@@ -189,4 +189,44 @@ Public Class JobsTests
             Assert.EndsWith("Kassa 1 Admin", listed(0))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' 003-2: a sale's basket of two products priced by the active campaign (SatisKampaniyaService,
+    ''' p_SatisKampaniya_SebetiHesabla): 10 % off the campaign's product only; a basket with a line
+    ''' number twice is refused; and the receipt number is the next one from dbo.Ayar.
+    ''' </summary>
+    <Fact>
+    Public Sub Sale_CampaignPricesItsProductOnly_ReceiptNumberIsNext()
+        Dim cs = JobsDatabase.Prepare()
+        Dim tag = DateTime.UtcNow.Ticks.ToString().Substring(8)
+        Dim onOffer = CInt(JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv) OUTPUT INSERTED.id VALUES (N'Çay 100q', @p0, 10, 1)", "470" & tag))
+        Dim other = CInt(JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv) OUTPUT INSERTED.id VALUES (N'Şəkər 1kq', @p0, 5, 1)", "471" & tag))
+        Dim campaign = CInt(JobsDatabase.Scalar("INSERT INTO dbo.SatisKampaniyasi (Ad, Veziyyet, HedefNovu, EndirimNovu, EndirimDeyeri, BaslamaVaxti, BitmeVaxti) OUTPUT INSERTED.Id VALUES (@p0, 1, 2, 1, 10, @p1, @p2)",
+                                                "Çay həftəsi " & tag, Date.Today.AddDays(-1), Date.Today.AddYears(5)))
+        JobsDatabase.Scalar("INSERT INTO dbo.SatisKampaniyaMehsul (KampaniyaId, MehsulId) VALUES (@p0, @p1)", campaign, onOffer)
+        Dim service As New WeldaRio.SatisKampaniyaService()
+        Dim basket = New List(Of WeldaRio.SatisKampaniyaSebetSetri) From {
+            New WeldaRio.SatisKampaniyaSebetSetri With {.SetirNo = 1, .MehsulId = onOffer, .MehsulAdi = "Çay 100q", .Miqdar = 2, .VahidQiymet = 10},
+            New WeldaRio.SatisKampaniyaSebetSetri With {.SetirNo = 2, .MehsulId = other, .MehsulAdi = "Şəkər 1kq", .Miqdar = 1, .VahidQiymet = 5}}
+
+        Dim priced = service.HesablaAsync(cs, basket).GetAwaiter().GetResult()
+
+        Dim tea = priced.Setirler.Single(Function(l) l.SetirNo = 1)
+        Assert.Equal(campaign, tea.KampaniyaId)
+        Assert.Equal(9D, tea.KampaniyaliVahidQiymet)
+        Assert.Equal(2D, tea.EndirimMeblegi)
+        Assert.Equal(18D, tea.NetSetirMeblegi)
+        Assert.Null(priced.Setirler.Single(Function(l) l.SetirNo = 2).KampaniyaId)
+        Assert.Equal(2D, priced.KampaniyaEndirimi)
+
+        basket(1).SetirNo = 1
+        Assert.Throws(Of InvalidOperationException)(Sub() service.HesablaAsync(cs, basket).GetAwaiter().GetResult())
+
+        ' The receipt number the sale reserves on save (perakendesatis.ReserveNextPerakendeQebzNo).
+        Dim before = CDec(JobsDatabase.Scalar("SELECT TOP (1) ISNULL(perakendeqebzno, 0) FROM dbo.Ayar ORDER BY id"))
+        Dim reserve = GetType(WeldaRio.perakendesatis).GetMethod("ReserveNextPerakendeQebzNo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim screen = Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(WeldaRio.perakendesatis))
+        Assert.Equal(before + 1, CDec(reserve.Invoke(screen, Nothing)))
+        Assert.Equal(before + 2, CDec(reserve.Invoke(screen, Nothing)))
+    End Sub
 End Class
