@@ -229,4 +229,50 @@ Public Class JobsTests
         Assert.Equal(before + 1, CDec(reserve.Invoke(screen, Nothing)))
         Assert.Equal(before + 2, CDec(reserve.Invoke(screen, Nothing)))
     End Sub
+
+    ''' <summary>
+    ''' 003-3 (bonus card): a new card from the sale screen's card search (kartaxtar → yenikart): a
+    ''' card without a bonus percent is refused, one with it is saved to Kartlar, and its number can't
+    ''' be given to a second customer.
+    ''' </summary>
+    <Fact>
+    Public Sub BonusCard_NewCardSaved_NoPercentAndTakenNumberRefused()
+        JobsDatabase.Prepare()
+        Dim number = "BK" & DateTime.UtcNow.Ticks.ToString().Substring(8)
+        WeldaRio.My.MyProject.Forms.kartaxtar.KartlarTableAdapter.Fill(WeldaRio.My.MyProject.Forms.kartaxtar.Setbonuskartlar.Kartlar)
+        Using form = NewCardForm()
+            form.AdsoyadTextEdit.EditValue = "Aysel Məmmədova"
+            form.KartnoTextEdit.EditValue = number
+            form.FaizSpinEdit.EditValue = 0D
+            form.ValidateChildren()
+            form.Button1.PerformClick()
+            Assert.Equal("Bonus Faizi Əlavə Olunmuyub", form.LabelControl1.Text)
+
+            form.FaizSpinEdit.EditValue = 5D
+            form.ValidateChildren()
+            form.Button1.PerformClick()
+        End Using
+        Assert.Equal(5D, CDec(JobsDatabase.Scalar("SELECT faiz FROM dbo.Kartlar WHERE kartno = @p0 AND adsoyad = N'Aysel Məmmədova'", number)))
+
+        WeldaRio.My.MyProject.Forms.kartaxtar.KartlarTableAdapter.Fill(WeldaRio.My.MyProject.Forms.kartaxtar.Setbonuskartlar.Kartlar)
+        Using form = NewCardForm()
+            form.AdsoyadTextEdit.EditValue = "Orxan Əliyev"
+            form.KartnoTextEdit.EditValue = number
+            form.FaizSpinEdit.EditValue = 3D
+            form.ValidateChildren()
+            form.Button1.PerformClick()
+            Assert.Equal("Bu kart nömrəsi başqa müştəriyə verilib", form.LabelControl1.Text)
+        End Using
+        Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM dbo.Kartlar WHERE kartno = @p0", number)))
+    End Sub
+
+    ''' <summary>kartaxtar's "new card" button: today's date, a new row, then the form.</summary>
+    Private Shared Function NewCardForm() As WeldaRio.yenikart
+        Dim form As New WeldaRio.yenikart()
+        form.Setbonuskartlar.Kartlar.qeydtariColumn.DefaultValue = Now.Date
+        form.KartlarBindingSource.AddNew()
+        form.Show()
+        Windows.Forms.Application.DoEvents()
+        Return form
+    End Function
 End Class
