@@ -307,4 +307,45 @@ Public Class JobsTests
         bread.Barcode = ""
         Assert.Throws(Of InvalidOperationException)(Sub() service.AssignProduct(7, bread))
     End Sub
+
+    ''' <summary>
+    ''' 003-7: the reports tab's sales report (reportsusercontrol, "Satış hesabatı" over
+    ''' pQaime_satis_hesabat) for a day of a cash sale, a card sale and a cash return; a template
+    ''' that is not in Raportlar\zet is reported.
+    ''' </summary>
+    <Fact>
+    Public Sub Reports_SalesReportTotalsTheDay_MissingTemplateSaid()
+        JobsDatabase.Prepare()
+        Dim day = New Date(2031, 5, 20)
+        JobsDatabase.Scalar("DELETE FROM dbo.Qaimeler WHERE saat >= @p0 AND saat < @p1", day, day.AddDays(1))
+        ' type, amount, cash, card
+        For Each receipt In {(5, 50D, 50D, 0D), (5, 30D, 0D, 30D), (6, 20D, 20D, 0D)}
+            JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idcari, idistifadeci, idkassa, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, endirim, edvtoplam, saat) VALUES (@p0, 1, 1, 1, @p1, @p1, @p2, @p3, 0, 0, 0, @p4)",
+                                receipt.Item1, receipt.Item2, receipt.Item3, receipt.Item4, day.AddHours(11))
+        Next
+        ' Mono's File.Exists reads "Raportlar\zet/<name>.frx" as a folder of that literal name: the
+        ' templates are laid out there beside the ones the build copies.
+        Using copy = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("/bin/sh", "-c ""mkdir -p 'Raportlar\zet' && cp Raportlar/zet/*.frx 'Raportlar\zet/'""") With {.UseShellExecute = False})
+            copy.WaitForExit()
+        End Using
+        Using tab As New WeldaRio.reportsusercontrol()
+            tab.DateEdit1.EditValue = day
+            tab.DateEdit2.EditValue = day.AddHours(23).AddMinutes(59).AddSeconds(59)
+            tab.ListBoxControl1.Items.Add("Satış hesabatı")
+            tab.ListBoxControl1.Items.Add("Olmayan hesabat")
+            tab.ListBoxControl1.SelectedIndex = 0
+            Assert.Empty(JobsDatabase.Answering(AddressOf tab.reportsyukle))
+            Dim totals = tab.DbsetReports.pQaime_satis_hesabat.Rows(0)
+            Assert.Equal(80D, CDec(totals("Mebleg Toplam")))
+            Assert.Equal(20D, CDec(totals("Iade YekunMeblag Toplam")))
+            Assert.Equal(30D, CDec(totals("Net Nagd Toplam")))
+            Assert.Equal(30D, CDec(totals("Net Kart Toplam")))
+            Assert.Equal(60D, CDec(totals("Net YekunMebleg Toplam")))
+
+            tab.ListBoxControl1.SelectedIndex = 1
+            Dim said = JobsDatabase.Answering(AddressOf tab.reportsyukle)
+            Assert.Single(said)
+            Assert.StartsWith("Report faylı tapılmadı", said(0))
+        End Using
+    End Sub
 End Class
