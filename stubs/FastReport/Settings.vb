@@ -11,6 +11,12 @@ Namespace FastReport
         Public Property ImageLocationRoot As String = ""
     End Class
 
+    ''' <summary>The text of a progress step, as a report's progress handler reads it.</summary>
+    Public Class ProgressEventArgs
+        Inherits EventArgs
+        Public Property Message As String
+    End Class
+
     Public Class PreviewSettings
         Public Property Buttons As PreviewButtons = PreviewButtons.All
         Public Property Exports As PreviewExports = PreviewExports.All

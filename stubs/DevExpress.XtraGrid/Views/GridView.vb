@@ -13,6 +13,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private _customizationForm As Form
 
+        Public Sub New()
+        End Sub
+
+        ''' <summary>A view made for a grid; the caller makes it the grid's MainView.</summary>
+        Public Sub New(grid As GridControl)
+            GridControl = grid
+        End Sub
+
         Public ReadOnly Property OptionsView As New GridOptionsView()
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior()
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection()
