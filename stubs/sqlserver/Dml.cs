@@ -83,7 +83,7 @@ namespace SqlServerStandIn
                 if ((k.Is("INSERTED") || k.Is("DELETED")) && j + 1 < e && t[j + 1].Is("."))
                 {
                     if (k.Is("DELETED") && updateKind == "UPDATE") throw new TdsException(50000, "OUTPUT DELETED on UPDATE is not supported by the stand-in.");
-                    j++; continue;
+                    items.Add(new Token(Tk.Ident, "standin_row", k.Line)); continue; // the target row: see OutputRow
                 }
                 items.Add(k);
             }
@@ -132,7 +132,7 @@ namespace SqlServerStandIn
             else if (i < t.Count && t[i].Is("DEFAULT")) sb.Append(" DEFAULT VALUES");
             else sb.Append(" " + Translator.Translate(t.GetRange(i, t.Count - i), f));
             bool identity = false;
-            if (returning != null) sb.Append(" RETURNING " + returning);
+            if (returning != null) sb.Append(" RETURNING " + OutputRow(returning, ""));
             else
             {
                 var col = await IdentityColumn(s, target);
@@ -213,6 +213,9 @@ namespace SqlServerStandIn
             return Finish(f, t, p, head, whereSql, returning, into, cm, tvar ? null : table);
         }
 
+        /// <summary>INSERTED./DELETED. columns of OUTPUT name the target row: the self-joined target standin_t, else the bare column.</summary>
+        static string OutputRow(string returning, string qualifier) => returning.Replace("\"standin_row\".", qualifier);
+
         /// <summary>Adds the WHERE clause (from t[at]) and RETURNING; OUTPUT ... INTO becomes an INSERT over a CTE.</summary>
         (string, string, Dictionary<string, string>, string, bool) Finish(Frame f, List<Token> t, int at, string head, string whereSql, string returning, string into, Dictionary<string, string> cm, string target)
         {
@@ -222,7 +225,7 @@ namespace SqlServerStandIn
                 var w = Translator.Translate(t.GetRange(at + 1, oe - at - 1), f);
                 whereSql = whereSql == null ? w : whereSql + " AND (" + w + ")";
             }
-            var sql = head + (whereSql != null ? " WHERE " + whereSql : "") + (returning != null ? " RETURNING " + returning : "");
+            var sql = head + (whereSql != null ? " WHERE " + whereSql : "") + (returning != null ? " RETURNING " + OutputRow(returning, head.Contains(" standin_t ") ? "standin_t." : "") : "");
             if (into != null) sql = $"WITH standin_out AS ({sql}) INSERT INTO {into} SELECT * FROM standin_out";
             return (sql, target, returning != null && into == null ? cm : null, into, false);
         }

@@ -489,9 +489,8 @@ namespace SqlServerStandIn
             var sql = Translator.Translate(t, f, out var tr);
             if (tr.AssignTargets != null)
             {
-                var res = await Query(s, sql, ct);
                 // each row assigns in turn: "=" keeps the last row, "+=" / "-=" add up over the rows
-                foreach (var row in res.Rows)
+                void AssignRow(object[] row)
                 {
                     for (int i = 0; i < tr.AssignTargets.Count; i++)
                     {
@@ -505,7 +504,21 @@ namespace SqlServerStandIn
                         Assign(f, name, val);
                     }
                 }
-                s.RowCount = res.Rows.Count;
+                int count;
+                if (tr.AssignPerRow)
+                {
+                    // the added expression reads the variable too: each row sees what the rows before it left (a query per row)
+                    count = Convert.ToInt32(await Scalar(s, $"SELECT count(*) FROM ({sql}) standin_q", ct));
+                    for (int k = 0; k < count; k++)
+                        foreach (var row in (await Query(s, $"SELECT * FROM ({Translator.Translate(t, f, out _)}) standin_q OFFSET {k} LIMIT 1", ct)).Rows) AssignRow(row);
+                }
+                else
+                {
+                    var res = await Query(s, sql, ct);
+                    foreach (var row in res.Rows) AssignRow(row);
+                    count = res.Rows.Count;
+                }
+                s.RowCount = count;
                 return;
             }
             var r = await Query(s, sql, ct);

@@ -23,6 +23,7 @@ namespace SqlServerStandIn
         /// <summary>Targets of SELECT @v = ... (in select-list order); the select list is emitted as c0, c1, ...</summary>
         public List<string> AssignTargets;
         public List<string> AssignOps;
+        public bool AssignPerRow;   // SELECT @v = @v + expr where expr reads @v too
 
         Translator(List<Token> t, IScope s) { T = t; S = s; }
 
@@ -351,7 +352,11 @@ namespace SqlServerStandIn
                 {
                     // SELECT @v = @v + expr FROM ... adds up over the rows, like @v += expr
                     if (T[s + 1].Text == "=" && s + 3 < e && T[s + 2].Kind == Tk.Var && string.Equals(T[s + 2].Text, T[s].Text, StringComparison.OrdinalIgnoreCase) && T[s + 3].Is("+"))
-                    { AssignTargets.Add(T[s].Text); AssignOps.Add("+="); Emit(s + 4, e); W("AS c" + (AssignTargets.Count - 1)); continue; }
+                    {
+                        AssignTargets.Add(T[s].Text); AssignOps.Add("+="); Emit(s + 4, e); W("AS c" + (AssignTargets.Count - 1));
+                        AssignPerRow |= Enumerable.Range(s + 4, e - s - 4).Any(x => T[x].Kind == Tk.Var && string.Equals(T[x].Text, T[s].Text, StringComparison.OrdinalIgnoreCase));
+                        continue;
+                    }
                     AssignTargets.Add(T[s].Text); AssignOps.Add(T[s + 1].Text);
                     Emit(s + 2, e); W("AS c" + (AssignTargets.Count - 1)); continue;
                 }
