@@ -19,6 +19,7 @@ PROJECTS=(
   stubs/ZeroMQ/ZeroMQ.vbproj
   stubs/fiscal/fiscal.vbproj
   stubs/FastReport/FastReport.vbproj
+  003_WeldaRio/src/WeldaRio.vbproj
   stubs/DevExpress/DevExpress.vbproj
   stubs/DevExpress.XtraGrid/DevExpress.XtraGrid.vbproj
   007_DorbeNia/src/DorbeNia.vbproj
