@@ -277,8 +277,8 @@ Public Class caricontrol
                 Exit Sub
             End If
 
-            ' A result equal to zero leaves the account in place.
-            If CustomMessageBox.Show("Carı Hesabı Silmək İstədiyinizdən Əminsiniz ?") = 0 Then
+            ' Any answer but Yes leaves the account in place.
+            If CustomMessageBox.Show("Carı Hesabı Silmək İstədiyinizdən Əminsiniz ?") <> DialogResult.Yes Then
                 Exit Sub
             End If
             ' The database row is deleted first. DeleteSelectedRows then removes the focused grid

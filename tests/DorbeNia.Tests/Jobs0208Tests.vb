@@ -1,0 +1,66 @@
+Imports System.Data
+Imports System.Windows.Forms
+Imports DorbeNia
+
+''' <summary>
+''' Jobs 007-02..08 through the forms as the main form's tabs open them (the tabs sit behind the
+''' licence lock: each test opens the tab's control or the form its menu opens), on the stand-in.
+''' </summary>
+Public Class Jobs0208Tests
+    Implements IClassFixture(Of JobsDatabase)
+
+    Public Sub New(db As JobsDatabase)
+    End Sub
+
+    ''' <summary>007-07: Kassa → "Kassaya Mədaxil": an amount of zero is refused, two entries are saved with numbers from Ayar.</summary>
+    <Fact>
+    Public Sub Cash_in_saves_two_entries_numbered_from_Ayar_and_refuses_zero()
+        JobsDatabase.Scalar("DELETE FROM hereketler WHERE qeydler LIKE 'jobs-cash-in-%'")
+        Dim before = CDec(JobsDatabase.Scalar("SELECT medaxilno FROM Ayar"))
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of kassagiris)(
+            Sub() CType(FormDriver.Member(New qebzlercontrol(), "YeniAlışToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                FormDriver.Enter(f.MedaxilSpinEdit, 0D)
+                f.Button3.PerformClick()
+                FormDriver.Enter(f.MedaxilSpinEdit, 25.5D)
+                FormDriver.Enter(f.QeydlerTextEdit, "jobs-cash-in-1")
+                f.Button3.PerformClick()
+                f.Button4.PerformClick()
+                FormDriver.Enter(f.MedaxilSpinEdit, 10D)
+                FormDriver.Enter(f.QeydlerTextEdit, "jobs-cash-in-2")
+                f.Button3.PerformClick()
+            End Sub)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Məbləğ sıfır ola bilməz"))
+        Dim saved = JobsDatabase.Rows("SELECT medaxil, nomre, idherekettip FROM hereketler WHERE qeydler LIKE 'jobs-cash-in-%' ORDER BY id")
+        Assert.Equal({25.5D, 10D}, saved.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("medaxil"))).ToArray())
+        Assert.All(saved.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(1011, CInt(r("idherekettip"))))
+        Assert.Equal({CStr(before + 1), CStr(before + 2)}, saved.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nomre"))).ToArray())
+        Assert.Equal(before + 2, CDec(JobsDatabase.Scalar("SELECT medaxilno FROM Ayar")))
+    End Sub
+
+    ''' <summary>Carilər → "Silmək": a customer with movements is refused; "Xeyr" keeps one without, "Bəli" deletes it.</summary>
+    <Fact>
+    Public Sub Deleting_a_customer_with_movements_is_refused_and_without_needs_a_yes()
+        Dim used = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)))
+        JobsDatabase.Scalar("INSERT INTO hereketler (idcari, idherekettip, medaxil, tarix1) VALUES (@p0, 1009, 5, @p1)", used, Date.Today)
+        Dim unused = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)))
+        FormDriver.Said.Clear()
+        Dim list As caricontrol = Nothing
+        FormDriver.Answering(Sub() list = New caricontrol(), DialogResult.OK)
+
+        For Each [step] In {(used, DialogResult.Yes), (unused, DialogResult.No), (unused, DialogResult.Yes)}
+            list.yukle()
+            list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", [step].Item1)
+            FormDriver.Answering(Sub() list.SilməkToolStripMenuItem.PerformClick(), [step].Item2)
+            If [step].Item1 = unused AndAlso [step].Item2 = DialogResult.No Then
+                Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM cariler WHERE id = @p0", unused)))
+            End If
+        Next
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Təyinatları Var Silinə Bilməz"))
+        Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM cariler WHERE id = @p0", used)))
+        Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM cariler WHERE id = @p0", unused)))
+    End Sub
+End Class

@@ -1,0 +1,134 @@
+Imports System.Data
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports DorbeNia
+
+''' <summary>
+''' The database jobs 007-02..08 work on: the start's catalog (StartDatabase), made and migrated on
+''' the SQL Server stand-in by 001's example (001's net48 migration runner can't load
+''' Microsoft.Data.SqlClient under Mono), named in the connection file the program reads; the
+''' logged-in user is Admin, as giris leaves it for the forms.
+''' </summary>
+Public Class JobsDatabase
+    Private Shared ReadOnly Gate As New Object()
+    Private Shared prepared As Boolean
+
+    Public Sub New()
+        SyncLock Gate
+            If prepared Then Return
+            Dim example = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..",
+                                           "examples", "DbProcesses.Example", "bin", "Release", "net10.0", "DbProcesses.Example.dll"))
+            Dim start As New ProcessStartInfo("dotnet", """" & example & """ " & StartDatabase.Name) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            start.EnvironmentVariables("STANDIN_SQL_CONNECTION") = New SqlConnectionStringBuilder(StartDatabase.ConnectionString()) With {.InitialCatalog = ""}.ConnectionString
+            Using maker = Process.Start(start)
+                maker.StandardOutput.ReadToEnd()
+                maker.WaitForExit()
+            End Using
+            Directory.CreateDirectory("C:/Miterodb") ' with MONO_IOMAP=all the file is C:/Miterodb/miterodata.txt
+            StartDatabase.WriteConnectionFile()
+            Directory.CreateDirectory("xml") ' grid layouts (xml\*.xml) are kept beside the program
+            DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue = CInt(Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+            prepared = True
+        End SyncLock
+    End Sub
+
+    Public Shared Function Scalar(sql As String, ParamArray values As Object()) As Object
+        Using con As New SqlConnection(StartDatabase.ConnectionString()), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Public Shared Function Rows(sql As String, ParamArray values As Object()) As DataTable
+        Using con As New SqlConnection(StartDatabase.ConnectionString()), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim table As New DataTable()
+            Using adapter As New SqlDataAdapter(cmd)
+                adapter.Fill(table)
+            End Using
+            Return table
+        End Using
+    End Function
+End Class
+
+''' <summary>
+''' Runs what opens a modal form, and once a form of that type shows, does the user's part on it
+''' and closes it. Message boxes raised meanwhile are answered with their default button; their
+''' texts are kept.
+''' </summary>
+Public Module FormDriver
+    Public ReadOnly Said As New List(Of String)
+
+    Public Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T), Optional answer As DialogResult = DialogResult.Yes)
+        Dim done = False
+        ' The worker's own timer: the boxes its work raises are closed by the closer meanwhile.
+        Dim worker As New Timer() With {.Interval = 100}
+        AddHandler worker.Tick,
+            Sub()
+                If done Then Return
+                Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If shown Is Nothing Then Return
+                done = True
+                worker.Stop()
+                Try
+                    work(shown)
+                Finally
+                    shown.Close()
+                End Try
+            End Sub
+        worker.Start()
+        Try
+            Answering(open, answer)
+        Finally
+            worker.Stop()
+            worker.Dispose()
+        End Try
+        Assert.True(done, GetType(T).Name & " did not open: " & String.Join(" | ", Said))
+    End Sub
+
+    ''' <summary>Runs what the user does; message and confirmation boxes it raises get the answer.</summary>
+    Public Sub Answering(action As Action, answer As DialogResult)
+        Dim closer As New Timer() With {.Interval = 100}
+        AddHandler closer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso {"MessageBoxForm", "CustomMessageBox", "CustomMessageError"}.Contains(f.GetType().Name)).ToList()
+                    Said.Add(Text(box))
+                    box.DialogResult = answer
+                    box.Close()
+                Next
+            End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Stop()
+            closer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>What the user types into a bound editor and leaves it: the value goes to its row.</summary>
+    Public Sub Enter(editor As Control, value As Object)
+        CObj(editor).EditValue = value
+        For Each b As Binding In editor.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    Public Function Member(owner As Object, name As String) As Object
+        Return owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(owner)
+    End Function
+
+    Private Function Text(box As Form) As String
+        Dim parts As New List(Of String) From {box.Text}
+        For Each f In box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+            If f.FieldType Is GetType(String) Then parts.Add(CStr(f.GetValue(box)))
+        Next
+        parts.AddRange(box.Controls.Cast(Of Control)().Select(Function(c) c.Text))
+        Return String.Join(" ", parts.Where(Function(p) Not String.IsNullOrEmpty(p)))
+    End Function
+End Module
