@@ -63,4 +63,30 @@ Public Class Jobs0208Tests
         Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM cariler WHERE id = @p0", used)))
         Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM cariler WHERE id = @p0", unused)))
     End Sub
+
+    ''' <summary>007-07: Kassa → "Kassalar arası transfer": the same register on both sides is refused; a transfer writes both legs.</summary>
+    <Fact>
+    Public Sub Transfer_between_registers_writes_both_legs_and_refuses_the_same_register()
+        Dim note = "jobs-transfer-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of kassakocurme)(
+            Sub() CType(FormDriver.Member(New qebzlercontrol(), "KassalarArasiTransferToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                f.FromCashboxComboBox.SelectedIndex = 0
+                f.ToCashboxComboBox.SelectedIndex = 0
+                f.AmountNumericUpDown.Value = 15D
+                f.NoteTextBox.Text = note
+                f.TransferButtonControl.PerformClick()
+                f.ToCashboxComboBox.SelectedIndex = 1
+                f.TransferButtonControl.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Göndərən və qəbul edən kassa eyni ola bilməz"))
+        Dim legs = JobsDatabase.Rows("SELECT idkassa, idherekettip, medaxil, mexaric FROM hereketler WHERE qeydler LIKE @p0 ORDER BY mexaric DESC", "%" & note)
+        Assert.Equal(2, legs.Rows.Count)
+        Assert.Equal(15D, CDec(legs.Rows(0)("mexaric")))
+        Assert.Equal(15D, CDec(legs.Rows(1)("medaxil")))
+        Assert.NotEqual(CInt(legs.Rows(0)("idkassa")), CInt(legs.Rows(1)("idkassa")))
+        Assert.Equal({9, 10}, legs.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idherekettip"))).ToArray())
+    End Sub
 End Class
