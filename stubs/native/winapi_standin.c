@@ -8,7 +8,8 @@
  *  - focus and show calls do nothing and say so (FALSE); GetForegroundWindow has no window;
  *  - CreateRoundRectRgn builds a real rounded-rectangle region in libgdiplus, which is what
  *    Mono's Region.FromHrgn takes;
- *  - LoadLibrary loads through dlopen; GetCurrentThreadId is the thread's id.
+ *  - LoadLibrary loads through dlopen; GetCurrentThreadId / GetCurrentProcessId are the thread's
+ *    and the process's ids (Microsoft.Data.SqlClient asks the latter when it sets itself up).
  * Build: gcc -shared -fPIC -O2 -o libwinapi_standin.so winapi_standin.c -ldl -lpthread
  */
 #include <dlfcn.h>
@@ -146,6 +147,7 @@ void *CreateRoundRectRgn(int left, int top, int right, int bottom, int ew, int e
 
 /* ---- kernel32 ---- */
 unsigned int GetCurrentThreadId(void) { return (unsigned int)syscall(SYS_gettid); }
+unsigned int GetCurrentProcessId(void) { return (unsigned int)getpid(); }
 
 void *LoadLibraryW(const uint16_t *name)
 {
