@@ -12,6 +12,7 @@ DOTNET_TESTS=(
 )
 # VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run
 MONO_TESTS=(
+  tests/WeldaRio.Tests/WeldaRio.Tests.vbproj
   tests/Sendmail.Tests/Sendmail.Tests.vbproj
   tests/ExcelToSQL.Tests/ExcelToSQL.Tests.csproj
   tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj
