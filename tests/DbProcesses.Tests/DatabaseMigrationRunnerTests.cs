@@ -1,10 +1,10 @@
 namespace DbProcesses.Tests;
 
-// 001-2 and 001-3 through DatabaseMigrationRunner on the SQL Server stand-in: a new database reaches 193, the last
+// 001-2 and 001-3 through DatabaseMigrationRunner on the SQL Server stand-in: a new database reaches 194, the last
 // migration.
 public class DatabaseMigrationRunnerTests
 {
-    private const long LastReachable = 193;
+    private const long LastReachable = 194;
 
     [Fact]
     public async Task Two_runs_at_once_migrate_a_new_database_once_and_a_third_changes_nothing()

@@ -3,7 +3,7 @@ using System.Data.SqlClient;
 
 namespace DbProcesses.Tests;
 
-// The SQL scripts of migrations 177, 178, 185 and 186 on the SQL Server stand-in: a new database migrates to 193 and
+// The SQL scripts of migrations 177, 178, 185 and 186 on the SQL Server stand-in: a new database migrates to 194 and
 // back, the campaign procedures price a basket and record a sale on data the tests write, and a mobile count is
 // completed through 181's pMobilSayimTamamla on 178's tables.
 public class MigrationScriptTests : IClassFixture<MigrationScriptTests.MigratedDatabase>
@@ -24,12 +24,12 @@ public class MigrationScriptTests : IClassFixture<MigrationScriptTests.MigratedD
     public MigrationScriptTests(MigratedDatabase db) { _db = db.Name; _version = db.Version; }
 
     [Fact]
-    public async Task A_new_database_migrates_to_193_and_back_past_186_185_and_177()
+    public async Task A_new_database_migrates_to_194_and_back_past_186_185_and_177()
     {
-        Assert.Equal(193L, _version);
+        Assert.Equal(194L, _version);
         var database = await StandInDatabase.CreateAsync("roundtrip");
         var connectionString = StandInDatabase.ConnectionString(database);
-        Assert.Equal(193L, DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion);
+        Assert.Equal(194L, DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion);
         const string limitInView = "SELECT COL_LENGTH(N'dbo.v_SatisKampaniyaCariVeziyyet', N'MehsulUzreMiqdarLimiti')";
         Assert.NotEqual(DBNull.Value, StandInDatabase.Scalar(database, limitInView));
 
@@ -44,7 +44,7 @@ public class MigrationScriptTests : IClassFixture<MigrationScriptTests.MigratedD
             "SELECT CASE WHEN OBJECT_ID(N'dbo.SatisKampaniyasi') IS NULL AND TYPE_ID(N'dbo.SatisKampaniyaSebetSetriType') IS NULL " +
             "AND OBJECT_ID(N'dbo.MobilSayim') IS NULL AND OBJECT_ID(N'dbo.MobilSifaris') IS NULL THEN 0 ELSE 1 END")));
 
-        Assert.Equal(193L, DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion);
+        Assert.Equal(194L, DatabaseMigrationRunner.UpdateWithResult(connectionString).FinalVersion);
     }
 
     [Fact]

@@ -38,22 +38,7 @@ Friend Module StartDatabase
             maker.StandardOutput.ReadToEnd()
             maker.WaitForExit()
         End Using
-        AddPosHistoryPermission()
         AddCashier()
-    End Sub
-
-    ''' <summary>
-    ''' The main form reads the POS history permission selahiyetler.tarixce with the other base
-    ''' permissions, but no migration of 001 adds that column yet; the test database gets it as the
-    ''' permission editor would show it (off).
-    ''' </summary>
-    Private Sub AddPosHistoryPermission()
-        Using con As New SqlConnection(ConnectionString()),
-              cmd As New SqlCommand("IF NOT EXISTS (SELECT 1 FROM sys.columns WHERE object_id = OBJECT_ID(N'dbo.selahiyetler') AND name = N'tarixce') " &
-                                    "ALTER TABLE dbo.selahiyetler ADD tarixce bit NOT NULL DEFAULT 0", con)
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
     End Sub
 
     Friend Sub WriteConnectionFile()
