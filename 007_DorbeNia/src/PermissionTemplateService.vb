@@ -280,6 +280,7 @@ BEGIN
 END
 ELSE
 BEGIN
+    SET @TemplateId = NULL;
     SELECT @TemplateId = id
     FROM dbo.selahiyet_sablonlari
     WHERE sablon_kodu = @TemplateCode;

@@ -1,0 +1,61 @@
+Imports System.Data
+Imports System.Data.SqlClient
+Imports DorbeNia
+
+' The program's forms and its one connection file (C:\Miterodb\miterodata.txt) are shared by every
+' test class: the classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The database of the jobs 007-09..14 tests: the same catalog and connection file the start uses,
+''' prepared by the program's own call; the rows each test needs are written by it with new names.
+''' Message boxes the program raises on any test thread (MsgBox after an export, the main form the
+''' audit context opens) are closed as they appear.
+''' </summary>
+Public Class Jobs0914Data
+    Implements IDisposable
+
+    Private ReadOnly closer As New Threading.Timer(AddressOf CloseModalDialogs, Nothing, 300, 300)
+
+    Public Sub New()
+        StartDatabase.WriteConnectionFile()
+        DatabaseConnectionConfiguration.PrepareDatabaseAsync(StartDatabase.ConnectionString()).Wait()
+    End Sub
+
+    Private Shared Sub CloseModalDialogs(state As Object)
+        For Each dialog In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal AndAlso f.IsHandleCreated).ToList()
+            dialog.BeginInvoke(New Action(AddressOf dialog.Close))
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        closer.Dispose()
+    End Sub
+
+    Public Shared Function Unique(prefix As String) As String
+        Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    Public Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using con As New SqlConnection(StartDatabase.ConnectionString()), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Public Shared Function AddUser(name As String) As Integer
+        Return CInt(Scalar("INSERT INTO istifadeciler (istifadeci, parol, adsoyad, aktiv, idambar, idkassa) VALUES (@p0, '1111', @p0, 1, 1, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+    End Function
+
+    Public Shared Function AddGroup(name As String) As Integer
+        Return CInt(Scalar("INSERT INTO mehsulqrub (qrubad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+    End Function
+
+    Public Shared Function AddProduct(name As String, groupId As Integer, purchase As Decimal, sale As Decimal) As Integer
+        Return CInt(Scalar("INSERT INTO mehsul (mehsul, barkod, idqrub, aqiymet, sqiymet, sqiymet2, aktiv, edv, edvderece) VALUES (@p0, @p1, @p2, @p3, @p4, 0, 1, 0, 0); SELECT CAST(SCOPE_IDENTITY() AS int)",
+                           name, Guid.NewGuid().ToString("N").Substring(0, 12), groupId, purchase, sale))
+    End Function
+End Class
