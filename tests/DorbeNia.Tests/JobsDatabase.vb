@@ -3,9 +3,6 @@ Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports DorbeNia
 
-' The forms share the program's default instances and answer each other's modal boxes: one test at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' The database jobs 007-02..08 work on: the start's catalog (StartDatabase), made and migrated on
 ''' the SQL Server stand-in by 001's example (001's net48 migration runner can't load
