@@ -44,7 +44,10 @@ CREATE OR REPLACE FUNCTION isnull(integer, boolean) RETURNS integer LANGUAGE sql
 CREATE OR REPLACE FUNCTION isnull(citext, text) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2::citext)';
 
 -- dates
-CREATE OR REPLACE FUNCTION getdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS 'SELECT clock_timestamp()::timestamp(3)';
+-- GETDATE() is on the datetime grid (1/300 s), so the value a client reads back compares equal to the stored one
+CREATE OR REPLACE FUNCTION standin_datetime_grid(t timestamp) RETURNS timestamp(3) LANGUAGE sql IMMUTABLE AS
+  'SELECT (date_trunc(''second'', t) + round((extract(microseconds FROM t)::numeric % 1000000) * 0.0003) * 10 / 3 * interval ''1 millisecond'')::timestamp(3)';
+CREATE OR REPLACE FUNCTION getdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS 'SELECT standin_datetime_grid(clock_timestamp()::timestamp)';
 CREATE OR REPLACE FUNCTION getutcdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS 'SELECT (clock_timestamp() AT TIME ZONE ''UTC'')::timestamp(3)';
 CREATE OR REPLACE FUNCTION standin_part(p text) RETURNS text LANGUAGE sql IMMUTABLE AS $f$
   SELECT CASE lower(p)

@@ -472,7 +472,8 @@ namespace SqlServerStandIn
         {
             if (len == 4) { int days = UShort(); int mins = UShort(); return new DateTime(1900, 1, 1).AddDays(days).AddMinutes(mins); }
             int d = Int(); uint ticks = UInt();
-            return new DateTime(1900, 1, 1).AddDays(d).AddTicks((long)Math.Round(ticks * (TimeSpan.TicksPerSecond / 300.0)));
+            // whole milliseconds, as datetime columns (timestamp(3)) keep them, so a value read back compares equal to the stored one
+            return new DateTime(1900, 1, 1).AddDays(d).AddMilliseconds(Math.Round(ticks * 10 / 3.0));
         }
 
         byte[] ReadUShortBytes()
