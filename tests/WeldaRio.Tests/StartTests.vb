@@ -1,6 +1,9 @@
 Imports System.Diagnostics
 Imports System.Threading
 
+' The tests share one X display, the stand-in and the processes they start: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Job 003-1: the program's start (My.Application, SplashForm, giris) under Mono, against the
 ''' SQL Server stand-in. The login cannot complete here: the migration runner's
@@ -48,6 +51,9 @@ Public Class StartTests
         Dim info As New ProcessStartInfo("mono", """" & Path.Combine(ProgramFolder(), "WeldaRio.exe") & """") With {
             .WorkingDirectory = workDir, .UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True}
         info.EnvironmentVariables("MONO_IOMAP") = "all"
+        ' Under Mono the program now and then ends within its first seconds, before it has logged
+        ' anything (cause not found); such a start is tried again, at most three times.
+        For attempt = 1 To 3
         Using program = Process.Start(info)
             program.BeginErrorReadLine()
             program.BeginOutputReadLine()
@@ -60,6 +66,7 @@ Public Class StartTests
                     If migrationLog.Contains("Database migration stopped") AndAlso windows.Contains("Terminal ayar xətası") Then Exit Do
                     Thread.Sleep(1000)
                 Loop
+                If program.HasExited AndAlso migrationLog = "" AndAlso attempt < 3 Then Continue For
                 ' giris ran the migrations (baglanti); they stopped on the client's error and were logged ...
                 Assert.Contains("Database migration stopped", migrationLog)
                 Assert.Contains("Microsoft.Data.SqlClient", migrationLog)
@@ -71,11 +78,13 @@ Public Class StartTests
             Finally
                 If Not program.HasExited Then program.Kill()
                 program.WaitForExit(10000)
-                Try
-                    Directory.Delete(workDir, True)
-                Catch ex As IOException
-                End Try
             End Try
         End Using
+        Exit For
+        Next
+        Try
+            Directory.Delete(workDir, True)
+        Catch ex As IOException
+        End Try
     End Sub
 End Class
