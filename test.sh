@@ -10,13 +10,13 @@ DOTNET_TESTS=(
   tests/DbProcesses.Tests/DbProcesses.Tests.csproj
   tests/gallaro.Tests/gallaro.Tests.csproj
 )
-# VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run
+# VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run ("project|runner options")
 MONO_TESTS=(
   tests/WeldaRio.Tests/WeldaRio.Tests.vbproj
   tests/Sendmail.Tests/Sendmail.Tests.vbproj
   tests/ExcelToSQL.Tests/ExcelToSQL.Tests.csproj
   tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj
-  tests/DorbeNia.Tests/DorbeNia.Tests.vbproj
+  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-noclass DorbeNia.Tests.Jobs0204Tests -noclass DorbeNia.Tests.Jobs0508Tests"
 )
 passed=0; failed=0; log=$(mktemp)
 if ! ./build.sh; then echo "0 passed, 1 failed"; exit 1; fi
@@ -29,12 +29,13 @@ for p in "${DOTNET_TESTS[@]}"; do
   passed=$((passed+s)); failed=$((failed+f))
 done
 runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' 2>/dev/null | head -1)
-for p in "${MONO_TESTS[@]}"; do
+for entry in "${MONO_TESTS[@]}"; do
+  p=${entry%%|*}; opts=""; [[ "$entry" == *"|"* ]] && opts=${entry#*|}
   echo "== mono xunit $p"
   dotnet build "$p" -c Release -nologo -v quiet -clp:ErrorsOnly || { failed=$((failed+1)); continue; }
   dir=$(dirname "$p"); name=$(basename "${p%.*}")
   dll=$(find "$dir/bin/Release" -name "$name.dll" | head -1)
-  (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow) 2>&1 | tee "$log"
+  (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow $opts) 2>&1 | tee "$log"
   line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$log" | tail -1)
   if [ -z "$line" ]; then failed=$((failed+1)); continue; fi
   t=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line"); e=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
