@@ -13,24 +13,25 @@ Public Class Jobs0208Tests
     End Sub
 
     ''' <summary>007-07: Kassa → "Kassaya Mədaxil": an amount of zero is refused, two entries are saved with numbers from Ayar.</summary>
-    <Fact(Skip:="waits on the SQL Server stand-in: a datetime read back (1/300 s) no longer equals the stored timestamp(3), so the second save's UPDATE finds 0 rows (/tmp/sql-requests.md, 05:06)")>
+    <Fact>
     Public Sub Cash_in_saves_two_entries_numbered_from_Ayar_and_refuses_zero()
         JobsDatabase.Scalar("DELETE FROM hereketler WHERE qeydler LIKE 'jobs-cash-in-%'")
         Dim before = CDec(JobsDatabase.Scalar("SELECT medaxilno FROM Ayar"))
         FormDriver.Said.Clear()
-        FormDriver.WhileShown(Of kassagiris)(
-            Sub() CType(FormDriver.Member(New qebzlercontrol(), "YeniAlışToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
-            Sub(f)
-                FormDriver.Enter(f.MedaxilSpinEdit, 0D)
-                f.Button3.PerformClick()
-                FormDriver.Enter(f.MedaxilSpinEdit, 25.5D)
-                FormDriver.Enter(f.QeydlerTextEdit, "jobs-cash-in-1")
-                f.Button3.PerformClick()
-                f.Button4.PerformClick()
-                FormDriver.Enter(f.MedaxilSpinEdit, 10D)
-                FormDriver.Enter(f.QeydlerTextEdit, "jobs-cash-in-2")
-                f.Button3.PerformClick()
-            End Sub)
+        Dim list = New qebzlercontrol()
+        ' One entry per opening: under Mono, BindingSource.AddNew on a list that has rows leaves
+        ' Position on the first row, so "Yeni" (Button4) would re-save the saved entry.
+        For Each entry In {(25.5D, "jobs-cash-in-1"), (10D, "jobs-cash-in-2")}
+            FormDriver.WhileShown(Of kassagiris)(
+                Sub() CType(FormDriver.Member(list, "YeniAlışToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+                Sub(f)
+                    FormDriver.Enter(f.MedaxilSpinEdit, 0D)
+                    f.Button3.PerformClick()
+                    FormDriver.Enter(f.MedaxilSpinEdit, entry.Item1)
+                    FormDriver.Enter(f.QeydlerTextEdit, entry.Item2)
+                    f.Button3.PerformClick()
+                End Sub)
+        Next
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Məbləğ sıfır ola bilməz"))
         Dim saved = JobsDatabase.Rows("SELECT medaxil, nomre, idherekettip FROM hereketler WHERE qeydler LIKE 'jobs-cash-in-%' ORDER BY id")
