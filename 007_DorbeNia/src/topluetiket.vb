@@ -15,7 +15,7 @@ Public Class topluetiket
     Private Sub topluetiket_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             GridControl1.ForceInitialize()
-            GridControl1.MainView.RestoreLayoutFromXml(topluetiketler)
+            If IO.File.Exists(topluetiketler) Then GridControl1.MainView.RestoreLayoutFromXml(topluetiketler)
             Me.MehsulTableAdapter.Fill(Me.SETETIKET.Mehsul)
         Catch ex As Exception
             MsgBox(ex.Message)

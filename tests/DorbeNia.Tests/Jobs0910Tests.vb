@@ -1,0 +1,132 @@
+Imports System.Data
+Imports System.Windows.Forms
+Imports DorbeNia
+
+''' <summary>
+''' Jobs 007-05 (count report), 007-09 (reports) and 007-10 (bulk labels) through the menus and
+''' forms the program joins them with, on rows each test writes; the printed documents are read
+''' back from the FastReport preview the job opens (exported as the preview's own Excel export).
+''' </summary>
+Public Class Jobs0910Tests
+    Implements IClassFixture(Of JobsDatabase), IDisposable
+
+    Public Sub New(db As JobsDatabase)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
+    End Sub
+
+    ''' <summary>007-10: Cəld Menü → Toplu Etiket: the searched products are added, a count under 1 is refused; the label window previews two labels of each.</summary>
+    <Fact>
+    Public Sub Bulk_labels_print_each_product_as_often_as_asked_and_refuse_a_count_under_one()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim names = {"Etiket un " & tag, "Etiket duz " & tag}
+        For Each product In names
+            JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p1, 2, 3.5)", product, Guid.NewGuid().ToString("N").Substring(0, 12))
+        Next
+        WindowsFolder("Raportlar\Etiket-Coxlu")
+        FormDriver.Said.Clear()
+        Dim labels As List(Of String) = Nothing
+        FormDriver.WhileShown(Of topluetiket)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem25.PerformClick(),
+            Sub(f)
+                f.TextEdit2.Text = tag
+                f.SimpleButton3.PerformClick()
+                Pump(Function() f.SimpleButton3.Enabled)
+                f.SpinEdit1.EditValue = 0D
+                f.SimpleButton2.PerformClick()
+                f.SpinEdit1.EditValue = 2D
+                FormDriver.WhileShown(Of topluetiketcap)(
+                    Sub() f.SimpleButton2.PerformClick(),
+                    Sub(cap)
+                        cap.ListBoxControl1.SelectedIndex = cap.ListBoxControl1.Items.IndexOf("Etiket")
+                        Click(cap.ListBoxControl1)
+                        labels = DocumentText(cap.PreviewControl1.Report)
+                    End Sub, DialogResult.OK)
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Minimum say 1"))
+        Assert.Equal({2, 2}, names.Select(Function(n) labels.Where(Function(t) t = n).Count()).ToArray())
+        Assert.Equal(4, labels.Where(Function(t) t.EndsWith(" AZN")).Count())
+    End Sub
+
+    ''' <summary>007-05: Cəld Menü → Sayım → Sayım Hesabatları: a completed count's surplus and shortage with their cost; a reversed range is refused.</summary>
+    <Fact>
+    Public Sub Count_report_shows_surplus_and_shortage_at_cost_and_refuses_a_reversed_range()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim surplus = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 4, 6, 5); SELECT CAST(SCOPE_IDENTITY() AS int)", "Sayim artiq " & tag))
+        Dim shortage = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 10, 12, 2); SELECT CAST(SCOPE_IDENTITY() AS int)", "Sayim eskik " & tag))
+        Dim admin = CInt(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+        Dim counts As New MobilSayimRepository()
+        counts.EnsureSchema(True)
+        Dim count = counts.CreateCount(admin)
+        Dim lines = counts.LoadLines(count)
+        lines.Rows.Add(0, surplus, "", "", "", 0, 0, 0, 7D, 4D)
+        lines.Rows.Add(0, shortage, "", "", "", 0, 0, 0, 1D, 10D)
+        counts.SaveCount(count, "", admin, lines)
+        counts.Complete(count, admin)
+
+        FormDriver.Said.Clear()
+        Dim shown As DataTable = Nothing
+        FormDriver.WhileShown(Of sayimraporforum)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem45.PerformClick(),
+            Sub(f)
+                f.DateEdit2.EditValue = Date.Today.AddDays(-1)
+                f.SimpleButton1.PerformClick()
+                f.DateEdit2.EditValue = Date.Today
+                f.SimpleButton1.PerformClick()
+                shown = DirectCast(f.GridControl1.DataSource, DataTable).Copy()
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Son tarix ilk tarixdən əvvəl ola bilməz"))
+        Dim ours = shown.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("mehsul")).EndsWith(tag)).OrderBy(Function(r) CStr(r("mehsul"))).ToList()
+        Assert.Equal({"Sayim artiq " & tag, "Sayim eskik " & tag}, ours.Select(Function(r) CStr(r("mehsul"))).ToArray())
+        Assert.Equal({2D, -1D}, ours.Select(Function(r) CDec(r("ferqmiqdar"))).ToArray())
+        Assert.Equal({8D, 0D}, ours.Select(Function(r) CDec(r("artiqmebleg"))).ToArray())
+        Assert.Equal({0D, 10D}, ours.Select(Function(r) CDec(r("eksikmebleg"))).ToArray())
+    End Sub
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 6)
+    End Function
+
+    ''' <summary>
+    ''' The program lists its templates with Directory calls on Windows paths ("Raportlar\Etiket-Coxlu"),
+    ''' which Mono takes as one literal name: the run folder holds that name beside the shipped folder.
+    ''' </summary>
+    Private Shared Sub WindowsFolder(windowsPath As String)
+        Using link = Process.Start(New ProcessStartInfo("ln", "-sfn """ & Path.GetFullPath(windowsPath.Replace("\"c, "/"c)) & """ """ & windowsPath & """") With {.UseShellExecute = False})
+            link.WaitForExit()
+        End Using
+    End Sub
+
+    ''' <summary>Lets the form's awaited work finish (messages pumped) until the condition holds.</summary>
+    Private Shared Sub Pump(condition As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(30)
+        While Not condition() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Private Shared Sub Click(control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The prepared document's texts, as the preview's Excel export writes them.</summary>
+    Private Shared Function DocumentText(report As FastReport.Report) As List(Of String)
+        Assert.NotNull(report)
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+        Using export As New FastReport.Export.OoXML.Excel2007Export()
+            report.Export(export, file)
+        End Using
+        Try
+            Using package As New OfficeOpenXml.ExcelPackage(New FileInfo(file))
+                Return package.Workbook.Worksheets.SelectMany(Function(s) s.Cells.Where(Function(c) c.Value IsNot Nothing).Select(Function(c) Convert.ToString(c.Value, Globalization.CultureInfo.InvariantCulture))).ToList()
+            End Using
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Function
+End Class
