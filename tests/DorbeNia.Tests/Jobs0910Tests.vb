@@ -87,8 +87,132 @@ Public Class Jobs0910Tests
         Assert.Equal({0D, 10D}, ours.Select(Function(r) CDec(r("eksikmebleg"))).ToArray())
     End Sub
 
+    ''' <summary>007-09: Cəld Menü → Gün Hesabatı on a day of its own: sales, cash and card payments, an expense; a reversed range is refused; "Çap" previews the cards.</summary>
+    <Fact>
+    Public Sub Day_report_sums_the_days_sales_payments_and_expenses_and_prints_them()
+        Dim day = OwnDay()
+        For Each movement In {({2, 0, 0D, 50D}), ({3, 1, 30D, 0D}), ({3, 2, 20D, 0D}), ({1012, 1, 0D, 7D})}
+            JobsDatabase.Scalar("INSERT INTO hereketler (idherekettip, idodeme, medaxil, mexaric, tarix1) VALUES (@p0, @p1, @p2, @p3, @p4)", movement(0), movement(1), movement(2), movement(3), day.AddHours(10))
+        Next
+        FormDriver.Said.Clear()
+        Dim rows As DataTable = Nothing, printed As List(Of String) = Nothing
+        FormDriver.WhileShown(Of GunHesabat)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem42.PerformClick(),
+            Sub(f)
+                LoadRange(f, day.AddDays(1), day)
+                LoadRange(f, day, day)
+                rows = DirectCast(CObj(Field(f, "Grid")).DataSource, DataTable).Copy()
+                printed = Previewed(Sub() ClickField(f, "printButton"))
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("son tarix və saatdan böyük ola bilməz"))
+        Dim amount = Function(indicator As String) CDec(rows.Select("Gosterici = '" & indicator & "'")(0)("Mebleg"))
+        Assert.Equal({50D, 30D, 20D, 7D}, {amount("Net satış"), amount("Nağd satış ödənişi"), amount("Kart satış ödənişi"), amount("Sair xərclər")})
+        Assert.Contains(printed, Function(t) t.Contains("50.00"))
+        Assert.Contains(printed, Function(t) t.Contains("30.00"))
+    End Sub
+
+    ''' <summary>007-09: Cəld Menü → Cari Hesabat and Mühasibat Hesabatı on a day of their own: a customer owing more, a supplier owed; the period's sales and purchases.</summary>
+    <Fact>
+    Public Sub Customer_and_accounting_reports_show_the_days_balances_and_totals()
+        Dim day = OwnDay()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim customer = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Musteri " & tag))
+        Dim supplier = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Tedarukcu " & tag))
+        For Each movement In {({customer, 1013, 0, 0D, 100D, -5}), ({customer, 2, 0, 0D, 50D, 0}), ({customer, 3, 1, 30D, 0D, 0}), ({supplier, 1, 0, 80D, 0D, 0})}
+            JobsDatabase.Scalar("INSERT INTO hereketler (idcari, idherekettip, idodeme, medaxil, mexaric, tarix1) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+                                movement(0), movement(1), movement(2), movement(3), movement(4), day.AddDays(CInt(movement(5))).AddHours(9))
+        Next
+
+        Dim accounts As DataTable = Nothing
+        FormDriver.WhileShown(Of CariHesabatReport)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem52.PerformClick(),
+            Sub(f)
+                LoadRange(f, day, day)
+                accounts = DirectCast(CObj(Field(f, "Grid")).DataSource, DataTable).Copy()
+            End Sub, DialogResult.OK)
+        Dim account = Function(id As Integer) accounts.Select("id = " & id)(0)
+        Assert.Equal({100D, 20D, 120D}, {CDec(account(customer)("OpeningBalance")), CDec(account(customer)("PeriodBalanceChange")), CDec(account(customer)("ReportQaliq"))})
+        Assert.Equal({"Alacaq", "Borc"}, {CStr(account(customer)("ReportStatus")), CStr(account(supplier)("ReportStatus"))})
+        Assert.Equal(-80D, CDec(account(supplier)("ReportQaliq")))
+
+        Dim summary As DataTable = Nothing
+        FormDriver.WhileShown(Of MuhasibatHesabati)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem56.PerformClick(),
+            Sub(f)
+                LoadRange(f, day, day)
+                summary = DirectCast(CObj(Field(f, "Grid")).DataSource, DataTable).Copy()
+            End Sub, DialogResult.OK)
+        Dim shown = Function(indicator As String) CStr(summary.Select("Gosterici = '" & indicator & "'")(0)("Deyer"))
+        Assert.StartsWith("80.00", shown("Ümumi alış"))
+        Assert.StartsWith("30.00", shown("Nağd satış"))
+    End Sub
+
     Private Shared Function Unique(prefix As String) As String
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 6)
+    End Function
+
+    ''' <summary>A past day no other test writes on, so a report of that day holds only this test's rows.</summary>
+    Private Shared Function OwnDay() As Date
+        Return New Date(1990, 1, 1).AddDays(New Random().Next(0, 3650))
+    End Function
+
+    ''' <summary>A field of the form or of the report form it is built on (the header's editors and buttons).</summary>
+    Private Shared Function Field(owner As Object, name As String) As Object
+        Dim type = owner.GetType()
+        While type IsNot Nothing
+            Dim found = type.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly)
+            If found IsNot Nothing Then Return found.GetValue(owner)
+            type = type.BaseType
+        End While
+        Throw New MissingFieldException(owner.GetType().Name, name)
+    End Function
+
+    Private Shared Sub ClickField(owner As Object, name As String)
+        CObj(Field(owner, name)).PerformClick()
+    End Sub
+
+    ''' <summary>The user's dates in the report header and "Hesabla"; waits for the load to finish.</summary>
+    Private Shared Sub LoadRange(form As ModernReportGridForm, first As Date, last As Date)
+        Pump(Function() CBool(Field(form, "loadedOnce")) AndAlso Not CBool(Field(form, "isLoading")))
+        CObj(Field(form, "dateStart")).EditValue = first.Date
+        CObj(Field(form, "dateEnd")).EditValue = last.Date
+        CObj(Field(form, "timeStart")).EditValue = Nothing
+        CObj(Field(form, "timeEnd")).EditValue = Nothing
+        ClickField(form, "applyButton")
+        Pump(Function() Not CBool(Field(form, "isLoading")))
+    End Sub
+
+    ''' <summary>Runs what opens a report preview window and returns the texts of the document it shows.</summary>
+    Private Shared Function Previewed(open As Action) As List(Of String)
+        Dim texts As List(Of String) = Nothing
+        Dim watcher As New Timer() With {.Interval = 100}
+        AddHandler watcher.Tick,
+            Sub()
+                For Each shown In Application.OpenForms.Cast(Of Form)().ToList()
+                    Dim preview = Descendants(shown).OfType(Of FastReport.Preview.PreviewControl)().FirstOrDefault(Function(p) p.Report IsNot Nothing)
+                    If preview Is Nothing OrElse Not shown.Modal Then Continue For
+                    watcher.Stop()
+                    Try
+                        texts = DocumentText(preview.Report)
+                    Finally
+                        shown.Close()
+                    End Try
+                    Return
+                Next
+            End Sub
+        watcher.Start()
+        Try
+            FormDriver.Answering(open, DialogResult.OK)
+        Finally
+            watcher.Dispose()
+        End Try
+        Assert.True(texts IsNot Nothing, "no preview opened: " & String.Join(" | ", FormDriver.Said))
+        Return texts
+    End Function
+
+    Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
 
     ''' <summary>
