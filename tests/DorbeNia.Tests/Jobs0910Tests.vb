@@ -148,6 +148,61 @@ Public Class Jobs0910Tests
         Assert.StartsWith("30.00", shown("Nağd satış"))
     End Sub
 
+    ''' <summary>007-09: Cəld Menü → Mənfəət Paneli → Mənfəət Analizi (pmenfeet_lifo) on a day of its own: a line sold under its recorded cost is warned
+    ''' about; "fix" takes the cost from the stock card (malhereket.menfetqiymet) and the profit is recomputed.</summary>
+    <Fact>
+    Public Sub Profit_panel_sums_the_days_profit_and_fixes_a_cost_above_the_sale_price_from_the_stock_card()
+        Dim day = OwnDay()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim kept = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 4, 10); SELECT CAST(SCOPE_IDENTITY() AS int)", "Menfeet A " & tag))
+        Dim wrong = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 6, 8); SELECT CAST(SCOPE_IDENTITY() AS int)", "Menfeet B " & tag))
+        For Each line In {({kept, 3D, 10D, 4D}), ({wrong, 2D, 8D, 12D})}
+            JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, qiymet, setirtoplam, menfetqiymet) VALUES (@p0, 5, @p1, @p2, @p3, @p4, @p5)",
+                                line(0), day.AddHours(11), line(1), line(2), line(1) * line(2), line(3))
+        Next
+
+        Dim profits As New List(Of Decimal), asked As New List(Of String)
+        FormDriver.WhileShown(Of MenfeetHesablamaForm)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem55.PerformClick(),
+            Sub(f)
+                CObj(Field(f, "dateFromEdit")).EditValue = day
+                CObj(Field(f, "dateToEdit")).EditValue = day
+                ClickField(f, "calculateButton")
+                profits.Add(CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal)
+                asked.AddRange(AnsweringDialog("ModernMenfeetDialog", Sub() ClickLink(CType(Field(f, "fixWarningsLink"), LinkLabel)), DialogResult.Yes))
+                profits.Add(CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal)
+            End Sub, DialogResult.OK)
+
+        Assert.Equal({10D, 22D}, profits.ToArray())
+        Assert.Contains(asked, Function(s) s.Contains("Davam edilsin"))
+        Assert.Equal(6D, CDec(JobsDatabase.Scalar("SELECT menfetqiymet FROM malhereket WHERE idmal = @p0", wrong)))
+    End Sub
+
+    ''' <summary>007-09: Cəld Menü → Sifaris hazirlama (p_Sifaris_Teklifleri): a supplier's product at or under the stock limit is proposed, one above it is not.</summary>
+    <Fact>
+    Public Sub Order_preparation_proposes_the_suppliers_low_stock_product_only()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim supplier = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Sifaris tedarukcu " & tag))
+        For Each product In {({"Sifaris az " & tag, 2}), ({"Sifaris cox " & tag, 20})}
+            JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren, idtedaukcu) VALUES (@p0, @p0, 1, 2, @p1, @p2)", product(0), product(1), supplier)
+        Next
+
+        Dim proposed As DataTable = Nothing
+        FormDriver.WhileShown(Of SifarisHazirlamaForm)(
+            Sub() FindItem(DorbeNia.My.MyProject.Forms.Esasform.BarSubItem2, "SifarisMenuItem").PerformClick(),
+            Sub(f)
+                Pump(Function() CBool(Field(f, "loadedOnce")))
+                ClickField(f, "prepareButton")
+                Pump(Function() Not CBool(Field(f, "isLoading")))
+                proposed = DirectCast(CObj(Field(f, "Grid")).DataSource, DataTable).Copy()
+            End Sub, DialogResult.OK)
+
+        Dim ours = proposed.Select("TedarukcuId = " & supplier)
+        Assert.Equal({"Sifaris az " & tag}, ours.Select(Function(r) CStr(r("MehsulAdi"))).ToArray())
+        Assert.Equal("Sifaris tedarukcu " & tag, CStr(ours(0)("Tedarukcu")))
+        Assert.Equal(10D, CDec(ours(0)("SifarisMiqdari")))
+    End Sub
+
     Private Shared Function Unique(prefix As String) As String
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 6)
     End Function
@@ -166,6 +221,11 @@ Public Class Jobs0910Tests
             type = type.BaseType
         End While
         Throw New MissingFieldException(owner.GetType().Name, name)
+    End Function
+
+    ''' <summary>A menu item the main form adds to a submenu in code, found by its name.</summary>
+    Private Shared Function FindItem(menu As DevExpress.XtraBars.BarSubItem, name As String) As DevExpress.XtraBars.BarItemLink
+        Return menu.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = name)
     End Function
 
     Private Shared Sub ClickField(owner As Object, name As String)
@@ -211,6 +271,27 @@ Public Class Jobs0910Tests
         Return texts
     End Function
 
+    ''' <summary>Runs what the user does; the program's own dialogs of that type it raises get the answer. Returns their texts.</summary>
+    Private Shared Function AnsweringDialog(typeName As String, action As Action, answer As DialogResult) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim closer As New Timer() With {.Interval = 100}
+        AddHandler closer.Tick,
+            Sub()
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(d) d.Modal AndAlso d.GetType().Name = typeName).ToList()
+                    texts.Add(String.Join(" ", Descendants(dialog).Select(Function(c) c.Text)))
+                    dialog.DialogResult = answer
+                    dialog.Close()
+                Next
+            End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Dispose()
+        End Try
+        Return texts
+    End Function
+
     Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
@@ -232,6 +313,10 @@ Public Class Jobs0910Tests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
+    End Sub
+
+    Private Shared Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
     Private Shared Sub Click(control As Control)
