@@ -734,6 +734,29 @@ Namespace DevExpress.XtraEditors
                 MyBase.BorderStyle = If(value = BorderStyles.NoBorder, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
             End Set
         End Property
+        ''' <summary>A filled list always has a focused item, the first one until another is chosen
+        ''' (ListBox leaves the selection empty after Items.Add).</summary>
+        Public Shadows Property SelectedIndex As Integer
+            Get
+                FocusFirst()
+                Return MyBase.SelectedIndex
+            End Get
+            Set(value As Integer)
+                MyBase.SelectedIndex = value
+            End Set
+        End Property
+        Public Shadows Property SelectedItem As Object
+            Get
+                FocusFirst()
+                Return MyBase.SelectedItem
+            End Get
+            Set(value As Object)
+                MyBase.SelectedItem = value
+            End Set
+        End Property
+        Private Sub FocusFirst()
+            If MyBase.SelectedIndex < 0 AndAlso Items.Count > 0 AndAlso SelectionMode <> SelectionMode.None Then MyBase.SelectedIndex = 0
+        End Sub
     End Class
 
     ''' <summary>A checked list box (System.Windows.Forms.CheckedListBox).</summary>
