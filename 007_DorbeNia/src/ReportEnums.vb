@@ -48,11 +48,12 @@ Public Enum DashboardStockAlertKind
 End Enum
 
 ''' <summary>
-''' Which stock balances a remaining-stock report lists.
+''' Which stock balances a remaining-stock report lists; the numbers are the wizard's balance
+''' choices (QaliqMehsullarWizardForm casts the chosen item's value).
 ''' </summary>
 Public Enum QaliqFilteri
-    Hamisi
-    Musbet
-    Sifir
-    Menfi
+    Musbet = 0
+    Menfi = 1
+    Sifir = 2
+    Hamisi = 3
 End Enum

@@ -203,6 +203,37 @@ Public Class Jobs0910Tests
         Assert.Equal(10D, CDec(ours(0)("SifarisMiqdari")))
     End Sub
 
+    ''' <summary>007-09: Cəld Menü → Tədarükçü qalan məhsullar: one chosen supplier's products in stock with their values; moving on with no supplier chosen is refused.</summary>
+    <Fact>
+    Public Sub Supplier_stock_wizard_lists_the_chosen_suppliers_products_in_stock()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim supplier = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Qaliq tedarukcu " & tag))
+        For Each product In {({"Qaliq var " & tag, 3}), ({"Qaliq yox " & tag, 0})}
+            JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren, idtedaukcu) VALUES (@p0, @p0, 2, 5, @p1, @p2)", product(0), product(1), supplier)
+        Next
+
+        FormDriver.Said.Clear()
+        Dim listed As DataTable = Nothing
+        FormDriver.WhileShown(Of TedarukcuQaliqWizardForm)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem41.PerformClick(),
+            Sub(f)
+                Dim wizard = Field(f, "ReportWizard")
+                Pump(Function() CObj(Field(f, "entityLookup")).Properties.DataSource IsNot Nothing)
+                CObj(Field(f, "selectionMode")).SelectedIndex = 1
+                CObj(Field(f, "entityLookup")).EditValue = Nothing
+                wizard.GoNext()
+                CObj(Field(f, "entityLookup")).EditValue = supplier
+                wizard.GoNext()
+                wizard.GoNext()
+                Pump(Function() wizard.SelectedPage Is Field(f, "resultPage"))
+                listed = DirectCast(CObj(Field(f, "ResultGrid")).DataSource, DataTable).Copy()
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Tədarükçü seçin."))
+        Assert.Equal({"Qaliq var " & tag}, listed.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Mehsul"))).ToArray())
+        Assert.Equal({3D, 6D, 15D}, {CDec(listed.Rows(0)("QalanMiqdar")), CDec(listed.Rows(0)("AlisDeyeri")), CDec(listed.Rows(0)("SatisDeyeri"))})
+    End Sub
+
     Private Shared Function Unique(prefix As String) As String
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 6)
     End Function
