@@ -234,6 +234,54 @@ Public Class Jobs0910Tests
         Assert.Equal({3D, 6D, 15D}, {CDec(listed.Rows(0)("QalanMiqdar")), CDec(listed.Rows(0)("AlisDeyeri")), CDec(listed.Rows(0)("SatisDeyeri"))})
     End Sub
 
+    ''' <summary>007-09: Cəld Menü → Nəzarət və arxiv: today's deleted sale document, cancelled till line, retail return and product card change
+    ''' each in their section; a reversed range is refused.</summary>
+    <Fact>
+    Public Sub Audit_centre_shows_todays_deleted_cancelled_returned_and_changed_records()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim admin = CInt(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+        Dim till = CInt(JobsDatabase.Scalar("SELECT MIN(id) FROM kassalar"))
+        Dim customer = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Audit " & tag))
+        Dim product = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 2, 4); SELECT CAST(SCOPE_IDENTITY() AS int)", "Audit " & tag))
+        Dim sale = CInt(JobsDatabase.Scalar("INSERT INTO hereketler (idherekettip, idcari, idistifadeci, mexaric, tarix1, qeydler) VALUES (2, @p0, @p1, 25, @p2, @p3); SELECT CAST(SCOPE_IDENTITY() AS int)", customer, admin, Date.Now, tag))
+        JobsDatabase.Scalar("DELETE FROM hereketler WHERE id = @p0", sale)
+        JobsDatabase.Scalar("INSERT INTO malhereket (idmal, silinme, idkassasilinme, idistifadeci, qiymet, tarix1) VALUES (@p0, 1, @p1, @p2, 4, @p3)", product, till, admin, Date.Now)
+        JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, miqdar, giren, qiymet, idistifadeci, tarix1) VALUES (@p0, 6, 2, 2, 3.5, @p1, @p2)", product, admin, Date.Now)
+        JobsDatabase.Scalar("UPDATE mehsul SET sqiymet = 5 WHERE id = @p0", product)
+
+        Dim sections As New Dictionary(Of String, DataTable), refused As String = Nothing
+        FormDriver.WhileShown(Of AuditCenterForm)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem39.PerformClick(),
+            Sub(f)
+                For Each grid In {"_deletedGrid", "_cancelledGrid", "_returnsGrid", "_stockGrid"}
+                    Dim shown = CObj(Field(f, grid)).DataSource
+                    sections(grid) = If(TypeOf shown Is DataView, DirectCast(shown, DataView).ToTable(), DirectCast(shown, DataTable).Copy())
+                Next
+                CObj(Field(f, "_tabs")).SelectedTabPage = Field(f, "_cancelledPage")
+                CObj(Field(f, "_cancelledStart")).EditValue = Date.Today.AddDays(1)
+                Click(ShowButtonBeside(CType(Field(f, "_cancelledStart"), Control)))
+                refused = CObj(Field(f, "_cancelledStatus")).Text
+            End Sub, DialogResult.OK)
+
+        Assert.Single(sections("_deletedGrid").Select("idhereket = " & sale))
+        Assert.Equal(25D, CDec(sections("_deletedGrid").Select("idhereket = " & sale)(0)("mexaric")))
+        Assert.Single(sections("_cancelledGrid").Select("idmal = " & product))
+        Assert.Equal(2D, CDec(sections("_returnsGrid").Select("Mehsul = 'Audit " & tag & "'")(0)("QaytarilanMiqdar")))
+        Assert.NotEmpty(sections("_stockGrid").Rows.Cast(Of DataRow)().Where(Function(r) r.ItemArray.Any(Function(v) Convert.ToString(v).Contains(tag))))
+        Assert.Contains("İlk tarix son tarixdən böyük ola bilməz", refused)
+    End Sub
+
+    ''' <summary>The section's "Göstər" button, in the filter panel that holds the given date editor.</summary>
+    Private Shared Function ShowButtonBeside(editor As Control) As Control
+        Dim panel = editor.Parent
+        While panel IsNot Nothing
+            Dim found = Descendants(panel).FirstOrDefault(Function(b) TypeOf b Is DevExpress.XtraEditors.SimpleButton AndAlso b.Text = "Göstər")
+            If found IsNot Nothing Then Return found
+            panel = panel.Parent
+        End While
+        Throw New InvalidOperationException("no Göstər button")
+    End Function
+
     Private Shared Function Unique(prefix As String) As String
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 6)
     End Function
