@@ -271,6 +271,29 @@ Public Class Jobs0910Tests
         Assert.Contains("İlk tarix son tarixdən böyük ola bilməz", refused)
     End Sub
 
+    ''' <summary>007-09: the Əsas tab's figures (DashboardService, which the dashboard asks for today) on a day of their own: receipts,
+    ''' quantity sold, profit (pmenfeet_lifo), best and weakest sellers.</summary>
+    <Fact>
+    Public Sub Dashboard_figures_count_the_days_receipts_quantities_profit_and_sellers()
+        Dim day = OwnDay()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim names = {"Dashboard A " & tag, "Dashboard B " & tag}
+        For Each line In {({names(0), 3D, 10D, 4D}), ({names(1), 1D, 8D, 5D})}
+            Dim product = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, @p1, @p2); SELECT CAST(SCOPE_IDENTITY() AS int)", line(0), line(3), line(2)))
+            Dim receipt = CInt(JobsDatabase.Scalar("INSERT INTO Qaimeler (idqaimetip, saat, yekunmebleg) VALUES (5, @p0, @p1); SELECT CAST(SCOPE_IDENTITY() AS int)", day.AddHours(12), CDec(line(1)) * CDec(line(2))))
+            JobsDatabase.Scalar("INSERT INTO malhereket (idqaime, idmal, idqaimetipi, tarix1, miqdar, qiymet, setirtoplam, menfetqiymet) VALUES (@p0, @p1, 5, @p2, @p3, @p4, @p5, @p6)",
+                                receipt, product, day.AddHours(12), line(1), line(2), CDec(line(1)) * CDec(line(2)), line(3))
+        Next
+
+        Dim figures As New DashboardService()
+        Assert.Equal(2, figures.GetCustomerCountInRange(day, day))
+        Assert.Equal(4D, figures.GetSoldQtyInRange(day, day))
+        Assert.Equal(21D, figures.GetProfitTotal(day, day))
+        Assert.Equal({names(0), names(1)}, figures.GetTopSoldProductSales(day, day, 5).Select(Function(p) p.Mehsul).ToArray())
+        Assert.Equal({30D, 8D}, figures.GetTopSoldProductSales(day, day, 5).Select(Function(p) p.Amount).ToArray())
+        Assert.Equal({names(1)}, figures.GetWeakSoldProductSales(day, day, 1).Select(Function(p) p.Mehsul).ToArray())
+    End Sub
+
     ''' <summary>The section's "Göstər" button, in the filter panel that holds the given date editor.</summary>
     Private Shared Function ShowButtonBeside(editor As Control) As Control
         Dim panel = editor.Parent
