@@ -225,7 +225,7 @@ Namespace DevExpress.XtraGrid.Columns
         ''' <summary>The first summary item of the column (the footer cell).</summary>
         Public ReadOnly Property SummaryItem As GridColumnSummaryItem
             Get
-                If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem())
+                If Summary.Count = 0 Then Summary.AddEmpty(New GridColumnSummaryItem())
                 Return Summary(0)
             End Get
         End Property
@@ -516,6 +516,13 @@ Namespace DevExpress.XtraGrid.Columns
 
         Protected Overrides Sub OnInsertComplete(index As Integer, value As Object)
             _column.View?.OnColumnsChanged()
+        End Sub
+
+        ''' <summary>The empty item SummaryItem makes on its first read: it changes no layout, so the
+        ''' grid is not laid out again (that read may come while the grid paints).</summary>
+        Friend Sub AddEmpty(item As GridColumnSummaryItem)
+            OnValidate(item)
+            InnerList.Add(item)
         End Sub
     End Class
 End Namespace
