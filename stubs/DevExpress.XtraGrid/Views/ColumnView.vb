@@ -629,7 +629,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                     _evalDepth -= 1
                 End Try
             End If
-            If column.UnboundType <> UnboundColumnType.Bound OrElse GetProperty(column.FieldName) Is Nothing Then
+            ' A column without an expression whose FieldName is a field of the data reads that field,
+            ' whatever its UnboundType says.
+            If GetProperty(column.FieldName) Is Nothing Then
                 Dim store As Dictionary(Of GridColumn, Object) = Nothing
                 Dim stored As Object = Nothing
                 If _unbound.TryGetValue(RowKey(item), store) Then store.TryGetValue(column, stored)
@@ -756,7 +758,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim item = _list(li)
             If Not String.IsNullOrEmpty(column.UnboundExpression) Then Return
             Dim p = GetProperty(column.FieldName)
-            If column.UnboundType <> UnboundColumnType.Bound OrElse p Is Nothing Then
+            If p Is Nothing Then
                 Dim store As Dictionary(Of GridColumn, Object) = Nothing
                 If Not _unbound.TryGetValue(RowKey(item), store) Then
                     store = New Dictionary(Of GridColumn, Object)
