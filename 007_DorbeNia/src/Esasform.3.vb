@@ -379,6 +379,10 @@ Partial Public Class Esasform
             Dim retailReturnsLink = BarSubItem2.AddItem(RetailReturnsMenuItem)
             retailReturnsLink.BeginGroup = True
         End If
+
+        ' "Məhsul qalıq" (ambarqaliq: stock balance over a date range) sits under the remaining-stock report.
+        Dim stockLink = BarSubItem2.ItemLinks.FirstOrDefault(Function(link) ReferenceEquals(link.Item, BarButtonItem57))
+        BarSubItem2.ItemLinks.Insert(If(stockLink Is Nothing, BarSubItem2.ItemLinks.Count, BarSubItem2.ItemLinks.IndexOf(stockLink) + 1), BarSubItem1)
     End Sub
 
     Private Sub RetailReturnsMenuItem_ItemClick(sender As Object, e As ItemClickEventArgs)

@@ -20,12 +20,12 @@ Public Class Jobs0910Tests
     ''' <summary>007-10: Cəld Menü → Toplu Etiket: the searched products are added, a count under 1 is refused; the label window previews two labels of each.</summary>
     <Fact>
     Public Sub Bulk_labels_print_each_product_as_often_as_asked_and_refuse_a_count_under_one()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim tag = NewTag()
         Dim names = {"Etiket un " & tag, "Etiket duz " & tag}
         For Each product In names
             JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p1, 2, 3.5)", product, Guid.NewGuid().ToString("N").Substring(0, 12))
         Next
-        WindowsFolder("Raportlar\Etiket-Coxlu")
+        WindowsPath("Raportlar\Etiket-Coxlu")
         FormDriver.Said.Clear()
         Dim labels As List(Of String) = Nothing
         FormDriver.WhileShown(Of topluetiket)(
@@ -54,10 +54,10 @@ Public Class Jobs0910Tests
     ''' <summary>007-05: Cəld Menü → Sayım → Sayım Hesabatları: a completed count's surplus and shortage with their cost; a reversed range is refused.</summary>
     <Fact>
     Public Sub Count_report_shows_surplus_and_shortage_at_cost_and_refuses_a_reversed_range()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim surplus = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 4, 6, 5); SELECT CAST(SCOPE_IDENTITY() AS int)", "Sayim artiq " & tag))
-        Dim shortage = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 10, 12, 2); SELECT CAST(SCOPE_IDENTITY() AS int)", "Sayim eskik " & tag))
-        Dim admin = CInt(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+        Dim tag = NewTag()
+        Dim surplus = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 4, 6, 5)", "Sayim artiq " & tag)
+        Dim shortage = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 10, 12, 2)", "Sayim eskik " & tag)
+        Dim admin = CInt(DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue) ' the logged-in user
         Dim counts As New MobilSayimRepository()
         counts.EnsureSchema(True)
         Dim count = counts.CreateCount(admin)
@@ -116,9 +116,9 @@ Public Class Jobs0910Tests
     <Fact>
     Public Sub Customer_and_accounting_reports_show_the_days_balances_and_totals()
         Dim day = OwnDay()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim customer = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Musteri " & tag))
-        Dim supplier = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Tedarukcu " & tag))
+        Dim tag = NewTag()
+        Dim customer = NewId("INSERT INTO cariler (cariad) VALUES (@p0)", "Musteri " & tag)
+        Dim supplier = NewId("INSERT INTO cariler (cariad) VALUES (@p0)", "Tedarukcu " & tag)
         For Each movement In {({customer, 1013, 0, 0D, 100D, -5}), ({customer, 2, 0, 0D, 50D, 0}), ({customer, 3, 1, 30D, 0D, 0}), ({supplier, 1, 0, 80D, 0D, 0})}
             JobsDatabase.Scalar("INSERT INTO hereketler (idcari, idherekettip, idodeme, medaxil, mexaric, tarix1) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
                                 movement(0), movement(1), movement(2), movement(3), movement(4), day.AddDays(CInt(movement(5))).AddHours(9))
@@ -153,9 +153,9 @@ Public Class Jobs0910Tests
     <Fact>
     Public Sub Profit_panel_sums_the_days_profit_and_fixes_a_cost_above_the_sale_price_from_the_stock_card()
         Dim day = OwnDay()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim kept = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 4, 10); SELECT CAST(SCOPE_IDENTITY() AS int)", "Menfeet A " & tag))
-        Dim wrong = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 6, 8); SELECT CAST(SCOPE_IDENTITY() AS int)", "Menfeet B " & tag))
+        Dim tag = NewTag()
+        Dim kept = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 4, 10)", "Menfeet A " & tag)
+        Dim wrong = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 6, 8)", "Menfeet B " & tag)
         For Each line In {({kept, 3D, 10D, 4D}), ({wrong, 2D, 8D, 12D})}
             JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, qiymet, setirtoplam, menfetqiymet) VALUES (@p0, 5, @p1, @p2, @p3, @p4, @p5)",
                                 line(0), day.AddHours(11), line(1), line(2), line(1) * line(2), line(3))
@@ -181,8 +181,8 @@ Public Class Jobs0910Tests
     ''' <summary>007-09: Cəld Menü → Sifaris hazirlama (p_Sifaris_Teklifleri): a supplier's product at or under the stock limit is proposed, one above it is not.</summary>
     <Fact>
     Public Sub Order_preparation_proposes_the_suppliers_low_stock_product_only()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim supplier = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Sifaris tedarukcu " & tag))
+        Dim tag = NewTag()
+        Dim supplier = NewId("INSERT INTO cariler (cariad) VALUES (@p0)", "Sifaris tedarukcu " & tag)
         For Each product In {({"Sifaris az " & tag, 2}), ({"Sifaris cox " & tag, 20})}
             JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren, idtedaukcu) VALUES (@p0, @p0, 1, 2, @p1, @p2)", product(0), product(1), supplier)
         Next
@@ -206,8 +206,8 @@ Public Class Jobs0910Tests
     ''' <summary>007-09: Cəld Menü → Tədarükçü qalan məhsullar: one chosen supplier's products in stock with their values; moving on with no supplier chosen is refused.</summary>
     <Fact>
     Public Sub Supplier_stock_wizard_lists_the_chosen_suppliers_products_in_stock()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim supplier = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Qaliq tedarukcu " & tag))
+        Dim tag = NewTag()
+        Dim supplier = NewId("INSERT INTO cariler (cariad) VALUES (@p0)", "Qaliq tedarukcu " & tag)
         For Each product In {({"Qaliq var " & tag, 3}), ({"Qaliq yox " & tag, 0})}
             JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren, idtedaukcu) VALUES (@p0, @p0, 2, 5, @p1, @p2)", product(0), product(1), supplier)
         Next
@@ -238,12 +238,12 @@ Public Class Jobs0910Tests
     ''' each in their section; a reversed range is refused.</summary>
     <Fact>
     Public Sub Audit_centre_shows_todays_deleted_cancelled_returned_and_changed_records()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim admin = CInt(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+        Dim tag = NewTag()
+        Dim admin = CInt(DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue) ' the logged-in user
         Dim till = CInt(JobsDatabase.Scalar("SELECT MIN(id) FROM kassalar"))
-        Dim customer = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Audit " & tag))
-        Dim product = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 2, 4); SELECT CAST(SCOPE_IDENTITY() AS int)", "Audit " & tag))
-        Dim sale = CInt(JobsDatabase.Scalar("INSERT INTO hereketler (idherekettip, idcari, idistifadeci, mexaric, tarix1, qeydler) VALUES (2, @p0, @p1, 25, @p2, @p3); SELECT CAST(SCOPE_IDENTITY() AS int)", customer, admin, Date.Now, tag))
+        Dim customer = NewId("INSERT INTO cariler (cariad) VALUES (@p0)", "Audit " & tag)
+        Dim product = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 2, 4)", "Audit " & tag)
+        Dim sale = NewId("INSERT INTO hereketler (idherekettip, idcari, idistifadeci, mexaric, tarix1, qeydler) VALUES (2, @p0, @p1, 25, @p2, @p3)", customer, admin, Date.Now, tag)
         JobsDatabase.Scalar("DELETE FROM hereketler WHERE id = @p0", sale)
         JobsDatabase.Scalar("INSERT INTO malhereket (idmal, silinme, idkassasilinme, idistifadeci, qiymet, tarix1) VALUES (@p0, 1, @p1, @p2, 4, @p3)", product, till, admin, Date.Now)
         JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, miqdar, giren, qiymet, idistifadeci, tarix1) VALUES (@p0, 6, 2, 2, 3.5, @p1, @p2)", product, admin, Date.Now)
@@ -276,11 +276,11 @@ Public Class Jobs0910Tests
     <Fact>
     Public Sub Dashboard_figures_count_the_days_receipts_quantities_profit_and_sellers()
         Dim day = OwnDay()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim tag = NewTag()
         Dim names = {"Dashboard A " & tag, "Dashboard B " & tag}
         For Each line In {({names(0), 3D, 10D, 4D}), ({names(1), 1D, 8D, 5D})}
-            Dim product = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, @p1, @p2); SELECT CAST(SCOPE_IDENTITY() AS int)", line(0), line(3), line(2)))
-            Dim receipt = CInt(JobsDatabase.Scalar("INSERT INTO Qaimeler (idqaimetip, saat, yekunmebleg) VALUES (5, @p0, @p1); SELECT CAST(SCOPE_IDENTITY() AS int)", day.AddHours(12), CDec(line(1)) * CDec(line(2))))
+            Dim product = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, @p1, @p2)", line(0), line(3), line(2))
+            Dim receipt = NewId("INSERT INTO Qaimeler (idqaimetip, saat, yekunmebleg) VALUES (5, @p0, @p1)", day.AddHours(12), CDec(line(1)) * CDec(line(2)))
             JobsDatabase.Scalar("INSERT INTO malhereket (idqaime, idmal, idqaimetipi, tarix1, miqdar, qiymet, setirtoplam, menfetqiymet) VALUES (@p0, @p1, 5, @p2, @p3, @p4, @p5, @p6)",
                                 receipt, product, day.AddHours(12), line(1), line(2), CDec(line(1)) * CDec(line(2)), line(3))
         Next
@@ -294,6 +294,68 @@ Public Class Jobs0910Tests
         Assert.Equal({names(1)}, figures.GetWeakSoldProductSales(day, day, 1).Select(Function(p) p.Mehsul).ToArray())
     End Sub
 
+    ''' <summary>007-09: Cəld Menü → Raportlar (locked without a licence: the test opens the catalogue as the menu does after its check);
+    ''' "Satılan toplamlı" previews the products sold in the chosen days with their totals.</summary>
+    <Fact>
+    Public Sub Report_catalogue_previews_the_products_sold_in_the_chosen_days()
+        Dim day = OwnDay()
+        Dim tag = NewTag()
+        Dim till = CInt(JobsDatabase.Scalar("SELECT MIN(id) FROM kassalar"))
+        Dim product = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 1, 2.5)", "Katalog " & tag)
+        Dim receipt = NewId("INSERT INTO Qaimeler (idqaimetip, idkassa, saat, yekunmebleg) VALUES (5, @p0, @p1, 7.5)", till, day.AddHours(12))
+        JobsDatabase.Scalar("INSERT INTO malhereket (idqaime, idmal, idqaimetipi, tarix1, miqdar, cixan, qiymet, endrimsonracixanqiymet) VALUES (@p0, @p1, 5, @p2, 3, 3, 2.5, 2.5)", receipt, product, day.AddHours(12))
+        WindowsPath("Raportlar\Satisrapor")
+        WindowsPath("Images\folder_48px.png")
+
+        FormDriver.Said.Clear()
+        FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem12.PerformClick(), DialogResult.OK)
+        Dim printed As List(Of String) = Nothing
+        FormDriver.WhileShown(Of satisraporlar)(
+            Sub() DorbeNia.My.MyProject.Forms.satisraporlar.ShowDialog(),
+            Sub(f)
+                f.DateEdit1.EditValue = day
+                f.DateEdit2.EditValue = day.AddDays(1)
+                Dim item = CType(Field(f, "AccordionControl1"), DevExpress.XtraBars.Navigation.AccordionControl).Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)().
+                    SelectMany(Function(g) g.Elements.Cast(Of DevExpress.XtraBars.Navigation.AccordionControlElement)()).First(Function(e) e.Text = "Satılan toplamlı")
+                item.GetType().GetMethod("RaiseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, Nothing)
+                printed = DocumentText(f.PreviewControl1.Report)
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Lisenziya Qeydləri Tapılmadı"))
+        Assert.Contains("Katalog " & tag, printed)
+        Assert.Contains("7.5", printed)
+    End Sub
+
+    ''' <summary>007-09: Cəld Menü → Məhsul qalıq → Ambarda qalıq məhsullar (usp_MehsulQaliq_Listele): a product's purchases and sales
+    ''' in the chosen days give its balance and values; movements outside them don't count; a reversed range is refused.</summary>
+    <Fact>
+    Public Sub Stock_balance_list_counts_the_chosen_days_movements()
+        Dim day = OwnDay()
+        Dim tag = NewTag()
+        Dim product = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 2, 3)", "Qaliq " & tag)
+        For Each movement In {({1, 10D, 0D, 0}), ({5, 0D, 4D, 0}), ({1, 7D, 0D, -5})}
+            JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, miqdar, giren, cixan, girenqiymet, endrimsonracixanqiymet, tarix1) VALUES (@p0, @p1, @p2, @p3, @p4, 2, 3, @p5)",
+                                product, movement(0), CDec(movement(1)) + CDec(movement(2)), movement(1), movement(2), day.AddDays(CInt(movement(3))).AddHours(10))
+        Next
+
+        FormDriver.Said.Clear()
+        Dim balances As DataTable = Nothing
+        FormDriver.WhileShown(Of ambarqaliq)(
+            Sub() CType(FindItem(DorbeNia.My.MyProject.Forms.Esasform.BarSubItem2, "BarSubItem1").Item, DevExpress.XtraBars.BarSubItem).ItemLinks(0).PerformClick(),
+            Sub(f)
+                f.DateEdit1.EditValue = day
+                f.DateEdit2.EditValue = day.AddDays(-1)
+                f.SimpleButton1.PerformClick()
+                f.DateEdit2.EditValue = day
+                f.SimpleButton1.PerformClick()
+                balances = DirectCast(CObj(f.Setambarqaliq).Tables("usp_MehsulQaliq_Listele"), DataTable).Copy()
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Başlanğıc tarixi Son tarixdən böyük ola bilməz"))
+        Dim row = balances.Select("id = " & product).Single()
+        Assert.Equal({6D, 4D, 20D, 12D}, {CDec(row("qaliq")), CDec(row("Satis olunub")), CDec(row("AlisMaliyeti")), CDec(row("SatisGeliri"))})
+    End Sub
+
     ''' <summary>The section's "Göstər" button, in the filter panel that holds the given date editor.</summary>
     Private Shared Function ShowButtonBeside(editor As Control) As Control
         Dim panel = editor.Parent
@@ -305,8 +367,13 @@ Public Class Jobs0910Tests
         Throw New InvalidOperationException("no Göstər button")
     End Function
 
-    Private Shared Function Unique(prefix As String) As String
-        Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 6)
+    Private Shared Function NewTag() As String
+        Return Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    ''' <summary>Inserts the test's row and returns its id.</summary>
+    Private Shared Function NewId(insert As String, ParamArray values() As Object) As Integer
+        Return CInt(JobsDatabase.Scalar(insert & "; SELECT CAST(SCOPE_IDENTITY() AS int)", values))
     End Function
 
     ''' <summary>A past day no other test writes on, so a report of that day holds only this test's rows.</summary>
@@ -318,8 +385,11 @@ Public Class Jobs0910Tests
     Private Shared Function Field(owner As Object, name As String) As Object
         Dim type = owner.GetType()
         While type IsNot Nothing
-            Dim found = type.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly)
+            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly
+            Dim found = type.GetField(name, flags)
             If found IsNot Nothing Then Return found.GetValue(owner)
+            Dim withEventsField = type.GetProperty(name, flags) ' a WithEvents control
+            If withEventsField IsNot Nothing Then Return withEventsField.GetValue(owner)
             type = type.BaseType
         End While
         Throw New MissingFieldException(owner.GetType().Name, name)
@@ -399,10 +469,10 @@ Public Class Jobs0910Tests
     End Function
 
     ''' <summary>
-    ''' The program lists its templates with Directory calls on Windows paths ("Raportlar\Etiket-Coxlu"),
-    ''' which Mono takes as one literal name: the run folder holds that name beside the shipped folder.
+    ''' The program reaches its files with Windows paths ("Raportlar\Etiket-Coxlu", "Images\folder_48px.png") in calls that
+    ''' Mono takes as one literal name (Directory calls, images): the run folder holds that name beside the shipped file.
     ''' </summary>
-    Private Shared Sub WindowsFolder(windowsPath As String)
+    Private Shared Sub WindowsPath(windowsPath As String)
         Using link = Process.Start(New ProcessStartInfo("ln", "-sfn """ & Path.GetFullPath(windowsPath.Replace("\"c, "/"c)) & """ """ & windowsPath & """") With {.UseShellExecute = False})
             link.WaitForExit()
         End Using
