@@ -16,7 +16,7 @@ MONO_TESTS=(
   tests/Sendmail.Tests/Sendmail.Tests.vbproj
   tests/ExcelToSQL.Tests/ExcelToSQL.Tests.csproj
   tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj
-  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-noclass DorbeNia.Tests.Jobs0204Tests -noclass DorbeNia.Tests.Jobs0508Tests"
+  tests/DorbeNia.Tests/DorbeNia.Tests.vbproj
 )
 passed=0; failed=0; log=$(mktemp)
 if ! ./build.sh; then echo "0 passed, 1 failed"; exit 1; fi

@@ -18,10 +18,9 @@ Partial Public Class alisqaytarma
     Friend WithEvents SimpleButton5 As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
-    ''' Private string state of the form. It starts as Nothing until something assigns it, so
-    ''' calling a String method on it before that point throws a NullReferenceException.
+    ''' The file the grid layout is kept in (xml\ beside the program), read in Load and written on close.
     ''' </summary>
-    Private pn As String
+    Private pn As String = "xml\alisqaytarma.xml"
     ''' <summary>
     ''' A Const is fixed at compile time and is inlined wherever it is used. Being Private, it is
     ''' visible to every partial part of alisqaytarma but to nothing outside the class.

@@ -36,12 +36,15 @@ Public Enum UserIdentityField
     PinCode
 End Enum
 
+' The values are the item values of AlisSatisQiymetiTeyinForm's radio groups (0, 1, 2 in their order).
 Public Enum AlisSatisQiymetiHesabNovu
     FaizElaveEt
+    MeblegElaveEt
     SabitQiymetYaz
 End Enum
 
 Public Enum AlisSatisQiymetiYuvarlaqlasdirma
+    Etme
     TamReqem
     SecilmisSonluq
 End Enum

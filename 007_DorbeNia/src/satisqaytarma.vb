@@ -14,10 +14,9 @@ Partial Public Class satisqaytarma
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' A class-level Dim is Private in Visual Basic; xc starts as Nothing, so any code that reads
-    ''' it before assignment must handle a null string.
+    ''' The file the grid layout is kept in (xml\ beside the program), read in Load and written on close.
     ''' </summary>
-    Dim xc As String
+    Dim xc As String = "xml\satisqaytarma.xml"
     ''' <summary>
     ''' A Const String is substituted into each use at compile time and can never be reassigned, so
     ''' every reader sees the same value for the life of the process.

@@ -105,10 +105,9 @@ Partial Class yenisatisfaktura
     Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
-    ''' This private string is Nothing until assigned, so any read before assignment gets Nothing
-    ''' rather than text.
+    ''' The file the grid layout is kept in (xml\ beside the program), read in Load.
     ''' </summary>
-    Private satisfaktura As String
+    Private satisfaktura As String = "xml\yenisatisfaktura.xml"
     ''' <summary>
     ''' A Const that cannot change at run time. It is visible only inside this class, including its
     ''' other partial parts.

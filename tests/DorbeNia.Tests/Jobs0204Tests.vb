@@ -78,21 +78,7 @@ Public Class Jobs0204Tests
         FormDriver.Said.Clear()
         Dim list As satiscontrol = Nothing
         FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
-        FormDriver.WhileShown(Of yenisatisfaktura)(
-            Sub() list.YeniSatışFakturaToolStripMenuItem.PerformClick(),
-            Sub(f)
-                For i = 0 To 1
-                    f.SpinEdit2.EditValue = 2D + i
-                    Scan(f.TextEdit1, barcodes(i))
-                Next
-                ' On .NET the header's EndEdit takes the totals hesabla put on screen into the row; Mono's does not.
-                For Each total In New Control() {f.meblegspin, f.edvspin, f.faizspin, f.endirimspin, f.yekunspin}
-                    FormDriver.Enter(total, CObj(total).EditValue)
-                Next
-                f.btnsave.PerformClick()
-                FormDriver.Enter(f.idcarispinedit, cari)
-                f.btnsave.PerformClick()
-            End Sub, DialogResult.OK)
+        NewSalesInvoice(list, barcodes, cari, True)
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Cari hesab seçilməyib"))
         Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip, nomre, mebleg, yekunmebleg FROM Qaimeler WHERE idcari = @p0", cari)
@@ -110,14 +96,159 @@ Public Class Jobs0204Tests
         Assert.Equal(23D, CDec(invoice.Rows(0)("yekunmebleg")))
     End Sub
 
-    ''' <summary>007-03: Alışlar → "Yeni Alış": without a supplier the invoice is refused; with one, two scanned lines are saved as a type 1 invoice.</summary>
+    ''' <summary>007-02: a saved invoice opened with "Satış Faktura Düzəliş" takes a new quantity and prints (the template filled with its lines); "Silmək" deletes it only on Yes.</summary>
+    <Fact(Skip:="waits on the XtraGrid stand-in: a SummaryItem first read in a paint (hesabla from RowCellStyle) relayouts the grid and Mono ends the dialog (/tmp/stubs-requests.md, 07:08)")>
+    Public Sub Sales_invoice_is_edited_printed_and_deleted_only_on_yes()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Goods(tag, cari, barcodes)
+        FormDriver.Said.Clear()
+        Dim list As satiscontrol = Nothing
+        FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
+        Using host = Shown(list)
+            NewSalesInvoice(list, barcodes, cari, False)
+            Dim id = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
+            Dim document As String = Nothing
+            Focus(list, id)
+            FormDriver.WhileShown(Of yenisatisfaktura)(
+                Sub() list.SatışFakturaDüzəlişToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    f.GridView1.FocusedRowHandle = 0
+                    f.GridView1.SetRowCellValue(0, "miqdar", 5D)
+                    f.GridView1.UpdateCurrentRow()
+                    EnterTotals(f)
+                    f.btnsave.PerformClick()
+                    document = Printed(Of satiscapetme)(Sub() f.btnprinter.PerformClick())
+                End Sub, DialogResult.OK)
+
+            Dim lines = JobsDatabase.Rows("SELECT miqdar FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", id)
+            Assert.True({5D, 3D}.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("miqdar")))), String.Join(" | ", FormDriver.Said))
+            Assert.Equal(35D, CDec(JobsDatabase.Scalar("SELECT yekunmebleg FROM Qaimeler WHERE id = @p0", id)))
+            Assert.Contains("Jobs-goods-" & tag & "-0", document)
+            Assert.Contains("Jobs-goods-" & tag & "-1", document)
+            Assert.Contains("jobs-cari-" & tag, document)
+
+            For Each answer In {DialogResult.No, DialogResult.Yes}
+                Focus(list, id)
+                FormDriver.Answering(Sub() list.SilməkToolStripMenuItem.PerformClick(), answer)
+                Assert.Equal(If(answer = DialogResult.Yes, 0, 1), CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM Qaimeler WHERE id = @p0", id)))
+            Next
+            Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM malhereket WHERE idqaime = @p0", id)))
+        End Using
+    End Sub
+
+    ''' <summary>007-02: Satışlar → "Satışı Qaytarma": without a customer the return is refused; with one, two scanned lines come back as a type 6 invoice, which prints.</summary>
     <Fact>
-    Public Sub Purchase_invoice_saves_two_lines_and_refuses_a_missing_supplier()
+    Public Sub Sales_return_saves_type_6_refuses_a_missing_customer_and_prints()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cari As Integer, barcodes As String() = Nothing
         Dim ids = Goods(tag, cari, barcodes)
         FormDriver.Said.Clear()
-        Dim list As alislarcontrol = Nothing
+        Dim list As satiscontrol = Nothing, document As String = Nothing
+        FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
+        FormDriver.WhileShown(Of satisqaytarma)(
+            Sub() list.SatışıQaytarmaToolStripMenuItem.PerformClick(),
+            Sub(f)
+                ScanLines(f.SpinEdit5, f.TextEdit1, barcodes)
+                f.SimpleButton2.PerformClick()
+                FormDriver.Enter(f.IdcariSpinEdit, cari)
+                f.SimpleButton2.PerformClick()
+                document = Printed(Of satisqaytarmacap)(Sub() f.SimpleButton4.PerformClick())
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Cari hesab qeyd olunmuyub"))
+        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip FROM Qaimeler WHERE idcari = @p0", cari)
+        Assert.True(1 = invoice.Rows.Count, String.Join(" | ", FormDriver.Said))
+        Assert.Equal(6, CInt(invoice.Rows(0)("idqaimetip")))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, giren, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
+        Assert.Equal(ids, lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal"))).ToArray())
+        Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("giren"))).ToArray())
+        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(6, CInt(r("idqaimetipi"))))
+        Assert.Contains("Jobs-goods-" & tag & "-1", document)
+    End Sub
+
+    ''' <summary>Satışlar → "Yeni Satış Faktura": two scanned lines (quantities 2 and 3) saved for the customer; with refuse, a save without customer first.</summary>
+    Private Shared Sub NewSalesInvoice(list As satiscontrol, barcodes As String(), cari As Integer, refuse As Boolean)
+        FormDriver.WhileShown(Of yenisatisfaktura)(
+            Sub() list.YeniSatışFakturaToolStripMenuItem.PerformClick(),
+            Sub(f)
+                ScanLines(f.SpinEdit2, f.TextEdit1, barcodes)
+                EnterTotals(f)
+                If refuse Then f.btnsave.PerformClick()
+                FormDriver.Enter(f.idcarispinedit, cari)
+                f.btnsave.PerformClick()
+            End Sub, DialogResult.OK)
+    End Sub
+
+    ''' <summary>On .NET the header's EndEdit takes the totals hesabla put on screen into the row; Mono's does not.</summary>
+    Private Shared Sub EnterTotals(f As yenisatisfaktura)
+        For Each total In New Control() {f.meblegspin, f.edvspin, f.faizspin, f.endirimspin, f.yekunspin}
+            FormDriver.Enter(total, CObj(total).EditValue)
+        Next
+    End Sub
+
+    ''' <summary>The barcodes scanned with quantities 2 and 3 (typed into the quantity box first).</summary>
+    Private Shared Sub ScanLines(quantity As Control, box As Control, barcodes As String())
+        For i = 0 To 1
+            CObj(quantity).EditValue = 2D + i
+            Scan(box, barcodes(i))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The list once its tab has shown it (its Load reads the user's permissions); the user is Admin,
+    ''' as giris leaves it. The host is hidden again: under Mono a paint error of the list's grid in
+    ''' the stand-in would end the dialogs opened over it.
+    ''' </summary>
+    Private Shared Function Shown(list As satiscontrol) As Form
+        Dim host As New Form()
+        FormDriver.Answering(Sub()
+                                 DorbeNia.My.MyProject.Forms.Esasform.idselahiyet = CStr(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+                                 host.Controls.Add(list)
+                                 host.Show()
+                                 host.Hide()
+                             End Sub, DialogResult.OK)
+        list.DateEdit1.EditValue = Date.Today
+        list.DateEdit2.EditValue = Date.Today
+        Return host
+    End Function
+
+    ''' <summary>The list reloaded with the invoice focused.</summary>
+    Private Shared Sub Focus(list As satiscontrol, id As Integer)
+        list.yukle()
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
+        Assert.Equal(id, CInt(list.GridView1.GetFocusedRowCellValue("id")))
+    End Sub
+
+    ''' <summary>
+    ''' The print form the action opens: its first template is clicked (the preview shows the document
+    ''' filled from the invoice) and the document is saved as PDF; its text is returned.
+    ''' </summary>
+    Private Shared Function Printed(Of T As Form)(open As Action) As String
+        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        FormDriver.WhileShown(Of T)(open,
+            Sub(p)
+                Dim templates = CType(FormDriver.Member(p, "ListBoxControl1"), ListBox)
+                Assert.True(templates.Items.Count > 0, "no templates listed")
+                templates.SelectedIndex = 0
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(templates, {EventArgs.Empty})
+                CType(FormDriver.Member(p, "Report1"), FastReport.Report).Export(New FastReport.Export.Pdf.PDFExport(), pdf)
+            End Sub, DialogResult.OK)
+        Try
+            Return File.ReadAllText(pdf, Text.Encoding.UTF8)
+        Finally
+            File.Delete(pdf)
+        End Try
+    End Function
+
+    ''' <summary>007-03: Alışlar → "Yeni Alış": without a supplier the invoice is refused; with one, two scanned lines with sale prices set ("Satış qiymətini təyin et") are saved as a type 1 invoice, which prints.</summary>
+    <Fact>
+    Public Sub Purchase_invoice_sets_sale_prices_refuses_a_missing_supplier_and_prints()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        FormDriver.Said.Clear()
+        Dim list As alislarcontrol = Nothing, document As String = Nothing
         ' The main form is not open here, so the refresh after the save fails and closing asks
         ' about unsaved changes; the user leaves without saving again.
         Dim leave As New Timer() With {.Interval = 100}
@@ -131,13 +262,15 @@ Public Class Jobs0204Tests
         FormDriver.WhileShown(Of alisfaktura)(
             Sub() CType(FormDriver.Member(list, "YeniAlışToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
             Sub(f)
-                For i = 0 To 1
-                    f.SpinEdit5.EditValue = 2D + i
-                    Scan(f.TextEdit1, barcodes(i))
-                Next
+                ScanLines(f.SpinEdit5, f.TextEdit1, barcodes)
+                ' "Satış qiymətini təyin et" as it opens: 10 % over the purchase price after discount.
+                FormDriver.WhileShown(Of AlisSatisQiymetiTeyinForm)(
+                    Sub() f.ContextMenuStrip1.Items.Cast(Of ToolStripItem)().First(Function(m) m.Text = "Satış qiymətini təyin et").PerformClick(),
+                    Sub(d) d.AcceptButton.PerformClick(), DialogResult.OK)
                 f.SimpleButton2.PerformClick()
                 FormDriver.Enter(f.IdcariSpinEdit, cari)
                 f.SimpleButton2.PerformClick()
+                document = Printed(Of aliscapetme)(Sub() f.SimpleButton4.PerformClick())
             End Sub, DialogResult.OK)
         leave.Dispose()
 
@@ -145,13 +278,48 @@ Public Class Jobs0204Tests
         Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip FROM Qaimeler WHERE idcari = @p0", cari)
         Assert.True(1 = invoice.Rows.Count, String.Join(" | ", FormDriver.Said))
         Assert.Equal(1, CInt(invoice.Rows(0)("idqaimetip")))
-        Dim lines = JobsDatabase.Rows("SELECT idmal, giren, qiymet, idqaimetipi, idcari FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, giren, qiymet, satisqiymeti, idqaimetipi, idcari FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
         Assert.Equal(ids, lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal"))).ToArray())
         Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("giren"))).ToArray())
         Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("qiymet"))).ToArray())
+        Assert.Equal({2.2D, 3.3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("satisqiymeti"))).ToArray())
         Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
                                                       Assert.Equal(1, CInt(r("idqaimetipi")))
                                                       Assert.Equal(cari, CInt(r("idcari")))
                                                   End Sub)
+        ' The purchase's sale prices become the products' prices.
+        Assert.Equal({2.2D, 3.3D}, ids.Select(Function(i) CDec(JobsDatabase.Scalar("SELECT sqiymet FROM mehsul WHERE id = @p0", i))).ToArray())
+        Assert.Contains("Jobs-goods-" & tag & "-0", document)
+        Assert.Contains("Jobs-goods-" & tag & "-1", document)
+    End Sub
+
+    ''' <summary>007-03: Alışlar → "Alışı Qaytarma": without a supplier the return is refused; with one, two scanned lines go out as a type 2 invoice, which prints.</summary>
+    <Fact(Skip:="waits on the XtraGrid stand-in: a column with UnboundType but no expression over a data field (edv) reads Nothing, so the return's quantities are not written (/tmp/stubs-requests.md, 07:18)")>
+    Public Sub Purchase_return_saves_type_2_refuses_a_missing_supplier_and_prints()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        FormDriver.Said.Clear()
+        Dim list As alislarcontrol = Nothing, document As String = Nothing
+        FormDriver.Answering(Sub() list = New alislarcontrol(), DialogResult.OK)
+        FormDriver.WhileShown(Of alisqaytarma)(
+            Sub() CType(FormDriver.Member(list, "YeniAlışıQaytarmaToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                ScanLines(f.SpinEdit5, f.TextEdit1, barcodes)
+                f.SimpleButton2.PerformClick()
+                FormDriver.Enter(f.IdcariSpinEdit, cari)
+                f.SimpleButton2.PerformClick()
+                document = Printed(Of alisqaytarcap)(Sub() f.SimpleButton4.PerformClick())
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Cari hesab qeyd olunmuyub"))
+        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip FROM Qaimeler WHERE idcari = @p0", cari)
+        Assert.True(1 = invoice.Rows.Count, String.Join(" | ", FormDriver.Said))
+        Assert.Equal(2, CInt(invoice.Rows(0)("idqaimetip")))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, cixan, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
+        Assert.Equal(ids, lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal"))).ToArray())
+        Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("cixan"))).ToArray())
+        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(2, CInt(r("idqaimetipi"))))
+        Assert.Contains("Jobs-goods-" & tag & "-1", document)
     End Sub
 End Class

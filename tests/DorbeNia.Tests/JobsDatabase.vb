@@ -16,6 +16,10 @@ Public Class JobsDatabase
     Public Sub New()
         SyncLock Gate
             If prepared Then Return
+            ' Mono's forms put their own SynchronizationContext on a thread that makes a control;
+            ' the fixture gives the thread back as it found it (a test class that then waits on a
+            ' task here would wait for a loop nobody pumps).
+            Dim previous = Threading.SynchronizationContext.Current
             Dim example = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..",
                                            "examples", "DbProcesses.Example", "bin", "Release", "net10.0", "DbProcesses.Example.dll"))
             Dim start As New ProcessStartInfo("dotnet", """" & example & """ " & StartDatabase.Name) With {.UseShellExecute = False, .RedirectStandardOutput = True}
@@ -27,7 +31,16 @@ Public Class JobsDatabase
             Directory.CreateDirectory("C:/Miterodb") ' with MONO_IOMAP=all the file is C:/Miterodb/miterodata.txt
             StartDatabase.WriteConnectionFile()
             Directory.CreateDirectory("xml") ' grid layouts (xml\*.xml) are kept beside the program
+            ' The print forms list their templates with Windows paths (Directory.GetFiles("Raportlar\qaimeler\satislar")),
+            ' which Mono takes as one literal name: the run folder gives each folder that name too.
+            For Each folder In If(Directory.Exists("Raportlar"), Directory.GetDirectories("Raportlar", "*", SearchOption.AllDirectories), {})
+                Using link = Process.Start(New ProcessStartInfo("ln", "-sfn """ & Path.GetFullPath(folder) & """ """ & folder.Replace("/"c, "\"c) & """") With {.UseShellExecute = False})
+                    link.WaitForExit()
+                End Using
+            Next
+            FormDriver.Guard()
             DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue = CInt(Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+            Threading.SynchronizationContext.SetSynchronizationContext(previous)
             prepared = True
         End SyncLock
     End Sub
@@ -63,6 +76,43 @@ End Class
 ''' </summary>
 Public Module FormDriver
     Public ReadOnly Said As New List(Of String)
+    Private ReadOnly BoxTypes As String() = {"MessageBoxForm", "CustomMessageBox", "CustomMessageError", "ThreadExceptionDialog"}
+    Private ReadOnly Seen As New Dictionary(Of Form, Date)
+    Private guardTimer As Threading.Timer
+
+    ''' <summary>
+    ''' Starts (once) the guard of the whole run: a box that a form raises outside a test's
+    ''' Answering (a refresh after the test, a form made by a default instance on another thread)
+    ''' would wait for a user forever; one still open after 5 s is closed on its own thread and
+    ''' its text kept in Said.
+    ''' </summary>
+    Public Sub Guard()
+        SyncLock Seen
+            If guardTimer Is Nothing Then guardTimer = New Threading.Timer(AddressOf CloseStaleBoxes, Nothing, 1000, 1000)
+        End SyncLock
+    End Sub
+
+    Private Sub CloseStaleBoxes(state As Object)
+        SyncLock Seen
+            Try
+                Dim boxes = Application.OpenForms.Cast(Of Form)().ToArray().Where(Function(f) BoxTypes.Contains(f.GetType().Name) AndAlso Not f.IsDisposed).ToList()
+                For Each gone In Seen.Keys.Except(boxes).ToList()
+                    Seen.Remove(gone)
+                Next
+                For Each box In boxes
+                    If Not Seen.ContainsKey(box) Then Seen(box) = Date.Now
+                    If Date.Now - Seen(box) < TimeSpan.FromSeconds(5) OrElse Not box.IsHandleCreated Then Continue For
+                    Seen(box) = Date.MaxValue
+                    Dim stale = box
+                    box.BeginInvoke(New MethodInvoker(Sub()
+                                                          Said.Add(Text(stale))
+                                                          stale.Close()
+                                                      End Sub))
+                Next
+            Catch ex As InvalidOperationException ' the open forms changed meanwhile: next round
+            End Try
+        End SyncLock
+    End Sub
 
     Public Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T), Optional answer As DialogResult = DialogResult.Yes)
         Dim done = False
@@ -93,6 +143,10 @@ Public Module FormDriver
 
     ''' <summary>Runs what the user does; message and confirmation boxes it raises get the answer.</summary>
     Public Sub Answering(action As Action, answer As DialogResult)
+        ' An Async Sub a form starts meanwhile goes on in this thread's loop, not in xunit's
+        ' context, which would wait for it after the test.
+        Dim previous = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim closer As New Timer() With {.Interval = 100}
         AddHandler closer.Tick,
             Sub()
@@ -108,6 +162,7 @@ Public Module FormDriver
         Finally
             closer.Stop()
             closer.Dispose()
+            Threading.SynchronizationContext.SetSynchronizationContext(previous)
         End Try
     End Sub
 

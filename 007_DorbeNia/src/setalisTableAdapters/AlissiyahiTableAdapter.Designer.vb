@@ -165,7 +165,7 @@ Namespace setalisTableAdapters
                 ", Qaimeler.nomre, Qaimeler.qaimeno, Qaimeler.mebleg, Qaimeler.endirim, Qaimeler.e"& _ 
                 "ndirimfaiz, Qaimeler.edvtoplam, Qaimeler.yekunmebleg, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         cariler.cariad, istifadeciler.istifad"& _ 
                 "eci, Qaimeler.idqaimetip, Qaimeler.idcari, Qaimeler.idistifadeci, Qaimeler.idambar"& _ 
-                ", ambarlar.ambarad"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Qaimeler INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Qaimeler"& _ 
+                ", ambarlar.ambarad"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Qaimeler INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Qaime"& _ 
                 "tipler ON Qaimeler.idqaimetip = Qaimetipler.id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         cariler ON "& _ 
                 "Qaimeler.idcari = cariler.id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         istifadeciler ON Qaimeler.idistifadec"& _ 
                 "i = istifadeciler.id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         ambarlar ON Qaimeler.idambar = ambarlar.id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WH"& _ 
