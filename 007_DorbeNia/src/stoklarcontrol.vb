@@ -536,7 +536,7 @@ Public Class stoklarcontrol
     ''' </summary>
     Private Sub ApplyProductPriceColumnPermission(canViewAndEdit As Boolean)
         _canViewAndEditProductPrices = canViewAndEdit
-        ProductPriceGridPermission.Apply(GridView1, canViewAndEdit, "GridColumn13")
+        ProductPriceGridPermission.Apply(GridView1, canViewAndEdit, {"GridColumn13"})
         If Not canViewAndEdit AndAlso IO.File.Exists(stoksiyahi) Then IO.File.Delete(stoksiyahi)
     End Sub
     ''' <summary>

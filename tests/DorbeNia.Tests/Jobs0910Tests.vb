@@ -51,6 +51,30 @@ Public Class Jobs0910Tests
         Assert.Equal(4, labels.Where(Function(t) t.EndsWith(" AZN")).Count())
     End Sub
 
+    ''' <summary>007-10: Məhsullar → "Seçilən Məhsul Üçün Etiket" (SingleProductLabelPrint opens etiket): the label previews the focused product.</summary>
+    <Fact>
+    Public Sub Single_label_previews_the_focused_product()
+        Dim name = "Tek etiket " & NewTag()
+        Dim product = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, aktiv) VALUES (@p0, @p1, 2, 6.25, 1)", name, NewTag())
+        WindowsPath("Raportlar\Etiket-tek")
+        Dim list As stoklarcontrol = Nothing
+        FormDriver.Answering(Sub()
+                                 DorbeNia.My.MyProject.Forms.Esasform.idselahiyet = CStr(DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue) ' as the login leaves it
+                                 list = New stoklarcontrol()
+                                 list.EnsureDataLoaded()
+                             End Sub, DialogResult.OK)
+        list.FocusProduct(product)
+        Dim label As List(Of String) = Nothing
+        FormDriver.WhileShown(Of etiket)(
+            Sub() CType(FormDriver.Member(list, "SeçilənMəhsulÜçünEtiketToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                Pump(Function() f.PreviewControl1.Report IsNot Nothing)
+                label = DocumentText(f.PreviewControl1.Report)
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(name, label)
+    End Sub
+
     ''' <summary>007-05: Cəld Menü → Sayım → Sayım Hesabatları: a completed count's surplus and shortage with their cost; a reversed range is refused.</summary>
     <Fact>
     Public Sub Count_report_shows_surplus_and_shortage_at_cost_and_refuses_a_reversed_range()
