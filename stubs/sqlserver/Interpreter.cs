@@ -505,7 +505,9 @@ namespace SqlServerStandIn
                     }
                 }
                 int count;
-                if (tr.AssignPerRow)
+                if (tr.AssignPerRow && tr.FoldRows != null && await Fold(s, f, tr, AssignRow, ct) is int folded)
+                    count = folded;
+                else if (tr.AssignPerRow)
                 {
                     // the added expression reads the variable too: each row sees what the rows before it left (a query per row)
                     count = Convert.ToInt32(await Scalar(s, $"SELECT count(*) FROM ({sql}) standin_q", ct));
@@ -527,6 +529,38 @@ namespace SqlServerStandIn
             if (s.Capture != null) { s.Capture.AddRange(r.Rows); return; }
             SendResult(s, r, tr.CaseMap);
             Done(s, f, CmdSelect, r.Rows.Count, true);
+        }
+
+        /// <summary>SELECT @v = @v + expr FROM ...: the rows are read once, then expr is worked out for each row with its
+        /// column values and what the rows before it left in @v. Null where the plan doesn't run here (the caller then
+        /// queries row by row); the variable and the transaction are as they were before.</summary>
+        async Task<int?> Fold(Session s, Frame f, Translator tr, Action<object[]> assignRow, CancellationToken ct)
+        {
+            var target = tr.AssignTargets[0];
+            var before = f.Vars[target];
+            bool sp = s.TranCount > 0;
+            if (sp) await Raw(s, "SAVEPOINT standin_fold", ct);
+            try
+            {
+                var rows = (await Query(s, Translator.Translate(tr.FoldRows, f), ct)).Rows;
+                foreach (var row in rows)
+                {
+                    for (int j = 0; j < tr.FoldVars.Count; j++) f.Vars[tr.FoldVars[j]] = new SqlValue("sql_variant", row[j]);
+                    foreach (var r in (await Query(s, Translator.Translate(tr.FoldStep, f), ct)).Rows) assignRow(r);
+                }
+                if (sp) await Raw(s, "RELEASE SAVEPOINT standin_fold", ct);
+                return rows.Count;
+            }
+            catch (TdsException)
+            {
+                f.Vars[target] = before;
+                if (sp) { await Raw(s, "ROLLBACK TO SAVEPOINT standin_fold", ct); await Raw(s, "RELEASE SAVEPOINT standin_fold", ct); }
+                return null;
+            }
+            finally
+            {
+                foreach (var v in tr.FoldVars) f.Vars.Remove(v);
+            }
         }
 
         void Done(Session s, Frame f, int cmd, long count, bool isSelect)

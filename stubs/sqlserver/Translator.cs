@@ -24,6 +24,10 @@ namespace SqlServerStandIn
         public List<string> AssignTargets;
         public List<string> AssignOps;
         public bool AssignPerRow;   // SELECT @v = @v + expr where expr reads @v too
+        /// <summary>For AssignPerRow with one plain item: a SELECT of the column references expr reads, over the statement's
+        /// FROM/WHERE/ORDER BY (run once), and SELECT expr with those references as FoldVars, run for each of its rows.</summary>
+        public List<Token> FoldRows, FoldStep;
+        public List<string> FoldVars;
 
         Translator(List<Token> t, IScope s) { T = t; S = s; }
 
@@ -254,6 +258,11 @@ namespace SqlServerStandIn
                     W("CAST(count(" + Sub(i + 2, e) + ")" + (end > e + 1 ? " " + Sub(e + 1, end) : "") + " AS int)");
                     return end;
                 }
+                if (u == "OBJECT_ID" && Enumerable.Range(i + 2, Match(i + 1) - i - 2).All(k => T[k].Kind is Tk.Str or Tk.Var or Tk.Num || T[k].Is(",")))
+                {
+                    // a lookup by constants runs once for the statement, not once for each row of a catalog join
+                    int e = Match(i + 1); W("(SELECT object_id(" + Sub(i + 2, e) + "))"); return e + 1;
+                }
                 if (u == "UPDATE" && i + 3 < to && T[i + 2].IsName && T[i + 3].Is(")")) { W(S?.SysVar("UPDATE(" + T[i + 2].Text.ToUpperInvariant() + ")") ?? "true"); return i + 4; }
                 if (FuncMap.TryGetValue(u, out var fn)) { W(fn); return i + 1; }
                 if (!(u == "CROSS" || u == "OUTER")) { W(IsKnownWord(u) ? u.ToLowerInvariant() : Q(t.Text)); return i + 1; }
@@ -286,6 +295,36 @@ namespace SqlServerStandIn
             if (t.Kind == Tk.Word && !IsKnownWord(u)) { Ident(t); return i + 1; }
             W(u);
             return i + 1;
+        }
+
+        static readonly HashSet<string> Aggregates = new HashSet<string> { "COUNT", "COUNT_BIG", "SUM", "MIN", "MAX", "AVG", "STRING_AGG", "STDEV", "STDEVP", "VAR", "VARP" };
+
+        /// <summary>Splits SELECT @v = @v + expr FROM ... into the rows' column references (one query) and expr over them
+        /// (a cheap query per row). Left unplanned where expr holds a subquery, a window or an aggregate, or the rows group.</summary>
+        void PlanFold(int s, int e, int tailFrom, int tailTo)
+        {
+            if (Enumerable.Range(s, e - s).Any(k => T[k].Is("SELECT") || T[k].Is("OVER") || (T[k].Kind == Tk.Word && Aggregates.Contains(T[k].Up) && k + 1 < e && T[k + 1].Is("("))))
+                return;
+            if (Enumerable.Range(tailFrom, tailTo - tailFrom).Any(k => T[k].Is("GROUP") || T[k].Is("HAVING"))) return;
+            var rows = new List<Token> { new Token(Tk.Word, "SELECT", 0) };
+            var step = new List<Token> { new Token(Tk.Word, "SELECT", 0) };
+            var vars = new List<string>();
+            for (int k = s; k < e; k++)
+            {
+                var t = T[k];
+                bool call = k + 1 < e && T[k + 1].Is("(");
+                if (!t.IsName || call || (t.Kind == Tk.Word && IsKnownWord(t.Up)) || (k > s && T[k - 1].Is(".")) || (k > s && T[k - 1].Is("AS"))) { step.Add(t); continue; }
+                int end = k + 1;
+                while (end + 1 < e && T[end].Is(".") && T[end + 1].IsName) end += 2;
+                if (vars.Count > 0) rows.Add(new Token(Tk.Op, ",", 0));
+                rows.AddRange(T.GetRange(k, end - k));
+                vars.Add("@standin_fold" + vars.Count);
+                step.Add(new Token(Tk.Var, vars[^1], 0));
+                k = end - 1;
+            }
+            if (vars.Count == 0) rows.Add(new Token(Tk.Num, "1", 0));
+            rows.AddRange(T.GetRange(tailFrom, tailTo - tailFrom));
+            (FoldRows, FoldStep, FoldVars) = (rows, step, vars);
         }
 
         static bool IsClauseWord(string u) => u is "WHERE" or "GROUP" or "ORDER" or "HAVING" or "ON" or "JOIN" or "INNER" or "LEFT" or "RIGHT" or "FULL" or "CROSS" or "OUTER" or "UNION" or "EXCEPT" or "INTERSECT" or "OPTION" or "FOR" or "INTO" or "FROM" or "SET" or "WHEN" or "THEN" or "ELSE" or "END" or "OUTPUT" or "VALUES" or "AND" or "OR" or "PIVOT" or "UNPIVOT" or "WITH";
@@ -355,6 +394,7 @@ namespace SqlServerStandIn
                     {
                         AssignTargets.Add(T[s].Text); AssignOps.Add("+="); Emit(s + 4, e); W("AS c" + (AssignTargets.Count - 1));
                         AssignPerRow |= Enumerable.Range(s + 4, e - s - 4).Any(x => T[x].Kind == Tk.Var && string.Equals(T[x].Text, T[s].Text, StringComparison.OrdinalIgnoreCase));
+                        if (AssignPerRow && items.Count == 1 && s == i + 1) PlanFold(s + 4, e, listEnd, scopeEnd);
                         continue;
                     }
                     AssignTargets.Add(T[s].Text); AssignOps.Add(T[s + 1].Text);
