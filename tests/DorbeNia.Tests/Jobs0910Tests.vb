@@ -75,12 +75,14 @@ Public Class Jobs0910Tests
         Assert.Contains(name, label)
     End Sub
 
-    ''' <summary>007-05: Cəld Menü → Sayım → Sayım Hesabatları: a completed count's surplus and shortage with their cost; a reversed range is refused.</summary>
+    ''' <summary>007-05: Cəld Menü → Sayım → Sayım Hesabatları: a completed count's surplus and shortage with their cost; a reversed range is refused;
+    ''' Sayılmıyan məhsullar lists the product left out.</summary>
     <Fact>
     Public Sub Count_report_shows_surplus_and_shortage_at_cost_and_refuses_a_reversed_range()
         Dim tag = NewTag()
         Dim surplus = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 4, 6, 5)", "Sayim artiq " & tag)
         Dim shortage = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 10, 12, 2)", "Sayim eskik " & tag)
+        NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet, giren) VALUES (@p0, @p0, 1, 2, 3)", "Sayim yox " & tag)
         Dim admin = CInt(DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue) ' the logged-in user
         Dim counts As New MobilSayimRepository()
         counts.EnsureSchema(True)
@@ -109,6 +111,16 @@ Public Class Jobs0910Tests
         Assert.Equal({2D, -1D}, ours.Select(Function(r) CDec(r("ferqmiqdar"))).ToArray())
         Assert.Equal({8D, 0D}, ours.Select(Function(r) CDec(r("artiqmebleg"))).ToArray())
         Assert.Equal({0D, 10D}, ours.Select(Function(r) CDec(r("eksikmebleg"))).ToArray())
+
+        ' Cəld Menü → Sayım → Sayılmıyan məhsullar: of the three, only the product left out of today's count.
+        Dim uncounted As DataTable = Nothing
+        FormDriver.WhileShown(Of sayilmiyanlarrapor)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem46.PerformClick(),
+            Sub(f)
+                f.SimpleButton1.PerformClick()
+                uncounted = DirectCast(f.GridControl1.DataSource, DataTable).Copy()
+            End Sub, DialogResult.OK)
+        Assert.Equal({"Sayim yox " & tag}, uncounted.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("mehsul"))).Where(Function(n) n.EndsWith(tag)).ToArray())
     End Sub
 
     ''' <summary>007-09: Cəld Menü → Gün Hesabatı on a day of its own: sales, cash and card payments, an expense; a reversed range is refused; "Çap" previews the cards.</summary>
