@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Jobs 007-05 (count report), 007-09 (reports) and 007-10 (bulk labels) through the menus and
+''' Jobs 007-05 (count reports), 007-09 (reports) and 007-10 (labels) through the menus and
 ''' forms the program joins them with, on rows each test writes; the printed documents are read
 ''' back from the FastReport preview the job opens (exported as the preview's own Excel export).
 ''' </summary>
@@ -23,7 +23,7 @@ Public Class Jobs0910Tests
         Dim tag = NewTag()
         Dim names = {"Etiket un " & tag, "Etiket duz " & tag}
         For Each product In names
-            JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p1, 2, 3.5)", product, Guid.NewGuid().ToString("N").Substring(0, 12))
+            JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p1, 2, 3.5)", product, NewTag())
         Next
         WindowsPath("Raportlar\Etiket-Coxlu")
         FormDriver.Said.Clear()
@@ -414,7 +414,7 @@ Public Class Jobs0910Tests
 
     ''' <summary>A past day no other test writes on, so a report of that day holds only this test's rows.</summary>
     Private Shared Function OwnDay() As Date
-        Return New Date(1990, 1, 1).AddDays(New Random().Next(0, 3650))
+        Return New Date(1900, 1, 1).AddDays((Guid.NewGuid().GetHashCode() And Integer.MaxValue) Mod 36500)
     End Function
 
     ''' <summary>A field of the form or of the report form it is built on (the header's editors and buttons).</summary>
