@@ -1,0 +1,163 @@
+Imports System.Data
+Imports System.Windows.Forms
+Imports DorbeNia
+
+''' <summary>
+''' Jobs 007-04, 06 and 07 (stock corrections and movements, customer analysis and statement print,
+''' payments, expenses, registers) and the rules they rest on, through the forms their tabs' menus
+''' open (the tabs sit behind the licence lock: each test opens the tab's control), on the stand-in.
+''' </summary>
+Public Class Jobs0407Tests
+    Implements IClassFixture(Of JobsDatabase), IDisposable
+
+    Public Sub New(db As JobsDatabase)
+    End Sub
+
+    ''' <summary>The main form the dialogs reach is let go, so the start tests' login makes its own.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
+    End Sub
+
+    Private Shared Function Rows(table As Object) As IEnumerable(Of DataRow)
+        Return DirectCast(table, DataTable).Rows.Cast(Of DataRow)()
+    End Function
+
+    Private Shared Function NewCari(name As String) As Integer
+        Return CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+    End Function
+
+    ''' <summary>007-04: Məhsullar → "Miqdar Düzəliş" on a product bought 10: no quantity is refused; 2 out is saved as type 14 with the stock before it; "Hərəkətlərinə baxmaq" shows both movements with the running balance 10, 8.</summary>
+    <Fact>
+    Public Sub Quantity_correction_shows_in_movements_with_running_balance()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, idolcu, aqiymet, sqiymet, aktiv) VALUES (@p0, @p0, 1, 2, 3, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-miqdar-" & tag))
+        JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, idambar, giren, cixan, tarix1, saat) VALUES (@p0, 1, (SELECT MIN(id) FROM ambarlar), 10, 0, @p1, @p1)", id, Date.Today.AddDays(-1))
+        FormDriver.Said.Clear()
+        Dim list As stoklarcontrol = Nothing
+        FormDriver.Answering(Sub()
+                                 ' The menu follows the logged-in user's permission row (Admin's).
+                                 DorbeNia.My.MyProject.Forms.Esasform.idselahiyet = CStr(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+                                 list = New stoklarcontrol()
+                                 list.EnsureDataLoaded()
+                             End Sub, DialogResult.OK)
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
+        ' Under Mono, BindingSource.AddNew on a list that has rows leaves Position on the first row,
+        ' so one correction is made: the form lists only corrections, and this is the first.
+        FormDriver.WhileShown(Of miqdarduzeltme)(
+            Sub() CType(FormDriver.Member(list, "MiqdarDüzəlişToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                f.SimpleButton1.PerformClick()
+                f.eksikSpinEdit3.EditValue = 2D
+                f.SimpleButton1.PerformClick()
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Miqdar qeyd olunmayıb"))
+        Dim saved = JobsDatabase.Rows("SELECT idqaimetipi, cixan, sayimqaliq FROM malhereket WHERE idmal = @p0 AND idqaimetipi <> 1", id)
+        Assert.Equal({"14:2.000:10.000"}, Rows(saved).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
+
+        Dim movements As DataTable = Nothing
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
+        FormDriver.WhileShown(Of malhereketler)(
+            Sub() CType(FormDriver.Member(list, "HərəkətlərnəBaxmaqToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f) movements = DirectCast(CObj(f.Setmalrapor.Malhereketliqaliq), DataTable).Copy(), DialogResult.OK)
+        Assert.Equal({1, 14}, Rows(movements).Select(Function(r) CInt(r("idqaimetipi"))).ToArray())
+        Assert.Equal({10D, 8D}, Rows(movements).Select(Function(r) CDec(r("bakiye"))).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' 007-07 and 007-06: Carilər → "Ödəniş Almaq" (no amount refused) takes 30 from one account,
+    ''' "Ödəniş Etmək" pays 50 to another; the second's statement prints its payment and balance
+    ''' (carihereketler.frx through the report engine); "Ümumi cariler hesabatı" refuses a missing
+    ''' date and shows the first as creditor, the second as debtor.
+    ''' </summary>
+    <Fact>
+    Public Sub Payments_show_in_the_printed_statement_and_the_overall_analysis()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim paying = NewCari("jobs-pay-" & tag & "-a"), paid = NewCari("jobs-pay-" & tag & "-b")
+        FormDriver.Said.Clear()
+        Dim list As caricontrol = Nothing ' the payment forms reload the main form's own list
+        FormDriver.Answering(Sub() list = DorbeNia.My.MyProject.Forms.Esasform.Caricontrol1, DialogResult.OK)
+        list.yukle()
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", paying)
+        FormDriver.WhileShown(Of medaxil)(
+            Sub() CType(FormDriver.Member(list, "MədaxilToolStripMenuItem1"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                FormDriver.Enter(f.MedaxilSpinEdit, 0D)
+                f.Button3.PerformClick()
+                FormDriver.Enter(f.MedaxilSpinEdit, 30D)
+                f.Button3.PerformClick()
+            End Sub, DialogResult.OK)
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", paid)
+        FormDriver.WhileShown(Of mexaric1)(
+            Sub() CType(FormDriver.Member(list, "ÖdənişEtməkToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                FormDriver.Enter(f.MexaricSpinEdit, 50D)
+                f.Button3.PerformClick()
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Məbləğ 0 ola bilməz"))
+        Assert.Equal({"1009:30.000:0.000"}, Rows(JobsDatabase.Rows("SELECT idherekettip, medaxil, mexaric FROM hereketler WHERE idcari = @p0", paying)).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
+        Assert.Equal({"1010:0.000:50.000"}, Rows(JobsDatabase.Rows("SELECT idherekettip, medaxil, mexaric FROM hereketler WHERE idcari = @p0", paid)).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
+
+        list.yukle()
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", paid)
+        Dim document As String = Nothing
+        FormDriver.WhileShown(Of carihereketler)(
+            Sub() CType(FormDriver.Member(list, "HərəkətlərinəBaxToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                f.SimpleButton1.PerformClick()
+                Assert.True(ClosingPreview(Sub() f.SimpleButton3.PerformClick()), "no preview: " & String.Join(" | ", FormDriver.Said))
+                document = Exported(f.Report1)
+            End Sub, DialogResult.OK)
+        Assert.Contains("jobs-pay-" & tag & "-b", document)
+        Assert.Contains("Cəmi məxaric: 50.00", document)
+        Assert.Contains("Borcludur.", document)
+
+        Dim analysis As DataTable = Nothing, debtors As Integer() = Nothing
+        FormDriver.WhileShown(Of Analizumumicari)(
+            Sub() CType(FormDriver.Member(list, "ÜmumiCarilerHesabatıToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                f.DateEdit1.EditValue = Nothing
+                f.SimpleButton1.PerformClick()
+                f.SimpleButton2.PerformClick()
+                analysis = DirectCast(CObj(f.Umumicarihesabat.cari_umumi_hesabat_pprocedur), DataTable).Copy()
+                f.SimpleButton3.PerformClick()
+                debtors = Enumerable.Range(0, f.GridView1.RowCount).Select(Function(i) CInt(f.GridView1.GetRowCellValue(i, "id"))).ToArray()
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("hər iki tarixi qeyd edin"))
+        Assert.Equal(-30D, CDec(analysis.Select("id = " & paying)(0)("qaliq")))
+        Assert.Equal(50D, CDec(analysis.Select("id = " & paid)(0)("qaliq")))
+        Assert.Contains(paid, debtors)
+        Assert.DoesNotContain(paying, debtors)
+    End Sub
+
+    ''' <summary>Runs what shows a report; the report engine's preview window is closed once it shows.</summary>
+    Private Shared Function ClosingPreview(action As Action) As Boolean
+        Dim seen = False
+        Dim closer As New Timer() With {.Interval = 100}
+        AddHandler closer.Tick,
+            Sub()
+                For Each preview In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.Controls.OfType(Of FastReport.Preview.PreviewControl)().Any()).ToList()
+                    seen = True
+                    preview.Close()
+                Next
+            End Sub
+        closer.Start()
+        Try
+            FormDriver.Answering(action, DialogResult.OK)
+        Finally
+            closer.Stop()
+            closer.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    ''' <summary>The prepared report as the PDF export writes it.</summary>
+    Private Shared Function Exported(report As FastReport.Report) As String
+        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        Try
+            report.Export(New FastReport.Export.Pdf.PDFExport(), pdf)
+            Return File.ReadAllText(pdf, Text.Encoding.UTF8)
+        Finally
+            File.Delete(pdf)
+        End Try
+    End Function
+End Class
