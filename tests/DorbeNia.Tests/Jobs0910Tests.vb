@@ -185,16 +185,17 @@ Public Class Jobs0910Tests
     End Sub
 
     ''' <summary>007-09: Cəld Menü → Mənfəət Paneli → Mənfəət Analizi (pmenfeet_lifo) on a day of its own: a line sold under its recorded cost is warned
-    ''' about; "fix" takes the cost from the stock card (malhereket.menfetqiymet) and the profit is recomputed.</summary>
+    ''' about; "fix" takes the cost from the stock card (malhereket.menfetqiymet) and the profit is recomputed; Cari Mənfəət counts one customer's lines.</summary>
     <Fact>
     Public Sub Profit_panel_sums_the_days_profit_and_fixes_a_cost_above_the_sale_price_from_the_stock_card()
         Dim day = OwnDay()
         Dim tag = NewTag()
         Dim kept = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 4, 10)", "Menfeet A " & tag)
         Dim wrong = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 6, 8)", "Menfeet B " & tag)
-        For Each line In {({kept, 3D, 10D, 4D}), ({wrong, 2D, 8D, 12D})}
-            JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, qiymet, setirtoplam, menfetqiymet) VALUES (@p0, 5, @p1, @p2, @p3, @p4, @p5)",
-                                line(0), day.AddHours(11), line(1), line(2), line(1) * line(2), line(3))
+        Dim customer = NewId("INSERT INTO cariler (cariad) VALUES (@p0)", "Menfeet cari " & tag)
+        For Each line In {({kept, 3D, 10D, 4D, customer}), ({wrong, 2D, 8D, 12D, DBNull.Value})}
+            JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, qiymet, setirtoplam, menfetqiymet, idcari) VALUES (@p0, 5, @p1, @p2, @p3, @p4, @p5, @p6)",
+                                line(0), day.AddHours(11), line(1), line(2), line(1) * line(2), line(3), line(4))
         Next
 
         Dim profits As New List(Of Decimal), asked As New List(Of String)
@@ -212,6 +213,22 @@ Public Class Jobs0910Tests
         Assert.Equal({10D, 22D}, profits.ToArray())
         Assert.Contains(asked, Function(s) s.Contains("Davam edilsin"))
         Assert.Equal(6D, CDec(JobsDatabase.Scalar("SELECT menfetqiymet FROM malhereket WHERE idmal = @p0", wrong)))
+
+        ' Mənfəət Paneli → Cari Mənfəət (pmenfeet_lifo_idcari): nothing without a customer, then only that customer's line.
+        Dim status As String = Nothing, customerProfit As Decimal
+        FormDriver.WhileShown(Of CariMenfeetHesablamaForm)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem40.PerformClick(),
+            Sub(f)
+                CObj(Field(f, "dateFromEdit")).EditValue = day
+                CObj(Field(f, "dateToEdit")).EditValue = day
+                ClickField(f, "calculateButton")
+                status = CObj(Field(f, "statusLabel")).Text
+                CObj(Field(f, "customerEdit")).EditValue = customer
+                ClickField(f, "calculateButton")
+                customerProfit = CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal
+            End Sub, DialogResult.OK)
+        Assert.Equal("Cari hesab seçin", status)
+        Assert.Equal(18D, customerProfit)
     End Sub
 
     ''' <summary>007-09: Cəld Menü → Sifaris hazirlama (p_Sifaris_Teklifleri): a supplier's product at or under the stock limit is proposed, one above it is not.</summary>
