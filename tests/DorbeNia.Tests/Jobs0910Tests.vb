@@ -201,14 +201,15 @@ Public Class Jobs0910Tests
         Dim profits As New List(Of Decimal), asked As New List(Of String)
         FormDriver.WhileShown(Of MenfeetHesablamaForm)(
             Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem55.PerformClick(),
-            Sub(f)
-                CObj(Field(f, "dateFromEdit")).EditValue = day
-                CObj(Field(f, "dateToEdit")).EditValue = day
-                ClickField(f, "calculateButton")
-                profits.Add(CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal)
-                asked.AddRange(AnsweringDialog("ModernMenfeetDialog", Sub() ClickLink(CType(Field(f, "fixWarningsLink"), LinkLabel)), DialogResult.Yes))
-                profits.Add(CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal)
-            End Sub, DialogResult.OK)
+            Sub(f) asked.AddRange(AnsweringDialog("ModernMenfeetDialog",
+                Sub()
+                    CObj(Field(f, "dateFromEdit")).EditValue = day
+                    CObj(Field(f, "dateToEdit")).EditValue = day
+                    ClickField(f, "calculateButton")
+                    profits.Add(CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal)
+                    ClickLink(CType(Field(f, "fixWarningsLink"), LinkLabel))
+                    profits.Add(CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal)
+                End Sub, DialogResult.Yes)), DialogResult.OK)
 
         Assert.Equal({10D, 22D}, profits.ToArray())
         Assert.Contains(asked, Function(s) s.Contains("Davam edilsin"))
@@ -218,15 +219,16 @@ Public Class Jobs0910Tests
         Dim status As String = Nothing, customerProfit As Decimal
         FormDriver.WhileShown(Of CariMenfeetHesablamaForm)(
             Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem40.PerformClick(),
-            Sub(f)
-                CObj(Field(f, "dateFromEdit")).EditValue = day
-                CObj(Field(f, "dateToEdit")).EditValue = day
-                ClickField(f, "calculateButton")
-                status = CObj(Field(f, "statusLabel")).Text
-                CObj(Field(f, "customerEdit")).EditValue = customer
-                ClickField(f, "calculateButton")
-                customerProfit = CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal
-            End Sub, DialogResult.OK)
+            Sub(f) asked.AddRange(AnsweringDialog("ModernMenfeetDialog",
+                Sub()
+                    CObj(Field(f, "dateFromEdit")).EditValue = day
+                    CObj(Field(f, "dateToEdit")).EditValue = day
+                    ClickField(f, "calculateButton")
+                    status = CObj(Field(f, "statusLabel")).Text
+                    CObj(Field(f, "customerEdit")).EditValue = customer
+                    ClickField(f, "calculateButton")
+                    customerProfit = CType(Field(f, "currentResult"), MenfeetHesablamaResult).ProfitTotal
+                End Sub, DialogResult.OK)), DialogResult.OK)
         Assert.Equal("Cari hesab seçin", status)
         Assert.Equal(18D, customerProfit)
     End Sub
