@@ -97,7 +97,7 @@ Public Class Jobs0204Tests
     End Sub
 
     ''' <summary>007-02: a saved invoice opened with "Satış Faktura Düzəliş" takes a new quantity and prints (the template filled with its lines); "Silmək" deletes it only on Yes.</summary>
-    <Fact(Skip:="waits on the XtraGrid stand-in: a SummaryItem first read in a paint (hesabla from RowCellStyle) relayouts the grid and Mono ends the dialog (/tmp/stubs-requests.md, 07:08)")>
+    <Fact>
     Public Sub Sales_invoice_is_edited_printed_and_deleted_only_on_yes()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cari As Integer, barcodes As String() = Nothing
@@ -249,8 +249,8 @@ Public Class Jobs0204Tests
         Dim ids = Goods(tag, cari, barcodes)
         FormDriver.Said.Clear()
         Dim list As alislarcontrol = Nothing, document As String = Nothing
-        ' The main form is not open here, so the refresh after the save fails and closing asks
-        ' about unsaved changes; the user leaves without saving again.
+        ' Closing after the save still finds changed lines and asks; the user leaves without saving
+        ' again.
         Dim leave As New Timer() With {.Interval = 100}
         AddHandler leave.Tick, Sub()
                                    For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.GetType().Name = "UnsavedInvoiceCloseDialog").ToList()
@@ -294,7 +294,7 @@ Public Class Jobs0204Tests
     End Sub
 
     ''' <summary>007-03: Alışlar → "Alışı Qaytarma": without a supplier the return is refused; with one, two scanned lines go out as a type 2 invoice, which prints.</summary>
-    <Fact(Skip:="waits on the XtraGrid stand-in: a column with UnboundType but no expression over a data field (edv) reads Nothing, so the return's quantities are not written (/tmp/stubs-requests.md, 07:18)")>
+    <Fact>
     Public Sub Purchase_return_saves_type_2_refuses_a_missing_supplier_and_prints()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cari As Integer, barcodes As String() = Nothing

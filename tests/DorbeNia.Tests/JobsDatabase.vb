@@ -15,7 +15,10 @@ Public Class JobsDatabase
 
     Public Sub New()
         SyncLock Gate
-            If prepared Then Return
+            If prepared Then
+                LogInAdmin()
+                Return
+            End If
             ' Mono's forms put their own SynchronizationContext on a thread that makes a control;
             ' the fixture gives the thread back as it found it (a test class that then waits on a
             ' task here would wait for a loop nobody pumps).
@@ -39,10 +42,20 @@ Public Class JobsDatabase
                 End Using
             Next
             FormDriver.Guard()
-            DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue = CInt(Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
             Threading.SynchronizationContext.SetSynchronizationContext(previous)
+            LogInAdmin()
             prepared = True
         End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The logged-in user is Admin, as giris leaves it for the forms (for each class: the start
+    ''' tests close every form, so a later class gets a new giris).
+    ''' </summary>
+    Private Shared Sub LogInAdmin()
+        Dim previous = Threading.SynchronizationContext.Current
+        DorbeNia.My.MyProject.Forms.giris.LookUpEdit1.EditValue = CInt(Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+        Threading.SynchronizationContext.SetSynchronizationContext(previous)
     End Sub
 
     Public Shared Function Scalar(sql As String, ParamArray values As Object()) As Object
