@@ -129,6 +129,65 @@ Public Class Jobs0407Tests
         Assert.DoesNotContain(paying, debtors)
     End Sub
 
+    ''' <summary>
+    ''' 007-07: Parametr → Kassalar → "Yeni Kassa" refuses a register without a name and adds one;
+    ''' Kassa → "Sair Xərclərə Ödəniş" refuses an expense without a purpose and pays 12 from the
+    ''' new register, numbered from Ayar.mexaricno. Opened again with "Detallara Baxmaq" after
+    ''' another user changed it, the expense's edit is refused and the other user's amount stays.
+    ''' </summary>
+    <Fact>
+    Public Sub Register_added_expense_paid_from_it_and_a_changed_expense_refused()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim purpose = CInt(JobsDatabase.Scalar("INSERT INTO teyyinatlar (teyinatad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-teyinat-" & tag))
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of kassasiyahi)(
+            Sub()
+                DorbeNia.My.MyProject.Forms.kassasiyahi.ShowDialog()
+                DorbeNia.My.MyProject.Forms.kassasiyahi.Dispose()
+            End Sub,
+            Sub(registers) FormDriver.WhileShown(Of yenikassa)(
+                Sub() registers.YeniKassaToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    f.Button1.PerformClick()
+                    FormDriver.Enter(f.KassaadTextEdit, "jobs-kassa-" & tag)
+                    f.Button1.PerformClick()
+                End Sub, DialogResult.OK), DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Kassa ad qeyd olunmuyub"))
+        Dim register = CInt(JobsDatabase.Scalar("SELECT id FROM kassalar WHERE kassaad = @p0", "jobs-kassa-" & tag))
+
+        Dim before = CDec(JobsDatabase.Scalar("SELECT mexaricno FROM Ayar"))
+        Dim list = New qebzlercontrol()
+        FormDriver.WhileShown(Of kassacixis)(
+            Sub() CType(FormDriver.Member(list, "YeniAlışıQaytarmaToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                FormDriver.Enter(f.IdkassaSpinEdit, register)
+                FormDriver.Enter(f.mexaricSpinEdit, 12D)
+                FormDriver.Enter(f.QeydlerTextEdit, "jobs-xerc-" & tag)
+                f.Button3.PerformClick()
+                FormDriver.Enter(f.IdteyinatSpinEdit, purpose)
+                f.Button3.PerformClick()
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("təyyinatı qeyd olunmuyub"))
+        Dim expense = JobsDatabase.Rows("SELECT id, idherekettip, idkassa, idteyinat, mexaric, nomre FROM hereketler WHERE qeydler = @p0", "jobs-xerc-" & tag)
+        Assert.Equal({"1012", CStr(register), CStr(purpose), "12.000", CStr(before + 1)}, expense.Rows(0).ItemArray.Skip(1).Select(Function(v) CStr(v)).ToArray())
+
+        Dim id = CInt(expense.Rows(0)("id"))
+        list.DateEdit1.EditValue = Date.Today
+        list.DateEdit2.EditValue = Date.Today.AddDays(1)
+        list.yukle()
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of kassacixis)(
+            Sub() CType(FormDriver.Member(list, "DetallaraBaxmaqToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                JobsDatabase.Scalar("UPDATE hereketler SET mexaric = 13, gorunenmebleg = 13 WHERE id = @p0", id)
+                FormDriver.Enter(f.mexaricSpinEdit, 14D)
+                f.Button3.PerformClick()
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("oncurrency"))
+        Assert.Equal(13D, CDec(JobsDatabase.Scalar("SELECT mexaric FROM hereketler WHERE id = @p0", id)))
+    End Sub
+
     ''' <summary>Runs what shows a report; the report engine's preview window is closed once it shows.</summary>
     Private Shared Function ClosingPreview(action As Action) As Boolean
         Dim seen = False
