@@ -197,8 +197,8 @@ Public Class Jobs0204Tests
 
     ''' <summary>
     ''' The list once its tab has shown it (its Load reads the user's permissions); the user is Admin,
-    ''' as giris leaves it. The host is hidden again: under Mono a paint error of the list's grid in
-    ''' the stand-in would end the dialogs opened over it.
+    ''' as giris leaves it. The host is hidden again after Load: with the list repainting under them,
+    ''' the dialogs it opens failed now and then under Mono.
     ''' </summary>
     Private Shared Function Shown(list As satiscontrol) As Form
         Dim host As New Form()
