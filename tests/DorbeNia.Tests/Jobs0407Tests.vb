@@ -63,6 +63,46 @@ Public Class Jobs0407Tests
         Assert.Equal({10D, 8D}, Rows(movements).Select(Function(r) CDec(r("bakiye"))).ToArray())
     End Sub
 
+    ''' <summary>007-04: Cəld Menü → "Anbarda qalan məhsullar": a product bought 10 two days ago and sold 4 today has 6 on hand, 10 as of yesterday; a future day is refused.</summary>
+    <Fact>
+    Public Sub Stock_on_hand_today_and_as_of_a_past_day_refuses_a_future_day()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, idolcu, aqiymet, sqiymet, aktiv) VALUES (@p0, @p0, 1, 2, 3, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-qaliq-" & tag))
+        JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, miqdar, giren, cixan, tarix1) VALUES (@p0, 1, 10, 10, 0, @p1), (@p0, 5, 4, 0, 4, @p2)", id, Date.Today.AddDays(-2), Date.Today)
+        FormDriver.Said.Clear()
+        Dim onHand As New List(Of Decimal)
+        FormDriver.WhileShown(Of Ambarmehsullar)(
+            Sub()
+                Using f As New Ambarmehsullar()
+                    f.ShowDialog()
+                End Using
+            End Sub,
+            Sub(f)
+                Dim balance = Function() As Decimal
+                                  Dim rows = DirectCast(CObj(f.Setsatis_raporlar.Anbarqaliq2), DataTable).Select("id = " & id)
+                                  Return If(rows.Length = 0, -1D, CDec(rows(0)("qaliq")))
+                              End Function
+                Dim loaded = Function(expected As String) As Decimal
+                                 Dim until = Date.Now.AddSeconds(20)
+                                 Do While f.Text.Contains(expected) = False AndAlso Date.Now < until
+                                     Application.DoEvents()
+                                     Threading.Thread.Sleep(20)
+                                 Loop
+                                 Return balance()
+                             End Function
+                onHand.Add(loaded(Date.Today.ToString("dd.MM.yyyy")))
+                f.QaliqTarixiDateEdit.EditValue = Date.Today.AddDays(-1)
+                f.TarixiGosterButton.PerformClick()
+                onHand.Add(loaded(Date.Today.AddDays(-1).ToString("dd.MM.yyyy")))
+                f.QaliqTarixiDateEdit.Properties.MaxValue = Date.Today.AddDays(2)
+                f.QaliqTarixiDateEdit.EditValue = Date.Today.AddDays(1)
+                f.TarixiGosterButton.PerformClick()
+                Application.DoEvents()
+            End Sub, DialogResult.OK)
+        Assert.Equal({6D, 10D}, onHand.ToArray())
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Gələcək tarix üçün qalıq göstərilə bilməz"))
+    End Sub
+
     ''' <summary>
     ''' 007-07 and 007-06: Carilər → "Ödəniş Almaq" (no amount refused) takes 30 from one account,
     ''' "Ödəniş Etmək" pays 50 to another; the second's statement prints its payment and balance
