@@ -103,6 +103,40 @@ Public Class Jobs0407Tests
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Gələcək tarix üçün qalıq göstərilə bilməz"))
     End Sub
 
+    ''' <summary>007-04: Məhsullar → Silmək ▸ "Passiv Et" (on Yes) turns a product off under the user's audit session; "Qiymət Tarixcə" shows that change by Admin, and is refused while Ayar keeps the log off.</summary>
+    <Fact>
+    Public Sub Passivating_a_product_shows_in_its_audit_log_which_Ayar_can_switch_off()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, idolcu, aqiymet, sqiymet, aktiv) VALUES (@p0, @p0, 1, 2, 3, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-audit-" & tag))
+        FormDriver.Said.Clear()
+        Dim list As stoklarcontrol = Nothing
+        FormDriver.Answering(Sub()
+                                 DorbeNia.My.MyProject.Forms.Esasform.BarStaticItem3.Caption = "Admin" ' the user's name, as the login sets it
+                                 list = New stoklarcontrol()
+                                 list.EnsureDataLoaded()
+                             End Sub, DialogResult.OK)
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
+        FormDriver.Answering(Sub() list.PassivEtToolStripMenuItem.PerformClick(), DialogResult.Yes)
+        Assert.False(CBool(JobsDatabase.Scalar("SELECT aktiv FROM mehsul WHERE id = @p0", id)))
+
+        Dim log As DataTable = Nothing
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
+        FormDriver.WhileShown(Of StokAuditLogForm)(
+            Sub() CType(FormDriver.Member(list, "QiymətTarixcəToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f) log = DirectCast(CType(GetType(StokAuditLogForm).GetField("_gridControl", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), DevExpress.XtraGrid.GridControl).DataSource, DataTable), DialogResult.OK)
+        Dim change = Rows(log).Where(Function(r) CStr(r("Sahe")) = "aktiv").ToArray()
+        Assert.True(1 = change.Length, String.Join(" | ", Rows(log).Select(Function(r) String.Join(",", r.ItemArray))))
+        Assert.Equal("Admin", CStr(change(0)("AppIstifadeci")))
+
+        JobsDatabase.Scalar("UPDATE Ayar SET mehsulauditlogaktiv = 0")
+        Try
+            FormDriver.Answering(Sub() CType(FormDriver.Member(list, "QiymətTarixcəToolStripMenuItem"), ToolStripMenuItem).PerformClick(), DialogResult.OK)
+        Finally
+            JobsDatabase.Scalar("UPDATE Ayar SET mehsulauditlogaktiv = 1")
+        End Try
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Siz bu funksiyanı istifadə etmirsiniz"))
+    End Sub
+
     ''' <summary>
     ''' 007-07 and 007-06: Carilər → "Ödəniş Almaq" (no amount refused) takes 30 from one account,
     ''' "Ödəniş Etmək" pays 50 to another; the second's statement prints its payment and balance
