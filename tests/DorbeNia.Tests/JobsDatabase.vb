@@ -122,7 +122,7 @@ Public Module FormDriver
                                                           stale.Close()
                                                       End Sub))
                 Next
-            Catch ex As InvalidOperationException ' the open forms changed meanwhile: next round
+            Catch ex As Exception ' the open forms changed meanwhile (read from this timer's thread): next round
             End Try
         End SyncLock
     End Sub
