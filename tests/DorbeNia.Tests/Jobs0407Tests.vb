@@ -103,6 +103,30 @@ Public Class Jobs0407Tests
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Gələcək tarix üçün qalıq göstərilə bilməz"))
     End Sub
 
+    ''' <summary>007-04: Məhsullar → "Qiymət Gör": a scanned barcode shows the product with the sale price its last purchase set and its stock (10 bought, 4 sold); an unknown one is marked "Barkod tapılmadı".</summary>
+    <Fact>
+    Public Sub Price_check_shows_a_scanned_product_and_marks_an_unknown_barcode()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, idolcu, aqiymet, sqiymet, aktiv) VALUES (@p0, @p0, 1, 1, 1, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-qiymet-" & tag))
+        JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, miqdar, giren, cixan, girenqiymet, satisqiymeti, tarix1) VALUES (@p0, 1, 10, 10, 0, 2, 3.5, @p1), (@p0, 5, 4, 0, 4, 0, 0, @p1)", id, Date.Today)
+        Dim list As stoklarcontrol = Nothing
+        FormDriver.Answering(Sub() list = New stoklarcontrol(), DialogResult.OK)
+        Dim shown As String() = Nothing, unknown As String = Nothing
+        FormDriver.WhileShown(Of qiymetgore)(
+            Sub() CType(FormDriver.Member(list, "QiymətGörToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                f.CheckEdit1.Checked = False
+                f.TextEdit1.Text = "jobs-qiymet-" & tag
+                f.axtar()
+                shown = {f.mehsuladTextEdit.Text, CDec(f.satisqiymetTextEdit.Text).ToString("0.00"), CDec(f.qaliqmiqdarTextEdit.Text).ToString("0")}
+                f.TextEdit1.Text = "jobs-qiymet-" & tag & "-none"
+                f.axtar()
+                unknown = f.LabelControl1.Text
+            End Sub, DialogResult.OK)
+        Assert.Equal({"jobs-qiymet-" & tag, "3.50", "6"}, shown)
+        Assert.Equal("jobs-qiymet-" & tag & "-none  Barkod tapılmadı", unknown)
+    End Sub
+
     ''' <summary>007-04: Məhsullar → Silmək ▸ "Passiv Et" (on Yes) turns a product off under the user's audit session; "Qiymət Tarixcə" shows that change by Admin, and is refused while Ayar keeps the log off.</summary>
     <Fact>
     Public Sub Passivating_a_product_shows_in_its_audit_log_which_Ayar_can_switch_off()
