@@ -373,9 +373,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             LayoutChanged()
         End Sub
 
+        ''' <summary>Widths the designer sets between BeginInit and EndInit raise no event (the form's handlers may read
+        ''' controls not made yet).</summary>
         Friend Overridable Sub OnColumnWidthChanged(column As GridColumn)
+            If IsInitializing Then Return
             RaiseEvent ColumnWidthChanged(Me, New ColumnEventArgs())
-            If Not IsInitializing AndAlso _updateLock = 0 Then LayoutChanged()
+            If _updateLock = 0 Then LayoutChanged()
         End Sub
 
         Friend Sub OnColumnWidthChangedByUser(column As GridColumn)
