@@ -50,7 +50,7 @@ Public Module DbConnectionStore
     ''' file.
     ''' </summary>
     Public Function Exists(Optional ByVal path As String = Nothing) As Boolean
-        Return File.Exists(ResolvePath(path))
+        Return File.Exists(IO.Path.GetFullPath(ResolvePath(path))) ' full path: under Mono File.Exists finds C:\... only so
     End Function
 
     Public Function ReadConnectionString(

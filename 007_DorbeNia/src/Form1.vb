@@ -12,7 +12,8 @@ Imports SelviRo.PermissionCatalog
 Imports System.Security.Principal
 Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class Form1
-    Private ReadOnly ConnectionStringLocation As String = "C:\Miterodb\miterodata.txt"
+    ' Full path: the same file on Windows; under Mono File.Exists only finds C:\... so.
+    Private ReadOnly ConnectionStringLocation As String = Path.GetFullPath("C:\Miterodb\miterodata.txt")
     Private ApplicationBackupFolderPath As String
     Private BackupFolderPath As String
     Private isDatabaseLocal As Boolean

@@ -34,7 +34,8 @@ Friend NotInheritable Class SqlTaskScriptService
     Private ReadOnly _connectionStringPath As String
 
     Public Sub New()
-        _connectionStringPath = "C:\Miterodb\miterodata.txt"
+        ' Full path: the same file on Windows; under Mono File.Exists only finds C:\... so.
+        _connectionStringPath = Path.GetFullPath("C:\Miterodb\miterodata.txt")
     End Sub
 
     ''' <summary>

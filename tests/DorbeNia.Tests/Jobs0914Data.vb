@@ -8,9 +8,9 @@ Imports DorbeNia
 
 ''' <summary>
 ''' The database of the jobs 007-09..14 tests: the same catalog and connection file the start uses,
-''' prepared by the program's own call; the rows each test needs are written by it with new names.
-''' Message boxes the program raises on any test thread (MsgBox after an export, the main form the
-''' audit context opens) are closed as they appear.
+''' migrated as for jobs 007-02..08 and prepared by the program's own call; the rows each test
+''' needs are written by it with new names. Message boxes the program raises on any test thread
+''' (MsgBox after an export, the main form the audit context opens) are closed as they appear.
 ''' </summary>
 Public Class Jobs0914Data
     Implements IDisposable
@@ -18,18 +18,38 @@ Public Class Jobs0914Data
     Private ReadOnly closer As New Threading.Timer(AddressOf CloseModalDialogs, Nothing, 300, 300)
 
     Public Sub New()
-        StartDatabase.WriteConnectionFile()
+        Dim migrated As New JobsDatabase()   ' 001's migrations (mobile permissions, campaigns, SQL tasks) on the catalog
         DatabaseConnectionConfiguration.PrepareDatabaseAsync(StartDatabase.ConnectionString()).Wait()
     End Sub
 
     Private Shared Sub CloseModalDialogs(state As Object)
-        For Each dialog In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal AndAlso f.IsHandleCreated).ToList()
+        ' Only boxes and the main form: the forms a test drives (FormDriver) stay open for it.
+        For Each dialog In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal AndAlso f.IsHandleCreated AndAlso
+                {"MessageBoxForm", "CustomMessageBox", "CustomMessageError", "Esasform"}.Contains(f.GetType().Name)).ToList()
             dialog.BeginInvoke(New Action(AddressOf dialog.Close))
         Next
     End Sub
 
+    ''' <summary>The main form the dialogs reach is let go, so the start tests' login makes its own.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         closer.Dispose()
+        FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, Windows.Forms.DialogResult.OK)
+    End Sub
+
+    ''' <summary>The main form whose menus open the dialogs (behind the licence lock, as the menus are).</summary>
+    Public Shared Function MainForm() As Esasform
+        Dim main As Esasform = Nothing
+        FormDriver.Answering(Sub() main = DorbeNia.My.MyProject.Forms.Esasform, Windows.Forms.DialogResult.OK)
+        Return main
+    End Function
+
+    ''' <summary>Lets the form's awaited work go on (UI turns) until the condition holds, at most two minutes.</summary>
+    Public Shared Sub Until(condition As Func(Of Boolean))
+        Dim limit = Date.Now.AddMinutes(2)
+        Do Until condition() OrElse Date.Now > limit
+            Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
     End Sub
 
     Public Shared Function Unique(prefix As String) As String

@@ -1,4 +1,5 @@
 Imports System.Data
+Imports System.Windows.Forms
 Imports DorbeNia
 Imports Newtonsoft.Json.Linq
 
@@ -89,7 +90,7 @@ Public Class Jobs0914Tests
     End Function
 
     ' 007-12: Parametr → İstifadəçilər → Səlahiyyətlər (mobile through 008's catalog), templates, copy.
-    <Fact(Skip:="SQL Server stand-in: SELECT @list = @list + ... over rows (ApplyTemplateToUser, CopyUserPermissions) loses the separators")>
+    <Fact(Skip:="SQL Server stand-in: SELECT @list = @list + ... folds row by row with one unordered query per row (over 30 s, rows folded twice); asked of h5-stubs")>
     Public Sub Permissions_are_saved_applied_from_a_template_and_copied_but_Admin_stays()
         Dim seller = Jobs0914Data.AddUser(Jobs0914Data.Unique("Satici"))
         Dim fromTemplate = Jobs0914Data.AddUser(Jobs0914Data.Unique("Sablonlu"))
@@ -118,8 +119,35 @@ Public Class Jobs0914Tests
             Where(Function(r) CBool(r("icazelidir"))).Select(Function(r) CStr(r("code"))).OrderBy(Function(c) c).ToList()
     End Function
 
+    ' 007-12: İstifadəçilər → "Şifrələr" keeps a deletion password; Parametr → Tapşırıqlar asks for one
+    ' (tapsiriqparol) before the SQL tasks window opens: a wrong one is refused.
+    <Fact>
+    Public Sub Deletion_password_is_kept_and_opens_the_SQL_tasks_where_a_wrong_one_is_refused()
+        Dim password = Jobs0914Data.Unique("sil").Replace(" ", "")
+        Dim users As New istifadecicontrol()
+        FormDriver.WhileShown(Of silinmesifreler)(Sub() users.SimpleButton1.PerformClick(),
+            Sub(f)
+                f.TextEdit1.Text = password
+                f.SimpleButton1.PerformClick()
+            End Sub)
+        Assert.Equal(1, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM Silinmeparol WHERE silparol = @p0", password)))
+
+        Dim opened = False
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of tapsiriqparol)(Sub() Jobs0914Data.MainForm().BarButtonItem13.PerformClick(),
+            Sub(f)
+                f.TextEdit1.Text = password & "x"
+                f.SimpleButton1.PerformClick()
+                Assert.False(Application.OpenForms.OfType(Of silmeemaliyati)().Any())
+                f.TextEdit1.Text = password
+                FormDriver.WhileShown(Of silmeemaliyati)(Sub() f.SimpleButton1.PerformClick(), Sub(tasks) opened = True)
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(m) m.Contains("Şifrə yanlışdır"))
+        Assert.True(opened)
+    End Sub
+
     ' 007-13: Parametr → Tapşırıqlar → silmeemaliyati: a saved SQL task runs; a bulk price change.
-    <Fact(Skip:="SQL Server stand-in: UPDATE m ... OUTPUT inserted.id ... FROM dbo.mehsul AS m gives 'column reference id is ambiguous'")>
+    <Fact>
     Public Sub Sql_task_runs_and_bulk_price_change_raises_a_groups_sale_prices()
         Dim group = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Qrup"))
         Dim first = Jobs0914Data.AddProduct(Jobs0914Data.Unique("Çay"), group, 5D, 10D)
@@ -138,6 +166,28 @@ Public Class Jobs0914Tests
         Dim run = tasks.Execute(tasks.ReadScript(script))
         Assert.Equal(2, run.AffectedRows)
         Assert.Equal(0, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM mehsul WHERE idqrub = @p0 AND aktiv = 1", group)))
+    End Sub
+
+    ' 007-13: Parametr → Parametrlər (ayarlar): the shop's name and the next sale number are saved;
+    ' the main form takes the name as its caption.
+    <Fact>
+    Public Sub Company_settings_are_saved_and_the_main_form_takes_the_name()
+        Dim shop = Jobs0914Data.Unique("Mağaza")
+        Dim nextSale = 7000 + New Random().Next(1000)
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of ayarlar)(Sub() Jobs0914Data.MainForm().BarButtonItem6.PerformClick(),
+            Sub(f)
+                f.TabControl1.SelectedTab = f.TabPage2
+                FormDriver.Enter(f.SirketadTextEdit, shop)
+                FormDriver.Enter(f.VoenTextEdit, "1234567890")
+                f.TabControl1.SelectedTab = f.TabPage3
+                FormDriver.Enter(f.SatisnoSpinEdit, nextSale)
+                f.Button1.PerformClick()
+            End Sub, DialogResult.OK)
+        Assert.True(shop = CStr(Jobs0914Data.Scalar("SELECT sirketad FROM sirket")), String.Join(" | ", FormDriver.Said))
+        Assert.Equal("1234567890", CStr(Jobs0914Data.Scalar("SELECT voen FROM sirket")))
+        Assert.Equal(nextSale, CInt(Jobs0914Data.Scalar("SELECT satisno FROM Ayar")))
+        Assert.Equal(shop, Jobs0914Data.MainForm().Text)
     End Sub
 
     ' 007-14: Kömək → Mobil tətbiq: the wizard's settings validated and saved, the API's appsettings.json written.
@@ -166,5 +216,24 @@ Public Class Jobs0914Tests
         Assert.Contains("127.0.0.1", baseConnection)
         Assert.DoesNotContain(StartDatabase.Name, baseConnection)
         Assert.Throws(Of DirectoryNotFoundException)(Sub() HostingApiSettingsSyncService.SyncFromMiteroStore(Path.Combine(root, "yoxdur")))
+    End Sub
+
+    ' 007-14: Kömək → Mobil diaqnostika: with no hosting installed the report says so, the database
+    ' answers, and the report is written; the connection QR carries the public URL and the catalog.
+    <Fact>
+    Public Sub Diagnostics_report_the_missing_service_and_the_QR_payload_names_the_catalog()
+        Dim report = Task.Run(Function() New HostingDiagnosticService().RunAsync()).Result
+        Dim item = Function(name As String) report.Items.First(Function(i) i.Component = name)
+        Assert.Equal(HostingDiagnosticState.Failed, item("Hosting Windows servisi").State)
+        Assert.Equal(HostingDiagnosticState.Healthy, item("Verilənlər bazası").State)
+        Assert.Contains(StartDatabase.Name, item("Verilənlər bazası").Details)
+        Assert.Equal(HostingDiagnosticState.Failed, report.OverallState)
+        Assert.Contains("Verilənlər bazası", File.ReadAllText(report.ReportPath))
+
+        Dim payload = "", database = "", message = ""
+        Assert.True(HostingQrPayloadBuilder.TryBuild("https://magaza.example//", payload, database, message))
+        Assert.Equal("https://magaza.example/" & StartDatabase.Name, payload)
+        Assert.False(HostingQrPayloadBuilder.TryBuild("Token servisi yoxdur", payload, database, message))
+        Assert.Equal("Xarici ünvan hazır deyil.", message)
     End Sub
 End Class
