@@ -190,6 +190,37 @@ Public Class Jobs0914Tests
         Assert.Equal(shop, Jobs0914Data.MainForm().Text)
     End Sub
 
+    ' 007-13: Parametr → Verilənlər Bazası Nüsxələmə (Form1, which the locked menu opens): a backup is
+    ' zipped into the backup folder; restoring it brings back the data of that moment.
+    <Fact(Skip:="SQL Server stand-in: ALTER DATABASE ... SET SINGLE_USER WITH ROLLBACK IMMEDIATE is taken for a ROLLBACK (the backup half passes); asked of h5-stubs")>
+    Public Sub Backup_is_zipped_and_restoring_it_brings_back_that_moment()
+        Dim before = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Nüsxədən əvvəl"))
+        Dim f = DorbeNia.My.MyProject.Forms.Form1
+        FormDriver.Said.Clear()
+        FormDriver.Answering(
+            Sub()
+                f.Show()
+                Dim folder = f.txtfolderpath.Text
+                Dim zips = Directory.GetFiles(folder, "*.zip")
+                f.btnNewBackup.PerformClick()
+                Jobs0914Data.Until(Function() f.processLabel.Text.Contains("tamamlandı") OrElse f.processLabel.Text.Contains("dayandırıldı"))
+                Dim made = Directory.GetFiles(folder, "*.zip").Except(zips).Single()
+                Assert.Empty(Directory.GetFiles(folder, "*.bak"))
+
+                Dim after = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Nüsxədən sonra"))
+                Dim view = DirectCast(f.GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                view.FocusedRowHandle = view.LocateByValue("FilePath", made)
+                f.processLabel.Text = ""
+                f.btnRestore.PerformClick()
+                Jobs0914Data.Until(Function() f.processLabel.Text.Contains("tamamlandı") OrElse f.processLabel.Text.Contains("dayandırıldı"))
+                Assert.True(f.processLabel.Text.Contains("tamamlandı"), String.Join(" | ", FormDriver.Said))
+                SqlClient.SqlConnection.ClearAllPools()
+                Assert.Equal(1, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", before)))
+                Assert.Equal(0, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", after)))
+            End Sub, DialogResult.Yes)
+        f.Close()
+    End Sub
+
     ' 007-14: Kömək → Mobil tətbiq: the wizard's settings validated and saved, the API's appsettings.json written.
     <Fact>
     Public Sub Hosting_settings_are_validated_saved_and_the_api_settings_get_the_database()
