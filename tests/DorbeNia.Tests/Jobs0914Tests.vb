@@ -190,6 +190,32 @@ Public Class Jobs0914Tests
         Assert.Equal(shop, Jobs0914Data.MainForm().Text)
     End Sub
 
+    ' 007-13: Parametr → Sürətli menyu ayarları (QuickMenuSettingsForm): the POS quick panel's
+    ' switch and grid are saved to Ayar and read back when the form opens again.
+    <Fact>
+    Public Sub Quick_menu_settings_are_saved_and_read_back()
+        Dim rows = If(CInt(Jobs0914Data.Scalar("SELECT celdmenusetir FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")) = 5, 7, 5)
+        Using form As New QuickMenuSettingsForm()
+            FormDriver.Answering(Sub() form.Show(), DialogResult.OK)
+            Dim editor = Field(form, "_editor")
+            Field(editor, "_enabledCheck").Checked = True
+            Field(editor, "_rowsNumeric").Value = CDec(rows)
+            Field(editor, "_columnsNumeric").Value = 3D
+            editor.SaveChanges()
+        End Using
+        Assert.Equal(rows, CInt(Jobs0914Data.Scalar("SELECT celdmenusetir FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
+        Assert.Equal(3, CInt(Jobs0914Data.Scalar("SELECT celdmenusutun FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
+        Assert.True(CBool(Jobs0914Data.Scalar("SELECT celdmenupanelaktiv FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
+        Using again As New QuickMenuSettingsForm()
+            FormDriver.Answering(Sub() again.Show(), DialogResult.OK)
+            Assert.Equal(CDec(rows), Field(Field(again, "_editor"), "_rowsNumeric").Value)
+        End Using
+    End Sub
+
+    Private Shared Function Field(owner As Object, name As String) As Object
+        Return owner.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(owner)
+    End Function
+
     ' 007-13: Parametr → Verilənlər Bazası Nüsxələmə (Form1, which the locked menu opens): a backup is
     ' zipped into the backup folder; restoring it brings back the data of that moment.
     <Fact(Skip:="SQL Server stand-in: ALTER DATABASE ... SET SINGLE_USER WITH ROLLBACK IMMEDIATE is taken for a ROLLBACK (the backup half passes); asked of h5-stubs")>
