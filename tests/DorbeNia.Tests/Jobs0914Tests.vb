@@ -90,7 +90,7 @@ Public Class Jobs0914Tests
     End Function
 
     ' 007-12: Parametr → İstifadəçilər → Səlahiyyətlər (mobile through 008's catalog), templates, copy.
-    <Fact(Skip:="SQL Server stand-in: SELECT @list = @list + ... folds row by row with one unordered query per row (over 30 s, rows folded twice); asked of h5-stubs")>
+    <Fact>
     Public Sub Permissions_are_saved_applied_from_a_template_and_copied_but_Admin_stays()
         Dim seller = Jobs0914Data.AddUser(Jobs0914Data.Unique("Satici"))
         Dim fromTemplate = Jobs0914Data.AddUser(Jobs0914Data.Unique("Sablonlu"))
