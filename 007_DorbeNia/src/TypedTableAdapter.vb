@@ -130,12 +130,12 @@ Public MustInherit Class TypedTableAdapter(Of TTable As {DataTable, New})
         insert.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
         Dim update = CreateCommand($"UPDATE {_writeTable} SET {sets} WHERE [{_keyColumn}] = @key", CommandType.Text, {})
         For i = 0 To columns.Count - 1
-            insert.Parameters.Add(New SqlParameter("@p" & i, Nothing) With {.SourceColumn = columns(i).ColumnName})
-            update.Parameters.Add(New SqlParameter("@p" & i, Nothing) With {.SourceColumn = columns(i).ColumnName})
+            insert.Parameters.Add(New SqlParameter("@p" & i, CObj(Nothing)) With {.SourceColumn = columns(i).ColumnName})
+            update.Parameters.Add(New SqlParameter("@p" & i, CObj(Nothing)) With {.SourceColumn = columns(i).ColumnName})
         Next
-        update.Parameters.Add(New SqlParameter("@key", Nothing) With {.SourceColumn = _keyColumn, .SourceVersion = DataRowVersion.Original})
+        update.Parameters.Add(New SqlParameter("@key", CObj(Nothing)) With {.SourceColumn = _keyColumn, .SourceVersion = DataRowVersion.Original})
         Dim delete = CreateCommand($"DELETE FROM {_writeTable} WHERE [{_keyColumn}] = @key", CommandType.Text, {})
-        delete.Parameters.Add(New SqlParameter("@key", Nothing) With {.SourceColumn = _keyColumn, .SourceVersion = DataRowVersion.Original})
+        delete.Parameters.Add(New SqlParameter("@key", CObj(Nothing)) With {.SourceColumn = _keyColumn, .SourceVersion = DataRowVersion.Original})
 
         Adapter.InsertCommand = insert
         Adapter.UpdateCommand = update

@@ -127,6 +127,32 @@ Public Class Jobs0407Tests
         Assert.Equal("jobs-qiymet-" & tag & "-none  Barkod tapılmadı", unknown)
     End Sub
 
+    ''' <summary>007-04: the product card's group list → "Dəyişdir": an empty name is refused, a new one is saved.</summary>
+    <Fact>
+    Public Sub Product_group_is_renamed_and_an_empty_name_refused()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim group = CInt(JobsDatabase.Scalar("INSERT INTO mehsulqrub (qrubad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-qrub-" & tag))
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of stokqrub)(
+            Sub()
+                DorbeNia.My.MyProject.Forms.stokqrub.ShowDialog()
+                DorbeNia.My.MyProject.Forms.stokqrub.Dispose()
+            End Sub,
+            Sub(groups)
+                groups.GridView1.FocusedRowHandle = groups.GridView1.LocateByValue("id", group)
+                FormDriver.WhileShown(Of stokqrubdeyis)(
+                    Sub() groups.Button4.PerformClick(),
+                    Sub(f)
+                        f.TextEdit1.Text = ""
+                        f.SimpleButton1.PerformClick()
+                        f.TextEdit1.Text = "jobs-qrub-" & tag & "-yeni"
+                        f.SimpleButton1.PerformClick()
+                    End Sub, DialogResult.OK)
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Ad qeyd olunmuyub"))
+        Assert.True("jobs-qrub-" & tag & "-yeni" = CStr(JobsDatabase.Scalar("SELECT qrubad FROM mehsulqrub WHERE id = @p0", group)), String.Join(" | ", FormDriver.Said))
+    End Sub
+
     ''' <summary>007-04: Məhsullar → Silmək ▸ "Passiv Et" (on Yes) turns a product off under the user's audit session; "Qiymət Tarixcə" shows that change by Admin, and is refused while Ayar keeps the log off.</summary>
     <Fact>
     Public Sub Passivating_a_product_shows_in_its_audit_log_which_Ayar_can_switch_off()
