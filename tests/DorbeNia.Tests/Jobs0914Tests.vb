@@ -282,7 +282,7 @@ Public Class Jobs0914Tests
         Dim report = Task.Run(Function() New HostingDiagnosticService().RunAsync()).Result
         Dim item = Function(name As String) report.Items.First(Function(i) i.Component = name)
         Assert.Equal(HostingDiagnosticState.Failed, item("Hosting Windows servisi").State)
-        Assert.Equal(HostingDiagnosticState.Healthy, item("Verilənlər bazası").State)
+        Assert.True(item("Verilənlər bazası").State = HostingDiagnosticState.Healthy, item("Verilənlər bazası").Details)
         Assert.Contains(StartDatabase.Name, item("Verilənlər bazası").Details)
         Assert.Equal(HostingDiagnosticState.Failed, report.OverallState)
         Assert.Contains("Verilənlər bazası", File.ReadAllText(report.ReportPath))
