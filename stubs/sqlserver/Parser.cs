@@ -157,6 +157,7 @@ namespace SqlServerStandIn
                     else if (u == "WITH" && !(p + 2 < T.Count && T[p + 1].IsName && (T[p + 2].Is("AS") || T[p + 2].Is("(")) && !IsHintStart(p))) split = false;
                     else if (u == "FETCH" && (prev.Is("ROWS") || prev.Is("ROW") || prev.Is("FIRST"))) split = false;
                     else if ((u == "ENABLE" || u == "DISABLE" || u == "SET") && k == "ALTER") split = false;
+                    else if (u == "ROLLBACK" && k == "ALTER" && prev.Is("WITH")) split = false;   // ALTER DATABASE .. SET SINGLE_USER WITH ROLLBACK IMMEDIATE
                     else if (u == "DROP" && k == "ALTER") split = false;
                     else if (u == "ALTER" && k == "ALTER" && PeekIs("COLUMN", 1)) split = false;
                     else if (u == "IF" && (k == "DROP" || k == "CREATE")) split = false;
