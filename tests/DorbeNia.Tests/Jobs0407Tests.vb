@@ -312,6 +312,35 @@ Public Class Jobs0407Tests
         Assert.Equal(13D, CDec(JobsDatabase.Scalar("SELECT mexaric FROM hereketler WHERE id = @p0", id)))
     End Sub
 
+    ''' <summary>007-06: Parametr → Satıcılar → "Yeni Satıcı": a seller without a name is refused, one is added; "Düzəliş Et" → "Sil" deletes it on Yes.</summary>
+    <Fact>
+    Public Sub Seller_is_added_refused_without_a_name_and_deleted()
+        Dim name = "jobs-satici-" & Guid.NewGuid().ToString("N").Substring(0, 6), added = 0
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of saticilarform)(
+            Sub()
+                DorbeNia.My.MyProject.Forms.saticilarform.ShowDialog()
+                DorbeNia.My.MyProject.Forms.saticilarform.Dispose()
+            End Sub,
+            Sub(sellers)
+                FormDriver.WhileShown(Of yenisatici)(
+                    Sub() sellers.YeniSatıcıToolStripMenuItem.PerformClick(),
+                    Sub(f)
+                        f.SimpleButton1.PerformClick()
+                        FormDriver.Enter(f.SaticiadsoyadTextEdit, name)
+                        f.SimpleButton1.PerformClick()
+                    End Sub, DialogResult.OK)
+                added = CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM Saticilar WHERE saticiadsoyad = @p0", name))
+                sellers.GridView1.FocusedRowHandle = sellers.GridView1.LocateByValue("saticiadsoyad", name)
+                FormDriver.WhileShown(Of yenisatici)(
+                    Sub() sellers.DüzəlişEtToolStripMenuItem.PerformClick(),
+                    Sub(f) f.SimpleButton5.PerformClick(), DialogResult.Yes)
+            End Sub, DialogResult.Yes) ' both closers run meanwhile: both answer the delete with Yes
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Satıcının adı qeyd olunmuyub"))
+        Assert.Equal(1, added)
+        Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM Saticilar WHERE saticiadsoyad = @p0", name)))
+    End Sub
+
     ''' <summary>Runs what shows a report; the report engine's preview window is closed once it shows.</summary>
     Private Shared Function ClosingPreview(action As Action) As Boolean
         Dim seen = False
