@@ -20,6 +20,10 @@ Public Class Jobs0204Tests
         Dim category = CInt(JobsDatabase.Scalar("INSERT INTO mehsulkateqroiya (kateqoriyad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-kat-" & tag))
         Dim barcodes = {"29" & DateTime.UtcNow.ToString("HHmmssfff") & "1", "29" & DateTime.UtcNow.ToString("HHmmssfff") & "2"}
         FormDriver.Said.Clear()
+        ' A new card as after the program's start: yenistok's default instance left by an earlier
+        ' test (Passiv Et fills it with its product) would open on that product, as Mono's
+        ' BindingSource.AddNew leaves the position where it was.
+        DorbeNia.My.MyProject.Forms.yenistok = Nothing
         Dim list As stoklarcontrol = Nothing
         FormDriver.Answering(Sub()
                                  list = New stoklarcontrol()
