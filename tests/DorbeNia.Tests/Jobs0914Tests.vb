@@ -218,7 +218,7 @@ Public Class Jobs0914Tests
 
     ' 007-13: Parametr → Verilənlər Bazası Nüsxələmə (Form1, which the locked menu opens): a backup is
     ' zipped into the backup folder; restoring it brings back the data of that moment.
-    <Fact(Skip:="SQL Server stand-in: ALTER DATABASE ... SET SINGLE_USER WITH ROLLBACK IMMEDIATE is taken for a ROLLBACK (the backup half passes); asked of h5-stubs")>
+    <Fact>
     Public Sub Backup_is_zipped_and_restoring_it_brings_back_that_moment()
         Dim before = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Nüsxədən əvvəl"))
         Dim f = DorbeNia.My.MyProject.Forms.Form1
