@@ -17,9 +17,9 @@ Public Class Jobs0508Tests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-08: Bonus Kart → "Yeni": two cards are saved, a saved card's number is refused; "Kart Hərəkətləri" shows its movements.</summary>
+    ''' <summary>007-08: Bonus Kart → "Yeni": two cards are saved, a saved card's number is refused, one is edited; "Kart Hərəkətləri" shows its movements.</summary>
     <Fact>
-    Public Sub Bonus_cards_are_added_a_saved_number_is_refused_and_movements_show()
+    Public Sub Bonus_cards_are_added_a_saved_number_is_refused_edited_and_movements_show()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cards = {"jobs-bonus-" & tag & "-1", "jobs-bonus-" & tag & "-2"}
         Dim list As bonsuXtraUserControl = Nothing ' kartgirisforum checks and reloads the main form's own list
@@ -42,6 +42,16 @@ Public Class Jobs0508Tests
         Assert.Equal(cards, saved.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("kartno"))).ToArray())
         Assert.All(saved.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(3D, CDec(r("faiz"))))
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Bu kart sistemdə mövcuddur"))
+
+        ' "Düzəliş" (bonsuduzelis): the second card's percentage becomes 5.
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", CInt(saved.Rows(1)("id")))
+        FormDriver.WhileShown(Of bonsuduzelis)(
+            Sub() CType(FormDriver.Member(list, "DüzəlişToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                FormDriver.Enter(f.FaizSpinEdit, 5D)
+                f.SimpleButton1.PerformClick()
+            End Sub, DialogResult.OK)
+        Assert.Equal(5D, CDec(JobsDatabase.Scalar("SELECT faiz FROM Kartlar WHERE id = @p0", saved.Rows(1)("id"))))
 
         ' A sale paid with the first card earned 2 and spent 1 bonus.
         Dim card1 = CInt(saved.Rows(0)("id"))
