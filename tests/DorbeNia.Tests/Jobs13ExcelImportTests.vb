@@ -1,0 +1,90 @@
+Imports System.Data
+Imports System.Windows.Forms
+Imports DorbeNia
+Imports OfficeOpenXml
+
+''' <summary>
+''' Job 007-13's Excel import (Parametr → "Excel-dən import"): a workbook the test writes with
+''' EPPlus goes through the import wizard's pages into mehsul, on the stand-in.
+''' </summary>
+Public Class Jobs13ExcelImportTests
+    Implements IClassFixture(Of JobsDatabase), IDisposable
+
+    Public Sub New(db As JobsDatabase)
+    End Sub
+
+    ''' <summary>The main form the dialog reaches is let go, so the start tests' login makes its own.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
+    End Sub
+
+    ''' <summary>007-13: two products of the workbook land in mehsul with their name, barcode and sale price (ölçü vahidi from its default); a row repeating a barcode of the file and a row without a name are left out and reported.</summary>
+    <Fact>
+    Public Sub Excel_import_adds_two_products_and_reports_a_repeated_barcode_and_a_missing_name()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim book = Path.Combine(Path.GetTempPath(), "jobs-excel-" & tag & ".xlsx")
+        Using package As New ExcelPackage(New FileInfo(book))
+            Dim sheet = package.Workbook.Worksheets.Add("Mehsullar")
+            Dim cells = {({"Məhsul adı", "Barkod", "Satış qiyməti"}),
+                         ({"Excel A " & tag, "xa" & tag, "4.5"}),
+                         ({"Excel B " & tag, "xb" & tag, "7"}),
+                         ({"Excel A2 " & tag, "xa" & tag, "5"}),
+                         ({"", "xc" & tag, "3"})}
+            For r = 0 To cells.Length - 1
+                For c = 0 To 2
+                    sheet.Cells(r + 1, c + 1).Value = If(r > 0 AndAlso c = 2, CObj(CDbl(cells(r)(c))), cells(r)(c))
+                Next
+            Next
+            package.Save()
+        End Using
+
+        FormDriver.Said.Clear()
+        Dim review As String = Nothing
+        FormDriver.WhileShown(Of Excelimport)(
+            Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem49.PerformClick(),
+            Sub(f)
+                Dim wizard = Field(f, "importWizard")
+                f.mehsulcheckedit.Checked = True
+                wizard.GoNext()
+                ' The file is chosen in the OpenFileDialog, Mono's own modal form.
+                Dim chooser As New Timer() With {.Interval = 100}
+                AddHandler chooser.Tick,
+                    Sub()
+                        Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(d) d.GetType().Name = "DialogForm" AndAlso d.Visible)
+                        If dialog Is Nothing Then Return
+                        chooser.Stop()
+                        Dim files = Field(dialog, "owner")
+                        Field(files, "fileNameComboBox").Text = book
+                        Field(files, "openSaveButton").PerformClick()
+                    End Sub
+                chooser.Start()
+                f.excelimportbutton.PerformClick()
+                chooser.Dispose()
+                Jobs0914Data.Until(Function() Field(f, "filePage").AllowNext)
+                wizard.GoNext()
+                wizard.GoNext()
+                Jobs0914Data.Until(Function() Field(f, "preparedPlan") IsNot Nothing AndAlso Not CBool(Field(f, "operationRunning")))
+                review = Field(f, "reviewDetailsMemo").Text
+                wizard.GoNext()
+                f.yuklebutton.PerformClick()
+                Jobs0914Data.Until(Function() Field(f, "importPage").AllowFinish)
+            End Sub, DialogResult.OK)
+        File.Delete(book)
+
+        Assert.Contains("barkodu Excel daxilində təkrarlanır", review)
+        Assert.Contains("Sətir 4: məcburi ad sahəsi boşdur.", review)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Əlavə edilənlər: 2"))
+        Dim saved = JobsDatabase.Rows("SELECT mehsul, barkod, sqiymet, idolcu FROM mehsul WHERE barkod LIKE @p0 ORDER BY barkod", "x_" & tag)
+        Assert.Equal({"Excel A " & tag & ":xa" & tag & ":4.50:1", "Excel B " & tag & ":xb" & tag & ":7.00:1"},
+                     saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0}:{1}:{2:0.00}:{3}", r.ItemArray)).ToArray())
+    End Sub
+
+    Private Shared Function Field(owner As Object, name As String) As Object
+        Dim type = owner.GetType()
+        Do
+            Dim found = type.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+            If found IsNot Nothing Then Return found.GetValue(owner)
+            type = type.BaseType
+        Loop
+    End Function
+End Class
