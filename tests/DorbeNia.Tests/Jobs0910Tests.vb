@@ -436,19 +436,6 @@ Public Class Jobs0910Tests
         Return New Date(1900, 1, 1).AddDays((Guid.NewGuid().GetHashCode() And Integer.MaxValue) Mod 36500)
     End Function
 
-    ''' <summary>A field of the form or of the report form it is built on (the header's editors and buttons).</summary>
-    Private Shared Function Field(owner As Object, name As String) As Object
-        Dim type = owner.GetType()
-        While type IsNot Nothing
-            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly
-            Dim found = type.GetField(name, flags)
-            If found IsNot Nothing Then Return found.GetValue(owner)
-            Dim withEventsField = type.GetProperty(name, flags) ' a WithEvents control
-            If withEventsField IsNot Nothing Then Return withEventsField.GetValue(owner)
-            type = type.BaseType
-        End While
-        Throw New MissingFieldException(owner.GetType().Name, name)
-    End Function
 
     ''' <summary>A menu item the main form adds to a submenu in code, found by its name.</summary>
     Private Shared Function FindItem(menu As DevExpress.XtraBars.BarSubItem, name As String) As DevExpress.XtraBars.BarItemLink
@@ -523,15 +510,6 @@ Public Class Jobs0910Tests
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
 
-    ''' <summary>
-    ''' The program reaches its files with Windows paths ("Raportlar\Etiket-Coxlu", "Images\folder_48px.png") in calls that
-    ''' Mono takes as one literal name (Directory calls, images): the run folder holds that name beside the shipped file.
-    ''' </summary>
-    Private Shared Sub WindowsPath(windowsPath As String)
-        Using link = Process.Start(New ProcessStartInfo("ln", "-sfn """ & Path.GetFullPath(windowsPath.Replace("\"c, "/"c)) & """ """ & windowsPath & """") With {.UseShellExecute = False})
-            link.WaitForExit()
-        End Using
-    End Sub
 
     ''' <summary>Lets the form's awaited work finish (messages pumped) until the condition holds.</summary>
     Private Shared Sub Pump(condition As Func(Of Boolean))

@@ -212,10 +212,6 @@ Public Class Jobs0914Tests
         End Using
     End Sub
 
-    Private Shared Function Field(owner As Object, name As String) As Object
-        Return owner.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(owner)
-    End Function
-
     ' 007-13: Parametr → Verilənlər Bazası Nüsxələmə (Form1, which the locked menu opens): a backup is
     ' zipped into the backup folder; restoring it brings back the data of that moment.
     <Fact>

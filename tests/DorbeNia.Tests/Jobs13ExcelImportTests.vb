@@ -78,13 +78,4 @@ Public Class Jobs13ExcelImportTests
         Assert.Equal({"Excel A " & tag & ":xa" & tag & ":4.50:1", "Excel B " & tag & ":xb" & tag & ":7.00:1"},
                      saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0}:{1}:{2:0.00}:{3}", r.ItemArray)).ToArray())
     End Sub
-
-    Private Shared Function Field(owner As Object, name As String) As Object
-        Dim type = owner.GetType()
-        Do
-            Dim found = type.GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
-            If found IsNot Nothing Then Return found.GetValue(owner)
-            type = type.BaseType
-        Loop
-    End Function
 End Class

@@ -37,9 +37,7 @@ Public Class JobsDatabase
             ' The print forms list their templates with Windows paths (Directory.GetFiles("Raportlar\qaimeler\satislar")),
             ' which Mono takes as one literal name: the run folder gives each folder that name too.
             For Each folder In If(Directory.Exists("Raportlar"), Directory.GetDirectories("Raportlar", "*", SearchOption.AllDirectories), {})
-                Using link = Process.Start(New ProcessStartInfo("ln", "-sfn """ & Path.GetFullPath(folder) & """ """ & folder.Replace("/"c, "\"c) & """") With {.UseShellExecute = False})
-                    link.WaitForExit()
-                End Using
+                FormDriver.WindowsPath(folder.Replace("/"c, "\"c))
             Next
             FormDriver.Guard()
             Threading.SynchronizationContext.SetSynchronizationContext(previous)
@@ -190,6 +188,30 @@ Public Module FormDriver
     Public Function Member(owner As Object, name As String) As Object
         Return owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(owner)
     End Function
+
+    ''' <summary>A field (or WithEvents control) of the object or of a type it is built on.</summary>
+    Public Function Field(owner As Object, name As String) As Object
+        Dim type = owner.GetType()
+        While type IsNot Nothing
+            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.DeclaredOnly
+            Dim found = type.GetField(name, flags)
+            If found IsNot Nothing Then Return found.GetValue(owner)
+            Dim withEventsField = type.GetProperty(name, flags) ' a WithEvents control
+            If withEventsField IsNot Nothing Then Return withEventsField.GetValue(owner)
+            type = type.BaseType
+        End While
+        Throw New MissingFieldException(owner.GetType().Name, name)
+    End Function
+
+    ''' <summary>
+    ''' The program reaches its files with Windows paths ("Raportlar\Etiket-Coxlu", "Images\folder_48px.png") in calls that
+    ''' Mono takes as one literal name (Directory calls, images): the run folder holds that name beside the shipped file.
+    ''' </summary>
+    Public Sub WindowsPath(windowsPath As String)
+        Using link = Process.Start(New ProcessStartInfo("ln", "-sfn """ & Path.GetFullPath(windowsPath.Replace("\"c, "/"c)) & """ """ & windowsPath & """") With {.UseShellExecute = False})
+            link.WaitForExit()
+        End Using
+    End Sub
 
     Private Function Text(box As Form) As String
         Dim parts As New List(Of String) From {box.Text}
