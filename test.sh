@@ -16,7 +16,9 @@ MONO_TESTS=(
   tests/Sendmail.Tests/Sendmail.Tests.vbproj
   tests/ExcelToSQL.Tests/ExcelToSQL.Tests.csproj
   tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj
-  tests/DorbeNia.Tests/DorbeNia.Tests.vbproj
+  # the switch of database ends with the program's restart (Application.Exit): a process of its own
+  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-noclass DorbeNia.Tests.Jobs13SwitchDatabaseTests"
+  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-class DorbeNia.Tests.Jobs13SwitchDatabaseTests"
 )
 passed=0; failed=0; log=$(mktemp)
 if ! ./build.sh; then echo "0 passed, 1 failed"; exit 1; fi

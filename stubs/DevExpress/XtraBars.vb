@@ -310,6 +310,8 @@ Namespace DevExpress.XtraBars
         Friend Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim v = CreateViewCore(link, inMenu)
             v.Tag = link
+            v.DoubleClickEnabled = True
+            AddHandler v.DoubleClick, Sub() RaiseEvent ItemDoubleClick(Me, New ItemClickEventArgs(Me, link))
             _views.Add(v)
             AddHandler v.Disposed, Sub() _views.Remove(v)
             ApplyTo(v)
@@ -319,7 +321,6 @@ Namespace DevExpress.XtraBars
         Protected Overridable Function CreateViewCore(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim v As ToolStripItem = If(inMenu, New ToolStripMenuItem(), CType(New ToolStripButton(), ToolStripItem))
             AddHandler v.Click, Sub() RaiseItemClick(link)
-            AddHandler v.DoubleClick, Sub() RaiseEvent ItemDoubleClick(Me, New ItemClickEventArgs(Me, link))
             Return v
         End Function
 

@@ -5,7 +5,7 @@ Imports OfficeOpenXml
 
 ''' <summary>
 ''' Job 007-13's Excel import (Parametr → "Excel-dən import"): a workbook the test writes with
-''' EPPlus goes through the import wizard's pages into mehsul, on the stand-in.
+''' EPPlus goes through the import wizard's pages into mehsul or cariler, on the stand-in.
 ''' </summary>
 Public Class Jobs13ExcelImportTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
@@ -18,21 +18,14 @@ Public Class Jobs13ExcelImportTests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-13: two products of the workbook land in mehsul with their name, barcode and sale price (ölçü vahidi from its default); a row repeating a barcode of the file and a row without a name are left out and reported.</summary>
-    <Fact>
-    Public Sub Excel_import_adds_two_products_and_reports_a_repeated_barcode_and_a_missing_name()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim book = Path.Combine(Path.GetTempPath(), "jobs-excel-" & tag & ".xlsx")
+    ''' <summary>The rows go into a workbook of one sheet, the target is chosen, the file is picked in the OpenFileDialog, the review is read and the import run; the review text is returned.</summary>
+    Private Shared Function Import(cells As Object()(), target As Func(Of Excelimport, RadioButton)) As String
+        Dim book = Path.Combine(Path.GetTempPath(), "jobs-excel-" & Guid.NewGuid().ToString("N") & ".xlsx")
         Using package As New ExcelPackage(New FileInfo(book))
-            Dim sheet = package.Workbook.Worksheets.Add("Mehsullar")
-            Dim cells = {({"Məhsul adı", "Barkod", "Satış qiyməti"}),
-                         ({"Excel A " & tag, "xa" & tag, "4.5"}),
-                         ({"Excel B " & tag, "xb" & tag, "7"}),
-                         ({"Excel A2 " & tag, "xa" & tag, "5"}),
-                         ({"", "xc" & tag, "3"})}
+            Dim sheet = package.Workbook.Worksheets.Add("Vereq")
             For r = 0 To cells.Length - 1
-                For c = 0 To 2
-                    sheet.Cells(r + 1, c + 1).Value = If(r > 0 AndAlso c = 2, CObj(CDbl(cells(r)(c))), cells(r)(c))
+                For c = 0 To cells(r).Length - 1
+                    sheet.Cells(r + 1, c + 1).Value = cells(r)(c)
                 Next
             Next
             package.Save()
@@ -44,7 +37,7 @@ Public Class Jobs13ExcelImportTests
             Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem49.PerformClick(),
             Sub(f)
                 Dim wizard = Field(f, "importWizard")
-                f.mehsulcheckedit.Checked = True
+                target(f).Checked = True
                 wizard.GoNext()
                 ' The file is chosen in the OpenFileDialog, Mono's own modal form.
                 Dim chooser As New Timer() With {.Interval = 100}
@@ -70,6 +63,18 @@ Public Class Jobs13ExcelImportTests
                 Jobs0914Data.Until(Function() Field(f, "importPage").AllowFinish)
             End Sub, DialogResult.OK)
         File.Delete(book)
+        Return review
+    End Function
+
+    ''' <summary>007-13: two products of the workbook land in mehsul with their name, barcode and sale price (ölçü vahidi from its default); a row repeating a barcode of the file and a row without a name are left out and reported.</summary>
+    <Fact>
+    Public Sub Excel_import_adds_two_products_and_reports_a_repeated_barcode_and_a_missing_name()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim review = Import({({"Məhsul adı", "Barkod", "Satış qiyməti"}),
+                             ({"Excel A " & tag, "xa" & tag, CObj(4.5)}),
+                             ({"Excel B " & tag, "xb" & tag, CObj(7.0)}),
+                             ({"Excel A2 " & tag, "xa" & tag, CObj(5.0)}),
+                             ({"", "xc" & tag, CObj(3.0)})}, Function(f) f.mehsulcheckedit)
 
         Assert.Contains("barkodu Excel daxilində təkrarlanır", review)
         Assert.Contains("Sətir 4: məcburi ad sahəsi boşdur.", review)
@@ -77,5 +82,21 @@ Public Class Jobs13ExcelImportTests
         Dim saved = JobsDatabase.Rows("SELECT mehsul, barkod, sqiymet, idolcu FROM mehsul WHERE barkod LIKE @p0 ORDER BY barkod", "x_" & tag)
         Assert.Equal({"Excel A " & tag & ":xa" & tag & ":4.50:1", "Excel B " & tag & ":xb" & tag & ":7.00:1"},
                      saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0}:{1}:{2:0.00}:{3}", r.ItemArray)).ToArray())
+    End Sub
+
+    ''' <summary>007-13, the wizard's second target: two customers land in cariler with their phone and earlier debt; a row without a name is left out and reported.</summary>
+    <Fact>
+    Public Sub Excel_import_adds_two_customers_and_reports_a_missing_name()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim review = Import({({"Cari adı", "Telefon 1", "Əvvəlki borc"}),
+                             ({"Excel cari A " & tag, "050" & tag, CObj(12.5)}),
+                             ({"", "051" & tag, CObj(3.0)}),
+                             ({"Excel cari B " & tag, "055" & tag, CObj(-4.0)})}, Function(f) f.caricheckedit)
+
+        Assert.Contains("Sətir 2: məcburi ad sahəsi boşdur.", review)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Əlavə edilənlər: 2"))
+        Dim saved = JobsDatabase.Rows("SELECT cariad, tel1, evvelkiborc FROM cariler WHERE cariad LIKE @p0 ORDER BY cariad", "Excel cari _ " & tag)
+        Assert.Equal({"Excel cari A " & tag & ":050" & tag & ":12.50", "Excel cari B " & tag & ":055" & tag & ":-4.00"},
+                     saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0}:{1}:{2:0.00}", r.ItemArray)).ToArray())
     End Sub
 End Class
