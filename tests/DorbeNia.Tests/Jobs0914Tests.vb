@@ -114,6 +114,32 @@ Public Class Jobs0914Tests
         Assert.ThrowsAny(Of Exception)(Sub() PermissionTemplateService.CopyUserPermissions(seller, seller))
     End Sub
 
+    ' 007-12: İstifadəçilər → Yeni (yeniistifadeci): a taken name is refused, a new user is saved and its
+    ' Səlahiyyətlər (selahiyetlerform) keep a ticked right.
+    <Fact>
+    Public Sub User_is_added_refused_under_a_taken_name_and_given_a_right()
+        Dim name = Jobs0914Data.Unique("Yeni").Replace(" ", "")
+        Dim users As New istifadecicontrol()
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of yeniistifadeci)(Sub() users.SimpleButton2.PerformClick(),
+            Sub(f)
+                f.IstifadeciTextEdit.Text = "Admin"
+                f.Button1.PerformClick()
+                Assert.False(f.Button2.Enabled)
+                f.IstifadeciTextEdit.Text = name
+                f.ParolTextEdit.Text = "2468"
+                f.Button1.PerformClick()
+                FormDriver.WhileShown(Of selahiyetlerform)(Sub() f.Button2.PerformClick(),
+                    Sub(p)
+                        FormDriver.Enter(p.PsatisCheckEdit, True)
+                        p.SimpleButton1.PerformClick()
+                    End Sub, DialogResult.OK)
+            End Sub, DialogResult.OK)
+
+        Assert.Contains(FormDriver.Said, Function(s) s.StartsWith("Məlumatı yoxlayın"))
+        Assert.True(CBool(Jobs0914Data.Scalar("SELECT s.psatis FROM selahiyetler s JOIN istifadeciler i ON i.id = s.idistifadeci WHERE i.istifadeci = @p0", name)))
+    End Sub
+
     Private Shared Function GrantedCodes(userId As Integer) As List(Of String)
         Return MobilePermissionManagementService.LoadUserPermissions(userId).Rows.Cast(Of DataRow)().
             Where(Function(r) CBool(r("icazelidir"))).Select(Function(r) CStr(r("code"))).OrderBy(Function(c) c).ToList()
