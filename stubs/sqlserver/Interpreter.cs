@@ -244,7 +244,10 @@ namespace SqlServerStandIn
         {
             var f = new Frame(s) { InProc = true };
             var outs = BindDeclared(f, decl, ps);
-            bool ok = await RunTop(s, f, sql, ct);
+            var (saveNoCount, saveXactAbort) = (s.NoCount, s.XactAbort); // a SET in the statement ends with it, as in a procedure
+            bool ok;
+            try { ok = await RunTop(s, f, sql, ct); }
+            finally { (s.NoCount, s.XactAbort) = (saveNoCount, saveXactAbort); }
             if (rpc)
             {
                 s.Out.Byte(0x79); s.Out.Int(0);

@@ -35,13 +35,16 @@ namespace SqlServerStandIn
             var reader = new TdsPacketReader(_ns);
             try
             {
-                Task<(byte type, byte[] data)?> pending = null;
+                Task<(byte type, byte status, byte[] data)?> pending = null;
                 while (true)
                 {
                     pending ??= reader.ReadMessageAsync(CancellationToken.None);
                     var msg = await pending; pending = null;
                     if (msg == null) break;
-                    var (type, data) = msg.Value;
+                    var (type, status, data) = msg.Value;
+                    // a pooled connection taken again (RESETCONNECTION / RESETCONNECTIONSKIPTRAN): the SET options and
+                    // the last statement's state go back to a new connection's, as sp_reset_connection does
+                    if ((status & 0x18) != 0) { NoCount = false; XactAbort = false; ContextInfo = null; LastIdentity = null; RowCount = 0; LastError = 0; }
                     switch (type)
                     {
                         case 0x12: await PreLogin(); break;

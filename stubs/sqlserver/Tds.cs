@@ -19,23 +19,25 @@ namespace SqlServerStandIn
         readonly NetworkStream _s;
         public TdsPacketReader(NetworkStream s) { _s = s; }
 
-        /// <summary>Reads one whole message (all packets up to EOM); null when the client has gone.</summary>
-        public async Task<(byte type, byte[] data)?> ReadMessageAsync(CancellationToken ct)
+        /// <summary>Reads one whole message (all packets up to EOM) and its first packet's status; null when the client has gone.</summary>
+        public async Task<(byte type, byte status, byte[] data)?> ReadMessageAsync(CancellationToken ct)
         {
             var ms = new MemoryStream();
             byte type = 0;
+            int status = -1;
             var header = new byte[8];
             while (true)
             {
                 if (!await ReadExactAsync(header, 8, ct)) return null;
                 type = header[0];
+                if (status < 0) status = header[1];
                 int len = BinaryPrimitives.ReadUInt16BigEndian(header.AsSpan(2));
                 var body = new byte[len - 8];
                 if (!await ReadExactAsync(body, body.Length, ct)) return null;
                 ms.Write(body);
                 if ((header[1] & 0x01) != 0) break;
             }
-            return (type, ms.ToArray());
+            return (type, (byte)status, ms.ToArray());
         }
 
         async Task<bool> ReadExactAsync(byte[] buf, int n, CancellationToken ct)
