@@ -229,20 +229,16 @@ Public Class Jobs0204Tests
     ''' filled from the invoice) and the document is saved as PDF; its text is returned.
     ''' </summary>
     Private Shared Function Printed(Of T As Form)(open As Action) As String
-        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        Dim document As String = Nothing
         FormDriver.WhileShown(Of T)(open,
             Sub(p)
                 Dim templates = CType(FormDriver.Member(p, "ListBoxControl1"), ListBox)
                 Assert.True(templates.Items.Count > 0, "no templates listed")
                 templates.SelectedIndex = 0
                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(templates, {EventArgs.Empty})
-                CType(FormDriver.Member(p, "Report1"), FastReport.Report).Export(New FastReport.Export.Pdf.PDFExport(), pdf)
+                document = FormDriver.Exported(CType(FormDriver.Member(p, "Report1"), FastReport.Report))
             End Sub, DialogResult.OK)
-        Try
-            Return File.ReadAllText(pdf, Text.Encoding.UTF8)
-        Finally
-            File.Delete(pdf)
-        End Try
+        Return document
     End Function
 
     ''' <summary>007-03: Alışlar → "Yeni Alış": without a supplier the invoice is refused; with one, two scanned lines with sale prices set ("Satış qiymətini təyin et") are saved as a type 1 invoice, which prints.</summary>

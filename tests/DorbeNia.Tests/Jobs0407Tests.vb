@@ -229,7 +229,7 @@ Public Class Jobs0407Tests
             Sub(f)
                 f.SimpleButton1.PerformClick()
                 Assert.True(ClosingPreview(Sub() f.SimpleButton3.PerformClick()), "no preview: " & String.Join(" | ", FormDriver.Said))
-                document = Exported(f.Report1)
+                document = FormDriver.Exported(f.Report1)
             End Sub, DialogResult.OK)
         Assert.Contains("jobs-pay-" & tag & "-b", document)
         Assert.Contains("Cəmi məxaric: 50.00", document)
@@ -360,16 +360,5 @@ Public Class Jobs0407Tests
             closer.Dispose()
         End Try
         Return seen
-    End Function
-
-    ''' <summary>The prepared report as the PDF export writes it.</summary>
-    Private Shared Function Exported(report As FastReport.Report) As String
-        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
-        Try
-            report.Export(New FastReport.Export.Pdf.PDFExport(), pdf)
-            Return File.ReadAllText(pdf, Text.Encoding.UTF8)
-        Finally
-            File.Delete(pdf)
-        End Try
     End Function
 End Class

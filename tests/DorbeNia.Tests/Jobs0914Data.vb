@@ -1,5 +1,4 @@
 Imports System.Data
-Imports System.Data.SqlClient
 Imports DorbeNia
 
 ' The program's forms and its one connection file (C:\Miterodb\miterodata.txt) are shared by every
@@ -56,26 +55,16 @@ Public Class Jobs0914Data
         Return prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
-    Public Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using con As New SqlConnection(StartDatabase.ConnectionString()), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Public Shared Function AddUser(name As String) As Integer
-        Return CInt(Scalar("INSERT INTO istifadeciler (istifadeci, parol, adsoyad, aktiv, idambar, idkassa) VALUES (@p0, '1111', @p0, 1, 1, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+        Return CInt(JobsDatabase.Scalar("INSERT INTO istifadeciler (istifadeci, parol, adsoyad, aktiv, idambar, idkassa) VALUES (@p0, '1111', @p0, 1, 1, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
     End Function
 
     Public Shared Function AddGroup(name As String) As Integer
-        Return CInt(Scalar("INSERT INTO mehsulqrub (qrubad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+        Return CInt(JobsDatabase.Scalar("INSERT INTO mehsulqrub (qrubad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
     End Function
 
     Public Shared Function AddProduct(name As String, groupId As Integer, purchase As Decimal, sale As Decimal) As Integer
-        Return CInt(Scalar("INSERT INTO mehsul (mehsul, barkod, idqrub, aqiymet, sqiymet, sqiymet2, aktiv, edv, edvderece) VALUES (@p0, @p1, @p2, @p3, @p4, 0, 1, 0, 0); SELECT CAST(SCOPE_IDENTITY() AS int)",
+        Return CInt(JobsDatabase.Scalar("INSERT INTO mehsul (mehsul, barkod, idqrub, aqiymet, sqiymet, sqiymet2, aktiv, edv, edvderece) VALUES (@p0, @p1, @p2, @p3, @p4, 0, 1, 0, 0); SELECT CAST(SCOPE_IDENTITY() AS int)",
                            name, Guid.NewGuid().ToString("N").Substring(0, 12), groupId, purchase, sale))
     End Function
 End Class

@@ -18,7 +18,7 @@ Public Class Jobs0914Tests
         Dim group = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Qalıq qrupu"))
         Jobs0914Data.AddProduct(Jobs0914Data.Unique("Un"), group, 5D, 8D)
         Jobs0914Data.AddProduct(Jobs0914Data.Unique("Şəkər"), group, 10D, 12D)
-        Jobs0914Data.Scalar("UPDATE mehsul SET giren = 3 WHERE idqrub = @p0", group)
+        JobsDatabase.Scalar("UPDATE mehsul SET giren = 3 WHERE idqrub = @p0", group)
 
         Dim summary = MagazaHesabatDataService.QrupQaliqXulasesi(QaliqFilteri.Musbet).Rows.Cast(Of DataRow)().Single(Function(r) CInt(r("QrupId")) = group)
         Assert.Equal(2L, CLng(summary("MehsulSayi")))
@@ -37,7 +37,7 @@ Public Class Jobs0914Tests
         Dim group = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Çəki"))
         For Each productName In names
             Dim id = Jobs0914Data.AddProduct(productName, group, 4D, 9.5D)
-            Jobs0914Data.Scalar("UPDATE mehsul SET idolcu = 1, plu = 90000 + (@p0 % 9000) WHERE id = @p0", id)
+            JobsDatabase.Scalar("UPDATE mehsul SET idolcu = 1, plu = 90000 + (@p0 % 9000) WHERE id = @p0", id)
         Next
         Directory.CreateDirectory("Terezi")
         File.Delete("Terezi\mallaraclass.plu")
@@ -137,7 +137,7 @@ Public Class Jobs0914Tests
             End Sub, DialogResult.OK)
 
         Assert.Contains(FormDriver.Said, Function(s) s.StartsWith("Məlumatı yoxlayın"))
-        Assert.True(CBool(Jobs0914Data.Scalar("SELECT s.psatis FROM selahiyetler s JOIN istifadeciler i ON i.id = s.idistifadeci WHERE i.istifadeci = @p0", name)))
+        Assert.True(CBool(JobsDatabase.Scalar("SELECT s.psatis FROM selahiyetler s JOIN istifadeciler i ON i.id = s.idistifadeci WHERE i.istifadeci = @p0", name)))
     End Sub
 
     Private Shared Function GrantedCodes(userId As Integer) As List(Of String)
@@ -156,7 +156,7 @@ Public Class Jobs0914Tests
                 f.TextEdit1.Text = password
                 f.SimpleButton1.PerformClick()
             End Sub)
-        Assert.Equal(1, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM Silinmeparol WHERE silparol = @p0", password)))
+        Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM Silinmeparol WHERE silparol = @p0", password)))
 
         Dim opened = False
         FormDriver.Said.Clear()
@@ -182,8 +182,8 @@ Public Class Jobs0914Tests
         Dim prices As New ProductBulkPriceService()
         Dim result = prices.Apply(New ProductBulkPriceRequest With {.Operation = ProductBulkPriceOperation.IncreaseSaleByPercent, .Value = 10D, .GroupId = group})
         Assert.Equal(2, result.AffectedRows)
-        Assert.Equal(11D, CDec(Jobs0914Data.Scalar("SELECT sqiymet FROM mehsul WHERE id = @p0", first)))
-        Assert.Equal(22D, CDec(Jobs0914Data.Scalar("SELECT sqiymet FROM mehsul WHERE id = @p0", second)))
+        Assert.Equal(11D, CDec(JobsDatabase.Scalar("SELECT sqiymet FROM mehsul WHERE id = @p0", first)))
+        Assert.Equal(22D, CDec(JobsDatabase.Scalar("SELECT sqiymet FROM mehsul WHERE id = @p0", second)))
         Assert.Throws(Of InvalidOperationException)(Sub() prices.Apply(New ProductBulkPriceRequest With {.Operation = ProductBulkPriceOperation.IncreaseSaleByPercent, .Value = 10D, .GroupId = -1}))
 
         Dim tasks As New SqlTaskScriptService()
@@ -191,7 +191,7 @@ Public Class Jobs0914Tests
         Assert.Contains(tasks.GetScripts(), Function(s) s.Name = script.Name)
         Dim run = tasks.Execute(tasks.ReadScript(script))
         Assert.Equal(2, run.AffectedRows)
-        Assert.Equal(0, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM mehsul WHERE idqrub = @p0 AND aktiv = 1", group)))
+        Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsul WHERE idqrub = @p0 AND aktiv = 1", group)))
     End Sub
 
     ' 007-13: Parametr → Parametrlər (ayarlar): the shop's name and the next sale number are saved;
@@ -210,9 +210,9 @@ Public Class Jobs0914Tests
                 FormDriver.Enter(f.SatisnoSpinEdit, nextSale)
                 f.Button1.PerformClick()
             End Sub, DialogResult.OK)
-        Assert.True(shop = CStr(Jobs0914Data.Scalar("SELECT sirketad FROM sirket")), String.Join(" | ", FormDriver.Said))
-        Assert.Equal("1234567890", CStr(Jobs0914Data.Scalar("SELECT voen FROM sirket")))
-        Assert.Equal(nextSale, CInt(Jobs0914Data.Scalar("SELECT satisno FROM Ayar")))
+        Assert.True(shop = CStr(JobsDatabase.Scalar("SELECT sirketad FROM sirket")), String.Join(" | ", FormDriver.Said))
+        Assert.Equal("1234567890", CStr(JobsDatabase.Scalar("SELECT voen FROM sirket")))
+        Assert.Equal(nextSale, CInt(JobsDatabase.Scalar("SELECT satisno FROM Ayar")))
         Assert.Equal(shop, Jobs0914Data.MainForm().Text)
     End Sub
 
@@ -220,7 +220,7 @@ Public Class Jobs0914Tests
     ' switch and grid are saved to Ayar and read back when the form opens again.
     <Fact>
     Public Sub Quick_menu_settings_are_saved_and_read_back()
-        Dim rows = If(CInt(Jobs0914Data.Scalar("SELECT celdmenusetir FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")) = 5, 7, 5)
+        Dim rows = If(CInt(JobsDatabase.Scalar("SELECT celdmenusetir FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")) = 5, 7, 5)
         Using form As New QuickMenuSettingsForm()
             FormDriver.Answering(Sub() form.Show(), DialogResult.OK)
             Dim editor = Field(form, "_editor")
@@ -229,9 +229,9 @@ Public Class Jobs0914Tests
             Field(editor, "_columnsNumeric").Value = 3D
             editor.SaveChanges()
         End Using
-        Assert.Equal(rows, CInt(Jobs0914Data.Scalar("SELECT celdmenusetir FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
-        Assert.Equal(3, CInt(Jobs0914Data.Scalar("SELECT celdmenusutun FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
-        Assert.True(CBool(Jobs0914Data.Scalar("SELECT celdmenupanelaktiv FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
+        Assert.Equal(rows, CInt(JobsDatabase.Scalar("SELECT celdmenusetir FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
+        Assert.Equal(3, CInt(JobsDatabase.Scalar("SELECT celdmenusutun FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
+        Assert.True(CBool(JobsDatabase.Scalar("SELECT celdmenupanelaktiv FROM Ayar WHERE id = (SELECT MIN(id) FROM Ayar)")))
         Using again As New QuickMenuSettingsForm()
             FormDriver.Answering(Sub() again.Show(), DialogResult.OK)
             Assert.Equal(CDec(rows), Field(Field(again, "_editor"), "_rowsNumeric").Value)
@@ -263,8 +263,8 @@ Public Class Jobs0914Tests
                 Jobs0914Data.Until(Function() f.processLabel.Text.Contains("tamamlandı") OrElse f.processLabel.Text.Contains("dayandırıldı"))
                 Assert.True(f.processLabel.Text.Contains("tamamlandı"), String.Join(" | ", FormDriver.Said))
                 SqlClient.SqlConnection.ClearAllPools()
-                Assert.Equal(1, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", before)))
-                Assert.Equal(0, CInt(Jobs0914Data.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", after)))
+                Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", before)))
+                Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", after)))
             End Sub, DialogResult.Yes)
         f.Close()
     End Sub

@@ -213,6 +213,17 @@ Public Module FormDriver
         End Using
     End Sub
 
+    ''' <summary>The prepared report as the PDF export writes it.</summary>
+    Public Function Exported(report As FastReport.Report) As String
+        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        Try
+            report.Export(New FastReport.Export.Pdf.PDFExport(), pdf)
+            Return File.ReadAllText(pdf, System.Text.Encoding.UTF8)
+        Finally
+            File.Delete(pdf)
+        End Try
+    End Function
+
     Private Function Text(box As Form) As String
         Dim parts As New List(Of String) From {box.Text}
         For Each f In box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
