@@ -30,11 +30,12 @@ for p in "${DOTNET_TESTS[@]}"; do
   f=$(sed -E 's/.*Failed: +([0-9]+).*/\1/' <<<"$line"); s=$(sed -E 's/.*Passed: +([0-9]+).*/\1/' <<<"$line")
   passed=$((passed+s)); failed=$((failed+f))
 done
-runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' 2>/dev/null | head -1)
 for entry in "${MONO_TESTS[@]}"; do
   p=${entry%%|*}; opts=""; [[ "$entry" == *"|"* ]] && opts=${entry#*|}
   echo "== mono xunit $p"
   dotnet build "$p" -c Release -nologo -v quiet -clp:ErrorsOnly || { failed=$((failed+1)); continue; }
+  # the runner comes into the NuGet cache with the first of these projects' restore
+  runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' 2>/dev/null | head -1)
   dir=$(dirname "$p"); name=$(basename "${p%.*}")
   dll=$(find "$dir/bin/Release" -name "$name.dll" | head -1)
   (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow $opts) 2>&1 | tee "$log"
