@@ -298,13 +298,14 @@ namespace ExcelToSQL
                 objCmdSelect.Connection = objConn;
                 //*** SheetName get ***
                 string SheetName = "";
-                // The schema lists worksheets and named ranges; worksheet names end in $, and the
-                // first such name in schema order is kept.
+                // The schema lists worksheets and named ranges; worksheet names end in $ ($' where
+                // the name is quoted, as for a name with blanks), and the first such name in
+                // schema order is kept.
                 DataTable dbSchema = objConn.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, null);
                 foreach (DataRow dr in dbSchema.Rows)
                 {
                     String name = dr["TABLE_NAME"].ToString();
-                    if (SheetName == "" & name.EndsWith("$")) SheetName = name;
+                    if (SheetName == "" & (name.EndsWith("$") || name.EndsWith("$'"))) SheetName = name;
                 }
                 //*** SheetName get ***
                 objCmdSelect.CommandText = "Select * from [" + SheetName + "]";

@@ -5,6 +5,7 @@ using System.Data.SqlClient;
 using System.IO;
 using System.Linq;
 using System.Windows.Forms;
+using OfficeOpenXml;
 using Xunit;
 using static ExcelToSQL.Tests.FormDriver;
 
@@ -26,6 +27,7 @@ namespace ExcelToSQL.Tests
         {
             form.Dispose();
             RemoveConfig();
+            File.Delete("mehsullar.xlsx");
         }
 
         // 004-1: the first line of the connection file is the connection; the table's fields are listed.
@@ -58,19 +60,36 @@ namespace ExcelToSQL.Tests
             }
         }
 
-        // 004-2 and 004-3: a sheet of three rows mapped to mehsul, barkod and sqiymet2; the third row
-        // has no sqiymet2 (NOT NULL), so the server refuses it and the others go in.
+        // 004-2: "Excel Fayldan Yüklə", the workbook chosen in the file dialog; its sheet's header row gives
+        // the columns each field of mehsul can be mapped to.
+        [Fact]
+        public void Load_reads_the_chosen_workbook_and_offers_its_columns_for_each_field()
+        {
+            var said = Load(("Test A", "T004-1", 1.5), ("Test B", "T004-2", 2));
+
+            Assert.Empty(said);
+            var panel = Get<Panel>(form, "panel1");
+            var fields = panel.Controls.OfType<TextBox>().Select(box => box.Text).ToList();
+            Assert.Equal(new[] { "mehsul", "barkod", "aqiymet", "sqiymet", "sqiymet2", "idolcu" }, fields.Take(6));
+            Assert.All(panel.Controls.OfType<ComboBox>(), combo => Assert.Equal(new object[] { "Ad", "Barkod", "Qiymet" }, combo.Items.Cast<object>()));
+            Assert.Equal(fields.Count, panel.Controls.OfType<ComboBox>().Count());
+            var sheet = Get<DataTable>(form, "dt");
+            Assert.Equal("mehsullar.xlsx", sheet.TableName);
+            Assert.Equal(new object[] { "Test B", "T004-2", 2.0 }, sheet.Rows[1].ItemArray);
+        }
+
+        // 004-3: three rows mapped to mehsul, barkod and sqiymet2; the third row has no sqiymet2 (NOT NULL),
+        // so the server refuses it and the others go in.
         [Fact]
         public void Transfer_inserts_each_row_counts_failures_and_writes_the_log()
         {
             Scalar("DELETE FROM mehsul WHERE barkod LIKE @p", new SqlParameter("@p", "T004-%"));
-            var sheet = Sheet(("Test A", "T004-1", "1.5"), ("Test B", "T004-2", "2"), ("Test C", "T004-3", null));
-            LoadSheet(sheet);
+            Assert.Empty(Load(("Test A", "T004-1", 1.5), ("Test B", "T004-2", 2), ("Test C", "T004-3", null)));
             Map("mehsul", "Ad");
             Map("barkod", "Barkod");
             Map("sqiymet2", "Qiymet");
 
-            var said = Answering(() => Call(form, "aktar"));
+            var said = Answering(() => Get<Button>(form, "btAktar").PerformClick());
 
             var summary = "Yükləmə zamanı 1 sətir yüklənmədi !\n4. sətirdə: ";
             Assert.StartsWith(summary, Assert.Single(said));
@@ -90,41 +109,32 @@ namespace ExcelToSQL.Tests
         [Fact]
         public void Transfer_is_refused_without_the_barkod_mapping()
         {
-            LoadSheet(Sheet(("Test D", "T004-4", "3")));
+            Assert.Empty(Load(("Test D", "T004-4", 3)));
             Map("mehsul", "Ad");
 
-            var said = Answering(() => Call(form, "aktar"));
+            var said = Answering(() => Get<Button>(form, "btAktar").PerformClick());
 
             Assert.Equal(new[] { "Yükləmək üçün BARKOD sütünü seçməlisiniz !" }, said);
             Assert.Null(Scalar("SELECT mehsul FROM mehsul WHERE barkod = @p", new SqlParameter("@p", "T004-4")));
             Assert.Null(ReadLog());
         }
 
-        private static DataTable Sheet(params (string ad, string barkod, string qiymet)[] rows)
-        {
-            var sheet = new DataTable();
-            foreach (var column in new[] { "Ad", "Barkod", "Qiymet" }) sheet.Columns.Add(column);
-            foreach (var row in rows) sheet.Rows.Add(row.ad, row.barkod, (object)row.qiymet ?? DBNull.Value);
-            return sheet;
-        }
-
         /// <summary>
-        /// "Excel Fayldan Yüklə" as far as Mono goes: Mono has no OleDb, so the file dialog is
-        /// cancelled and, while the form says no file was read, the test puts in place what
-        /// ReadExcelFile and yukle_excel leave after a read: the sheet as dt, named after the file,
-        /// and its column captions in excelAlan. The form then lists the fields and builds the mapping.
+        /// Writes mehsullar.xlsx (one sheet, "Məhsul siyahısı": a header row, then the rows) and opens it
+        /// through "Excel Fayldan Yüklə" and the file dialog; returns what the message boxes said.
         /// </summary>
-        private void LoadSheet(DataTable sheet)
+        private List<string> Load(params (string ad, string barkod, double? qiymet)[] rows)
         {
-            Set(form, "dt", sheet);
-            var said = Answering(() => Call(form, "yukle"), message =>
+            var book = Path.GetFullPath("mehsullar.xlsx");
+            File.Delete(book);
+            using (var package = new ExcelPackage(new FileInfo(book)))
             {
-                if (message != "Excel fayılı seçilmiyib..") return;
-                sheet.TableName = "mehsullar.xlsx";
-                var captions = Get<List<string>>(form, "excelAlan");
-                foreach (DataColumn column in sheet.Columns) captions.Add(column.Caption);
-            });
-            Assert.Equal(new[] { "Excel fayılı seçilmiyib.." }, said);
+                var sheet = package.Workbook.Worksheets.Add("Məhsul siyahısı");
+                sheet.Cells["A1"].LoadFromArrays(new[] { new object[] { "Ad", "Barkod", "Qiymet" } }
+                    .Concat(rows.Select(row => new object[] { row.ad, row.barkod, row.qiymet })));
+                package.Save();
+            }
+            return Answering(() => Get<Button>(form, "btYukle").PerformClick(), book);
         }
 
         private void Map(string field, string sheetColumn)

@@ -1,6 +1,6 @@
 /*
- * Runs the form's own code under Mono and Xvfb: reads and sets its private state, and answers the
- * modal boxes it opens (file dialog cancelled, message boxes OK), keeping what each box said.
+ * Runs the form's own code under Mono and Xvfb: reads its private state, and answers the modal boxes
+ * it opens (a file dialog opens the given file or is cancelled, message boxes OK), keeping what each box said.
  */
 using System;
 using System.Collections.Generic;
@@ -64,15 +64,21 @@ namespace ExcelToSQL.Tests
             catch (IOException) { return null; }
         }
 
-        public static T Get<T>(object form, string field) =>
-            (T)form.GetType().GetField(field, BindingFlags.Instance | BindingFlags.NonPublic).GetValue(form);
+        public static T Get<T>(object form, string field) => (T)Field(form, field);
 
-        public static void Set(object form, string field, object value) =>
-            form.GetType().GetField(field, BindingFlags.Instance | BindingFlags.NonPublic).SetValue(form, value);
+        /// <summary>A private field of owner's class or of a class it derives from.</summary>
+        private static object Field(object owner, string field)
+        {
+            for (var type = owner.GetType(); ; type = type.BaseType)
+            {
+                var found = type.GetField(field, BindingFlags.Instance | BindingFlags.NonPublic);
+                if (found != null) return found.GetValue(owner);
+            }
+        }
 
         /// <summary>Runs action; each modal box it opens is answered and its text returned in order.
-        /// onMessage runs while a message box is still open.</summary>
-        public static List<string> Answering(Action action, Action<string> onMessage = null)
+        /// A file dialog (Mono's own form) opens file, typed into its name box, or is cancelled.</summary>
+        public static List<string> Answering(Action action, string file = null)
         {
             var said = new List<string>();
             var timer = new Timer { Interval = 50 };
@@ -81,14 +87,19 @@ namespace ExcelToSQL.Tests
                 foreach (var box in Application.OpenForms.Cast<Form>().Where(f => f.Modal).ToList())
                 {
                     var text = box.GetType().GetField("msgbox_text", BindingFlags.Instance | BindingFlags.NonPublic);
-                    if (text == null)
+                    if (text != null)
                     {
-                        box.DialogResult = DialogResult.Cancel;
-                        continue;
+                        said.Add((string)text.GetValue(box));
+                        box.DialogResult = DialogResult.OK;
                     }
-                    said.Add((string)text.GetValue(box));
-                    onMessage?.Invoke(said.Last());
-                    box.DialogResult = DialogResult.OK;
+                    else if (file != null && box.GetType().Name == "DialogForm")
+                    {
+                        var dialog = Field(box, "owner");
+                        ((Control)Field(dialog, "fileNameComboBox")).Text = file;
+                        file = null;
+                        ((Button)Field(dialog, "openSaveButton")).PerformClick();
+                    }
+                    else box.DialogResult = DialogResult.Cancel;
                 }
             };
             timer.Start();
@@ -96,9 +107,6 @@ namespace ExcelToSQL.Tests
             finally { timer.Dispose(); }
             return said;
         }
-
-        public static void Call(object form, string method) =>
-            form.GetType().GetMethod(method, BindingFlags.Instance | BindingFlags.NonPublic).Invoke(form, null);
 
         public static object Scalar(string sql, params SqlParameter[] parameters)
         {
