@@ -297,18 +297,10 @@ Public Class Jobs0914Tests
         Assert.Throws(Of DirectoryNotFoundException)(Sub() HostingApiSettingsSyncService.SyncFromMiteroStore(Path.Combine(root, "yoxdur")))
     End Sub
 
-    ' 007-14: Kömək → Mobil diaqnostika: with no hosting installed the report says so, the database
-    ' answers, and the report is written; the connection QR carries the public URL and the catalog.
+    ' 007-14: the connection QR (the panel's ready page, which this machine does not reach: Jobs14HostingTests)
+    ' carries the public URL and the catalog.
     <Fact>
-    Public Sub Diagnostics_report_the_missing_service_and_the_QR_payload_names_the_catalog()
-        Dim report = Task.Run(Function() New HostingDiagnosticService().RunAsync()).Result
-        Dim item = Function(name As String) report.Items.First(Function(i) i.Component = name)
-        Assert.Equal(HostingDiagnosticState.Failed, item("Hosting Windows servisi").State)
-        Assert.True(item("Verilənlər bazası").State = HostingDiagnosticState.Healthy, item("Verilənlər bazası").Details)
-        Assert.Contains(StartDatabase.Name, item("Verilənlər bazası").Details)
-        Assert.Equal(HostingDiagnosticState.Failed, report.OverallState)
-        Assert.Contains("Verilənlər bazası", File.ReadAllText(report.ReportPath))
-
+    Public Sub Connection_QR_payload_names_the_public_url_and_the_catalog()
         Dim payload = "", database = "", message = ""
         Assert.True(HostingQrPayloadBuilder.TryBuild("https://magaza.example//", payload, database, message))
         Assert.Equal("https://magaza.example/" & StartDatabase.Name, payload)
