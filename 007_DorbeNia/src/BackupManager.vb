@@ -127,7 +127,7 @@ Public Class BackupManager
     ''' </summary>
     Private Function ReadConnectionString() As String
         Try
-            If Not File.Exists(ConnectionStringLocation) Then
+            If Not File.Exists(Path.GetFullPath(ConnectionStringLocation)) Then ' full path: under Mono File.Exists finds C:\... only so
                 Throw New FileNotFoundException("Verilənlər bazası bağlantı stringi faylı tapılmadı.")
             End If
 

@@ -613,11 +613,12 @@ Partial Public Class Esasform
                 Dim applicationName As String = If(masterBuilder.ApplicationName, "").Trim()
                 Dim initialCatalog As String = If(masterBuilder.InitialCatalog, "").Trim()
 
-                ' SqlConnectionStringBuilder reports ".Net SqlClient Data Provider" when no
-                ' application name is set. Without this list, such connections would show the
-                ' provider name instead of the catalog. The comparison ignores case.
+                ' SqlConnectionStringBuilder reports ".Net SqlClient Data Provider" (Mono's: "Core .Net
+                ' SqlClient Data Provider") when no application name is set. Without this list, such
+                ' connections would show the provider name instead of the catalog. The comparison ignores case.
                 Dim technicalValues As New List(Of String) From {
                 ".Net SqlClient Data Provider",
+                "Core .Net SqlClient Data Provider",
                 ".NET SqlClient Data Provider",
                 "Microsoft .NET Framework Data Provider for SQL Server",
                 ".NET Framework Data Provider for SQL Server",

@@ -160,7 +160,7 @@ Public Class SplashScreen1
     Private Function ReadConnectionString() As String
         Try
 
-            If Not File.Exists(ConnectionStringFilePath) Then
+            If Not File.Exists(Path.GetFullPath(ConnectionStringFilePath)) Then ' full path: under Mono File.Exists finds C:\... only so
                 Throw New FileNotFoundException("Verilənlər bazası bağlantı stringi faylı tapılmadı.")
             End If
 

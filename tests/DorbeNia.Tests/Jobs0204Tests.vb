@@ -20,10 +20,6 @@ Public Class Jobs0204Tests
         Dim category = CInt(JobsDatabase.Scalar("INSERT INTO mehsulkateqroiya (kateqoriyad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-kat-" & tag))
         Dim barcodes = {"29" & DateTime.UtcNow.ToString("HHmmssfff") & "1", "29" & DateTime.UtcNow.ToString("HHmmssfff") & "2"}
         FormDriver.Said.Clear()
-        ' A new card as after the program's start: yenistok's default instance left by an earlier
-        ' test (Passiv Et fills it with its product) would open on that product, as Mono's
-        ' BindingSource.AddNew leaves the position where it was.
-        DorbeNia.My.MyProject.Forms.yenistok = Nothing
         Dim list As stoklarcontrol = Nothing
         FormDriver.Answering(Sub()
                                  list = New stoklarcontrol()
@@ -79,6 +75,7 @@ Public Class Jobs0204Tests
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cari As Integer, barcodes As String() = Nothing
         Dim ids = Goods(tag, cari, barcodes)
+        Dim number = CInt(JobsDatabase.Scalar("SELECT satisno FROM Ayar")) + 1
         FormDriver.Said.Clear()
         Dim list As satiscontrol = Nothing
         FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
@@ -88,6 +85,7 @@ Public Class Jobs0204Tests
         Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip, nomre, mebleg, yekunmebleg FROM Qaimeler WHERE idcari = @p0", cari)
         Assert.True(1 = invoice.Rows.Count, String.Join(" | ", FormDriver.Said))
         Assert.Equal(5, CInt(invoice.Rows(0)("idqaimetip")))
+        Assert.Equal("ST" & number, CStr(invoice.Rows(0)("nomre")))
         Dim lines = JobsDatabase.Rows("SELECT idmal, miqdar, qiymet, idqaimetipi, idcari FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
         Assert.Equal(ids, lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal"))).ToArray())
         Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("miqdar"))).ToArray())
@@ -120,7 +118,6 @@ Public Class Jobs0204Tests
                     f.GridView1.FocusedRowHandle = 0
                     f.GridView1.SetRowCellValue(0, "miqdar", 5D)
                     f.GridView1.UpdateCurrentRow()
-                    EnterTotals(f)
                     f.btnsave.PerformClick()
                     document = Printed(Of satiscapetme)(Sub() f.btnprinter.PerformClick())
                 End Sub, DialogResult.OK)
@@ -177,18 +174,10 @@ Public Class Jobs0204Tests
             Sub() list.YeniSatışFakturaToolStripMenuItem.PerformClick(),
             Sub(f)
                 ScanLines(f.SpinEdit2, f.TextEdit1, barcodes)
-                EnterTotals(f)
                 If refuse Then f.btnsave.PerformClick()
                 FormDriver.Enter(f.idcarispinedit, cari)
                 f.btnsave.PerformClick()
             End Sub, DialogResult.OK)
-    End Sub
-
-    ''' <summary>On .NET the header's EndEdit takes the totals hesabla put on screen into the row; Mono's does not.</summary>
-    Private Shared Sub EnterTotals(f As yenisatisfaktura)
-        For Each total In New Control() {f.meblegspin, f.edvspin, f.faizspin, f.endirimspin, f.yekunspin}
-            FormDriver.Enter(total, CObj(total).EditValue)
-        Next
     End Sub
 
     ''' <summary>The barcodes scanned with quantities 2 and 3 (typed into the quantity box first).</summary>
@@ -247,6 +236,7 @@ Public Class Jobs0204Tests
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cari As Integer, barcodes As String() = Nothing
         Dim ids = Goods(tag, cari, barcodes)
+        Dim number = CInt(JobsDatabase.Scalar("SELECT alisno FROM Ayar")) + 1
         FormDriver.Said.Clear()
         Dim list As alislarcontrol = Nothing, document As String = Nothing
         ' Closing after the save still finds changed lines and asks; the user leaves without saving
@@ -275,9 +265,11 @@ Public Class Jobs0204Tests
         leave.Dispose()
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Cari hesab qeyd olunmuyub"))
-        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip FROM Qaimeler WHERE idcari = @p0", cari)
+        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip, nomre, mebleg, yekunmebleg FROM Qaimeler WHERE idcari = @p0", cari)
         Assert.True(1 = invoice.Rows.Count, String.Join(" | ", FormDriver.Said))
         Assert.Equal(1, CInt(invoice.Rows(0)("idqaimetip")))
+        Assert.Equal("AL" & number, CStr(invoice.Rows(0)("nomre")))
+        Assert.Equal({13D, 13D}, {CDec(invoice.Rows(0)("mebleg")), CDec(invoice.Rows(0)("yekunmebleg"))}) ' 2 x 2 + 3 x 3
         Dim lines = JobsDatabase.Rows("SELECT idmal, giren, qiymet, satisqiymeti, idqaimetipi, idcari FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
         Assert.Equal(ids, lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal"))).ToArray())
         Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("giren"))).ToArray())

@@ -19,7 +19,7 @@ Public Class StartTests
     Public Sub Start_reaches_the_login_and_logging_in_opens_the_locked_main_form_with_the_users_permissions()
         Dim login = program.LoginForm
         Dim users = CType(login.Controls.Find("LookUpEdit1", True)(0), Object).Properties.DataSource
-        Dim names = CType(users, BindingSource).List.Cast(Of Data.DataRowView)().Select(Function(r) CStr(r("istifadeci"))).ToList()
+        Dim names = CType(users, Collections.IList).Cast(Of Data.DataRowView)().Select(Function(r) CStr(r("istifadeci"))).ToList()
         Assert.Contains("Admin", names)
         Assert.Contains(StartDatabase.CashierName, names)
 

@@ -43,7 +43,7 @@ Public Class StartedProgram
         Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Try
             Dim lookUp As Object = LoginForm.Controls.Find("LookUpEdit1", True)(0)
-            Dim rows = CType(lookUp.Properties.DataSource, BindingSource).List.Cast(Of Data.DataRowView)()
+            Dim rows = CType(lookUp.Properties.DataSource, Collections.IList).Cast(Of Data.DataRowView)()
             lookUp.EditValue = rows.First(Function(r) CStr(r("istifadeci")) = user)("id")
             LoginForm.Controls.Find("TextEdit1", True)(0).Text = password
             CType(LoginForm.Controls.Find("SimpleButton1", True)(0), Button).PerformClick()
