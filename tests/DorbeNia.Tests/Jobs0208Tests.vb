@@ -19,19 +19,20 @@ Public Class Jobs0208Tests
         Dim before = CDec(JobsDatabase.Scalar("SELECT medaxilno FROM Ayar"))
         FormDriver.Said.Clear()
         Dim list = New qebzlercontrol()
-        ' One entry per opening: under Mono, BindingSource.AddNew on a list that has rows leaves
-        ' Position on the first row, so "Yeni" (Button4) would re-save the saved entry.
-        For Each entry In {(25.5D, "jobs-cash-in-1"), (10D, "jobs-cash-in-2")}
-            FormDriver.WhileShown(Of kassagiris)(
-                Sub() CType(FormDriver.Member(list, "YeniAlışToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
-                Sub(f)
-                    FormDriver.Enter(f.MedaxilSpinEdit, 0D)
+        ' Two entries in one opening, the second after "Yeni" (Button4).
+        FormDriver.WhileShown(Of kassagiris)(
+            Sub() CType(FormDriver.Member(list, "YeniAlışToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                FormDriver.Enter(f.MedaxilSpinEdit, 0D)
+                f.Button3.PerformClick()
+                Dim entries = {(25.5D, "jobs-cash-in-1"), (10D, "jobs-cash-in-2")}
+                For n = 0 To 1
+                    If n = 1 Then f.Button4.PerformClick()
+                    FormDriver.Enter(f.MedaxilSpinEdit, entries(n).Item1)
+                    FormDriver.Enter(f.QeydlerTextEdit, entries(n).Item2)
                     f.Button3.PerformClick()
-                    FormDriver.Enter(f.MedaxilSpinEdit, entry.Item1)
-                    FormDriver.Enter(f.QeydlerTextEdit, entry.Item2)
-                    f.Button3.PerformClick()
-                End Sub)
-        Next
+                Next
+            End Sub)
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Məbləğ sıfır ola bilməz"))
         Dim saved = JobsDatabase.Rows("SELECT medaxil, nomre, idherekettip FROM hereketler WHERE qeydler LIKE 'jobs-cash-in-%' ORDER BY id")

@@ -26,7 +26,7 @@ Public Class Jobs0407Tests
         Return CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
     End Function
 
-    ''' <summary>007-04: Məhsullar → "Miqdar Düzəliş" on a product bought 10: no quantity is refused; 2 out is saved as type 14 with the stock before it; "Hərəkətlərinə baxmaq" shows both movements with the running balance 10, 8.</summary>
+    ''' <summary>007-04: Məhsullar → "Miqdar Düzəliş" on a product bought 10: no quantity is refused; 2 out, then 5 in, are saved as types 14 and 13 with the stock before each; "Hərəkətlərinə baxmaq" shows the movements with the running balance 10, 8, 13.</summary>
     <Fact>
     Public Sub Quantity_correction_shows_in_movements_with_running_balance()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -41,26 +41,26 @@ Public Class Jobs0407Tests
                                  list.EnsureDataLoaded()
                              End Sub, DialogResult.OK)
         list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
-        ' Under Mono, BindingSource.AddNew on a list that has rows leaves Position on the first row,
-        ' so one correction is made: the form lists only corrections, and this is the first.
         FormDriver.WhileShown(Of miqdarduzeltme)(
             Sub() CType(FormDriver.Member(list, "MiqdarDüzəlişToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
             Sub(f)
                 f.SimpleButton1.PerformClick()
                 f.eksikSpinEdit3.EditValue = 2D
                 f.SimpleButton1.PerformClick()
+                f.artiqSpinEdit1.EditValue = 5D
+                f.SimpleButton1.PerformClick()
             End Sub, DialogResult.OK)
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Miqdar qeyd olunmayıb"))
-        Dim saved = JobsDatabase.Rows("SELECT idqaimetipi, cixan, sayimqaliq FROM malhereket WHERE idmal = @p0 AND idqaimetipi <> 1", id)
-        Assert.Equal({"14:2.000:10.000"}, Rows(saved).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
+        Dim saved = JobsDatabase.Rows("SELECT idqaimetipi, giren, cixan, sayimqaliq FROM malhereket WHERE idmal = @p0 AND idqaimetipi <> 1 ORDER BY id", id)
+        Assert.Equal({"14:0.000:2.000:10.000", "13:5.000:0.000:8.000"}, Rows(saved).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
 
         Dim movements As DataTable = Nothing
         list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", id)
         FormDriver.WhileShown(Of malhereketler)(
             Sub() CType(FormDriver.Member(list, "HərəkətlərnəBaxmaqToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
             Sub(f) movements = DirectCast(CObj(f.Setmalrapor.Malhereketliqaliq), DataTable).Copy(), DialogResult.OK)
-        Assert.Equal({1, 14}, Rows(movements).Select(Function(r) CInt(r("idqaimetipi"))).ToArray())
-        Assert.Equal({10D, 8D}, Rows(movements).Select(Function(r) CDec(r("bakiye"))).ToArray())
+        Assert.Equal({1, 14, 13}, Rows(movements).Select(Function(r) CInt(r("idqaimetipi"))).ToArray())
+        Assert.Equal({10D, 8D, 13D}, Rows(movements).Select(Function(r) CDec(r("bakiye"))).ToArray())
     End Sub
 
     ''' <summary>007-04: Cəld Menü → "Anbarda qalan məhsullar": a product bought 10 two days ago and sold 4 today has 6 on hand, 10 as of yesterday; a future day is refused.</summary>

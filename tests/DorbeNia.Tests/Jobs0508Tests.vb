@@ -26,14 +26,17 @@ Public Class Jobs0508Tests
         FormDriver.Answering(Sub() list = DorbeNia.My.MyProject.Forms.Esasform.BonsuXtraUserControl1, DialogResult.OK)
         list.kartsiyahiyukle()
         FormDriver.Said.Clear()
-        ' One card per opening (under Mono a second AddNew in one opening refills the first row).
-        For Each card In {cards(0), cards(0), cards(1)}
+        ' Two cards in one opening; in the next, the first card's number again.
+        For Each batch In {cards, New String() {cards(0)}}
+            Dim scanned = batch
             FormDriver.WhileShown(Of kartgirisforum)(
                 Sub() CType(FormDriver.Member(list, "YeniCariToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
                 Sub(f)
                     f.SpinEdit1.EditValue = 3D
-                    f.TextEdit1.Text = card
-                    f.yukle()
+                    For Each card In scanned
+                        f.TextEdit1.Text = card
+                        f.yukle()
+                    Next
                     f.SimpleButton1.PerformClick()
                 End Sub, DialogResult.OK)
         Next

@@ -17,7 +17,7 @@ Public Class Jobs0910Tests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-10: Cəld Menü → Toplu Etiket: the searched products are added, a count under 1 is refused; the label window previews two labels of each.</summary>
+    ''' <summary>007-10: Cəld Menü → Toplu Etiket: the searched products are added one by one (double-click), a count under 1 is refused; the label window previews two labels of each.</summary>
     <Fact>
     Public Sub Bulk_labels_print_each_product_as_often_as_asked_and_refuse_a_count_under_one()
         Dim tag = NewTag()
@@ -32,8 +32,10 @@ Public Class Jobs0910Tests
             Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem25.PerformClick(),
             Sub(f)
                 f.TextEdit2.Text = tag
-                f.SimpleButton3.PerformClick()
-                Pump(Function() f.SimpleButton3.Enabled)
+                For Each product In names ' a double-click on each found product adds it to the labels (Gonder)
+                    f.GridView1.FocusedRowHandle = f.GridView1.LocateByValue("mehsul", product)
+                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GridControl1, {EventArgs.Empty})
+                Next
                 f.SpinEdit1.EditValue = 0D
                 f.SimpleButton2.PerformClick()
                 f.SpinEdit1.EditValue = 2D

@@ -31,6 +31,10 @@ Public Class StartTests
         Assert.False(TabVisible(main, "SuperTabItem6"))   ' Kassa: depokassagorme = 0
         Assert.True(TabVisible(main, "SuperTabItem2"))    ' Məhsullar: mehsulgorme = 1
         Assert.False(main.kecerli)                        ' no licence snapshot: locked
+        ' The connection file is found at each step (splash, the main form's backup check); the
+        ' status bar names its catalog.
+        Assert.DoesNotContain(program.ClosedDialogs, Function(s) s.Contains("Bağlantı stringini oxuyarkən xəta"))
+        Assert.Equal("Şöbə : " & StartDatabase.Name, CStr(CObj(StartedProgram.Member(main, "BarStaticItem2")).Caption))
     End Sub
 
     <Fact>
