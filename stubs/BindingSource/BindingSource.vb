@@ -7,6 +7,7 @@
 '   CurrencyManager.EndCurrentEdit does (Mono's writes none: a value set by code, never validated, was lost).
 Imports System.Collections.Generic
 Imports System.ComponentModel
+Imports System.Data
 Imports System.Linq
 
 Namespace Global.System.Windows.Forms
@@ -39,12 +40,17 @@ Namespace Global.System.Windows.Forms
 
         ''' <summary>True when the control shows another value than the current item holds (empty text taken as null).</summary>
         Private Function Differs(b As Binding) As Boolean
-            Dim field = If(Position < 0 OrElse Not b.IsBinding, Nothing, CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True))
-            If field Is Nothing Then Return False
-            Dim shown = TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True).GetValue(b.BindableComponent)
-            Dim held = field.GetValue(Current)
-            Dim empty = Function(v As Object) v Is Nothing OrElse TypeOf v Is DBNull OrElse "".Equals(v)
-            If empty(shown) OrElse empty(held) Then Return empty(shown) <> empty(held)
+            Dim shown, held As Object
+            Try
+                Dim field = CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                If field Is Nothing OrElse Not b.IsBinding OrElse Position < 0 OrElse Position >= Count Then Return False
+                shown = TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True).GetValue(b.BindableComponent)
+                held = field.GetValue(Current)
+            Catch ex As DataException ' the current row was deleted or taken out of its table: nothing to write
+                Return False
+            End Try
+            Dim isEmpty = Function(v As Object) v Is Nothing OrElse TypeOf v Is DBNull OrElse "".Equals(v)
+            If isEmpty(shown) OrElse isEmpty(held) Then Return isEmpty(shown) <> isEmpty(held)
             Try
                 Return Not held.Equals(Convert.ChangeType(shown, held.GetType()))
             Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
