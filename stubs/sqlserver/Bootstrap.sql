@@ -21,6 +21,23 @@ DO $$ BEGIN
     CREATE OPERATOR <> (LEFTARG = integer, RIGHTARG = boolean, FUNCTION = standin_int_ne_bool);
   END IF;
 END $$;
+-- bit beside int (CASE, COALESCE, UNION, VALUES) gives int, which comes before bit in SQL Server's type precedence:
+-- boolean joins the numeric category (not as its preferred type) and goes to integer implicitly; bit = smallint
+-- then needs operators of its own, as the two ways through integer tie
+UPDATE pg_cast SET castcontext = 'i' WHERE castsource = 'boolean'::regtype AND casttarget = 'integer'::regtype AND castcontext <> 'i';
+UPDATE pg_type SET typcategory = 'N', typispreferred = false WHERE oid = 'boolean'::regtype AND typcategory <> 'N';
+CREATE OR REPLACE FUNCTION standin_bool_eq_int(boolean, smallint) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1 = ($2 <> 0)';
+CREATE OR REPLACE FUNCTION standin_bool_ne_int(boolean, smallint) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT $1 <> ($2 <> 0)';
+CREATE OR REPLACE FUNCTION standin_int_eq_bool(smallint, boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT ($1 <> 0) = $2';
+CREATE OR REPLACE FUNCTION standin_int_ne_bool(smallint, boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT ($1 <> 0) <> $2';
+DO $$ BEGIN
+  IF NOT EXISTS (SELECT 1 FROM pg_operator WHERE oprname = '=' AND oprleft = 'boolean'::regtype AND oprright = 'smallint'::regtype) THEN
+    CREATE OPERATOR = (LEFTARG = boolean, RIGHTARG = smallint, FUNCTION = standin_bool_eq_int);
+    CREATE OPERATOR <> (LEFTARG = boolean, RIGHTARG = smallint, FUNCTION = standin_bool_ne_int);
+    CREATE OPERATOR = (LEFTARG = smallint, RIGHTARG = boolean, FUNCTION = standin_int_eq_bool);
+    CREATE OPERATOR <> (LEFTARG = smallint, RIGHTARG = boolean, FUNCTION = standin_int_ne_bool);
+  END IF;
+END $$;
 
 -- '+' joins strings
 CREATE OR REPLACE FUNCTION standin_concat(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT $1 || $2';
@@ -41,6 +58,8 @@ END $$;
 CREATE OR REPLACE FUNCTION isnull(anycompatible, anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2)';
 CREATE OR REPLACE FUNCTION isnull(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2 <> 0)';
 CREATE OR REPLACE FUNCTION isnull(integer, boolean) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2::int)';
+-- (bit, bit) would otherwise tie between the two above, bit going to int implicitly
+CREATE OR REPLACE FUNCTION isnull(boolean, boolean) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2)';
 CREATE OR REPLACE FUNCTION isnull(citext, text) RETURNS citext LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2::citext)';
 
 -- dates
