@@ -22,7 +22,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J02_Barkod_creates_a_product_and_finds_it_by_barcode()
+    public async Task J02_Barkod_creates_a_product_finds_it_by_barcode_and_logs_its_edit()
     {
         var name = ApiFixture.Unique("Prod");
         var barcode = ApiFixture.Unique("20");
@@ -31,6 +31,13 @@ public class JobTests(ApiFixture api)
         Assert.Contains(name, found.GetRawText());
         var detail = await api.GetJsonAsync($"Barkod/mehsul/{id}");
         Assert.Contains(barcode, detail.GetRawText());
+
+        await api.SendJsonAsync(HttpMethod.Put, $"Barkod/mehsul/{id}", new { Mehsul = name, Barkod = barcode, Aqiymet = 6m, Sqiymet = 12m, Idolcu = 1, Idqrub = 1 });
+        var change = (await api.GetJsonAsync($"Barkod/mehsul/{id}/audit")).EnumerateArray()
+            .Single(row => row.GetProperty("yeniDeyer").GetString()!.StartsWith("12"));
+        Assert.Equal(JsonValueKind.String, change.GetProperty("tarix").ValueKind);
+        Assert.StartsWith("10", change.GetProperty("kohneDeyer").GetString());
+        Assert.NotEqual("", change.GetProperty("istifadeci").GetString());
     }
 
     [Fact]
@@ -90,12 +97,23 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J08_Idare_creates_a_user_and_lists_it()
+    public async Task J08_Idare_creates_and_edits_a_user_and_a_permission_template()
     {
         var username = ApiFixture.Unique("user");
         var pin = Random.Shared.Next(100000, 999999).ToString();
-        await api.SendJsonAsync(HttpMethod.Post, "Idare/istifadeciler", new { Istifadeci = username, Parol = "pw", Adsoyad = username, Aktiv = true, Pinkod = pin, Idambar = 1, Idkassa = 1 });
+        var id = (await api.SendJsonAsync(HttpMethod.Post, "Idare/istifadeciler", new { Istifadeci = username, Parol = "pw", Adsoyad = username, Aktiv = true, Pinkod = pin, Idambar = 1, Idkassa = 1 })).GetProperty("id").GetInt32();
         Assert.Contains(username, (await api.GetJsonAsync("Idare/istifadeciler")).GetRawText());
+
+        await api.SendJsonAsync(HttpMethod.Put, $"Idare/istifadeciler/{id}", new { Istifadeci = username, Parol = "pw", Adsoyad = username + "E", Aktiv = false, Pinkod = pin, Idambar = 1, Idkassa = 1 });
+        var edited = (await api.GetJsonAsync("Idare/istifadeciler")).EnumerateArray().Single(user => user.GetProperty("id").GetInt32() == id);
+        Assert.Equal(username + "E", edited.GetProperty("adsoyad").GetString());
+        Assert.False(edited.GetProperty("aktiv").GetBoolean());
+
+        var template = ApiFixture.Unique("Tmpl");
+        var templateId = (await api.SendJsonAsync(HttpMethod.Post, "Idare/icaze-sablonlari", new { Name = template, Permissions = new[] { new { Code = "MobilSatisEtme", Allowed = true } } })).GetProperty("id").GetInt32();
+        Assert.Contains(template, (await api.GetJsonAsync("Idare/icaze-sablonlari")).GetRawText());
+        var permissions = (await api.GetJsonAsync($"Idare/icaze-sablonlari/{templateId}/icazeler")).EnumerateArray();
+        Assert.True(permissions.Single(item => item.GetProperty("code").GetString() == "MobilSatisEtme").GetProperty("allowed").GetBoolean());
     }
 
     [Fact]

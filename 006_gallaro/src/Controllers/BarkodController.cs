@@ -1008,12 +1008,12 @@ WHERE TABLE_NAME = 'cariler'
             return new
             {
                 auditId = DynamicInt(values, "AuditId", "Id", "id"),
-                tarix = DynamicValue(values, "Tarix", "Date", "Saat"),
+                tarix = DynamicValue(values, "TarixSaat", "Tarix", "Date", "Saat"),
                 emeliyyat = TranslateStockAuditOperation(operation),
                 sahe = TranslateStockAuditField(field),
-                kohneDeyer = DynamicText(values, "KohneDeyer", "KöhnəDəyər", "OldValue"),
+                kohneDeyer = DynamicText(values, "EvvelkiDeyer", "KohneDeyer", "KöhnəDəyər", "OldValue"),
                 yeniDeyer = DynamicText(values, "YeniDeyer", "YeniDəyər", "NewValue"),
-                istifadeci = DynamicText(values, "Istifadeci", "İstifadəçi", "User"),
+                istifadeci = DynamicText(values, "AppIstifadeci", "Istifadeci", "İstifadəçi", "User"),
                 qeyd = DynamicText(values, "Qeyd", "Note"),
             };
         }

@@ -481,7 +481,7 @@ public static class MobilePermissionService
                 """,
                 new
                 {
-                    InputTemplateId = templateId,
+                    InputTemplateId = templateId > 0 ? templateId : (int?)null,
                     Code = code,
                     Name = cleanName,
                     Note = string.IsNullOrWhiteSpace(note) ? null : note.Trim(),
