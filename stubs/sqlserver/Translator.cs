@@ -20,6 +20,8 @@ namespace SqlServerStandIn
         readonly IScope S;
         readonly StringBuilder O = new StringBuilder();
         public readonly Dictionary<string, string> CaseMap = new Dictionary<string, string>();
+        /// <summary>Names given as column aliases: the result column keeps the alias as written, as SQL Server returns it.</summary>
+        readonly HashSet<string> Aliased = new HashSet<string>();
         /// <summary>Targets of SELECT @v = ... (in select-list order); the select list is emitted as c0, c1, ...</summary>
         public List<string> AssignTargets;
         public List<string> AssignOps;
@@ -109,7 +111,7 @@ namespace SqlServerStandIn
         void Ident(Token t)
         {
             var lc = t.Text.ToLowerInvariant();
-            if (!CaseMap.ContainsKey(lc) || CaseMap[lc] == lc) CaseMap[lc] = t.Text;
+            if (!Aliased.Contains(lc) && (!CaseMap.ContainsKey(lc) || CaseMap[lc] == lc)) CaseMap[lc] = t.Text;
             W(Q(t.Text));
         }
 
@@ -462,6 +464,7 @@ namespace SqlServerStandIn
         {
             var lc = t.Text.ToLowerInvariant();
             CaseMap[lc] = t.Text;
+            Aliased.Add(lc);
             W(Q(t.Text));
         }
 
@@ -469,7 +472,8 @@ namespace SqlServerStandIn
         {
             var tr = new Translator(T, S);
             tr.Emit(s, e);
-            foreach (var kv in tr.CaseMap) CaseMap.TryAdd(kv.Key, kv.Value);
+            foreach (var kv in tr.CaseMap)
+                if (CaseMap.TryAdd(kv.Key, kv.Value) && tr.Aliased.Contains(kv.Key)) Aliased.Add(kv.Key);
             return tr.O.ToString();
         }
 

@@ -118,9 +118,10 @@ Public Class Jobs0508Tests
         Assert.Equal({1013}, statement.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idherekettip"))).ToArray())
     End Sub
 
-    ''' <summary>007-05: Sayım → "Yeni": scans count one product twice and another once, an unknown barcode is refused; "Sayımı tamamla" sets the stock to the count (pMobilSayimTamamla).</summary>
+    ''' <summary>007-05: Sayım → "Yeni", in the program's az-Latn-AZ culture: scans count one product twice and another once, an unknown barcode is refused;
+    ''' "Saxla" keeps the lines, "Sayımı tamamla" sets the stock to the count (pMobilSayimTamamla).</summary>
     <Fact>
-    Public Sub Stock_count_is_scanned_refuses_an_unknown_barcode_and_completion_sets_the_stock()
+    Public Sub Stock_count_is_scanned_saved_refuses_an_unknown_barcode_and_completion_sets_the_stock()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim codes = {"jobs-sayim-" & tag & "-1", "jobs-sayim-" & tag & "-2"}
         For Each code In codes
@@ -129,6 +130,8 @@ Public Class Jobs0508Tests
         Dim asked = DorbeNia.My.MySettings.Default.sayimMiqdarMayaSor
         DorbeNia.My.MySettings.Default.sayimMiqdarMayaSor = False ' each scan counts one more
         FormDriver.Said.Clear()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("az-Latn-AZ") ' as the program's start sets it
         Dim list As sayimUserControl1 = Nothing
         FormDriver.Answering(Sub() list = New sayimUserControl1(), DialogResult.OK)
         FormDriver.WhileShown(Of sayimfakturam)(
@@ -138,12 +141,15 @@ Public Class Jobs0508Tests
                     f.TextEdit1.Text = code
                     f.axtaris()
                 Next
+                f.SimpleButton1.PerformClick()
                 Dim complete = CType(GetType(sayimfakturam).GetField("_completeButton", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control)
                 complete.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(complete, Nothing)
             End Sub, DialogResult.Yes)
         DorbeNia.My.MySettings.Default.sayimMiqdarMayaSor = asked
+        Threading.Thread.CurrentThread.CurrentCulture = culture
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("barkodlu məhsul tapılmadı"))
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("Sayım saxlanıldı."))
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Sayım tamamlandı"))
         Assert.Equal({2D, 1D}, codes.Select(Function(c) CDec(JobsDatabase.Scalar("SELECT qalan FROM mehsul WHERE barkod = @p0", c))).ToArray())
     End Sub
