@@ -240,7 +240,8 @@ namespace SqlServerStandIn
             finally { await DropTableVars(s, f); }
         }
 
-        public async Task RunExecuteSql(Session s, string sql, string decl, List<Session.RpcParam> ps, CancellationToken ct, bool rpc)
+        /// <summary>A statement with declared parameters (sp_executesql, sp_prepexec, sp_execute); a prepared statement's handle goes back first.</summary>
+        public async Task RunExecuteSql(Session s, string sql, string decl, List<Session.RpcParam> ps, CancellationToken ct, bool rpc, Session.RpcParam handle = null)
         {
             var f = new Frame(s) { InProc = true };
             var outs = BindDeclared(f, decl, ps);
@@ -251,6 +252,13 @@ namespace SqlServerStandIn
             if (rpc)
             {
                 s.Out.Byte(0x79); s.Out.Int(0);
+                if (handle != null)
+                {
+                    var col = ColumnForParam(handle.Type, handle.Name);
+                    s.Out.Byte(0xAC); s.Out.UShort(0); s.Out.BVarchar(handle.Name); s.Out.Byte(0x01); s.Out.Int(0); s.Out.UShort(0);
+                    s.Out.TypeInfo(col);
+                    s.Out.Value(col, ConvertOut(handle.Value.Value, col.Type));
+                }
                 WriteOutputs(s, f, ps, outs);
                 s.Out.Done(0xFE, ok ? 0 : TdsWriter.DoneError, 0xE0, 0);
             }

@@ -183,6 +183,9 @@ namespace SqlServerStandIn
 
         static readonly string[] ProcIds = { null, "sp_cursor", "sp_cursoropen", "sp_cursorprepare", "sp_cursorexecute", "sp_cursorprepexec", "sp_cursorunprepare", "sp_cursorfetch", "sp_cursoroption", "sp_cursorclose", "sp_executesql", "sp_prepare", "sp_execute", "sp_prepexec", "sp_prepexecrpc", "sp_unprepare" };
 
+        readonly Dictionary<int, (string sql, string decl)> _prepared = new();
+        int _lastPrepared;
+
         public sealed class RpcParam { public string Name; public bool Output; public SqlValue Value; public TdsReader.TypeInfo Type; }
 
         async Task Rpc(TdsReader r, CancellationToken ct)
@@ -205,6 +208,25 @@ namespace SqlServerStandIn
                 if (sql == null) throw new TdsException(214, "Procedure expects parameter '@statement' of type 'ntext/nchar/nvarchar'.");
                 var decl = ps.Count > 1 ? ps[1].Value.Value as string : null;
                 await Interp.RunExecuteSql(this, sql, decl, ps.Skip(2).ToList(), ct, true);
+            }
+            // SqlCommand.Prepare: sp_prepexec (@handle int OUTPUT, @params, @stmt, values) keeps the statement under a
+            // handle of this connection, sp_execute (@handle, values) runs it again, sp_unprepare (@handle) lets it go
+            else if (proc == "sp_prepexec")
+            {
+                var sql = ps.Count > 2 ? ps[2].Value.Value as string : null;
+                if (sql == null) throw new TdsException(214, "Procedure expects parameter '@stmt' of type 'ntext/nchar/nvarchar'.");
+                var decl = ps[1].Value.Value as string;
+                int handle = ++_lastPrepared;
+                _prepared[handle] = (sql, decl);
+                ps[0].Value = new SqlValue("int", handle);
+                await Interp.RunExecuteSql(this, sql, decl, ps.Skip(3).ToList(), ct, true, ps[0]);
+            }
+            else if (proc == "sp_execute" || proc == "sp_unprepare")
+            {
+                int handle = ps.Count > 0 && ps[0].Value.Value is not DBNull && ps[0].Value.Value != null ? Convert.ToInt32(ps[0].Value.Value) : 0;
+                if (!_prepared.TryGetValue(handle, out var st)) throw new TdsException(8179, $"Could not find prepared statement with handle {handle}.");
+                if (proc == "sp_execute") await Interp.RunExecuteSql(this, st.sql, st.decl, ps.Skip(1).ToList(), ct, true);
+                else { _prepared.Remove(handle); Out.Byte(0x79); Out.Int(0); Out.Done(0xFE, 0, 0xE0, 0); }
             }
             else await Interp.RunProcRpc(this, proc, ps, ct);
         }

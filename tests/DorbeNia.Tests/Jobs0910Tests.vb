@@ -436,12 +436,6 @@ Public Class Jobs0910Tests
         Return New Date(1900, 1, 1).AddDays((Guid.NewGuid().GetHashCode() And Integer.MaxValue) Mod 36500)
     End Function
 
-
-    ''' <summary>A menu item the main form adds to a submenu in code, found by its name.</summary>
-    Private Shared Function FindItem(menu As DevExpress.XtraBars.BarSubItem, name As String) As DevExpress.XtraBars.BarItemLink
-        Return menu.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = name)
-    End Function
-
     Private Shared Sub ClickField(owner As Object, name As String)
         CObj(Field(owner, name)).PerformClick()
     End Sub
@@ -505,11 +499,6 @@ Public Class Jobs0910Tests
         End Try
         Return texts
     End Function
-
-    Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
-    End Function
-
 
     ''' <summary>Lets the form's awaited work finish (messages pumped) until the condition holds.</summary>
     Private Shared Sub Pump(condition As Func(Of Boolean))

@@ -22,7 +22,8 @@ Public Class Jobs0914Data
     End Sub
 
     Private Shared Sub CloseModalDialogs(state As Object)
-        ' Only boxes and the main form: the forms a test drives (FormDriver) stay open for it.
+        ' Only boxes and the main form: the forms a test drives (FormDriver) stay open for it, and the boxes it answers.
+        If FormDriver.IsAnswering Then Return
         For Each dialog In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal AndAlso f.IsHandleCreated AndAlso
                 {"MessageBoxForm", "CustomMessageBox", "CustomMessageError", "Esasform"}.Contains(f.GetType().Name)).ToList()
             dialog.BeginInvoke(New Action(AddressOf dialog.Close))

@@ -65,29 +65,77 @@ Public Class Jobs0914Tests
         End Using
     End Sub
 
-    ' 007-11: Cəld Menü → Satış kampaniyaları; the wizard saves through SatisKampaniyaService.
+    ' 007-11: Cəld Menü → Satış kampaniyaları → "Yeni kampaniya": the wizard (an empty name refused) makes a campaign of two
+    ' chosen products, saves and publishes it; the list stops it, and deletes a draft made the same way with its products.
     <Fact>
-    Public Sub Campaign_is_saved_published_stopped_and_only_a_draft_can_be_deleted()
-        Dim service As New SatisKampaniyaService()
-        Dim empty = NewCampaign("")
-        Assert.Throws(Of SatisKampaniyaValidationException)(Sub() service.Save(empty, 1))
+    Public Sub Campaign_of_two_products_is_made_in_the_wizard_published_stopped_and_a_draft_deleted()
+        Dim tag = Jobs0914Data.Unique("Kampaniya")
+        Dim group = Jobs0914Data.AddGroup(tag)
+        Dim products = {Jobs0914Data.AddProduct(tag & " A", group, 2D, 4D), Jobs0914Data.AddProduct(tag & " B", group, 3D, 6D)}
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of frmSatisKampaniyalari)(
+            Sub() FindItem(Jobs0914Data.MainForm().BarSubItem2, "SatisKampaniyalariMenuItem").PerformClick(),
+            Sub(list)
+                Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
+                MakeCampaign(list, tag & " yay", tag, True)
+                MakeCampaign(list, tag & " qaralama", tag, False)
+                ChooseCampaign(list, tag & " yay")
+                Press(list, "Dayandır")
+                Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
+                ChooseCampaign(list, tag & " qaralama")
+                Press(list, "Sil")
+                Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
+            End Sub)
 
-        Dim published = service.Save(NewCampaign(Jobs0914Data.Unique("Yay 5%")), 1)
-        Dim draft = service.Save(NewCampaign(Jobs0914Data.Unique("Qaralama")), 1)
-        Assert.Equal(SatisKampaniyaVeziyyeti.Aktiv, service.Publish(published.Id, 1).Veziyyet)
-        Assert.Equal(SatisKampaniyaVeziyyeti.Dayandirilib, service.StopCampaign(published.Id, 1).Veziyyet)
-
-        Assert.Throws(Of SatisKampaniyaException)(Sub() service.DeleteCampaign(published.Id))
-        service.DeleteCampaign(draft.Id)
-        Assert.Throws(Of SatisKampaniyaException)(Sub() service.GetById(draft.Id))
-        Assert.Equal(published.Ad, service.GetById(published.Id).Ad)
+        For Each message In {"Kampaniya adı boş qala bilməz", "Kampaniya uğurla yayımlandı", "Kampaniya dayandırıldı", "Kampaniya silindi"}
+            Assert.Contains(FormDriver.Said, Function(s) s.Contains(message))
+        Next
+        Assert.Equal(CInt(SatisKampaniyaVeziyyeti.Dayandirilib), CInt(JobsDatabase.Scalar("SELECT Veziyyet FROM SatisKampaniyasi WHERE Ad = @p0", tag & " yay")))
+        Assert.Equal(products, JobsDatabase.Rows("SELECT h.MehsulId FROM SatisKampaniyaMehsul h INNER JOIN SatisKampaniyasi k ON k.Id = h.KampaniyaId WHERE k.Ad = @p0 ORDER BY h.MehsulId",
+                                                 tag & " yay").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).ToArray())
+        Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM SatisKampaniyasi WHERE Ad = @p0", tag & " qaralama")))
     End Sub
 
-    Private Shared Function NewCampaign(name As String) As SatisKampaniyaModel
-        Return New SatisKampaniyaModel With {
-            .Ad = name, .HedefNovu = SatisKampaniyaHedefNovu.ButunMehsullar, .EndirimNovu = SatisKampaniyaEndirimNovu.Faiz,
-            .EndirimDeyeri = 5D, .BaslamaVaxti = Date.Today.AddDays(1), .BitmeVaxti = Date.Today.AddDays(3)}
-    End Function
+    ''' <summary>The wizard pressed through with its own buttons: the name, the products the search finds ticked, the other
+    ''' pages' defaults, "Yadda saxla", then "Yayımla" or "Bağla".</summary>
+    Private Shared Sub MakeCampaign(list As frmSatisKampaniyalari, name As String, search As String, publish As Boolean)
+        FormDriver.WhileShown(Of frmSatisKampaniyaWizard)(
+            Sub() Press(list, "Yeni kampaniya"),
+            Sub(w)
+                Press(w, "İrəli") ' no name yet: refused
+                CType(Field(w, "_nameText"), TextBox).Text = name
+                Press(w, "İrəli")
+                Dim kinds = CType(Field(w, "_targetTypeCombo"), ComboBox)
+                kinds.SelectedItem = kinds.Items.Cast(Of SatisKampaniyaSecimElementi)().First(Function(k) k.Deyer = SatisKampaniyaHedefNovu.SecilmisMehsullar)
+                Dim chooser = Field(w, "_targetSelector")
+                Jobs0914Data.Until(Function() CType(Field(chooser, "_options"), IList).Count > 0)
+                CObj(Field(chooser, "_searchEdit")).EditValue = search
+                Dim found = CType(Field(chooser, "_availableGrid"), DataGridView)
+                Jobs0914Data.Until(Function() found.Rows.Count = 2)
+                For Each row As DataGridViewRow In found.Rows
+                    row.Cells("Secildi").Value = True
+                Next
+                For page = 2 To 4
+                    Press(w, "İrəli")
+                Next
+                Press(w, "Yadda saxla")
+                Jobs0914Data.Until(Function() CBool(Field(w, "_saved")) AndAlso Not CBool(Field(w, "_busy")))
+                If publish Then
+                    Press(w, "Yayımla")
+                    Jobs0914Data.Until(Function() w.DialogResult = DialogResult.OK)
+                Else
+                    Press(w, "Bağla")
+                End If
+            End Sub)
+        Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
+    End Sub
+
+    ''' <summary>The campaign's row made current in the list, as the user clicks it.</summary>
+    Private Shared Sub ChooseCampaign(list As frmSatisKampaniyalari, name As String)
+        Dim grid = CType(Field(list, "_grid"), DataGridView)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, SatisKampaniyaSiyahiSetri).Ad = name)
+        grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+    End Sub
 
     ' 007-12: Parametr → İstifadəçilər → Səlahiyyətlər (mobile through 008's catalog), templates, copy.
     <Fact>

@@ -152,6 +152,14 @@ Public Module FormDriver
         Assert.True(done, GetType(T).Name & " did not open: " & String.Join(" | ", Said))
     End Sub
 
+    ''' <summary>While a test's action runs in Answering, its boxes are Answering's to answer (and keep).</summary>
+    Public ReadOnly Property IsAnswering As Boolean
+        Get
+            Return answeringDepth > 0
+        End Get
+    End Property
+    Private answeringDepth As Integer
+
     ''' <summary>Runs what the user does; message and confirmation boxes it raises get the answer.</summary>
     Public Sub Answering(action As Action, answer As DialogResult)
         ' An Async Sub a form starts meanwhile goes on in this thread's loop, not in xunit's
@@ -168,9 +176,11 @@ Public Module FormDriver
                 Next
             End Sub
         closer.Start()
+        answeringDepth += 1
         Try
             action()
         Finally
+            answeringDepth -= 1
             closer.Stop()
             closer.Dispose()
             Threading.SynchronizationContext.SetSynchronizationContext(previous)
@@ -184,6 +194,23 @@ Public Module FormDriver
             b.WriteValue()
         Next
     End Sub
+
+    ''' <summary>The user's click on the button of that caption the form shows; the test fails where it is hidden or disabled.</summary>
+    Public Sub Press(form As Control, caption As String)
+        Dim shown = Descendants(form).OfType(Of Button)().Where(Function(b) b.Text = caption AndAlso b.Visible).ToList()
+        Assert.True(shown.Count = 1 AndAlso shown(0).Enabled, "No one enabled button """ & caption & """ shown: " &
+                    String.Join(", ", Descendants(form).OfType(Of Button)().Where(Function(b) b.Visible).Select(Function(b) b.Text & If(b.Enabled, "", " (disabled)"))))
+        shown(0).PerformClick()
+    End Sub
+
+    Public Function Descendants(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
+    ''' <summary>A menu item the main form adds to a submenu in code, found by its name.</summary>
+    Public Function FindItem(menu As DevExpress.XtraBars.BarSubItem, name As String) As DevExpress.XtraBars.BarItemLink
+        Return menu.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = name)
+    End Function
 
     Public Function Member(owner As Object, name As String) As Object
         Return owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(owner)
