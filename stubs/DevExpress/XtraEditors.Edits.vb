@@ -457,11 +457,16 @@ Namespace DevExpress.XtraEditors
             If _buttonPanel Is Nothing Then Return
             RebuildButtons()
             If Inner IsNot Nothing Then
-                Dim showText = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
+                Dim showText = ShowsText()
                 Inner.Visible = showText
                 _buttonPanel.Dock = If(showText, DockStyle.Right, DockStyle.Fill)
             End If
         End Sub
+
+        ''' <summary>Whether the text shows beside the buttons (HideTextEditor: the buttons fill the editor).</summary>
+        Protected Overridable Function ShowsText() As Boolean
+            Return Properties.TextEditStyle <> TextEditStyles.HideTextEditor
+        End Function
 
         ''' <summary>Buttons shown: the editor's own (SpinEdit) or those in Properties.Buttons.</summary>
         Protected Overridable Function ShownButtons() As IEnumerable(Of EditorButton)
@@ -741,6 +746,19 @@ Namespace DevExpress.XtraEditors
             MyBase.ApplyProperties()
             If Properties IsNot Nothing AndAlso Inner IsNot Nothing Then UpdateDisplay()
         End Sub
+
+        ''' <summary>A pick-only combo (HideTextEditor) shows the chosen item's text, read-only.</summary>
+        Protected Overrides Function ShowsText() As Boolean
+            Return True
+        End Function
+
+        Private ReadOnly _comboButton As New EditorButton(ButtonPredefines.Combo)
+        ''' <summary>Buttons added to the combo go beside its own drop-down button, which stays.</summary>
+        Protected Overrides Function ShownButtons() As IEnumerable(Of EditorButton)
+            Dim given = MyBase.ShownButtons()
+            If _comboButton Is Nothing OrElse given.Any(Function(b) b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.DropDown) Then Return given
+            Return {_comboButton}.Concat(given)
+        End Function
     End Class
 
     ''' <summary>A combo whose items carry a value behind the shown text.</summary>

@@ -21,10 +21,46 @@ Namespace DevExpress.XtraWizard
         Public Event PageValidating As WizardPageValidatingEventHandler
         Public Event PageCommit As EventHandler
         Public Event PageInit As EventHandler
-        Public Property AllowBack As Boolean = True
-        Public Property AllowNext As Boolean = True
-        Public Property AllowFinish As Boolean = True
-        Public Property AllowCancel As Boolean = True
+        Friend Owner As WizardControl
+        Private _allowBack As Boolean = True, _allowNext As Boolean = True, _allowFinish As Boolean = True, _allowCancel As Boolean = True
+        ''' <summary>Each Allow* change shows on the wizard's buttons when this page is shown.</summary>
+        Private Sub SetAllow(ByRef field As Boolean, value As Boolean)
+            If field = value Then Return
+            field = value
+            Owner?.PageChanged(Me)
+        End Sub
+        Public Property AllowBack As Boolean
+            Get
+                Return _allowBack
+            End Get
+            Set(value As Boolean)
+                SetAllow(_allowBack, value)
+            End Set
+        End Property
+        Public Property AllowNext As Boolean
+            Get
+                Return _allowNext
+            End Get
+            Set(value As Boolean)
+                SetAllow(_allowNext, value)
+            End Set
+        End Property
+        Public Property AllowFinish As Boolean
+            Get
+                Return _allowFinish
+            End Get
+            Set(value As Boolean)
+                SetAllow(_allowFinish, value)
+            End Set
+        End Property
+        Public Property AllowCancel As Boolean
+            Get
+                Return _allowCancel
+            End Get
+            Set(value As Boolean)
+                SetAllow(_allowCancel, value)
+            End Set
+        End Property
         Friend Function Validate(d As Direction) As Boolean
             Dim e As New WizardPageValidatingEventArgs(d)
             RaiseEvent PageValidating(Me, e)
@@ -263,11 +299,17 @@ Namespace DevExpress.XtraWizard
             End Set
         End Property
 
+        ''' <summary>A page that comes changes which page is the last: the buttons follow.</summary>
         Friend Sub PageAdded(p As BaseWizardPage)
+            p.Owner = Me
             p.Dock = DockStyle.Fill
             p.Visible = False
             _body.Controls.Add(p)
-            If _selected Is Nothing Then SelectPage(p, Direction.Forward)
+            If _selected Is Nothing Then SelectPage(p, Direction.Forward) Else UpdateChrome()
+        End Sub
+
+        Friend Sub PageChanged(p As BaseWizardPage)
+            If p Is _selected Then UpdateChrome()
         End Sub
 
         Private Sub SelectPage(p As BaseWizardPage, d As Direction)

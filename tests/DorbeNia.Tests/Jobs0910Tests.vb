@@ -258,7 +258,8 @@ Public Class Jobs0910Tests
         Assert.Equal(10D, CDec(ours(0)("SifarisMiqdari")))
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Tədarükçü qalan məhsullar: one chosen supplier's products in stock with their values; moving on with no supplier chosen is refused.</summary>
+    ''' <summary>007-09: Cəld Menü → Tədarükçü qalan məhsullar, pressed through with the wizard's own İrəli: one chosen supplier's products in stock
+    ''' with their values; moving on with no supplier chosen is refused.</summary>
     <Fact>
     Public Sub Supplier_stock_wizard_lists_the_chosen_suppliers_products_in_stock()
         Dim tag = NewTag()
@@ -276,10 +277,10 @@ Public Class Jobs0910Tests
                 Pump(Function() CObj(Field(f, "entityLookup")).Properties.DataSource IsNot Nothing)
                 CObj(Field(f, "selectionMode")).SelectedIndex = 1
                 CObj(Field(f, "entityLookup")).EditValue = Nothing
-                wizard.GoNext()
+                Press(f, "İrəli")
                 CObj(Field(f, "entityLookup")).EditValue = supplier
-                wizard.GoNext()
-                wizard.GoNext()
+                Press(f, "İrəli")
+                Press(f, "İrəli")
                 Pump(Function() wizard.SelectedPage Is Field(f, "resultPage"))
                 listed = DirectCast(CObj(Field(f, "ResultGrid")).DataSource, DataTable).Copy()
             End Sub, DialogResult.OK)

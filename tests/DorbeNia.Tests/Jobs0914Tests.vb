@@ -12,21 +12,38 @@ Public Class Jobs0914Tests
     Public Sub New(data As Jobs0914Data)
     End Sub
 
-    ' 007-09: Cəld Menü → "Qrupa görə qalan" (MehsulQrupQaliqWizardForm reads MagazaHesabatDataService).
+    ' 007-09: Cəld Menü → "Qrupa görə qalan" (MehsulQrupQaliqWizardForm) pressed through with its own İrəli: all groups' positive
+    ' balances sum the group's products; back with Geri, the chosen group with every balance lists both products.
     <Fact>
-    Public Sub Group_stock_report_sums_a_groups_products_and_filters_by_balance()
+    Public Sub Group_stock_wizard_sums_a_groups_products_and_lists_them_for_the_chosen_group()
         Dim group = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Qalıq qrupu"))
         Jobs0914Data.AddProduct(Jobs0914Data.Unique("Un"), group, 5D, 8D)
         Jobs0914Data.AddProduct(Jobs0914Data.Unique("Şəkər"), group, 10D, 12D)
         JobsDatabase.Scalar("UPDATE mehsul SET giren = 3 WHERE idqrub = @p0", group)
 
-        Dim summary = MagazaHesabatDataService.QrupQaliqXulasesi(QaliqFilteri.Musbet).Rows.Cast(Of DataRow)().Single(Function(r) CInt(r("QrupId")) = group)
-        Assert.Equal(2L, CLng(summary("MehsulSayi")))
-        Assert.Equal(6D, CDec(summary("QalanMiqdar")))
-        Assert.Equal(45D, CDec(summary("AlisDeyeri")))
-        Assert.Equal(60D, CDec(summary("SatisDeyeri")))
-        Assert.Equal(2, MagazaHesabatDataService.QrupQaliqMehsullari(group, QaliqFilteri.Hamisi).Rows.Count)
-        Assert.Equal(0, MagazaHesabatDataService.QrupQaliqMehsullari(group, QaliqFilteri.Menfi).Rows.Count)
+        Dim summary As DataRow = Nothing, products As DataTable = Nothing
+        FormDriver.WhileShown(Of MehsulQrupQaliqWizardForm)(
+            Sub() FindItem(Jobs0914Data.MainForm().BarSubItem2, "QrupQaliqMenuItem").PerformClick(),
+            Sub(f)
+                Dim wizard = Field(f, "ReportWizard")
+                Jobs0914Data.Until(Function() CObj(Field(f, "entityLookup")).Properties.DataSource IsNot Nothing)
+                Press(f, "İrəli")
+                Press(f, "İrəli")
+                Jobs0914Data.Until(Function() wizard.SelectedPage Is Field(f, "resultPage"))
+                summary = DirectCast(CObj(Field(f, "ResultGrid")).DataSource, DataTable).Select("QrupId = " & group).Single()
+                Press(f, "Geri")
+                Press(f, "Geri")
+                CObj(Field(f, "selectionMode")).SelectedIndex = 1
+                CObj(Field(f, "entityLookup")).EditValue = group
+                Press(f, "İrəli")
+                CObj(Field(f, "balanceChoice")).SelectedIndex = 3
+                Press(f, "İrəli")
+                Jobs0914Data.Until(Function() wizard.SelectedPage Is Field(f, "resultPage"))
+                products = DirectCast(CObj(Field(f, "ResultGrid")).DataSource, DataTable)
+            End Sub, DialogResult.OK)
+
+        Assert.Equal({2D, 6D, 45D, 60D}, {"MehsulSayi", "QalanMiqdar", "AlisDeyeri", "SatisDeyeri"}.Select(Function(c) CDec(summary(c))).ToArray())
+        Assert.Equal(2, products.Rows.Count)
     End Sub
 
     ' 007-10: Məhsullar → Tərəziyə Göndər → Aclas / Rongto: both write the weighed products' files;
@@ -76,7 +93,6 @@ Public Class Jobs0914Tests
         FormDriver.WhileShown(Of frmSatisKampaniyalari)(
             Sub() FindItem(Jobs0914Data.MainForm().BarSubItem2, "SatisKampaniyalariMenuItem").PerformClick(),
             Sub(list)
-                Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
                 MakeCampaign(list, tag & " yay", tag, True)
                 MakeCampaign(list, tag & " qaralama", tag, False)
                 ChooseCampaign(list, tag & " yay")

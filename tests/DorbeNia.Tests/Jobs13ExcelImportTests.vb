@@ -1,5 +1,7 @@
 Imports System.Data
 Imports System.Windows.Forms
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
 Imports DorbeNia
 Imports OfficeOpenXml
 
@@ -18,8 +20,10 @@ Public Class Jobs13ExcelImportTests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>The rows go into a workbook of one sheet, the target is chosen, the file is picked in the OpenFileDialog, the review is read and the import run; the review text is returned.</summary>
-    Private Shared Function Import(cells As Object()(), target As Func(Of Excelimport, RadioButton)) As String
+    ''' <summary>The rows go into a workbook of one sheet; the wizard is pressed through with its own buttons: the target chosen, the
+    ''' file picked in the OpenFileDialog, the file's column for the required name chosen from its combo on the mapping page, the
+    ''' review read and the import run; the review text is returned.</summary>
+    Private Shared Function Import(cells As Object()(), target As Func(Of Excelimport, RadioButton), nameColumn As String) As String
         Dim book = Path.Combine(Path.GetTempPath(), "jobs-excel-" & Guid.NewGuid().ToString("N") & ".xlsx")
         Using package As New ExcelPackage(New FileInfo(book))
             Dim sheet = package.Workbook.Worksheets.Add("Vereq")
@@ -32,13 +36,12 @@ Public Class Jobs13ExcelImportTests
         End Using
 
         FormDriver.Said.Clear()
-        Dim review As String = Nothing
+        Dim review As String = Nothing, shown As String = Nothing
         FormDriver.WhileShown(Of Excelimport)(
             Sub() DorbeNia.My.MyProject.Forms.Esasform.BarButtonItem49.PerformClick(),
             Sub(f)
-                Dim wizard = Field(f, "importWizard")
                 target(f).Checked = True
-                wizard.GoNext()
+                Press(f, NextCaption)
                 ' The file is chosen in the OpenFileDialog, Mono's own modal form.
                 Dim chooser As New Timer() With {.Interval = 100}
                 AddHandler chooser.Tick,
@@ -53,28 +56,41 @@ Public Class Jobs13ExcelImportTests
                 chooser.Start()
                 f.excelimportbutton.PerformClick()
                 chooser.Dispose()
-                Jobs0914Data.Until(Function() Field(f, "filePage").AllowNext)
-                wizard.GoNext()
-                wizard.GoNext()
+                Press(f, NextCaption)
+                Dim combo = CType(Descendants(f).Single(Function(c) c.Name = "cb_" & If(target(f) Is f.mehsulcheckedit, "mehsul", "cariad")), ComboBoxEdit)
+                Pick(combo, nameColumn)
+                shown = Descendants(combo).OfType(Of TextBox)().Single(Function(t) t.Visible).Text
+                Press(f, NextCaption)
                 Jobs0914Data.Until(Function() Field(f, "preparedPlan") IsNot Nothing AndAlso Not CBool(Field(f, "operationRunning")))
                 review = Field(f, "reviewDetailsMemo").Text
-                wizard.GoNext()
+                Press(f, NextCaption)
                 f.yuklebutton.PerformClick()
-                Jobs0914Data.Until(Function() Field(f, "importPage").AllowFinish)
+                Press(f, "Bağla")
             End Sub, DialogResult.OK)
         File.Delete(book)
+        Assert.Equal(nameColumn, shown)
         Return review
     End Function
+
+    Private Const NextCaption As String = "Davam et  ›"
+
+    ''' <summary>The user's pick in a combo: its drop-down button opens the list, where the item is chosen.</summary>
+    Private Shared Sub Pick(combo As ComboBoxEdit, item As String)
+        Descendants(combo).OfType(Of Button)().Single(Function(b) b.Visible AndAlso CType(b.Tag, EditorButton).Kind = ButtonPredefines.Combo).PerformClick()
+        Dim list = CType(Field(combo, "_list"), ListBox)
+        list.SelectedIndex = list.Items.IndexOf(item)
+        combo.ClosePopup()
+    End Sub
 
     ''' <summary>007-13: two products of the workbook land in mehsul with their name, barcode and sale price (ölçü vahidi from its default); a row repeating a barcode of the file and a row without a name are left out and reported.</summary>
     <Fact>
     Public Sub Excel_import_adds_two_products_and_reports_a_repeated_barcode_and_a_missing_name()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim review = Import({({"Məhsul adı", "Barkod", "Satış qiyməti"}),
+        Dim review = Import({({"Əmtəə", "Barkod", "Satış qiyməti"}),
                              ({"Excel A " & tag, "xa" & tag, CObj(4.5)}),
                              ({"Excel B " & tag, "xb" & tag, CObj(7.0)}),
                              ({"Excel A2 " & tag, "xa" & tag, CObj(5.0)}),
-                             ({"", "xc" & tag, CObj(3.0)})}, Function(f) f.mehsulcheckedit)
+                             ({"", "xc" & tag, CObj(3.0)})}, Function(f) f.mehsulcheckedit, "Əmtəə")
 
         Assert.Contains("barkodu Excel daxilində təkrarlanır", review)
         Assert.Contains("Sətir 4: məcburi ad sahəsi boşdur.", review)
@@ -88,10 +104,10 @@ Public Class Jobs13ExcelImportTests
     <Fact>
     Public Sub Excel_import_adds_two_customers_and_reports_a_missing_name()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim review = Import({({"Cari adı", "Telefon 1", "Əvvəlki borc"}),
+        Dim review = Import({({"Şəxs", "Telefon 1", "Əvvəlki borc"}),
                              ({"Excel cari A " & tag, "050" & tag, CObj(12.5)}),
                              ({"", "051" & tag, CObj(3.0)}),
-                             ({"Excel cari B " & tag, "055" & tag, CObj(-4.0)})}, Function(f) f.caricheckedit)
+                             ({"Excel cari B " & tag, "055" & tag, CObj(-4.0)})}, Function(f) f.caricheckedit, "Şəxs")
 
         Assert.Contains("Sətir 2: məcburi ad sahəsi boşdur.", review)
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Əlavə edilənlər: 2"))

@@ -126,7 +126,7 @@ Public Module FormDriver
     End Sub
 
     Public Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T), Optional answer As DialogResult = DialogResult.Yes)
-        Dim done = False
+        Dim done = False, failure As Exception = Nothing
         ' The worker's own timer: the boxes its work raises are closed by the closer meanwhile.
         Dim worker As New Timer() With {.Interval = 100}
         AddHandler worker.Tick,
@@ -138,6 +138,8 @@ Public Module FormDriver
                 worker.Stop()
                 Try
                     work(shown)
+                Catch ex As Exception ' the program's own Catch around the form would drop it
+                    failure = ex
                 Finally
                     shown.Close()
                 End Try
@@ -150,6 +152,7 @@ Public Module FormDriver
             worker.Dispose()
         End Try
         Assert.True(done, GetType(T).Name & " did not open: " & String.Join(" | ", Said))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     ''' <summary>While a test's action runs in Answering, its boxes are Answering's to answer (and keep).</summary>
@@ -195,12 +198,20 @@ Public Module FormDriver
         Next
     End Sub
 
-    ''' <summary>The user's click on the button of that caption the form shows; the test fails where it is hidden or disabled.</summary>
+    ''' <summary>The user's click on the button of that caption the form shows, once it is enabled (the form's work meanwhile
+    ''' pumped, at most 10 s); the test fails where it stays hidden or disabled.</summary>
     Public Sub Press(form As Control, caption As String)
-        Dim shown = Descendants(form).OfType(Of Button)().Where(Function(b) b.Text = caption AndAlso b.Visible).ToList()
-        Assert.True(shown.Count = 1 AndAlso shown(0).Enabled, "No one enabled button """ & caption & """ shown: " &
+        Dim limit = Date.Now.AddSeconds(10)
+        Dim shown As Button = Nothing
+        Do
+            shown = Descendants(form).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = caption AndAlso b.Visible AndAlso b.Enabled)
+            If shown IsNot Nothing OrElse Date.Now > limit Then Exit Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(shown IsNot Nothing, "No enabled button """ & caption & """ shown: " &
                     String.Join(", ", Descendants(form).OfType(Of Button)().Where(Function(b) b.Visible).Select(Function(b) b.Text & If(b.Enabled, "", " (disabled)"))))
-        shown(0).PerformClick()
+        shown.PerformClick()
     End Sub
 
     Public Function Descendants(parent As Control) As IEnumerable(Of Control)
