@@ -260,7 +260,8 @@ Public Class Jobs0910Tests
         Assert.Equal(10D, CDec(ours(0)("SifarisMiqdari")))
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Tədarükçü qalan məhsullar: one chosen supplier's products in stock with their values; moving on with no supplier chosen is refused.</summary>
+    ''' <summary>007-09: Cəld Menü → Tədarükçü qalan məhsullar, pressed through with the wizard's own İrəli: one chosen supplier's products in stock
+    ''' with their values; moving on with no supplier chosen is refused.</summary>
     <Fact>
     Public Sub Supplier_stock_wizard_lists_the_chosen_suppliers_products_in_stock()
         Dim tag = NewTag()
@@ -278,10 +279,10 @@ Public Class Jobs0910Tests
                 Pump(Function() CObj(Field(f, "entityLookup")).Properties.DataSource IsNot Nothing)
                 CObj(Field(f, "selectionMode")).SelectedIndex = 1
                 CObj(Field(f, "entityLookup")).EditValue = Nothing
-                wizard.GoNext()
+                Press(f, "İrəli")
                 CObj(Field(f, "entityLookup")).EditValue = supplier
-                wizard.GoNext()
-                wizard.GoNext()
+                Press(f, "İrəli")
+                Press(f, "İrəli")
                 Pump(Function() wizard.SelectedPage Is Field(f, "resultPage"))
                 listed = DirectCast(CObj(Field(f, "ResultGrid")).DataSource, DataTable).Copy()
             End Sub, DialogResult.OK)
@@ -438,12 +439,6 @@ Public Class Jobs0910Tests
         Return New Date(1900, 1, 1).AddDays((Guid.NewGuid().GetHashCode() And Integer.MaxValue) Mod 36500)
     End Function
 
-
-    ''' <summary>A menu item the main form adds to a submenu in code, found by its name.</summary>
-    Private Shared Function FindItem(menu As DevExpress.XtraBars.BarSubItem, name As String) As DevExpress.XtraBars.BarItemLink
-        Return menu.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = name)
-    End Function
-
     Private Shared Sub ClickField(owner As Object, name As String)
         CObj(Field(owner, name)).PerformClick()
     End Sub
@@ -507,11 +502,6 @@ Public Class Jobs0910Tests
         End Try
         Return texts
     End Function
-
-    Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
-    End Function
-
 
     ''' <summary>Lets the form's awaited work finish (messages pumped) until the condition holds.</summary>
     Private Shared Sub Pump(condition As Func(Of Boolean))

@@ -126,7 +126,7 @@ Public Module FormDriver
     End Sub
 
     Public Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T), Optional answer As DialogResult = DialogResult.Yes)
-        Dim done = False
+        Dim done = False, failure As Exception = Nothing
         ' The worker's own timer: the boxes its work raises are closed by the closer meanwhile.
         Dim worker As New Timer() With {.Interval = 100}
         AddHandler worker.Tick,
@@ -138,6 +138,8 @@ Public Module FormDriver
                 worker.Stop()
                 Try
                     work(shown)
+                Catch ex As Exception ' the program's own Catch around the form would drop it
+                    failure = ex
                 Finally
                     shown.Close()
                 End Try
@@ -150,7 +152,16 @@ Public Module FormDriver
             worker.Dispose()
         End Try
         Assert.True(done, GetType(T).Name & " did not open: " & String.Join(" | ", Said))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
+
+    ''' <summary>While a test's action runs in Answering, its boxes are Answering's to answer (and keep).</summary>
+    Public ReadOnly Property IsAnswering As Boolean
+        Get
+            Return answeringDepth > 0
+        End Get
+    End Property
+    Private answeringDepth As Integer
 
     ''' <summary>Runs what the user does; message and confirmation boxes it raises get the answer.</summary>
     Public Sub Answering(action As Action, answer As DialogResult)
@@ -168,9 +179,11 @@ Public Module FormDriver
                 Next
             End Sub
         closer.Start()
+        answeringDepth += 1
         Try
             action()
         Finally
+            answeringDepth -= 1
             closer.Stop()
             closer.Dispose()
             Threading.SynchronizationContext.SetSynchronizationContext(previous)
@@ -184,6 +197,31 @@ Public Module FormDriver
             b.WriteValue()
         Next
     End Sub
+
+    ''' <summary>The user's click on the button of that caption the form shows, once it is enabled (the form's work meanwhile
+    ''' pumped, at most 10 s); the test fails where it stays hidden or disabled.</summary>
+    Public Sub Press(form As Control, caption As String)
+        Dim limit = Date.Now.AddSeconds(10)
+        Dim shown As Button = Nothing
+        Do
+            shown = Descendants(form).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = caption AndAlso b.Visible AndAlso b.Enabled)
+            If shown IsNot Nothing OrElse Date.Now > limit Then Exit Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(shown IsNot Nothing, "No enabled button """ & caption & """ shown: " &
+                    String.Join(", ", Descendants(form).OfType(Of Button)().Where(Function(b) b.Visible).Select(Function(b) b.Text & If(b.Enabled, "", " (disabled)"))))
+        shown.PerformClick()
+    End Sub
+
+    Public Function Descendants(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
+    ''' <summary>A menu item the main form adds to a submenu in code, found by its name.</summary>
+    Public Function FindItem(menu As DevExpress.XtraBars.BarSubItem, name As String) As DevExpress.XtraBars.BarItemLink
+        Return menu.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = name)
+    End Function
 
     Public Function Member(owner As Object, name As String) As Object
         Return owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(owner)
