@@ -14,7 +14,7 @@ Partial Public Class giris
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
     ''' <summary>
     ''' Checks the register's shift state first and opens a shift only when none is open, then
-    ''' reloads the register details through getinfo.
+    ''' reloads the register details through KasInfo_Wizarpos. A failure reaches the caller.
     ''' </summary>
     Public Async Function OpenShift_Wizarpos() As Task
         Try
@@ -35,14 +35,15 @@ Partial Public Class giris
             Dim resp = Await cashRegister.OpenKasShiftAsync()
 
             ' Code 0 counts as success; any other code passes the register's Message on as the
-            ' exception text and skips getinfo.
+            ' exception text and skips KasInfo_Wizarpos.
             If resp.Code <> 0 Then
                 Throw New Exception(resp.Message)
             End If
 
-            Await getinfo()
+            Await KasInfo_Wizarpos()
 
         Catch ex As Exception
+            Throw
         End Try
     End Function
     ''' <summary>
@@ -74,6 +75,7 @@ Partial Public Class giris
             Await wizarpos_shiftstatus()
 
         Catch ex As Exception
+            Throw
         End Try
     End Function
 

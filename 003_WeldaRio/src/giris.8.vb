@@ -160,9 +160,11 @@ Partial Public Class giris
             End If
 
             ' Terminal information is loaded only after a successful open, because any earlier
-            ' exception jumps to Catch. Both cashpos and wizarpos fall through to getinfo,
-            ' while the other types each call their own info method.
-            If My.Settings.datapay Then
+            ' exception jumps to Catch. cashpos falls through to getinfo, while the other types
+            ' each call their own info method.
+            If My.Settings.wizarpos Then
+                Await KasInfo_Wizarpos()
+            ElseIf My.Settings.datapay Then
                 Await DataPayInfo()
             ElseIf My.Settings.omnitech Then
                 Await OmnitechInfo()

@@ -90,6 +90,14 @@ Partial Public Class setgiris
 
     Partial Public Class selahiyetlerDataTable
 
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "selahiyetler"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
         Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnid

@@ -24,6 +24,11 @@ Namespace DevExpress.XtraTab
         Public Property ShowCloseButton As DefaultBoolean
         Public Property ImageOptions As New ImageOptions()
         Public Property Tooltip As String
+        ''' <summary>Shows the page: its tab control selects it (003's giris moves between its pages so).</summary>
+        Public Shadows Sub Show()
+            MyBase.Show()
+            If TypeOf Parent Is TabControl Then CType(Parent, TabControl).SelectedTab = Me
+        End Sub
     End Class
 
     Public Class TabPageChangedEventArgs

@@ -503,7 +503,7 @@ namespace SqlServerStandIn
             return e + 1;
         }
 
-        /// <summary>Maps a T-SQL type (tokens from..to) to PostgreSQL; ddl picks citext for character columns.</summary>
+        /// <summary>Maps a T-SQL type (tokens from..to) to PostgreSQL; ddl picks citext for character columns (character(n) for char(n)).</summary>
         public static string MapType(List<Token> t, int from, int to, bool ddl, out string baseType)
         {
             int i = from;
@@ -539,7 +539,8 @@ namespace SqlServerStandIn
                 case "rowversion": case "timestamp": return ddl ? "bytea DEFAULT standin_rowversion()" : "bytea";
                 case "varbinary": case "binary": case "image": return "bytea";
                 case "nvarchar": case "varchar": case "nchar": case "char": case "ntext": case "text": case "sysname": case "xml": case "sql_variant":
-                    if (ddl) return "citext";
+                    // char(n)/nchar(n) columns are PostgreSQL's character(n): padded, and compared ignoring trailing blanks, as SQL Server compares strings
+                    if (ddl) return name is "char" or "nchar" && args.Count == 1 && int.TryParse(args[0], out var fixedLength) ? $"character({fixedLength})" : "citext";
                     if (args.Count == 1 && int.TryParse(args[0], out var n)) return $"varchar({n})";
                     return name is "char" or "nchar" && args.Count == 0 ? "varchar(1)" : name is "varchar" or "nvarchar" && args.Count == 0 ? "varchar(30)" : "text";
                 default: return Q(t[i].Text);

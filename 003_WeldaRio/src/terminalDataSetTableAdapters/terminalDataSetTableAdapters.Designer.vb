@@ -7,7 +7,8 @@ Namespace terminalDataSetTableAdapters
 
     '''<summary>
     '''The adapters of terminalDataSet: the rows of the local terminal.mdb (My.Settings.termalayar,
-    '''always the terminal.mdb beside the exe) read and written over OleDb, one table each.
+    '''always the terminal.mdb beside the exe) read and written over OleDb, one table each; the
+    '''DataTable terminalayar holds the table ayar, which the program's other readers and writers use.
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
@@ -15,7 +16,7 @@ Namespace terminalDataSetTableAdapters
         Inherits TerminalTableAdapterBase
 
         Public Sub New()
-            MyBase.New("terminalayar")
+            MyBase.New("ayar")
         End Sub
 
         Public Overridable Function Fill(ByVal dataTable As terminalDataSet.terminalayarDataTable) As Integer
