@@ -12,7 +12,10 @@ DOTNET_TESTS=(
 )
 # VB / net48 xunit projects, run under Mono with xunit.runner.console inside xvfb-run ("project|runner options")
 MONO_TESTS=(
-  tests/WeldaRio.Tests/WeldaRio.Tests.vbproj
+  # the program keeps the first database it reads and one WizarPOS client per process: the start on a new database
+  # and the fiscal clients run in a process of their own
+  "tests/WeldaRio.Tests/WeldaRio.Tests.vbproj|-noclass WeldaRio.Tests.StartTests -noclass WeldaRio.Tests.FiscalRegisterTests"
+  "tests/WeldaRio.Tests/WeldaRio.Tests.vbproj|-class WeldaRio.Tests.StartTests -class WeldaRio.Tests.FiscalRegisterTests"
   tests/Sendmail.Tests/Sendmail.Tests.vbproj
   tests/ExcelToSQL.Tests/ExcelToSQL.Tests.csproj
   tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj

@@ -5,8 +5,7 @@ Imports DorbeNia
 
 ''' <summary>
 ''' The database jobs 007-02..08 work on: the start's catalog (StartDatabase), made and migrated on
-''' the SQL Server stand-in by 001's example (001's net48 migration runner can't load
-''' Microsoft.Data.SqlClient under Mono), named in the connection file the program reads; the
+''' the SQL Server stand-in by 001's example, named in the connection file the program reads; the
 ''' logged-in user is Admin, as giris leaves it for the forms.
 ''' </summary>
 Public Class JobsDatabase

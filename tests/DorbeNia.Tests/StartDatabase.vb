@@ -25,9 +25,8 @@ Friend Module StartDatabase
 
     ''' <summary>
     ''' Makes and migrates the catalog with 001's example (the permission columns the main form reads
-    ''' come with 001's migrations, which the POS runs at its login; 001's net48 migration runner
-    ''' can't load Microsoft.Data.SqlClient under Mono, so the net10.0 example does it, as for 002's
-    ''' tests), then adds the cashier.
+    ''' come with 001's migrations, which the POS runs at its login; here the example does it, as for
+    ''' 002's tests), then adds the cashier.
     ''' </summary>
     Friend Sub Prepare()
         Dim example = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..",

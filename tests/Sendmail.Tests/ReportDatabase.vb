@@ -3,8 +3,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' The database the report reads: made and migrated on the SQL Server stand-in by 001's example
-''' (001's net48 migration runner opens its connections with Microsoft.Data.SqlClient, which does not
-''' load under Mono; build.sh builds the example), named in the connection file where the program
+''' (build.sh builds it), named in the connection file where the program
 ''' looks for it (C:\Miterodb\miterodata.txt, under Mono a file of that name in the working folder),
 ''' with today's movements written by the test.
 ''' </summary>

@@ -3,8 +3,7 @@ Imports System.Diagnostics
 
 ''' <summary>
 ''' The database the jobs behind the login read and write: made and migrated on the SQL Server
-''' stand-in by 001's example as its own process (001's net48 runner cannot connect under Mono),
-''' and named in the connection file where the program looks for it (C:\Miterodb\miterodata.txt,
+''' stand-in by 001's example as its own process, and named in the connection file where the program looks for it (C:\Miterodb\miterodata.txt,
 ''' under Mono with MONO_IOMAP a file of that name below the working folder).
 ''' </summary>
 Friend Module JobsDatabase

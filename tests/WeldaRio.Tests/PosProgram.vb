@@ -1,0 +1,107 @@
+Imports System.Data.Common
+Imports System.Data.SqlClient
+Imports System.Threading
+Imports System.Windows.Forms
+Imports WeldaRio
+
+''' <summary>
+''' The program started in this process as its main form starts it (My.Forms.SplashForm, which opens
+''' the login giris), on the SQL Server stand-in: the connection file C:\Miterodb\miterodata.txt (under
+''' Mono with MONO_IOMAP a file of that name below the working folder) names the database, terminal.mdb
+''' beside the program is the till's. Modal boxes the program opens are closed, their texts kept.
+''' </summary>
+Public Class PosProgram
+    Implements IDisposable
+
+    Private Const ConnectionFile As String = "C:\Miterodb\miterodata.txt"
+    Public ReadOnly Said As New List(Of String)
+    Public ReadOnly LoginForm As giris
+    Private ReadOnly closer As New Windows.Forms.Timer() With {.Interval = 200}
+    Private ReadOnly previousConnection As String
+
+    ''' <summary>A new database with 001's base schema and seed (version 0), as 001-1 makes it; returns its connection string.</summary>
+    Public Shared Function NewDatabase(prefix As String) As String
+        Dim server = Environment.GetEnvironmentVariable("STANDIN_SQL_CONNECTION")
+        If String.IsNullOrWhiteSpace(server) Then server = "Data Source=127.0.0.1,1433;User ID=sa;Password=standin;Encrypt=False;"
+        Dim name = prefix & "_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        DbProcesses.SqlDbGenerator.CreateDatabaseIfNotExist(New SqlConnectionStringBuilder(server), name).GetAwaiter().GetResult()
+        Return New SqlConnectionStringBuilder(server) With {.InitialCatalog = name}.ConnectionString
+    End Function
+
+    ''' <summary>The fiscal register row of terminal.mdb (the first of nbaayar), as the settings tab keeps it.</summary>
+    Public Shared Sub SetRegister(port As String, user As String, pin As String, serial As String)
+        Dim sqlite = DbProviderFactories.GetFactory("Mono.Data.Sqlite")
+        Using connection = sqlite.CreateConnection()
+            connection.ConnectionString = "Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "terminal.mdb")
+            connection.Open()
+            Using command = connection.CreateCommand()
+                command.CommandText = "UPDATE nbaayar SET ip = '127.0.0.1', port = @port, userad = @user, userpin = @pin, cashseri = @serial WHERE nbaid = (SELECT MIN(nbaid) FROM nbaayar)"
+                For Each value In {("@port", port), ("@user", user), ("@pin", pin), ("@serial", serial)}
+                    Dim parameter = command.CreateParameter()
+                    parameter.ParameterName = value.Item1
+                    parameter.Value = value.Item2
+                    command.Parameters.Add(parameter)
+                Next
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Sub New(connectionString As String)
+        Directory.CreateDirectory("C:/Miterodb")
+        previousConnection = If(File.Exists(ConnectionFile), File.ReadAllText(ConnectionFile), Nothing)
+        File.WriteAllText(ConnectionFile, connectionString)
+        AddHandler closer.Tick, AddressOf CloseModalBoxes
+        Run(Sub() WeldaRio.My.MyProject.Forms.SplashForm.Show(), Function() WeldaRio.My.MyProject.Forms.m_giris IsNot Nothing AndAlso WeldaRio.My.MyProject.Forms.m_giris.Visible, 180)
+        LoginForm = WeldaRio.My.MyProject.Forms.m_giris
+        If LoginForm Is Nothing Then Throw New InvalidOperationException("The login did not open: " & String.Join(" | ", Said))
+    End Sub
+
+    ''' <summary>Types the PIN and presses the login's enter key; True when the login has finished (its licence check wrote the footer).</summary>
+    Public Function LogIn(pin As String, Optional seconds As Integer = 60) As Boolean
+        Dim footer = LoginForm.lisencelabel.Text
+        Return Run(Sub()
+                       LoginForm.Guna2TextBox1.Text = pin
+                       LoginForm.btnLoginPasswordEnter.PerformClick()
+                   End Sub, Function() LoginForm.lisencelabel.Text <> footer, seconds)
+    End Function
+
+    ''' <summary>
+    ''' Runs action with this thread's message loop as the program's (its Async handlers go on there)
+    ''' and pumps messages until done is true or the time is up.
+    ''' </summary>
+    Public Function Run(action As Action, done As Func(Of Boolean), seconds As Integer) As Boolean
+        Dim previous = SynchronizationContext.Current
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        closer.Stop()
+        closer.Start() ' a forms timer ticks on the thread that starts it
+        Try
+            action()
+            Dim until = Date.Now.AddSeconds(seconds)
+            Do
+                Application.DoEvents()
+                If done() Then Return True
+                Thread.Sleep(20)
+            Loop While Date.Now < until
+            Return False
+        Finally
+            SynchronizationContext.SetSynchronizationContext(previous)
+        End Try
+    End Function
+
+    Private Sub CloseModalBoxes(sender As Object, e As EventArgs)
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+            Said.Add(box.Text & " " & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+            box.Close()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        closer.Stop()
+        For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+        WeldaRio.My.MyProject.Forms.m_giris = Nothing ' the default instance as the process had it before the start
+        If previousConnection IsNot Nothing Then File.WriteAllText(ConnectionFile, previousConnection)
+    End Sub
+End Class
