@@ -25,7 +25,7 @@ Partial Class perakendesatis
     Friend WithEvents qaytarSpinEdit As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents barkodTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents BarStaticItem2 As System.Windows.Forms.Automation.LiveSettingLabel
+    Friend WithEvents BarStaticItem2 As Label
     Friend WithEvents BarStaticItem6 As Label
     Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents MehsulolcuBindingSource As BindingSource

@@ -121,7 +121,7 @@ Partial Class perakendesatis
         Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.BarStaticItem6 = New System.Windows.Forms.Label()
-        Me.BarStaticItem2 = New System.Windows.Forms.Automation.LiveSettingLabel()
+        Me.BarStaticItem2 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.imtinaButton = New Guna.UI2.WinForms.Guna2Button()
         Me.ferqliButton = New Guna.UI2.WinForms.Guna2Button()

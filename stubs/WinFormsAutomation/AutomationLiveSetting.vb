@@ -1,7 +1,8 @@
 ' Stand-in for .NET Framework 4.8's Label.LiveSetting and its enum AutomationLiveSetting, which Mono's
 ' System.Windows.Forms lacks: perakendesatis's designer sets it on a label, and under Mono the form did not
-' load (TypeLoadException). Compiled into 003 as linked source. The setting is kept on the label; Mono has
-' no UI Automation to announce the label's changes with.
+' load (TypeLoadException). Compiled into 003 as linked source, so the program's Label is this one (the
+' framework's Label through LabelBase, beside this file) with the property. The setting is kept on the label;
+' Mono has no UI Automation to announce the label's changes with.
 Namespace Global.System.Windows.Forms.Automation
 
     Public Enum AutomationLiveSetting
@@ -9,11 +10,13 @@ Namespace Global.System.Windows.Forms.Automation
         Polite = 1
         Assertive = 2
     End Enum
+End Namespace
 
-    ''' <summary>A Label whose LiveSetting is this enum's (the framework's property is missing under Mono).</summary>
-    Public Class LiveSettingLabel
-        Inherits Global.System.Windows.Forms.Label
+Namespace Global.System.Windows.Forms
 
-        Public Shadows Property LiveSetting As AutomationLiveSetting = AutomationLiveSetting.Off
+    Public Class Label
+        Inherits Global.LabelStandIn.LabelBase
+
+        Public Shadows Property LiveSetting As Automation.AutomationLiveSetting = Automation.AutomationLiveSetting.Off
     End Class
 End Namespace
