@@ -36,7 +36,7 @@ namespace SqlServerStandIn
                 var size = (decimal)new FileInfo(path).Length;
                 r.Rows.Add(new object[] { dbName, $"/var/opt/mssql/data/{dbName}.mdf", "D", "PRIMARY", size, 35184372080640m, 1L });
                 r.Rows.Add(new object[] { dbName + "_log", $"/var/opt/mssql/data/{dbName}_log.ldf", "L", DBNull.Value, 0m, 2199023255552m, 2L });
-                SendResult(s, r, null);
+                await SendResult(s, r, null);
                 Done(s, f, CmdSelect, r.Rows.Count, true);
                 return;
             }

@@ -75,8 +75,9 @@ namespace SqlServerStandIn
             int close = MatchParen(t, open);
             var defaults = new List<(string col, string name)>();
             var extra = new List<string>();
-            var cols = TranslateColumnDefs(s, t, open + 1, close, f, table, defaults, extra);
-            await Exec(s, $"CREATE {(temp ? "TEMP " : "")}TABLE {table} ({cols})", ct);
+            var names = new List<string>();
+            var cols = TranslateColumnDefs(s, t, open + 1, close, f, table, defaults, extra, names);
+            await Exec(s, $"CREATE {(temp ? "TEMP " : "")}TABLE {table} ({cols}){Declared(table, names)}", ct);
             foreach (var x in extra) await Exec(s, x, ct);
             foreach (var (col, name) in defaults) await RecordDefault(s, table, col, name);
             ClearCaches();
@@ -105,7 +106,7 @@ namespace SqlServerStandIn
         static readonly HashSet<string> ColStop = new HashSet<string> { "NOT", "NULL", "CONSTRAINT", "PRIMARY", "UNIQUE", "CHECK", "REFERENCES", "IDENTITY", "ROWGUIDCOL", "SPARSE", "DEFAULT", "FOREIGN", "WITH" };
 
         /// <summary>Column definitions and table constraints of CREATE TABLE / DECLARE TABLE / ALTER TABLE ADD.</summary>
-        string TranslateColumnDefs(Session s, List<Token> t, int from, int to, Frame f, string table, List<(string col, string name)> defaults, List<string> extra = null)
+        string TranslateColumnDefs(Session s, List<Token> t, int from, int to, Frame f, string table, List<(string col, string name)> defaults, List<string> extra = null, List<string> names = null)
         {
             var parts = new List<string>();
             foreach (var item in SplitCommas(t.GetRange(from, to - from)))
@@ -127,6 +128,7 @@ namespace SqlServerStandIn
                     continue;
                 }
                 parts.Add(ColumnDef(x, f, table, defaults));
+                names?.Add(x[0].Text);
             }
             return string.Join(", ", parts);
         }
@@ -285,6 +287,7 @@ namespace SqlServerStandIn
                 var items = SplitCommas(t.GetRange(i + 1, t.Count - i - 1));
                 var alters = new List<string>();
                 var defaults = new List<(string col, string name)>();
+                var names = new List<string>();
                 foreach (var it in items)
                 {
                     if (it[0].Is("CONSTRAINT") && it.Count > 2 && it[2].Is("DEFAULT") || it[0].Is("DEFAULT"))
@@ -301,9 +304,10 @@ namespace SqlServerStandIn
                     {
                         var x = it[0].Is("COLUMN") ? it.Skip(1).ToList() : it;
                         alters.Add("ADD COLUMN " + ColumnDef(x, f, table, defaults));
+                        names.Add(x[0].Text);
                     }
                 }
-                await Exec(s, $"ALTER TABLE {table} {string.Join(", ", alters)}", ct);
+                await Exec(s, $"ALTER TABLE {table} {string.Join(", ", alters)}{Declared(table, names)}", ct);
                 foreach (var (col, name) in defaults) await RecordDefault(s, table, col, name);
                 ClearCaches();
                 await RowversionTriggers(s, table);
@@ -401,7 +405,7 @@ namespace SqlServerStandIn
                 {
                     var name = (string)row[0];
                     if (!(await Scalar(s, $"SELECT to_regclass({Translator.Lit(Translator.QuoteIdent(name))}) IS NULL") is true)) continue;
-                    try { await Exec(s, ViewSql(Lexer.Lex((string)row[1]), new Frame(s))); any = true; }
+                    try { await Exec(s, ViewSql(Lexer.Lex((string)row[1]), new Frame(s), out var caseMap)); await SpellView(s, Translator.QuoteIdent(name), caseMap); any = true; }
                     catch (TdsException) { }
                 }
                 if (!any) break;
@@ -438,7 +442,7 @@ namespace SqlServerStandIn
         }
 
         // ---------- views ----------
-        string ViewSql(List<Token> t, Frame f)
+        string ViewSql(List<Token> t, Frame f, out Dictionary<string, string> caseMap)
         {
             int vi = t.FindIndex(x => x.Is("VIEW"));
             int ni = NameEnd(t, vi + 1);
@@ -451,7 +455,19 @@ namespace SqlServerStandIn
             var body = t.GetRange(j + 1, t.Count - j - 1);
             while (body.Count > 0 && body[^1].Is(";")) body.RemoveAt(body.Count - 1);
             // ORDER BY of a TOP 100 PERCENT view carries no meaning; keep it (PostgreSQL accepts it)
-            return $"CREATE VIEW {name}{cols} AS {Translator.Translate(body, f)}";
+            var sql = $"CREATE VIEW {name}{cols} AS {Translator.Translate(body, f, out var tr)}";
+            caseMap = tr.CaseMap;
+            return sql;
+        }
+
+        /// <summary>A view's columns keep the spelling its query returns them under, as a table's do (Declared).</summary>
+        async Task SpellView(Session s, string view, Dictionary<string, string> caseMap)
+        {
+            var def = (string)await Scalar(s, $"SELECT pg_get_viewdef(to_regclass({Translator.Lit(view)}))");
+            var cols = (await Query(s, $"SELECT * FROM ({def.Trim().TrimEnd(';')}) standin_v LIMIT 0")).Columns;
+            await Spell(s, cols, caseMap);
+            var sql = Declared(view, cols.Select(c => c.Name).Where(n => n != ""));
+            if (sql != "") await Exec(s, sql.Substring(2));
         }
 
         async Task CreateView(Session s, Frame f, List<Token> t, bool replace, CancellationToken ct)
@@ -461,10 +477,11 @@ namespace SqlServerStandIn
             int ni = NameEnd(clean, clean.FindIndex(x => x.Is("VIEW")) + 1);
             var name = clean[ni].Text;
             var q = Translator.QuoteIdent(name);
-            var sql = ViewSql(clean, f);
+            var sql = ViewSql(clean, f, out var caseMap);
             if (replace) await Exec(s, $"DROP VIEW IF EXISTS {q} CASCADE");
             else if (await ObjectExists(s, name)) throw new TdsException(2714, $"There is already an object named '{name}' in the database.");
             await Exec(s, sql, ct);
+            await SpellView(s, q, caseMap);
             await SaveModule(s, name, "V", null, null, Original(t, "CREATE"));
             await RestoreViews(s);
         }
@@ -585,17 +602,18 @@ namespace SqlServerStandIn
             throw new TdsException(102, $"Incorrect syntax near '{t[ni + 1].Text}'.", 15);
         }
 
-        /// <summary>Column list of a table type (CREATE TYPE ... AS TABLE) in PostgreSQL terms, or null.</summary>
-        async Task<string> TableTypeColumns(Session s, string type)
+        /// <summary>Column list of a table type (CREATE TYPE ... AS TABLE) in PostgreSQL terms and the names it declares, or null.</summary>
+        async Task<(string cols, List<string> names)> TableTypeColumns(Session s, string type)
         {
             var name = type.Contains('.') ? type.Split('.').Last() : type;
-            if (BuiltinTypes.Contains(name.Split('(')[0].Trim())) return null;
+            if (BuiltinTypes.Contains(name.Split('(')[0].Trim())) return (null, null);
             var def = await Scalar(s, $"SELECT definition FROM standin_modules WHERE type = 'TT' AND name = {Translator.Lit(name)}") as string;
-            if (def == null) return null;
+            if (def == null) return (null, null);
             var t = Translator.Clean(Lexer.Lex(def));
             int open = t.FindIndex(x => x.Is("("));
             int close = MatchParen(t, open);
-            return TranslateColumnDefs(s, t, open + 1, close, new Frame(s), null, null);
+            var names = new List<string>();
+            return (TranslateColumnDefs(s, t, open + 1, close, new Frame(s), null, null, null, names), names);
         }
 
         static readonly HashSet<string> BuiltinTypes = new(StringComparer.OrdinalIgnoreCase)

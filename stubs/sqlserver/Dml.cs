@@ -60,7 +60,7 @@ namespace SqlServerStandIn
             }
             if (output != null && outputInto == null)
             {
-                SendResult(s, r, output);
+                await SendResult(s, r, output);
                 Done(s, f, CmdSelect, r.Rows.Count, true);
                 return;
             }

@@ -101,9 +101,10 @@ namespace SqlServerStandIn
 
         async Task BindTvp(Session s, Frame f, string pname, string ptype, TableValue tv)
         {
-            var cols = await TableTypeColumns(s, ptype) ?? throw new TdsException(2715, $"Column, parameter, or variable {pname}: Cannot find data type {ptype}.");
+            var (cols, declared) = await TableTypeColumns(s, ptype);
+            if (cols == null) throw new TdsException(2715, $"Column, parameter, or variable {pname}: Cannot find data type {ptype}.");
             var tmp = "\"@" + pname.TrimStart('@').ToLowerInvariant() + "_" + (++s.TempCounter) + "\"";
-            await Exec(s, $"CREATE TEMP TABLE {tmp} ({cols})");
+            await Exec(s, $"CREATE TEMP TABLE {tmp} ({cols}){Declared(tmp, declared)}");
             f.TableVars[pname] = tmp;
             if (tv.Rows.Count == 0) return;
             var names = await Query(s, $"SELECT attname::text FROM pg_attribute WHERE attrelid = to_regclass({Translator.Lit(tmp)}) AND attnum > 0 AND NOT attisdropped ORDER BY attnum");
@@ -271,7 +272,7 @@ namespace SqlServerStandIn
                         var type = (Arg("@objtype", 2) as string ?? "").ToUpperInvariant();
                         var parts = obj.Split('.').Select(x => x.Trim('[', ']')).Where(x => !x.Equals("dbo", StringComparison.OrdinalIgnoreCase)).ToList();
                         if (type == "COLUMN" || parts.Count == 2 && type != "INDEX")
-                            await Exec(s, $"ALTER TABLE {Translator.QuoteIdent(parts[0])} RENAME COLUMN {Translator.QuoteIdent(parts[1])} TO {Translator.QuoteIdent(nn)}");
+                            await Exec(s, $"ALTER TABLE {Translator.QuoteIdent(parts[0])} RENAME COLUMN {Translator.QuoteIdent(parts[1])} TO {Translator.QuoteIdent(nn)}{Declared(Translator.QuoteIdent(parts[0]), new[] { nn })}");
                         else if (type == "INDEX") await Exec(s, $"ALTER INDEX {Translator.QuoteIdent(parts[^1])} RENAME TO {Translator.QuoteIdent(nn)}");
                         else
                         {

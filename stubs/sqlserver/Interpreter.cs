@@ -538,7 +538,7 @@ namespace SqlServerStandIn
             s.RowCount = r.Rows.Count;
             if (r.Columns == null) { Done(s, f, CmdSelect, r.Affected, true); return; }
             if (s.Capture != null) { s.Capture.AddRange(r.Rows); return; }
-            SendResult(s, r, tr.CaseMap);
+            await SendResult(s, r, tr.CaseMap);
             Done(s, f, CmdSelect, r.Rows.Count, true);
         }
 
@@ -607,8 +607,9 @@ namespace SqlServerStandIn
                 {
                     int e = MatchParen(t, i + 1);
                     var tmp = "\"@" + name.TrimStart('@').ToLowerInvariant() + "_" + (++s.TempCounter) + "\"";
-                    var body = TranslateColumnDefs(s, t, i + 2, e, f, null, null);
-                    await Exec(s, $"CREATE TEMP TABLE {tmp} ({body})");
+                    var names = new List<string>();
+                    var body = TranslateColumnDefs(s, t, i + 2, e, f, null, null, null, names);
+                    await Exec(s, $"CREATE TEMP TABLE {tmp} ({body}){Declared(tmp, names)}");
                     f.TableVars[name] = tmp;
                     i = e + 1;
                 }
@@ -616,11 +617,11 @@ namespace SqlServerStandIn
                 {
                     int te = Translator.TypeEnd(t, i, t.Count);
                     var type = TypeText(t, i, te);
-                    var tt = await TableTypeColumns(s, type);
+                    var (tt, declared) = await TableTypeColumns(s, type);
                     if (tt != null)
                     {
                         var tmp = "\"@" + name.TrimStart('@').ToLowerInvariant() + "_" + (++s.TempCounter) + "\"";
-                        await Exec(s, $"CREATE TEMP TABLE {tmp} ({tt})");
+                        await Exec(s, $"CREATE TEMP TABLE {tmp} ({tt}){Declared(tmp, declared)}");
                         f.TableVars[name] = tmp;
                         i = te;
                     }
@@ -750,7 +751,7 @@ namespace SqlServerStandIn
             return col;
         }
 
-        void ClearCaches() { lock (_identCache) _identCache.Clear(); lock (_triggerCache) _triggerCache.Clear(); }
+        void ClearCaches() { lock (_identCache) _identCache.Clear(); lock (_triggerCache) _triggerCache.Clear(); _declared.Clear(); }
 
         // ---------- RAISERROR / THROW ----------
         async Task RunRaiserror(Session s, Frame f, List<Token> t)

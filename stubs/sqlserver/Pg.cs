@@ -61,8 +61,11 @@ namespace SqlServerStandIn
                     for (int i = 0; i < rd.FieldCount; i++)
                     {
                         r.Columns.Add(ColumnOf(rd, schema[i], i));
-                        if (r.Columns[i].Type == "smallint" && schema[i] is Npgsql.Schema.NpgsqlDbColumn nc && nc.TableOID != 0 && nc.ColumnAttributeNumber is short an)
-                            (smallCols ??= new()).Add((r.Columns[i], nc.TableOID, an));
+                        if (schema[i] is Npgsql.Schema.NpgsqlDbColumn nc && nc.TableOID != 0 && nc.ColumnAttributeNumber is short an)
+                        {
+                            (r.Columns[i].Table, r.Columns[i].AttNum) = (nc.TableOID, an);
+                            if (r.Columns[i].Type == "smallint") (smallCols ??= new()).Add((r.Columns[i], nc.TableOID, an));
+                        }
                     }
                     while (await rd.ReadAsync(ct))
                     {
@@ -157,14 +160,9 @@ namespace SqlServerStandIn
             return r.Rows.Count > 0 && r.Rows[0].Length > 0 ? r.Rows[0][0] : DBNull.Value;
         }
 
-        void SendResult(Session s, PgResult r, Dictionary<string, string> caseMap)
+        async Task SendResult(Session s, PgResult r, Dictionary<string, string> caseMap)
         {
-            foreach (var c in r.Columns)
-            {
-                if (c.Name == "?column?" || c.Name.StartsWith("c?")) c.Name = "";
-                else if (caseMap != null && caseMap.TryGetValue(c.Name, out var orig)) c.Name = orig;
-                else if (NameCase.TryGetValue(c.Name, out var o2)) c.Name = o2;
-            }
+            await Spell(s, r.Columns, caseMap);
             s.Out.ColMetadata(r.Columns);
             foreach (var row in r.Rows)
             {
@@ -173,7 +171,46 @@ namespace SqlServerStandIn
             }
         }
 
-        /// <summary>Original spelling of column names seen in CREATE/ALTER TABLE (for SELECT *).</summary>
+        /// <summary>Result column names as SQL Server gives them: a name or alias as the statement writes it; a column read
+        /// from a table or view as that one declares it (its column comment, see Declared); else the spelling a CREATE
+        /// TABLE first gave the name (columns of SELECT INTO tables, expressions).</summary>
+        async Task Spell(Session s, List<TdsWriter.Column> cols, Dictionary<string, string> caseMap)
+        {
+            List<TdsWriter.Column> read = null;
+            foreach (var c in cols)
+            {
+                if (c.Name == "?column?" || c.Name.StartsWith("c?")) c.Name = "";
+                else if (caseMap != null && caseMap.TryGetValue(c.Name, out var orig)) c.Name = orig;
+                else if (c.Table != 0) (read ??= new()).Add(c);
+                else if (NameCase.TryGetValue(c.Name, out var o2)) c.Name = o2;
+            }
+            if (read == null) return;
+            var db = s.Pg.Database;
+            var spelled = new Dictionary<(uint, short), string>();
+            foreach (var c in read) if (_declared.TryGetValue((db, c.Table, c.AttNum), out var d)) spelled[(c.Table, c.AttNum)] = d;
+            var keys = string.Join(",", read.Where(x => !spelled.ContainsKey((x.Table, x.AttNum))).Select(x => $"({x.Table}::oid,{x.AttNum})").Distinct());
+            if (keys != "")
+            {
+                using (var cmd = new NpgsqlCommand($"SELECT objoid::bigint, objsubid, description FROM pg_description WHERE classoid = 'pg_class'::regclass AND (objoid, objsubid) IN ({keys})", s.Pg))
+                using (var rd = await cmd.ExecuteReaderAsync())
+                    while (await rd.ReadAsync()) spelled[((uint)rd.GetInt64(0), (short)rd.GetInt32(1))] = rd.GetString(2);
+                if (_declared.Count > 100000) _declared.Clear();
+                foreach (var c in read) _declared.TryAdd((db, c.Table, c.AttNum), spelled.GetValueOrDefault((c.Table, c.AttNum)));
+            }
+            foreach (var c in read)
+                if (spelled.GetValueOrDefault((c.Table, c.AttNum)) is string d && d.ToLowerInvariant() == c.Name) c.Name = d;
+                else if (NameCase.TryGetValue(c.Name, out var o2)) c.Name = o2;
+        }
+
+        /// <summary>Spellings read by Spell, by database, table and column number (null: none kept); DDL empties it.</summary>
+        readonly System.Collections.Concurrent.ConcurrentDictionary<(string, uint, short), string> _declared = new();
+
+        /// <summary>COMMENT statements keeping the spelling each column of the table was declared with (SELECT * returns it),
+        /// with the table itself, so that it holds for that table alone and lasts through a restart and BACKUP/RESTORE.</summary>
+        static string Declared(string table, IEnumerable<string> names) =>
+            string.Concat(names.Select(n => $"; COMMENT ON COLUMN {table}.{Translator.QuoteIdent(n)} IS {Translator.Lit(n)}"));
+
+        /// <summary>Spelling of column names seen in CREATE/ALTER TABLE, for result columns not read from a declared table.</summary>
         public static readonly System.Collections.Concurrent.ConcurrentDictionary<string, string> NameCase = new();
 
         static TdsException Map(PostgresException e, string sql)

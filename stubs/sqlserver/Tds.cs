@@ -131,6 +131,7 @@ namespace SqlServerStandIn
             public string Type;   // int, bigint, smallint, tinyint, bit, decimal, float, real, datetime, date, time, uniqueidentifier, nvarchar, varbinary
             public int Length;    // nvarchar/varbinary: -1 for max
             public byte Precision, Scale;
+            public uint Table; public short AttNum;   // the PostgreSQL table column it was read from, if any
         }
 
         public void ColMetadata(IList<Column> cols)

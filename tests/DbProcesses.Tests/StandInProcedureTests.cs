@@ -77,6 +77,14 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         Assert.Equal(7m, decimal.Parse((string)change["YeniDeyer"], System.Globalization.CultureInfo.InvariantCulture));
     }
 
+    [Fact]
+    public void Select_star_names_each_column_as_its_own_table_declares_it()
+    {
+        // the base script declares kassalar.[id], migration 177 MobilSifaris.Id (the Azerbaijani culture tells "id" from "Id")
+        Assert.Contains("id", ColumnNames(_migrated, "SELECT kassalar.* FROM kassalar"));
+        Assert.Contains("Id", ColumnNames(_migrated, "SELECT * FROM MobilSifaris"));
+    }
+
     private static DataTable Procedure(string database, string name, params (string name, object value)[] parameters)
     {
         using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
@@ -85,5 +93,14 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         var table = new DataTable();
         new SqlDataAdapter(command).Fill(table);
         return table;
+    }
+
+    private static string[] ColumnNames(string database, string sql)
+    {
+        using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
+        using var command = new SqlCommand(sql, connection);
+        connection.Open();
+        using var reader = command.ExecuteReader();
+        return Enumerable.Range(0, reader.FieldCount).Select(reader.GetName).ToArray();
     }
 }
