@@ -22,7 +22,18 @@ Namespace DevExpress.XtraWizard
         Public Event PageCommit As EventHandler
         Public Event PageInit As EventHandler
         Public Property AllowBack As Boolean = True
-        Public Property AllowNext As Boolean = True
+        Private _allowNext As Boolean = True
+        ''' <summary>The shown page's Next button follows it at once.</summary>
+        Public Property AllowNext As Boolean
+            Get
+                Return _allowNext
+            End Get
+            Set(value As Boolean)
+                If value = _allowNext Then Return
+                _allowNext = value
+                TryCast(Parent?.Parent, WizardControl)?.PageChanged(Me)
+            End Set
+        End Property
         Public Property AllowFinish As Boolean = True
         Public Property AllowCancel As Boolean = True
         Friend Function Validate(d As Direction) As Boolean
@@ -262,6 +273,10 @@ Namespace DevExpress.XtraWizard
                 SelectPage(value, If(Pages.IndexOf(value) < Pages.IndexOf(_selected), Direction.Backward, Direction.Forward))
             End Set
         End Property
+
+        Friend Sub PageChanged(p As BaseWizardPage)
+            If p Is _selected Then UpdateChrome()
+        End Sub
 
         Friend Sub PageAdded(p As BaseWizardPage)
             p.Dock = DockStyle.Fill

@@ -3,9 +3,10 @@ Imports DorbeNia
 
 ''' <summary>
 ''' Job 007-14 from the program's menu: Kömək → Mobil tətbiq opens the hosting panel for the admin
-''' the login signed in. On this machine the Windows service manager has no service installed
-''' (stubs/ServiceProcess), and there is no .NET 8 runtime and no HostedApi package beside the
-''' program, so the wizard ends at its second step; the panel's own buttons say what is missing.
+''' the login signed in. The build lays HostedApi (006) beside the program and the host's .NET 8
+''' ASP.NET Core runtime in dotnet/ of the working folder (Program Files under Mono); the Windows
+''' service manager has no service installed (stubs/ServiceProcess) and the hosting service
+''' GalteLin.Service.exe is not there, so the wizard's install step ends at the missing service.
 ''' </summary>
 Public Class Jobs14HostingTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
@@ -17,26 +18,50 @@ Public Class Jobs14HostingTests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-14: the database check passes on the stand-in, the packages step stops the wizard, diagnostics show the hosting service as not installed, the print agent's link finds no browser.</summary>
+    ''' <summary>007-14: the wizard's checks pass (database on the stand-in, runtime, HostedApi), the tunnel mode and its settings are taken with no tunnel service listed, install ends at the missing hosting service; diagnostics show the service not installed, the print agent's link finds no browser.</summary>
     <Fact>
-    Public Sub Mobile_panel_checks_the_database_stops_at_the_missing_packages_and_reports_the_missing_service()
+    Public Sub Mobile_panel_wizard_runs_to_the_install_which_reports_the_missing_service()
         Dim main = LogIn("Admin", "1234")
         FormDriver.Said.Clear()
+        Dim free As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0) ' the port the user types: one free here
+        free.Start()
+        Dim port = CType(free.LocalEndpoint, System.Net.IPEndPoint).Port
+        free.Stop()
         FormDriver.WhileShown(Of HostingManagementForm)(
             Sub() main.BarSubItem4.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = "HostingMenuItem").PerformClick(),
             Sub(f)
                 Dim wizard = CType(Field(f, "_wizard"), DevExpress.XtraWizard.WizardControl)
-                Assert.Equal("✓ UYĞUNDUR  ·  " & StartDatabase.Name, CType(Field(f, "_databaseStatusLabel"), Label).Text)
                 Dim nextButton = Buttons(wizard).First(Function(b) b.Text.StartsWith("Davam et"))
-                nextButton.PerformClick()
-                Jobs0914Data.Until(Function() wizard.SelectedPage.Text.StartsWith("2/5"))
-                Assert.StartsWith("2/5", wizard.SelectedPage.Text)
-                Assert.Equal("Quraşdırılmayıb", CType(Field(f, "_dotNetStatusLabel"), Label).Text)
-                Assert.Equal("Paket tapılmadı", CType(Field(f, "_apiPackageStatusLabel"), Label).Text)
+                Dim page = Function() wizard.SelectedPage.Text
+                Assert.Equal("✓ UYĞUNDUR  ·  " & StartDatabase.Name, CType(Field(f, "_databaseStatusLabel"), Label).Text)
+                Press(nextButton)
+                Assert.StartsWith("2/5", page())
+                Assert.StartsWith("Hazır  ·  8.0.", CType(Field(f, "_dotNetStatusLabel"), Label).Text)
+                Assert.Equal("Hazır", CType(Field(f, "_apiPackageStatusLabel"), Label).Text)
+                Press(nextButton)
+                Assert.StartsWith("3/5", page())
                 Assert.False(nextButton.Enabled)
+                Press(CType(Field(f, "_tokenModeRadio"), RadioButton))
+                Press(nextButton)
+                Press(CType(Field(f, "_tokenReadyYesRadio"), RadioButton))
+                Press(nextButton)
+                Assert.Equal("4/5 · Tunel ayarları", page())
+
+                FormDriver.WhileShown(Of HostingTokenServicesForm)(
+                    Sub() Press(Buttons(f).First(Function(b) b.Text = "Mövcud tunel servisləri")),
+                    Sub(d) Assert.Equal(0, CType(Field(d, "_list"), ListView).Items.Count), DialogResult.OK)
+                CType(Field(f, "_portTextBox"), TextBox).Text = port.ToString()
+                CType(Field(f, "_hostnameTextBox"), TextBox).Text = "magaza.example"
+                CType(Field(f, "_tokenTextBox"), TextBox).Text = "eyJhIjoiMSIsInQiOiIyIiwicyI6IjMifQ=="
+                Press(nextButton)
+                Assert.StartsWith("5/5", page())
+                Assert.Contains("Bağlantı: https://magaza.example", CType(Field(f, "_installSummaryLabel"), Label).Text)
+                Press(Buttons(f).First(Function(b) b.Text = "Quraşdır və başlat"))
+                Jobs0914Data.Until(Function() Not CBool(Field(f, "_isBusy")))
+                Assert.Equal("Hosting service executable was not found.", CType(Field(f, "_installProgressLabel"), Label).Text)
 
                 FormDriver.WhileShown(Of HostingDiagnosticsForm)(
-                    Sub() Buttons(f).First(Function(b) b.Text = "Diaqnostika").PerformClick(),
+                    Sub() Press(Buttons(f).First(Function(b) b.Text = "Diaqnostika")),
                     Sub(d)
                         Dim grid = CType(Field(d, "_grid"), DataGridView)
                         Jobs0914Data.Until(Function() grid.Rows.Count > 0 AndAlso Not CBool(Field(d, "_isBusy")))
@@ -45,7 +70,7 @@ Public Class Jobs14HostingTests
                         Assert.Equal("SQL server və baza cavab verir.", summary("Verilənlər bazası"))
                     End Sub, DialogResult.OK)
 
-                Buttons(f).First(Function(b) b.Text = "Print Agent yüklə").PerformClick()
+                Press(Buttons(f).First(Function(b) b.Text = "Print Agent yüklə"))
             End Sub, DialogResult.OK)
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Print Agent yükləmə linki brauzerdə açıla bilmədi"))
     End Sub
@@ -61,6 +86,13 @@ Public Class Jobs14HostingTests
                              End Sub, DialogResult.OK)
         Return DorbeNia.My.MyProject.Forms.Esasform
     End Function
+
+    ''' <summary>The user's click, once the button can be clicked (a box of the main form's start may cover the panel meanwhile).</summary>
+    Private Shared Sub Press(button As ButtonBase)
+        Jobs0914Data.Until(Function() button.CanSelect)
+        Assert.True(button.CanSelect, button.Text & " can't be clicked")
+        CObj(button).PerformClick()
+    End Sub
 
     Private Shared Function Buttons(owner As Control) As IEnumerable(Of Button)
         Return owner.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, {DirectCast(c, Button)}, {}).Concat(Buttons(c)))
