@@ -2421,6 +2421,9 @@ Public Class HostingManagementForm
             _installProgressBar.Style = ProgressBarStyle.Marquee
             _installProgressBar.MarqueeAnimationSpeed = 28
             Dim progress As New Progress(Of String)(Sub(message)
+                                                        ' A report posted just before a quick failure can arrive after the
+                                                        ' failure's notice; once the install is over it is dropped.
+                                                        If Not _isBusy Then Return
                                                         _installProgressLabel.Text = message
                                                         _installProgressLabel.ForeColor = WarningColor
                                                     End Sub)

@@ -27,7 +27,7 @@ Public Class Jobs14HostingTests
         free.Start()
         Dim port = CType(free.LocalEndpoint, System.Net.IPEndPoint).Port
         free.Stop()
-        FormDriver.WhileShown(Of HostingManagementForm)(
+        WhileShown(Of HostingManagementForm)(
             Sub() main.BarSubItem4.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = "HostingMenuItem").PerformClick(),
             Sub(f)
                 Dim wizard = CType(Field(f, "_wizard"), DevExpress.XtraWizard.WizardControl)
@@ -47,9 +47,9 @@ Public Class Jobs14HostingTests
                 Press(nextButton)
                 Assert.Equal("4/5 · Tunel ayarları", page())
 
-                FormDriver.WhileShown(Of HostingTokenServicesForm)(
+                WhileShown(Of HostingTokenServicesForm)(
                     Sub() Press(Buttons(f).First(Function(b) b.Text = "Mövcud tunel servisləri")),
-                    Sub(d) Assert.Equal(0, CType(Field(d, "_list"), ListView).Items.Count), DialogResult.OK)
+                    Sub(d) Assert.Equal(0, CType(Field(d, "_list"), ListView).Items.Count))
                 CType(Field(f, "_portTextBox"), TextBox).Text = port.ToString()
                 CType(Field(f, "_hostnameTextBox"), TextBox).Text = "magaza.example"
                 CType(Field(f, "_tokenTextBox"), TextBox).Text = "eyJhIjoiMSIsInQiOiIyIiwicyI6IjMifQ=="
@@ -58,9 +58,10 @@ Public Class Jobs14HostingTests
                 Assert.Contains("Bağlantı: https://magaza.example", CType(Field(f, "_installSummaryLabel"), Label).Text)
                 Press(Buttons(f).First(Function(b) b.Text = "Quraşdır və başlat"))
                 Jobs0914Data.Until(Function() Not CBool(Field(f, "_isBusy")))
+                Application.DoEvents() ' what the install reported meanwhile has arrived
                 Assert.Equal("Hosting service executable was not found.", CType(Field(f, "_installProgressLabel"), Label).Text)
 
-                FormDriver.WhileShown(Of HostingDiagnosticsForm)(
+                WhileShown(Of HostingDiagnosticsForm)(
                     Sub() Press(Buttons(f).First(Function(b) b.Text = "Diaqnostika")),
                     Sub(d)
                         Dim grid = CType(Field(d, "_grid"), DataGridView)
@@ -68,10 +69,10 @@ Public Class Jobs14HostingTests
                         Dim summary = Function(component As String) CStr(grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Component").Value) = component).Cells("Summary").Value)
                         Assert.Equal("Hosting servisi quraşdırılmayıb.", summary("Hosting Windows servisi"))
                         Assert.Equal("SQL server və baza cavab verir.", summary("Verilənlər bazası"))
-                    End Sub, DialogResult.OK)
+                    End Sub)
 
                 Press(Buttons(f).First(Function(b) b.Text = "Print Agent yüklə"))
-            End Sub, DialogResult.OK)
+            End Sub)
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Print Agent yükləmə linki brauzerdə açıla bilmədi"))
     End Sub
 
@@ -86,6 +87,19 @@ Public Class Jobs14HostingTests
                              End Sub, DialogResult.OK)
         Return DorbeNia.My.MyProject.Forms.Esasform
     End Function
+
+    ''' <summary>FormDriver.WhileShown (boxes answered OK), a failure of the work on the shown form rethrown to the test (from the form's timer it would only reach a ThreadExceptionDialog).</summary>
+    Private Shared Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T))
+        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        FormDriver.WhileShown(Of T)(open, Sub(f)
+                                              Try
+                                                  work(f)
+                                              Catch ex As Exception
+                                                  failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                              End Try
+                                          End Sub, DialogResult.OK)
+        failure?.Throw()
+    End Sub
 
     ''' <summary>The user's click, once the button can be clicked (a box of the main form's start may cover the panel meanwhile).</summary>
     Private Shared Sub Press(button As ButtonBase)
