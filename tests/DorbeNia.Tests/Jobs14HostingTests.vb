@@ -15,7 +15,11 @@ Public Class Jobs14HostingTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
+        ' The login this class showed goes too: a later start (StartTests' splash) shows a new one that lists the users then.
+        FormDriver.Answering(Sub()
+                                 DorbeNia.My.MyProject.Forms.Esasform = Nothing
+                                 DorbeNia.My.MyProject.Forms.giris = Nothing
+                             End Sub, DialogResult.OK)
     End Sub
 
     ''' <summary>007-14: the wizard's checks pass (database on the stand-in, runtime, HostedApi), the tunnel mode and its settings are taken with no tunnel service listed, install ends at the missing hosting service; diagnostics show the service not installed, the print agent's link finds no browser.</summary>
