@@ -4,7 +4,9 @@
 ' where Mono's differ:
 ' - AddNew makes the new item the current one (Mono's leaves Position where it was: "Yeni" refilled the row before);
 ' - EndEdit first writes into the current item the bound controls' values changed since the item was shown, as .NET's
-'   CurrencyManager.EndCurrentEdit does (Mono's writes none: a value set by code, never validated, was lost).
+'   CurrencyManager.EndCurrentEdit does (Mono's writes none: a value set by code, never validated, was lost);
+' - DataSource keeps a DataMember given while the source is initializing, as .NET does (the designer sets a relation
+'   of a source not yet filled first: Mono's drops it, and the list shows the parent rows instead of their children).
 Imports System.Collections.Generic
 Imports System.ComponentModel
 Imports System.Data
@@ -65,6 +67,18 @@ Namespace Global.System.Windows.Forms
             Next
             MyBase.EndEdit()
         End Sub
+
+        ''' <summary>The data source; a data member set before it while initializing stays (to be checked at EndInit).</summary>
+        Public Shadows Property DataSource As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(value As Object)
+                Dim member = DataMember
+                MyBase.DataSource = value
+                If Not CType(Me, ISupportInitializeNotification).IsInitialized AndAlso member <> "" AndAlso DataMember = "" Then MyBase.DataMember = member
+            End Set
+        End Property
 
         ''' <summary>Adds an item and makes it the current one (the item before it ended first).</summary>
         Public Overrides Function AddNew() As Object

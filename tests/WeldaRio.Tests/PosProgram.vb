@@ -18,6 +18,7 @@ Public Class PosProgram
     Public ReadOnly LoginForm As giris
     Private ReadOnly closer As New Windows.Forms.Timer() With {.Interval = 200}
     Private ReadOnly previousConnection As String
+    Private ReadOnly driven As New List(Of Type) ' the forms a test is working on: the closer leaves them
 
     ''' <summary>A new database with 001's base schema and seed (version 0), as 001-1 makes it; returns its connection string.</summary>
     Public Shared Function NewDatabase(prefix As String) As String
@@ -49,6 +50,7 @@ Public Class PosProgram
 
     Public Sub New(connectionString As String)
         Directory.CreateDirectory("C:/Miterodb")
+        Directory.CreateDirectory("xml") ' the till's folder of saved grid layouts and pending sales, beside the connection file
         previousConnection = If(File.Exists(ConnectionFile), File.ReadAllText(ConnectionFile), Nothing)
         File.WriteAllText(ConnectionFile, connectionString)
         AddHandler closer.Tick, AddressOf CloseModalBoxes
@@ -89,8 +91,42 @@ Public Class PosProgram
         End Try
     End Function
 
+    ''' <summary>
+    ''' Runs open, which shows a form of type T (a button's ShowDialog, as the cashier presses it), and
+    ''' once that form shows, does the cashier's part on it (work); then closes it where it is still
+    ''' open. A failure of work is the test's, thrown here once open has returned.
+    ''' </summary>
+    Public Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T), Optional seconds As Integer = 120)
+        Dim done = False, failure As Exception = Nothing
+        Dim worker As New Windows.Forms.Timer() With {.Interval = 100}
+        AddHandler worker.Tick,
+            Sub()
+                Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If shown Is Nothing Then Return
+                worker.Stop()
+                Try
+                    work(shown)
+                Catch ex As Exception ' the program's own Catch around the form would drop it
+                    failure = ex
+                Finally
+                    done = True
+                    If Not shown.IsDisposed AndAlso shown.Visible Then shown.Close()
+                End Try
+            End Sub
+        driven.Add(GetType(T))
+        worker.Start()
+        Try
+            Run(open, Function() done, seconds)
+        Finally
+            worker.Dispose()
+            driven.Remove(GetType(T))
+        End Try
+        Assert.True(done, GetType(T).Name & " did not open: " & String.Join(" | ", Said))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
     Private Sub CloseModalBoxes(sender As Object, e As EventArgs)
-        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not driven.Contains(f.GetType())).ToList()
             Said.Add(box.Text & " " & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
             box.Close()
         Next
