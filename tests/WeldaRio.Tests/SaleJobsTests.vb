@@ -23,8 +23,8 @@ Public Class SaleJobsTests
         Dim tag = DateTime.UtcNow.Ticks.ToString().Substring(9)
         Dim tea = "469" & tag, cheese = "27" & tag.Substring(tag.Length - 5)
         JobsDatabase.Prepare()
-        JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv, idolcu) VALUES (N'Çay 100q', @p0, 10, 1, 1)", tea)
-        JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv, idolcu) VALUES (N'Pendir', @p0, 12, 1, 2)", cheese)
+        Product("Çay 100q", tea, 10D)
+        Product("Pendir", cheese, 12D, 2)
         Dim campaign = CInt(JobsDatabase.Scalar("INSERT INTO dbo.SatisKampaniyasi (Ad, Veziyyet, HedefNovu, EndirimNovu, EndirimDeyeri, BaslamaVaxti, BitmeVaxti) OUTPUT INSERTED.Id VALUES (@p0, 1, 2, 1, 10, @p1, @p2)",
                                                 "Çay həftəsi " & tag, Date.Today.AddDays(-1), Date.Today.AddYears(5)))
         JobsDatabase.Scalar("INSERT INTO dbo.SatisKampaniyaMehsul (KampaniyaId, MehsulId) SELECT @p0, id FROM dbo.mehsul WHERE barkod = @p1", campaign, tea)
@@ -103,65 +103,62 @@ Public Class SaleJobsTests
         Dim tag = DateTime.UtcNow.Ticks.ToString().Substring(9)
         Dim tea = "469" & tag, sugar = "470" & tag, card = "BK" & tag, seller = "Leyla " & tag
         JobsDatabase.Prepare()
-        JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv, idolcu) VALUES (N'Çay 100q', @p0, 10, 1, 1)", tea)
-        JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv, idolcu) VALUES (N'Şəkər 1kq', @p0, 5, 1, 1)", sugar)
+        Product("Çay 100q", tea, 10D)
+        Product("Şəkər 1kq", sugar, 5D)
         JobsDatabase.Scalar("INSERT INTO dbo.Saticilar (saticiadsoyad, aktiv) VALUES (@p0, 1)", seller)
-        NoRegister()
-        Using program = LoggedIn()
-            program.WhileShown(Of perakendesatis)(AddressOf program.LoginForm.btnsatis.PerformClick,
-                Sub(sale)
-                    Scan(sale, tea)
-                    Scan(sale, sugar)
-                    Scan(sale, sugar)
-                    sale.GridView1.FocusedRowHandle = 0
-                    program.WhileShown(Of faizdeyis)(AddressOf sale.mendirimbutton.PerformClick,
-                        Sub(f)
-                            f.SpinEdit1.EditValue = 10D
-                            f.SimpleButton1.PerformClick() ' Faiz
-                        End Sub)
-                    Assert.Equal({"1,00", "19,00"}, {sale.LabelControl4.Text, sale.LabelControl5.Text})
-                    program.WhileShown(Of faizform)(AddressOf sale.sendirimbutton.PerformClick,
-                        Sub(f)
-                            f.SpinEdit1.EditValue = 2D
-                            f.SimpleButton6.PerformClick() ' Məbləğ
-                        End Sub)
-                    Assert.Equal({"2,00", "18,00"}, {sale.LabelControl4.Text, sale.LabelControl5.Text})
-                    program.WhileShown(Of emekdaslar)(AddressOf sale.emekdasbutton.PerformClick,
-                        Sub(f)
-                            f.TextEdit1.EditValue = seller
-                            Press(f, Keys.Enter)
-                        End Sub)
-                    program.WhileShown(Of kartaxtar)(AddressOf sale.bonusbuton.PerformClick,
-                        Sub(search)
-                            search.TextEdit1.EditValue = card
-                            search.SimpleButton2.PerformClick()
-                            Assert.Equal("Kart tapılmadı", search.LabelControl2.Text)
-                            program.WhileShown(Of yenikart)(AddressOf search.SimpleButton1.PerformClick, ' Yeni Kart
-                                Sub(f)
-                                    f.AdsoyadTextEdit.EditValue = "Aysel Məmmədova"
-                                    f.KartnoTextEdit.EditValue = card
-                                    f.FaizSpinEdit.EditValue = 0D
-                                    f.qaytarbutton.PerformClick() ' Saxla Və Bonus
-                                    Assert.Equal("Bonus Faizi Əlavə Olunmuyub", f.LabelControl1.Text)
-                                    f.FaizSpinEdit.EditValue = 5D
-                                    f.qaytarbutton.PerformClick()
-                                End Sub)
-                        End Sub)
-                    Pay(program, sale)
+        Selling(
+            Sub(program, sale)
+                Scan(sale, tea)
+                Scan(sale, sugar)
+                Scan(sale, sugar)
+                sale.GridView1.FocusedRowHandle = 0
+                program.WhileShown(Of faizdeyis)(AddressOf sale.mendirimbutton.PerformClick,
+                    Sub(f)
+                        f.SpinEdit1.EditValue = 10D
+                        f.SimpleButton1.PerformClick() ' Faiz
+                    End Sub)
+                Assert.Equal({"1,00", "19,00"}, {sale.LabelControl4.Text, sale.LabelControl5.Text})
+                program.WhileShown(Of faizform)(AddressOf sale.sendirimbutton.PerformClick,
+                    Sub(f)
+                        f.SpinEdit1.EditValue = 2D
+                        f.SimpleButton6.PerformClick() ' Məbləğ
+                    End Sub)
+                Assert.Equal({"2,00", "18,00"}, {sale.LabelControl4.Text, sale.LabelControl5.Text})
+                program.WhileShown(Of emekdaslar)(AddressOf sale.emekdasbutton.PerformClick,
+                    Sub(f)
+                        f.TextEdit1.EditValue = seller
+                        Press(f, Keys.Enter)
+                    End Sub)
+                program.WhileShown(Of kartaxtar)(AddressOf sale.bonusbuton.PerformClick,
+                    Sub(search)
+                        search.TextEdit1.EditValue = card
+                        search.SimpleButton2.PerformClick()
+                        Assert.Equal("Kart tapılmadı", search.LabelControl2.Text)
+                        program.WhileShown(Of yenikart)(AddressOf search.SimpleButton1.PerformClick, ' Yeni Kart
+                            Sub(f)
+                                f.AdsoyadTextEdit.EditValue = "Aysel Məmmədova"
+                                f.KartnoTextEdit.EditValue = card
+                                f.FaizSpinEdit.EditValue = 0D
+                                f.qaytarbutton.PerformClick() ' Saxla Və Bonus
+                                Assert.Equal("Bonus Faizi Əlavə Olunmuyub", f.LabelControl1.Text)
+                                f.FaizSpinEdit.EditValue = 5D
+                                f.qaytarbutton.PerformClick()
+                            End Sub)
+                    End Sub)
+                Pay(program, sale)
 
-                    Dim sold = Convert.ToString(JobsDatabase.Scalar("SELECT nomre FROM dbo.Qaimeler WHERE idqaimetip = 5 AND id = (SELECT MAX(idqaime) FROM dbo.malhereket WHERE barkod = @p0)", tea))
-                    program.WhileShown(Of qaimeqaytarma)(
-                        Sub() program.WhileShown(Of qaytarmamenu)(AddressOf sale.qaytarbutton.PerformClick, Sub(menu) menu.SimpleButton1.PerformClick()),
-                        Sub(f)
-                            f.TextEdit4.EditValue = sold ' Qəbz Nö
-                            f.Button4.PerformClick()
-                            Assert.Equal(2, f.GridView1.RowCount)
-                            f.SimpleButton3.PerformClick() ' Hamısını Seç
-                        End Sub)
-                    Assert.Equal({"6", "2", "18,00"}, {Convert.ToString(sale.IdtipSpinEdit.EditValue), sale.GridView1.RowCount.ToString(), sale.LabelControl5.Text})
-                    Assert.True(program.Run(AddressOf sale.nagdbutton.PerformClick, Function() sale.GridView1.RowCount = 0, 60), String.Join(" | ", program.Said))
-                End Sub)
-        End Using
+                Dim sold = Convert.ToString(JobsDatabase.Scalar("SELECT nomre FROM dbo.Qaimeler WHERE idqaimetip = 5 AND id = (SELECT MAX(idqaime) FROM dbo.malhereket WHERE barkod = @p0)", tea))
+                program.WhileShown(Of qaimeqaytarma)(
+                    Sub() program.WhileShown(Of qaytarmamenu)(AddressOf sale.qaytarbutton.PerformClick, Sub(menu) menu.SimpleButton1.PerformClick()),
+                    Sub(f)
+                        f.TextEdit4.EditValue = sold ' Qəbz Nö
+                        f.Button4.PerformClick()
+                        Assert.Equal(2, f.GridView1.RowCount)
+                        f.SimpleButton3.PerformClick() ' Hamısını Seç
+                    End Sub)
+                Assert.Equal({"6", "2", "18,00"}, {Convert.ToString(sale.IdtipSpinEdit.EditValue), sale.GridView1.RowCount.ToString(), sale.LabelControl5.Text})
+                Assert.True(program.Run(AddressOf sale.nagdbutton.PerformClick, Function() sale.GridView1.RowCount = 0, 60), String.Join(" | ", program.Said))
+            End Sub)
 
         Dim cardId = JobsDatabase.Scalar("SELECT id FROM dbo.Kartlar WHERE kartno = @p0 AND faiz = 5", card)
         Dim receipts = Table("SELECT id, idqaimetip, idkart, bonusbarkod, bonusfaiz, mebleg, endirim, yekunmebleg, nagdodeme FROM dbo.Qaimeler WHERE id IN (SELECT idqaime FROM dbo.malhereket WHERE barkod = @p0) ORDER BY id", tea)
@@ -183,41 +180,38 @@ Public Class SaleJobsTests
         Dim tag = DateTime.UtcNow.Ticks.ToString().Substring(9)
         Dim tea = "469" & tag, sugar = "470" & tag, note = "Müştəri qayıdacaq " & tag
         JobsDatabase.Prepare()
-        JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv, idolcu) VALUES (N'Çay 100q', @p0, 10, 1, 1)", tea)
-        JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv, idolcu) VALUES (N'Şəkər 1kq', @p0, 5, 1, 1)", sugar)
-        NoRegister()
-        Using program = LoggedIn()
-            program.WhileShown(Of perakendesatis)(AddressOf program.LoginForm.btnsatis.PerformClick,
-                Sub(sale)
-                    Scan(sale, tea)
-                    Scan(sale, sugar)
-                    sale.sebetbutton.PerformClick()
-                    Application.DoEvents()
-                    Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is sebet)
+        Product("Çay 100q", tea, 10D)
+        Product("Şəkər 1kq", sugar, 5D)
+        Selling(
+            Sub(program, sale)
+                Scan(sale, tea)
+                Scan(sale, sugar)
+                sale.sebetbutton.PerformClick()
+                Application.DoEvents()
+                Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is sebet)
 
-                    program.WhileShown(Of gozletme)(AddressOf sale.gozlebutton.PerformClick,
-                        Sub(f)
-                            f.QeydTextBox.Text = note
-                            f.SimpleButton1.PerformClick() ' Gözlət
-                        End Sub)
-                    Assert.Equal(0, sale.GridView1.RowCount)
-                    Dim held = JobsDatabase.Scalar("SELECT id FROM dbo.Pegozlemebasliq WHERE qeyd = @p0", note)
-                    Assert.Equal(2, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM dbo.Perakendegozleyenmallar WHERE idbasliq = @p0", held)))
+                program.WhileShown(Of gozletme)(AddressOf sale.gozlebutton.PerformClick,
+                    Sub(f)
+                        f.QeydTextBox.Text = note
+                        f.SimpleButton1.PerformClick() ' Gözlət
+                    End Sub)
+                Assert.Equal(0, sale.GridView1.RowCount)
+                Dim held = JobsDatabase.Scalar("SELECT id FROM dbo.Pegozlemebasliq WHERE qeyd = @p0", note)
+                Assert.Equal(2, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM dbo.Perakendegozleyenmallar WHERE idbasliq = @p0", held)))
 
-                    program.WhileShown(Of sebet)(AddressOf sale.sebetbutton.PerformClick,
-                        Sub(f)
-                            f.GridView2.FocusedRowHandle = f.GridView2.LocateByValue("qeyd", note)
-                            Assert.Equal(2, f.GridView1.RowCount)
-                            f.SimpleButton5.PerformClick() ' Satışa Göndər
-                        End Sub)
-                    Assert.Equal({"Çay 100q", "Şəkər 1kq"}, {sale.GridView1.GetRowCellValue(0, "mehsulad"), sale.GridView1.GetRowCellValue(1, "mehsulad")})
-                    Assert.Equal("15,00", sale.LabelControl5.Text)
-                    Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM dbo.Pegozlemebasliq WHERE qeyd = @p0", note)))
+                program.WhileShown(Of sebet)(AddressOf sale.sebetbutton.PerformClick,
+                    Sub(f)
+                        f.GridView2.FocusedRowHandle = f.GridView2.LocateByValue("qeyd", note)
+                        Assert.Equal(2, f.GridView1.RowCount)
+                        f.SimpleButton5.PerformClick() ' Satışa Göndər
+                    End Sub)
+                Assert.Equal({"Çay 100q", "Şəkər 1kq"}, {sale.GridView1.GetRowCellValue(0, "mehsulad"), sale.GridView1.GetRowCellValue(1, "mehsulad")})
+                Assert.Equal("15,00", sale.LabelControl5.Text)
+                Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM dbo.Pegozlemebasliq WHERE qeyd = @p0", note)))
 
-                    sale.imtinaButton.PerformClick()
-                    Assert.Equal(0, sale.GridView1.RowCount)
-                End Sub)
-        End Using
+                sale.imtinaButton.PerformClick()
+                Assert.Equal(0, sale.GridView1.RowCount)
+            End Sub)
         Dim cancelled = Table("SELECT mehsulad, silinme, miqdar FROM dbo.malhereket WHERE qeydler = N'Kassa satış imtina' AND idmal IN (SELECT id FROM dbo.mehsul WHERE barkod IN (@p0, @p1)) ORDER BY mehsulad", tea, sugar)
         Assert.Equal({"Çay 100q 1 0", "Şəkər 1kq 1 0"}, cancelled.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("mehsulad"), Money(r("silinme")), Money(r("miqdar")))))
     End Sub
@@ -230,11 +224,22 @@ Public Class SaleJobsTests
         Return program
     End Function
 
-    ''' <summary>No fiscal register chosen in the settings: sales are saved by the program alone.</summary>
-    Private Shared Sub NoRegister()
+    ''' <summary>
+    ''' With no fiscal register chosen in the settings (sales saved by the program alone), from the login
+    ''' through the main page's Satış button; work is the cashier's on the sale screen.
+    ''' </summary>
+    Private Shared Sub Selling(work As Action(Of PosProgram, perakendesatis))
         For Each setting In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
             WeldaRio.My.MySettings.Default(setting) = False
         Next
+        Using program = LoggedIn()
+            program.WhileShown(Of perakendesatis)(AddressOf program.LoginForm.btnsatis.PerformClick, Sub(sale) work(program, sale))
+        End Using
+    End Sub
+
+    ''' <summary>A product on sale at that price, by the piece (unit 1) or by the kg (unit 2).</summary>
+    Private Shared Sub Product(name As String, barcode As String, price As Decimal, Optional unit As Integer = 1)
+        JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, sqiymet, aktiv, idolcu) VALUES (@p0, @p1, @p2, 1, @p3)", name, barcode, price, unit)
     End Sub
 
     ''' <summary>What the scanner does: the barcode typed into the sale screen's input and Enter.</summary>
