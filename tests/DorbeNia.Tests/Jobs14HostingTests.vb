@@ -35,7 +35,7 @@ Public Class Jobs14HostingTests
             Sub() main.BarSubItem4.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().First(Function(l) l.Item.Name = "HostingMenuItem").PerformClick(),
             Sub(f)
                 Dim wizard = CType(Field(f, "_wizard"), DevExpress.XtraWizard.WizardControl)
-                Dim nextButton = Buttons(wizard).First(Function(b) b.Text.StartsWith("Davam et"))
+                Dim nextButton = Descendants(wizard).OfType(Of Button)().First(Function(b) b.Text.StartsWith("Davam et"))
                 Dim page = Function() wizard.SelectedPage.Text
                 Assert.Equal("✓ UYĞUNDUR  ·  " & StartDatabase.Name, CType(Field(f, "_databaseStatusLabel"), Label).Text)
                 Press(nextButton)
@@ -52,31 +52,31 @@ Public Class Jobs14HostingTests
                 Assert.Equal("4/5 · Tunel ayarları", page())
 
                 WhileShown(Of HostingTokenServicesForm)(
-                    Sub() Press(Buttons(f).First(Function(b) b.Text = "Mövcud tunel servisləri")),
-                    Sub(d) Assert.Equal(0, CType(Field(d, "_list"), ListView).Items.Count))
+                    Sub() Press(Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Mövcud tunel servisləri")),
+                    Sub(d) Assert.Equal(0, CType(Field(d, "_list"), ListView).Items.Count), DialogResult.OK)
                 CType(Field(f, "_portTextBox"), TextBox).Text = port.ToString()
                 CType(Field(f, "_hostnameTextBox"), TextBox).Text = "magaza.example"
                 CType(Field(f, "_tokenTextBox"), TextBox).Text = "eyJhIjoiMSIsInQiOiIyIiwicyI6IjMifQ=="
                 Press(nextButton)
                 Assert.StartsWith("5/5", page())
                 Assert.Contains("Bağlantı: https://magaza.example", CType(Field(f, "_installSummaryLabel"), Label).Text)
-                Press(Buttons(f).First(Function(b) b.Text = "Quraşdır və başlat"))
+                Press(Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Quraşdır və başlat"))
                 Jobs0914Data.Until(Function() Not CBool(Field(f, "_isBusy")))
                 Application.DoEvents() ' what the install reported meanwhile has arrived
                 Assert.Equal("Hosting service executable was not found.", CType(Field(f, "_installProgressLabel"), Label).Text)
 
                 WhileShown(Of HostingDiagnosticsForm)(
-                    Sub() Press(Buttons(f).First(Function(b) b.Text = "Diaqnostika")),
+                    Sub() Press(Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Diaqnostika")),
                     Sub(d)
                         Dim grid = CType(Field(d, "_grid"), DataGridView)
                         Jobs0914Data.Until(Function() grid.Rows.Count > 0 AndAlso Not CBool(Field(d, "_isBusy")))
                         Dim summary = Function(component As String) CStr(grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Component").Value) = component).Cells("Summary").Value)
                         Assert.Equal("Hosting servisi quraşdırılmayıb.", summary("Hosting Windows servisi"))
                         Assert.Equal("SQL server və baza cavab verir.", summary("Verilənlər bazası"))
-                    End Sub)
+                    End Sub, DialogResult.OK)
 
-                Press(Buttons(f).First(Function(b) b.Text = "Print Agent yüklə"))
-            End Sub)
+                Press(Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Print Agent yüklə"))
+            End Sub, DialogResult.OK)
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Print Agent yükləmə linki brauzerdə açıla bilmədi"))
     End Sub
 
@@ -92,19 +92,6 @@ Public Class Jobs14HostingTests
         Return DorbeNia.My.MyProject.Forms.Esasform
     End Function
 
-    ''' <summary>FormDriver.WhileShown (boxes answered OK), a failure of the work on the shown form rethrown to the test (from the form's timer it would only reach a ThreadExceptionDialog).</summary>
-    Private Shared Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T))
-        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
-        FormDriver.WhileShown(Of T)(open, Sub(f)
-                                              Try
-                                                  work(f)
-                                              Catch ex As Exception
-                                                  failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
-                                              End Try
-                                          End Sub, DialogResult.OK)
-        failure?.Throw()
-    End Sub
-
     ''' <summary>The user's click, once the button can be clicked (a box of the main form's start may cover the panel meanwhile).</summary>
     Private Shared Sub Press(button As ButtonBase)
         Jobs0914Data.Until(Function() button.CanSelect)
@@ -112,7 +99,4 @@ Public Class Jobs14HostingTests
         CObj(button).PerformClick()
     End Sub
 
-    Private Shared Function Buttons(owner As Control) As IEnumerable(Of Button)
-        Return owner.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Button, {DirectCast(c, Button)}, {}).Concat(Buttons(c)))
-    End Function
 End Class

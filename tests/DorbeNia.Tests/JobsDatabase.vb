@@ -125,13 +125,17 @@ Public Module FormDriver
     End Sub
 
     Public Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T), Optional answer As DialogResult = DialogResult.Yes)
-        Dim done = False, failure As Exception = Nothing
+        Dim done = False, failure As Exception = Nothing, shown As T = Nothing
         ' The worker's own timer: the boxes its work raises are closed by the closer meanwhile.
         Dim worker As New Timer() With {.Interval = 100}
         AddHandler worker.Tick,
             Sub()
-                If done Then Return
-                Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If done Then
+                    ' Mono shows a dialog (and runs timers) before its modal loop begins; a Close then is lost: again
+                    If shown.Visible Then shown.Close()
+                    Return
+                End If
+                shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                 If shown Is Nothing Then Return
                 done = True
                 worker.Stop()
@@ -141,6 +145,7 @@ Public Module FormDriver
                     failure = ex
                 Finally
                     shown.Close()
+                    worker.Start()
                 End Try
             End Sub
         worker.Start()
