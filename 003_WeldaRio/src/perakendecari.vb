@@ -16,11 +16,11 @@ Public Class perakendecari
         Try
             Dim path As String
             path = "xml\perakendecariler.xml"
-            ' The view must exist before a saved layout is applied. Restoring happens before Fill,
-            ' and any exception here silently skips every later step, including Fill and the
-            ' filter.
+            ' The view must exist before a saved layout is applied (none before the first closing).
+            ' Restoring happens before Fill, and any exception here silently skips every later
+            ' step, including Fill and the filter.
             GridControl1.ForceInitialize()
-            GridControl1.MainView.RestoreLayoutFromXml(path)
+            If IO.File.Exists(path) Then GridControl1.MainView.RestoreLayoutFromXml(path)
             PerakendecailerTableAdapter.Fill(Setperakende.Perakendecailer)
             ApplySelectablePartnerFilter()
             UpdatePartnerActionButtons()

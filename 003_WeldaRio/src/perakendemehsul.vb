@@ -20,7 +20,7 @@ Public Class perakendemehsul
             ' before selahiyetyukle, or a saved layout could show the stock column again after the
             ' permission check hid it.
             GridControl1.ForceInitialize()
-            GridControl1.MainView.RestoreLayoutFromXml(fileName)
+            If IO.File.Exists(fileName) Then GridControl1.MainView.RestoreLayoutFromXml(fileName) ' none is saved before the first closing
             CheckEdit1.Checked = My.Settings.baglanma
             Me.MehsulTableAdapter.Fill(Me.Setperakende.Mehsul)
             ' Loads only the signed-in user's permission rows; the ToString result is discarded.

@@ -62,12 +62,12 @@ Public Class tarixce
             ' register and cash register handlers read the Current rows of these binding sources.
             Me.TerminalayarTableAdapter.Fill(Me.TerminalDataSet.terminalayar)
             Me.NbaayarTableAdapter.Fill(Me.TerminalDataSet.nbaayar)
-            ' The grid view must exist before a saved layout can be applied to it. If the XML file
-            ' is missing or unreadable, the exception jumps to the catch, and the default dates
-            ' and the first load below are skipped.
+            ' The grid view must exist before a saved layout can be applied to it (none is saved
+            ' before the first closing). If the XML file is unreadable, the exception jumps to the
+            ' catch, and the default dates and the first load below are skipped.
             GridControl1.ForceInitialize()
 
-            GridControl1.MainView.RestoreLayoutFromXml(tarixcesatislar)
+            If IO.File.Exists(tarixcesatislar) Then GridControl1.MainView.RestoreLayoutFromXml(tarixcesatislar)
             ' Opens on today only. Because both ends are the same date, the query returns a single
             ' day.
             Dim tarix1 As Date = Date.Today

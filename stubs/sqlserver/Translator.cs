@@ -337,7 +337,15 @@ namespace SqlServerStandIn
             if (t.Text.StartsWith("@@")) { W(S?.SysVar(t.Up) ?? "NULL"); return i + 1; }
             var tv = S?.TableVar(t.Text);
             if (tv != null) { W(tv); return i + 1; }
-            if (S != null && S.TryGetVar(t.Text, out var v)) { W(Literal(v)); return i + 1; }
+            if (S != null && S.TryGetVar(t.Text, out var v))
+            {
+                // SQL Server compares strings ignoring trailing blanks: a value an nchar(n) column padded, sent back as a
+                // parameter, still finds its row (an assignment, SET x = @p, keeps them)
+                if (v.Value is string padded && padded.EndsWith(' ') && i > 0 && T[i - 1].Text is "=" or "<>" or "!=" &&
+                    T.Take(i).LastOrDefault(k => k.Kind == Tk.Word && k.Up is "SET" or "WHERE" or "ON" or "HAVING" or "WHEN" or "AND" or "OR" or "IF" or "WHILE")?.Up != "SET")
+                    v = new SqlValue(v.Type, padded.TrimEnd(' '));
+                W(Literal(v)); return i + 1;
+            }
             throw new TdsException(137, $"Must declare the scalar variable \"{t.Text}\".", 15, 2);
         }
 

@@ -15,6 +15,8 @@ Public Class PosProgram
 
     Private Const ConnectionFile As String = "C:\Miterodb\miterodata.txt"
     Public ReadOnly Said As New List(Of String)
+    ''' <summary>Modal screens a test works on (by type): the closer leaves them open.</summary>
+    Public ReadOnly Kept As New HashSet(Of Type)
     Public ReadOnly LoginForm As giris
     Private ReadOnly closer As New Windows.Forms.Timer() With {.Interval = 200}
     Private ReadOnly previousConnection As String
@@ -90,7 +92,7 @@ Public Class PosProgram
     End Function
 
     Private Sub CloseModalBoxes(sender As Object, e As EventArgs)
-        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not Kept.Contains(f.GetType())).ToList()
             Said.Add(box.Text & " " & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
             box.Close()
         Next

@@ -1,0 +1,137 @@
+Imports System.Windows.Forms
+Imports WeldaRio
+
+''' <summary>
+''' Jobs 003-4 to 003-7 and 003-9 from the login with the seed PIN, through the buttons a cashier
+''' presses (giris's menu, the sale screen's buttons), on the SQL Server stand-in.
+''' </summary>
+Public Class ScreenJobsTests
+
+    ''' <summary>The program started and logged in with the seed PIN; the licence as a valid one would leave it.</summary>
+    Private Shared Function LoggedIn() As PosProgram
+        For Each provider In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
+            WeldaRio.My.MySettings.Default(provider) = False
+        Next
+        Dim program As New PosProgram(JobsDatabase.Prepare())
+        Assert.True(program.LogIn("1234"), String.Join(" | ", program.Said))
+        program.LoginForm.kecerli = True
+        Return program
+    End Function
+
+    ''' <summary>
+    ''' Presses open (a button that shows a modal screen of type T), runs work on the screen once it
+    ''' shows, then closes it; the boxes it raises meanwhile are closed by the program's closer.
+    ''' </summary>
+    Private Shared Sub WhileShown(Of T As Form)(program As PosProgram, open As Action, work As Action(Of T))
+        Dim done = False, failure As Exception = Nothing
+        Dim worker As New Timer() With {.Interval = 50}
+        AddHandler worker.Tick,
+            Sub()
+                Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If done OrElse shown Is Nothing Then Return
+                done = True
+                worker.Stop()
+                Try
+                    work(shown)
+                Catch ex As Exception ' the program's own Catch around the screen would drop it
+                    failure = ex
+                Finally
+                    If failure IsNot Nothing Then TryCast(shown, perakendesatis)?.imtinaButton.PerformClick() ' the sale screen closes only when empty
+                    shown.Close()
+                End Try
+            End Sub
+        program.Kept.Add(GetType(T))
+        worker.Start()
+        Try
+            program.Run(open, Function() done, 30)
+        Finally
+            worker.Dispose()
+            program.Kept.Remove(GetType(T))
+        End Try
+        Assert.True(done, GetType(T).Name & " did not open: " & String.Join(" | ", program.Said))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>What a user's key or mouse does on a control: its own On... raiser.</summary>
+    Private Shared Sub Raise(control As Control, raiser As String, args As EventArgs)
+        GetType(Control).GetMethod(raiser, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {args})
+    End Sub
+
+    ''' <summary>A scanner on a barcode box: the code, then Enter.</summary>
+    Private Shared Sub Scan(box As Control, barcode As String)
+        box.Text = barcode
+        Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ''' <summary>Two products on sale, the first with a photo, each with 10 in and 3 out; returns their barcodes.</summary>
+    Private Shared Function TwoProducts(tag As String) As String()
+        Dim barcodes = {"47" & tag & "1", "47" & tag & "2"}
+        Dim photo As New IO.MemoryStream()
+        Using picture As New Drawing.Bitmap(4, 3)
+            picture.Save(photo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        For i = 0 To 1
+            Dim id = CInt(JobsDatabase.Scalar("INSERT INTO dbo.mehsul (mehsul, barkod, idolcu, idqrub, idkateqoriya, aqiymet, sqiymet, edv, aktiv, icsay, foto) OUTPUT INSERTED.id VALUES (@p0, @p1, 1, 0, 0, 1, @p2, 0, 1, 1, @p3)",
+                                              {"Çay " & tag, "Süd " & tag}(i), barcodes(i), 2.4D + i, If(i = 0, photo.ToArray(), CType(DBNull.Value, Object))))
+            JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idmal, giren, cixan) VALUES (@p0, 10, 0), (@p0, 0, 3)", id)
+        Next
+        Return barcodes
+    End Function
+
+    ''' <summary>The sale screen's lines as "barcode quantity".</summary>
+    Private Shared Function Lines(sale As perakendesatis) As String()
+        Return Enumerable.Range(0, sale.GridView1.RowCount).Select(Function(r) CStr(sale.GridView1.GetRowCellValue(r, "barkod")).Trim() & " " & CDec(sale.GridView1.GetRowCellValue(r, "miqdar"))).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' 003-4 on the sale screen: the price check shows each scanned product's name, price and stock
+    ''' (10 in, 3 out) and says an unknown barcode is not found; the product list finds both by name
+    ''' and sends the double-clicked one to the sale, whose photo the line's menu shows; the quick
+    ''' menu puts the other on a slot picked from the product list, and its tile sells it.
+    ''' </summary>
+    <Fact>
+    Public Sub PriceCheck_ProductListAndPhoto_QuickMenu()
+        Dim tag = DateTime.UtcNow.ToString("HHmmssfff")
+        Dim barcodes = TwoProducts(tag)
+        Using program = LoggedIn()
+            WhileShown(Of perakendesatis)(program, AddressOf program.LoginForm.btnsatis.PerformClick,
+                Sub(sale)
+                    WhileShown(Of qiymetgormek)(program, AddressOf sale.qiymetgorbutton.PerformClick,
+                        Sub(check)
+                            Scan(check.TextEdit1, barcodes(0))
+                            Assert.Equal(("Çay " & tag, 2.4D, 7D), (check.TextEdit2.Text, CDec(check.TextEdit3.Text), CDec(check.TextEdit4.Text)))
+                            Scan(check.TextEdit1, barcodes(1))
+                            Assert.Equal("Süd " & tag, check.TextEdit2.Text)
+                            Scan(check.TextEdit1, barcodes(1) & "9")
+                            Assert.Equal({"Barkod tapılmadı", ""}, {check.LabelControl4.Text, check.TextEdit2.Text})
+                        End Sub)
+
+                    WhileShown(Of perakendemehsul)(program, AddressOf sale.mehsulbutton.PerformClick,
+                        Sub(list)
+                            list.TextEdit1.Text = tag
+                            Assert.Equal(2, list.GridView1.RowCount)
+                            list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("barkod", barcodes(0))
+                            Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                        End Sub)
+                    Assert.Equal({barcodes(0) & " 1"}, Lines(sale))
+                    WhileShown(Of fotoyabax)(program, AddressOf sale.FotoyaBaxmaqToolStripMenuItem.PerformClick,
+                        Sub(photo) Assert.Equal(New Drawing.Size(4, 3), CType(photo.FotoPictureEdit.Image, Drawing.Image).Size))
+
+                    WhileShown(Of celdmenu)(program, AddressOf sale.celdmenubutton.PerformClick,
+                        Sub(menu)
+                            menu.TileView1.FocusedRowHandle = 1
+                            WhileShown(Of perakendemehsul)(program, AddressOf menu.ƏlavəEtToolStripMenuItem.PerformClick,
+                                Sub(list)
+                                    list.TextEdit1.Text = barcodes(1)
+                                    Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub)
+                            Assert.Equal("Süd " & tag, CStr(menu.TileView1.GetRowCellValue(1, "mehsul")))
+                            Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                        End Sub)
+                    Assert.Equal({barcodes(0) & " 1", barcodes(1) & " 1"}, Lines(sale))
+                    sale.imtinaButton.PerformClick() ' the sale cancelled: the screen closes only when empty
+                End Sub)
+            Assert.Empty(program.Said)
+        End Using
+    End Sub
+End Class
