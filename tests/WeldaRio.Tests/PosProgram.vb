@@ -93,7 +93,8 @@ Public Class PosProgram
 
     Private Sub CloseModalBoxes(sender As Object, e As EventArgs)
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not Kept.Contains(f.GetType())).ToList()
-            Said.Add(box.Text & " " & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+            Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) ' Mono's MessageBox draws its text
+            Said.Add(box.Text & " " & If(message?.GetValue(box), "") & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
             box.Close()
         Next
     End Sub

@@ -134,4 +134,66 @@ Public Class ScreenJobsTests
             Assert.Empty(program.Said)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' 003-5 on the sale screen's customer list: a new customer without a name is refused, one with
+    ''' a name and phone is saved and picked for the sale; then another customer found by name gets
+    ''' a cash in (a zero amount refused; saved with the next number) and a cash out, and is
+    ''' picked by a double click.
+    ''' </summary>
+    <Fact>
+    Public Sub Customer_NewAndPicked_CashInAndOut()
+        Dim tag = DateTime.UtcNow.ToString("HHmmssfff")
+        Dim regular = CInt(JobsDatabase.Scalar("INSERT INTO dbo.cariler (cariad, satisqiymet2, aktiv) OUTPUT INSERTED.id VALUES (@p0, 1, 1)", "Aysel " & tag))
+        Dim cashInNumber = CDec(JobsDatabase.Scalar("SELECT TOP (1) ISNULL(medaxilno, 0) FROM dbo.Ayar ORDER BY id")) + 1
+        Using program = LoggedIn()
+            WhileShown(Of perakendesatis)(program, AddressOf program.LoginForm.btnsatis.PerformClick,
+                Sub(sale)
+                    WhileShown(Of perakendecari)(program, AddressOf sale.partnyorbutton.PerformClick,
+                        Sub(customers)
+                            WhileShown(Of yenicari)(program, AddressOf customers.SimpleButton1.PerformClick,
+                                Sub(card)
+                                    card.SimpleButton2.PerformClick()
+                                    program.Run(Sub() card.CariadTextEdit.EditValue = "Orxan " & tag, Function() program.Said.Any(), 5)
+                                    Assert.Contains("Cari hesab adı qeyd olunmuyub", program.Said.Single())
+                                    card.Tel1TextEdit.EditValue = "0501234567"
+                                    card.SimpleButton2.PerformClick() ' saved, and picked for the sale
+                                End Sub)
+                        End Sub)
+                    Dim added = CInt(JobsDatabase.Scalar("SELECT id FROM dbo.cariler WHERE cariad = @p0 AND tel1 = N'0501234567'", "Orxan " & tag))
+                    Assert.Equal((added, "Orxan " & tag), (CInt(sale.IdcariSpinEdit.EditValue), sale.Label6.Text))
+
+                    WhileShown(Of perakendecari)(program, AddressOf sale.partnyorbutton.PerformClick,
+                        Sub(customers)
+                            customers.TextEdit1.Text = tag
+                            Assert.Equal(2, customers.GridView1.RowCount)
+                            Assert.False(customers.SimpleButton3.Enabled) ' the retail customer (1) has no cash in or out
+                            customers.GridView1.FocusedRowHandle = customers.GridView1.LocateByValue("id", added) ' a click on each
+                            customers.GridView1.FocusedRowHandle = customers.GridView1.LocateByValue("id", regular)
+                            WhileShown(Of medaxil)(program, AddressOf customers.SimpleButton3.PerformClick,
+                                Sub(cashIn)
+                                    cashIn.MedaxilSpinEdit.EditValue = 0D
+                                    cashIn.Button3.PerformClick()
+                                    program.Run(Sub() cashIn.MedaxilSpinEdit.EditValue = 25D, Function() program.Said.Count = 2, 5)
+                                    Assert.Contains("Məbləğ 0 ola bilməz", program.Said(1))
+                                    cashIn.QeydlerTextEdit.EditValue = "avans " & tag
+                                    cashIn.Button3.PerformClick()
+                                    Assert.Equal("Uğurlu əməliyyat", cashIn.LabelControl1.Text)
+                                End Sub)
+                            WhileShown(Of mexaric1)(program, AddressOf customers.SimpleButton4.PerformClick,
+                                Sub(cashOut)
+                                    cashOut.MexaricSpinEdit.EditValue = 7.5D
+                                    cashOut.QeydlerTextEdit.EditValue = "qaytarış " & tag
+                                    cashOut.Button3.PerformClick()
+                                End Sub)
+                            customers.GridView1.FocusedRowHandle = customers.GridView1.LocateByValue("id", regular)
+                            Raise(customers.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                        End Sub)
+                    Assert.Equal((regular, "Aysel " & tag), (CInt(sale.IdcariSpinEdit.EditValue), sale.Label6.Text))
+                End Sub)
+        End Using
+        Assert.Equal((25D, cashInNumber), (CDec(JobsDatabase.Scalar("SELECT medaxil FROM dbo.hereketler WHERE idcari = @p0 AND idherekettip = 1009 AND qeydler = @p1", regular, "avans " & tag)),
+                                           CDec(JobsDatabase.Scalar("SELECT nomre FROM dbo.hereketler WHERE idcari = @p0 AND idherekettip = 1009", regular))))
+        Assert.Equal(7.5D, CDec(JobsDatabase.Scalar("SELECT mexaric FROM dbo.hereketler WHERE idcari = @p0 AND idherekettip = 1010 AND qeydler = @p1", regular, "qaytarış " & tag)))
+    End Sub
 End Class
