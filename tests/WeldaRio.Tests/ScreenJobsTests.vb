@@ -1,3 +1,4 @@
+Imports System.Data
 Imports System.Windows.Forms
 Imports WeldaRio
 
@@ -196,4 +197,87 @@ Public Class ScreenJobsTests
                                            CDec(JobsDatabase.Scalar("SELECT nomre FROM dbo.hereketler WHERE idcari = @p0 AND idherekettip = 1009", regular))))
         Assert.Equal(7.5D, CDec(JobsDatabase.Scalar("SELECT mexaric FROM dbo.hereketler WHERE idcari = @p0 AND idherekettip = 1010 AND qeydler = @p1", regular, "qaytarış " & tag)))
     End Sub
+
+    ''' <summary>The text of a prepared report as its PDF export writes it.</summary>
+    Private Shared Function Printed(report As FastReport.Report) As String
+        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        report.Export(New FastReport.Export.Pdf.PDFExport(), pdf)
+        Dim text = File.ReadAllText(pdf, System.Text.Encoding.UTF8)
+        File.Delete(pdf)
+        Return text
+    End Function
+
+    ''' <summary>A retail receipt (type 5 sale, 6 return) of register 1 paid in cash, with one line of 2 of the product.</summary>
+    Private Shared Sub Receipt(kind As Integer, number As String, day As Date, barcode As String)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idcari, idistifadeci, idkassa, idodenistip, nomre, qaimeno, tarix1, saat, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, endirim, edvtoplam) OUTPUT INSERTED.id VALUES (@p0, 1, 1, 1, 1, @p1, @p1, @p2, @p2, 4.80, 4.80, 4.80, 0, 0, 0, 0)", kind, number, day))
+        JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, idolcu, miqdar, qiymet, endrimsonracixanqiymet, setirtoplam, cixan, idistifadeci) SELECT @p0, @p1, id, 1, 2, 2.40, 2.40, 4.80, 2, 1 FROM dbo.mehsul WHERE barkod = @p2", id, kind, barcode)
+    End Sub
+
+    ''' <summary>
+    ''' 003-6 from the login's history button: today's sale and return are listed (found by their
+    ''' number), the sale's receipt is shown, and its copy refused while the till has no receipt
+    ''' printer; the previous day lists that day's receipt; the pending sales list a sale the
+    ''' register did not take, with its lines.
+    ''' </summary>
+    <Fact>
+    Public Sub History_DaysReceiptsAndReceipt_CopyWithoutPrinterRefused_PendingSales()
+        Dim tag = DateTime.UtcNow.ToString("HHmmssfff")
+        Dim barcodes = TwoProducts(tag)
+        Receipt(5, "S" & tag, Date.Today, barcodes(0))
+        Receipt(6, "Q" & tag, Date.Today, barcodes(1))
+        Receipt(5, "K" & tag, Date.Today.AddDays(-1), barcodes(0))
+        ' A sale the register did not take, kept as the pending sales list reads it.
+        Dim pending As New DataSet("Pending")
+        pending.Tables.Add("Meta").Columns.AddRange({New DataColumn("createdAt", GetType(Date)), New DataColumn("user"), New DataColumn("errorMessage")})
+        pending.Tables("Meta").Rows.Add(Date.Now, "Admin", "Kassa cavab vermədi")
+        pending.Tables.Add("Qaimeler").Columns.AddRange({New DataColumn("nomre"), New DataColumn("yekunmebleg", GetType(Decimal))})
+        pending.Tables("Qaimeler").Rows.Add("P" & tag, 7.2D)
+        pending.Tables.Add("Perakendemalhereket").Columns.AddRange({New DataColumn("mehsulad"), New DataColumn("barkod"), New DataColumn("miqdar", GetType(Decimal)), New DataColumn("qiymet", GetType(Decimal))})
+        pending.Tables("Perakendemalhereket").Rows.Add("Çay " & tag, barcodes(0), 3D, 2.4D)
+        pending.Tables("Perakendemalhereket").Rows.Add("Süd " & tag, barcodes(1), 0D, 3.4D)
+        ' Mono (MONO_IOMAP) maps the backslashes of a file's name but takes the folder the list
+        ' names in its Directory calls as one literal name: that name links to the folder.
+        Using link = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("/bin/sh", "-c ""mkdir -p C:/Log/PendingSales && rm -rf 'C:\Log\PendingSales' && ln -s \""$PWD/C:/Log/PendingSales\"" 'C:\Log\PendingSales'""") With {.UseShellExecute = False})
+            link.WaitForExit()
+        End Using
+        Dim pendingFile = Path.GetFullPath("C:/Log/PendingSales/" & tag & ".xml")
+        pending.WriteXml(pendingFile, XmlWriteMode.WriteSchema)
+        Try
+            Using program = LoggedIn()
+                WhileShown(Of tarixce)(program, AddressOf program.LoginForm.btntarixce.PerformClick,
+                    Sub(history)
+                        history.TextEdit1.Text = tag
+                        Dim listed = Function() Enumerable.Range(0, history.GridView1.RowCount).Select(Function(r) CStr(history.GridView1.GetRowCellValue(r, "nomre"))).OrderBy(Function(n) n).ToArray()
+                        Assert.Equal({"Q" & tag, "S" & tag}, listed())
+                        history.GridView1.FocusedRowHandle = history.GridView1.LocateByValue("nomre", "S" & tag)
+                        WhileShown(Of qebzreport)(program, AddressOf history.Button2.PerformClick,
+                            Sub(receipt)
+                                Dim text = Printed(receipt.PreviewControl1.Report)
+                                Assert.Contains("Qəbz № S" & tag, text)
+                                Assert.Contains("Çay " & tag, text)
+                            End Sub)
+                        program.Run(AddressOf history.SimpleButton8.PerformClick, Function() program.Said.Any(), 10)
+                        Assert.Contains("Qəbz çap edilmədi: Lokal qəbz printeri seçilməyib.", program.Said.Single())
+
+                        history.Button3.PerformClick() ' the day before
+                        Assert.Equal({"K" & tag}, listed())
+
+                        WhileShown(Of FrmPendingSales)(program, AddressOf history.Button7.PerformClick,
+                            Sub(sales)
+                                Dim views = Descendants(sales).OfType(Of DevExpress.XtraGrid.GridControl)().Select(Function(g) CType(g.MainView, DevExpress.XtraGrid.Views.Grid.GridView)).ToList()
+                                Dim files = views.Single(Function(v) v.Columns("nomre") IsNot Nothing), lines = views.Single(Function(v) v.Columns("mehsulad") IsNot Nothing)
+                                files.FocusedRowHandle = files.LocateByValue("nomre", "P" & tag)
+                                Assert.Equal((7.2D, 1, "Kassa cavab vermədi"), (CDec(files.GetFocusedRowCellValue("yekun")), CInt(files.GetFocusedRowCellValue("itemCount")), CStr(files.GetFocusedRowCellValue("errorMessage"))))
+                                Assert.Equal({("Çay " & tag, 7.2D)}, Enumerable.Range(0, lines.RowCount).Select(Function(r) (CStr(lines.GetRowCellValue(r, "mehsulad")), CDec(lines.GetRowCellValue(r, "setirToplam")))).ToArray())
+                            End Sub)
+                    End Sub)
+            End Using
+        Finally
+            File.Delete(pendingFile)
+        End Try
+    End Sub
+
+    Private Shared Function Descendants(control As Control) As IEnumerable(Of Control)
+        Return control.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
 End Class
