@@ -509,6 +509,16 @@ Namespace Guna.UI2.WinForms
         Public Property BorderRadius As Integer
         Public Property FillColor As Color = Color.White
 
+        ''' <summary>A transparent color (a designer's) shows the fill color: Mono's combo hands it on to an edit box that refuses it.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = If(value.A < 255, FillColor, value)
+            End Set
+        End Property
+
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             e.DrawBackground()
             If e.Index >= 0 Then

@@ -78,8 +78,15 @@ Namespace Global.System.Data.OleDb
                 For Each value In {restrictions(2), restrictions(2), restrictions(3), restrictions(3)}
                     command.Parameters.Add("", OleDbType.VarWChar).Value = If(value, DBNull.Value)
                 Next
+                ' read row by row: DataTable.Load asks Mono.Data.Sqlite for the schema, which fails on a pragma's columns
                 Dim table As New DataTable("Columns")
-                table.Load(command.Inner.ExecuteReader())
+                table.Columns.Add("TABLE_NAME")
+                table.Columns.Add("COLUMN_NAME")
+                Using reader = command.Inner.ExecuteReader()
+                    While reader.Read()
+                        table.Rows.Add(reader.GetValue(0), reader.GetValue(1))
+                    End While
+                End Using
                 Return table
             End Using
         End Function

@@ -9,9 +9,9 @@ Imports WeldaRio
 Public Class ScreenJobsTests
 
     ''' <summary>The program started and logged in with the seed PIN; the licence as a valid one would leave it.</summary>
-    Private Shared Function LoggedIn() As PosProgram
-        For Each provider In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
-            WeldaRio.My.MySettings.Default(provider) = False
+    Private Shared Function LoggedIn(Optional provider As String = "") As PosProgram
+        For Each setting In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
+            WeldaRio.My.MySettings.Default(setting) = (setting = provider)
         Next
         Dim program As New PosProgram(JobsDatabase.Prepare())
         Assert.True(program.LogIn("1234"), String.Join(" | ", program.Said))
@@ -210,7 +210,7 @@ Public Class ScreenJobsTests
     ''' <summary>A retail receipt (type 5 sale, 6 return) of register 1 paid in cash, with one line of 2 of the product.</summary>
     Private Shared Sub Receipt(kind As Integer, number As String, day As Date, barcode As String)
         Dim id = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idcari, idistifadeci, idkassa, idodenistip, nomre, qaimeno, tarix1, saat, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, endirim, edvtoplam) OUTPUT INSERTED.id VALUES (@p0, 1, 1, 1, 1, @p1, @p1, @p2, @p2, 4.80, 4.80, 4.80, 0, 0, 0, 0)", kind, number, day))
-        JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, idolcu, miqdar, qiymet, endrimsonracixanqiymet, setirtoplam, cixan, idistifadeci) SELECT @p0, @p1, id, 1, 2, 2.40, 2.40, 4.80, 2, 1 FROM dbo.mehsul WHERE barkod = @p2", id, kind, barcode)
+        JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, idolcu, miqdar, qiymet, endirimmebleg, endrimsonracixanqiymet, setirtoplam, cixan, idistifadeci, saat) SELECT @p0, @p1, id, 1, 2, 2.40, 0, 2.40, 4.80, 2, 1, @p3 FROM dbo.mehsul WHERE barkod = @p2", id, kind, barcode, day)
     End Sub
 
     ''' <summary>
@@ -280,4 +280,93 @@ Public Class ScreenJobsTests
     Private Shared Function Descendants(control As Control) As IEnumerable(Of Control)
         Return control.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
+
+    ''' <summary>
+    ''' Mono (MONO_IOMAP) maps the backslashes of a file's name but takes a Windows folder that a
+    ''' Directory call names, or that is combined with a file name, as one literal name: that name
+    ''' is made a link to the folder.
+    ''' </summary>
+    Private Shared Sub WindowsFolder(windowsPath As String)
+        Dim folder = windowsPath.Replace("\"c, "/"c)
+        Using link = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("/bin/sh", $"-c ""mkdir -p '{folder}' && rm -rf '{windowsPath}' && ln -s \""$PWD/{folder}\"" '{windowsPath}'""") With {.UseShellExecute = False})
+            link.WaitForExit()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 003-7 from the login's reports button: the tab lists the templates, and for a day of a cash
+    ''' sale, a card sale and a cash return of one product the sales report totals them and the
+    ''' products report lists the product still sold.
+    ''' </summary>
+    <Fact>
+    Public Sub Reports_TabFigures()
+        Dim tag = DateTime.UtcNow.ToString("HHmmssfff")
+        Dim barcodes = TwoProducts(tag)
+        Dim day = New Date(2031, 5, 20)
+        JobsDatabase.Scalar("DELETE FROM dbo.malhereket WHERE idqaime IN (SELECT id FROM dbo.Qaimeler WHERE saat >= @p0 AND saat < @p1)", day, day.AddDays(1))
+        JobsDatabase.Scalar("DELETE FROM dbo.Qaimeler WHERE saat >= @p0 AND saat < @p1", day, day.AddDays(1))
+        Receipt(5, "S" & tag, day, barcodes(0))
+        Receipt(5, "C" & tag, day, barcodes(1))
+        JobsDatabase.Scalar("UPDATE dbo.Qaimeler SET nagdodeme = 0, kreditodeme = yekunmebleg WHERE nomre = @p0", "C" & tag)
+        Receipt(6, "Q" & tag, day, barcodes(0))
+        WindowsFolder("Raportlar\zet")
+        Using program = LoggedIn()
+            Dim login = program.LoginForm
+            program.Run(AddressOf login.btnhesabat.PerformClick, Function() login.XtraTabControl1.SelectedTabPage Is login.reporttapbage, 10)
+            Dim tab = login.Reportsusercontrol1
+            Assert.Equal({"Kassa hesabatı", "Satıcılar üzrə satış", "Satılan məhsullar", "Satış hesabatı"}, tab.ListBoxControl1.Items.Cast(Of Object)().Select(Function(i) i.ToString()).OrderBy(Function(n) n, StringComparer.Ordinal).ToArray())
+            tab.DateEdit1.EditValue = day
+            tab.DateEdit2.EditValue = day.AddHours(23).AddMinutes(59)
+            Dim shown = Function(report As String)
+                            tab.ListBoxControl1.SelectedItem = report
+                            Raise(tab.ListBoxControl1, "OnClick", EventArgs.Empty)
+                            Return Printed(tab.Report1).Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.EndsWith(") Tj ET")).Select(Function(l) l.Substring(l.IndexOf(" Tm (") + 5).Replace(") Tj ET", "")).ToList()
+                        End Function
+            Dim totals = shown("Satış hesabatı")
+            Assert.Contains("Dövr: 20.05.2031 - 20.05.2031", totals)
+            ' amount, discount, return, cash, card, bonus, net
+            Assert.Equal({9.6D, 0D, 4.8D, 0D, 4.8D, 0D, 4.8D}, totals.Skip(totals.IndexOf("Net yekun") + 1).Take(7).Select(Function(v) Decimal.Parse(v, Globalization.CultureInfo.CurrentCulture)).ToArray())
+            Dim products = shown("Satılan məhsullar")
+            Assert.Equal({"1", "Süd " & tag, barcodes(1)}, products.Skip(products.IndexOf("Məbləğ") + 1).Take(3).ToArray())
+            Assert.DoesNotContain("Çay " & tag, products) ' sold and returned
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 003-7 from the register tab with the NBA register (stubs/fiscal), whose shift is opened and
+    ''' closed: the periodic Z report for these days has that Z, for the month before none, and a
+    ''' range that ends before it starts is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub PeriodicZ_DaysWithTheShift_MonthBefore_WrongRangeRefused()
+        Using register As New FiscalStandIn("nba", "user=admin", "password=2468", "serial=123456712345670")
+            PosProgram.SetRegister(register.Port.ToString(), "admin", "2468", "123456712345670")
+            Using program = LoggedIn("nba")
+                Dim login = program.LoginForm
+                login.ButtonOpenShift.Enabled = True ' as a valid licence leaves the closed shift
+                program.Run(AddressOf login.ButtonOpenShift.PerformClick, Function() login.Enabled AndAlso login.ButtonCloseShift.Enabled, 60)
+                program.Run(AddressOf login.ButtonCloseShift.PerformClick, Function() login.Enabled AndAlso login.ButtonOpenShift.Enabled, 60)
+                ' the register's answers to the periodic Z, as the client logs them: the Z reports in each
+                Dim answers = Function() File.ReadAllText(FiscalJsonExchangeLogger.GetLogFilePath("NBA")).Split({"-----------------------------------------"}, StringSplitOptions.None).
+                                  Where(Function(e) e.Contains("KASSADAN CAVAB") AndAlso e.Contains("getPeriodicZReport")).Select(Function(e) Text.RegularExpressions.Regex.Matches(e, "createdAtUtc").Count).ToList()
+                WhileShown(Of zhesabat)(program, AddressOf login.Gunazethesabat.PerformClick,
+                    Sub(z)
+                        Dim ask = Function()
+                                      Dim before = answers().Count
+                                      program.Run(AddressOf z.Guna2Button1.PerformClick, Function() z.statuslabel1.Text = "Proses tamamlandı.", 30)
+                                      Assert.Equal(before + 1, answers().Count)
+                                      Return answers().Last()
+                                  End Function
+                        z.DateEdit3.Value = Date.Today.AddDays(-1)
+                        z.DateEdit4.Value = Date.Today.AddDays(1)
+                        Assert.Equal(1, ask())
+                        z.ComboBoxEdit1.SelectedIndex = (Date.Today.Month + 10) Mod 12 ' the month before
+                        Assert.Equal(0, ask())
+                        z.DateEdit3.Value = z.DateEdit4.Value.AddDays(1)
+                        program.Run(AddressOf z.Guna2Button1.PerformClick, Function() program.Said.Any(), 10)
+                        Assert.Contains("Başlanğıc tarixi bitiş tarixindən böyük ola bilməz.", program.Said.Single())
+                    End Sub)
+            End Using
+        End Using
+    End Sub
 End Class
