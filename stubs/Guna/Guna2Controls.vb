@@ -31,6 +31,12 @@ Namespace Guna.UI2.WinForms
 
         Public Event CheckedChanged As EventHandler
 
+        ''' <summary>Raises Click also while the button sits on a page not shown (giris's register-tab
+        ''' tiles press the main page's buttons this way); a disabled button stays still.</summary>
+        Public Shadows Sub PerformClick()
+            If Enabled Then OnClick(EventArgs.Empty)
+        End Sub
+
         Public Property HoverState As StateAppearance
         Public Property CheckedState As StateAppearance
         Public Property DisabledState As StateAppearance

@@ -10,7 +10,7 @@ Public Class ScreenJobsTests
 
     ''' <summary>The program started and logged in with the seed PIN; the licence as a valid one would leave it.</summary>
     Private Shared Function LoggedIn(Optional provider As String = "") As PosProgram
-        For Each setting In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
+        For Each setting In If(provider Is Nothing, {}, {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}) ' Nothing: as the settings left it
             WeldaRio.My.MySettings.Default(setting) = (setting = provider)
         Next
         Dim program As New PosProgram(JobsDatabase.Prepare())
@@ -210,7 +210,7 @@ Public Class ScreenJobsTests
     ''' <summary>A retail receipt (type 5 sale, 6 return) of register 1 paid in cash, with one line of 2 of the product.</summary>
     Private Shared Sub Receipt(kind As Integer, number As String, day As Date, barcode As String)
         Dim id = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idcari, idistifadeci, idkassa, idodenistip, nomre, qaimeno, tarix1, saat, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, endirim, edvtoplam) OUTPUT INSERTED.id VALUES (@p0, 1, 1, 1, 1, @p1, @p1, @p2, @p2, 4.80, 4.80, 4.80, 0, 0, 0, 0)", kind, number, day))
-        JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, idolcu, miqdar, qiymet, endirimmebleg, endrimsonracixanqiymet, setirtoplam, cixan, idistifadeci, saat) SELECT @p0, @p1, id, 1, 2, 2.40, 0, 2.40, 4.80, 2, 1, @p3 FROM dbo.mehsul WHERE barkod = @p2", id, kind, barcode, day)
+        JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, mehsulad, idolcu, miqdar, qiymet, endirimmebleg, endrimsonracixanqiymet, setirtoplam, cixan, idistifadeci, saat) SELECT @p0, @p1, id, mehsul, 1, 2, 2.40, 0, 2.40, 4.80, 2, 1, @p3 FROM dbo.mehsul WHERE barkod = @p2", id, kind, barcode, day)
     End Sub
 
     ''' <summary>
@@ -295,8 +295,9 @@ Public Class ScreenJobsTests
 
     ''' <summary>
     ''' 003-7 from the login's reports button: the tab lists the templates, and for a day of a cash
-    ''' sale, a card sale and a cash return of one product the sales report totals them and the
-    ''' products report lists the product still sold.
+    ''' sale, a card sale with a line discount and a cash return of the first sale's product the
+    ''' sales report totals them, the products report lists the product still sold and the
+    ''' discounted sales report the discounted line.
     ''' </summary>
     <Fact>
     Public Sub Reports_TabFigures()
@@ -308,13 +309,14 @@ Public Class ScreenJobsTests
         Receipt(5, "S" & tag, day, barcodes(0))
         Receipt(5, "C" & tag, day, barcodes(1))
         JobsDatabase.Scalar("UPDATE dbo.Qaimeler SET nagdodeme = 0, kreditodeme = yekunmebleg WHERE nomre = @p0", "C" & tag)
+        JobsDatabase.Scalar("UPDATE dbo.malhereket SET endirimmebleg = 0.40, endrimsonracixanqiymet = 2.00, setirtoplam = 4.00 WHERE idqaime = (SELECT id FROM dbo.Qaimeler WHERE nomre = @p0)", "C" & tag)
         Receipt(6, "Q" & tag, day, barcodes(0))
         WindowsFolder("Raportlar\zet")
         Using program = LoggedIn()
             Dim login = program.LoginForm
             program.Run(AddressOf login.btnhesabat.PerformClick, Function() login.XtraTabControl1.SelectedTabPage Is login.reporttapbage, 10)
             Dim tab = login.Reportsusercontrol1
-            Assert.Equal({"Kassa hesabatı", "Satıcılar üzrə satış", "Satılan məhsullar", "Satış hesabatı"}, tab.ListBoxControl1.Items.Cast(Of Object)().Select(Function(i) i.ToString()).OrderBy(Function(n) n, StringComparer.Ordinal).ToArray())
+            Assert.Equal({"Endirimli satışlar", "Kassa hesabatı", "Satıcılar üzrə satış", "Satılan məhsullar", "Satış hesabatı"}, tab.ListBoxControl1.Items.Cast(Of Object)().Select(Function(i) i.ToString()).OrderBy(Function(n) n, StringComparer.Ordinal).ToArray())
             tab.DateEdit1.EditValue = day
             tab.DateEdit2.EditValue = day.AddHours(23).AddMinutes(59)
             Dim shown = Function(report As String)
@@ -329,6 +331,8 @@ Public Class ScreenJobsTests
             Dim products = shown("Satılan məhsullar")
             Assert.Equal({"1", "Süd " & tag, barcodes(1)}, products.Skip(products.IndexOf("Məbləğ") + 1).Take(3).ToArray())
             Assert.DoesNotContain("Çay " & tag, products) ' sold and returned
+            Dim discounted = shown("Endirimli satışlar") ' only the card sale's line had a discount
+            Assert.Equal({"C" & tag, "Süd " & tag, "4,80", "0,80", "16,67", "4,00", "Cəmi endirim:", "0,80"}, discounted.Skip(discounted.IndexOf("Net") + 1).Take(8).Select(Function(v) v.Replace(".", ",")).ToArray())
         End Using
     End Sub
 
@@ -368,5 +372,86 @@ Public Class ScreenJobsTests
                     End Sub)
             End Using
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' 003-9 from the login's settings button (Parametrlər): the register's name (terminal.mdb) and
+    ''' split payment (dbo.Ayar) saved; NBA chosen as the fiscal provider with the register's ip and
+    ''' port (terminal.mdb nbaayar), refused while its password is empty; the receipt printer and a
+    ''' second receipt template saved (terminal.mdb ayar), refused without a printer; all read back
+    ''' when the program starts again: it logs in to that register, whose tab opens the settings.
+    ''' </summary>
+    <Fact>
+    Public Sub Settings_SavedAndReadBackOnNextOpening_EmptyPasswordAndPrinterRefused()
+        Dim tag = DateTime.UtcNow.ToString("HHmmssfff")
+        Dim till = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "terminal.mdb")
+        Dim profiles = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ayarlar", "fiscal_register_profiles.json")
+        Dim template = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Qebzler", "qebz_Kicik.frx")
+        File.Copy(till, till & ".bak", True)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Qebzler", "Qebz.frx"), template, True)
+        Dim splitPayment = CBool(JobsDatabase.Scalar("SELECT TOP (1) ferqliodemeaktiv FROM dbo.Ayar ORDER BY id"))
+        Dim register As New FiscalStandIn("nba", "user=admin", "password=2468", "serial=123456712345670")
+        Dim settings As PerakendeAyarControl = Nothing
+        Dim named = Function(name As String) Descendants(settings).Single(Function(c) c.Name = name)
+        Dim open = Sub(program As PosProgram, button As Guna.UI2.WinForms.Guna2Button)
+                       Assert.True(program.Run(AddressOf button.PerformClick, Function() Descendants(program.LoginForm).OfType(Of PerakendeAyarControl)().Any(Function(c) c.Visible), 10))
+                       settings = Descendants(program.LoginForm).OfType(Of PerakendeAyarControl)().Single()
+                   End Sub
+        Try
+            Using program = LoggedIn()
+                open(program, program.LoginForm.btnparametr)
+                settings.TextEdit1.EditValue = "Kassa " & tag
+                settings.CheckEdit1.Checked = Not splitPayment
+                program.Run(AddressOf settings.SimpleButton1.PerformClick, Function() program.Said.Any(), 10)
+                Assert.Contains("Bütün ayarlar saxlanıldı", program.Said.Last())
+
+                settings.TabControl1.SelectedTab = settings.TabPage1
+                CType(named("CheckEditNba"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                settings.TextBoxEndpoint.EditValue = "127.0.0.1"
+                settings.TextBoxPort.EditValue = register.Port.ToString()
+                settings.TextBoxPin.EditValue = ""
+                program.Run(AddressOf settings.SimpleButton5.PerformClick, Function() program.Said.Count = 2, 10)
+                Assert.Contains("Lütfən şifrə/API açarını daxil edin", program.Said.Last())
+                settings.TextBoxPin.EditValue = "2468"
+                settings.SimpleButton5.PerformClick()
+                Assert.Equal("Ayarlar saxlanıldı: NBA", settings.LabelControl10.Text)
+
+                settings.TabControl1.SelectedTab = settings.TabPage2
+                CType(named("ReceiptTemplatesButton"), Button).PerformClick()
+                Dim save = CType(Descendants(settings).Single(Function(c) c.Text = "Printer və şablonu yadda saxla"), Button)
+                settings.ComboBox1.Text = ""
+                program.Run(AddressOf save.PerformClick, Function() program.Said.Count = 3, 10)
+                Assert.Contains("Qəbz printeri seçilməyib.", program.Said.Last())
+                Dim templates = Descendants(settings).OfType(Of ReceiptTemplateBrowser)().Single()
+                Dim chooser = Descendants(templates).OfType(Of DevExpress.XtraEditors.ComboBoxEdit)().First()
+                chooser.SelectedIndex = chooser.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToList().IndexOf("Kicik")
+                settings.ComboBox1.Text = "Kassa printeri " & tag
+                save.PerformClick()
+                Assert.Equal(3, program.Said.Count)
+            End Using
+
+            ' The next start logs in to the register the settings name and opens them from its tab.
+            Using program = LoggedIn(Nothing)
+                Assert.Equal("Kassa " & tag, program.LoginForm.TerminalDataSet.terminalayar(0).kassaad)
+                Assert.True(program.Run(Sub()
+                                        End Sub, Function() program.LoginForm.LabelLogin.Text.Contains("Vəziyyət: shift_closed"), 30), program.LoginForm.LabelLogin.Text)
+                open(program, program.LoginForm.GunaAdvenceTileButton3)
+                Assert.Equal(("Kassa " & tag, Not splitPayment), (CStr(settings.TextEdit1.EditValue), settings.CheckEdit1.Checked))
+                Assert.True(CType(named("CheckEditNba"), DevExpress.XtraEditors.CheckEdit).Checked)
+                Assert.Equal(("127.0.0.1", register.Port.ToString(), "2468"), (CStr(settings.TextBoxEndpoint.EditValue), CStr(settings.TextBoxPort.EditValue), CStr(settings.TextBoxPin.EditValue)))
+                Assert.Equal(("Kassa printeri " & tag, "qebz_Kicik.frx"), (settings.ComboBox1.Text, Path.GetFileName(CStr(settings.TextEdit2.EditValue).Replace("\"c, "/"c))))
+                Assert.Empty(program.Said)
+            End Using
+        Finally
+            register.Dispose()
+            File.Copy(till & ".bak", till, True)
+            File.Delete(template)
+            File.Delete(profiles)
+            JobsDatabase.Scalar("UPDATE dbo.Ayar SET ferqliodemeaktiv = @p0", splitPayment)
+            For Each setting In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
+                WeldaRio.My.MySettings.Default(setting) = False
+            Next
+            WeldaRio.My.MySettings.Default.Save()
+        End Try
     End Sub
 End Class
