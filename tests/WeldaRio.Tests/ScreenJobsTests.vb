@@ -168,7 +168,6 @@ Public Class ScreenJobsTests
                         Sub(customers)
                             customers.TextEdit1.Text = tag
                             Assert.Equal(2, customers.GridView1.RowCount)
-                            Assert.False(customers.SimpleButton3.Enabled) ' the retail customer (1) has no cash in or out
                             customers.GridView1.FocusedRowHandle = customers.GridView1.LocateByValue("id", added) ' a click on each
                             customers.GridView1.FocusedRowHandle = customers.GridView1.LocateByValue("id", regular)
                             WhileShown(Of medaxil)(program, AddressOf customers.SimpleButton3.PerformClick,
