@@ -31,6 +31,12 @@ Namespace Guna.UI2.WinForms
 
         Public Event CheckedChanged As EventHandler
 
+        ''' <summary>Raises Click also while the button sits on a page not shown (giris's register-tab
+        ''' tiles press the main page's buttons this way); a disabled button stays still.</summary>
+        Public Shadows Sub PerformClick()
+            If Enabled Then OnClick(EventArgs.Empty)
+        End Sub
+
         Public Property HoverState As StateAppearance
         Public Property CheckedState As StateAppearance
         Public Property DisabledState As StateAppearance
@@ -508,6 +514,16 @@ Namespace Guna.UI2.WinForms
         Public Property FocusedColor As Color = Color.Empty
         Public Property BorderRadius As Integer
         Public Property FillColor As Color = Color.White
+
+        ''' <summary>A transparent color (a designer's) shows the fill color: Mono's combo hands it on to an edit box that refuses it.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = If(value.A < 255, FillColor, value)
+            End Set
+        End Property
 
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             e.DrawBackground()

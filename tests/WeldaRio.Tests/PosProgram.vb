@@ -97,11 +97,16 @@ Public Class PosProgram
     ''' open. A failure of work is the test's, thrown here once open has returned.
     ''' </summary>
     Public Sub WhileShown(Of T As Form)(open As Action, work As Action(Of T), Optional seconds As Integer = 120)
-        Dim done = False, failure As Exception = Nothing
+        Dim done = False, failure As Exception = Nothing, shown As T = Nothing
         Dim worker As New Windows.Forms.Timer() With {.Interval = 100}
         AddHandler worker.Tick,
             Sub()
-                Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If done Then
+                    ' Mono shows a dialog (and runs timers) before its modal loop begins; a Close then is lost: again
+                    If Not shown.IsDisposed AndAlso shown.Visible Then shown.Close()
+                    Return
+                End If
+                shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                 If shown Is Nothing Then Return
                 worker.Stop()
                 Try
@@ -110,7 +115,9 @@ Public Class PosProgram
                     failure = ex
                 Finally
                     done = True
+                    If failure IsNot Nothing Then TryCast(shown, perakendesatis)?.imtinaButton.PerformClick() ' the sale screen closes only when empty
                     If Not shown.IsDisposed AndAlso shown.Visible Then shown.Close()
+                    worker.Start()
                 End Try
             End Sub
         driven.Add(GetType(T))
@@ -118,6 +125,7 @@ Public Class PosProgram
         Try
             Run(open, Function() done, seconds)
         Finally
+            worker.Stop()
             worker.Dispose()
             driven.Remove(GetType(T))
         End Try
@@ -127,7 +135,8 @@ Public Class PosProgram
 
     Private Sub CloseModalBoxes(sender As Object, e As EventArgs)
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not driven.Contains(f.GetType())).ToList()
-            Said.Add(box.Text & " " & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+            Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) ' Mono's MessageBox draws its text
+            Said.Add(box.Text & " " & If(message?.GetValue(box), "") & String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
             box.Close()
         Next
     End Sub
