@@ -31,21 +31,46 @@ Public Class PosProgram
 
     ''' <summary>The fiscal register row of terminal.mdb (the first of nbaayar), as the settings tab keeps it.</summary>
     Public Shared Sub SetRegister(port As String, user As String, pin As String, serial As String)
+        Terminal("UPDATE nbaayar SET ip = '127.0.0.1', port = @p0, userad = @p1, userpin = @p2, cashseri = @p3 WHERE nbaid = (SELECT MIN(nbaid) FROM nbaayar)", port, user, pin, serial)
+    End Sub
+
+    ''' <summary>Runs a statement on the till's terminal.mdb beside the program, values as @p0, @p1, ...</summary>
+    Public Shared Sub Terminal(sql As String, ParamArray values() As Object)
         Dim sqlite = DbProviderFactories.GetFactory("Mono.Data.Sqlite")
         Using connection = sqlite.CreateConnection()
             connection.ConnectionString = "Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "terminal.mdb")
             connection.Open()
             Using command = connection.CreateCommand()
-                command.CommandText = "UPDATE nbaayar SET ip = '127.0.0.1', port = @port, userad = @user, userpin = @pin, cashseri = @serial WHERE nbaid = (SELECT MIN(nbaid) FROM nbaayar)"
-                For Each value In {("@port", port), ("@user", user), ("@pin", pin), ("@serial", serial)}
+                command.CommandText = sql
+                For i = 0 To values.Length - 1
                     Dim parameter = command.CreateParameter()
-                    parameter.ParameterName = value.Item1
-                    parameter.Value = value.Item2
+                    parameter.ParameterName = "@p" & i
+                    parameter.Value = values(i)
                     command.Parameters.Add(parameter)
                 Next
                 command.ExecuteNonQuery()
             End Using
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The program started on JobsDatabase's database and logged in with the seed PIN, the licence as a
+    ''' valid one would leave it; provider is the fiscal register chosen in the settings ("" none,
+    ''' Nothing: as the settings left it).
+    ''' </summary>
+    Public Shared Function LoggedIn(Optional provider As String = "") As PosProgram
+        For Each setting In If(provider Is Nothing, {}, {"cashpos", "wizarpos", "datapay", "omnitech", "nba"})
+            WeldaRio.My.MySettings.Default(setting) = (setting = provider)
+        Next
+        Dim program As New PosProgram(JobsDatabase.Prepare())
+        Assert.True(program.LogIn("1234"), String.Join(" | ", program.Said))
+        program.LoginForm.kecerli = True
+        Return program
+    End Function
+
+    ''' <summary>What a user's key or mouse does on a control: its own On... raiser.</summary>
+    Public Shared Sub Raise(control As Control, raiser As String, args As EventArgs)
+        GetType(Control).GetMethod(raiser, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {args})
     End Sub
 
     Public Sub New(connectionString As String)

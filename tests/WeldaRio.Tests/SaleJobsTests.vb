@@ -35,12 +35,9 @@ Public Class SaleJobsTests
 
         Dim register As New FiscalStandIn("cashpos", "user=kassir", "password=5555")
         Try
-            For Each setting In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
-                WeldaRio.My.MySettings.Default(setting) = (setting = "cashpos")
-            Next
             PosProgram.SetRegister(register.Port.ToString(), "kassir", "5555", "")
-            Terminal("UPDATE ayar SET cekprinter = 'PDF', qebzcixsin = 1")
-            Using program = LoggedIn()
+            PosProgram.Terminal("UPDATE ayar SET cekprinter = 'PDF', qebzcixsin = 1")
+            Using program = PosProgram.LoggedIn("cashpos")
                 Dim login = program.LoginForm
                 login.ButtonOpenShift.Enabled = True ' what a valid licence leaves
                 program.Run(AddressOf login.ButtonOpenShift.PerformClick, Function() login.Enabled AndAlso login.Buttonsales.Enabled, 60)
@@ -66,7 +63,7 @@ Public Class SaleJobsTests
                     End Sub)
             End Using
         Finally
-            Terminal("UPDATE ayar SET cekprinter = '', qebzcixsin = 0")
+            PosProgram.Terminal("UPDATE ayar SET cekprinter = '', qebzcixsin = 0")
             WeldaRio.My.MySettings.Default("cashpos") = False
             register.Dispose()
         End Try
@@ -127,7 +124,7 @@ Public Class SaleJobsTests
                 program.WhileShown(Of emekdaslar)(AddressOf sale.emekdasbutton.PerformClick,
                     Sub(f)
                         f.TextEdit1.EditValue = seller
-                        Press(f, Keys.Enter)
+                        PosProgram.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                     End Sub)
                 program.WhileShown(Of kartaxtar)(AddressOf sale.bonusbuton.PerformClick,
                     Sub(search)
@@ -216,23 +213,12 @@ Public Class SaleJobsTests
         Assert.Equal({"Çay 100q 1 0", "Şəkər 1kq 1 0"}, cancelled.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("mehsulad"), Money(r("silinme")), Money(r("miqdar")))))
     End Sub
 
-    ''' <summary>The program started and logged in with the seed PIN, the licence set valid as a valid licence would.</summary>
-    Private Shared Function LoggedIn() As PosProgram
-        Dim program As New PosProgram(JobsDatabase.Prepare())
-        Assert.True(program.LogIn("1234"))
-        program.LoginForm.kecerli = True
-        Return program
-    End Function
-
     ''' <summary>
     ''' With no fiscal register chosen in the settings (sales saved by the program alone), from the login
     ''' through the main page's Satış button; work is the cashier's on the sale screen.
     ''' </summary>
     Private Shared Sub Selling(work As Action(Of PosProgram, perakendesatis))
-        For Each setting In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
-            WeldaRio.My.MySettings.Default(setting) = False
-        Next
-        Using program = LoggedIn()
+        Using program = PosProgram.LoggedIn()
             program.WhileShown(Of perakendesatis)(AddressOf program.LoginForm.btnsatis.PerformClick, Sub(sale) work(program, sale))
         End Using
     End Sub
@@ -245,12 +231,8 @@ Public Class SaleJobsTests
     ''' <summary>What the scanner does: the barcode typed into the sale screen's input and Enter.</summary>
     Private Shared Sub Scan(sale As perakendesatis, barcode As String)
         sale.TextEdit1.Text = barcode
-        Press(sale.TextEdit1, Keys.Enter)
+        PosProgram.Raise(sale.TextEdit1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Press(target As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {New KeyEventArgs(key)})
     End Sub
 
     ''' <summary>Nağd, then the payment window's receipt button; the window closes itself once the sale is saved.</summary>
@@ -280,17 +262,4 @@ Public Class SaleJobsTests
             Return rows
         End Using
     End Function
-
-    ''' <summary>The till's own settings row in terminal.mdb (ayar), as the settings tab keeps it.</summary>
-    Private Shared Sub Terminal(sql As String)
-        Dim sqlite = Global.System.Data.Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite")
-        Using connection = sqlite.CreateConnection()
-            connection.ConnectionString = "Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "terminal.mdb")
-            connection.Open()
-            Using command = connection.CreateCommand()
-                command.CommandText = sql
-                command.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
 End Class

@@ -8,26 +8,10 @@ Imports WeldaRio
 ''' </summary>
 Public Class ScreenJobsTests
 
-    ''' <summary>The program started and logged in with the seed PIN; the licence as a valid one would leave it.</summary>
-    Private Shared Function LoggedIn(Optional provider As String = "") As PosProgram
-        For Each setting In If(provider Is Nothing, {}, {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}) ' Nothing: as the settings left it
-            WeldaRio.My.MySettings.Default(setting) = (setting = provider)
-        Next
-        Dim program As New PosProgram(JobsDatabase.Prepare())
-        Assert.True(program.LogIn("1234"), String.Join(" | ", program.Said))
-        program.LoginForm.kecerli = True
-        Return program
-    End Function
-
-    ''' <summary>What a user's key or mouse does on a control: its own On... raiser.</summary>
-    Private Shared Sub Raise(control As Control, raiser As String, args As EventArgs)
-        GetType(Control).GetMethod(raiser, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {args})
-    End Sub
-
     ''' <summary>A scanner on a barcode box: the code, then Enter.</summary>
     Private Shared Sub Scan(box As Control, barcode As String)
         box.Text = barcode
-        Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        PosProgram.Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
     ''' <summary>Two products on sale, the first with a photo, each with 10 in and 3 out; returns their barcodes.</summary>
@@ -60,7 +44,7 @@ Public Class ScreenJobsTests
     Public Sub PriceCheck_ProductListAndPhoto_QuickMenu()
         Dim tag = DateTime.UtcNow.ToString("HHmmssfff")
         Dim barcodes = TwoProducts(tag)
-        Using program = LoggedIn()
+        Using program = PosProgram.LoggedIn()
             program.WhileShown(Of perakendesatis)(AddressOf program.LoginForm.btnsatis.PerformClick,
                 Sub(sale)
                     program.WhileShown(Of qiymetgormek)(AddressOf sale.qiymetgorbutton.PerformClick,
@@ -78,7 +62,7 @@ Public Class ScreenJobsTests
                             list.TextEdit1.Text = tag
                             Assert.Equal(2, list.GridView1.RowCount)
                             list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("barkod", barcodes(0))
-                            Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                            PosProgram.Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
                         End Sub)
                     Assert.Equal({barcodes(0) & " 1"}, Lines(sale))
                     program.WhileShown(Of fotoyabax)(AddressOf sale.FotoyaBaxmaqToolStripMenuItem.PerformClick,
@@ -90,10 +74,10 @@ Public Class ScreenJobsTests
                             program.WhileShown(Of perakendemehsul)(AddressOf menu.ƏlavəEtToolStripMenuItem.PerformClick,
                                 Sub(list)
                                     list.TextEdit1.Text = barcodes(1)
-                                    Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                                    PosProgram.Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
                                 End Sub)
                             Assert.Equal("Süd " & tag, CStr(menu.TileView1.GetRowCellValue(1, "mehsul")))
-                            Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                            PosProgram.Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
                         End Sub)
                     Assert.Equal({barcodes(0) & " 1", barcodes(1) & " 1"}, Lines(sale))
                     sale.imtinaButton.PerformClick() ' the sale cancelled: the screen closes only when empty
@@ -113,7 +97,7 @@ Public Class ScreenJobsTests
         Dim tag = DateTime.UtcNow.ToString("HHmmssfff")
         Dim regular = CInt(JobsDatabase.Scalar("INSERT INTO dbo.cariler (cariad, satisqiymet2, aktiv) OUTPUT INSERTED.id VALUES (@p0, 1, 1)", "Aysel " & tag))
         Dim cashInNumber = CDec(JobsDatabase.Scalar("SELECT TOP (1) ISNULL(medaxilno, 0) FROM dbo.Ayar ORDER BY id")) + 1
-        Using program = LoggedIn()
+        Using program = PosProgram.LoggedIn()
             program.WhileShown(Of perakendesatis)(AddressOf program.LoginForm.btnsatis.PerformClick,
                 Sub(sale)
                     program.WhileShown(Of perakendecari)(AddressOf sale.partnyorbutton.PerformClick,
@@ -153,7 +137,7 @@ Public Class ScreenJobsTests
                                     cashOut.Button3.PerformClick()
                                 End Sub)
                             customers.GridView1.FocusedRowHandle = customers.GridView1.LocateByValue("id", regular)
-                            Raise(customers.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                            PosProgram.Raise(customers.GridControl1, "OnDoubleClick", EventArgs.Empty)
                         End Sub)
                     Assert.Equal((regular, "Aysel " & tag), (CInt(sale.IdcariSpinEdit.EditValue), sale.Label6.Text))
                 End Sub)
@@ -200,15 +184,11 @@ Public Class ScreenJobsTests
         pending.Tables.Add("Perakendemalhereket").Columns.AddRange({New DataColumn("mehsulad"), New DataColumn("barkod"), New DataColumn("miqdar", GetType(Decimal)), New DataColumn("qiymet", GetType(Decimal))})
         pending.Tables("Perakendemalhereket").Rows.Add("Çay " & tag, barcodes(0), 3D, 2.4D)
         pending.Tables("Perakendemalhereket").Rows.Add("Süd " & tag, barcodes(1), 0D, 3.4D)
-        ' Mono (MONO_IOMAP) maps the backslashes of a file's name but takes the folder the list
-        ' names in its Directory calls as one literal name: that name links to the folder.
-        Using link = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("/bin/sh", "-c ""mkdir -p C:/Log/PendingSales && rm -rf 'C:\Log\PendingSales' && ln -s \""$PWD/C:/Log/PendingSales\"" 'C:\Log\PendingSales'""") With {.UseShellExecute = False})
-            link.WaitForExit()
-        End Using
+        WindowsFolder("C:\Log\PendingSales")
         Dim pendingFile = Path.GetFullPath("C:/Log/PendingSales/" & tag & ".xml")
         pending.WriteXml(pendingFile, XmlWriteMode.WriteSchema)
         Try
-            Using program = LoggedIn()
+            Using program = PosProgram.LoggedIn()
                 program.WhileShown(Of tarixce)(AddressOf program.LoginForm.btntarixce.PerformClick,
                     Sub(history)
                         history.TextEdit1.Text = tag
@@ -277,7 +257,7 @@ Public Class ScreenJobsTests
         JobsDatabase.Scalar("UPDATE dbo.malhereket SET endirimmebleg = 0.40, endrimsonracixanqiymet = 2.00, setirtoplam = 4.00 WHERE idqaime = (SELECT id FROM dbo.Qaimeler WHERE nomre = @p0)", "C" & tag)
         Receipt(6, "Q" & tag, day, barcodes(0))
         WindowsFolder("Raportlar\zet")
-        Using program = LoggedIn()
+        Using program = PosProgram.LoggedIn()
             Dim login = program.LoginForm
             program.Run(AddressOf login.btnhesabat.PerformClick, Function() login.XtraTabControl1.SelectedTabPage Is login.reporttapbage, 10)
             Dim tab = login.Reportsusercontrol1
@@ -286,7 +266,7 @@ Public Class ScreenJobsTests
             tab.DateEdit2.EditValue = day.AddHours(23).AddMinutes(59)
             Dim shown = Function(report As String)
                             tab.ListBoxControl1.SelectedItem = report
-                            Raise(tab.ListBoxControl1, "OnClick", EventArgs.Empty)
+                            PosProgram.Raise(tab.ListBoxControl1, "OnClick", EventArgs.Empty)
                             Return Printed(tab.Report1).Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.EndsWith(") Tj ET")).Select(Function(l) l.Substring(l.IndexOf(" Tm (") + 5).Replace(") Tj ET", "")).ToList()
                         End Function
             Dim totals = shown("Satış hesabatı")
@@ -310,7 +290,7 @@ Public Class ScreenJobsTests
     Public Sub PeriodicZ_DaysWithTheShift_MonthBefore_WrongRangeRefused()
         Using register As New FiscalStandIn("nba", "user=admin", "password=2468", "serial=123456712345670")
             PosProgram.SetRegister(register.Port.ToString(), "admin", "2468", "123456712345670")
-            Using program = LoggedIn("nba")
+            Using program = PosProgram.LoggedIn("nba")
                 Dim login = program.LoginForm
                 login.ButtonOpenShift.Enabled = True ' as a valid licence leaves the closed shift
                 program.Run(AddressOf login.ButtonOpenShift.PerformClick, Function() login.Enabled AndAlso login.ButtonCloseShift.Enabled, 60)
@@ -363,7 +343,7 @@ Public Class ScreenJobsTests
                        settings = Descendants(program.LoginForm).OfType(Of PerakendeAyarControl)().Single()
                    End Sub
         Try
-            Using program = LoggedIn()
+            Using program = PosProgram.LoggedIn()
                 open(program, program.LoginForm.btnparametr)
                 settings.TextEdit1.EditValue = "Kassa " & tag
                 settings.CheckEdit1.Checked = Not splitPayment
@@ -396,7 +376,7 @@ Public Class ScreenJobsTests
             End Using
 
             ' The next start logs in to the register the settings name and opens them from its tab.
-            Using program = LoggedIn(Nothing)
+            Using program = PosProgram.LoggedIn(Nothing)
                 Assert.Equal("Kassa " & tag, program.LoginForm.TerminalDataSet.terminalayar(0).kassaad)
                 Assert.True(program.Run(Sub()
                                         End Sub, Function() program.LoginForm.LabelLogin.Text.Contains("Vəziyyət: shift_closed"), 30), program.LoginForm.LabelLogin.Text)
