@@ -24,6 +24,9 @@ MONO_TESTS=(
   "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-class DorbeNia.Tests.Jobs13SwitchDatabaseTests"
 )
 passed=0; failed=0; log=$(mktemp)
+# Mono's file dialog opens in the folder it last showed (kept in ~/.mono/mwf_config); a folder since deleted (an earlier
+# clone's bin) hangs it, so each run starts without that memory
+rm -f "$HOME/.mono/mwf_config"
 if ! ./build.sh; then echo "0 passed, 1 failed"; exit 1; fi
 for p in "${DOTNET_TESTS[@]}"; do
   echo "== dotnet test $p"
