@@ -12,6 +12,7 @@ namespace SqlServerStandIn
             public string Name;
             public List<(string name, string type, List<Token> def, bool output)> Params = new();
             public List<Stmt> Body;
+            public bool Temps; // its text names a #temp table
         }
 
         readonly Dictionary<string, ProcDef> _procCache = new();
@@ -23,7 +24,7 @@ namespace SqlServerStandIn
             var def = await Scalar(s, $"SELECT definition FROM standin_modules WHERE type = 'P' AND name = {Translator.Lit(name)}") as string;
             if (def == null) return null;
             var t = Translator.Clean(Lexer.Lex(def));
-            var pd = new ProcDef { Name = name };
+            var pd = new ProcDef { Name = name, Temps = def.Contains('#') };
             int ni = NameEnd(t, 2);
             int asAt = FindAs(t);
             int i = ni + 1;
@@ -89,12 +90,13 @@ namespace SqlServerStandIn
                 if (!string.IsNullOrEmpty(a.name) && !pd.Params.Any(p => string.Equals(p.name, a.name, StringComparison.OrdinalIgnoreCase)))
                     throw new TdsException(8145, $"{a.name} is not a parameter for procedure {name}.");
             var saveNoCount = s.NoCount;
+            var temps = await TempTables(s, pd.Temps);
             try
             {
                 try { await RunList(s, f, pd.Body, ct); }
                 catch (ReturnSignal) { }
             }
-            finally { s.NoCount = saveNoCount; await DropTableVars(s, f); }
+            finally { s.NoCount = saveNoCount; await DropTableVars(s, f); await DropTempTables(s, temps); }
             var outs = outMap.Select(o => (o.callerName, f.Vars[o.param])).ToList();
             return (f.ReturnValue ?? 0, outs);
         }
@@ -125,8 +127,9 @@ namespace SqlServerStandIn
                 var df = new Frame(s) { InProc = f.InProc, Depth = f.Depth + 1 };
                 foreach (var kv in f.TableVars) df.TableVars[kv.Key] = kv.Value;
                 var stmts = Parser.Parse(Lexer.Lex(sql ?? ""));
+                var temps = await TempTables(s, sql?.Contains('#') == true);
                 try { await RunList(s, df, stmts, ct); } catch (ReturnSignal) { }
-                finally { foreach (var kv in f.TableVars) df.TableVars.Remove(kv.Key); await DropTableVars(s, df); }
+                finally { foreach (var kv in f.TableVars) df.TableVars.Remove(kv.Key); await DropTableVars(s, df); await DropTempTables(s, temps); }
                 return;
             }
             string rcVar = null;
@@ -170,8 +173,9 @@ namespace SqlServerStandIn
                 var df = new Frame(s) { InProc = true, Depth = f.Depth + 1 };
                 var outs = BindDeclared(df, decl, ps);
                 var stmts = Parser.Parse(Lexer.Lex(sql));
+                var temps = await TempTables(s, sql.Contains('#'));
                 try { await RunList(s, df, stmts, ct); } catch (ReturnSignal) { }
-                finally { await DropTableVars(s, df); }
+                finally { await DropTableVars(s, df); await DropTempTables(s, temps); }
                 for (int k = 0; k < outTargets.Count; k++)
                 {
                     var target = outTargets[k];

@@ -246,9 +246,10 @@ namespace SqlServerStandIn
             var f = new Frame(s) { InProc = true };
             var outs = BindDeclared(f, decl, ps);
             var (saveNoCount, saveXactAbort) = (s.NoCount, s.XactAbort); // a SET in the statement ends with it, as in a procedure
+            var temps = await TempTables(s, sql.Contains('#'));
             bool ok;
             try { ok = await RunTop(s, f, sql, ct); }
-            finally { (s.NoCount, s.XactAbort) = (saveNoCount, saveXactAbort); }
+            finally { (s.NoCount, s.XactAbort) = (saveNoCount, saveXactAbort); await DropTempTables(s, temps); }
             if (rpc)
             {
                 s.Out.Byte(0x79); s.Out.Int(0);
@@ -884,6 +885,25 @@ namespace SqlServerStandIn
             if (f.TableVars.Count == 0 || s.Pg == null) return;
             try { await Exec(s, "DROP TABLE IF EXISTS " + string.Join(", ", f.TableVars.Values)); } catch { }
             f.TableVars.Clear();
+        }
+
+        /// <summary>The session's temp tables (#t) before a call whose text may make one (null where it can't).</summary>
+        async Task<List<string>> TempTables(Session s, bool mayMake)
+        {
+            if (!mayMake || s.Pg == null) return null;
+            return (await Query(s, "SELECT relname::text FROM pg_class WHERE relnamespace = pg_my_temp_schema() AND relkind = 'r' AND relname LIKE '#%'")).Rows.Select(r => (string)r[0]).ToList();
+        }
+
+        /// <summary>A temp table made in sp_executesql, EXEC or a procedure is dropped when that call ends, as in SQL Server.</summary>
+        public async Task DropTempTables(Session s, List<string> before)
+        {
+            if (before == null) return;
+            try
+            {
+                var made = (await TempTables(s, true)).Except(before).Select(Translator.QuoteIdent).ToList();
+                if (made.Count > 0) await Exec(s, "DROP TABLE IF EXISTS " + string.Join(", ", made));
+            }
+            catch { }
         }
 
         // ================= value coercion =================

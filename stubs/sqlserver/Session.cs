@@ -43,8 +43,9 @@ namespace SqlServerStandIn
                     if (msg == null) break;
                     var (type, status, data) = msg.Value;
                     // a pooled connection taken again (RESETCONNECTION / RESETCONNECTIONSKIPTRAN): the SET options and
-                    // the last statement's state go back to a new connection's, as sp_reset_connection does
-                    if ((status & 0x18) != 0) { NoCount = false; XactAbort = false; ContextInfo = null; LastIdentity = null; RowCount = 0; LastError = 0; }
+                    // the last statement's state go back to a new connection's and its temp tables are dropped, as
+                    // sp_reset_connection does
+                    if ((status & 0x18) != 0) { NoCount = false; XactAbort = false; ContextInfo = null; LastIdentity = null; RowCount = 0; LastError = 0; await Interp.DropTempTables(this, new List<string>()); }
                     switch (type)
                     {
                         case 0x12: await PreLogin(); break;

@@ -242,7 +242,7 @@ Public Class ScreenJobsTests
     ''' 003-7 from the login's reports button: the tab lists the templates, and for a day of a cash
     ''' sale, a card sale with a line discount and a cash return of the first sale's product the
     ''' sales report totals them, the products report lists the product still sold and the
-    ''' discounted sales report the discounted line.
+    ''' discounted sales report the discounted line, also when pressed a second time.
     ''' </summary>
     <Fact>
     Public Sub Reports_TabFigures()
@@ -273,11 +273,12 @@ Public Class ScreenJobsTests
             Assert.Contains("Dövr: 20.05.2031 - 20.05.2031", totals)
             ' amount, discount, return, cash, card, bonus, net
             Assert.Equal({9.6D, 0D, 4.8D, 0D, 4.8D, 0D, 4.8D}, totals.Skip(totals.IndexOf("Net yekun") + 1).Take(7).Select(Function(v) Decimal.Parse(v, Globalization.CultureInfo.CurrentCulture)).ToArray())
+            Dim discounted = shown("Endirimli satışlar") ' only the card sale's line had a discount
+            Assert.Equal({"C" & tag, "Süd " & tag, "4,80", "0,80", "16,67", "4,00", "Cəmi endirim:", "0,80"}, discounted.Skip(discounted.IndexOf("Net") + 1).Take(8).Select(Function(v) v.Replace(".", ",")).ToArray())
             Dim products = shown("Satılan məhsullar")
             Assert.Equal({"1", "Süd " & tag, barcodes(1)}, products.Skip(products.IndexOf("Məbləğ") + 1).Take(3).ToArray())
             Assert.DoesNotContain("Çay " & tag, products) ' sold and returned
-            Dim discounted = shown("Endirimli satışlar") ' only the card sale's line had a discount
-            Assert.Equal({"C" & tag, "Süd " & tag, "4,80", "0,80", "16,67", "4,00", "Cəmi endirim:", "0,80"}, discounted.Skip(discounted.IndexOf("Net") + 1).Take(8).Select(Function(v) v.Replace(".", ",")).ToArray())
+            Assert.True(discounted.SequenceEqual(shown("Endirimli satışlar")), String.Join(" | ", program.Said)) ' pressed again in the same run
         End Using
     End Sub
 
