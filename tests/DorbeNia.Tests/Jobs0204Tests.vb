@@ -128,6 +128,7 @@ Public Class Jobs0204Tests
             Assert.Contains("Jobs-goods-" & tag & "-0", document)
             Assert.Contains("Jobs-goods-" & tag & "-1", document)
             Assert.Contains("jobs-cari-" & tag, document)
+            Assert.Contains("№ " & CStr(JobsDatabase.Scalar("SELECT nomre FROM Qaimeler WHERE id = @p0", id)), document)
 
             For Each answer In {DialogResult.No, DialogResult.Yes}
                 Focus(list, id)
@@ -158,7 +159,7 @@ Public Class Jobs0204Tests
             End Sub, DialogResult.OK)
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Cari hesab qeyd olunmuyub"))
-        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip FROM Qaimeler WHERE idcari = @p0", cari)
+        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip, nomre FROM Qaimeler WHERE idcari = @p0", cari)
         Assert.True(1 = invoice.Rows.Count, String.Join(" | ", FormDriver.Said))
         Assert.Equal(6, CInt(invoice.Rows(0)("idqaimetip")))
         Dim lines = JobsDatabase.Rows("SELECT idmal, giren, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
@@ -166,6 +167,7 @@ Public Class Jobs0204Tests
         Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("giren"))).ToArray())
         Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(6, CInt(r("idqaimetipi"))))
         Assert.Contains("Jobs-goods-" & tag & "-1", document)
+        Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 
     ''' <summary>Satışlar → "Yeni Satış Faktura": two scanned lines (quantities 2 and 3) saved for the customer; with refuse, a save without customer first.</summary>
@@ -214,16 +216,17 @@ Public Class Jobs0204Tests
     End Sub
 
     ''' <summary>
-    ''' The print form the action opens: its first template is clicked (the preview shows the document
-    ''' filled from the invoice) and the document is saved as PDF; its text is returned.
+    ''' The print form the action opens: its invoice template Qaime1 is clicked (the purchase form also
+    ''' lists the label templates it makes; the preview shows the document filled from the invoice) and
+    ''' the document is saved as PDF; its text is returned.
     ''' </summary>
     Private Shared Function Printed(Of T As Form)(open As Action) As String
         Dim document As String = Nothing
         FormDriver.WhileShown(Of T)(open,
             Sub(p)
                 Dim templates = CType(FormDriver.Member(p, "ListBoxControl1"), ListBox)
-                Assert.True(templates.Items.Count > 0, "no templates listed")
-                templates.SelectedIndex = 0
+                Assert.Contains("Qaime1", templates.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
+                templates.SelectedIndex = templates.Items.IndexOf("Qaime1")
                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(templates, {EventArgs.Empty})
                 document = FormDriver.Exported(CType(FormDriver.Member(p, "Report1"), FastReport.Report))
             End Sub, DialogResult.OK)
@@ -283,6 +286,7 @@ Public Class Jobs0204Tests
         Assert.Equal({2.2D, 3.3D}, ids.Select(Function(i) CDec(JobsDatabase.Scalar("SELECT sqiymet FROM mehsul WHERE id = @p0", i))).ToArray())
         Assert.Contains("Jobs-goods-" & tag & "-0", document)
         Assert.Contains("Jobs-goods-" & tag & "-1", document)
+        Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 
     ''' <summary>007-03: Alışlar → "Alışı Qaytarma": without a supplier the return is refused; with one, two scanned lines go out as a type 2 invoice, which prints.</summary>
@@ -305,7 +309,7 @@ Public Class Jobs0204Tests
             End Sub, DialogResult.OK)
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Cari hesab qeyd olunmuyub"))
-        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip FROM Qaimeler WHERE idcari = @p0", cari)
+        Dim invoice = JobsDatabase.Rows("SELECT id, idqaimetip, nomre FROM Qaimeler WHERE idcari = @p0", cari)
         Assert.True(1 = invoice.Rows.Count, String.Join(" | ", FormDriver.Said))
         Assert.Equal(2, CInt(invoice.Rows(0)("idqaimetip")))
         Dim lines = JobsDatabase.Rows("SELECT idmal, cixan, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice.Rows(0)("id"))
@@ -313,5 +317,6 @@ Public Class Jobs0204Tests
         Assert.Equal({2D, 3D}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("cixan"))).ToArray())
         Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(2, CInt(r("idqaimetipi"))))
         Assert.Contains("Jobs-goods-" & tag & "-1", document)
+        Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 End Class
