@@ -73,6 +73,15 @@ Public Class PosProgram
         GetType(Control).GetMethod(raiser, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {args})
     End Sub
 
+    ''' <summary>The text of a prepared report as its PDF export writes it.</summary>
+    Public Shared Function Printed(report As FastReport.Report) As String
+        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+        report.Export(New FastReport.Export.Pdf.PDFExport(), pdf)
+        Dim text = File.ReadAllText(pdf, System.Text.Encoding.UTF8)
+        File.Delete(pdf)
+        Return text
+    End Function
+
     Public Sub New(connectionString As String)
         Directory.CreateDirectory("C:/Miterodb")
         Directory.CreateDirectory("xml") ' the till's folder of saved grid layouts and pending sales, beside the connection file

@@ -15,8 +15,8 @@ Public Class SaleJobsTests
     ''' printer PDF, receipts printed as files in ~/PDF): a cash sale (Nağd, then the receipt button of the
     ''' payment window) and a card sale (Bank) of two products each, the cheese by a weighed barcode (its
     ''' EAN-13 holds the weight), are sent to the register and saved with their lines, numbered from
-    ''' dbo.Ayar, the tea campaign's 10 % applied and recorded, a receipt printed for each; a barcode that
-    ''' does not exist is reported.
+    ''' dbo.Ayar, the tea campaign's 10 % applied and recorded, a receipt printed for each (the cash sale's,
+    ''' shown again by the history, with its number); a barcode that does not exist is reported.
     ''' </summary>
     <Fact>
     Public Sub Sale_CashAndCard_SavedNumberedAndPrinted_CampaignApplied_UnknownBarcodeSaid()
@@ -61,6 +61,14 @@ Public Class SaleJobsTests
                         Scan(sale, cheese & "020005") ' 2 kg
                         Assert.True(program.Run(AddressOf sale.bankbutoon.PerformClick, Function() sale.GridView1.RowCount = 0, 60), String.Join(" | ", program.Said))
                     End Sub)
+                ' the cash sale's receipt as it printed, shown again by the history (Baxmaq) from the same template and data
+                Dim cashSale = JobsDatabase.Scalar("SELECT MIN(id) FROM dbo.Qaimeler WHERE idqaimetip = 5 AND id IN (SELECT idqaime FROM dbo.malhereket WHERE barkod = @p0)", tea)
+                program.WhileShown(Of tarixce)(AddressOf login.btntarixce.PerformClick,
+                    Sub(history)
+                        history.GridView1.FocusedRowHandle = history.GridView1.LocateByValue("id", cashSale)
+                        program.WhileShown(Of qebzreport)(AddressOf history.Button2.PerformClick,
+                            Sub(receipt) Assert.Contains($"Qəbz № {number + 1}", PosProgram.Printed(receipt.PreviewControl1.Report)))
+                    End Sub)
             End Using
         Finally
             PosProgram.Terminal("UPDATE ayar SET cekprinter = '', qebzcixsin = 0")
@@ -93,7 +101,8 @@ Public Class SaleJobsTests
     ''' tea (M/Endirim), 2.00 off the whole sale (S/Endirim, Məbləğ), the seller chosen (Satıcılar) and a
     ''' new bonus card made from the card search (Bonus: the card is not found yet; Yeni Kart refuses it
     ''' without a bonus percent, then saves it and puts it on the sale); paid in cash; then the receipt is
-    ''' returned by its number (Qaytar, Qəbzlə qaytarma, qaimeqaytarma) and the return paid back in cash.
+    ''' returned by its number (Qaytar, Qəbzlə qaytarma, qaimeqaytarma, its lines drawn in the window's
+    ''' grid) and the return paid back in cash.
     ''' </summary>
     <Fact>
     Public Sub Sale_DiscountsSellerAndNewBonusCard_ThenReturnedByReceipt_CardWithoutPercentRefused()
@@ -150,7 +159,13 @@ Public Class SaleJobsTests
                     Sub(f)
                         f.TextEdit4.EditValue = sold ' Qəbz Nö
                         f.Button4.PerformClick()
-                        Assert.Equal(2, f.GridView1.RowCount)
+                        Dim found = f.GridView1
+                        Assert.Equal({"Çay 100q 1,000 9,00", "Şəkər 1kq 2,000 9,00"},
+                                     Enumerable.Range(0, found.RowCount).Select(Function(r) String.Join(" ", found.GetRowCellDisplayText(r, "mehsulad"), found.GetRowCellDisplayText(r, "miqdar"), found.GetRowCellDisplayText(r, "GridColumn16"))))
+                        Application.DoEvents()
+                        For Each column In found.VisibleColumns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)()
+                            Assert.True(Drawn(f.GridControl1, 0, column) AndAlso Drawn(f.GridControl1, 1, column), column.FieldName & " drawn blank")
+                        Next
                         f.SimpleButton3.PerformClick() ' Hamısını Seç
                     End Sub)
                 Assert.Equal({"6", "2", "18,00"}, {Convert.ToString(sale.IdtipSpinEdit.EditValue), sale.GridView1.RowCount.ToString(), sale.LabelControl5.Text})
@@ -222,6 +237,20 @@ Public Class SaleJobsTests
             program.WhileShown(Of perakendesatis)(AddressOf program.LoginForm.btnsatis.PerformClick, Sub(sale) work(program, sale))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Whether the screen shows something in a cell of the grid: within its borders, pixels other than
+    ''' its background (the grid stand-in draws the view's rows in a DataGridView).
+    ''' </summary>
+    Private Shared Function Drawn(grid As DevExpress.XtraGrid.GridControl, rowHandle As Integer, column As DevExpress.XtraGrid.Columns.GridColumn) As Boolean
+        Dim table = grid.Controls.OfType(Of DataGridView)().Single()
+        Dim cell = table.GetCellDisplayRectangle(table.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is column).Index, rowHandle, False)
+        cell.Inflate(-2, -2)
+        Using shot As New Drawing.Bitmap(cell.Width, cell.Height), g = Drawing.Graphics.FromImage(shot)
+            g.CopyFromScreen(table.PointToScreen(cell.Location), Drawing.Point.Empty, cell.Size)
+            Return Enumerable.Range(0, cell.Width * cell.Height).Any(Function(i) shot.GetPixel(i Mod cell.Width, i \ cell.Width) <> shot.GetPixel(0, 0))
+        End Using
+    End Function
 
     ''' <summary>A product on sale at that price, by the piece (unit 1) or by the kg (unit 2).</summary>
     Private Shared Sub Product(name As String, barcode As String, price As Decimal, Optional unit As Integer = 1)

@@ -147,18 +147,9 @@ Public Class ScreenJobsTests
         Assert.Equal(7.5D, CDec(JobsDatabase.Scalar("SELECT mexaric FROM dbo.hereketler WHERE idcari = @p0 AND idherekettip = 1010 AND qeydler = @p1", regular, "qaytarış " & tag)))
     End Sub
 
-    ''' <summary>The text of a prepared report as its PDF export writes it.</summary>
-    Private Shared Function Printed(report As FastReport.Report) As String
-        Dim pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
-        report.Export(New FastReport.Export.Pdf.PDFExport(), pdf)
-        Dim text = File.ReadAllText(pdf, System.Text.Encoding.UTF8)
-        File.Delete(pdf)
-        Return text
-    End Function
-
-    ''' <summary>A retail receipt (type 5 sale, 6 return) of register 1 paid in cash, with one line of 2 of the product.</summary>
+    ''' <summary>A retail receipt (type 5 sale, 6 return) of register 1 paid in cash, with one line of 2 of the product, numbered as a sale numbers it (nomre).</summary>
     Private Shared Sub Receipt(kind As Integer, number As String, day As Date, barcode As String)
-        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idcari, idistifadeci, idkassa, idodenistip, nomre, qaimeno, tarix1, saat, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, endirim, edvtoplam) OUTPUT INSERTED.id VALUES (@p0, 1, 1, 1, 1, @p1, @p1, @p2, @p2, 4.80, 4.80, 4.80, 0, 0, 0, 0)", kind, number, day))
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO dbo.Qaimeler (idqaimetip, idcari, idistifadeci, idkassa, idodenistip, nomre, tarix1, saat, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, endirim, edvtoplam) OUTPUT INSERTED.id VALUES (@p0, 1, 1, 1, 1, @p1, @p2, @p2, 4.80, 4.80, 4.80, 0, 0, 0, 0)", kind, number, day))
         JobsDatabase.Scalar("INSERT INTO dbo.malhereket (idqaime, idqaimetipi, idmal, mehsulad, idolcu, miqdar, qiymet, endirimmebleg, endrimsonracixanqiymet, setirtoplam, cixan, idistifadeci, saat) SELECT @p0, @p1, id, mehsul, 1, 2, 2.40, 0, 2.40, 4.80, 2, 1, @p3 FROM dbo.mehsul WHERE barkod = @p2", id, kind, barcode, day)
     End Sub
 
@@ -197,7 +188,7 @@ Public Class ScreenJobsTests
                         history.GridView1.FocusedRowHandle = history.GridView1.LocateByValue("nomre", "S" & tag)
                         program.WhileShown(Of qebzreport)(AddressOf history.Button2.PerformClick,
                             Sub(receipt)
-                                Dim text = Printed(receipt.PreviewControl1.Report)
+                                Dim text = PosProgram.Printed(receipt.PreviewControl1.Report)
                                 Assert.Contains("Qəbz № S" & tag, text)
                                 Assert.Contains("Çay " & tag, text)
                             End Sub)
@@ -267,7 +258,7 @@ Public Class ScreenJobsTests
             Dim shown = Function(report As String)
                             tab.ListBoxControl1.SelectedItem = report
                             PosProgram.Raise(tab.ListBoxControl1, "OnClick", EventArgs.Empty)
-                            Return Printed(tab.Report1).Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.EndsWith(") Tj ET")).Select(Function(l) l.Substring(l.IndexOf(" Tm (") + 5).Replace(") Tj ET", "")).ToList()
+                            Return PosProgram.Printed(tab.Report1).Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.EndsWith(") Tj ET")).Select(Function(l) l.Substring(l.IndexOf(" Tm (") + 5).Replace(") Tj ET", "")).ToList()
                         End Function
             Dim totals = shown("Satış hesabatı")
             Assert.Contains("Dövr: 20.05.2031 - 20.05.2031", totals)
