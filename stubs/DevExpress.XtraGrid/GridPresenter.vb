@@ -40,6 +40,12 @@ Namespace DevExpress.XtraGrid
             End If
             Return MyBase.ProcessDialogKey(keyData)
         End Function
+
+        ''' <summary>Makes a cell the current one without scrolling to it: Mono's CurrentCell scrolls a row below the first shown
+        ''' one into view from the row before it, which a grid that shows no whole row has not (row -1, "Index was out of range").</summary>
+        Public Sub SetCurrentCellUnscrolled(cell As DataGridViewCell)
+            SetCurrentCellAddressCore(cell.ColumnIndex, cell.RowIndex, True, False, False)
+        End Sub
     End Class
 
     Friend Class GridPresenter
@@ -412,7 +418,7 @@ Namespace DevExpress.XtraGrid
             If Not Table.Columns(ci).Visible Then Return
             Try
                 If Table.CurrentCell Is Nothing OrElse Table.CurrentCell.RowIndex <> h OrElse Table.CurrentCell.ColumnIndex <> ci Then
-                    Table.CurrentCell = Table.Rows(h).Cells(ci)
+                    If Table.DisplayedRowCount(False) = 0 Then Table.SetCurrentCellUnscrolled(Table.Rows(h).Cells(ci)) Else Table.CurrentCell = Table.Rows(h).Cells(ci)
                 End If
             Catch ex As InvalidOperationException
             End Try

@@ -98,18 +98,27 @@ Public Class Jobs0204Tests
         Assert.Equal(23D, CDec(invoice.Rows(0)("yekunmebleg")))
     End Sub
 
-    ''' <summary>007-02: a saved invoice opened with "Satış Faktura Düzəliş" takes a new quantity and prints (the template filled with its lines); "Silmək" deletes it only on Yes.</summary>
+    ''' <summary>
+    ''' 007-02: a saved invoice (the middle of three) opened from the main form's sales list with "Satış Faktura Düzəliş" takes a
+    ''' new quantity and prints (the template filled with its lines); the saves say nothing and refresh the main form's
+    ''' customer and product lists; "Silmək" deletes it only on Yes.
+    ''' </summary>
     <Fact>
     Public Sub Sales_invoice_is_edited_printed_and_deleted_only_on_yes()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cari As Integer, barcodes As String() = Nothing
-        Goods(tag, cari, barcodes)
+        Dim ids = Goods(tag, cari, barcodes)
         FormDriver.Said.Clear()
-        Dim list As satiscontrol = Nothing
-        FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
+        Dim list As satiscontrol = Nothing ' the save reloads the main form's own lists
+        FormDriver.Answering(Sub() list = DorbeNia.My.MyProject.Forms.Esasform.Satiscontrol1, DialogResult.OK)
+        Dim tab = list.Parent
         Using host = Shown(list)
-            NewSalesInvoice(list, barcodes, cari, False)
-            Dim id = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
+            For n = 1 To 3
+                NewSalesInvoice(list, barcodes, cari, False)
+            Next
+            Dim id = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0 ORDER BY id OFFSET 1 ROWS FETCH NEXT 1 ROWS ONLY", cari))
+            Dim stock = DorbeNia.My.MyProject.Forms.Esasform.Stoklarcontrol1
+            FormDriver.Answering(AddressOf stock.EnsureDataLoaded, DialogResult.OK)
             Dim document As String = Nothing
             Focus(list, id)
             FormDriver.WhileShown(Of yenisatisfaktura)(
@@ -121,6 +130,10 @@ Public Class Jobs0204Tests
                     f.btnsave.PerformClick()
                     document = Printed(Of satiscapetme)(Sub() f.btnprinter.PerformClick())
                 End Sub, DialogResult.OK)
+            Assert.Empty(FormDriver.Said)
+            Dim customers = DorbeNia.My.MyProject.Forms.Esasform.Caricontrol1.GridView1
+            Assert.Equal(CDec(JobsDatabase.Scalar("SELECT SUM(mexaric) - SUM(medaxil) FROM hereketler WHERE idcari = @p0", cari)), CDec(customers.GetRowCellValue(customers.LocateByValue("id", cari), "qaliq")))
+            Assert.Equal(CDec(JobsDatabase.Scalar("SELECT qalan FROM mehsul WHERE id = @p0", ids(0))), CDec(stock.GridView1.GetRowCellValue(stock.GridView1.LocateByValue("id", ids(0)), "qaliq")))
 
             Dim lines = JobsDatabase.Rows("SELECT miqdar FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", id)
             Assert.True({5D, 3D}.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("miqdar")))), String.Join(" | ", FormDriver.Said))
@@ -135,6 +148,7 @@ Public Class Jobs0204Tests
                 Assert.Equal(If(answer = DialogResult.Yes, 0, 1), CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM Qaimeler WHERE id = @p0", id)))
             Next
             Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM malhereket WHERE idqaime = @p0", id)))
+            tab.Controls.Add(list) ' back on the main form's tab
         End Using
     End Sub
 
