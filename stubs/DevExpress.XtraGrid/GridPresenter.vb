@@ -231,7 +231,8 @@ Namespace DevExpress.XtraGrid
                 Next
             End If
             Table.AutoSizeRowsMode = If(gv.OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
-            If gv.RowHeight > 0 Then Table.RowTemplate.Height = gv.RowHeight
+            ' a data row is one line of its font high (with the cell's padding, as a DataGridView row is); RowHeight only makes it higher
+            Table.RowTemplate.Height = Math.Max(gv.RowHeight, If(UsesFont(gv.Appearance.Row), gv.Appearance.Row.Font, Table.Font).Height + 9)
             If gv.ColumnPanelRowHeight > 0 Then
                 Table.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
                 Table.ColumnHeadersHeight = gv.ColumnPanelRowHeight
