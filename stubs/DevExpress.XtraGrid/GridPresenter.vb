@@ -40,6 +40,12 @@ Namespace DevExpress.XtraGrid
             End If
             Return MyBase.ProcessDialogKey(keyData)
         End Function
+
+        ''' <summary>Makes a cell the current one without scrolling to it: Mono's CurrentCell scrolls a row below the first shown
+        ''' one into view from the row before it, which a grid that shows no whole row has not (row -1, "Index was out of range").</summary>
+        Public Sub SetCurrentCellUnscrolled(cell As DataGridViewCell)
+            SetCurrentCellAddressCore(cell.ColumnIndex, cell.RowIndex, True, False, False)
+        End Sub
     End Class
 
     Friend Class GridPresenter
@@ -225,7 +231,8 @@ Namespace DevExpress.XtraGrid
                 Next
             End If
             Table.AutoSizeRowsMode = If(gv.OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
-            If gv.RowHeight > 0 Then Table.RowTemplate.Height = gv.RowHeight
+            ' a data row is one line of its font high (with the cell's padding, as a DataGridView row is); RowHeight only makes it higher
+            Table.RowTemplate.Height = Math.Max(gv.RowHeight, If(UsesFont(gv.Appearance.Row), gv.Appearance.Row.Font, Table.Font).Height + 9)
             If gv.ColumnPanelRowHeight > 0 Then
                 Table.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
                 Table.ColumnHeadersHeight = gv.ColumnPanelRowHeight
@@ -412,7 +419,7 @@ Namespace DevExpress.XtraGrid
             If Not Table.Columns(ci).Visible Then Return
             Try
                 If Table.CurrentCell Is Nothing OrElse Table.CurrentCell.RowIndex <> h OrElse Table.CurrentCell.ColumnIndex <> ci Then
-                    Table.CurrentCell = Table.Rows(h).Cells(ci)
+                    If Table.DisplayedRowCount(False) = 0 Then Table.SetCurrentCellUnscrolled(Table.Rows(h).Cells(ci)) Else Table.CurrentCell = Table.Rows(h).Cells(ci)
                 End If
             Catch ex As InvalidOperationException
             End Try
