@@ -116,7 +116,7 @@ Partial Public Class yenisatisfaktura
 
             ' Refills the customer table so the lookup's "qaliq" column shows the balance after
             ' this sale, before it is read into the label on the next line.
-            Me.CarisiyahiTableAdapter.Fill(Me.Setperakende.Carisiyahi)
+            Me.CarisiyahiTableAdapter.Fill(Me.Setperakende1.Carisiyahi)
             LabelControl12.Text = "Qalıq Hesab  " & idcarispinedit.GetColumnValue("qaliq")
             yukleme()
             txtqeyd.Text = ""

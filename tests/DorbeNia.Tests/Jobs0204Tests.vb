@@ -184,7 +184,7 @@ Public Class Jobs0204Tests
         Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 
-    ''' <summary>Satışlar → "Yeni Satış Faktura": two scanned lines (quantities 2 and 3) saved for the customer; with refuse, a save without customer first.</summary>
+    ''' <summary>Satışlar → "Yeni Satış Faktura": two scanned lines (quantities 2 and 3) saved for the customer, whose balance the form then shows; with refuse, a save without customer first.</summary>
     Private Shared Sub NewSalesInvoice(list As satiscontrol, barcodes As String(), cari As Integer, refuse As Boolean)
         FormDriver.WhileShown(Of yenisatisfaktura)(
             Sub() list.YeniSatışFakturaToolStripMenuItem.PerformClick(),
@@ -193,6 +193,7 @@ Public Class Jobs0204Tests
                 If refuse Then f.btnsave.PerformClick()
                 FormDriver.Enter(f.idcarispinedit, cari)
                 f.btnsave.PerformClick()
+                Assert.Equal("Qalıq Hesab  " & CStr(JobsDatabase.Scalar("SELECT SUM(mexaric) - SUM(medaxil) FROM hereketler WHERE idcari = @p0", cari)), f.LabelControl12.Text)
             End Sub, DialogResult.OK)
     End Sub
 
