@@ -233,6 +233,8 @@ Namespace DevExpress.XtraGrid
             Table.AutoSizeRowsMode = If(gv.OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
             ' a data row is one line of its font high (with the cell's padding, as a DataGridView row is); RowHeight only makes it higher
             Table.RowTemplate.Height = Math.Max(gv.RowHeight, If(UsesFont(gv.Appearance.Row), gv.Appearance.Row.Font, Table.Font).Height + 9)
+            ' the header row likewise is one line of its font high; ColumnPanelRowHeight sets it where given
+            Table.ColumnHeadersHeight = If(UsesFont(gv.Appearance.HeaderPanel), gv.Appearance.HeaderPanel.Font, Table.Font).Height + 9
             If gv.ColumnPanelRowHeight > 0 Then
                 Table.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
                 Table.ColumnHeadersHeight = gv.ColumnPanelRowHeight

@@ -48,10 +48,12 @@ Public Class SaleJobsTests
                         Scan(sale, tea)
                         Scan(sale, cheese & "012345") ' 1.234 kg
                         Assert.Equal(2, sale.GridView1.RowCount)
-                        ' the lines as the grid shows them: each at least one line of its text high
+                        ' the lines and the header row as the grid shows them: each at least one line of its text high
                         Dim shown = sale.GridControl1.Controls.OfType(Of DataGridView)().Single()
                         Assert.All(Enumerable.Range(0, shown.RowCount).Select(Function(i) shown.Rows(i)),
                                    Sub(r) Assert.True(r.Height >= r.Cells(0).InheritedStyle.Font.Height, $"row {r.Height} px, text line {r.Cells(0).InheritedStyle.Font.Height} px"))
+                        Dim headerFont = If(shown.ColumnHeadersDefaultCellStyle.Font, shown.Font)
+                        Assert.True(shown.ColumnHeadersHeight >= headerFont.Height, $"header {shown.ColumnHeadersHeight} px, text line {headerFont.Height} px")
                         program.WhileShown(Of nbaodenis)(AddressOf sale.nagdbutton.PerformClick,
                             Sub(pay)
                                 Assert.Equal(23.81D, CDec(pay.satismeblegiSpinEdit.EditValue)) ' 10 - 10 % + 1.234 x 12
