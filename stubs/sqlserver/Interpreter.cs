@@ -498,7 +498,7 @@ namespace SqlServerStandIn
         async Task RunSelect(Session s, Frame f, List<Token> t, CancellationToken ct)
         {
             if (t.Any(x => x.Kind == Tk.Word && x.Up == "PIVOT")) t = await RewritePivot(s, f, t, ct);
-            var sql = Translator.Translate(t, f, out var tr);
+            var sql = Translator.Translate(t, f, out var tr) + await KeyOrder(s, t, ct);
             if (tr.AssignTargets != null)
             {
                 // each row assigns in turn: "=" keeps the last row, "+=" / "-=" add up over the rows
@@ -541,6 +541,42 @@ namespace SqlServerStandIn
             if (s.Capture != null) { s.Capture.AddRange(r.Rows); return; }
             await SendResult(s, r, tr.CaseMap);
             Done(s, f, CmdSelect, r.Rows.Count, true);
+        }
+
+        /// <summary>A plain SELECT from one table, with no ORDER BY, reads it in its primary key's order, as SQL Server reads a
+        /// clustered index; PostgreSQL gives the rows as they lie, and an update or a reused slot moves them. Other
+        /// statements stay as they are.</summary>
+        async Task<string> KeyOrder(Session s, List<Token> t, CancellationToken ct)
+        {
+            int from = -1, d = 0;
+            for (int i = 1; i < t.Count; i++)
+            {
+                var x = t[i];
+                if (from < 0 && x.Kind == Tk.Word && x.Up is "COUNT" or "COUNT_BIG" or "SUM" or "MIN" or "MAX" or "AVG" && i + 1 < t.Count && t[i + 1].Is("(")) return "";
+                if (x.Is("(")) d++;
+                else if (x.Is(")")) d--;
+                else if (d > 0) continue;
+                else if (x.Is("FROM") && from < 0) from = i;
+                else if (x.Kind == Tk.Word && x.Up is "FROM" or "DISTINCT" or "TOP" or "INTO" or "JOIN" or "APPLY" or "GROUP" or "HAVING" or "ORDER" or "UNION" or "EXCEPT" or "INTERSECT" or "FOR" or "OPTION" || from > 0 && x.Is(","))
+                    return "";
+            }
+            if (!t[0].Is("SELECT") || from < 0 || from + 1 >= t.Count || !t[from + 1].IsName || t[from + 1].Text.StartsWith("#")) return "";
+            int at = from + 1;
+            while (at + 2 < t.Count && t[at + 1].Is(".")) at += 2;
+            var alias = t[at];
+            if (at + 1 < t.Count && t[at + 1].Is("AS")) at++;
+            if (at + 1 < t.Count && t[at + 1].IsName && !t[at + 1].Is("WHERE")) alias = t[++at];
+            if (at + 1 < t.Count && !t[at + 1].Is("WHERE")) return "";
+            var qtable = TableName(t, from + 1);
+            var key = "key|" + s.Pg.Database + "|" + qtable;
+            string cols;
+            lock (_identCache) _identCache.TryGetValue(key, out cols);
+            if (cols == null)
+            {
+                cols = await Scalar(s, $"SELECT COALESCE(string_agg(a.attname::text, ',' ORDER BY k.n), '') FROM pg_index i CROSS JOIN unnest(i.indkey) WITH ORDINALITY k(att, n) JOIN pg_attribute a ON a.attrelid = i.indrelid AND a.attnum = k.att WHERE i.indrelid = to_regclass({Translator.Lit(qtable)}) AND i.indisprimary", ct) as string ?? "";
+                lock (_identCache) _identCache[key] = cols;
+            }
+            return cols == "" ? "" : " ORDER BY " + string.Join(", ", cols.Split(',').Select(c => Translator.QuoteIdent(alias.Text) + "." + Translator.QuoteIdent(c)));
         }
 
         /// <summary>SELECT @v = @v + expr FROM ...: the rows are read once, then expr is worked out for each row with its
