@@ -369,20 +369,21 @@ Public Class MailAgent
             Dim display = DisplayNames(i)
             Dim mail = EmailList(i)
             Try
-                Dim msg As New MailMessage()
+                Using msg As New MailMessage()
 
-                msg.From = New MailAddress(SmtpUser, display)
-                msg.Subject = $"{display} Günlük Hesabat - {DateTime.Now:dd.MM.yyyy HH:mm:ss} - ID{Guid.NewGuid().ToString().Substring(0, 5)}"
-                msg.IsBodyHtml = True
-                msg.Body = html
-                msg.To.Add(mail)
-                msg.Priority = MailPriority.High
-                msg.Bcc.Add(SmtpUser)
+                    msg.From = New MailAddress(SmtpUser, display)
+                    msg.Subject = $"{display} Günlük Hesabat - {DateTime.Now:dd.MM.yyyy HH:mm:ss} - ID{Guid.NewGuid().ToString().Substring(0, 5)}"
+                    msg.IsBodyHtml = True
+                    msg.Body = html
+                    msg.To.Add(mail)
+                    msg.Priority = MailPriority.High
+                    msg.Bcc.Add(SmtpUser)
 
-                Using smtp As New SmtpClient(SmtpServer, SmtpPort)
-                    smtp.Credentials = New NetworkCredential(SmtpUser, SmtpPass)
-                    smtp.EnableSsl = False
-                    smtp.Send(msg)
+                    Using smtp As New SmtpClient(SmtpServer, SmtpPort)
+                        smtp.Credentials = New NetworkCredential(SmtpUser, SmtpPass)
+                        smtp.EnableSsl = False
+                        smtp.Send(msg)
+                    End Using
                 End Using
 
                 sent += 1
@@ -454,7 +455,8 @@ Public Class MailAgent
             For Each d In Directory.GetDirectories(src)
                 CopyDirRecursive(d, Path.Combine(dst, Path.GetFileName(d)))
             Next
-        Catch
+        Catch ex As Exception
+            Log("CopyDirRecursive() xətası: " & src & " | " & ex.Message)
         End Try
     End Sub
 
@@ -559,16 +561,17 @@ Public Class MailAgent
                 .RedirectStandardError = True
             }
 
-            Dim p As New Process() With {.StartInfo = psi}
-            p.Start()
+            Using p As New Process() With {.StartInfo = psi}
+                p.Start()
 
-            Dim so = p.StandardOutput.ReadToEnd()
-            Dim se = p.StandardError.ReadToEnd()
-            p.WaitForExit()
+                Dim so = p.StandardOutput.ReadToEnd()
+                Dim se = p.StandardError.ReadToEnd()
+                p.WaitForExit()
 
-            Log("schtasks " & args & vbCrLf & so & If(se <> "", vbCrLf & se, ""))
+                Log("schtasks " & args & vbCrLf & so & If(se <> "", vbCrLf & se, ""))
 
-            Return (p.ExitCode = 0)
+                Return (p.ExitCode = 0)
+            End Using
         Catch ex As Exception
             Log("schtasks çağırışı xətası: " & ex.Message)
             Return If(swallowErrors, 0, 0)
