@@ -389,7 +389,7 @@ SELECT
     SUM(CASE WHEN idodeme = 2 THEN medaxil ELSE 0 END) - SUM(CASE WHEN idodeme = 2 THEN mexaric ELSE 0 END) AS Kassa_Toplam_Kart
 FROM hereketler
 WHERE (idherekettip IN (1, 2, 1016, 3, 4, 1012, 1015, 1010) AND tarix1 BETWEEN @Param2 AND @Param3)
-   OR (idherekettip = 1009 AND idcari > 1)
+   OR (idherekettip = 1009 AND idcari > 1 AND tarix1 BETWEEN @Param2 AND @Param3)
 "
 
         Dim dt As DataTable = db.GetTable(sql, DateParams("@Param2", ilkGun, "@Param3", sonGun))
@@ -872,6 +872,7 @@ ORDER BY
                 End If
             Next
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -1174,7 +1175,7 @@ SELECT SUM(CASE WHEN idherekettip = 2 THEN mexaric ELSE 0 END) AS Toplam_Satis,
        SUM(CASE WHEN idodeme = 2 THEN medaxil ELSE 0 END) - SUM(CASE WHEN idodeme = 2 THEN mexaric ELSE 0 END) AS Kassa_Toplam_Kart
 FROM hereketler
 WHERE (idherekettip IN (1, 2, 1016, 3, 4, 1012, 1015, 1010) AND tarix1 >= @Param2 AND tarix1 <= @Param3)
-   OR (idherekettip = 1009 AND idcari > 1)"
+   OR (idherekettip = 1009 AND idcari > 1 AND tarix1 >= @Param2 AND tarix1 <= @Param3)"
     End Function
 
     Private Shared Function GetGunAlisSql() As String

@@ -38,14 +38,15 @@ Friend Module ReportDatabase
 
     ''' <summary>
     ''' Today: a sale of 150, a return of 20, cash 100 and card 30 paid for it, and a utilities
-    ''' expense of 12.50 paid in cash (purpose 11, "Komunal Xərclər", from the seed data).
+    ''' expense of 12.50 paid in cash (purpose 11, "Komunal Xərclər", from the seed data). Yesterday:
+    ''' a partner's cash payment of 40.
     ''' </summary>
     Private Sub WriteToday(connectionString As String)
         Dim at = Date.Today.AddHours(10)
         Using con As New SqlConnection(connectionString)
             con.Open()
             Using cmd As New SqlCommand("DELETE FROM hereketler WHERE tarix1 >= @bas", con)
-                cmd.Parameters.Add("@bas", SqlDbType.DateTime).Value = Date.Today
+                cmd.Parameters.Add("@bas", SqlDbType.DateTime).Value = Date.Today.AddDays(-1)
                 cmd.ExecuteNonQuery()
             End Using
             For Each row In {(2, 0D, 150D, 0, 0, ""), (1016, 20D, 0D, 0, 0, ""), (3, 100D, 0D, 1, 0, ""),
@@ -62,6 +63,12 @@ Friend Module ReportDatabase
                     cmd.ExecuteNonQuery()
                 End Using
             Next
+            ' A partner's cash payment of yesterday, which today's cash total leaves out.
+            Using cmd As New SqlCommand("INSERT INTO hereketler (idherekettip, medaxil, mexaric, idodeme, idteyinat, idkassa, idcari, qeydler, tarix1, saat) " &
+                                        "VALUES (1009, 40, 0, 1, 0, 1, 2, '', @tarix, @tarix)", con)
+                cmd.Parameters.Add("@tarix", SqlDbType.DateTime).Value = at.AddDays(-1)
+                cmd.ExecuteNonQuery()
+            End Using
         End Using
     End Sub
 End Module
