@@ -9,8 +9,8 @@ Partial Public Class mailsettings
     ''' and hands save, test and log-folder actions to it. One MailAgent field holds every setting,
     ''' so the UI values must be copied into it before Validate, Save, ApplyScheduler or SendTests
     ''' read them. With the /auto argument the window stays invisible, sends once and exits without
-    ''' filling any control. Any exception while filling the controls is swallowed, so a bad stored
-    ''' value leaves the later controls at their designer defaults.
+    ''' filling any control. An unreadable daily time keeps the picker's default; any other exception
+    ''' while filling the controls is reported in a warning.
     ''' </summary>
     Private Sub mailsettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -62,14 +62,18 @@ Partial Public Class mailsettings
             dtSendTime.ShowUpDown = True
 
             ' DailyTime is a time-of-day string: 09:30 parses to 9 h 30 min and becomes today at
-            ' 09:30. If TimeSpan.Parse rejects it, the exception skips the checkbox step below.
-            Dim baz As DateTime = DateTime.Today.Add(TimeSpan.Parse(Agent.DailyTime))
-            dtSendTime.Value = baz
+            ' 09:30. If it cannot be parsed, the picker keeps its current value.
+            Dim ts As TimeSpan
+            If TimeSpan.TryParse(Agent.DailyTime, ts) Then
+                Dim baz As DateTime = DateTime.Today.Add(ts)
+                dtSendTime.Value = baz
+            End If
 
             autocheckbox.Checked = Agent.AutoEnabled
 
-        Catch
-            ' Səssiz ötürülür
+        Catch ex As Exception
+            ' Ayarlar tam yüklənmədi; istifadəçiyə xəbər verilir
+            MessageBox.Show("Ayarlar yüklənə bilmədi: " & ex.Message, "SelviRo", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
