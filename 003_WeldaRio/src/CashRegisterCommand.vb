@@ -285,6 +285,9 @@ Friend Class CashRegisterCommand(Of TRequest As Class)
 
             ' Every call opens its own HttpClient and disposes it when the Using block ends.
             Using client As New HttpClient()
+                If TimeOutInSeconds > 0 Then
+                    client.Timeout = TimeSpan.FromSeconds(TimeOutInSeconds)
+                End If
                 Dim content As New StringContent(json, Encoding.UTF8, "application/json")
 
 
@@ -300,7 +303,10 @@ Friend Class CashRegisterCommand(Of TRequest As Class)
                   })
 
                 ' Add To Log 
-                AddToLog(responseContent, True)
+                Try
+                    AddToLog(responseContent, True)
+                Catch
+                End Try
                 ' daha sonra cavab yoxlanılır əgər error yoxdursa cavab qaytarır əks-halda xəta atır.
 
                 If responseJson.Code <> 0 Then
@@ -316,7 +322,7 @@ Friend Class CashRegisterCommand(Of TRequest As Class)
             End Using
 
         Catch ex As Exception
-            ' Every failure, whether network, parsing, logging or a device error code, reaches the
+            ' Every failure, whether network, parsing or a device error code, reaches the
             ' caller as a plain Exception that carries only the original message text.
             Throw New Exception(ex.Message)
         End Try

@@ -133,6 +133,21 @@ Public Class FiscalRegisterTests
     End Function
 
     <Fact>
+    Public Async Function CashPosRegisterThatNeverAnswersFailsAfterTheGivenTimeout() As Task
+        ' The port takes the connection but no reply ever comes.
+        Dim silent As New TcpListener(IPAddress.Loopback, 0)
+        silent.Start()
+        Try
+            Dim watch = Stopwatch.StartNew()
+            Await Assert.ThrowsAsync(Of Exception)(Function() New CashRegisterCommand(Of GetInfoParameters)("getInfo", "127.0.0.1", CType(silent.LocalEndpoint, IPEndPoint).Port, False) With {
+                .Data = New GetInfoParameters()}.ExecuteAsync(Of GetInfoResponseData)(2))
+            Assert.True(watch.Elapsed < TimeSpan.FromSeconds(30), "Returned after " & watch.Elapsed.ToString())
+        Finally
+            silent.Stop()
+        End Try
+    End Function
+
+    <Fact>
     Public Async Function WizarPosShiftWithSaleAndMoneyBack() As Task
         ' The client is one instance per program, signed with the PIN it is first given.
         Dim register = wizarpos_cashregister.GetInstance("127.0.0.1", _standIns.WizarPos.Port, "4321")
