@@ -86,8 +86,8 @@ Friend Module ConfigHelper
             If File.Exists(ConfigPath) Then Return
             ' check user settings
             If Not String.IsNullOrEmpty(My.Settings.registerusernames) OrElse Not String.IsNullOrEmpty(My.Settings.registerpasswords) Then
-                ' SaveCredentials swallows most write errors, so only the file check below shows
-                ' whether it succeeded; any exception is absorbed by this method's untyped Catch.
+                ' SaveCredentials throws on write errors, and any exception is absorbed by this
+                ' method's untyped Catch; the file check below confirms the save succeeded.
                 SaveCredentials(My.Settings.registerusernames, My.Settings.registerpasswords)
                 ' only clear old settings if save succeeded
                 If File.Exists(ConfigPath) Then
@@ -123,7 +123,8 @@ Friend Module ConfigHelper
             ' already mapped in EnsureDirAndAcl; rethrow so callers can show prompt
             Throw
         Catch
-            ' swallow other write errors
+            ' other write errors propagate so callers know the save did not happen
+            Throw
         End Try
     End Sub
 
