@@ -26,7 +26,9 @@ Public Class DbConnectionMessage
         DoubleBuffered = True
         ' Size must already be set, because the region is cut from the current Width and Height; a
         ' later resize would not reshape the window.
-        Region = Region.FromHrgn(CreateRoundRectRgn(0, 0, Width, Height, 22, 22))
+        Dim hRgn As IntPtr = CreateRoundRectRgn(0, 0, Width, Height, 22, 22)
+        Region = Region.FromHrgn(hRgn)
+        DeleteObject(hRgn)
 
         '──────── Əsas ölçülü panel (ağ damka üçün) ─────────
         _contentPanel = New Panel() With {
@@ -259,6 +261,10 @@ Public Class DbConnectionMessage
     Private Shared Function CreateRoundRectRgn(
             left As Integer, top As Integer, right As Integer, bottom As Integer, width As Integer, height As Integer
         ) As IntPtr
+    End Function
+
+    <DllImport("Gdi32.dll")>
+    Private Shared Function DeleteObject(hObject As IntPtr) As Boolean
     End Function
 #End Region
 
