@@ -96,9 +96,9 @@ Public Module DbConnectionStore
     End Sub
 
     Public Sub EnsureEncryptedAndNormalized(Optional path As String = Nothing)
-        ' This only performs a read, so a missing file or a bad signature surfaces as an
-        ' exception.
-        ReadConnectionString(path, False)
+        ' This reads and rewrites the file encrypted, so a missing file or a bad signature
+        ' surfaces as an exception.
+        WriteConnectionString(ReadConfiguredConnectionString(path), path)
     End Sub
 
     ''' <summary>
@@ -145,15 +145,15 @@ Public Module DbConnectionStore
     End Sub
 
     ''' <summary>
-    ''' A missing file is a no-op; otherwise the file is only read, so a broken envelope or
-    ''' signature throws.
+    ''' A missing file is a no-op; otherwise the file is read and rewritten encrypted, so a broken
+    ''' envelope or signature throws.
     ''' </summary>
     Public Sub EnsureDbConnectionsJsonEncryptedAndNormalized(path As String)
         If Not File.Exists(path) Then
             Return
         End If
 
-        ReadDbConnectionsJson(path)
+        WriteDbConnectionsJson(path, ReadDbConnectionsJson(path))
     End Sub
 
     Public Function NormalizeConnectionString(connectionString As String) As String
