@@ -370,18 +370,23 @@ Public NotInheritable Class DbInternetGuard
 
         LogI("SİSTEM: İnternet bərpa olundu, iş davam edir.")
 
-        ' With the warning still open, the notice is deferred to its FormClosed handler so the two
-        ' never overlap; otherwise it is shown at once, but only after an announced outage.
-        If _offlineDialogActive AndAlso _offlineDialog IsNot Nothing AndAlso Not _offlineDialog.IsDisposed Then
-            _pendingRestoredToast = True
-            TryCloseOfflineDialog()
-        Else
-            If _wasOfflineShown Then
-                ShowRestoredToast()
-            End If
-        End If
+        If _ui Is Nothing Then Return
 
-        _wasOfflineShown = False
+        ' Runs on the UI thread after any warning posted earlier. With the warning still open, the
+        ' notice is deferred to its FormClosed handler so the two never overlap; otherwise it is
+        ' shown at once, but only after an announced outage.
+        _ui.Post(Sub(ignored As Object)
+                     If _offlineDialogActive AndAlso _offlineDialog IsNot Nothing AndAlso Not _offlineDialog.IsDisposed Then
+                         _pendingRestoredToast = True
+                         TryCloseOfflineDialog()
+                     Else
+                         If _wasOfflineShown Then
+                             ShowRestoredToast()
+                         End If
+                     End If
+
+                     _wasOfflineShown = False
+                 End Sub, Nothing)
     End Sub
 
     ''' <summary>
@@ -503,6 +508,11 @@ Public NotInheritable Class DbInternetGuard
             If String.IsNullOrWhiteSpace(ds) Then Return False
 
             Dim host As String = ds
+
+            ' Drops a leading network protocol prefix such as tcp:.
+            For Each pfx In {"tcp:", "np:", "lpc:", "admin:"}
+                If host.StartsWith(pfx, StringComparison.OrdinalIgnoreCase) Then host = host.Substring(pfx.Length)
+            Next
 
             ' Drops the instance name, then the port, so a data source of the form
             ' host\instance,port leaves just host.
@@ -851,6 +861,7 @@ Public NotInheritable Class DbInternetGuard
     ''' after the lock so no dialog code runs while holding it.
     ''' </summary>
     Private Shared Async Function MonitorLoopAsync(token As CancellationToken) As Task
+        Dim pokeTask As Task = Nothing
         While Not token.IsCancellationRequested
             Dim ok As Boolean = Await CheckInternetAsync(token)
 
@@ -916,9 +927,13 @@ Public NotInheritable Class DbInternetGuard
             ' the two never show together.
             If goingOffline Then
                 LogW($"İNTERNET: Kəsildi. {rH}{If(String.IsNullOrWhiteSpace(rD), "", " | Detallı: " & rD)}")
-                _pendingRestoredToast = False
-                TryCloseRestoredToast()
-                _wasOfflineShown = True
+                If _ui IsNot Nothing Then
+                    _ui.Post(Sub(ignored As Object)
+                                 _pendingRestoredToast = False
+                                 TryCloseRestoredToast()
+                                 _wasOfflineShown = True
+                             End Sub, Nothing)
+                End If
                 ShowOfflineDialog()
 
             ElseIf goingOnline Then
@@ -933,7 +948,8 @@ Public NotInheritable Class DbInternetGuard
             Try
                 ' A network event cuts the wait short through Poke; cancellation ends the loop at
                 ' the While check.
-                Await Task.WhenAny(Task.Delay(delay, token), _poke.WaitAsync(token))
+                If pokeTask Is Nothing OrElse pokeTask.IsCompleted Then pokeTask = _poke.WaitAsync(token)
+                Await Task.WhenAny(Task.Delay(delay, token), pokeTask)
             Catch
             End Try
         End While
@@ -966,7 +982,7 @@ Public NotInheritable Class DbInternetGuard
 
                         Dim sw = Stopwatch.StartNew()
                         ' Only the status line is needed, so the body is not read.
-                        Dim resp As HttpResponseMessage = Await SharedHttp.SendAsync(req, HttpCompletionOption.ResponseHeadersRead, cts.Token)
+                        Using resp As HttpResponseMessage = Await SharedHttp.SendAsync(req, HttpCompletionOption.ResponseHeadersRead, cts.Token)
                         sw.Stop()
 
                         If resp IsNot Nothing Then
@@ -980,6 +996,7 @@ Public NotInheritable Class DbInternetGuard
                                 SetLastReason("Səbəb: İnternet çıxışı zəifdir/yoxdur (yoxlama keçmədi).", $"url={url} status={code} ms={sw.ElapsedMilliseconds}")
                             End If
                         End If
+                        End Using
                     End Using
                 End Using
 
