@@ -85,6 +85,8 @@ Public NotInheritable Class KeyboardHoldGuard
     Private Const WM_SYSKEYDOWN As Integer = &H104
     Private Const WM_SYSKEYUP As Integer = &H105
 
+    Private Declare Function GetAsyncKeyState Lib "user32" (vKey As Integer) As Short
+
     Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
         Select Case m.Msg
             Case WM_KEYDOWN, WM_KEYUP, WM_SYSKEYDOWN, WM_SYSKEYUP
@@ -128,6 +130,13 @@ Public NotInheritable Class KeyboardHoldGuard
         For Each kv In New List(Of KeyValuePair(Of Keys, KeyState))(_states)
             Dim k As Keys = kv.Key
             Dim st As KeyState = kv.Value
+            ' A key released while another window had focus sends no key-up here, so its entry
+            ' is dropped once the key is no longer physically down.
+            If GetAsyncKeyState(CInt(k)) >= 0 Then
+                _states.Remove(k)
+                _suppressed.Remove(k)
+                Continue For
+            End If
             If st.Warned Then Continue For
 
             Dim held As Long = now - st.DownAt

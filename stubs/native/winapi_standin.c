@@ -102,6 +102,8 @@ BOOL AttachThreadInput(unsigned int a, unsigned int b, BOOL f) { (void)a; (void)
 BOOL AllowSetForegroundWindow(unsigned int pid) { (void)pid; return 0; }
 BOOL ReleaseCapture(void) { return 1; /* this library holds no mouse capture */ }
 BOOL AnimateWindow(HWND h, int time, int flags) { (void)h; (void)time; (void)flags; return 0; }
+/* No keyboard is read here: every key reads as held, so a key's entry ends with its key-up message. */
+short GetAsyncKeyState(int key) { (void)key; return (short)0x8000; }
 
 /* ---- gdi32: rounded region, built in libgdiplus ---- */
 typedef int (*p_create_path)(int, void **);
