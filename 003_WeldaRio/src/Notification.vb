@@ -8,6 +8,8 @@ Public Class Notification
     Private _currentForegroundWindow As IntPtr
     Private _allowFocus As Boolean
 
+    Private Declare Function DeleteObject Lib "gdi32.dll" (hObject As IntPtr) As Boolean
+
     ''' <summary>
     ''' The duration is in seconds and is turned into the timer's milliseconds, so 5 becomes 5000. A
     ''' negative value becomes Integer.MaxValue, which keeps the toast open for about 24.8 days
@@ -30,7 +32,9 @@ Public Class Notification
 
         ' Clips the window to a rounded rectangle with 20-pixel corners, 5 pixels narrower and
         ' shorter than the form.
-        Region = Region.FromHrgn(ToastNotifications.NativeMethods.CreateRoundRectRgn(0, 0, Width - 5, Height - 5, 20, 20))
+        Dim roundRegionHandle As IntPtr = ToastNotifications.NativeMethods.CreateRoundRectRgn(0, 0, Width - 5, Height - 5, 20, 20)
+        Region = Region.FromHrgn(roundRegionHandle)
+        DeleteObject(roundRegionHandle)
     End Sub
     Private Sub Notification_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         Try
