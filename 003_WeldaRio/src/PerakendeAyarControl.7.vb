@@ -27,7 +27,7 @@ Partial Public Class PerakendeAyarControl
     ''' first so the CheckedChanged events fired by those clears return immediately, leaving a
     ''' single SwitchFiscalProviderFromUi call here. Unchecking it changes no other box, so the
     ''' switch then sees no provider selected. On an exception the guard is lowered so later clicks
-    ''' still work, and the error is otherwise dropped.
+    ''' still work, and the error is logged.
     ''' </summary>
     Private Sub CheckEdit11_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit11.CheckedChanged
         Try
@@ -43,6 +43,7 @@ Partial Public Class PerakendeAyarControl
             SwitchFiscalProviderFromUi()
         Catch ex As Exception
             _switchingFiscalProvider = False
+            PerakendeSatisLogger.Write(ex, "WizarPOS provayder seçimi dəyişdirilə bilmədi.", "CheckEdit11_CheckedChanged")
         End Try
     End Sub
 
@@ -64,6 +65,7 @@ Partial Public Class PerakendeAyarControl
             SwitchFiscalProviderFromUi()
         Catch ex As Exception
             _switchingFiscalProvider = False
+            PerakendeSatisLogger.Write(ex, "DataPay provayder seçimi dəyişdirilə bilmədi.", "CheckEditDataPay_CheckedChanged")
         End Try
     End Sub
 
@@ -85,11 +87,12 @@ Partial Public Class PerakendeAyarControl
             SwitchFiscalProviderFromUi()
         Catch ex As Exception
             _switchingFiscalProvider = False
+            PerakendeSatisLogger.Write(ex, "Omnitech provayder seçimi dəyişdirilə bilmədi.", "CheckEditOmnitech_CheckedChanged")
         End Try
     End Sub
 
     ''' <summary>
-    ''' Same exclusive pattern for NBA. Unlike the other provider handlers, this one logs a failure
+    ''' Same exclusive pattern for NBA. Like the other provider handlers, this one logs a failure
     ''' instead of silently dropping it.
     ''' </summary>
     Private Sub CheckEditNba_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEditNba.CheckedChanged
