@@ -74,6 +74,7 @@ Public NotInheritable Class PerakendeSatisLogger
             ' ExceptionObject need not be an Exception; TryCast then passes Nothing, and only the
             ' context and the IsTerminating text are logged.
             Write("AppDomain.UnhandledException", TryCast(e.ExceptionObject, Exception), "IsTerminating=" & e.IsTerminating.ToString())
+            Flush()
         End Sub
 
         AddHandler Threading.Tasks.TaskScheduler.UnobservedTaskException, Sub(sender, e)
@@ -215,7 +216,8 @@ Public NotInheritable Class PerakendeSatisLogger
     End Function
 
     ''' <summary>
-    ''' Polls every 20 ms until the queue is empty or timeoutMs has passed, and returns either way
+    ''' Polls every 20 ms until the queue is empty and no worker is pending or running, or timeoutMs
+    ''' has passed, and returns either way
     ''' without saying which.
     ''' </summary>
     Public Shared Sub Flush(Optional timeoutMs As Integer = 1500)
@@ -223,7 +225,7 @@ Public NotInheritable Class PerakendeSatisLogger
             ' Scheduling first ensures a worker is draining even if none was pending.
             ScheduleFlush()
             Dim start = DateTime.UtcNow
-            While Not LogQueue.IsEmpty AndAlso DateTime.UtcNow.Subtract(start).TotalMilliseconds < timeoutMs
+            While (Not LogQueue.IsEmpty OrElse Threading.Interlocked.CompareExchange(_flushScheduled, 0, 0) <> 0) AndAlso DateTime.UtcNow.Subtract(start).TotalMilliseconds < timeoutMs
                 Threading.Thread.Sleep(20)
             End While
         Catch
