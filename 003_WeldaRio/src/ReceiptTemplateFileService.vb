@@ -96,6 +96,10 @@ Public NotInheritable Class ReceiptTemplateFileService
         ' nothing to move back.
         If result Is Nothing OrElse result.Changed = False Then Return
         If File.Exists(result.NewFullPath) = False Then Return
+        If String.Equals(result.OldFullPath, result.NewFullPath, StringComparison.OrdinalIgnoreCase) Then
+            RenameCaseOnly(result.NewFullPath, result.OldFullPath)
+            Return
+        End If
         ' A file that has since taken the old name is never overwritten.
         If File.Exists(result.OldFullPath) Then
             Throw New IOException("Əvvəlki şablon adı artıq mövcuddur və geri qaytarıla bilmədi.")
