@@ -59,7 +59,7 @@ Public Class QuickMenuGridControl
         _selectedSlotId = slotId
         If slotId > 0 Then
             Dim pageSize = Math.Max(1, _settings.PageSize)
-            _currentPage = Math.Max(0, (slotId - 1) \ pageSize)
+            _currentPage = Math.Min(Math.Max(0, (slotId - 1) \ pageSize), PageCount() - 1)
         End If
         RenderGrid()
     End Sub
