@@ -230,14 +230,14 @@ Friend NotInheritable Class QuickMenuNavigationButton
                 e.Graphics.FillEllipse(brush, circle)
             End Using
         End If
-        ' Disabled text is drawn with the fore colour at alpha 145 instead of greying it, so it
-        ' keeps the theme's colour while looking muted.
+        ' Disabled text is drawn with the fore colour blended toward the background as if at alpha
+        ' 145, instead of greying it, so it keeps the theme's colour while looking muted.
         TextRenderer.DrawText(
             e.Graphics,
             Text,
             Font,
             ClientRectangle,
-            If(Enabled, ForeColor, Color.FromArgb(145, ForeColor)),
+            If(Enabled, ForeColor, QuickMenuColorUtility.Blend(ForeColor, If(Parent Is Nothing, BackColor, Parent.BackColor), 110.0F / 255.0F)),
             TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
     End Sub
 End Class
