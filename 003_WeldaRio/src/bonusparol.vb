@@ -23,7 +23,7 @@ Public Class bonusparol
 
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
