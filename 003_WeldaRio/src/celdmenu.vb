@@ -14,7 +14,7 @@ Public Class celdmenu
             Me.CeldmenuTableAdapter.Fill(Me.Setceldmenu.celdmenu)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -70,6 +70,9 @@ Public Class celdmenu
 
     Private Sub GridControl2_MouseClick(sender As Object, e As MouseEventArgs) Handles GridControl2.MouseClick
         Try
+            If e.Button <> MouseButtons.Left OrElse Not TileView1.CalcHitInfo(e.Location).InItem Then
+                Exit Sub
+            End If
             Dim barkod As String = TileView1.GetFocusedRow()("barkod")
 
             ' Cleared slots have idmehsul 0, so clicking them does nothing.

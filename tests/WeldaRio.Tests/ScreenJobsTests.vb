@@ -77,7 +77,10 @@ Public Class ScreenJobsTests
                                     PosProgram.Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
                                 End Sub)
                             Assert.Equal("Süd " & tag, CStr(menu.TileView1.GetRowCellValue(1, "mehsul")))
-                            PosProgram.Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                            Dim tile = menu.GridControl2.Controls.OfType(Of DataGridView)().Single().GetRowDisplayRectangle(1, False)
+                            PosProgram.Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Right, 1, tile.X + 5, tile.Y + 5, 0))
+                            Assert.Equal({barcodes(0) & " 1"}, Lines(sale))   ' a right click only opens the slot menu
+                            PosProgram.Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, tile.X + 5, tile.Y + 5, 0))
                         End Sub)
                     Assert.Equal({barcodes(0) & " 1", barcodes(1) & " 1"}, Lines(sale))
                     sale.imtinaButton.PerformClick() ' the sale cancelled: the screen closes only when empty

@@ -84,8 +84,20 @@ Namespace DevExpress.XtraGrid.Views.Tile
                 Return False
             End Get
         End Property
+
+        ''' <summary>What lies under a point, in the coordinates the grid's mouse events carry (the table's): a tile is one
+        ''' row of the table.</summary>
+        Public Function CalcHitInfo(pt As Point) As ViewInfo.TileViewHitInfo
+            Return New ViewInfo.TileViewHitInfo With {.InItem = Presenter IsNot Nothing AndAlso Presenter.HandleAt(Presenter.Table.HitTest(pt.X, pt.Y).RowIndex) >= 0}
+        End Function
     End Class
 
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Tile.ViewInfo
+    Public Class TileViewHitInfo
+        Public Property InItem As Boolean
+    End Class
 End Namespace
 
 Namespace DevExpress.XtraGrid.Columns
