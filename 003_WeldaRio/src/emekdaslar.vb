@@ -12,6 +12,7 @@ Public Class emekdaslar
             ' If the load fails, the grid stays empty.
             EmekdasliqTableAdapter.Fill(Setperakende.Emekdasliq)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -68,7 +69,8 @@ Public Class emekdaslar
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
