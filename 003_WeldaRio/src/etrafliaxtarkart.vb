@@ -3,7 +3,7 @@
 ''' the focused card's fields onto the perakendesatis form before closing. On load the saved grid
 ''' layout is restored first, then the table adapter fills the typed table. On close the filter,
 ''' search text, grouping and sorting are cleared and the layout is written back to the same file,
-''' so the next session opens unfiltered. Every handler swallows its exceptions silently.
+''' so the next session opens unfiltered. Most handlers swallow their exceptions silently.
 ''' </summary>
 Public Class etrafliaxtarkart
     ''' <summary>
@@ -24,6 +24,7 @@ Public Class etrafliaxtarkart
             GridView1.FindFilterText = ""
             GridView1.ClearSorting()
             GridView1.ClearDocument()
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(fileName))
             GridControl1.MainView.SaveLayoutToXml(fileName)
         Finally
 
@@ -33,10 +34,11 @@ Public Class etrafliaxtarkart
     Private Sub etrafliaxtarkart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             layotyukle()
-            ' A fill failure is swallowed, leaving the grid empty with no message.
+            ' A fill failure is reported with a message, leaving the grid empty.
             KartbonusqaliqTableAdapter.Fill(Setbonuskartlar.Kartbonusqaliq)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -122,6 +124,7 @@ Public Class etrafliaxtarkart
             Me.Close()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
