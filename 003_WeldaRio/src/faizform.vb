@@ -217,9 +217,9 @@ Public Class faizform
                 Dim originalDiscount As Decimal = If(total > 0, (desiredTotal * rowTotal) / total, 0D)
                 discountsOriginal(i) = originalDiscount
                 roundedRows(i) = Math.Round(originalDiscount, 2, MidpointRounding.AwayFromZero)
-                ' Keeps only the part below a cent, found by truncating rather than rounding. For
-                ' 3.3333… this is 0.00333…, and it ranks rows for the cent correction.
-                fractionals(i) = originalDiscount - (Math.Truncate(originalDiscount * 100) / 100)
+                ' Keeps the rounding error, the share minus its rounded value, negative for rows
+                ' rounded up. For 3.3333… this is 0.00333…, and it ranks rows for the cent correction.
+                fractionals(i) = originalDiscount - roundedRows(i)
                 roundedTotal += roundedRows(i)
             Next
 
@@ -263,10 +263,11 @@ Public Class faizform
             perakendesatis.GridView1.RefreshData()
 
             Me.Close()
-        Catch
-            ' Any failure is logged without the exception and with no message to the user, and the
-            ' form stays open because the Close below is skipped.
-            PerakendeSatisLogger.WriteHidden("Bare Catch", "SimpleButton6_Click")
+        Catch ex As Exception
+            ' Any failure is logged and shown to the user, and the form stays open because the
+            ' Close above is skipped.
+            PerakendeSatisLogger.Write(ex, "", "SimpleButton6_Click")
+            MsgBox(ex.Message)
         End Try
     End Sub
 
