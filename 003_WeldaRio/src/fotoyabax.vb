@@ -17,6 +17,7 @@ Public Class fotoyabax
             ' photo; a non-numeric id makes CInt throw before any fill.
             DataTable1TableAdapter.FillBy(Setperakende.DataTable1, CInt(id))
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
