@@ -82,6 +82,7 @@ Partial Public Class giris
             End If
             Dim TokenInfo As DataPayTokenInfoResponse = Await dataPayRegister.TokenInfoAsync()
             Me.application_version.Text = "DataPay: " & TokenInfo.CashRegisterModel & " " & TokenInfo.State
+            Me.application_version.Show()
             Dim sb As New System.Text.StringBuilder()
             sb.AppendLine("DataPay kassa məlumatları alındı:")
             sb.AppendLine("Şirkət adı: " & TokenInfo.CompanyName)
