@@ -86,7 +86,7 @@ Partial Public Class giris
             Buttonsales.Enabled = False
             application_version.Text = ""
         Finally
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
+            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
                 SplashScreenManager.CloseForm(False)
             End If
             Me.Enabled = True
