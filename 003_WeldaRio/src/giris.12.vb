@@ -74,7 +74,7 @@ Partial Public Class giris
         Try
 
             If SplashScreenManager1 IsNot Nothing Then SplashScreenManager.ShowForm(Me, GetType(WaitForm3), True, True, False)
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then WaitForm3.LabelControl1.Text = "NBA kassa ilə əlaqə qurulur, lütfən gözləyin..."
+            If SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then WaitForm3.LabelControl1.Text = "NBA kassa ilə əlaqə qurulur, lütfən gözləyin..."
             SetLabelLogin("NBA kassa ilə əlaqə qurulur, lütfən gözləyin...", Color.Black, False)
 
             InitializeNbaRegister()
@@ -113,7 +113,7 @@ Partial Public Class giris
         Finally
             ' The splash is closed only if it is still visible, because it may never have been
             ' shown.
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
+            If SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
                 SplashScreenManager.CloseForm(False)
             End If
             Me.Enabled = True
