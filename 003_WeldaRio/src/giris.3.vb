@@ -360,6 +360,8 @@ Partial Public Class giris
                     Return New WyUpdateProbeResult() With {.ExitCode = -1, .Message = "wyUpdate prosesi başladıla bilmədi."}
                 End If
 
+                Dim outputTask As Threading.Tasks.Task(Of String) = updateProcess.StandardOutput.ReadToEndAsync()
+                Dim errorTask As Threading.Tasks.Task(Of String) = updateProcess.StandardError.ReadToEndAsync()
                 If Not updateProcess.WaitForExit(60000) Then
                     ' A failure while killing is swallowed, because the process may exit on its
                     ' own between the timeout and the Kill call. The timeout result is returned
@@ -371,8 +373,8 @@ Partial Public Class giris
                     Return New WyUpdateProbeResult() With {.ExitCode = -2, .Message = "Yeniləmə yoxlaması vaxtında cavab vermədi."}
                 End If
 
-                Dim standardOutput As String = updateProcess.StandardOutput.ReadToEnd()
-                Dim standardError As String = updateProcess.StandardError.ReadToEnd()
+                Dim standardOutput As String = outputTask.Result
+                Dim standardError As String = errorTask.Result
                 ' The two outputs are joined with a space and then trimmed. Empty stdout plus
                 ' "err" on stderr gives " err", which trims to "err". Two empty outputs give an
                 ' empty string and trigger the exit-code fallback below.
