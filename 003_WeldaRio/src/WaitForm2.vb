@@ -11,4 +11,8 @@ Public Class WaitForm2
         StartPosition = FormStartPosition.CenterParent
         ShowInTaskbar = False
     End Sub
+
+    Public Overrides Sub SetDescription(description As String)
+        LabelControl1.Text = description
+    End Sub
 End Class

@@ -101,7 +101,7 @@ Partial Public Class giris
         Me.Enabled = False
         If SplashScreenManager1 IsNot Nothing Then
             SplashScreenManager.ShowForm(Me, GetType(WaitForm3), True, True, False)
-            WaitForm3.LabelControl1.Text = message
+            SplashScreenManager.Default.SetWaitFormDescription(message)
         End If
     End Sub
 
@@ -366,7 +366,7 @@ Partial Public Class giris
                 giriscontrol()
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Xəta: " & ex.Message, "Xəta", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -99,6 +99,11 @@ Namespace DevExpress.XtraSplashScreen
             CloseForm(throwExceptionIfAlreadyClosed)
         End Sub
 
+        ''' <summary>Hands the text to the open wait form's SetDescription.</summary>
+        Public Sub SetWaitFormDescription(description As String)
+            TryCast(_current, XtraWaitForm.WaitForm)?.SetDescription(description)
+        End Sub
+
         Public Sub ShowWaitForm()
             ShowForm(_owner, If(_formType, GetType(XtraWaitForm.WaitForm)), True, True, False)
         End Sub
