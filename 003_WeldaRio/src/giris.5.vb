@@ -267,6 +267,7 @@ Partial Public Class giris
                         Guna2TextBox1.Text = ""
                         Dim sql As New sqlbaglanti
                         sql.ShowDialog()
+                        sql.Dispose()
                     Else
                         ' A wrong code gives no message; the box is just cleared and refocused for
                         ' another try.
@@ -527,7 +528,7 @@ Partial Public Class giris
         Try
             ' Only visibility changes here; the label keeps whatever text CheckBackupStatus last
             ' set.
-            If My.Settings.backupsettings = True Then
+            If My.Settings.backupsettings = False Then
                 backuplabel.Hide()
             Else
                 backuplabel.Show()
