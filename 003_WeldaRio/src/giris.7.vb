@@ -138,8 +138,11 @@ Partial Public Class giris
 
             ' Focus goes to the PIN box before the backup, folder and update checks run.
             Guna2TextBox1.Focus()
-            CheckBackupStatus()
-            HideFolder("C:\Miterodb")
+            Try
+                CheckBackupStatus()
+                HideFolder("C:\Miterodb")
+            Catch ex As Exception
+            End Try
 
             ApplyDemoModeVisualState()
             BeginWyUpdateStatusCheck(True)
