@@ -203,7 +203,14 @@ Partial Public Class giris
             Dim command = New CashRegisterCommand(Of XReportParameters)("getXReport", ip, port, False) With {
                .Data = New XReportParameters() With {.AccessToken = token}
             }
-            Dim task = command.ExecuteAsync(Of XReportResponseData)(10)
+            Try
+                Dim response = Await command.ExecuteAsync(Of XReportResponseData)(10)
+                If response.Code <> 0 Then
+                    CustomMessageError.Show(response.Message)
+                End If
+            Catch ex As Exception
+                CustomMessageError.Show(ex.Message)
+            End Try
         ElseIf My.Settings.wizarpos Then
             Await XReport_Wizarpos()
         ElseIf My.Settings.datapay Then
