@@ -56,6 +56,7 @@ Public Class gozletme
 
         Catch
             MsgBox("xeta12")
+            Throw
         End Try
 
     End Sub
