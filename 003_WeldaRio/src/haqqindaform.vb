@@ -28,14 +28,14 @@ Public Class haqqindaform
         Text = "SelviRo haqqında"
         ' The designer's 298x142 client area is replaced here; FixedDialog keeps the user from
         ' resizing it.
-        ClientSize = New Size(560, 430)
+        ClientSize = New Size(560, 520)
         MinimumSize = New Size(520, 400)
         FormBorderStyle = FormBorderStyle.FixedDialog
         BackColor = Color.FromArgb(245, 247, 250)
         StartPosition = FormStartPosition.CenterParent
 
         ' Fixed rows hold the header (112), link (54) and bottom bar (48), and the body takes the
-        ' rest: 430 high minus 48 padding is 382, minus 214 fixed leaves 168 for the body.
+        ' rest: 520 high minus 48 padding is 472, minus 214 fixed leaves 258 for the body.
         Dim root As New TableLayoutPanel() With {
             .Dock = DockStyle.Fill,
             .ColumnCount = 1,
