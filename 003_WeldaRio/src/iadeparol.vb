@@ -30,18 +30,13 @@ Public Class iadeparol
                 Exit Sub
             Else
                 Dim givensifre As String = TextEdit1.Text.Trim
-                Dim time As String = DateTime.Now.ToString("HHmm")
                 Dim dogrulandi As Boolean = False
 
-                If givensifre = time Then
-                    dogrulandi = True
-                Else
-                    Dim parolsay As Integer = 0
-                    parolsay = SilinmeparolTableAdapter.Fill(Setperakende.Silinmeparol, CStr(TextEdit1.EditValue))
+                Dim parolsay As Integer = 0
+                parolsay = SilinmeparolTableAdapter.Fill(Setperakende.Silinmeparol, CStr(TextEdit1.EditValue))
 
-                    If parolsay = 1 Then
-                        dogrulandi = True
-                    End If
+                If parolsay = 1 Then
+                    dogrulandi = True
                 End If
 
                 If dogrulandi Then
@@ -60,7 +55,7 @@ Public Class iadeparol
                 End If
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
