@@ -13,15 +13,9 @@ Public Class imtinaparol
             If pr = "" Then
 
             Else
-                Dim tr As String = DateTime.Now.ToString("HHmm")
                 Dim bul As Boolean = False
-                If pr = tr Then
-                    bul = True
-                Else
-                    Dim el As Integer = SilinmeparolTableAdapter.Fill(Setperakende.Silinmeparol, CStr(TextEdit1.EditValue))
-                    If el = 1 Then bul = True
-
-                End If
+                Dim el As Integer = SilinmeparolTableAdapter.Fill(Setperakende.Silinmeparol, CStr(TextEdit1.EditValue))
+                If el = 1 Then bul = True
                 If bul = True Then
                     perakendesatis.GridView1.OptionsSelection.MultiSelect = True
                     perakendesatis.GridView1.SelectAll()
@@ -43,7 +37,8 @@ Public Class imtinaparol
                 End If
             End If
         Catch ex As Exception
-
+            perakendesatis.GridView1.OptionsSelection.MultiSelect = False
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
