@@ -42,6 +42,7 @@ Public Class kartaxtar
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -102,6 +103,7 @@ Public Class kartaxtar
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
