@@ -109,7 +109,7 @@ Public Class medaxil
             Else
                 ' This brings the stored counter up to the value yeni proposed, for example 41
                 ' becomes 42. That keeps the next yeni from reusing this receipt's number.
-                AyarBindingSource.Current("medaxilno") += 1
+                AyarBindingSource.Current("medaxilno") = Setodemeler.hereketler.nomreColumn.DefaultValue
                 AyarBindingSource.EndEdit()
                 AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' The displayed amount is copied into the row before EndEdit, so it is written in
