@@ -75,8 +75,8 @@ Public Class mexaric1
     End Sub
     ''' <summary>
     ''' Checks the fields in a fixed order: till, date, account, amount. The first empty or
-    ''' non-positive value shows a message, takes focus and ends with False. The counter row is
-    ''' written before the movement row.
+    ''' non-positive value shows a message, takes focus and ends with False. The movement row is
+    ''' written before the counter row.
     ''' </summary>
     Function saxla() As Boolean
         Try
@@ -97,15 +97,15 @@ Public Class mexaric1
                 MexaricSpinEdit.Focus()
             Else
 
-                Me.AyarBindingSource.Current("mexaricno") = Me.AyarBindingSource.Current("mexaricno") + 1
-                Me.AyarBindingSource.EndEdit()
-                Me.AyarTableAdapter.Update(Setodemeler.Ayar)
-
                 ' Copies the entered amount into gorunenmebleg, so the saved row carries it in
                 ' both columns.
                 Me.HereketlerBindingSource.Current("gorunenmebleg") = MexaricSpinEdit.EditValue
                 Me.HereketlerBindingSource.EndEdit()
                 Me.HereketlerTableAdapter.Update(Me.Setodemeler.hereketler)
+
+                Me.AyarBindingSource.Current("mexaricno") = Me.AyarBindingSource.Current("mexaricno") + 1
+                Me.AyarBindingSource.EndEdit()
+                Me.AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' Marks every row as unchanged, so a later Update does not send the same insert
                 ' again.
                 Me.Setodemeler.AcceptChanges()
@@ -208,7 +208,7 @@ Public Class mexaric1
             Me.TeyyinatlarTableAdapter.Fill(Me.Setodemeler.teyyinatlar)
             Me.AyarTableAdapter.Fill(Me.Setodemeler.Ayar)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
