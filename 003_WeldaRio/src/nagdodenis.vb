@@ -92,7 +92,6 @@ Public Class nagdodenis
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        perakendeyoxla()
 
     End Sub
 
@@ -144,6 +143,7 @@ Public Class nagdodenis
             hesablaSpinEdit.Hide()
             odenisspinedit.SelectAll()
             LogPaymentWindow("Opened")
+            perakendeyoxla()
         Catch ex As Exception
             PerakendeSatisLogger.Write(ex, "", "Hiseliodeme_Load")
 
@@ -231,6 +231,7 @@ Public Class nagdodenis
         nagdspinedit.EditValue = 0
         bankspinedit.EditValue = 0
         bonusspinedit.EditValue = 0
+        hesabla()
         odenisspinedit.SelectAll()
         LogPaymentWindow("AmountsCleared", "Button=Clear")
 

@@ -235,6 +235,32 @@ Public Class SaleJobsTests
     End Sub
 
     ''' <summary>
+    ''' 003-2 split payment (Fərqli ödəniş, nagdodenis): the whole sale given as cash, then cleared (X),
+    ''' is unpaid again, so finishing (Satışı Bitir) is refused for the retail customer and the sale stays.
+    ''' </summary>
+    <Fact>
+    Public Sub Sale_SplitPaymentClearedThenFinished_Refused()
+        Dim tea = "469" & DateTime.UtcNow.Ticks.ToString().Substring(9)
+        JobsDatabase.Prepare()
+        Product("Çay 100q", tea, 10D)
+        Selling(
+            Sub(program, sale)
+                Scan(sale, tea)
+                program.WhileShown(Of nagdodenis)(AddressOf sale.ferqliButton.PerformClick,
+                    Sub(pay)
+                        pay.odenisspinedit.EditValue = 10D
+                        pay.Button13.PerformClick() ' Nağd
+                        pay.Button10.PerformClick() ' X
+                        pay.qaliqbutton.PerformClick()
+                        Assert.Equal("Pərakəndə müştəriyə nisiyə satış oluna bilməz", pay.LabelControl5.Text)
+                        pay.Button16.PerformClick() ' İmtina
+                    End Sub)
+                Assert.Equal(1, sale.GridView1.RowCount)
+                sale.imtinaButton.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>
     ''' With no fiscal register chosen in the settings (sales saved by the program alone), from the login
     ''' through the main page's Satış button; work is the cashier's on the sale screen.
     ''' </summary>
