@@ -26,6 +26,7 @@ Public Class parol
             End If
             Me.Close()
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -33,11 +34,7 @@ Public Class parol
         Dim girilenParol = TextEdit1.Text.Trim()
         If girilenParol = "" Then Return False
 
-        Dim dorken = DateTime.Now.ToString("HHmm")
-        Dim oneleT = DateTime.Now.ToString("hhmm")
-        If girilenParol = dorken OrElse girilenParol = oneleT Then
-            Return True
-        ElseIf Me.SilinmeparolTableAdapter.Fill(Me.Setperakende.Silinmeparol, CStr(TextEdit1.EditValue)) = 1 Then
+        If Me.SilinmeparolTableAdapter.Fill(Me.Setperakende.Silinmeparol, CStr(TextEdit1.EditValue)) = 1 Then
             Return True
         End If
 
@@ -97,6 +94,7 @@ Public Class parol
                 Me.Close()
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub btnhesabat_Click(sender As Object, e As EventArgs) Handles btnhesabat.Click
