@@ -159,7 +159,7 @@ Partial Public Class perakendesatis
             End If
 
             If GridView1.RowCount = 0 Then
-                Me.Close()
+                Exit Sub
             Else
                 ' The close is cancelled while any line remains, and the message tells the cashier
                 ' the sale screen must be empty before leaving.
