@@ -16,6 +16,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class perakendesatis
     Inherits System.Windows.Forms.Form
 
+    Private Declare Function Wow64RevertWow64FsRedirection Lib "kernel32" (ByVal OldValue As IntPtr) As Boolean
+
     Public Sub silinmetek()
         Try
             Dim simdi As DateTime = DateTime.Now
@@ -280,10 +282,14 @@ Partial Public Class perakendesatis
         Try
             Dim OldValue As Long = 0
             ' Turns off WOW64 file system redirection for this thread before the path in osk is
-            ' started, so a 32-bit process can reach the 64-bit system location.
+            ' started, so a 32-bit process can reach the 64-bit system location, and restores it afterwards.
             Wow64DisableWow64FsRedirection(OldValue)
 
-            Process.Start(osk)
+            Try
+                Process.Start(osk)
+            Finally
+                Wow64RevertWow64FsRedirection(New IntPtr(OldValue))
+            End Try
             ' Focus goes back to the entry box so that the on-screen keyboard types into it.
             TextEdit1.Focus()
 

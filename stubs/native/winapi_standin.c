@@ -175,3 +175,8 @@ BOOL Wow64DisableWow64FsRedirection(int64_t *old)
     if (old) *old = 0;
     return 1; /* there is no file-system redirection here to disable */
 }
+BOOL Wow64RevertWow64FsRedirection(void *old)
+{
+    (void)old;
+    return 1; /* nothing was disabled, so nothing to restore */
+}
