@@ -16,9 +16,9 @@ Partial Public Class perakendesatis
 
     ''' <summary>
     ''' Saves a return on the CashPOS path: besides the totals it copies the four document id fields
-    ''' from their text boxes and the perakendebarkod setting into the row. It has a single catch,
-    ''' so an exception from syncing, saving, the report or printing is logged and its raw message
-    ''' shown, and the clearing steps are skipped, leaving the basket on screen.
+    ''' from their text boxes and the perakendebarkod setting into the row. An exception from
+    ''' syncing, saving or the report is logged and its raw message shown, and the clearing steps
+    ''' are skipped, leaving the basket on screen; a printing failure is logged and clearing still runs.
     ''' </summary>
     Public Sub cashposqaimeasaxla()
 
@@ -61,8 +61,15 @@ Partial Public Class perakendesatis
 
             qebznomre = False
 
-            ' Qeydi çap et
-            qebzcix()
+            Try
+                ' Qeydi çap et
+                qebzcix()
+            Catch ex1 As Exception
+                PerakendeSatisLogger.Write(ex1, "İade DB-də yazıldı, amma qəbz çapı alınmadı.", "cashposqaimeasaxla")
+                If Not PaymentFlowActive Then
+                    CustomMessageError.Show("Qəbz çap edilmədi. Printeri yoxlayın.")
+                End If
+            End Try
 
             ' Clearing comes after qebzcix, so the tables still hold the saved sale while the
             ' receipt step runs.
