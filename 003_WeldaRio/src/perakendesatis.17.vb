@@ -129,6 +129,10 @@ Partial Public Class perakendesatis
                     Me.txtqeyd.Text = ""
                     Me.yeni()
                     Me.iademebleg = 0D
+                ElseIf res Is Nothing Then
+                    ' No response from the register: the wait form is closed so the message is visible.
+                    SplashScreenManager.CloseForm(False)
+                    CustomMessageError.Show("Geri ödəmə zamanı bir səhv meydana gəldi.")
                 Else
                     ' Any non-zero response code goes to the outer handler as a
                     ' CashRegisterException.
