@@ -158,6 +158,9 @@ Partial Public Class perakendesatis
                     yeni()
                     iademebleg = 0
                 Else
+                    If response Is Nothing Then
+                        Throw New InvalidOperationException("Kassa cavab qaytarmadı.")
+                    End If
                     Throw New wizarpos_cashregister.CashRegisterException(response.Code, response.Message)
                 End If
 
