@@ -92,6 +92,10 @@ Partial Public Class perakendesatis
         ' Runs before any row amount or payment field is read below.
         SyncSaleTotals(True)
         Dim defaultItems As New List(Of items)()
+        ' The error is kept rather than shown at once, so the message box appears only after the
+        ' wait form has closed.
+        Dim errorMessage As String = Nothing
+        Try
 
         ' Satırları əlavə ediyoruz
         For Each r As Integer In SaleRowHandles()
@@ -121,10 +125,6 @@ Partial Public Class perakendesatis
         })
 
         Next
-        ' The error is kept rather than shown at once, so the message box appears only after the
-        ' wait form has closed.
-        Dim errorMessage As String = Nothing
-        Try
             GridView1.UpdateCurrentRow()
             ' Host and port come from the current record of the register settings binding. A port
             ' that CInt cannot parse throws here and is reported through the catch.
