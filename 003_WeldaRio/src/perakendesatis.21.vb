@@ -27,9 +27,13 @@ Partial Public Class perakendesatis
 
 
     Async Function Cashposiadesaxla() As Task
+        ' The error text is kept here and shown only after the Finally block has closed the wait
+        ' form.
+        Dim xetaMesaji As String = Nothing
         ' The wait form stays up for the whole exchange with the register and is closed in the
         ' Finally block, so it also closes when the request or the saving fails.
         SplashScreenManager.ShowForm(Me, GetType(WaitForm2), True, True, False)
+        Try
         ' Totals are synced before any row or payment amount is read, so the rows and the cash and
         ' card amounts sent below come from the synced state.
         SyncSaleTotals(True)
@@ -57,10 +61,6 @@ Partial Public Class perakendesatis
                 .sum = Math.Round(CDec(price) * CDec(qntt), 2, MidpointRounding.AwayFromZero)
             })
         Next
-        ' The error text is kept here and shown only after the Finally block has closed the wait
-        ' form.
-        Dim xetaMesaji As String = Nothing
-        Try
             ' The refund points back to the original sale through documentid, and the card and
             ' cash amounts come from the payment spin edits that SyncSaleTotals ran before.
             Dim requestData As New CashRegisterCommand(Of MoneyBackParameters)("moneyBack", ip, port, False) With {
