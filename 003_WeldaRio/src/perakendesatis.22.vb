@@ -34,11 +34,12 @@ Partial Public Class perakendesatis
                 Return
             ElseIf IdtipSpinEdit.EditValue = 5 Then
                 ' On the fiscal sale path, failures are only written to the log and no message box
-                ' is shown. Unlike the other paths, the third amount passed to ApplyPaymentAmounts
-                ' is 0.
+                ' is shown. As on the other paths, the third amount passed to ApplyPaymentAmounts
+                ' is the sale total, but WizarPOS is sent only the cash part as paid (as in
+                ' nagdodenis), which is 0 here.
                 If FiscalRegisterSettings.IsFiscalRegisterEnabled() Then
                     idodeme = 2
-                    ApplyPaymentAmounts(0, saleTotal, 0, 0, 0)
+                    ApplyPaymentAmounts(0, saleTotal, If(FiscalRegisterSettings.CurrentProvider() = FiscalRegisterProvider.WizarPOS, 0D, saleTotal), 0, 0)
                     Try
                         Await ExecuteSelectedFiscalSaleAsync()
                     Catch ex As Exception

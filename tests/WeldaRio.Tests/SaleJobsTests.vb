@@ -82,10 +82,10 @@ Public Class SaleJobsTests
             register.Dispose()
         End Try
 
-        Dim receipts = Table("SELECT id, nomre, idodenistip, nagdodeme, kreditodeme, endirim, yekunmebleg, documentid, documentnumber FROM dbo.Qaimeler WHERE idqaimetip = 5 AND id IN (SELECT idqaime FROM dbo.malhereket WHERE barkod = @p0) ORDER BY id", tea)
+        Dim receipts = Table("SELECT id, nomre, idodenistip, nagdodeme, kreditodeme, endirim, yekunmebleg, odendi, documentid, documentnumber FROM dbo.Qaimeler WHERE idqaimetip = 5 AND id IN (SELECT idqaime FROM dbo.malhereket WHERE barkod = @p0) ORDER BY id", tea)
         Assert.Equal(2, receipts.Rows.Count)
-        Dim saved = receipts.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("nomre"), r("idodenistip"), Money(r("nagdodeme")), Money(r("kreditodeme")), Money(r("endirim")), Money(r("yekunmebleg")), r("documentnumber"))).ToArray()
-        Assert.Equal({$"{number + 1} 1 23.81 0 1 23.81 1", $"{number + 2} 2 0 33 1 33 2"}, saved)
+        Dim saved = receipts.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("nomre"), r("idodenistip"), Money(r("nagdodeme")), Money(r("kreditodeme")), Money(r("endirim")), Money(r("yekunmebleg")), Money(r("odendi")), r("documentnumber"))).ToArray()
+        Assert.Equal({$"{number + 1} 1 23.81 0 1 23.81 23.81 1", $"{number + 2} 2 0 33 1 33 33 2"}, saved)
         Dim cash = receipts.Rows(0)
         Assert.NotEqual("", cash("documentid").ToString())
         Assert.Equal(number + 2, CDec(JobsDatabase.Scalar("SELECT TOP (1) perakendeqebzno FROM dbo.Ayar ORDER BY id")))
