@@ -486,7 +486,7 @@ Partial Public Class perakendesatis
                             End If
                             If perakendemiqdar > allowedNow Then
                                 perakendemiqdar = allowedNow
-                                CustomMessageError.Show("Maximum satıla biləcək miqdar " & qaliqVal.ToString("0.###"))
+                                CustomMessageError.Show("Maximum satıla biləcək miqdar " & allowedNow.ToString("0.###"))
                             End If
                         End If
 
