@@ -346,7 +346,7 @@ Partial Class qaimeqaytarma
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1, Me.RepositoryItemSpinEdit1, Me.RepositoryItemSpinEdit2, Me.RepositoryItemSpinEdit3, Me.RepositoryItemSpinEdit4, Me.RepositoryItemSpinEdit5, Me.RepositoryItemSpinEdit6, Me.RepositoryItemCheckEdit1, Me.RepositoryItemLookUpEdit2})
-        Me.GridControl1.Size = New System.Drawing.Size(1031, 439)
+        Me.GridControl1.Size = New System.Drawing.Size(1031, 409)
         Me.GridControl1.TabIndex = 5
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
         '
@@ -742,7 +742,7 @@ Partial Class qaimeqaytarma
         Me.GridColumn16.FieldName = "GridColumn16"
         Me.GridColumn16.Name = "GridColumn16"
         Me.GridColumn16.ShowUnboundExpressionMenu = True
-        Me.GridColumn16.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn16", "{0:#,###}")})
+        Me.GridColumn16.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GridColumn16", "{0:n2}")})
         Me.GridColumn16.UnboundExpression = "[miqdar] * [GridColumn15]"
         Me.GridColumn16.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.GridColumn16.Visible = True
