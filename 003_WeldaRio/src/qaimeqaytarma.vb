@@ -3,11 +3,12 @@ Imports DevExpress.Utils
 Public Class qaimeqaytarma
     Public qebzqaytarma As String = "xml\qebzqaytarma.xml"
     Private totalSummary As Integer = 0
+    Private gonderFailed As Boolean = False
     ''' <summary>
     ''' Fills the two lookup tables, then lets the fiscal-register setting decide which pair of
     ''' search boxes works. With the register on, only TextEdit1/Button3 and TextEdit5/Button1 stay
     ''' enabled; with it off, only TextEdit2/Button2 and TextEdit4/Button4. Any exception here is
-    ''' swallowed, and the enabling steps after it are skipped.
+    ''' shown in a message box, and the enabling steps after it are skipped.
     ''' </summary>
     Private Sub qaimeqaytarma_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
@@ -30,7 +31,7 @@ Public Class qaimeqaytarma
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub axtar()
@@ -108,6 +109,7 @@ Public Class qaimeqaytarma
     ''' </summary>
     Public Sub Gonder()
         Dim isBegun As Boolean = False
+        gonderFailed = False
 
         Try
 
@@ -126,6 +128,7 @@ Public Class qaimeqaytarma
             Next
 
         Catch ex As Exception
+            gonderFailed = True
             MessageBox.Show("Hata: " & ex.Message & Environment.NewLine & ex.StackTrace, "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If isBegun Then
@@ -151,6 +154,7 @@ Public Class qaimeqaytarma
             GridView1.SelectAll()
             perakendesatis.IdtipSpinEdit.EditValue = 6
             Gonder()
+            If gonderFailed Then Exit Sub
             Dim fiscalEnabled As Boolean = FiscalRegisterSettings.IsFiscalRegisterEnabled()
             If fiscalEnabled Then
                 ' With the fiscal register on, the sales screen receives the documentid of the
@@ -255,8 +259,8 @@ Public Class qaimeqaytarma
             Dim numara1 As String = TextEdit4.Text
             Dim result As Integer = Me.QaimelerTableAdapter.FillBy4(Me.Qaimeqaytar.Qaimeler, numara1)
 
-            ' Only an exact single match loads that sale's lines. Any other count clears every
-            ' table in the dataset, including the mehsulolcu rows filled at load.
+            ' Only an exact single match loads that sale's lines. Any other count clears the
+            ' Qaimeler and Perakendemalhereket tables; mehsulolcu keeps the rows filled at load.
             If result = 1 Then
                 ' The header row's id keys the fill of Perakendemalhereket, which is the grid's
                 ' data source.
@@ -264,11 +268,11 @@ Public Class qaimeqaytarma
                 Me.QaimelerTableAdapter.FillBy4(Me.Qaimeqaytar.Qaimeler, numara1)
                 Me.PerakendemalhereketTableAdapter.FillBy(Me.Qaimeqaytar.Perakendemalhereket, id)
             Else
-                Qaimeqaytar.Clear()
-
+                Qaimeqaytar.Perakendemalhereket.Clear()
+                Qaimeqaytar.Qaimeler.Clear()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -286,13 +290,13 @@ Public Class qaimeqaytarma
                 Me.QaimelerTableAdapter.FillBy(Me.Qaimeqaytar.Qaimeler, numara)
                 Me.PerakendemalhereketTableAdapter.FillBy(Me.Qaimeqaytar.Perakendemalhereket, id)
             Else
-                Qaimeqaytar.Clear()
-
+                Qaimeqaytar.Perakendemalhereket.Clear()
+                Qaimeqaytar.Qaimeler.Clear()
             End If
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -310,13 +314,13 @@ Public Class qaimeqaytarma
                 Me.QaimelerTableAdapter.FillBy3(Me.Qaimeqaytar.Qaimeler, numara)
                 Me.PerakendemalhereketTableAdapter.FillBy(Me.Qaimeqaytar.Perakendemalhereket, id)
             Else
-                Qaimeqaytar.Clear()
-
+                Qaimeqaytar.Perakendemalhereket.Clear()
+                Qaimeqaytar.Qaimeler.Clear()
             End If
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -352,13 +356,13 @@ Public Class qaimeqaytarma
                 Me.QaimelerTableAdapter.FillBy2(Me.Qaimeqaytar.Qaimeler, numara)
                 Me.PerakendemalhereketTableAdapter.FillBy(Me.Qaimeqaytar.Perakendemalhereket, id)
             Else
-                Qaimeqaytar.Clear()
-
+                Qaimeqaytar.Perakendemalhereket.Clear()
+                Qaimeqaytar.Qaimeler.Clear()
             End If
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -163,6 +163,8 @@ Public Class SaleJobsTests
                 program.WhileShown(Of qaimeqaytarma)(
                     Sub() program.WhileShown(Of qaytarmamenu)(AddressOf sale.qaytarbutton.PerformClick, Sub(menu) menu.SimpleButton1.PerformClick()),
                     Sub(f)
+                        f.TextEdit4.EditValue = "Yox" & tag ' no such receipt: nothing found, the units' names kept
+                        f.Button4.PerformClick()
                         f.TextEdit4.EditValue = sold ' Qəbz Nö
                         f.Button4.PerformClick()
                         Dim found = f.GridView1
