@@ -299,10 +299,10 @@ Class wizarpos_cashregister
                 If ex.Message = "A task was canceled."
                     CustomMessageError.Show("Tapşırıq ləğv edildi")
                 Else
-                    ' After showing the message, the function ends without a Return, so the caller
-                    ' receives Nothing rather than an exception.
+                    ' After showing the message, the exception is rethrown to the caller.
                     CustomMessageError.Show("Kassa iləəlaqə zamanı xəta baş verdi " & ex.Message)
                 End If
+                Throw
             End Try
         End Using
     End Function
