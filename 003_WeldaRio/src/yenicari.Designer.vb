@@ -199,7 +199,7 @@ Partial Class yenicari
         '
         'QeydlerTextEdit
         '
-        Me.QeydlerTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CarilerBindingSource, "istifadeci", True))
+        Me.QeydlerTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.CarilerBindingSource, "qeydler", True))
         Me.QeydlerTextEdit.Location = New System.Drawing.Point(82, 270)
         Me.QeydlerTextEdit.Name = "QeydlerTextEdit"
         Me.QeydlerTextEdit.Size = New System.Drawing.Size(479, 20)

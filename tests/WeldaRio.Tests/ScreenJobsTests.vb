@@ -111,10 +111,11 @@ Public Class ScreenJobsTests
                                     program.Run(Sub() card.CariadTextEdit.EditValue = "Orxan " & tag, Function() program.Said.Any(), 5)
                                     Assert.Contains("Cari hesab adı qeyd olunmuyub", program.Said.Single())
                                     card.Tel1TextEdit.EditValue = "0501234567"
+                                    card.QeydlerTextEdit.EditValue = "Qeyd " & tag
                                     card.SimpleButton2.PerformClick() ' saved, and picked for the sale
                                 End Sub)
                         End Sub)
-                    Dim added = CInt(JobsDatabase.Scalar("SELECT id FROM dbo.cariler WHERE cariad = @p0 AND tel1 = N'0501234567'", "Orxan " & tag))
+                    Dim added = CInt(JobsDatabase.Scalar("SELECT id FROM dbo.cariler WHERE cariad = @p0 AND tel1 = N'0501234567' AND qeydler = @p1", "Orxan " & tag, "Qeyd " & tag))
                     Assert.Equal((added, "Orxan " & tag), (CInt(sale.IdcariSpinEdit.EditValue), sale.Label6.Text))
 
                     program.WhileShown(Of perakendecari)(AddressOf sale.partnyorbutton.PerformClick,
