@@ -30,7 +30,7 @@ Public Class yenicari
             SimpleButton6.Enabled = True
             yukle()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "")
         End Try
     End Sub
     Sub yukle()
@@ -82,7 +82,7 @@ Public Class yenicari
             Me.Close()
             perakendecari.gonder()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "")
         End Try
     End Sub
 
