@@ -36,7 +36,7 @@ Public Class yeniemekdas
             tapid = EmekdasliqBindingSource.Current("id")
             emekdaslar.EmekdasliqBindingSource.Position = emekdaslar.EmekdasliqBindingSource.Find("id", tapid)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "")
         End Try
     End Sub
 End Class
