@@ -56,6 +56,7 @@ Public Class yenikart
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
 
         End Try
@@ -109,6 +110,7 @@ Public Class yenikart
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
