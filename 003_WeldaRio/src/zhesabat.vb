@@ -11,8 +11,8 @@ Imports Newtonsoft.Json.Linq
 ''' </summary>
 Public Class zhesabat
     Private Sub zhesabat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Any exception here, including a failed Fill, is swallowed silently, so the form can open
-        ' with no rows and unset pickers.
+        ' Any exception here, including a failed Fill, is shown in a message box; the form can still
+        ' open with no rows and unset pickers.
         Try
             ' nbaayar məlumatları
             Me.NbaayarTableAdapter.Fill(Me.TerminalDataSet.nbaayar)
@@ -35,14 +35,15 @@ Public Class zhesabat
 
             ' İlkin olaraq, ayın birinci və sonuncu gününü təyin et
             Dim startOfMonth As New DateTime(DateTime.Now.Year, currentMonth, 1)
-            ' Taking the first of the next month and stepping back one day gives the true month
-            ' length, e.g. 2024-02-01 gives 2024-03-01, then 2024-02-29. The time stays 00:00.
-            Dim endOfMonth As DateTime = startOfMonth.AddMonths(1).AddDays(-1)
+            ' Taking the first of the next month and stepping back one tick gives the last moment of
+            ' the month, e.g. 2024-02-01 gives 2024-03-01, then 2024-02-29 23:59:59.9999999.
+            Dim endOfMonth As DateTime = startOfMonth.AddMonths(1).AddTicks(-1)
 
             ' DateEdit3 və DateEdit4 sahələrini təyin et
             DateEdit3.Value = startOfMonth
             DateEdit4.Value = endOfMonth
         Catch ex As Exception
+            XtraMessageBox.Show("Məlumatlar yüklənərkən xəta baş verdi: " & ex.Message, "Xəta", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -69,8 +70,8 @@ Public Class zhesabat
             ' The year is always the current one, so picking Dekabr in January gives December of
             ' that same year.
             Dim startOfMonth As New DateTime(currentYear, selectedMonth, 1)
-            ' The end value is midnight at the start of the last day, not its end.
-            Dim endOfMonth As DateTime = startOfMonth.AddMonths(1).AddDays(-1)  ' Ayın sonuncu günü
+            ' The end value is the last moment of the last day.
+            Dim endOfMonth As DateTime = startOfMonth.AddMonths(1).AddTicks(-1)  ' Ayın sonuncu günü
 
             ' DateEdit3 və DateEdit4 sahələrini təyin et
             DateEdit3.Value = startOfMonth
@@ -119,9 +120,10 @@ Public Class zhesabat
             ' example, 2024-11-01 00:00 at UTC+4 becomes "2024-10-31T20:00:00Z".
             request.To = endDate.ToUniversalTime().ToString("yyyy-MM-ddTHH:mm:ssZ")
 
+            Try
             statuslabel1.Text = "Kassanın məlumatları alınır..."
-            ' These reads sit outside the inner Try, so a missing row or a non-numeric port throws
-            ' out of the async handler without the status or message box updates.
+            ' These reads sit inside the Try, so a missing row or a non-numeric port is reported
+            ' through the general Catch below.
             Dim ip As String = NbaayarBindingSource.Current("ip").ToString()
 
             Dim port As Integer = Integer.Parse(NbaayarBindingSource.Current("port").ToString())
@@ -131,7 +133,6 @@ Public Class zhesabat
             statuslabel1.Text = "Cash Register instansiyası yaradılır..."
             Dim cashRegister1 As wizarpos_cashregister = wizarpos_cashregister.GetInstance(ip, port, userPin)
 
-            Try
                 statuslabel1.Text = "Z hesabatı alınır..."
                 ' Z hesabatını əldə et
                 Dim zReport As KasPeriodicZResponse = Await cashRegister1.KasPeriodicZAsync(request)

@@ -306,6 +306,7 @@ Public Class ScreenJobsTests
                         z.DateEdit4.Value = Date.Today.AddDays(1)
                         Assert.Equal(1, ask())
                         z.ComboBoxEdit1.SelectedIndex = (Date.Today.Month + 10) Mod 12 ' the month before
+                        Assert.Equal(z.DateEdit3.Value.AddMonths(1), z.DateEdit4.Value.AddTicks(1)) ' to the end of its last day
                         Assert.Equal(0, ask())
                         z.DateEdit3.Value = z.DateEdit4.Value.AddDays(1)
                         program.Run(AddressOf z.Guna2Button1.PerformClick, Function() program.Said.Any(), 10)
