@@ -479,7 +479,9 @@ Public Module AmbarReportPrintHelper
         table.Constraints.Clear()
 
         For Each column As DataColumn In table.Columns
-            column.ReadOnly = False
+            If String.IsNullOrEmpty(column.Expression) Then
+                column.ReadOnly = False
+            End If
             column.Unique = False
             If column.AutoIncrement Then
                 column.AutoIncrement = False
@@ -496,10 +498,11 @@ Public Module AmbarReportPrintHelper
             Return 1
         End If
 
-        ' The direct conversion comes first. Failures are swallowed here so the string-parsing
-        ' fallbacks below still get a chance, and values below 1 also fall through.
+        ' The direct conversion comes first for non-text values; text goes straight to the parsing
+        ' below. Failures are swallowed here so the string-parsing fallbacks below still get a
+        ' chance, and values below 1 also fall through.
         Try
-            Dim numericValue = Convert.ToDecimal(value, CultureInfo.CurrentCulture)
+            Dim numericValue = If(TypeOf value Is String, 0D, Convert.ToDecimal(value, CultureInfo.CurrentCulture))
             If numericValue >= 1D Then
                 Return Convert.ToInt32(Decimal.Truncate(numericValue))
             End If
@@ -511,12 +514,12 @@ Public Module AmbarReportPrintHelper
 
         ' Parsing with the current culture first, then the invariant culture, accepts text like
         ' "2,5" under a comma-decimal culture and "2.5" in the invariant form. Both give 2.
-        If Decimal.TryParse(rawValue, NumberStyles.Any, CultureInfo.CurrentCulture, parsedValue) _
+        If Decimal.TryParse(rawValue, NumberStyles.Float, CultureInfo.CurrentCulture, parsedValue) _
            AndAlso parsedValue >= 1D Then
             Return Convert.ToInt32(Decimal.Truncate(parsedValue))
         End If
 
-        If Decimal.TryParse(rawValue, NumberStyles.Any, CultureInfo.InvariantCulture, parsedValue) _
+        If Decimal.TryParse(rawValue, NumberStyles.Float, CultureInfo.InvariantCulture, parsedValue) _
            AndAlso parsedValue >= 1D Then
             Return Convert.ToInt32(Decimal.Truncate(parsedValue))
         End If
