@@ -515,22 +515,22 @@ Public Class Ambarmehsullar
     End Sub
 
     ''' <summary>
-    ''' The three handlers react only when a box becomes checked. Unchecking the current box changes
-    ''' nothing, so the filter mode is never left empty.
+    ''' The three handlers set the filter only when a box becomes checked. Unchecking the current box
+    ''' checks it again, so the filter mode is never left empty.
     ''' </summary>
     Private Sub Guna2CheckBox3_CheckedChanged(sender As Object, e As EventArgs) Handles Guna2CheckBox3.CheckedChanged
         If _isUpdatingChecks Then Return
-        If Guna2CheckBox3.Checked Then SetFilter(QaliqFilterMode.Hamisi, True)
+        If Guna2CheckBox3.Checked Then SetFilter(QaliqFilterMode.Hamisi, True) Else UpdateCheckboxesByMode(_filterMode)
     End Sub
 
     Private Sub Guna2CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles Guna2CheckBox1.CheckedChanged
         If _isUpdatingChecks Then Return
-        If Guna2CheckBox1.Checked Then SetFilter(QaliqFilterMode.Musbet, True)
+        If Guna2CheckBox1.Checked Then SetFilter(QaliqFilterMode.Musbet, True) Else UpdateCheckboxesByMode(_filterMode)
     End Sub
 
     Private Sub Guna2CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles Guna2CheckBox2.CheckedChanged
         If _isUpdatingChecks Then Return
-        If Guna2CheckBox2.Checked Then SetFilter(QaliqFilterMode.Menfi, True)
+        If Guna2CheckBox2.Checked Then SetFilter(QaliqFilterMode.Menfi, True) Else UpdateCheckboxesByMode(_filterMode)
     End Sub
 
     ''' <summary>
