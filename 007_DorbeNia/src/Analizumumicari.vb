@@ -281,8 +281,8 @@ Public Class Analizumumicari
         Dim reportTitle As String = $"Cari hesablar — {DateTime.Now:dd.MM.yyyy HH:mm}"
         Dim bottomText As String = If(String.IsNullOrWhiteSpace(LabelControl1.Text), "", LabelControl1.Text)
 
-        Dim printing As New PrintingSystem()
-        Dim link As New PrintableComponentLink(printing) With {.Component = GridControl1}
+        Using printing As New PrintingSystem()
+        Using link As New PrintableComponentLink(printing) With {.Component = GridControl1}
         With CType(link.PageHeaderFooter, PageHeaderFooter)
             .Header.Content.Clear()
             ' The three strings fill the left, centre and right header slots. Only the centre one
@@ -301,7 +301,7 @@ Public Class Analizumumicari
         ' output.
         GridView1.OptionsPrint.PrintFooter = False
 
-        Dim sfd As New SaveFileDialog()
+        Using sfd As New SaveFileDialog()
         Dim suggested As String = $"cari_hesablar_{DateTime.Now:yyyyMMdd_HHmm}"
         sfd.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         sfd.RestoreDirectory = True
@@ -314,7 +314,7 @@ Public Class Analizumumicari
                 ' display text.
                 Dim xOpts As New XlsxExportOptions() With {.ExportMode = XlsxExportMode.SingleFile, .TextExportMode = TextExportMode.Value}
                 link.ExportToXlsx(sfd.FileName, xOpts)
-                SetStatus("Excel faylı yaradıldı.")
+                SetStatusWithStats("Excel faylı yaradıldı.")
                 XtraMessageBox.Show("Excel faylı uğurla yaradıldı.", "Məlumat", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         ElseIf fmt = "pdf" Then
@@ -323,9 +323,12 @@ Public Class Analizumumicari
             If sfd.ShowDialog() = DialogResult.OK Then
                 Dim pdfOpts As New PdfExportOptions() With {.ConvertImagesToJpeg = True, .ImageQuality = PdfJpegImageQuality.Medium}
                 link.ExportToPdf(sfd.FileName, pdfOpts)
-                SetStatus("PDF faylı yaradıldı.")
+                SetStatusWithStats("PDF faylı yaradıldı.")
                 XtraMessageBox.Show("PDF faylı uğurla yaradıldı.", "Məlumat", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         End If
+        End Using
+        End Using
+        End Using
     End Sub
 End Class
