@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 ''' Resolves the current application user's name and writes it into the SQL Server session's
 ''' CONTEXT_INFO, so database-side code running on the same connection can read who made a change.
 ''' CurrentAppUserName tries two UI sources in turn and falls back to the Windows account name.
-''' SetFor opens a closed connection just long enough to write the name. SetForOpenConnection
+''' SetFor opens a closed connection and leaves it open after writing the name. SetForOpenConnection
 ''' requires the caller to have opened the connection already.
 ''' </summary>
 Public NotInheritable Class AuditSessionContext
@@ -33,14 +33,15 @@ Public NotInheritable Class AuditSessionContext
     Public Shared Sub SetFor(connection As SqlConnection)
         If connection Is Nothing Then Throw New ArgumentNullException(NameOf(connection))
 
-        ' The connection is closed afterwards only if it was opened here, so a connection the
-        ' caller passed in open stays open.
+        ' A connection opened here stays open so later work on it keeps the context; it is closed
+        ' again only if writing the context fails. A connection passed in open always stays open.
         Dim shouldClose = connection.State <> ConnectionState.Open
         If shouldClose Then connection.Open()
         Try
             SetForOpenConnection(connection)
-        Finally
+        Catch
             If shouldClose Then connection.Close()
+            Throw
         End Try
     End Sub
 
