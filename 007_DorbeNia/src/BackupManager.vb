@@ -216,19 +216,19 @@ Public Class BackupManager
 
 
     ''' <summary>
-    ''' The error, warning and info helpers all go through the same CustomMessageError dialog, so
-    ''' the three kinds look the same to the user.
+    ''' Errors go through the CustomMessageError dialog; warnings and info use a plain message box
+    ''' with their own icon, so a success never looks like an error.
     ''' </summary>
     Private Sub ShowErrorMessage(message As String)
         CustomMessageError.Show(message)
     End Sub
 
     Private Sub ShowWarningMessage(message As String)
-        CustomMessageError.Show(message)
+        MessageBox.Show(message, "Nüxsələmə", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
     Private Sub ShowInfoMessage(message As String)
-        CustomMessageError.Show(message)
+        MessageBox.Show(message, "Nüxsələmə", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowLoadingForm()
@@ -374,7 +374,7 @@ Public Class BackupManager
             Dim backupFilePath As String = Path.Combine(BackupFolderPath, backupFileName)
 
             ' Nüxsə əmrini hazırla
-            Dim backupCommandText As String = "BACKUP DATABASE @dbName TO DISK=@backupFilePath WITH INIT"
+            Dim backupCommandText As String = "BACKUP DATABASE @dbName TO DISK=@backupFilePath WITH INIT, STATS"
 
             ' Uses a separate connection from the size query. The handler below is attached to
             ' this connection, so only messages from the BACKUP command update the bar.
@@ -382,6 +382,7 @@ Public Class BackupManager
                 Await sqlConnection.OpenAsync()
 
                 Using backupCommand As New SqlCommand(backupCommandText, sqlConnection)
+                    backupCommand.CommandTimeout = 0
                     backupCommand.Parameters.AddWithValue("@dbName", dbName)
                     backupCommand.Parameters.AddWithValue("@backupFilePath", backupFilePath)
 
@@ -406,7 +407,7 @@ Public Class BackupManager
                                                                   End If
                                                               Next
                                                           End Sub
-                    sqlConnection.FireInfoMessageEventOnUserErrors = True
+                    sqlConnection.FireInfoMessageEventOnUserErrors = False
 
                     ' Awaits until the server finishes writing the .bak. Progress arrives only
                     ' through the handler during this wait.
@@ -529,7 +530,7 @@ Public Class BackupManager
             Using sqlConnection As New SqlConnection(connectionString)
                 Await sqlConnection.OpenAsync()
 
-                Dim sizeQuery As String = "SELECT SUM(size) * 8192 FROM sys.master_files WHERE database_id = DB_ID(@dbName)"
+                Dim sizeQuery As String = "SELECT SUM(CAST(size AS BIGINT)) * 8192 FROM sys.master_files WHERE database_id = DB_ID(@dbName)"
 
                 Using sizeCommand As New SqlCommand(sizeQuery, sqlConnection)
                     sizeCommand.Parameters.AddWithValue("@dbName", dbName)
