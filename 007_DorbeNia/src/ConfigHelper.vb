@@ -60,7 +60,7 @@ Module ConfigHelper
             Dim p = My.Settings.registerpasswords
             If Not String.IsNullOrEmpty(u) OrElse Not String.IsNullOrEmpty(p) Then
                 SaveCredentials(u, p)
-                ' SaveCredentials swallows most errors, so the settings are cleared only after the
+                ' Errors from SaveCredentials end in the Catch below, and the settings are cleared only after the
                 ' file is confirmed written; otherwise the old values stay for the next attempt.
                 If File.Exists(ConfigPath) Then
                     My.Settings.registerusernames = ""
@@ -96,7 +96,8 @@ Module ConfigHelper
             ' bubble up so UI can show a friendly message
             Throw
         Catch ex As Exception
-            ' best-effort; do not crash the app
+            ' pass the failure on so the caller knows the credentials were not saved
+            Throw
         End Try
     End Sub
     Public Function TryGetCredentials(ByRef user As String, ByRef pass As String) As Boolean
