@@ -106,8 +106,9 @@ Public Class CustomMessageError
     ''' Blocks the caller until the box is closed by OK or X.
     ''' </summary>
     Public Shared Sub Show(message As String)
-        Dim frm As New CustomMessageError(message)
-        frm.ShowDialog()
+        Using frm As New CustomMessageError(message)
+            frm.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
@@ -133,6 +134,10 @@ Public Class CustomMessageError
         Public Shared Function CreateRoundRectRgn(left As Integer, top As Integer, right As Integer, bottom As Integer, width As Integer, height As Integer) As IntPtr
         End Function
 
+        <DllImport("Gdi32.dll")>
+        Private Shared Function DeleteObject(hObject As IntPtr) As Boolean
+        End Function
+
         Public Sub New(message As String)
             FormBorderStyle = Windows.Forms.FormBorderStyle.None
             StartPosition = FormStartPosition.CenterScreen
@@ -142,7 +147,9 @@ Public Class CustomMessageError
             ShowInTaskbar = False
             ' The region is cut from the 380 by 350 size set just above. A later size change would
             ' leave the window clipped to this shape.
-            Region = Region.FromHrgn(CreateRoundRectRgn(0, 0, Width, Height, 16, 16))
+            Dim hRgn As IntPtr = CreateRoundRectRgn(0, 0, Width, Height, 16, 16)
+            Region = Region.FromHrgn(hRgn)
+            DeleteObject(hRgn)
 
             Init(message)
         End Sub
@@ -294,8 +301,9 @@ Public Class CustomMessageError
         ''' or the X button.
         ''' </summary>
         Public Shared Sub ShowExpired(message As String)
-            Dim f As New CustomMessageExpired(message)
-            f.ShowDialog()
+            Using f As New CustomMessageExpired(message)
+                f.ShowDialog()
+            End Using
         End Sub
 
         ''' <summary>
@@ -370,6 +378,10 @@ Public Class CustomMessageError
         Public Shared Function CreateRoundRectRgn(left As Integer, top As Integer, right As Integer, bottom As Integer, w As Integer, h As Integer) As IntPtr
         End Function
 
+        <DllImport("Gdi32.dll")>
+        Private Shared Function DeleteObject(hObject As IntPtr) As Boolean
+        End Function
+
         Public Sub New(qrUrl As String)
             FormBorderStyle = Windows.Forms.FormBorderStyle.None
             StartPosition = FormStartPosition.CenterScreen
@@ -377,7 +389,9 @@ Public Class CustomMessageError
             Size = New Size(380, 430)
             TopMost = True
             ShowInTaskbar = False
-            Region = Region.FromHrgn(CreateRoundRectRgn(0, 0, Width, Height, 16, 16))
+            Dim hRgn As IntPtr = CreateRoundRectRgn(0, 0, Width, Height, 16, 16)
+            Region = Region.FromHrgn(hRgn)
+            DeleteObject(hRgn)
 
             btnClose = New Button()
             btnClose.Size = New Size(28, 28)
@@ -433,8 +447,9 @@ Public Class CustomMessageError
         ''' Blocks the caller until the QR window is closed.
         ''' </summary>
         Public Shared Sub ShowQr(url As String)
-            Dim f As New QrPaymentForm(url)
-            f.ShowDialog()
+            Using f As New QrPaymentForm(url)
+                f.ShowDialog()
+            End Using
         End Sub
     End Class
 

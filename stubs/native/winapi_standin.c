@@ -7,7 +7,7 @@
  *    enumerates none and PostMessage/SendMessage deliver nothing;
  *  - focus and show calls do nothing and say so (FALSE); GetForegroundWindow has no window;
  *  - CreateRoundRectRgn builds a real rounded-rectangle region in libgdiplus, which is what
- *    Mono's Region.FromHrgn takes;
+ *    Mono's Region.FromHrgn takes (as a copy); DeleteObject frees such a region;
  *  - LoadLibrary loads through dlopen; GetCurrentThreadId / GetCurrentProcessId are the thread's
  *    and the process's ids (Microsoft.Data.SqlClient asks the latter when it sets itself up).
  * Build: gcc -shared -fPIC -O2 -o libwinapi_standin.so winapi_standin.c -ldl -lpthread
@@ -145,6 +145,15 @@ void *CreateRoundRectRgn(int left, int top, int right, int bottom, int ew, int e
     if (region_path(path, &region) != 0) region = NULL;
     delete_path(path);
     return region;
+}
+
+/* Regions are the only GDI objects made here; Region.FromHrgn takes a copy, so the handle is freed. */
+BOOL DeleteObject(void *obj)
+{
+    void *lib = dlopen("libgdiplus.so.0", RTLD_NOW | RTLD_NOLOAD);
+    if (!lib) lib = dlopen("libgdiplus.so", RTLD_NOW | RTLD_NOLOAD);
+    int (*delete_region)(void *) = lib ? (int (*)(void *))dlsym(lib, "GdipDeleteRegion") : NULL;
+    return obj != NULL && delete_region != NULL && delete_region(obj) == 0;
 }
 
 /* ---- kernel32 ---- */
