@@ -35,7 +35,9 @@ Public Class DbConnectionMessage
         ' The region is cut once from the size set above, so it must come after Size. Corners are
         ' rounded with a 22 px ellipse, and nothing outside the region is drawn or receives the
         ' mouse.
-        Region = Region.FromHrgn(CreateRoundRectRgn(0, 0, Width, Height, 22, 22))
+        Dim hRgn = CreateRoundRectRgn(0, 0, Width, Height, 22, 22)
+        Region = Region.FromHrgn(hRgn)
+        DeleteObject(hRgn)
 
         _contentPanel = New Panel() With {
             .Dock = DockStyle.Fill,
@@ -43,6 +45,14 @@ Public Class DbConnectionMessage
             .Padding = New Padding(30)
         }
         Controls.Add(_contentPanel)
+
+        ' The panel covers the whole form, so the grey outline is drawn on the panel.
+        AddHandler _contentPanel.Paint, Sub(s As Object, pe As PaintEventArgs)
+            Using p As New Pen(Color.FromArgb(210, 210, 210), 2)
+                pe.Graphics.SmoothingMode = SmoothingMode.AntiAlias
+                DrawRoundedRect(pe.Graphics, p, New Rectangle(1, 1, _contentPanel.Width - 2, _contentPanel.Height - 2), 22)
+            End Using
+        End Sub
 
         ' The left column is a fixed 190 px for the icon and the right column takes the rest. The
         ' second row is a fixed 90 px strip for the button, spanning both columns.
@@ -256,6 +266,10 @@ Public Class DbConnectionMessage
     ' ---------- helpers ----------
     <DllImport("Gdi32.dll", EntryPoint:="CreateRoundRectRgn")>
     Private Shared Function CreateRoundRectRgn(left As Integer, top As Integer, right As Integer, bottom As Integer, width As Integer, height As Integer) As IntPtr
+    End Function
+
+    <DllImport("Gdi32.dll", EntryPoint:="DeleteObject")>
+    Private Shared Function DeleteObject(hObject As IntPtr) As Boolean
     End Function
 
     <DllImport("User32.dll")>
