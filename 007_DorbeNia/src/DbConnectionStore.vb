@@ -107,8 +107,14 @@ Public Module DbConnectionStore
     End Sub
 
     Public Sub EnsureEncryptedAndNormalized(Optional ByVal path As String = Nothing)
-        ' Runs a read through the session and discards the string, so any failure the read
-        ' raises reaches the caller.
+        ' A plain or non-canonical file is rewritten in encrypted, normalized form. A read
+        ' through the session follows, and any failure either step raises reaches the caller.
+        Dim normalized = ReadConfiguredConnectionString(path)
+        Dim rawValue = File.ReadAllText(ResolvePath(path), Encoding.UTF8).Trim()
+        If Not IsEncryptedValue(rawValue) OrElse
+           Not String.Equals(DecryptValue(rawValue), normalized, StringComparison.Ordinal) Then
+            WriteConnectionString(normalized, path)
+        End If
         ReadConnectionString(path, False)
     End Sub
 
@@ -172,7 +178,7 @@ Public Module DbConnectionStore
             Return
         End If
 
-        ReadDbConnectionsJson(path)
+        WriteDbConnectionsJson(path, ReadDbConnectionsJson(path))
     End Sub
 
     ''' <summary>
