@@ -210,7 +210,7 @@ Public NotInheritable Class DbInternetGuard
             Sub(state)
                 ' Needed because the nested loop of ShowDialog can run another posted
                 ' ShowOfflineDialog.
-                If _offlineDialogActive Then Return
+                If _offlineDialogActive OrElse GetState() <> NetState.Offline Then Return
 
                 _offlineDialogActive = True
                 ' Resets the per-dialog flags so a previous close cannot decide this dialog's
@@ -547,6 +547,7 @@ Public NotInheritable Class DbInternetGuard
     ''' _onlineTcs is made; one success then goes back Online.
     ''' </summary>
     Private Shared Async Function MonitorLoopAsync(token As CancellationToken) As Task
+        Dim pokeWait As Task(Of Boolean) = Nothing
         While Not token.IsCancellationRequested
             Dim netOk As Boolean = Await CheckInternetAsync(token)
             Dim firstReady As Boolean = False
@@ -605,8 +606,13 @@ Public NotInheritable Class DbInternetGuard
                 ' Clears any deferred toast and closes a visible one so "restored" never sits
                 ' over a new outage notice. _wasOfflineShown lets the next recovery be
                 ' announced.
-                _pendingRestoredToast = False
-                TryCloseRestoredToast()
+                If _ui IsNot Nothing Then
+                    _ui.Post(
+                        Sub(state)
+                            _pendingRestoredToast = False
+                            TryCloseRestoredToast()
+                        End Sub, Nothing)
+                End If
                 _wasOfflineShown = True
                 ShowOfflineDialog()
             ElseIf becomeOnline Then
@@ -618,7 +624,8 @@ Public NotInheritable Class DbInternetGuard
             Try
                 ' Wakes on whichever comes first, the delay or a poke. On cancellation both
                 ' tasks end, and the loop condition then exits.
-                Await Task.WhenAny(Task.Delay(delay, token), _poke.WaitAsync(token))
+                If pokeWait Is Nothing OrElse pokeWait.IsCompleted Then pokeWait = _poke.WaitAsync(token)
+                Await Task.WhenAny(Task.Delay(delay, token), pokeWait)
             Catch
             End Try
         End While
@@ -642,8 +649,9 @@ Public NotInheritable Class DbInternetGuard
                     Using req As New HttpRequestMessage(HttpMethod.Get, probe)
                         ' ResponseHeadersRead completes once the headers arrive, so the body
                         ' is never read. Any 2xx status counts as online.
-                        Dim resp As HttpResponseMessage = Await SharedHttp.SendAsync(req, HttpCompletionOption.ResponseHeadersRead, cts.Token)
-                        If resp IsNot Nothing AndAlso resp.IsSuccessStatusCode Then Return True
+                        Using resp As HttpResponseMessage = Await SharedHttp.SendAsync(req, HttpCompletionOption.ResponseHeadersRead, cts.Token)
+                            If resp IsNot Nothing AndAlso resp.IsSuccessStatusCode Then Return True
+                        End Using
                     End Using
                 End Using
             Catch
