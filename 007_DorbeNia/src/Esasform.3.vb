@@ -290,7 +290,8 @@ Partial Public Class Esasform
     Friend Sub OpenExternalUrl(url As String)
         Try
             Process.Start(New ProcessStartInfo(url) With {.UseShellExecute = True})
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(Me, "Keçid açıla bilmədi." & Environment.NewLine & ex.Message, "Keçid", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
