@@ -86,7 +86,7 @@ Partial Public Class Esasform
             kassacixis.ShowDialog()
             kassacixis.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -195,7 +195,7 @@ Partial Public Class Esasform
                 frm.ShowDialog(Me)
             End Using
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
