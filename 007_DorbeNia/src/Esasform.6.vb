@@ -77,8 +77,7 @@ Partial Public Class Esasform
     End Sub
 
     ''' <summary>
-    ''' Any exception from StartBackup is caught and discarded here, so nothing is shown to the
-    ''' user.
+    ''' Any exception from StartBackup is caught here and its message is shown to the user.
     ''' </summary>
     Private Async Sub backuplabel_Click(sender As Object, e As EventArgs) Handles backuplabel.Click
 
@@ -87,6 +86,7 @@ Partial Public Class Esasform
             Await backupManager.StartBackup()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
