@@ -62,6 +62,7 @@ Public NotInheritable Class ExcelImportHeaderMatcher
         For Each dataColumn As DataColumn In columns
             If used IsNot Nothing AndAlso used.Contains(dataColumn.ColumnName) Then Continue For
             Dim normalizedColumn = Normalize(dataColumn.ColumnName)
+            If normalizedColumn = "" Then Continue For
             If aliasSet.Any(Function(aliasName) aliasName.Length >= 4 AndAlso (normalizedColumn.Contains(aliasName) OrElse aliasName.Contains(normalizedColumn))) Then
                 Return dataColumn.ColumnName
             End If

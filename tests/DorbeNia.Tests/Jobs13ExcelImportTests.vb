@@ -100,6 +100,14 @@ Public Class Jobs13ExcelImportTests
                      saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0}:{1}:{2:0.00}:{3}", r.ItemArray)).ToArray())
     End Sub
 
+    ''' <summary>007-13: a numbering column headed "№" matches no field, so the customer's code is not taken from it.</summary>
+    <Fact>
+    Public Sub Excel_import_maps_no_field_to_a_numbering_column()
+        Dim name = "Excel nömrəli " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Import({({"№", "Müştəri"}), ({CObj(7), name})}, Function(f) f.caricheckedit, "Müştəri")
+        Assert.Equal("", CStr(JobsDatabase.Scalar("SELECT COALESCE(kodu, '') FROM cariler WHERE cariad = @p0", name)))
+    End Sub
+
     ''' <summary>007-13, the wizard's second target: two customers land in cariler with their phone and earlier debt; a row without a name is left out and reported.</summary>
     <Fact>
     Public Sub Excel_import_adds_two_customers_and_reports_a_missing_name()
