@@ -69,7 +69,7 @@ Public Class ExcelSutunSecForm
         ' Progress controls stay hidden until the user confirms.
         ProgressBar1.Visible = False
         LabelProgress.Visible = False
-        If Worksheet IsNot Nothing Then
+        If Worksheet IsNot Nothing AndAlso Worksheet.Dimension IsNot Nothing Then
             ' End.Row is the last row containing data, so trailing blank rows are not visited.
             _endRow = Worksheet.Dimension.End.Row
         End If
@@ -212,11 +212,13 @@ Public Class ExcelSutunSecForm
                                    ' and returns the match count. MehsulaxtarBindingSource.Current
                                    ' then supplies the product used below.
                                    Dim RecCount As Integer = 0
-                                   If MainForm IsNot Nothing Then
-                                       RecCount = MainForm.MehsulaxtarTableAdapter.FillBy(MainForm.Setalis.mehsulaxtar, barkod)
-                                   Else
-                                       RecCount = MainFormObject.MehsulaxtarTableAdapter.Fill(MainFormObject.Setperakende.mehsulaxtar, barkod)
-                                   End If
+                                   Me.Invoke(Sub()
+                                                 If MainForm IsNot Nothing Then
+                                                     RecCount = MainForm.MehsulaxtarTableAdapter.FillBy(MainForm.Setalis.mehsulaxtar, barkod)
+                                                 Else
+                                                     RecCount = MainFormObject.MehsulaxtarTableAdapter.Fill(MainFormObject.Setperakende.mehsulaxtar, barkod)
+                                                 End If
+                                             End Sub)
 
                                    ' Unknown barcodes add nothing to the grid but still advance
                                    ' the progress bar.
