@@ -1531,7 +1531,7 @@ Public Class Excelimport
 
     ''' <summary>
     ''' Shows the log of the last import. After a restart the in-memory log is empty, so the log
-    ''' file is read and its last block separated by a blank line is shown. Read errors are ignored
+    ''' file is read and its last entry, found by its timestamp line, is shown. Read errors are ignored
     ''' and lead to the 'no log yet' message.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
@@ -1542,8 +1542,13 @@ Public Class Excelimport
             If IO.File.Exists(logPath) Then
                 Try
                     Dim allText As String = IO.File.ReadAllText(logPath, Encoding.UTF8)
-                    Dim parts = allText.Trim().Split(New String() {Environment.NewLine & Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
-                    If parts.Length > 0 Then logText = parts.Last()
+                    Dim entryStarts = RegularExpressions.Regex.Matches(allText, "(?m)^\d{2}\.\d{2}\.\d{4} \d{2}\D\d{2}\D\d{2} - ")
+                    If entryStarts.Count > 0 Then
+                        logText = allText.Substring(entryStarts(entryStarts.Count - 1).Index).Trim()
+                    Else
+                        Dim parts = allText.Trim().Split(New String() {Environment.NewLine & Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+                        If parts.Length > 0 Then logText = parts.Last()
+                    End If
                 Catch
 
                 End Try
@@ -1567,6 +1572,7 @@ Public Class Excelimport
 
         frm.Controls.Add(mm)
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     ''' <summary>
@@ -1662,6 +1668,7 @@ Public Class Excelimport
         If preparedPlan Is Nothing OrElse preparedMappingSignature <> currentSignature Then
             Dim preflightCompleted = Await PrepareWizardReviewAsync()
             If Not preflightCompleted Then Return
+            If preparedPlan IsNot Nothing AndAlso preparedPlan.RowsToImport.Count > 0 Then importWizard.SelectedPage = importPage
         End If
 
         Dim plan As ExcelImportDuplicatePlan = preparedPlan
@@ -1698,6 +1705,7 @@ Public Class Excelimport
         Next
 
         ProgressBar1.Visible = True
+        ProgressBar1.Style = ProgressBarStyle.Blocks
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = total
         ProgressBar1.Value = 0
@@ -1807,12 +1815,12 @@ Public Class Excelimport
                                 countAddedSuccess += 1
                             End Using
                         Catch ex As SqlException
-                            ' Unique or constraint violations count as skipped, not as errors; for
+                            ' Unique key or unique index violations count as skipped, not as errors; for
                             ' products the note calls them a duplicate barcode added by another
                             ' operation during the import. Truncation and all other SQL errors
                             ' count as real errors.
                             Dim errText = ex.Message.ToLowerInvariant()
-                            If errText.Contains("duplicate") OrElse errText.Contains("unique") OrElse errText.Contains("uq") OrElse errText.Contains("constraint") Then
+                            If ex.Number = 2627 OrElse ex.Number = 2601 Then
                                 countSkipped += 1
                                 If isMehsul Then
                                     notesBuffer.AppendLine($"Sətir {srcIndex + 1}: import zamanı başqa əməliyyatın əlavə etdiyi dublikat barkod ötürüldü.")
