@@ -64,10 +64,11 @@ Partial Public Class Form1
             Dim folderInfo As New DirectoryInfo(folderPath)
             Dim folderSecurity As DirectorySecurity = folderInfo.GetAccessControl()
 
-            ' SID istifadə edərək hər kəs üçün tam giriş icazələri əlavə edin
-            Dim everyoneSID As New SecurityIdentifier(WellKnownSidType.WorldSid, Nothing)
-            Dim accessRule As New FileSystemAccessRule(everyoneSID, FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow)
+            ' SID istifadə edərək cari istifadəçi və xidmət hesabları (SQL Server) üçün dəyişiklik icazələri əlavə edin
+            Dim serviceSID As New SecurityIdentifier(WellKnownSidType.ServiceSid, Nothing)
+            Dim accessRule As New FileSystemAccessRule(serviceSID, FileSystemRights.Modify, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow)
             folderSecurity.AddAccessRule(accessRule)
+            folderSecurity.AddAccessRule(New FileSystemAccessRule(WindowsIdentity.GetCurrent().User, FileSystemRights.Modify, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
 
             ' Dəyişikliyi qovluğun icazələrinə tətbiq edin
             folderInfo.SetAccessControl(folderSecurity)
@@ -149,8 +150,9 @@ Partial Public Class Form1
                         isDatabaseLocal = True
                     Else
                         ' Serveri həmçinin host adı və IP ilə də yoxla
-                        Dim localHostName As String = Dns.GetHostEntry(Environment.MachineName).HostName.ToLower()
-                        If serverName = localHostName Then
+                        Dim localHostEntry As IPHostEntry = Dns.GetHostEntry(Environment.MachineName)
+                        Dim localHostName As String = localHostEntry.HostName.ToLower()
+                        If serverName = localHostName OrElse localHostEntry.AddressList.Any(Function(a) a.ToString().ToLower() = serverName) Then
                             isDatabaseLocal = True
                         Else
                             isDatabaseLocal = False
@@ -379,11 +381,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ShowWarningMessage(message As String)
-        CustomMessageError.Show(message)
+        MessageBox.Show(message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
     Private Sub ShowInfoMessage(message As String)
-        CustomMessageError.Show(message)
+        MessageBox.Show(message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub LogBackupTime()
         Try
@@ -440,7 +442,7 @@ Partial Public Class Form1
         Try
             If String.IsNullOrWhiteSpace(txtfolderpath.Text) OrElse Not Directory.Exists(txtfolderpath.Text) Then
                 ShowWarningMessage("Nüxsələmə üçün qovluq seçilməyib və ya mövcud deyil. Zəhmət olmasa düzgün qovluq qeyd edin.")
-                Throw New Exception("Nüxsələmə qovluğu mövcud deyil.")
+                Return
             End If
 
             ResetAndShowProgressBar("Nüxsə yaradılır, lütfən gözləyin...")
@@ -451,19 +453,23 @@ Partial Public Class Form1
             Dim backupDate As String = DateTime.Now.ToString("dd.MM.yyyy-HH.mm.ss")
             Dim backupFileName As String = $"{databaseName}_{backupDate}.bak"
             Dim backupFilePath As String = Path.Combine(txtfolderpath.Text, backupFileName)
-            Dim backupQuery As String = "BACKUP DATABASE @databaseName TO DISK = @backupFilePath WITH INIT"
+            Dim backupQuery As String = "BACKUP DATABASE @databaseName TO DISK = @backupFilePath WITH INIT, STATS"
 
             Using connection As New SqlConnection(connectionString)
                 Using command As New SqlCommand(backupQuery, connection)
+                    command.CommandTimeout = 0
                     command.Parameters.AddWithValue("@databaseName", databaseName)
                     command.Parameters.AddWithValue("@backupFilePath", backupFilePath)
                     Await connection.OpenAsync()
 
                     ' Progress updates
                     Dim progressPercentage As Integer = 0
+                    Dim backupErrorMessage As String = ""
                     AddHandler connection.InfoMessage, Sub(sender2 As Object, e2 As SqlInfoMessageEventArgs)
                                                            For Each sqlError As Object In e2.Errors
-                                                               If sqlError.Number = 3211 Then
+                                                               If sqlError.[Class] >= 11 Then
+                                                                   backupErrorMessage &= sqlError.Message & Environment.NewLine
+                                                               ElseIf sqlError.Number = 3211 Then
                                                                    Dim message = sqlError.Message
                                                                    If message.Contains("percent processed") Then
                                                                        Dim percentText = message.Substring(0, message.IndexOf(" percent processed")).Trim()
@@ -477,6 +483,10 @@ Partial Public Class Form1
                     connection.FireInfoMessageEventOnUserErrors = True
 
                     Await command.ExecuteNonQueryAsync()
+
+                    If Not String.IsNullOrEmpty(backupErrorMessage) Then
+                        Throw New Exception(backupErrorMessage)
+                    End If
                 End Using
             End Using
 
@@ -582,9 +592,9 @@ Partial Public Class Form1
 
 
     Private Async Function PerformRestoreAsync(selectedFilePath As String, backupDate As DateTime) As Task
+        Dim extractFolderPath As String = Path.Combine(Path.GetDirectoryName(selectedFilePath), "extracted")
         Try
             ' Seçilmiş faylı açın və çıxarın
-            Dim extractFolderPath As String = Path.Combine(Path.GetDirectoryName(selectedFilePath), "extracted")
             If Directory.Exists(extractFolderPath) Then
                 Directory.Delete(extractFolderPath, True)
             End If
@@ -683,10 +693,11 @@ Partial Public Class Form1
 
                     ' Geri yükləmə əməliyyatını yerinə yetirin
                     Dim restoreQuery As New System.Text.StringBuilder()
-                    restoreQuery.AppendLine("RESTORE DATABASE @databaseName FROM DISK = @bakFilePath WITH REPLACE,")
+                    restoreQuery.AppendLine("RESTORE DATABASE @databaseName FROM DISK = @bakFilePath WITH REPLACE, STATS,")
                     restoreQuery.AppendLine("MOVE @logicalDataFileName TO @dataFilePath,")
                     restoreQuery.AppendLine("MOVE @logicalLogFileName TO @logFilePath;")
                     Using restoreCommand As New SqlCommand(restoreQuery.ToString(), connection)
+                        restoreCommand.CommandTimeout = 0
                         restoreCommand.Parameters.AddWithValue("@databaseName", databaseName)
                         restoreCommand.Parameters.AddWithValue("@bakFilePath", bakFilePath)
                         restoreCommand.Parameters.AddWithValue("@logicalDataFileName", logicalDataFileName)
@@ -757,6 +768,13 @@ Partial Public Class Form1
             UpdateProgressBar(0, "", True)
             processLabel.Text = "Əməliyyat dayandırıldı."
             HandleRestoreError(ex)
+        Finally
+            Try
+                If Directory.Exists(extractFolderPath) Then
+                    Directory.Delete(extractFolderPath, True)
+                End If
+            Catch
+            End Try
         End Try
     End Function
 
@@ -809,7 +827,11 @@ Partial Public Class Form1
         End Try
     End Function
     Public Async Sub StartBackup()
-        Await PerformBackupAsync()
+        Try
+            Await PerformBackupAsync()
+        Catch ex As Exception
+
+        End Try
     End Sub
 
 End Class

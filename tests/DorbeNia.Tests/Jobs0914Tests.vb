@@ -329,6 +329,7 @@ Public Class Jobs0914Tests
                 SqlClient.SqlConnection.ClearAllPools()
                 Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", before)))
                 Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", after)))
+                Assert.False(Directory.Exists(Path.Combine(folder, "extracted")))   ' the restore's unpacked copy is not left behind
             End Sub, DialogResult.Yes)
         f.Close()
     End Sub
