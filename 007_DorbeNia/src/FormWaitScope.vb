@@ -162,6 +162,9 @@ Public NotInheritable Class FormWaitScope
             .Style = ProgressBarStyle.Marquee
         }
 
+        Dim lblFont As Font = lbl.Font
+        AddHandler lbl.Disposed, Sub(sender As Object, e As EventArgs) lblFont.Dispose()
+
         frm.Controls.Add(progress)
         frm.Controls.Add(lbl)
         Return frm
@@ -224,6 +227,11 @@ Public NotInheritable Class FormWaitScope
             .Size = New Size(372, 18),
             .Style = ProgressBarStyle.Marquee
         }
+
+        Dim titleFont As Font = lblTitle.Font
+        AddHandler lblTitle.Disposed, Sub(sender As Object, e As EventArgs) titleFont.Dispose()
+        Dim infoFont As Font = lblInfo.Font
+        AddHandler lblInfo.Disposed, Sub(sender As Object, e As EventArgs) infoFont.Dispose()
 
         form.Controls.Add(topBar)
         form.Controls.Add(progress)
