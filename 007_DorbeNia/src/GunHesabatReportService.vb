@@ -125,7 +125,7 @@ Public NotInheritable Class GunHesabatReportService
         ' The comparison window has the same length and ends 3 ms before startDate, so it does not
         ' include the current period's start. A 7-day report starting 01.03 00:00 compares with
         ' 22.02 00:00 up to just before 01.03.
-        summary.PreviousSalesTotal = LoadSalesTotal(startDate.AddDays(-summary.PeriodDays), startDate.AddMilliseconds(-3))
+        summary.PreviousSalesTotal = LoadSalesTotal(startDate.AddMilliseconds(-3).Subtract(endDate - startDate), startDate.AddMilliseconds(-3))
         ' For example, a GrossProfit of 1,200 with expenses of 200 gives a ProfitAfterExpense of
         ' 1,000.
         summary.ProfitAfterExpense = summary.GrossProfit - summary.ExpenseTotal
@@ -671,8 +671,8 @@ Public NotInheritable Class GunHesabatReportService
 
     ''' <summary>
     ''' Adds sold cost and profit over every row the profit procedure returns, on top of whatever
-    ''' the summary already holds. An exception mid-loop keeps the partial sums, because the Catch
-    ''' is empty.
+    ''' the summary already holds. An exception is passed on to the caller, so no partial sums are
+    ''' reported.
     ''' </summary>
     Private Shared Sub LoadProfitSummary(ByVal summary As GunHesabatSummary, ByVal startDate As Date, ByVal endDate As Date)
         Try
@@ -686,6 +686,7 @@ Public NotInheritable Class GunHesabatReportService
                 summary.GrossProfit += ReadDecimal(row, "Kar-Zarar")
             Next
         Catch
+            Throw
         End Try
     End Sub
 
