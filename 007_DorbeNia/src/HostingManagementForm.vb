@@ -1420,7 +1420,7 @@ Public Class HostingManagementForm
         _readyModeLabel.Text = If(snapshot.Settings.AccessMode = PublicAccessMode.TokenTunnel, "Tunel ilə yayım", "Lokal / port ilə yayım")
         _readyLocalUrlLabel.Text = DisplayAddress(snapshot.LocalUrl)
         _readyPublicUrlLabel.Text = DisplayAddress(snapshot.PublicUrl)
-        _updateApiButton.Enabled = snapshot.Database.CanUseForHosting
+        _updateApiButton.Enabled = Not _isBusy AndAlso snapshot.Database.CanUseForHosting
         If _diagnosticsButton IsNot Nothing Then _diagnosticsButton.Enabled = Not _isBusy
         _openAddressButton.Enabled = Not String.IsNullOrWhiteSpace(snapshot.PublicUrl) OrElse Not String.IsNullOrWhiteSpace(snapshot.LocalUrl)
         _changeSettingsButton.Text = If(snapshot.IsReady, "Ayarları dəyiş", "Quraşdırmanı bərpa et")
