@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Net.Http
+Imports System.Runtime.InteropServices
 Imports System.Security.Cryptography.X509Certificates
 
 ''' <summary>
@@ -36,8 +37,8 @@ Public NotInheritable Class HostingPrerequisiteInstaller
             End Using
 
             progress?.Report(HostingOperationProgress.Indeterminate(HostingOperationStage.Validating, "Endirmə tamamlandı. Microsoft rəqəmsal imzası yoxlanılır..."))
-            ' Throws InvalidOperationException before anything runs if the file is too small or
-            ' not signed by a Microsoft name.
+            ' Throws InvalidOperationException before anything runs if the file is too small, its
+            ' signature is not trusted, or it is not signed by a Microsoft name.
             ValidateMicrosoftInstaller(installerPath)
 
             progress?.Report(HostingOperationProgress.Indeterminate(HostingOperationStage.WaitingForAdministrator, "Administrator icazəsi pəncərəsi açılır. 'Bəli' seçin. Görünmürsə Alt+Tab ilə yoxlayın."))
@@ -77,6 +78,11 @@ Public NotInheritable Class HostingPrerequisiteInstaller
         End If
 
         Try
+            ' WinVerifyTrust checks that the file matches its signature and that the signer chains
+            ' to a trusted root.
+            If Not IsAuthenticodeTrusted(installerPath) Then
+                Throw New InvalidOperationException("Endirilən quraşdırıcının Microsoft imzası təsdiqlənmədi.")
+            End If
             ' CreateFromSignedFile reads the file's embedded signing certificate and throws if the
             ' file has none. That exception is wrapped below.
             Using certificate As New X509Certificate2(X509Certificate.CreateFromSignedFile(installerPath))
@@ -123,4 +129,54 @@ Public NotInheritable Class HostingPrerequisiteInstaller
     End Function
 
 
+    Private Shared ReadOnly WintrustActionGenericVerifyV2 As New Guid("00AAC56B-CD44-11d0-8CC2-00C04FC295EE")
+
+    <DllImport("wintrust.dll", ExactSpelling:=True)>
+    Private Shared Function WinVerifyTrust(hwnd As IntPtr, <[In]> ByRef pgActionID As Guid, pWVTData As IntPtr) As Integer
+    End Function
+
+    <StructLayout(LayoutKind.Sequential)>
+    Private Structure WinTrustFileInfo
+        Public cbStruct As Integer
+        Public pcwszFilePath As IntPtr
+        Public hFile As IntPtr
+        Public pgKnownSubject As IntPtr
+    End Structure
+
+    <StructLayout(LayoutKind.Sequential)>
+    Private Structure WinTrustData
+        Public cbStruct As Integer
+        Public pPolicyCallbackData As IntPtr
+        Public pSIPClientData As IntPtr
+        Public dwUIChoice As Integer
+        Public fdwRevocationChecks As Integer
+        Public dwUnionChoice As Integer
+        Public pFile As IntPtr
+        Public dwStateAction As Integer
+        Public hWVTStateData As IntPtr
+        Public pwszURLReference As IntPtr
+        Public dwProvFlags As Integer
+        Public dwUIContext As Integer
+        Public pSignatureSettings As IntPtr
+    End Structure
+
+    Private Shared Function IsAuthenticodeTrusted(filePath As String) As Boolean
+        Dim pathPtr = Marshal.StringToHGlobalUni(filePath)
+        Dim filePtr = IntPtr.Zero
+        Dim dataPtr = IntPtr.Zero
+        Try
+            Dim fileInfo As New WinTrustFileInfo With {.cbStruct = Marshal.SizeOf(GetType(WinTrustFileInfo)), .pcwszFilePath = pathPtr}
+            filePtr = Marshal.AllocHGlobal(fileInfo.cbStruct)
+            Marshal.StructureToPtr(fileInfo, filePtr, False)
+            ' UI none (2), file choice (1), state action ignore (0).
+            Dim data As New WinTrustData With {.cbStruct = Marshal.SizeOf(GetType(WinTrustData)), .dwUIChoice = 2, .dwUnionChoice = 1, .pFile = filePtr}
+            dataPtr = Marshal.AllocHGlobal(data.cbStruct)
+            Marshal.StructureToPtr(data, dataPtr, False)
+            Return WinVerifyTrust(IntPtr.Zero, WintrustActionGenericVerifyV2, dataPtr) = 0
+        Finally
+            If dataPtr <> IntPtr.Zero Then Marshal.FreeHGlobal(dataPtr)
+            If filePtr <> IntPtr.Zero Then Marshal.FreeHGlobal(filePtr)
+            Marshal.FreeHGlobal(pathPtr)
+        End Try
+    End Function
 End Class
