@@ -432,9 +432,15 @@ Public NotInheritable Class HostingSetupCoordinator
                 Await Task.Run(Sub() _tokenServiceManager.StopExistingManagedServiceForCleanRepair(), cancellationToken)
             End If
 
-            cancellationToken.ThrowIfCancellationRequested()
-            progress?.Report("Köhnə lokal hosting servisi silinir...")
-            Await Task.Run(Sub() _localServiceManager.RemoveForCleanRepair(_paths.RuntimeDirectory), cancellationToken)
+            Try
+                cancellationToken.ThrowIfCancellationRequested()
+                progress?.Report("Köhnə lokal hosting servisi silinir...")
+                Await Task.Run(Sub() _localServiceManager.RemoveForCleanRepair(_paths.RuntimeDirectory), cancellationToken)
+            Catch ex As OperationCanceledException When currentSettings.AccessMode = PublicAccessMode.TokenTunnel
+                ' The tunnel was stopped above; bring it back before the cancellation propagates.
+                _tokenServiceManager.StartExistingManagedService()
+                Throw
+            End Try
 
             progress?.Report("Köhnə hosting qovluğu tam təmizlənir...")
             ' No cancellation checks follow this point, so once the installation root is being
