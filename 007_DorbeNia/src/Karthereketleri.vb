@@ -18,6 +18,7 @@ Public Class Karthereketleri
             qebzdetallar.Dispose()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
