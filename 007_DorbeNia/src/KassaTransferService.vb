@@ -376,9 +376,8 @@ Friend Class KassaTransferService
             Throw New InvalidOperationException("Göndərən və qəbul edən kassa eyni ola bilməz.")
         End If
 
-        ' This check runs on the unrounded amount, so 0.0001 passes here yet is rounded to 0
-        ' before it is stored.
-        If request.Amount <= 0D Then
+        ' This check runs on the amount rounded as it will be stored, so 0.0001 is rejected here.
+        If Decimal.Round(request.Amount, 3) <= 0D Then
             Throw New InvalidOperationException("Transfer məbləği sıfırdan böyük olmalıdır.")
         End If
 
@@ -517,7 +516,7 @@ Friend Class KassaTransferService
                         details.FromCashboxId = ReadInteger(reader("idkassa"))
                         details.Amount = ReadDecimal(reader("mexaric"))
                         details.TransferDate = ReadDateTime(reader("saat"), reader("tarix1"))
-                        ' Only the text after the first " - " is kept. For example, "A kassasına
+                        ' Only the text after the action text and its " - " is kept. For example, "A kassasına
                         ' transfer olundu - rent" yields "rent".
                         details.Note = ExtractUserNote(Convert.ToString(reader("qeydler")))
                         details.UserId = ReadNullableInteger(reader("idistifadeci"))
@@ -728,7 +727,7 @@ Friend Class KassaTransferService
     End Function
 
     ''' <summary>
-    ''' Reverses BuildMovementNote by returning the trimmed text after the first " - ". Returns
+    ''' Reverses BuildMovementNote by returning the trimmed text after the outgoing action text and its " - ". Returns
     ''' empty when the separator is absent, for example when the note was truncated before the
     ''' separator.
     ''' </summary>
@@ -737,7 +736,7 @@ Friend Class KassaTransferService
             Return ""
         End If
 
-        Dim separator As String = " - "
+        Dim separator As String = "kassasına transfer olundu - "
         Dim separatorIndex = note.IndexOf(separator, StringComparison.Ordinal)
         If separatorIndex < 0 Then
             Return ""

@@ -66,6 +66,39 @@ Public Class Jobs0208Tests
         Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM cariler WHERE id = @p0", unused)))
     End Sub
 
+    ''' <summary>007-07: a transfer to a register whose name holds " - " opens for editing with the user's note alone, and saving keeps it.</summary>
+    <Fact>
+    Public Sub Transfer_to_a_register_named_with_a_dash_is_edited_with_its_own_note()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim note = "jobs-edit-" & tag
+        Dim target = CInt(JobsDatabase.Scalar("INSERT INTO kassalar (kassaad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs - " & tag))
+        FormDriver.WhileShown(Of kassakocurme)(
+            Sub() CType(FormDriver.Member(New qebzlercontrol(), "KassalarArasiTransferToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                f.FromCashboxComboBox.SelectedValue = CInt(JobsDatabase.Scalar("SELECT MIN(id) FROM kassalar"))
+                f.ToCashboxComboBox.SelectedValue = target
+                f.AmountNumericUpDown.Value = 5D
+                f.NoteTextBox.Text = note
+                f.TransferButtonControl.PerformClick()
+            End Sub, DialogResult.OK)
+        Dim outgoing = CInt(JobsDatabase.Scalar("SELECT id FROM hereketler WHERE qeydler LIKE @p0 AND idherekettip = 9", "%" & note))
+
+        Dim loaded As String = Nothing
+        FormDriver.WhileShown(Of kassakocurme)(
+            Sub()
+                Using dialog As New kassakocurme(outgoing)
+                    dialog.ShowDialog()
+                End Using
+            End Sub,
+            Sub(f)
+                loaded = f.NoteTextBox.Text
+                f.TransferButtonControl.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.Equal(note, loaded)
+        Assert.Equal("jobs - " & tag & " kassasına transfer olundu - " & note, CStr(JobsDatabase.Scalar("SELECT qeydler FROM hereketler WHERE id = @p0", outgoing)))
+    End Sub
+
     ''' <summary>007-07: Kassa → "Kassalar arası transfer": the same register on both sides is refused; a transfer writes both legs.</summary>
     <Fact>
     Public Sub Transfer_between_registers_writes_both_legs_and_refuses_the_same_register()
