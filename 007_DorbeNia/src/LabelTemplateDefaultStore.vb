@@ -98,6 +98,10 @@ Public Module LabelTemplateDefaultStore
             Return
         End If
 
+        If TrySelectTemplate(listBox, fallback) Then
+            Return
+        End If
+
         listBox.SelectedIndex = 0
     End Sub
 
