@@ -66,15 +66,20 @@ Public NotInheritable Class LogRetentionPolicy
             ' The trimmed content goes to a uniquely named temp file beside the log and is then
             ' swapped in. A crash before the swap leaves the original intact.
             Dim tempPath = $"{activeLogPath}.{Guid.NewGuid():N}.tmp"
-            File.WriteAllLines(tempPath, keptLines, Encoding.UTF8)
+            Try
+                File.WriteAllLines(tempPath, keptLines, Encoding.UTF8)
 
-            ' The log may have vanished since it was read, so Move is used when there is nothing
-            ' left to replace.
-            If File.Exists(activeLogPath) Then
-                File.Replace(tempPath, activeLogPath, Nothing)
-            Else
-                File.Move(tempPath, activeLogPath)
-            End If
+                ' The log may have vanished since it was read, so Move is used when there is nothing
+                ' left to replace.
+                If File.Exists(activeLogPath) Then
+                    File.Replace(tempPath, activeLogPath, Nothing)
+                Else
+                    File.Move(tempPath, activeLogPath)
+                End If
+            Catch
+                File.Delete(tempPath)
+                Throw
+            End Try
         Catch
         End Try
     End Sub
