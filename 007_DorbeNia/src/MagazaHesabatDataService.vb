@@ -620,8 +620,8 @@ ORDER BY XalisSatisMeblegi DESC, Qrup;
 
         ' Each activity CTE is keyed by the product's supplier value, with null taken as 0. Only
         ' value 1 is excluded, so 0 and null become one row named by the placeholder, since
-        ' Suppliers holds only ids above 1. In Sales and SalesReturns, only a null cixan or giren
-        ' falls back to miqdar, and a stored 0 stays 0. The chained FULL OUTER JOINs match each
+        ' Suppliers holds only ids above 1. In Sales and SalesReturns, a null or zero cixan or giren
+        ' falls back to miqdar, as in the group sales report. The chained FULL OUTER JOINs match each
         ' CTE on the first non-null key so far, so a supplier missing from Purchases still lines
         ' up across the others. AlinanMal, the stock columns and the Ferqli columns are only shown
         ' and never enter OdenilecekMebleg. Without a supplier id, rows whose listed amounts are
@@ -655,7 +655,7 @@ Purchases AS (
 Sales AS (
     SELECT
         ISNULL(__PRODUCT_SUPPLIER__, 0) AS TedarukcuId,
-        SUM(CAST(ISNULL(mh.cixan, ISNULL(mh.miqdar, 0)) * COALESCE(NULLIF(mh.menfetqiymet, 0), NULLIF(mh.girenqiymet, 0), NULLIF(me.aqiymet, 0), 0) AS decimal(18,2))) AS SatilanMalMayaDeyeri
+        SUM(CAST(COALESCE(NULLIF(mh.cixan, 0), NULLIF(mh.miqdar, 0), 0) * COALESCE(NULLIF(mh.menfetqiymet, 0), NULLIF(mh.girenqiymet, 0), NULLIF(me.aqiymet, 0), 0) AS decimal(18,2))) AS SatilanMalMayaDeyeri
     FROM dbo.hereketler AS h
     INNER JOIN dbo.malhereket AS mh ON mh.idqaime = h.idqaime
     INNER JOIN dbo.mehsul AS me ON me.id = mh.idmal
@@ -668,7 +668,7 @@ Sales AS (
 SalesReturns AS (
     SELECT
         ISNULL(__PRODUCT_SUPPLIER__, 0) AS TedarukcuId,
-        SUM(CAST(ISNULL(mh.giren, ISNULL(mh.miqdar, 0)) * COALESCE(NULLIF(mh.menfetqiymet, 0), NULLIF(mh.girenqiymet, 0), NULLIF(me.aqiymet, 0), 0) AS decimal(18,2))) AS SatisQaytarmaMayaDeyeri
+        SUM(CAST(COALESCE(NULLIF(mh.giren, 0), NULLIF(mh.miqdar, 0), 0) * COALESCE(NULLIF(mh.menfetqiymet, 0), NULLIF(mh.girenqiymet, 0), NULLIF(me.aqiymet, 0), 0) AS decimal(18,2))) AS SatisQaytarmaMayaDeyeri
     FROM dbo.malhereket AS mh
     INNER JOIN dbo.mehsul AS me ON me.id = mh.idmal
     WHERE mh.idqaimetipi = 6
