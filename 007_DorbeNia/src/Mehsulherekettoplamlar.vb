@@ -15,6 +15,7 @@ Public Class Mehsulherekettoplamlar
         Catch ex As Exception
             ' On first run, or if the file can't be read, restore throws and the designer layout
             ' is saved so that later loads find a file.
+            Directory.CreateDirectory(Path.GetDirectoryName(malherekettoplamlar))
             GridControl1.MainView.SaveLayoutToXml(malherekettoplamlar)
         End Try
     End Sub
@@ -78,7 +79,7 @@ Public Class Mehsulherekettoplamlar
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Xəta baş verdi: " & ex.Message)
         End Try
     End Sub
 End Class
