@@ -97,7 +97,7 @@ Friend Class ModernMenfeetDialog
         Dim topAccent As New Panel() With {
             .Dock = DockStyle.Fill,
             .BackColor = accentColor,
-            .Margin = New Padding(0, 0, 0, 12)
+            .Margin = New Padding(0)
         }
         layoutPanel.Controls.Add(topAccent, 0, 0)
 
