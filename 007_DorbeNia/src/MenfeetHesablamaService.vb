@@ -257,6 +257,13 @@ Public Class MenfeetHesablamaService
             Using transaction As SqlTransaction = connection.BeginTransaction()
                 Try
                     For Each warning In groupedWarnings
+                        ' A product with no stock card row has no stock price to write, and no
+                        ' UPDATE is sent for it.
+                        If warning.Status = "Stok kartı tapılmadı" Then
+                            result.NotFoundRows += 1
+                            Continue For
+                        End If
+
                         ' A price within the SamePrice tolerance counts as unchanged, and no
                         ' UPDATE is sent for it.
                         If SamePrice(warning.StokAlisQiymeti, warning.AlisQiymeti) Then
