@@ -288,7 +288,7 @@ END;", conn, tx)
                         cmd.Parameters.Add("@SayimId", SqlDbType.BigInt).Value = countId
                         cmd.Parameters.Add("@IdMal", SqlDbType.Int).Value = productId
                         ' Without an id column every row is treated as new.
-                        Dim lineId = If(row.Table.Columns.Contains("id"), Convert.ToInt64(row("id")), 0L)
+                        Dim lineId = If(row.Table.Columns.Contains("id") AndAlso row("id") IsNot DBNull.Value, Convert.ToInt64(row("id")), 0L)
                         cmd.Parameters.Add("@LineId", SqlDbType.BigInt).Value = lineId
                         cmd.Parameters.Add("@OriginalUpdatedAt", SqlDbType.DateTime2).Value = If(lineId > 0 AndAlso row.Table.Columns.Contains("yenilendi"), CObj(Convert.ToDateTime(row("yenilendi"))), DBNull.Value)
                         ' The scales 3 and 4 match the decimal(18,3) quantity and decimal(18,4)
@@ -309,7 +309,7 @@ END;", conn, tx)
     ''' UpdatedAt so that LoadCounts moves the count to the top.
     ''' </summary>
     Public Sub DeleteLine(countId As Long, lineId As Long)
-        Using conn = OpenConnection(), cmd = new SqlCommand("DELETE ss FROM dbo.MobilSayimSetir ss INNER JOIN dbo.MobilSayim s ON s.Id=ss.SayimId WHERE ss.Id=@LineId AND ss.SayimId=@CountId AND s.Status=0; UPDATE dbo.MobilSayim SET UpdatedAt=SYSDATETIME() WHERE Id=@CountId AND Status=0;", conn)
+        Using conn = OpenConnection(), cmd = new SqlCommand("DELETE ss FROM dbo.MobilSayimSetir ss INNER JOIN dbo.MobilSayim s ON s.Id=ss.SayimId WHERE ss.Id=@LineId AND ss.SayimId=@CountId AND s.Status=0; IF @@ROWCOUNT > 0 UPDATE dbo.MobilSayim SET UpdatedAt=SYSDATETIME() WHERE Id=@CountId AND Status=0;", conn)
             cmd.Parameters.Add("@LineId", SqlDbType.BigInt).Value = lineId
             cmd.Parameters.Add("@CountId", SqlDbType.BigInt).Value = countId
             If cmd.ExecuteNonQuery() = 0 Then Throw New InvalidOperationException("Sayım sətri silinmədi.")
