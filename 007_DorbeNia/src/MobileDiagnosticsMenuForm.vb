@@ -201,7 +201,11 @@ Partial Public NotInheritable Class MobileDiagnosticsMenuForm
     End Sub
 
     Private Async Sub RepairButton_Click(sender As Object, e As EventArgs)
-        Await RunRepairAsync()
+        Try
+            Await RunRepairAsync()
+        Catch ex As Exception
+            XtraMessageBox.Show(Me, "Hosting bərpa edilə bilmədi: " & ex.GetBaseException().Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     ''' <summary>
