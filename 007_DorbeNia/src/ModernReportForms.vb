@@ -77,6 +77,8 @@ Public Class SifarisHazirlamaForm
     ''' </summary>
     Private selectedFilter As SifarisHazirlamaService.SifarisHazirlamaFilter = CreateDefaultFilter()
     Private activeFilter As SifarisHazirlamaService.SifarisHazirlamaFilter = CopyFilter(selectedFilter)
+    Private highlightBaseFont As Font
+    Private highlightFont As Font
 
     ''' <summary>
     ''' The base constructor has already run when these steps start. The range is pushed to the
@@ -89,6 +91,7 @@ Public Class SifarisHazirlamaForm
         SetOptionsPanel(BuildCommandPanel(), 74)
         ApplyRangeToEditors(selectedRange)
         UpdateCriteriaLabel()
+        AddHandler Disposed, Sub() If highlightFont IsNot Nothing Then highlightFont.Dispose()
     End Sub
 
     ''' <summary>
@@ -282,7 +285,12 @@ Public Class SifarisHazirlamaForm
             e.Appearance.ForeColor = Color.FromArgb(183, 28, 28)
             ' A bold copy is made only when an existing font is present to base it on.
             If e.Appearance.Font IsNot Nothing Then
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                If e.Appearance.Font IsNot highlightFont AndAlso e.Appearance.Font IsNot highlightBaseFont Then
+                    If highlightFont IsNot Nothing Then highlightFont.Dispose()
+                    highlightBaseFont = e.Appearance.Font
+                    highlightFont = New Font(highlightBaseFont, FontStyle.Bold)
+                End If
+                e.Appearance.Font = highlightFont
             End If
         ElseIf priority >= 75 Then
             e.Appearance.BackColor = Color.FromArgb(255, 248, 225)
