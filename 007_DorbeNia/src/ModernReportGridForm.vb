@@ -805,7 +805,7 @@ Public MustInherit Class ModernReportGridForm
         currentResult = Nothing
         Grid.DataSource = Nothing
         View.Columns.Clear()
-        metricPanel.Controls.Clear()
+        DisposeMetricCards()
         actionPanel.Controls.Clear()
         statusLabel.Text = If(String.IsNullOrWhiteSpace(statusText), formSubtitle, statusText)
         insightLabel.Text = If(insightText, String.Empty)
@@ -843,7 +843,7 @@ Public MustInherit Class ModernReportGridForm
             Grid.DataSource = Nothing
             statusLabel.Text = formSubtitle
             insightLabel.Text = String.Empty
-            metricPanel.Controls.Clear()
+            DisposeMetricCards()
             Return
         End If
 
@@ -892,7 +892,7 @@ Public MustInherit Class ModernReportGridForm
     ''' strip never has zero columns.
     ''' </summary>
     Private Sub ApplyMetrics(metrics As IList(Of ReportMetric))
-        metricPanel.Controls.Clear()
+        DisposeMetricCards()
         metricPanel.ColumnStyles.Clear()
         metricPanel.RowStyles.Clear()
 
@@ -905,6 +905,18 @@ Public MustInherit Class ModernReportGridForm
             metricPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0F / columnCount))
             Dim metric = If(metrics IsNot Nothing AndAlso i < metrics.Count, metrics(i), New ReportMetric("", "", Color.Gray))
             metricPanel.Controls.Add(New ReportMetricItem(metric), i, 0)
+        Next
+    End Sub
+
+    Private Sub DisposeMetricCards()
+        Dim oldCards As List(Of Control) = metricPanel.Controls.Cast(Of Control)().ToList()
+        metricPanel.Controls.Clear()
+        For Each card In oldCards
+            Dim ownFonts As List(Of Font) = card.Controls.OfType(Of Label)().Select(Function(l) l.Font).ToList()
+            card.Dispose()
+            For Each ownFont In ownFonts
+                ownFont.Dispose()
+            Next
         Next
     End Sub
 
