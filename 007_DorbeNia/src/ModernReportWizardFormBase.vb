@@ -178,7 +178,14 @@ Public MustInherit Class ModernReportWizardFormBase
     Protected Sub ConfigureResultPresentation(singleSelection As Boolean,
                                               cardTitle As String,
                                               ParamArray values() As KeyValuePair(Of String, String))
+        Dim oldCards(ResultCardPanel.Controls.Count - 1) As Control
+        ResultCardPanel.Controls.CopyTo(oldCards, 0)
         ResultCardPanel.Controls.Clear()
+        For Each oldCard As Control In oldCards
+            Dim oldFont As Font = oldCard.Font
+            oldCard.Dispose()
+            If oldFont IsNot ResultCardPanel.Font Then oldFont.Dispose()
+        Next
         resultCardExportText = String.Empty
         ResultCardPanel.Visible = singleSelection
         If resultCardRow IsNot Nothing Then
