@@ -68,14 +68,15 @@ Friend NotInheritable Class ModernTaskDialog
         ' of the screen in each direction.
         MaximumSize = New Size(Math.Max(500, screenBounds.Width - 40), Math.Max(270, screenBounds.Height - 40))
 
-        ' The one-pixel padding keeps the child panels off the edge, so the border drawn in
+        ' The form's one-pixel padding keeps the layout panel off the edge, so the border drawn in
         ' OnPaint stays visible.
+        Padding = New Padding(1)
         Dim rootLayout As New TableLayoutPanel With {
             .Dock = DockStyle.Fill,
             .ColumnCount = 1,
             .RowCount = 3,
             .BackColor = Color.White,
-            .Padding = New Padding(1)
+            .Padding = New Padding(0)
         }
         ' Fixed header and footer rows; the middle row takes all remaining height for the message.
         rootLayout.RowStyles.Add(New RowStyle(SizeType.Absolute, 76))
