@@ -32,6 +32,10 @@ Public Class odemeforum
         ByVal height As Integer) As IntPtr
     End Function
 
+    <System.Runtime.InteropServices.DllImport("Gdi32.dll", EntryPoint:="DeleteObject")>
+    Private Shared Function DeleteObject(ByVal hObject As IntPtr) As Boolean
+    End Function
+
     Private ReadOnly _message As String
     ''' <summary>
     ''' Fixed at construction from the raw message; when False, no check is ever scheduled and only
@@ -69,7 +73,9 @@ Public Class odemeforum
         KeyPreview = True
         ' Size must be set before this line because the region is built from the current Width and
         ' Height (620×410); the 24×24 corner ellipse gives corners of about 12 pixels radius.
-        Region = System.Drawing.Region.FromHrgn(CreateRoundRectRgn(0, 0, Width, Height, 24, 24))
+        Dim hRgn As IntPtr = CreateRoundRectRgn(0, 0, Width, Height, 24, 24)
+        Region = System.Drawing.Region.FromHrgn(hRgn)
+        DeleteObject(hRgn)
 
         Dim raw = (If(message, "")).Trim()
         ' Both decisions use the trimmed raw text, so a null message acts like an empty one:
@@ -323,6 +329,9 @@ Public Class odemeforum
         AddHandler autoCheckTimer.Tick, AddressOf AutoCheckTimer_Tick
 
         AddHandler Me.MouseDown, AddressOf DragMove
+        AddHandler main.MouseDown, AddressOf DragMove
+        AddHandler header.MouseDown, AddressOf DragMove
+        AddHandler topBar.MouseDown, AddressOf DragMove
         ' Closing for any reason, whether by the user, Escape or a valid licence, goes through
         ' StopAll.
         AddHandler Me.FormClosing, AddressOf StopAll
