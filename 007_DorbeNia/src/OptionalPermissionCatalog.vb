@@ -210,11 +210,9 @@ Friend NotInheritable Class OptionalPermissionCatalog
                     End While
                 End Using
             End Using
-        Catch
         Finally
-            ' Any exception ends the read early, and the set keeps the names read so far, possibly
-            ' none; BuildSelectColumns then substitutes default constants for every name not in
-            ' it.
+            ' Any exception is passed on to the caller after the connection this method opened,
+            ' if any, is closed.
             If shouldCloseConnection AndAlso connection.State = ConnectionState.Open Then
                 connection.Close()
             End If
