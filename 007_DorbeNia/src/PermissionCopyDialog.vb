@@ -42,6 +42,7 @@ Friend Class PermissionCopyDialog
 
         SourceComboBox = CreateUserComboBox(sourceUsers)
         TargetComboBox = CreateUserComboBox(targetUsers)
+        SourceComboBox.BindingContext = BindingContext
         ' The default source is preselected only if it is positive and present in the list.
         ' Otherwise the combo keeps whatever row binding selected first.
         If defaultSourceUserId > 0 AndAlso ContainsUser(sourceUsers, defaultSourceUserId) Then

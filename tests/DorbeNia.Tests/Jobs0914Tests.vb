@@ -178,6 +178,21 @@ Public Class Jobs0914Tests
         Assert.ThrowsAny(Of Exception)(Sub() PermissionTemplateService.CopyUserPermissions(seller, seller))
     End Sub
 
+    ' 007-12: İstifadəçilər → "Icazeni kopyala" (PermissionCopyDialog) opens with the focused user as the source.
+    <Fact>
+    Public Sub Permission_copy_opens_with_the_focused_user_as_the_source()
+        Dim user = CInt(JobsDatabase.Scalar("SELECT MAX(id) FROM istifadeciler"))
+        Dim source As Object = Nothing
+        FormDriver.WhileShown(Of PermissionCopyDialog)(
+            Sub()
+                Using dialog As New PermissionCopyDialog(user)
+                    dialog.ShowDialog()
+                End Using
+            End Sub,
+            Sub(f) source = CType(FormDriver.Field(f, "SourceComboBox"), ComboBox).SelectedValue, DialogResult.Cancel)
+        Assert.Equal(user, CInt(source))
+    End Sub
+
     ' 007-12: İstifadəçilər → Yeni (yeniistifadeci): a taken name is refused, a new user is saved and its
     ' Səlahiyyətlər (selahiyetlerform) keep a ticked right.
     <Fact>
