@@ -95,15 +95,20 @@ Public NotInheritable Class PriceBelowPurchaseWarningDialog
         If String.IsNullOrWhiteSpace(raw) Then Return 0D
 
         Dim parsed As Decimal
-        ' Current culture is tried first and invariant culture only if that fails, so text valid
-        ' in both is read the current-culture way. For example, under a culture that rejects
+        ' Current culture is tried first without group separators, then invariant culture, then
+        ' current culture with group separators, so a period is not taken as grouping before it
+        ' can be read as a decimal point. For example, under a culture that rejects
         ' "12.5", the second attempt returns 12.5. NumberStyles.Any also accepts currency symbols,
         ' signs, parentheses and exponents.
-        If Decimal.TryParse(raw, NumberStyles.Any, CultureInfo.CurrentCulture, parsed) Then
+        If Decimal.TryParse(raw, NumberStyles.Any And Not NumberStyles.AllowThousands, CultureInfo.CurrentCulture, parsed) Then
             Return parsed
         End If
 
         If Decimal.TryParse(raw, NumberStyles.Any, CultureInfo.InvariantCulture, parsed) Then
+            Return parsed
+        End If
+
+        If Decimal.TryParse(raw, NumberStyles.Any, CultureInfo.CurrentCulture, parsed) Then
             Return parsed
         End If
 
@@ -344,6 +349,7 @@ Public NotInheritable Class PriceBelowPurchaseWarningDialog
         Dim pricesPanel As New Panel() With {
             .BackColor = Color.White,
             .BorderStyle = BorderStyle.FixedSingle,
+            .AutoScroll = True,
             .Location = New Point(24, 222),
             .Size = New Size(572, 116)
         }
