@@ -384,6 +384,7 @@ Partial Public NotInheritable Class PrintAgentInstallProgressForm
             ShowSuccess(_result.Message)
             ' The success state stays visible for 1.8 seconds before the dialog closes.
             Await Task.Delay(1800)
+            _isRunning = False
             DialogResult = DialogResult.OK
             Close()
         Catch ex As Exception
@@ -417,6 +418,7 @@ Partial Public NotInheritable Class PrintAgentInstallProgressForm
             ShowSuccess(_result.Message)
             ' Manual success stays on screen for 1.4 seconds before closing.
             Await Task.Delay(1400)
+            _isRunning = False
             DialogResult = DialogResult.OK
             Close()
         Catch ex As Exception
