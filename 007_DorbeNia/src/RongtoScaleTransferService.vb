@@ -42,8 +42,8 @@ Dim payloads As List(Of RongtoPluPayload) = BuildPayloads(products)
 ' VB's / operator gives a Double, so the ceiling rounds up: 10 / 4 = 2.5 becomes 3.
 ' ValidateProducts rejects an empty list, so there is always at least one batch.
 Dim totalBatches As Integer = CInt(Math.Ceiling(payloads.Count / BatchSize))
-' Counts the raw names longer than the 36-character limit that NormalizeProductName applies.
-Dim truncatedNameCount As Integer = products.Where(Function(product) product.PluName IsNot Nothing AndAlso product.PluName.Length > 36).Count()
+' Counts the trimmed names longer than the 36-character limit that NormalizeProductName applies.
+Dim truncatedNameCount As Integer = products.Where(Function(product) product.PluName IsNot Nothing AndAlso product.PluName.Trim().Length > 36).Count()
 
 Report(progress, RongtoTransferStage.Preparing, 0, payloads.Count, 0, totalBatches, payloads.Count.ToString() & " məhsul tam göndərilməyə hazırlanıb.")
 cancellationToken.ThrowIfCancellationRequested()
@@ -191,8 +191,8 @@ If Not lfCodes.Add(product.LFCode) Then Throw ProductError(product, "Eyni LFCode
 If String.IsNullOrWhiteSpace(product.PluName) Then Throw ProductError(product, "məhsul adı boşdur.")
 Dim parsedCode As Long
 Dim code As String = If(product.Code, String.Empty).Trim()
-' The trimmed code must be 1 to 10 characters long and must parse as a Long.
-If Not (code.Length <> 0 AndAlso code.Length <= 10) OrElse Not Long.TryParse(code, parsedCode) Then Throw ProductError(product, "məhsul kodu 1-10 rəqəmdən ibarət olmalıdır.")
+' The trimmed code must be 1 to 10 digits, with no sign, and must parse as a Long.
+If Not (code.Length <> 0 AndAlso code.Length <= 10) OrElse Not Long.TryParse(code, System.Globalization.NumberStyles.None, System.Globalization.CultureInfo.InvariantCulture, parsedCode) Then Throw ProductError(product, "məhsul kodu 1-10 rəqəmdən ibarət olmalıdır.")
 ' Only barcode types 7 and 9 are accepted. The messages name them as weighed and counted items,
 ' each with a fixed department and unit. Both types also limit the code to 5 characters.
 If product.BarcodeType = 7 Then
