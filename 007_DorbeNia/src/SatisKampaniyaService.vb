@@ -185,7 +185,7 @@ Public NotInheritable Class SatisKampaniyaService
         model.Aciqlama = description
         If model.HedefNovu = SatisKampaniyaHedefNovu.ButunMehsullar Then
             ' Switching to all products drops keys left over from an earlier target choice.
-            model.HedefAcarlar.Clear()
+            If model.HedefAcarlar IsNot Nothing Then model.HedefAcarlar.Clear()
         Else
             ' Blank keys are dropped, the rest are trimmed, and duplicates are removed
             ' ignoring case, keeping the first: {" A ", "a", ""} becomes {"A"}.
