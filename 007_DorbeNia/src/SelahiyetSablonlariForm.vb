@@ -78,6 +78,7 @@ Public Class SelahiyetSablonlariForm
         AddHandler SelectAllButton.Click, AddressOf SelectAllButton_Click
         AddHandler ClearAllButton.Click, AddressOf ClearAllButton_Click
         AddHandler AllPermissionsCheckEdit.CheckedChanged, AddressOf AllPermissionsCheckEdit_CheckedChanged
+        AddHandler ActiveCheckEdit.CheckedChanged, Sub() UpdateToggleActiveButton()
         AddHandler PermissionsView.CellValueChanged, AddressOf PermissionsView_CellValueChanged
     End Sub
 
@@ -491,9 +492,10 @@ Public Class SelahiyetSablonlariForm
     End Sub
 
     Private Sub NewButton_Click(sender As Object, e As EventArgs)
-        ' The focused row is left as it is, so FocusedRowChanged does not fire and only
-        ' StartNewTemplate fills the editors.
+        ' Focus is moved off the template rows, so clicking the previously focused row later
+        ' raises FocusedRowChanged and reloads that template.
         TemplatesView.ClearSelection()
+        TemplatesView.FocusedRowHandle = GridControl.InvalidRowHandle
         StartNewTemplate()
     End Sub
 

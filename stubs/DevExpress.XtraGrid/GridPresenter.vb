@@ -414,6 +414,8 @@ Namespace DevExpress.XtraGrid
         Private Sub SyncCurrentCell()
             ' a grid not yet on screen takes the focused cell when its handle is made (HandleCreated)
             If Not Table.IsHandleCreated Then Return
+            ' no focused row, no current cell: a click on any row then moves the focus to it
+            If _view.FocusedRowHandle = GridControl.InvalidRowHandle AndAlso Table.CurrentCell IsNot Nothing Then Table.CurrentCell = Nothing
             Dim h = RowOf(_view.FocusedRowHandle)
             If h < 0 OrElse h >= Table.RowCount OrElse Table.ColumnCount = 0 Then Return
             Dim ci = Math.Max(0, _columns.IndexOf(_view.FocusedColumn))

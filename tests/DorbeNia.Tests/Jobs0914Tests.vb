@@ -193,6 +193,28 @@ Public Class Jobs0914Tests
         Assert.Equal(user, CInt(source))
     End Sub
 
+    ' 007-12: İstifadəçilər → İcazə şablonları (SelahiyetSablonlariForm): after "Yeni", a click on the row that was focused loads it again.
+    <Fact>
+    Public Sub Permission_template_is_loaded_again_when_its_row_is_clicked_after_New()
+        PermissionTemplateService.SaveTemplate(0, Jobs0914Data.Unique("Şablon"), "", True, False, PermissionTemplateService.GetTemplatePermissions(0))
+        Dim shown As String = Nothing, reloaded As String = Nothing
+        FormDriver.WhileShown(Of SelahiyetSablonlariForm)(
+            Sub()
+                Using templates As New SelahiyetSablonlariForm()
+                    templates.ShowDialog()
+                End Using
+            End Sub,
+            Sub(f)
+                shown = Field(f, "NameTextEdit").Text
+                CType(Field(f, "NewButton"), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                Dim table = CType(Field(f, "TemplatesGrid"), Control).Controls.OfType(Of DataGridView)().Single()
+                table.CurrentCell = table.Rows(0).Cells(0)   ' a click on the row
+                reloaded = Field(f, "NameTextEdit").Text
+            End Sub, DialogResult.OK)
+        Assert.NotEmpty(shown)
+        Assert.Equal(shown, reloaded)
+    End Sub
+
     ' 007-12: İstifadəçilər → Yeni (yeniistifadeci): a taken name is refused, a new user is saved and its
     ' Səlahiyyətlər (selahiyetlerform) keep a ticked right.
     <Fact>

@@ -824,7 +824,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 EnsureRows()
                 If Not IsValidRowHandle(value) Then
                     If _rows.Count = 0 Then Return
-                    value = If(value < 0, 0, _rows.Count - 1)
+                    ' InvalidRowHandle takes the focus off every row
+                    If value <> GridControl.InvalidRowHandle Then value = If(value < 0, 0, _rows.Count - 1)
                 End If
                 SetFocusedRow(value, True)
             End Set
