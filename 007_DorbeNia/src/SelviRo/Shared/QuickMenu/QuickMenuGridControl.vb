@@ -123,7 +123,7 @@ Public Class QuickMenuGridControl
         _selectedSlotId = slotId
         If slotId > 0 Then
             Dim pageSize = Math.Max(1, _settings.PageSize)
-            _currentPage = Math.Max(0, (slotId - 1) \ pageSize)
+            _currentPage = Math.Min(Math.Max(0, (slotId - 1) \ pageSize), PageCount() - 1)
         End If
         RenderGrid()
     End Sub
@@ -163,8 +163,10 @@ Public Class QuickMenuGridControl
         _grid.SuspendLayout()
         While _grid.Controls.Count > 0
             Dim childControl = _grid.Controls(0)
+            Dim childFont = childControl.Font
             _grid.Controls.RemoveAt(0)
             childControl.Dispose()
+            childFont.Dispose()
         End While
 
         _grid.ColumnStyles.Clear()
@@ -178,8 +180,8 @@ Public Class QuickMenuGridControl
         Dim pageSize = Math.Max(1, _settings.PageSize)
         Dim firstSlotIndex = _currentPage * pageSize
         Dim palette = QuickMenuThemePalette.Resolve(_settings)
-        ' Positions past the end of the list get a placeholder item whose SlotId is the position
-        ' plus 1.
+        ' Positions past the end of the list get a placeholder item whose SlotId is the next slot
+        ' id not used by any item.
         For slotIndex = 0 To pageSize - 1
             Dim itemIndex = firstSlotIndex + slotIndex
             Dim item As QuickMenuItem = Nothing
@@ -188,7 +190,7 @@ Public Class QuickMenuGridControl
             End If
 
             If item Is Nothing Then
-                item = New QuickMenuItem() With {.SlotId = itemIndex + 1}
+                item = New QuickMenuItem() With {.SlotId = FreeSlotId(itemIndex - _items.Count)}
             End If
 
             ' When ShowEmptySlots is False, unassigned cells are skipped and leave a blank grid
@@ -334,6 +336,18 @@ Public Class QuickMenuGridControl
     ''' </summary>
     Private Function PageCount() As Integer
         Return Math.Max(1, CInt(Math.Ceiling(Math.Max(1, _items.Count) / CDbl(Math.Max(1, _settings.PageSize)))))
+    End Function
+
+    Private Function FreeSlotId(freeIndex As Integer) As Integer
+        Dim candidate = 0
+        Dim remaining = freeIndex
+        Do
+            candidate += 1
+            If Not _items.Exists(Function(existing) existing.SlotId = candidate) Then
+                If remaining = 0 Then Return candidate
+                remaining -= 1
+            End If
+        Loop
     End Function
 
     Private Sub PreviousPage(sender As Object, e As EventArgs)
