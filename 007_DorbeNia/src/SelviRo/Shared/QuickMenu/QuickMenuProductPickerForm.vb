@@ -291,6 +291,7 @@ Public NotInheritable Class QuickMenuProductPickerForm
             Cursor = Cursors.WaitCursor
             _statusLabel.ForeColor = Color.FromArgb(71, 85, 105)
             _statusLabel.Text = "Məhsullar yüklənir..."
+            _statusLabel.Refresh()
 
             ' Runs on the UI thread, so the form does not respond until it returns. Columns are
             ' best-fitted only here, on the first full bind.
