@@ -236,8 +236,8 @@ Friend NotInheritable Class QuickMenuNavigationButton
                 e.Graphics.FillEllipse(hoverBrush, circleRectangle)
             End Using
         End If
-        ' Disabled text uses the same fore colour at alpha 145, so it looks faded.
-        TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, Color.FromArgb(145, ForeColor)), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+        ' Disabled text mixes the fore colour toward the background as if drawn at alpha 145, so it looks faded.
+        TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, QuickMenuColorUtility.Blend(ForeColor, If(Parent Is Nothing, BackColor, Parent.BackColor), 110.0F / 255.0F)), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
     End Sub
 End Class
 End Namespace
