@@ -23,6 +23,7 @@ Public Class Silinensenedler
             DateEdit2.EditValue = tarix2
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -34,9 +35,10 @@ Public Class Silinensenedler
             Me.SilinenhereketlerTableAdapter.Fill(Me.Set_silinensenedler.silinenhereketler)
             ' Invariant culture keeps the filter's date literals month-first regardless of
             ' regional settings.
-            SilinenhereketlerBindingSource.Filter = String.Format(CultureInfo.InvariantCulture, "silinmesaat >= #{0:M/dd/yyyy}# AND silinmesaat <= #{1:M/dd/yyyy}#", DateEdit1.EditValue, DateEdit2.EditValue)
+            SilinenhereketlerBindingSource.Filter = String.Format(CultureInfo.InvariantCulture, "silinmesaat >= #{0:M/dd/yyyy}# AND silinmesaat < #{1:M/dd/yyyy}#", DateEdit1.EditValue, CDate(DateEdit2.EditValue).Date.AddDays(1))
             Me.SilinensatislarTableAdapter.Fill(Me.Set_silinensenedler.silinensatislar)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
