@@ -126,7 +126,7 @@ Public Class SplashScreen1
             End If
 
 
-            ' Qovluğa daxil olan bütün istifadəçilərə tam icazə ver
+            ' Qovluğa cari istifadəçi və xidmətlər üçün tam icazə ver
             EnsureFolderPermissions(BackupFolderPath)
 
         Catch ex As Exception
@@ -141,9 +141,11 @@ Public Class SplashScreen1
             ' AccessControl obyektini alın
             Dim acl As DirectorySecurity = dirInfo.GetAccessControl()
 
-            ' Bütün istifadəçilərə tam icazə verin
-            Dim everyone As New SecurityIdentifier(WellKnownSidType.WorldSid, Nothing)
-            acl.AddAccessRule(New FileSystemAccessRule(everyone, FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
+            ' Cari istifadəçiyə və xidmətlərə (SQL Server daxil) tam icazə verin
+            Dim currentUser As SecurityIdentifier = WindowsIdentity.GetCurrent().User
+            acl.AddAccessRule(New FileSystemAccessRule(currentUser, FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
+            Dim services As New SecurityIdentifier(WellKnownSidType.ServiceSid, Nothing)
+            acl.AddAccessRule(New FileSystemAccessRule(services, FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
 
             ' AccessControl obyektini qovluğa tətbiq edin
             dirInfo.SetAccessControl(acl)
