@@ -595,21 +595,20 @@ Friend NotInheritable Class SqlTaskScriptService
     End Function
 
     ''' <summary>
-    ''' Block comments are removed first, then line comments, then each quoted literal, with doubled
-    ''' quotes handled inside it, is reduced to ''. This keeps keywords inside comments or text data
+    ''' Comments and quoted literals are found in one left-to-right pass: each comment is removed and
+    ''' each quoted literal, with doubled quotes handled inside it, is reduced to ''. This keeps keywords inside comments or text data
     ''' from affecting the risk level or the impact lines.
     ''' </summary>
     Private Shared Function RemoveCommentsAndStrings(sqlText As String) As String
-        Dim sql As String = Regex.Replace(If(sqlText, ""), "/\*.*?\*/", " ", RegexOptions.Singleline)
-        sql = Regex.Replace(sql, "--.*$", " ", RegexOptions.Multiline)
-        Return Regex.Replace(sql, "'(?:''|[^'])*'", "''", RegexOptions.Singleline)
+        Return Regex.Replace(If(sqlText, ""), "'(?:''|[^'])*'|/\*.*?\*/|--[^\r\n]*",
+            Function(m As Match) If(m.Value(0) = "'"c, "''", " "), RegexOptions.Singleline)
     End Function
 
     Private Shared Sub AddDeleteImpacts(details As ICollection(Of String), sql As String)
-        ' The lazy tail runs up to the next DELETE FROM, UPDATE, INSERT or DBCC, or to the end of
+        ' The lazy tail runs up to a semicolon, the next DELETE FROM, UPDATE, INSERT or DBCC, or to the end of
         ' the batch. A WHERE anywhere in that tail marks the delete as conditional; without one,
         ' the line says every row is deleted, which is the wording CompactRepeatedImpacts merges.
-        For Each match As Match In Regex.Matches(sql, "\bDELETE\s+FROM\s+([\[\]\w\.]+)(.*?)(?=\bDELETE\s+FROM\b|\bUPDATE\b|\bINSERT\b|\bDBCC\b|$)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        For Each match As Match In Regex.Matches(sql, "\bDELETE\s+FROM\s+([\[\]\w\.]+)(.*?)(?=;|\bDELETE\s+FROM\b|\bUPDATE\b|\bINSERT\b|\bDBCC\b|$)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             Dim tableName As String = FriendlyIdentifier(match.Groups(1).Value)
             Dim hasWhere As Boolean = Regex.IsMatch(match.Groups(2).Value, "\bWHERE\b", RegexOptions.IgnoreCase)
             AddUnique(details, If(hasWhere, tableName & " cədvəlində şərtə uyğun məlumatları siləcək.", tableName & " cədvəlindəki BÜTÜN məlumatları siləcək."))
@@ -649,9 +648,10 @@ Friend NotInheritable Class SqlTaskScriptService
             AddUnique(details, FriendlyIdentifier(match.Groups(1).Value) & " cədvəlinə yeni məlumat əlavə edəcək.")
         Next
 
-        ' The second pattern spans lines (Singleline), so a SELECT and an INTO on later lines of
-        ' the same batch still produce the new-table line.
-        For Each match As Match In Regex.Matches(sql, "\bSELECT\b.*?\bINTO\s+([\[\]\w\.]+)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        ' The second pattern spans lines but stops at a semicolon and skips the INTO of INSERT
+        ' INTO, so a SELECT and an INTO on later lines of the same statement still produce the
+        ' new-table line.
+        For Each match As Match In Regex.Matches(sql, "\bSELECT\b[^;]*?(?<!\bINSERT\s+)\bINTO\s+([\[\]\w\.]+)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             AddUnique(details, FriendlyIdentifier(match.Groups(1).Value) & " adlı yeni cədvəl yaradıb məlumat yazacaq.")
         Next
     End Sub

@@ -295,6 +295,16 @@ Public Class Jobs0914Tests
         Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsul WHERE idqrub = @p0 AND aktiv = 1", group)))
     End Sub
 
+    ' 007-13: Tapşırıqlar: a full-table delete is rated and described as such, whatever follows it.
+    <Fact>
+    Public Sub Sql_task_warns_of_a_full_delete_after_a_quote_or_before_a_select()
+        Dim tasks As New SqlTaskScriptService()
+        Assert.Equal(SqlTaskRiskLevel.Destructive, tasks.GetRiskLevel("SELECT '--' AS x; DELETE FROM mehsul"))
+        Dim analysis = tasks.AnalyzeImpact("DELETE FROM mehsul; SELECT * FROM cariler WHERE id = 1; INSERT INTO cariler (cariad) SELECT 'x'")
+        Assert.Contains(analysis.Details, Function(d) d.Contains("BÜTÜN"))
+        Assert.DoesNotContain(analysis.Details, Function(d) d.Contains("yeni cədvəl"))
+    End Sub
+
     ' 007-13: Parametr → Parametrlər (ayarlar): the shop's name and the next sale number are saved;
     ' the main form takes the name as its caption.
     <Fact>
