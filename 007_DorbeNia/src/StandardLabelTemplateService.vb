@@ -222,7 +222,7 @@ Public Module StandardLabelTemplateService
     End Sub
 
     ''' <summary>
-    ''' Price sits in the top-right corner, and a full-width centred product name starts partway
+    ''' Price sits in the top-right corner, and a centred product name left of the price starts partway
     ''' down the price box. For 50x30 mm (189x113.4): margin 6.8, price top 6.8 and height 21.55,
     ''' product top 18.65, barcode top 56.7 and height 38.56.
     ''' </summary>
@@ -241,7 +241,7 @@ Public Module StandardLabelTemplateService
         Dim barcodeHeight As Double = Math.Max(20, pageHeight - barcodeTop - barcodeTextHeight - margin)
 
         dataBand.Add(CreateText("TextPrice", pageWidth - priceWidth - margin, margin, priceWidth, priceHeight, binding.PriceExpression, "Arial, " & FontSize(pageHeight, 8, 14, 0.1) & "pt, style=Bold", "Center", "Center", "Black", "White"))
-        dataBand.Add(CreateText("TextMehsul", margin, productTop, pageWidth - (margin * 2), productHeight, binding.ProductExpression, "Arial, " & FontSize(pageHeight, 7.5, 12, 0.085) & "pt, style=Bold", "Center", "Center"))
+        dataBand.Add(CreateText("TextMehsul", margin, productTop, pageWidth - priceWidth - (margin * 3), productHeight, binding.ProductExpression, "Arial, " & FontSize(pageHeight, 7.5, 12, 0.085) & "pt, style=Bold", "Center", "Center"))
         dataBand.Add(CreateBarcode("Barcode1", margin, barcodeTop, pageWidth - (margin * 2), barcodeHeight, binding.BarcodeDataColumn))
         dataBand.Add(CreateText("TextBarkod", margin, barcodeTop + barcodeHeight + 1, pageWidth - (margin * 2), barcodeTextHeight, binding.BarcodeExpression, "Arial, " & FontSize(pageHeight, 5, 7, 0.06) & "pt", "Center", "Center"))
     End Sub
