@@ -98,6 +98,7 @@ Partial Public Class StockMovementDetailPanel
         titleLabel.Text = "Məhsul seçin"
         metadataLabel.Text = "Siyahıdan məhsula klikləyin"
         statusLabel.Text = String.Empty
+        statusLabel.ToolTip = String.Empty
         movementData.Malhereketliqaliq.Clear()
         ApplySummary(New StockMovementSummary())
     End Sub
@@ -275,6 +276,7 @@ Partial Public Class StockMovementDetailPanel
     ''' </summary>
     Private Sub LoadMovements()
         statusLabel.Text = "Məlumatlar yüklənir..."
+        statusLabel.ToolTip = String.Empty
         statusLabel.Appearance.ForeColor = Color.FromArgb(91, 107, 132)
 
         Try
