@@ -436,6 +436,9 @@ Public Class StoreAssistantForm
         End If
 
         conversation.Clear()
+        For index = chatStack.Controls.Count - 1 To 0 Step -1
+            chatStack.Controls(index).Dispose()
+        Next
         chatStack.Controls.Clear()
 
         AddMessage(New StoreAssistantMessage(
