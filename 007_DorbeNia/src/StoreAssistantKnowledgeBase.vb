@@ -222,7 +222,7 @@ Public NotInheritable Class StoreAssistantKnowledgeBase
             "Verilənlər bazasına bağlantı problemi",
             "Problemlər",
             New String() {"baza açılmır", "verilənlər bazası", "sql xətası", "baglanti xetasi", "başqa mağaza", "internet yoxdur"},
-            "Proqram real mağaza bağlantısını C:\\Miterodb\\miterodata.txt faylından oxuyur. Fayl mövcuddursa, içindəki real bağlantı uğursuz olduqda proqram başqa bazaya və ya demo bazaya keçməməlidir. Belə halda şəbəkəni, SQL serveri və həmin TXT bağlantısını yoxlayın. Demo yalnız qovluq və ya TXT faylı ilk quraşdırmada ümumiyyətlə yoxdursa işləyir.",
+            "Proqram real mağaza bağlantısını C:\Miterodb\miterodata.txt faylından oxuyur. Fayl mövcuddursa, içindəki real bağlantı uğursuz olduqda proqram başqa bazaya və ya demo bazaya keçməməlidir. Belə halda şəbəkəni, SQL serveri və həmin TXT bağlantısını yoxlayın. Demo yalnız qovluq və ya TXT faylı ilk quraşdırmada ümumiyyətlə yoxdursa işləyir.",
             StoreAssistantNavigationTarget.None))
         items.Add(New StoreAssistantArticle(
             "invoice-grid-problem",
