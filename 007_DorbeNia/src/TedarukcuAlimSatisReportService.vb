@@ -202,10 +202,16 @@ Public NotInheritable Class TedarukcuAlimSatisReportService
         ' A Nothing range makes LoadDifferenceDetails run without date limits.
         Dim mismatchDetails = If(differenceDetails, LoadDifferenceDetails(range))
         ' If the detail query failed, LoadDifferenceDetails returns one row holding the error
-        ' text, so the count here is 1 and the warning is built from that row.
-        summary.DifferenceDetailCount = If(mismatchDetails Is Nothing, 0, mismatchDetails.Rows.Count)
-        summary.MismatchWarningText = BuildMismatchWarningText(mismatchDetails)
-        summary.DifferenceIntroText = BuildDifferenceIntroText(summary.DifferenceDetailCount)
+        ' text and marks the table, so the count here is 0 and the texts show the error.
+        Dim detailsFailed = mismatchDetails IsNot Nothing AndAlso mismatchDetails.ExtendedProperties.ContainsKey("LoadError")
+        summary.DifferenceDetailCount = If(mismatchDetails Is Nothing OrElse detailsFailed, 0, mismatchDetails.Rows.Count)
+        If detailsFailed Then
+            summary.MismatchWarningText = Convert.ToString(mismatchDetails.ExtendedProperties("LoadError"))
+            summary.DifferenceIntroText = summary.MismatchWarningText
+        Else
+            summary.MismatchWarningText = BuildMismatchWarningText(mismatchDetails)
+            summary.DifferenceIntroText = BuildDifferenceIntroText(summary.DifferenceDetailCount)
+        End If
 
         ' With no table, the totals stay zero, LastPaymentText reports no payment and StatusText
         ' stays empty.
@@ -353,8 +359,10 @@ Public NotInheritable Class TedarukcuAlimSatisReportService
             table = New DataTable("TedarukcuDifferenceDetails")
             table.Columns.Add("Sebeb", GetType(String))
             Dim row = table.NewRow()
-            row("Sebeb") = "Məhsul-tədarükçü uyğunluğu yoxlanmadı: " & ex.Message
+            Dim message = "Məhsul-tədarükçü uyğunluğu yoxlanmadı: " & ex.Message
+            row("Sebeb") = message
             table.Rows.Add(row)
+            table.ExtendedProperties("LoadError") = message
         End Try
 
         ' Runs on both the success and error paths so callers can always read every expected
