@@ -257,18 +257,24 @@ Public NotInheritable Class TokenTunnelServiceManager
         End If
 
         Dim tempPath As String = Path.Combine(_paths.TunnelAgentDirectory, $"token-agent-{Guid.NewGuid():N}.tmp")
-        Using httpClient As New HttpClient()
-            Using stream As Stream = Await httpClient.GetStreamAsync(HostingProductInfo.TokenAgentWindowsAmd64DownloadUrl).ConfigureAwait(False)
-                Using fileStream As FileStream = File.Create(tempPath)
-                    Await stream.CopyToAsync(fileStream).ConfigureAwait(False)
+        Try
+            Using httpClient As New HttpClient()
+                Using stream As Stream = Await httpClient.GetStreamAsync(HostingProductInfo.TokenAgentWindowsAmd64DownloadUrl).ConfigureAwait(False)
+                    Using fileStream As FileStream = File.Create(tempPath)
+                        Await stream.CopyToAsync(fileStream).ConfigureAwait(False)
+                    End Using
                 End Using
             End Using
-        End Using
 
-        If File.Exists(_paths.TunnelAgentExe) Then
-            File.Delete(_paths.TunnelAgentExe)
-        End If
-        File.Move(tempPath, _paths.TunnelAgentExe)
+            If File.Exists(_paths.TunnelAgentExe) Then
+                File.Delete(_paths.TunnelAgentExe)
+            End If
+            File.Move(tempPath, _paths.TunnelAgentExe)
+        Finally
+            If File.Exists(tempPath) Then
+                File.Delete(tempPath)
+            End If
+        End Try
     End Function
 
     Private Function IsManagedService(imagePath As String) As Boolean
