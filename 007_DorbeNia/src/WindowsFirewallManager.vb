@@ -15,7 +15,7 @@ Public NotInheritable Class WindowsFirewallManager
             $"$ruleName = '{safeRuleName}'",
             "$existing = Get-NetFirewallRule -DisplayName $ruleName -ErrorAction SilentlyContinue",
             "if ($null -eq $existing) {",
-            $"    New-NetFirewallRule -DisplayName $ruleName -Direction Inbound -Action Allow -Protocol TCP -LocalPort {port} | Out-Null",
+            $"    try {{ New-NetFirewallRule -DisplayName $ruleName -Direction Inbound -Action Allow -Protocol TCP -LocalPort {port} -ErrorAction Stop | Out-Null }} catch {{ exit 1 }}",
             "}",
             "exit 0"
         })
