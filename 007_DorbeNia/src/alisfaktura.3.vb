@@ -34,7 +34,7 @@ Partial Public Class alisfaktura
     ''' The steps run in a fixed order. The grid is initialized and its layout restored before the
     ''' lookup tables are filled, and the tables are filled before the summary presenter is attached
     ''' and the invoice number is proposed. Any exception in the Try, such as an empty Ayar table,
-    ''' is swallowed by the empty Catch and skips every later step.
+    ''' is shown to the user by the Catch and skips every later step.
     ''' </summary>
     Private Sub alisfaktura_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -109,7 +109,7 @@ Partial Public Class alisfaktura
             RefreshInvoiceRowCountWarningLabel()
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
