@@ -28,7 +28,7 @@ Partial Public Class alisfaktura
 
     ''' <summary>
     ''' Checks that a supplier is selected, loads that supplier's products into the
-    ''' Tedarukcumehsullar form and shows it modally; any error is swallowed without a message.
+    ''' Tedarukcumehsullar form and shows it modally; any error is shown as a message.
     ''' </summary>
     Private Sub OpenSelectedSupplierProducts()
         Try
@@ -46,6 +46,8 @@ Partial Public Class alisfaktura
             ' rows from this supplier do not carry over to the next opening.
             Tedarukcumehsullar.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Tedarukcumehsullar.Dispose()
         End Try
     End Sub
 
@@ -258,7 +260,7 @@ Partial Public Class alisfaktura
                 End If
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Source)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
