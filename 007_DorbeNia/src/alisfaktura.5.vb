@@ -142,7 +142,7 @@ Partial Public Class alisfaktura
     ''' <summary>
     ''' The save path runs validation, the price-warning refresh with the editor committed,
     ''' persistence, button state and the reloads, in that order. It returns False on a failed check
-    ''' or on an exception that reaches here; nomre, sonid and qiymetsaxla handle their own errors,
+    ''' or on an exception that reaches here; nomre and qiymetsaxla handle their own errors,
     ''' so those do not stop it.
     ''' </summary>
     Public Function saxla() As Boolean
@@ -455,7 +455,7 @@ Partial Public Class alisfaktura
                 GridView1.EndDataUpdate()
             End Try
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
