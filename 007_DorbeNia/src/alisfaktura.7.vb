@@ -420,7 +420,7 @@ Partial Public Class alisfaktura
                 End Using
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Xəta baş verdi: " & ex.Message)
         End Try
     End Sub
 
