@@ -80,6 +80,11 @@ Public Class alisqaytarcap
             ' by the MsgBox below.
             Dim localpath As String = Path.Combine("Raportlar\qaimeler\alisqaytar", ListBoxControl1.SelectedItem.ToString())
             Report1.Load(localpath & ".frx")
+            Report1.RegisterData(Set_alisrapor, "Set_alisrapor")
+            Report1.RegisterData(Set_alisrapor.Tables("Raporqaime"), "Raporqaime")
+            Report1.RegisterData(Set_alisrapor.Tables("Rapormalhereket"), "Rapormalhereket")
+            Report1.GetDataSource("Rapormalhereket").Enabled = True
+            Report1.GetDataSource("Raporqaime").Enabled = True
             Report1.Design()
             PreviewReport()
             Exit Sub
@@ -104,7 +109,7 @@ Public Class alisqaytarcap
             PreviewReport()
             Exit Sub
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -120,7 +125,7 @@ Public Class alisqaytarcap
         Try
             PreviewControl1.Print()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
