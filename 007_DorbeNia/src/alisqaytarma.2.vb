@@ -37,11 +37,12 @@ Partial Public Class alisqaytarma
 
             ' The next number is the "alisqaytar" counter of the current Ayar row plus one,
             ' prefixed "ALQ", so a counter of 41 gives "ALQ42"; the counter itself is not changed
-            ' here. Any failure during loading is swallowed, so the form still opens.
+            ' here. Any failure during loading is shown in a message, and the form still opens.
             If v = True Then
                 ButtonEdit1.Text = "ALQ" & (AyarBindingSource.Current("alisqaytar") + 1)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -75,7 +76,7 @@ Partial Public Class alisqaytarma
                     GridView1.GetFocusedRow()("qiymet") = MehsulaxtarBindingSource.Current("aqiymet")
                     GridView1.GetFocusedRow()("edv") = MehsulaxtarBindingSource.Current("edv")
                     GridView1.GetFocusedRow()("miqdar") = SpinEdit5.EditValue
-                    SpinEdit1.EditValue = 1
+                    SpinEdit5.EditValue = 1
                     TextEdit1.Text = ""
                     ' Committing the row and refreshing before qaliqgoster makes it see the new
                     ' line.
@@ -94,7 +95,7 @@ Partial Public Class alisqaytarma
                         GridView1.GetFocusedRow()("qiymet") = MehsulaxtarBindingSource.Current("aqiymet")
                         GridView1.GetFocusedRow()("edv") = MehsulaxtarBindingSource.Current("edv")
                         GridView1.GetFocusedRow()("miqdar") = SpinEdit5.EditValue
-                        SpinEdit1.EditValue = 1
+                        SpinEdit5.EditValue = 1
                         TextEdit1.Text = ""
                         GridView1.UpdateCurrentRow()
                         GridView1.RefreshData()
@@ -110,7 +111,7 @@ Partial Public Class alisqaytarma
                         ' The scanned quantity is added to the line's current quantity; for
                         ' example, 2 on the line plus 3 in SpinEdit5 gives 5.
                         GridView1.GetFocusedRow()("miqdar") = axcem + SpinEdit5.EditValue
-                        SpinEdit1.EditValue = 1
+                        SpinEdit5.EditValue = 1
                         GridView1.UpdateCurrentRow()
                         GridView1.RefreshData()
                         qaliqgoster()
@@ -136,7 +137,7 @@ Partial Public Class alisqaytarma
             If MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, qb) = 0 Then
                 MessageBox.Show(qb + " Barkod məlumat bazasında  yoxdur", "Xəbərdarlıq", MessageBoxButtons.OK)
                 TextEdit1.Text = ""
-                SpinEdit3.EditValue = 1
+                SpinEdit5.EditValue = 1
             ElseIf MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, qb) = 1 Then
                 ' A barcode not yet on the return always gets a new line; only an existing barcode
                 ' consults CheckEdit2.
@@ -148,7 +149,7 @@ Partial Public Class alisqaytarma
                     GridView1.GetFocusedRow()("qiymet") = MehsulaxtarBindingSource.Current("aqiymet")
                     GridView1.GetFocusedRow()("edv") = MehsulaxtarBindingSource.Current("edv")
                     GridView1.GetFocusedRow()("miqdar") = SpinEdit5.EditValue
-                    SpinEdit1.EditValue = 1
+                    SpinEdit5.EditValue = 1
                     TextEdit1.Text = ""
                     GridView1.UpdateCurrentRow()
                     GridView1.RefreshData()
@@ -175,7 +176,7 @@ Partial Public Class alisqaytarma
                         GridView1.GetFocusedRow()("idolcu") = MehsulaxtarBindingSource.Current("idolcu")
                         GridView1.GetFocusedRow()("edv") = MehsulaxtarBindingSource.Current("edv")
                         GridView1.GetFocusedRow()("miqdar") = SpinEdit5.EditValue
-                        SpinEdit1.EditValue = 1
+                        SpinEdit5.EditValue = 1
                         TextEdit1.Text = ""
                         GridView1.UpdateCurrentRow()
                         GridView1.RefreshData()
@@ -241,9 +242,9 @@ Partial Public Class alisqaytarma
                             ' comma inserted at index 6-4=2 gives "00,123".
                             Dim cekikg = Microsoft.VisualBasic.Left(xetkod, 5).Insert(CInt(CDbl(xetkod.Length.ToString()) - 4), ",")
                             TextEdit1.Text = ilkh
-                            ' The parsed weight goes into SpinEdit3 before the lookup, and
+                            ' The parsed weight goes into SpinEdit5 before the lookup, and
                             ' TextEdit1 now holds only the seven-character product code.
-                            SpinEdit3.EditValue = cekikg
+                            SpinEdit5.EditValue = cekikg
                             kgaxtaris()
                         ElseIf TextEdit1.Text.Length < 7 Then
                             kgaxtaris()

@@ -304,6 +304,24 @@ Public Class Jobs0204Tests
         Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 
+    ''' <summary>007-03: "Alışı Qaytarma": a quantity typed before a scan applies to that scan only.</summary>
+    <Fact>
+    Public Sub Purchase_return_quantity_applies_to_the_next_scan_only()
+        Dim cari As Integer, barcodes As String() = Nothing, quantities As Decimal() = Nothing
+        Goods(Guid.NewGuid().ToString("N").Substring(0, 6), cari, barcodes)
+        Dim list As alislarcontrol = Nothing
+        FormDriver.Answering(Sub() list = New alislarcontrol(), DialogResult.OK)
+        FormDriver.WhileShown(Of alisqaytarma)(
+            Sub() CType(FormDriver.Member(list, "YeniAlışıQaytarmaToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(f)
+                f.SpinEdit5.EditValue = 3D
+                Scan(f.TextEdit1, barcodes(0))
+                Scan(f.TextEdit1, barcodes(1))
+                quantities = Enumerable.Range(0, f.GridView1.DataRowCount).Select(Function(i) CDec(f.GridView1.GetRowCellValue(i, "miqdar"))).ToArray()
+            End Sub, DialogResult.OK)
+        Assert.Equal({3D, 1D}, quantities)
+    End Sub
+
     ''' <summary>007-03: Alışlar → "Alışı Qaytarma": without a supplier the return is refused; with one, two scanned lines go out as a type 2 invoice, which prints.</summary>
     <Fact>
     Public Sub Purchase_return_saves_type_2_refuses_a_missing_supplier_and_prints()
