@@ -30,7 +30,7 @@ Partial Public Class alisqaytarma
                 v = False
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -182,8 +182,7 @@ Partial Public Class alisqaytarma
                 GridView1.RefreshData()
             Next
         Catch ex As Exception
-
-
+            Throw
         End Try
 
 
@@ -597,7 +596,7 @@ Partial Public Class alisqaytarma
     Private Sub TedarukcuMehsullariniAc()
         Try
 
-            If IdcariSpinEdit.EditValue = 0 Then
+            If IsDBNull(IdcariSpinEdit.EditValue) OrElse IdcariSpinEdit.EditValue = 0 Then
                 MessageBox.Show("Lütfən məhsul aldığınız cari hesabı seçim edin", "")
                 Exit Sub
             End If
