@@ -336,7 +336,7 @@ Partial Public Class alisqaytarma
                     ' Cəmi ammound
                     sheet.Cells(summaryStartRow, lastColumn - 1).Value = "CƏMİ:"
                     ' Cəmi ammound dəyərini yazdır (mətn kimi)
-                    sheet.Cells(summaryStartRow, lastColumn).Value = GridView1.Columns(ColumnCount - 1).SummaryText
+                    sheet.Cells(summaryStartRow, lastColumn).Value = GridView1.VisibleColumns(ColumnCount - 1).SummaryText
 
                     ' Formatlaşdırma üçün stil əlavə et
                     sheet.Cells(summaryStartRow, lastColumn - 1, summaryStartRow, lastColumn).Style.Font.Bold = True
@@ -368,7 +368,7 @@ Partial Public Class alisqaytarma
                     yekunRange.Style.Fill.BackgroundColor.SetColor(System.Drawing.Color.Yellow)
 
                     ' Əlavə məlumatlar
-                    Dim additionalInfoRow As Integer = headerRow + rowCount + 3
+                    Dim additionalInfoRow As Integer = headerRow + rowCount + 2
 
                     ' An index still at -1 means no column carried that caption, so the count is
                     ' omitted.
@@ -388,9 +388,11 @@ Partial Public Class alisqaytarma
 
                     sheet.Cells(signatureLabelRow + 2, 1).Value = "QEYDLƏR:"
                     sheet.Cells(signatureLabelRow + 3, 1).Value = "Qeydlərinizi bura yaza bilərsiniz."
-                    ' Rows 26 to 29 in the example are merged into one block as wide as the table,
+                    ' Each of rows 26 to 29 in the example is merged across the width of the table,
                     ' with text wrapping and top alignment.
-                    sheet.Cells(signatureLabelRow, 1, signatureLabelRow + 3, lastColumn).Merge = True
+                    For r As Integer = signatureLabelRow To signatureLabelRow + 3
+                        sheet.Cells(r, 1, r, lastColumn).Merge = True
+                    Next
                     sheet.Cells(signatureLabelRow, 1, signatureLabelRow + 3, lastColumn).Style.WrapText = True
                     sheet.Cells(signatureLabelRow, 1).Style.VerticalAlignment = OfficeOpenXml.Style.ExcelVerticalAlignment.Top
 
