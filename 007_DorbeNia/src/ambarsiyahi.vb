@@ -5,7 +5,7 @@ Imports DorbeNia.setambarTableAdapters
 ''' or delete. Add and edit both use the yeniambar default instance: add appends a new row to its
 ''' binding source, edit reloads its table with just the focused row, then the dialog is shown
 ''' modally and disposed so the next use gets a fresh instance. Delete is blocked while any
-''' malhereket row references the warehouse. All exceptions are silently swallowed.
+''' malhereket row references the warehouse. Load and delete errors are shown; other exceptions are silently swallowed.
 ''' </summary>
 Public Class ambarsiyahi
 
@@ -15,7 +15,7 @@ Public Class ambarsiyahi
             Me.AmbarlarTableAdapter.Fill(Me.Setambar.ambarlar)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -77,7 +77,7 @@ Public Class ambarsiyahi
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
