@@ -5,7 +5,7 @@ Imports System.IO
 ''' Loads the bonus card list from the shared typed DataSet into the grid and opens the new, edit
 ''' and transactions dialogs on the focused row's "id". It deletes a card only after a transactions
 ''' fill for that id returns no rows. It also saves the grid layout to an XML file and restores it,
-''' and exports the grid to xlsx. Every handler except the transactions one swallows exceptions in
+''' and exports the grid to xlsx. Every handler except the transactions one and the list load swallows exceptions in
 ''' an empty Catch, so failures leave the screen as it was.
 ''' </summary>
 Public Class bonsuXtraUserControl
@@ -25,19 +25,22 @@ Public Class bonsuXtraUserControl
             ' adding to them.
             Me.KartlarsiyahiTableAdapter.Fill(Me.Setbonuskart.Kartlarsiyahi)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub gridsaxla()
         Try
             Dim bonuskart As String = "xml\bonuskart.xml"
+            Dim filtr As String = GridView1.ActiveFilterString
             ' The filter and find text are cleared first so the saved layout does not keep the
-            ' current search. This also empties the grid's search while TextEdit1 still shows its
-            ' text.
+            ' current search. Both are put back after the layout is saved.
             GridView1.ActiveFilter.Clear()
             GridView1.FindFilterText = ""
             GridView1.ClearDocument()
 
             GridControl1.MainView.SaveLayoutToXml(bonuskart)
+            GridView1.ActiveFilterString = filtr
+            GridView1.FindFilterText = TextEdit1.Text
         Catch ex As Exception
         End Try
     End Sub
