@@ -25,7 +25,7 @@ Public Class bonsuduzelis
             Dim kartid As String = KartlarBindingSource.Current!id
             My.Forms.Esasform.BonsuXtraUserControl1.KartlarsiyahiBindingSource.Position = My.Forms.Esasform.BonsuXtraUserControl1.KartlarsiyahiBindingSource.Find("id", kartid)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
