@@ -198,6 +198,9 @@ Public Class capsatici
                 Dim fileName = Path.Combine(TemplateDefaultKey, Me.ListBoxControl1.SelectedItem.ToString & ".frx")
 
                 Report1.Load(fileName)
+                Report1.RegisterData(Me.Setcariler, "Setcariler")
+                Report1.RegisterData(Me.Setcariler.Tables("Saticilar"), "Saticilar")
+                Report1.GetDataSource("Saticilar").Enabled = True
                 ' After design, the preview is shown again from the template as it is now loaded
                 ' in Report1.
                 Report1.Design()
