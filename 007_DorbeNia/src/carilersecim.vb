@@ -18,7 +18,7 @@ Public Class carilersecim
             ' ForceInitialize builds the view and its columns before the saved layout is applied,
             ' so the restored settings attach to existing columns.
             GridControl1.ForceInitialize()
-            GridControl1.MainView.RestoreLayoutFromXml(carisecim)
+            If System.IO.File.Exists(carisecim) Then GridControl1.MainView.RestoreLayoutFromXml(carisecim)
             ' The adapter has ClearBeforeFill set, so each fill replaces the rows instead of
             ' appending to them.
             Me.CarisiyahiTableAdapter.Fill(Me.Setcariler.Carisiyahi)
