@@ -2,13 +2,15 @@
 ''' Fills the customer-group table on load and shows it in the grid through the binding source.
 ''' Adding a group commits a new row to the database, then calls yenicari.qrubyukle. Choosing
 ''' returns the focused row's id to yenicari. Double-click opens cariqrubdeyis with the focused
-''' name. Every handler silently swallows exceptions.
+''' name. The load and add handlers report exceptions; the others swallow them silently.
 ''' </summary>
 Public Class cariqrub
     Private Sub stokqrub_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.CariqrublarTableAdapter.Fill(Me.Setcariler.cariqrublar)
         Catch ex As Exception
+            Button1.Enabled = False
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -31,6 +33,9 @@ Public Class cariqrub
             TextEdit1.Text = ""
             yenicari.qrubyukle()
         Catch ex As Exception
+            Me.CariqrublarBindingSource.CancelEdit()
+            Me.Setcariler.cariqrublar.RejectChanges()
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
