@@ -44,7 +44,7 @@ Public Class endirimalis
                 Next
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
