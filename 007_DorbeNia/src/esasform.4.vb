@@ -217,7 +217,7 @@ Partial Public Class Esasform
                                 ElseIf gunFerqi >= 3 Then
 
                                     ' 3 ilə 10 gün arasında xəbərdarlıq
-                                    backuplabel.Text = "Diqqət! 3 gündür ehtiyat nüsxə alınmayıb!"
+                                    backuplabel.Text = $"Diqqət! {gunFerqi} gündür ehtiyat nüsxə alınmayıb!"
                                     backuplabel.ForeColor = Drawing.Color.OrangeRed
 
                                 ElseIf gunFerqi >= 1 Then
@@ -335,8 +335,12 @@ Partial Public Class Esasform
 
         Try
             ' The order matters: SetSobeBar, then permissions, then the demo-mode visuals. An
-            ' exception in any step skips the later steps with no message.
-            SetSobeBar()
+            ' exception in SetSobeBar does not stop the permission step; an exception in a later
+            ' step skips the steps after it with no message.
+            Try
+                SetSobeBar()
+            Catch
+            End Try
             selahiyetyukle()
             ApplyDemoModeVisualState()
 
