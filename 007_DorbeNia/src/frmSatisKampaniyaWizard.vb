@@ -51,6 +51,11 @@ Public NotInheritable Class frmSatisKampaniyaWizard
     ''' </summary>
     Private _lastTargetType As SatisKampaniyaHedefNovu
     ''' <summary>
+    ''' Target type whose options were last put into the selector by LoadTargetsAsync; Nothing
+    ''' until the first load completes.
+    ''' </summary>
+    Private _loadedTargetType As SatisKampaniyaHedefNovu?
+    ''' <summary>
     ''' Raised by one on each LoadTargetsAsync call; only the call holding the latest number may
     ''' fill the selector or clear its loading state.
     ''' </summary>
@@ -1209,7 +1214,7 @@ Public NotInheritable Class frmSatisKampaniyaWizard
     ''' </summary>
     Private Async Sub TargetTypeChanged(sender As Object, e As EventArgs)
         If _targetTypeCombo.SelectedItem Is Nothing Then Return
-        If Not _initializing Then _targetSelectionCache(_lastTargetType) = _targetSelector.SelectedKeys
+        If Not _initializing AndAlso _loadedTargetType.HasValue AndAlso _loadedTargetType.Value = _lastTargetType Then _targetSelectionCache(_lastTargetType) = _targetSelector.SelectedKeys
         Dim targetType = CurrentTargetType()
         _lastTargetType = targetType
         ApplyTargetMode(targetType)
@@ -1235,6 +1240,7 @@ Public NotInheritable Class frmSatisKampaniyaWizard
             Dim selected As List(Of String) = Nothing
             If Not _targetSelectionCache.TryGetValue(targetType, selected) Then selected = New List(Of String)()
             _targetSelector.LoadOptions(options, selected)
+            _loadedTargetType = targetType
         Catch ex As Exception
             ' Only the newest load reports errors, so a failure from a load the user already moved
             ' past stays silent.
