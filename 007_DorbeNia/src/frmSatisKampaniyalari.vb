@@ -514,27 +514,30 @@ Public NotInheritable Class frmSatisKampaniyalari
             SetBusy(True, "Kampaniya toqquşmaları yoxlanılır...")
             review = Await Task.Run(Function() _service.GetPublishReview(selected.Id))
         Catch ex As Exception
-            ShowError(ex.Message)
+            If Not IsDisposed AndAlso Not Disposing Then ShowError(ex.Message)
             Return
         Finally
             ' Finally also runs on the Return inside Catch, so the form is never left busy. The
             ' review is reached only when the fetch succeeded.
-            SetBusy(False, String.Empty)
+            If Not IsDisposed AndAlso Not Disposing Then SetBusy(False, String.Empty)
         End Try
+        If IsDisposed OrElse Disposing Then Return
         ' If the user declines in the review dialog, nothing is published and the list is not
         ' reloaded.
         If Not SatisKampaniyaYayinlamaDialogu.TesdiqEt(Me, review) Then Return
         Try
             SetBusy(True, "Kampaniya yayımlanır...")
             Await Task.Run(Function() _service.Publish(selected.Id, _currentUserId))
+            If IsDisposed OrElse Disposing Then Return
             XtraMessageBox.Show(Me, "Kampaniya uğurla yayımlandı.", "Satış kampaniyaları", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As SatisKampaniyaMehsulToqqusmasiException
-            XtraMessageBox.Show(Me, ex.Message, "Kampaniya yayımlanmadı", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            If Not IsDisposed AndAlso Not Disposing Then XtraMessageBox.Show(Me, ex.Message, "Kampaniya yayımlanmadı", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Catch ex As Exception
-            ShowError(ex.Message)
+            If Not IsDisposed AndAlso Not Disposing Then ShowError(ex.Message)
         Finally
-            SetBusy(False, String.Empty)
+            If Not IsDisposed AndAlso Not Disposing Then SetBusy(False, String.Empty)
         End Try
+        If IsDisposed OrElse Disposing Then Return
         ' The list reloads after success or failure, after busy has been cleared so the guard in
         ' LoadListAsync lets it through.
         Await LoadListAsync()
@@ -558,12 +561,14 @@ Public NotInheritable Class frmSatisKampaniyalari
         Try
             SetBusy(True, "Kampaniya dayandırılır...")
             Await Task.Run(Function() _service.StopCampaign(selected.Id, _currentUserId))
+            If IsDisposed OrElse Disposing Then Return
             XtraMessageBox.Show(Me, "Kampaniya dayandırıldı.", "Satış kampaniyaları", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
-            ShowError(ex.Message)
+            If Not IsDisposed AndAlso Not Disposing Then ShowError(ex.Message)
         Finally
-            SetBusy(False, String.Empty)
+            If Not IsDisposed AndAlso Not Disposing Then SetBusy(False, String.Empty)
         End Try
+        If IsDisposed OrElse Disposing Then Return
         Await LoadListAsync()
     End Sub
 
@@ -588,12 +593,14 @@ Public NotInheritable Class frmSatisKampaniyalari
             ' DeleteCampaign is called through a Sub lambda, so the awaited task carries no
             ' result. Any failure surfaces in the Catch below.
             Await Task.Run(Sub() _service.DeleteCampaign(selected.Id))
+            If IsDisposed OrElse Disposing Then Return
             XtraMessageBox.Show(Me, "Kampaniya silindi.", "Satış kampaniyaları", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
-            ShowError(ex.Message)
+            If Not IsDisposed AndAlso Not Disposing Then ShowError(ex.Message)
         Finally
-            SetBusy(False, String.Empty)
+            If Not IsDisposed AndAlso Not Disposing Then SetBusy(False, String.Empty)
         End Try
+        If IsDisposed OrElse Disposing Then Return
         ' Reloading removes the deleted row and refreshes the states of the remaining rows.
         Await LoadListAsync()
     End Sub
