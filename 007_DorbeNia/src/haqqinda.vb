@@ -48,6 +48,10 @@ Public Class haqqinda
         ' The hyperlink must leave the form's own Controls before it can go into infoRow, because
         ' a control has only one parent.
         Me.Controls.Remove(Me.RibbonControl1)
+        Dim detachedRibbon As Control = Me.RibbonControl1
+        AddHandler Me.Disposed, Sub(s As Object, ev As EventArgs)
+                                    If detachedRibbon IsNot Nothing Then detachedRibbon.Dispose()
+                                End Sub
         Me.Controls.Remove(Me.HyperlinkLabelControl1)
 
         Dim root As New TableLayoutPanel() With {
