@@ -110,11 +110,12 @@ Partial Public Class homeusercontrol
                                                                       Labelmenfetlabel.Click,
                                                                       Labelmenfetvalue.Click,
                                                                       bugunfaizlabel.Click
-        ' Any failure while opening the profit window is swallowed, so a click on the panel or its
-        ' labels never raises out of the handler.
+        ' Any failure while opening the profit window is shown in a message box, so a click on the
+        ' panel or its labels never raises out of the handler.
         Try
             OpenMenfeetPanel()
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub OpenMenfeetPanel()
@@ -194,7 +195,8 @@ Partial Public Class homeusercontrol
 
             End Using
 
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -279,8 +281,8 @@ Partial Public Class homeusercontrol
     ''' <summary>
     ''' Any earlier run is cancelled before a new token source is created, so stale loads can stop.
     ''' The snapshot is awaited first because the profit loader consumes it, and a null snapshot is
-    ''' replaced with an empty one. The five loaders then run concurrently, and cancellation or any
-    ''' other exception ends the load silently.
+    ''' replaced with an empty one. The five loaders then run concurrently. Cancellation ends the
+    ''' load silently, and any other exception is shown in a message box.
     ''' </summary>
     Public Async Function LoadDashboardAsync(Optional animate As Boolean = True) As Task
         CancelRunning()
@@ -296,7 +298,8 @@ Partial Public Class homeusercontrol
             Dim weeklyTask = LoadWeeklySalesAndAlertsAsync(token)
             Await Task.WhenAll(salesTask, profitTask, customerTask, topWeakTask, weeklyTask)
         Catch ex As OperationCanceledException
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Function
 
