@@ -16,7 +16,7 @@ Public Class istifadecicontrol
     End Sub
     ''' <summary>
     ''' Docks the control, adds the two extra buttons and fills the DBISTIFADECI table that the grid
-    ''' shows through DBISTIFADECIBindingSource; any exception here is caught without a message.
+    ''' shows through DBISTIFADECIBindingSource; any exception here is caught and shown in a message.
     ''' </summary>
     Private Sub istifadecicontrol_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -28,7 +28,7 @@ Public Class istifadecicontrol
 
 
         Catch ex As Exception
-
+            MessageBox.Show("İstifadəçiləri yükləmək mümkün olmadı: " & ex.Message, "İstifadəçilər", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
