@@ -44,14 +44,15 @@ Public Class kartgirisforum
             KartlarBindingSource.Current("kartno") = TextEdit1.Text
             KartlarBindingSource.Current("faiz") = SpinEdit1.EditValue
             KartlarBindingSource.Current("qeydtari") = Date.Today
-            KartlarBindingSource.Current("aktiv") = SpinEdit1.EditValue
+            KartlarBindingSource.Current("aktiv") = True
 
             KartlarBindingSource.EndEdit()
             GridView1.UpdateCurrentRow()
             TextEdit1.Text = ""
             TextEdit1.Focus()
         Catch ex As Exception
-
+            KartlarBindingSource.CancelEdit()
+            MessageBox.Show(ex.Message, "")
         End Try
     End Sub
 
@@ -79,7 +80,7 @@ Public Class kartgirisforum
             Esasform.BonsuXtraUserControl1.kartsiyahiyukle()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "")
         End Try
     End Sub
 
