@@ -2,8 +2,8 @@
 ''' Records one cash payment per entry, in two phases tracked by the i flag. yeni reloads the lookup
 ''' tables and Ayar, sets column defaults on hereketler (including the next expense number) and adds
 ''' a blank row through HereketlerBindingSource. The first save (saxla) validates the fields,
-''' advances Ayar's mexaricno counter, writes Ayar and then the movement row, and switches i to
-''' False. Later saves of the same row go through deyisensaxla, which writes the row without
+''' writes the movement row, then advances Ayar's mexaricno counter and writes Ayar, and switches
+''' i to False. Later saves of the same row go through deyisensaxla, which writes the row without
 ''' touching the counter. Both saves end in yukle, which refreshes and positions the receipts list
 ''' on the saved row; a row must have been added by yeni before any save.
 ''' </summary>
@@ -21,7 +21,6 @@ Public Class kassacixis
     End Sub
     Public Sub yeni()
         Try
-            i = True
             Me.KassalarTableAdapter.Fill(Me.Setodemeler.kassalar)
             Me.OdemetiplerTableAdapter.Fill(Me.Setodemeler.odemetipler)
             Me.TeyyinatlarTableAdapter.Fill(Me.Setodemeler.teyyinatlar)
@@ -44,6 +43,7 @@ Public Class kassacixis
             Button4.Enabled = False
             Button5.Enabled = False
             HereketlerBindingSource.AddNew()
+            i = True
 
 
         Catch ex As Exception
@@ -101,16 +101,16 @@ Public Class kassacixis
                 IdteyinatSpinEdit.Focus()
 
             Else
-                ' The counter is stored before the row, so a saved row with nomre 42 leaves
-                ' mexaricno at 42 and the next yeni proposes 43.
-                AyarBindingSource.Current.Item("mexaricno") += 1
-                AyarBindingSource.EndEdit()
-                AyarTableAdapter.Update(Setodemeler.Ayar)
-
                 ' gorunenmebleg mirrors the entered amount on every save.
                 HereketlerBindingSource.Current.Item("gorunenmebleg") = mexaricSpinEdit.EditValue
                 HereketlerBindingSource.EndEdit()
                 HereketlerTableAdapter.Update(Setodemeler.hereketler)
+
+                ' The row is stored before the counter, so a saved row with nomre 42 leaves
+                ' mexaricno at 42 and the next yeni proposes 43.
+                AyarBindingSource.Current.Item("mexaricno") += 1
+                AyarBindingSource.EndEdit()
+                AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' Marks rows unchanged, so a later deyisensaxla on the same row is sent as an
                 ' update rather than a second insert.
                 Setodemeler.AcceptChanges()
@@ -121,7 +121,7 @@ Public Class kassacixis
                 i = False
             End If
         Catch ex As Exception
-            ' Only this path reports errors; deyisensaxla ignores them.
+            ' Errors are shown to the user.
             MsgBox(ex.Message)
 
         End Try
@@ -156,6 +156,7 @@ Public Class kassacixis
                 i = False
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
