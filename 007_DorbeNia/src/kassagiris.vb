@@ -35,6 +35,7 @@ Public Class kassagiris
             Button5.Enabled = False
             HereketlerBindingSource.AddNew()
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -53,8 +54,8 @@ Public Class kassagiris
         End Try
     End Sub
     ''' <summary>
-    ''' Any exception from the save routines is swallowed here, so the form stays open with the row
-    ''' unchanged.
+    ''' The save routines show their own errors; anything else is swallowed here, so the form stays
+    ''' open with the row unchanged.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
@@ -85,17 +86,17 @@ Public Class kassagiris
                 MessageBox.Show("Məbləğ sıfırdan az ola bilməz", "")
                 MedaxilSpinEdit.Focus()
             Else
-                ' The counter is advanced and written to the database before the hereketler row,
-                ' so an exception in the later update leaves the counter already advanced; for
-                ' example 41 becomes 42, the same value yeni gave as nomre.
-                AyarBindingSource.Current("medaxilno") = AyarBindingSource.Current("medaxilno") + 1
-                AyarBindingSource.EndEdit()
-                AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' gorunenmebleg is copied from the amount editor so both amount columns hold the
                 ' same value.
                 Me.HereketlerBindingSource.Current("gorunenmebleg") = MedaxilSpinEdit.EditValue
                 Me.HereketlerBindingSource.EndEdit()
                 Me.HereketlerTableAdapter.Update(Me.Setodemeler.hereketler)
+                ' The counter is advanced and written after the hereketler row, so a failed row
+                ' update leaves it as it was; for example 41 becomes 42, the same value yeni gave
+                ' as nomre.
+                AyarBindingSource.Current("medaxilno") = AyarBindingSource.Current("medaxilno") + 1
+                AyarBindingSource.EndEdit()
+                AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' Marks all rows unchanged so a later Update does not send this row again.
                 Setodemeler.AcceptChanges()
                 Button4.Enabled = True
@@ -138,6 +139,7 @@ Public Class kassagiris
                 i = False
             End If
         Catch exc As Exception
+            MsgBox(exc.Message)
         End Try
     End Sub
     ''' <summary>
