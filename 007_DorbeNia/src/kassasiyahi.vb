@@ -29,7 +29,7 @@ Public Class kassasiyahi
             yenikassa.ShowDialog()
             yenikassa.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -39,7 +39,7 @@ Public Class kassasiyahi
             ' than appending to them.
             Me.KassalarTableAdapter.Fill(Me.Setkassa.kassalar)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
