@@ -395,13 +395,16 @@ Public Class malhereketler
     End Sub
     ''' <summary>
     ''' ForceInitialize creates the grid columns before the saved layout is applied. Everything sits
-    ''' in one Try, so if the layout file is missing or invalid, the date editors are not seeded and
-    ''' the summary is not refreshed.
+    ''' in its own inner Try, so if the layout file is missing or invalid, the date editors are still
+    ''' seeded and the summary is still refreshed.
     ''' </summary>
     Private Sub malhereketler_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             GridControl1.ForceInitialize()
-            GridControl1.MainView.RestoreLayoutFromXml(malhereketqaliq)
+            Try
+                GridControl1.MainView.RestoreLayoutFromXml(malhereketqaliq)
+            Catch layoutEx As Exception
+            End Try
 
             DateEdit1.EditValue = tarix1
             DateEdit2.EditValue = tarix2
