@@ -84,15 +84,15 @@ Public Class medaxil
                 MessageBox.Show("Məbləğ sıfırdan az ola bilməz", "")
                 Me.MedaxilSpinEdit.Focus()
             Else
-                ' Ayar is written before the movement row, so the counter has already advanced if
-                ' the row update then throws, and the empty Catch shows nothing.
-                AyarBindingSource.Current("medaxilno") = AyarBindingSource.Current("medaxilno") + 1
-                AyarBindingSource.EndEdit()
-                AyarTableAdapter.Update(Me.Setodemeler.Ayar)
                 ' gorunenmebleg always gets the same value as the entered amount.
                 HereketlerBindingSource.Current("gorunenmebleg") = MedaxilSpinEdit.EditValue
                 HereketlerBindingSource.EndEdit()
                 HereketlerTableAdapter.Update(Me.Setodemeler.hereketler)
+                ' The movement row is written before Ayar, so the counter advances only after the
+                ' row has been stored.
+                AyarBindingSource.Current("medaxilno") = AyarBindingSource.Current("medaxilno") + 1
+                AyarBindingSource.EndEdit()
+                AyarTableAdapter.Update(Me.Setodemeler.Ayar)
                 ' Marks every row unchanged so that a later Update does not send the same changes
                 ' again.
                 Setodemeler.AcceptChanges()
@@ -103,7 +103,7 @@ Public Class medaxil
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -141,7 +141,7 @@ Public Class medaxil
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
