@@ -84,16 +84,16 @@ Public Class mexaric1
                 Me.MexaricSpinEdit.Focus()
                 Exit Sub
             Else
-                ' The counter is written before the receipt. If the receipt update then throws,
-                ' the stored counter has already moved on. Continuing the example, mexaricno goes
-                ' from 41 to 42, which matches the nomre that yeni gave the row.
-                AyarBindingSource.Current("mexaricno") += 1
-                AyarBindingSource.EndEdit()
-                AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' gorunenmebleg always receives the same value as the amount field.
                 HereketlerBindingSource.Current("gorunenmebleg") = MexaricSpinEdit.EditValue
                 HereketlerBindingSource.EndEdit()
                 HereketlerTableAdapter.Update(Setodemeler.hereketler)
+                ' The counter is written after the receipt, so it moves on only once the receipt
+                ' is stored. Continuing the example, mexaricno goes from 41 to 42, which matches
+                ' the nomre that yeni gave the row.
+                AyarBindingSource.Current("mexaricno") += 1
+                AyarBindingSource.EndEdit()
+                AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' AcceptChanges marks the saved rows unchanged, so a later Update sends only new
                 ' edits.
                 Setodemeler.AcceptChanges()
@@ -110,7 +110,7 @@ Public Class mexaric1
     End Sub
     ''' <summary>
     ''' Uses the same checks as saxla but writes only the receipt row and leaves the counter as it
-    ''' is. Exceptions are caught and no message is shown.
+    ''' is. Exceptions are caught and their message is shown.
     ''' </summary>
     Sub deyisen()
         Try
@@ -145,7 +145,7 @@ Public Class mexaric1
                 i = False
             End If
         Catch ex As Exception
-
+            MsgBox("Xəta baş verdi: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
