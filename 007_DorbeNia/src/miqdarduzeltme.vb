@@ -114,6 +114,7 @@ Public Class miqdarduzeltme
         ' prevents double inserts.
         _isSaving = True
         SimpleButton1.Enabled = False
+        Dim newRow As DataRow = Nothing
 
         Try
             ' The values are loaded into the columns' DefaultValue properties. AddNew then creates
@@ -134,6 +135,7 @@ Public Class miqdarduzeltme
             MalhereketBindingSource.AddNew()
             Dim rowView = TryCast(MalhereketBindingSource.Current, DataRowView)
             If rowView Is Nothing Then Throw New InvalidOperationException("Yeni miqdar hərəkəti sətri yaradıla bilmədi.")
+            newRow = rowView.Row
             ' The balance before this movement is stored with the row. For example, a total of 50
             ' with an exit of 3 stores 50.
             rowView("sayimqaliq") = previousTotalStock
@@ -142,6 +144,9 @@ Public Class miqdarduzeltme
             MalhereketTableAdapter.Update(Setmiqdar.malhereket)
         Catch ex As Exception
             MalhereketBindingSource.CancelEdit()
+            If newRow IsNot Nothing AndAlso newRow.RowState = DataRowState.Added Then
+                Setmiqdar.malhereket.Rows.Remove(newRow)
+            End If
             MessageBox.Show(BuildUserErrorMessage("Miqdar əməliyyatı yadda saxlanmadı.", ex), "Miqdar əməliyyatı", MessageBoxButtons.OK, MessageBoxIcon.Error)
             LogOperationError("Save", ex)
             ' Returning here skips the field reset and the reload, so the user's input stays on
