@@ -21,7 +21,7 @@ Public Class qebzdetallar
     ''' <summary>
     ''' Exports only the item grid (GridView1), not the payments grid, to an .xlsx path the user
     ''' picks, then offers to open it. Any exception from the dialog, the export or the launch is
-    ''' caught and ends the handler with no message.
+    ''' caught and shown in a message box.
     ''' </summary>
     Private Sub ExcelYaradToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExcelYaradToolStripMenuItem.Click
         Try
@@ -54,6 +54,7 @@ Public Class qebzdetallar
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.ToString)
         End Try
     End Sub
 End Class
