@@ -574,7 +574,7 @@ Partial Class qebzlercontrol
         Me.colExpr1.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colExpr1.FieldName = "medaxil"
         Me.colExpr1.Name = "colExpr1"
-        Me.colExpr1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Expr1", "{0:0.##}")})
+        Me.colExpr1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "medaxil", "{0:0.##}")})
         Me.colExpr1.Visible = True
         Me.colExpr1.VisibleIndex = 3
         Me.colExpr1.Width = 135
@@ -586,7 +586,7 @@ Partial Class qebzlercontrol
         Me.colExpr2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colExpr2.FieldName = "mexaric"
         Me.colExpr2.Name = "colExpr2"
-        Me.colExpr2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Expr2", "{0:0.##}")})
+        Me.colExpr2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "mexaric", "{0:0.##}")})
         Me.colExpr2.Visible = True
         Me.colExpr2.VisibleIndex = 4
         Me.colExpr2.Width = 147

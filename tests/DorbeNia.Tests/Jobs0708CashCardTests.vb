@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports DorbeNia
 
-''' <summary>Job 007-08: a bonus card added at the default percent.</summary>
+''' <summary>Jobs 007-07 and 007-08: the cash list's totals, a bonus card added at the default percent.</summary>
 Public Class Jobs0708CashCardTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
 
@@ -10,6 +10,20 @@ Public Class Jobs0708CashCardTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
+    End Sub
+
+    ''' <summary>007-07: Kassa list: the totals grid's footer sums the income of the day's cash entries.</summary>
+    <Fact>
+    Public Sub Cash_list_totals_footer_sums_the_income()
+        Dim day = New Date(2031, 3, 3)
+        JobsDatabase.Scalar("DELETE FROM hereketler WHERE tarix1 = @p0", day)
+        Dim admin = JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'")
+        JobsDatabase.Scalar("INSERT INTO hereketler (idkassa, idodeme, idistifadeci, idherekettip, medaxil, tarix1) VALUES ((SELECT MIN(id) FROM kassalar), 1, @p0, 1011, 7, @p1)", admin, day)
+        Dim list = New qebzlercontrol()
+        list.DateEdit1.EditValue = day
+        list.DateEdit2.EditValue = day
+        list.yukle()
+        Assert.Equal("7", list.colExpr1.SummaryText)
     End Sub
 
     ''' <summary>007-08: Bonus Kart → "Yeni": a card added with the percent left at its default 0 is saved active.</summary>
