@@ -82,7 +82,7 @@ Public Class qebzlercontrol
             GridView1.FocusedRowHandle = rowHandle
             GridView1.SelectRow(rowHandle)
             ' Scrolls so the located row is the first one shown.
-            GridView1.TopRowIndex = rowHandle
+            GridView1.TopRowIndex = GridView1.GetVisibleIndex(rowHandle)
         Catch ex As Exception
         End Try
     End Sub
@@ -369,7 +369,7 @@ Public Class qebzlercontrol
                 Exit Sub
             End If
             ' Rows whose idcari is 1 cannot be deleted, as the message states.
-            If cariid = 1 Then
+            If cariid = "1" Then
                 MessageBox.Show("Pərakəndə müştəri ödənişləri silinə bilməz ", "")
 
             Else

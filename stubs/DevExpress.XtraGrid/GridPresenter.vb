@@ -450,14 +450,18 @@ Namespace DevExpress.XtraGrid
             _footer.Invalidate()
         End Sub
 
+        ''' <summary>The visible index (table row, group rows counted) shown at the top.</summary>
         Public ReadOnly Property TopRow As Integer
             Get
-                Return Math.Max(0, HandleAt(Math.Max(0, Table.FirstDisplayedScrollingRowIndex)))
+                Return Math.Max(0, Table.FirstDisplayedScrollingRowIndex)
             End Get
         End Property
 
         Public Sub ScrollTo(rowHandle As Integer)
-            Dim row = RowOf(rowHandle)
+            ScrollToRow(RowOf(rowHandle))
+        End Sub
+
+        Public Sub ScrollToRow(row As Integer)
             If row >= 0 AndAlso row < Table.RowCount Then
                 Try
                     Table.FirstDisplayedScrollingRowIndex = row
@@ -499,7 +503,7 @@ Namespace DevExpress.XtraGrid
         End Function
 
         ''' <summary>The table row that shows a row handle, -1 when it is hidden in a collapsed group.</summary>
-        Private Function RowOf(handle As Integer) As Integer
+        Friend Function RowOf(handle As Integer) As Integer
             If Not _grouped Then Return handle
             Return _display.IndexOf(handle)
         End Function

@@ -889,9 +889,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return If(Presenter Is Nothing, 0, Presenter.TopRow)
             End Get
             Set(value As Integer)
-                Presenter?.ScrollTo(value)
+                Presenter?.ScrollToRow(value)
             End Set
         End Property
+
+        ''' <summary>The visible index of a row handle (group rows counted), -1 when the row is hidden.</summary>
+        Public Function GetVisibleIndex(rowHandle As Integer) As Integer
+            Return If(Presenter Is Nothing, rowHandle, Presenter.RowOf(rowHandle))
+        End Function
 
         Public Overridable Sub MakeRowVisible(rowHandle As Integer)
             Presenter?.ScrollTo(rowHandle)
