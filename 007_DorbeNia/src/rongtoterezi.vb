@@ -313,7 +313,8 @@ Public Class rongtoterezi
             ' Starts with every row selected, so an immediate export or count covers the whole
             ' list.
             GridView1.SelectAll()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
