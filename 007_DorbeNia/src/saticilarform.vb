@@ -10,10 +10,10 @@ Public Class saticilarform
     Private Sub saticilarform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Loads every seller row into the shared data set that the grid reads through its
-            ' binding source; on failure the error is swallowed and the grid stays empty.
+            ' binding source; on failure the error is shown and the grid stays empty.
             Me.SaticilarTableAdapter.Fill(Me.Setcariler.Saticilar)
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub YeniSatıcıToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YeniSatıcıToolStripMenuItem.Click
@@ -44,7 +44,7 @@ Public Class saticilarform
             yenisatici.ShowDialog()
             yenisatici.Dispose()
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -64,7 +64,7 @@ Public Class saticilarform
             yenisatici.ShowDialog()
             yenisatici.Dispose()
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
