@@ -59,8 +59,10 @@ Public Class satiscapetme
             FastReport.Utils.Config.ReportSettings.ShowPerformance = True
 
             listdoldur()
-            Dim fullreportPath As String = Path.Combine("Raportlar\qaimeler\satislar", ListBoxControl1.SelectedItem.ToString)
-            Report1.Load(fullreportPath & ".frx")
+            If ListBoxControl1.SelectedItem IsNot Nothing Then
+                Dim fullreportPath As String = Path.Combine("Raportlar\qaimeler\satislar", ListBoxControl1.SelectedItem.ToString)
+                Report1.Load(fullreportPath & ".frx")
+            End If
 
             Me.Report1.RegisterData(Set_satisrapor, "Set_satisrapor")
             Me.Report1.RegisterData(Set_satisrapor.Tables("Rapormalhereket"), "Rapormalhereket")
@@ -160,7 +162,7 @@ Public Class satiscapetme
                 PreviewControl1.Print()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
