@@ -593,7 +593,7 @@ Partial Public Class PerakendeAyarControl
             ' The flag is reset on failure, so one exception can't leave every later provider
             ' change ignored.
             _switchingFiscalProvider = False
-
+            PerakendeSatisLogger.Write(ex, "CashPOS Sunmi provayder seçimi dəyişdirilə bilmədi.", "CheckEdit10_CheckedChanged")
         End Try
     End Sub
 
