@@ -105,6 +105,7 @@ Partial Public Class giris
             ' The version label shows the model and state, for example "Omnitech: <model>
             ' <state>".
             application_version.Text = $"Omnitech: {response.CashRegisterModel} {response.State}"
+            application_version.Show()
 
             Dim sb As New System.Text.StringBuilder()
             sb.AppendLine("Omnitech kassa məlumatları alındı:")
