@@ -127,6 +127,7 @@ Partial Public Class giris
             Dim info As NbaInfoResponse = Await nbaRegister.GetInfoAsync()
             If info IsNot Nothing Then
                 application_version.Text = "NBA: " & CStr(info.FirmwareVersion) & " " & CStr(info.State)
+                application_version.Show()
                 LabelLogin.Text = "NBA kassa məlumatları alındı:" & Environment.NewLine &
                                   "Vəziyyət: " & CStr(info.State) & Environment.NewLine &
                                   "Firmware: " & CStr(info.FirmwareVersion)
