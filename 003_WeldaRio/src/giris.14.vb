@@ -104,6 +104,7 @@ Partial Public Class giris
 
             ' Məlumatlar əldə edildikdən sonra, form daxili məlumatları göstəririk
             application_version.Text = String.Format("Kassa versiyası: {0}", kasInfoData.FirmwareVersion)
+            application_version.Show()
 
             ' Məlumatları etiketdə göstərmək
             Dim infoMessage As New System.Text.StringBuilder()
