@@ -6,6 +6,7 @@ Imports System.Net.Mail
 Imports DevExpress.XtraEditors
 Imports System.Text
 Imports FastReport
+Imports DevExpress.XtraSplashScreen
 
 Partial Public Class giris
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
@@ -64,7 +65,7 @@ Partial Public Class giris
             Me.Buttonsales.Enabled = False
             Me.application_version.Text = ""
         Finally
-            If Me.SplashScreenManager1 IsNot Nothing AndAlso Me.SplashScreenManager1.IsSplashFormVisible Then
+            If Me.SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
                 DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             End If
             Me.Enabled = True
