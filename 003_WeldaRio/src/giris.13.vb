@@ -145,7 +145,7 @@ Partial Public Class giris
 
             ' Any failure disables all four buttons and clears application_version, so no shift or
             ' sales action is possible until a login succeeds.
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
+            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
                 SplashScreenManager.CloseForm(False)
             End If
 
@@ -161,7 +161,7 @@ Partial Public Class giris
 
             ' The visibility check is needed because the Catch may already have closed the splash.
             ' The form is re-enabled on every path.
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
+            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
                 SplashScreenManager.CloseForm(False)
             End If
             Me.Enabled = True
