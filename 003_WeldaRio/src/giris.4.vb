@@ -106,7 +106,7 @@ Partial Public Class giris
     End Sub
 
     Private Sub CloseSplash()
-        If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
+        If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
             SplashScreenManager.CloseForm(False)
         End If
 
