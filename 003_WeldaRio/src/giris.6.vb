@@ -8,6 +8,7 @@ Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraEditors
 Imports Guna.UI.Animation
 Imports Newtonsoft.Json.Linq
+Imports DevExpress.XtraSplashScreen
 
 Partial Public Class giris
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
@@ -153,7 +154,7 @@ Partial Public Class giris
         SetLabelLogin("Giriş olunur, lütfən gözləyin...")
         If SplashScreenManager1 IsNot Nothing = True Then
             If SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Kassaya giriş olunur, lütfən gözləyin..."
+                SplashScreenManager.Default.SetWaitFormDescription("Kassaya giriş olunur, lütfən gözləyin...")
             End If
         End If
 
