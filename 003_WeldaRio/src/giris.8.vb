@@ -7,6 +7,7 @@ Imports System.Drawing.Imaging
 Imports System.Net.NetworkInformation
 Imports DevExpress.XtraEditors
 Imports FastReport.Data
+Imports DevExpress.XtraSplashScreen
 
 Partial Public Class giris
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
@@ -36,7 +37,7 @@ Partial Public Class giris
                 ' shown.
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açılır, lütfən gözləyin..."
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açılır, lütfən gözləyin...")
                     End If
                 End If
 
@@ -64,7 +65,7 @@ Partial Public Class giris
                     SetLabelLogin("Növbə açıqdır", Color.Green, False)
                     If SplashScreenManager1 IsNot Nothing Then
                         If SplashScreenManager1.IsSplashFormVisible Then
-                            WaitForm3.LabelControl1.Text = "Növbə açıqdır"
+                            SplashScreenManager.Default.SetWaitFormDescription("Növbə açıqdır")
                         End If
                     End If
 
@@ -82,7 +83,7 @@ Partial Public Class giris
                 SetLabelLogin("Növbə açılır,lütfən gözləyin...", Color.Black, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açılır,lütfən gözləyin..."
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açılır,lütfən gözləyin...")
                     End If
                 End If
 
@@ -96,7 +97,7 @@ Partial Public Class giris
                 SetLabelLogin("Növbə açıldı (WizarPos Sunmi)", Color.Green, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açıldı (WizarPos Sunmi)"
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açıldı (WizarPos Sunmi)")
                     End If
                 End If
 
@@ -104,7 +105,7 @@ Partial Public Class giris
                 SetLabelLogin("Növbə açılır, DataPay lütfən gözləyin...", Color.Black, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açılır, DataPay lütfən gözləyin..."
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açılır, DataPay lütfən gözləyin...")
                     End If
                 End If
                 ' This await must finish without throwing before any button changes, so a
@@ -117,14 +118,14 @@ Partial Public Class giris
                 SetLabelLogin("Növbə açıldı (DataPay)", Color.Green, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açıldı (DataPay)"
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açıldı (DataPay)")
                     End If
                 End If
             ElseIf My.Settings.omnitech Then
                 SetLabelLogin("Növbə açılır, Omnitech lütfən gözləyin...", Color.Black, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açılır, Omnitech lütfən gözləyin..."
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açılır, Omnitech lütfən gözləyin...")
                     End If
                 End If
                 Await OpenShift_Omnitech()
@@ -135,21 +136,21 @@ Partial Public Class giris
                 SetLabelLogin("Növbə açıldı (Omnitech)", Color.Green, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açıldı (Omnitech)"
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açıldı (Omnitech)")
                     End If
                 End If
             ElseIf My.Settings.nba Then
                 SetLabelLogin("Növbə açılır, NBA lütfən gözləyin...", Color.Black, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açılır, NBA lütfən gözləyin..."
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açılır, NBA lütfən gözləyin...")
                     End If
                 End If
                 Await OpenShift_Nba()
                 SetLabelLogin("Növbə açıldı (NBA)", Color.Green, False)
                 If SplashScreenManager1 IsNot Nothing Then
                     If SplashScreenManager1.IsSplashFormVisible Then
-                        WaitForm3.LabelControl1.Text = "Növbə açıldı (NBA)"
+                        SplashScreenManager.Default.SetWaitFormDescription("Növbə açıldı (NBA)")
                     End If
                 End If
             Else
