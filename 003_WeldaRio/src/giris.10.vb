@@ -29,7 +29,7 @@ Partial Public Class giris
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm3), True, True, False)
             End If
             If Me.SplashScreenManager1 IsNot Nothing AndAlso Me.SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "DataPay kassa ilə əlaqə qurulur, lütfən gözləyin..."
+                SplashScreenManager.Default.SetWaitFormDescription("DataPay kassa ilə əlaqə qurulur, lütfən gözləyin...")
             End If
             Me.LabelLogin.Text = "DataPay kassa ilə əlaqə qurulur, lütfən gözləyin..."
             Me.LabelLogin.ForeColor = Color.Black
@@ -37,7 +37,7 @@ Partial Public Class giris
             ' when dataPayRegister is Nothing, so each login starts with a freshly built client.
             InitializeDataPayRegister()
             If Me.SplashScreenManager1 IsNot Nothing AndAlso Me.SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "DataPay kassaya giriş olunur..."
+                SplashScreenManager.Default.SetWaitFormDescription("DataPay kassaya giriş olunur...")
             End If
             Dim Lr As DataPayLoginResponse = Await dataPayRegister.LoginAsync()
             ' If LoginAsync throws, no token is assigned and the Catch block disables every shift
@@ -118,7 +118,7 @@ Partial Public Class giris
                 Me.LabelLogin.ForeColor = Color.Green
                 Me.LabelLogin.Text = Me.LabelLogin.Text & Environment.NewLine & "Növbə açıqdır"
                 If Me.SplashScreenManager1 IsNot Nothing AndAlso Me.SplashScreenManager1.IsSplashFormVisible Then
-                    WaitForm3.LabelControl1.Text = "DataPay növbəsi açıqdır"
+                    SplashScreenManager.Default.SetWaitFormDescription("DataPay növbəsi açıqdır")
                 End If
             Else
                 Me.ButtonOpenShift.Enabled = True
@@ -128,13 +128,13 @@ Partial Public Class giris
                 Me.LabelLogin.ForeColor = Color.Red
                 Me.LabelLogin.Text = Me.LabelLogin.Text & Environment.NewLine & "Növbə bağlıdır"
                 If Me.SplashScreenManager1 IsNot Nothing AndAlso Me.SplashScreenManager1.IsSplashFormVisible Then
-                    WaitForm3.LabelControl1.Text = "DataPay növbəsi bağlıdır"
+                    SplashScreenManager.Default.SetWaitFormDescription("DataPay növbəsi bağlıdır")
                 End If
             End If
         Catch ex As Exception
             PerakendeSatisLogger.Write(ex, "DataPay növbə statusu oxunmadı.", "datapay_shiftstatus", "C:\Users\User\Desktop\Project\Magaza-Topdan-Guna\Yenimacro\perakende\giris.vb", 2483)
             If Me.SplashScreenManager1 IsNot Nothing AndAlso Me.SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "DataPay status xətası"
+                SplashScreenManager.Default.SetWaitFormDescription("DataPay status xətası")
             End If
             ' On error the whole label is replaced, dropping the register info. All four buttons
             ' are disabled, so opening or closing the shift cannot be retried from the buttons
