@@ -49,7 +49,7 @@ Partial Public Class giris
             ' The wait text is written only when the splash form is actually visible, so nothing
             ' touches WaitForm3 when SplashScreenManager1 is Nothing.
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Omnitech kassa ilə əlaqə qurulur, lütfən gözləyin..."
+                SplashScreenManager.Default.SetWaitFormDescription("Omnitech kassa ilə əlaqə qurulur, lütfən gözləyin...")
 
             End If
             LabelLogin.Text = "Omnitech kassa ilə əlaqə qurulur, lütfən gözləyin..."
@@ -144,7 +144,7 @@ Partial Public Class giris
                 LabelLogin.ForeColor = Color.Green
                 LabelLogin.Text = LabelLogin.Text & Environment.NewLine & "Növbə açıqdır"
                 If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                    WaitForm3.LabelControl1.Text = "Omnitech növbəsi açıqdır"
+                    SplashScreenManager.Default.SetWaitFormDescription("Omnitech növbəsi açıqdır")
                 End If
             Else
                 ButtonOpenShift.Enabled = True
@@ -154,7 +154,7 @@ Partial Public Class giris
                 LabelLogin.ForeColor = Color.Red
                 LabelLogin.Text = LabelLogin.Text & Environment.NewLine & "Növbə bağlıdır"
                 If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                    WaitForm3.LabelControl1.Text = "Omnitech növbəsi bağlıdır"
+                    SplashScreenManager.Default.SetWaitFormDescription("Omnitech növbəsi bağlıdır")
                 End If
             End If
 
