@@ -74,7 +74,7 @@ Partial Public Class giris
         Try
 
             If SplashScreenManager1 IsNot Nothing Then SplashScreenManager.ShowForm(Me, GetType(WaitForm3), True, True, False)
-            If SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then WaitForm3.LabelControl1.Text = "NBA kassa ilə əlaqə qurulur, lütfən gözləyin..."
+            If SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then SplashScreenManager.Default.SetWaitFormDescription("NBA kassa ilə əlaqə qurulur, lütfən gözləyin...")
             SetLabelLogin("NBA kassa ilə əlaqə qurulur, lütfən gözləyin...", Color.Black, False)
 
             InitializeNbaRegister()
@@ -162,7 +162,7 @@ Partial Public Class giris
             ' it follows the info text from NbaInfo.
             LabelLogin.Text &= Environment.NewLine & If(isOpen, "Növbə açıqdır", "Növbə bağlıdır")
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = If(isOpen, "NBA növbəsi açıqdır", "NBA növbəsi bağlıdır")
+                SplashScreenManager.Default.SetWaitFormDescription(If(isOpen, "NBA növbəsi açıqdır", "NBA növbəsi bağlıdır"))
             End If
 
         Catch ex As Exception
