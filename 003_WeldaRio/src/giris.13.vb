@@ -99,7 +99,7 @@ Partial Public Class giris
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm3), True, True, False)
             End If
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Kassa ilə əlaqə qurulur, lütfən gözləyin..."
+                SplashScreenManager.Default.SetWaitFormDescription("Kassa ilə əlaqə qurulur, lütfən gözləyin...")
             End If
 
             LabelLogin.Text = "Kassa ilə əlaqə qurulur, lütfən gözləyin..."
@@ -108,7 +108,7 @@ Partial Public Class giris
             InitializeCashRegister()
 
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Kassaya giriş olunur, lütfən gözləyin..."
+                SplashScreenManager.Default.SetWaitFormDescription("Kassaya giriş olunur, lütfən gözləyin...")
             End If
 
             LabelLogin.Text = "Kassaya giriş olunur, lütfən gözləyin..."
@@ -119,14 +119,14 @@ Partial Public Class giris
             token = loginResponse.Data.AccessToken.ToString()
 
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Giriş uğurlu"
+                SplashScreenManager.Default.SetWaitFormDescription("Giriş uğurlu")
             End If
 
             LabelLogin.Text = "Giriş uğurlu"
             LabelLogin.ForeColor = Color.Green
 
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Kassa məlumatları alınır..."
+                SplashScreenManager.Default.SetWaitFormDescription("Kassa məlumatları alınır...")
             End If
 
             LabelLogin.Text = "Kassa məlumatları alınır..."
@@ -134,7 +134,7 @@ Partial Public Class giris
             Await KasInfo_Wizarpos()
 
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Növbənin vəziyyəti yoxlanılır..."
+                SplashScreenManager.Default.SetWaitFormDescription("Növbənin vəziyyəti yoxlanılır...")
             End If
 
             ' The shift check appends its result on a new line to whatever LabelLogin holds after
