@@ -316,6 +316,7 @@ Namespace Global.SelviRo.Shared.QuickMenu
                 Cursor = Cursors.WaitCursor
                 _statusLabel.ForeColor = Color.FromArgb(71, 85, 105)
                 _statusLabel.Text = "Məhsullar yüklənir..."
+                _statusLabel.Refresh()
                 _allProducts = _service.LoadProducts()
                 BindProducts(_allProducts, True)
                 _statusLabel.Text = If(
