@@ -134,7 +134,7 @@ Partial Public Class alisfaktura
 
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -142,8 +142,7 @@ Partial Public Class alisfaktura
     ''' <summary>
     ''' The save path runs validation, the price-warning refresh with the editor committed,
     ''' persistence, button state and the reloads, in that order. It returns False on a failed check
-    ''' or on an exception that reaches here; nomre and qiymetsaxla handle their own errors,
-    ''' so those do not stop it.
+    ''' or on an exception that reaches here, including one from nomre, sonid or qiymetsaxla.
     ''' </summary>
     Public Function saxla() As Boolean
         Dim result As Boolean = False
@@ -511,7 +510,7 @@ Partial Public Class alisfaktura
             GridView1.RefreshData()
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            Throw
         End Try
 
 
