@@ -133,7 +133,7 @@ Partial Public Class alisqaytarma
                 GridView1.SetRowCellValue(i, "idqaimetipi", QaimelerBindingSource.Current("idqaimetip"))
             Next
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
 
