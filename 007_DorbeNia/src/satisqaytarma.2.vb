@@ -325,6 +325,7 @@ Partial Public Class satisqaytarma
                 v = False
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 

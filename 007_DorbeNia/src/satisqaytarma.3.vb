@@ -27,7 +27,7 @@ Partial Public Class satisqaytarma
 
             Next
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class satisqaytarma
                 GridView1.RefreshData()
             Next
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
