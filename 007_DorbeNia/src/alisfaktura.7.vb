@@ -583,8 +583,7 @@ Partial Public Class alisfaktura
                         .Style.Fill.BackgroundColor.SetColor(Color.LightGreen)
                     End With
 
-                    ' Skips one blank row after the summary. uniqueProductCountRow below works out
-                    ' to this same row, written in the product-name and Miqdar columns.
+                    ' Skips one row after the summary; uniqueProductCountRow below uses that row.
                     Dim additionalInfoRow As Integer = summaryStartRow + 2
                     ws.Cells(additionalInfoRow, lastColumnIndex - 1).Value = "Məbləğ:"
                     ws.Cells(additionalInfoRow, lastColumnIndex).Value = SpinEdit1.Text
@@ -603,7 +602,7 @@ Partial Public Class alisfaktura
                         .Style.Fill.BackgroundColor.SetColor(Color.Yellow) ' Rəng əlavə edin və ya istədiyiniz kimi dəyişin
                     End With
 
-                    Dim uniqueProductCountRow As Integer = tableStartRow + tableRowCount + 3
+                    Dim uniqueProductCountRow As Integer = tableStartRow + tableRowCount + 2
                     If productNameColumnIndex > 0 Then
                         ws.Cells(uniqueProductCountRow, productNameColumnIndex).Value = "Çeşid sayı: " & uniqueProductNames.Count.ToString()
                         ws.Cells(uniqueProductCountRow, productNameColumnIndex).Style.Font.Bold = True
@@ -614,14 +613,16 @@ Partial Public Class alisfaktura
                         ws.Cells(uniqueProductCountRow, quantityColumnIndex).Style.Font.Bold = True
                     End If
 
-                    ' The footer starts three rows below the Yekun row and is merged across the
-                    ' full table width, with text wrapping.
+                    ' The footer starts three rows below the Yekun row; each of its rows is merged
+                    ' across the full table width, with text wrapping.
                     Dim footerStartRow As Integer = additionalInfoRow + 7
                     ws.Cells(footerStartRow, 1).Value = "Təhvil verdi: _____________      Təhvil aldı: _____________"
                     ws.Cells(footerStartRow + 2, 1).Value = "QEYDLƏR:"
                     ws.Cells(footerStartRow + 3, 1).Value = "Qeydlərinizi bura yaza bilərsiniz."
 
-                    ws.Cells(footerStartRow, 1, footerStartRow + 3, lastColumnIndex).Merge = True
+                    For r As Integer = footerStartRow To footerStartRow + 3
+                        ws.Cells(r, 1, r, lastColumnIndex).Merge = True
+                    Next
                     ws.Cells(footerStartRow, 1, footerStartRow + 3, lastColumnIndex).Style.WrapText = True
                     ws.Cells(footerStartRow, 1).Style.VerticalAlignment = ExcelVerticalAlignment.Top
 
