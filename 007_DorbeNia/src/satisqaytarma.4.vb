@@ -158,10 +158,9 @@ Partial Public Class satisqaytarma
                     ' 7–9 and totals go to row 10.
                     Dim totalRowIndex As Integer = productHeaderStartRow + rowCount + 1
                     worksheet.Cells(totalRowIndex, lastColumnIndex - 1).Value = "CƏMİ:"
-                    ' SummaryText is the footer text already formatted by the grid, taken from
-                    ' Columns, which includes hidden columns, at the position equal to the visible
-                    ' count minus one.
-                    worksheet.Cells(totalRowIndex, lastColumnIndex).Value = GridView1.Columns(columnCount - 1).SummaryText
+                    ' SummaryText is the footer text already formatted by the grid, taken from the
+                    ' last visible column.
+                    worksheet.Cells(totalRowIndex, lastColumnIndex).Value = GridView1.VisibleColumns(columnCount - 1).SummaryText
                     worksheet.Cells(totalRowIndex, lastColumnIndex - 1, totalRowIndex, lastColumnIndex).Style.Font.Bold = True
                     worksheet.Cells(totalRowIndex, lastColumnIndex - 1, totalRowIndex, lastColumnIndex).Style.Font.Size = 14
                     worksheet.Cells(totalRowIndex, lastColumnIndex - 1, totalRowIndex, lastColumnIndex).Style.Fill.PatternType = ExcelFillStyle.Solid
@@ -185,9 +184,8 @@ Partial Public Class satisqaytarma
                     totalHighlightRange.Style.Fill.PatternType = ExcelFillStyle.Solid
                     totalHighlightRange.Style.Fill.BackgroundColor.SetColor(Color.Yellow)
 
-                    ' This equals labelRowIndex, so the counts share a row with "Məbləğ:" but sit
-                    ' in the product-name and quantity columns.
-                    Dim attributesRowIndex As Integer = productHeaderStartRow + rowCount + 3
+                    ' The row between the total and "Məbləğ:", in the product-name and quantity columns.
+                    Dim attributesRowIndex As Integer = productHeaderStartRow + rowCount + 2
                     ' The index is positive only when the caption loop found the column.
                     If productNameColIndex > 0 Then
                         worksheet.Cells(attributesRowIndex, productNameColIndex).Value = "Çeşid sayı: " & uniqueProducts.Count.ToString()
@@ -205,9 +203,11 @@ Partial Public Class satisqaytarma
                     worksheet.Cells(conditionsTextRowIndex, 1).Value = "Təhvil verdi: _____________      Təhvil aldı: _____________"
                     worksheet.Cells(conditionsTextRowIndex + 2, 1).Value = "QEYDLƏR:"
                     worksheet.Cells(conditionsTextRowIndex + 3, 1).Value = "Qeydlərinizi bura yaza bilərsiniz."
-                    ' The four rows are merged across every table column, with wrapping and top
-                    ' alignment applied to the merged area.
-                    worksheet.Cells(conditionsTextRowIndex, 1, conditionsTextRowIndex + 3, lastColumnIndex).Merge = True
+                    ' Each of the four rows is merged across every table column, with wrapping and
+                    ' top alignment.
+                    For r As Integer = conditionsTextRowIndex To conditionsTextRowIndex + 3
+                        worksheet.Cells(r, 1, r, lastColumnIndex).Merge = True
+                    Next
                     worksheet.Cells(conditionsTextRowIndex, 1, conditionsTextRowIndex + 3, lastColumnIndex).Style.WrapText = True
                     worksheet.Cells(conditionsTextRowIndex, 1).Style.VerticalAlignment = ExcelVerticalAlignment.Top
                     ' Borders cover only the header and data rows; the total, amount and count
