@@ -550,9 +550,8 @@ Partial Public Class yenisatisfaktura
                     ' Needs at least two exported columns, because the label goes one column left
                     ' of the last one. For example, with 3 lines the total row is row 10.
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1).Value = "CƏMİ:"
-                    ' The value is the summary text of the column at position colCount - 1 in the
-                    ' grid's full Columns collection.
-                    worksheet.Cells(summaryRowIndex, lastExcelColIndex).Value = GridView1.Columns(colCount - 1).SummaryText
+                    ' The value is the summary text of the last visible column.
+                    worksheet.Cells(summaryRowIndex, lastExcelColIndex).Value = GridView1.VisibleColumns(colCount - 1).SummaryText
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1, summaryRowIndex, lastExcelColIndex).Style.Font.Bold = True
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1, summaryRowIndex, lastExcelColIndex).Style.Font.Size = 14
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1, summaryRowIndex, lastExcelColIndex).Style.Fill.PatternType = ExcelFillStyle.Solid
@@ -580,7 +579,7 @@ Partial Public Class yenisatisfaktura
                     yekunRange.Style.Fill.BackgroundColor.SetColor(Color.Yellow)
 
                     ' Dinamik cəmi yaz - göstər məlumat
-                    Dim infoRowIndex As Integer = tableHeaderRow + rowCount + 3
+                    Dim infoRowIndex As Integer = tableHeaderRow + rowCount + 2
                     If productNameColIndex > 0 Then
                         worksheet.Cells(infoRowIndex, productNameColIndex).Value = "Çeşid sayı: " & uniqueProducts.Count.ToString()
                         worksheet.Cells(infoRowIndex, productNameColIndex).Style.Font.Bold = True
@@ -598,9 +597,11 @@ Partial Public Class yenisatisfaktura
                     ' Qeydiyyat bölməsi
                     worksheet.Cells(signatureRowIndex + 2, 1).Value = "QEYDLƏR:"
                     worksheet.Cells(signatureRowIndex + 3, 1).Value = "Qeydlərinizi bura yaza bilərsiniz."
-                    ' Merges rows signatureRowIndex to signatureRowIndex + 3 across every exported
-                    ' column and wraps the text at the top.
-                    worksheet.Cells(signatureRowIndex, 1, signatureRowIndex + 3, lastExcelColIndex).Merge = True
+                    ' Merges each of rows signatureRowIndex to signatureRowIndex + 3 across every
+                    ' exported column and wraps the text at the top.
+                    For r As Integer = signatureRowIndex To signatureRowIndex + 3
+                        worksheet.Cells(r, 1, r, lastExcelColIndex).Merge = True
+                    Next
                     worksheet.Cells(signatureRowIndex, 1, signatureRowIndex + 3, lastExcelColIndex).Style.WrapText = True
                     worksheet.Cells(signatureRowIndex, 1).Style.VerticalAlignment = ExcelVerticalAlignment.Top
 
