@@ -281,8 +281,8 @@ Partial Public Class alisfaktura
                 ses()
                 MessageBox.Show(barcode1 & " " & "Barkod məlumat bazasında  yoxdur", "Xəbərdarlıq", MessageBoxButtons.OK)
                 TextEdit1.Text = ""
-                ' Only this lookup resets SpinEdit3 after an unknown barcode.
-                SpinEdit3.EditValue = 1
+                ' Only this lookup resets SpinEdit5 after an unknown barcode.
+                SpinEdit5.EditValue = 1
 
             ElseIf recordsFound = 1 Then
 

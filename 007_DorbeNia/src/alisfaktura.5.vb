@@ -24,20 +24,20 @@ Partial Public Class alisfaktura
                             kgaxtaris()
                         ElseIf TextEdit1.Text.Length > 7 Then
                             ' Only the first seven characters are kept as the lookup code; the
-                            ' last six carry the price.
+                            ' last six carry the weight.
                             Dim barkodHissesi As String = Strings.Left(TextEdit1.EditValue, 7)
                             Dim qiymetHissesi As String = Strings.Right(TextEdit1.EditValue, 6)
-                            ' The first five of the six price digits get a comma at index 2,
+                            ' The first five of the six weight digits get a comma at index 2,
                             ' because the six-character length minus 4 gives 2. For example,
                             ' "2700123001250" gives code "2700123", price part "001250" and value
                             ' "00,125"; the final digit is dropped.
                             Dim moneyValueWithComma As String = Strings.Left(qiymetHissesi, 5).Insert(CInt(CDbl(qiymetHissesi.Length.ToString()) - 4), ",")
 
                             ' The box is rewritten to the short code before kgaxtaris runs, so the
-                            ' lookup sees seven characters and the price already sits in
-                            ' SpinEdit3.
+                            ' lookup sees seven characters and the value already sits in
+                            ' SpinEdit5.
                             TextEdit1.Text = barkodHissesi
-                            SpinEdit3.EditValue = moneyValueWithComma
+                            SpinEdit5.EditValue = moneyValueWithComma
                             kgaxtaris()
                         ElseIf TextEdit1.Text.Length < 7 Then
                             kgaxtaris()
