@@ -73,7 +73,7 @@ Partial Public Class satisqaytarma
                     GridView1.GetFocusedRow().Item("edv") = MehsulaxtarBindingSource.Current("edv")
                     GridView1.GetFocusedRow().Item("menfetqiymet") = MehsulaxtarBindingSource.Current("aqiymet")
                     GridView1.GetFocusedRow().Item("miqdar") = SpinEdit5.EditValue
-                    SpinEdit1.EditValue = 1
+                    SpinEdit5.EditValue = 1
                     TextEdit1.Text = ""
                     GridView1.UpdateCurrentRow()
                     TextEdit1.Focus()
@@ -87,7 +87,7 @@ Partial Public Class satisqaytarma
                         GridView1.GetFocusedRow().Item("edv") = MehsulaxtarBindingSource.Current("edv")
                         GridView1.GetFocusedRow().Item("menfetqiymet") = MehsulaxtarBindingSource.Current("aqiymet")
                         GridView1.GetFocusedRow().Item("miqdar") = SpinEdit5.EditValue
-                        SpinEdit1.EditValue = 1
+                        SpinEdit5.EditValue = 1
                         TextEdit1.Text = ""
                         GridView1.UpdateCurrentRow()
                         TextEdit1.Focus()
@@ -102,7 +102,7 @@ Partial Public Class satisqaytarma
                         ' at 2 with SpinEdit5 at 3 ends at 5.
                         Dim miq As String = GridView1.GetFocusedRow().Item("miqdar").ToString()
                         GridView1.GetFocusedRow().Item("miqdar") = miq + SpinEdit5.EditValue
-                        SpinEdit1.EditValue = 1
+                        SpinEdit5.EditValue = 1
                     End If
                 End If
             End If
@@ -119,12 +119,12 @@ Partial Public Class satisqaytarma
         Try
             Dim brkd As String
             brkd = TextEdit1.EditValue.ToString
-            ' On no match, the warning shows the code that was searched for and the weight editor
-            ' SpinEdit3 goes back to 1.
+            ' On no match, the warning shows the code that was searched for and the quantity editor
+            ' SpinEdit5 goes back to 1.
             If MehsulaxtarTableAdapter.FillBy(Setalis.mehsulaxtar, brkd) = 0 Then
                 MessageBox.Show(brkd & " Barkod məlumat bazasında  yoxdur", "Xəbərdarlıq", MessageBoxButtons.OK)
                 TextEdit1.Text = ""
-                SpinEdit3.EditValue = 1
+                SpinEdit5.EditValue = 1
             ElseIf MehsulaxtarTableAdapter.FillBy(Setalis.mehsulaxtar, brkd) = 1 Then
                 ' A barcode not yet in the grid always gets a new line, whatever the state of
                 ' CheckEdit2.
@@ -137,7 +137,7 @@ Partial Public Class satisqaytarma
                     GridView1.GetFocusedRow().Item("edv") = MehsulaxtarBindingSource.Current("edv")
                     GridView1.GetFocusedRow().Item("menfetqiymet") = MehsulaxtarBindingSource.Current("aqiymet")
                     GridView1.GetFocusedRow().Item("miqdar") = SpinEdit5.EditValue
-                    SpinEdit1.EditValue = 1
+                    SpinEdit5.EditValue = 1
                     TextEdit1.Text = ""
                     GridView1.UpdateCurrentRow()
                 Else
@@ -158,7 +158,7 @@ Partial Public Class satisqaytarma
                         GridView1.GetFocusedRow().Item("edv") = MehsulaxtarBindingSource.Current("edv")
                         GridView1.GetFocusedRow().Item("menfetqiymet") = MehsulaxtarBindingSource.Current("aqiymet")
                         GridView1.GetFocusedRow().Item("miqdar") = SpinEdit5.EditValue
-                        SpinEdit1.EditValue = 1
+                        SpinEdit5.EditValue = 1
                         TextEdit1.Text = ""
                         GridView1.UpdateCurrentRow()
                     End If
@@ -224,16 +224,16 @@ Partial Public Class satisqaytarma
                             kgaxtaris()
                         ElseIf TextEdit1.Text.Length > 7 Then
                             ' A longer code is split: its first 7 characters become the lookup
-                            ' code and its last 6 carry a value for SpinEdit3. For example,
+                            ' code and its last 6 carry a value for SpinEdit5. For example,
                             ' 2701234001250 gives the code 2701234 and the tail 001250.
                             Dim str As String = Strings.Left(TextEdit1.EditValue, 7)
                             Dim spin As String = Strings.Right(TextEdit1.EditValue, 6)
                             ' The first 5 characters of the tail get a comma inserted at index 6 −
                             ' 4 = 2; for example, 001250 becomes 00125 and then 00,125, which is
-                            ' stored in SpinEdit3.
+                            ' stored in SpinEdit5.
                             Dim str2 As String = Strings.Left(spin, 5).Insert(spin.Length.ToString - 4, ",")
                             TextEdit1.Text = str
-                            SpinEdit3.EditValue = str2
+                            SpinEdit5.EditValue = str2
                             kgaxtaris()
                         ElseIf TextEdit1.Text.Length < 7 Then
                             kgaxtaris()
