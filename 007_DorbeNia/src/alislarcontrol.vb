@@ -146,12 +146,14 @@ Public Class alislarcontrol
     Public Sub gridsaxla()
         Try
             ' The filter and find text are cleared first so they are not written into the saved
-            ' layout. As a side effect, the grid drops the current search, while TextEdit1 still
-            ' shows the old text.
+            ' layout; both are put back after the layout is saved.
+            Dim filtr As String = GridView1.ActiveFilterString
             GridView1.ActiveFilter.Clear()
             GridView1.FindFilterText = ""
             GridView1.ClearDocument()
             GridControl1.MainView.SaveLayoutToXml(alissiyahi)
+            GridView1.ActiveFilterString = filtr
+            GridView1.FindFilterText = TextEdit1.Text
         Catch ex As Exception
         End Try
     End Sub
