@@ -74,8 +74,7 @@ Public Class caricontrol
     End Sub
     ''' <summary>
     ''' Clears the active filter and the find text before saving, so a temporary search or
-    ''' auto-filter value is not stored in the layout. Saving therefore also drops whatever filter
-    ''' the user had applied, while TextEdit1 keeps its text.
+    ''' auto-filter value is not stored in the layout. Both are put back after the layout is saved.
     ''' </summary>
     Public Sub gridsaxla()
         ' istifadəçinin gridcontrol görünüşünü xml də saxlayır.
@@ -83,10 +82,13 @@ Public Class caricontrol
 
             Dim carisiyahi As String = "xml\carisiyahi.xml"
 
+            Dim filtr As String = GridView1.ActiveFilterString
             GridView1.ActiveFilter.Clear()
             GridView1.FindFilterText = ""
             GridView1.ClearDocument()
             GridControl1.MainView.SaveLayoutToXml(carisiyahi)
+            GridView1.ActiveFilterString = filtr
+            GridView1.FindFilterText = TextEdit1.Text
 
         Catch exp As Exception
 
