@@ -72,6 +72,7 @@ Public Class satiscontrol
             GridView1.FindFilterText = ""
             GridView1.ClearDocument()
             GridControl1.MainView.SaveLayoutToXml(satissiyahi)
+            GridView1.FindFilterText = TextEdit1.Text
         Catch ex As Exception
 
         End Try
@@ -79,11 +80,13 @@ Public Class satiscontrol
     Public Sub Toplamsiyahisaxla()
         Try
             ' The totals grid also drops its active column filter before saving, which the list
-            ' grid does not do.
+            ' grid does not do; it is put back after the layout is saved.
+            Dim filtr As String = GridView2.ActiveFilterString
             Me.GridView2.ActiveFilter.Clear()
             GridView2.FindFilterText = ""
             GridView2.ClearDocument()
             GridControl2.MainView.SaveLayoutToXml(satitoplam)
+            GridView2.ActiveFilterString = filtr
         Catch ex As Exception
 
         End Try
