@@ -541,8 +541,8 @@ Public Class stoklarcontrol
     End Sub
     ''' <summary>
     ''' When prices are restricted, the file is deleted instead of written, so a layout saved under
-    ''' restricted rights never exists on disk. Otherwise the filter is cleared before saving so it
-    ''' is not stored with the layout, and the search text is reset afterwards.
+    ''' restricted rights never exists on disk. Otherwise the filter and search text are cleared
+    ''' before saving so they are not stored with the layout, and they are put back afterwards.
     ''' </summary>
     Sub Layoutsaxla()
         Try
@@ -550,10 +550,13 @@ Public Class stoklarcontrol
                 If IO.File.Exists(stoksiyahi) Then IO.File.Delete(stoksiyahi)
                 Return
             End If
+            Dim filtr As String = GridView1.ActiveFilterString
             GridView1.ActiveFilter.Clear()
+            GridView1.FindFilterText = ""
             GridView1.ClearDocument()
             GridControl1.MainView.SaveLayoutToXml(stoksiyahi)
-            GridView1.FindFilterText = ""
+            GridView1.ActiveFilterString = filtr
+            GridView1.FindFilterText = TextEdit1.Text
         Catch ex As Exception
 
         End Try
