@@ -609,7 +609,8 @@ Partial Public Class alisqaytarma
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Tedarukcumehsullar.Dispose()
         End Try
     End Sub
 
