@@ -119,7 +119,7 @@ Partial Public Class alisqaytarma
                 End If
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Source)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
