@@ -107,7 +107,7 @@ Partial Public Class satisqaytarma
                 End If
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Source)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
