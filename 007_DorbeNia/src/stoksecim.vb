@@ -146,8 +146,8 @@ Public Class stoksecim
             End If
 
         Catch ex As Exception
-            ' Any failure shows only the exception's Source text.
-            MessageBox.Show(ex.Source)
+            ' Any failure shows the exception's message.
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
