@@ -61,7 +61,7 @@ Public Class Tedarukcumehsullar
                 End If
             Next
         Catch ex As Exception
-            MessageBox.Show(ex.Source)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
