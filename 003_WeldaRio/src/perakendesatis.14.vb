@@ -408,7 +408,7 @@ Partial Public Class perakendesatis
         Catch ex As Exception
             PerakendeSatisLogger.Write(ex, "")
 
-            MsgBox(ex.Source)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
