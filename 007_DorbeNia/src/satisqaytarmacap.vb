@@ -147,7 +147,7 @@ Public Partial Class satisqaytarmacap
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
