@@ -375,7 +375,7 @@ Partial Public Class satisfaktura
             End If
 
         Catch ex As Exception
-            MessageBox.Show("Hata: " & ex.Message, "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
 
 

@@ -135,7 +135,7 @@ Partial Public Class satisfaktura
             Next
             GridView1.RefreshData()
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
 
@@ -183,7 +183,7 @@ Partial Public Class satisfaktura
             GridView1.EndUpdate()
             GridView1.RefreshData()
         Catch ex As Exception
-            MsgBox(ex.Message, "2025")
+            Throw
         End Try
 
 
