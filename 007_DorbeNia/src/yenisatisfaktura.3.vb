@@ -282,7 +282,7 @@ Partial Public Class yenisatisfaktura
 
             GridView1.EndUpdate()
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "  mehsul hereket")
+            Throw
         End Try
 
     End Sub

@@ -42,7 +42,7 @@ Partial Public Class yenisatisfaktura
             ' of the ones shown before the loop.
             GridView1.RefreshData()
         Catch ex As Exception
-            MsgBox(ex.Message, , "2025")
+            Throw
         End Try
 
     End Sub
@@ -66,8 +66,7 @@ Partial Public Class yenisatisfaktura
     ''' <summary>
     ''' Advances the "satisno" counter on the current settings row by one and writes it back through
     ''' AyarTableAdapter, but only when v is True. For example, with a stored value of 41 the next
-    ''' save stores 42. Any error here is swallowed, so a save still goes ahead with the counter
-    ''' left unchanged.
+    ''' save stores 42. An error here stops the save.
     ''' </summary>
     Public Sub nomre()
         Try
@@ -83,7 +82,7 @@ Partial Public Class yenisatisfaktura
                 v = False
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
