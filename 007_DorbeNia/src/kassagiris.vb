@@ -17,7 +17,6 @@ Public Class kassagiris
     ''' </summary>
     Sub yeni()
         Try
-            i = True
             KassalarTableAdapter.Fill(Setodemeler.kassalar)
             OdemetiplerTableAdapter.Fill(Setodemeler.odemetipler)
             TeyyinatlarTableAdapter.Fill(Setodemeler.teyyinatlar)
@@ -34,6 +33,7 @@ Public Class kassagiris
             Button4.Enabled = False
             Button5.Enabled = False
             HereketlerBindingSource.AddNew()
+            i = True
         Catch ex As Exception
             MsgBox(ex.Message)
 
