@@ -18,7 +18,6 @@ Public Class medaxil
     Public i As Boolean = True
     Public Sub yeni()
         Try
-            i = True
             Me.KassalarTableAdapter.Fill(Me.Setodemeler.kassalar)
 
             Me.CarilerTableAdapter.Fill(Me.Setodemeler.cariler)
@@ -45,6 +44,7 @@ Public Class medaxil
             Me.Button4.Enabled = False
             ' AddNew runs after the defaults are set so that the new row picks them up.
             Me.HereketlerBindingSource.AddNew()
+            i = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
