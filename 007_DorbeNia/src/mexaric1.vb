@@ -14,7 +14,6 @@ Public Class mexaric1
     ''' </summary>
     Sub yeni()
         Try
-            i = True
             KassalarTableAdapter.Fill(Setodemeler.kassalar)
             CarilerTableAdapter.Fill(Setodemeler.cariler)
 
@@ -37,6 +36,7 @@ Public Class mexaric1
             ' Yeni stays disabled until saxla or deyisen succeeds and enables it again.
             Button4.Enabled = False
             HereketlerBindingSource.AddNew()
+            i = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
