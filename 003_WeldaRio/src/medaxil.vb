@@ -16,7 +16,6 @@ Public Class medaxil
     ''' </summary>
     Public Sub yeni()
         Try
-            i = True
             Me.KassalarTableAdapter.Fill(Me.Setodemeler.kassalar)
             Me.CarilerTableAdapter.Fill(Me.Setodemeler.cariler)
             Me.OdemetiplerTableAdapter.Fill(Me.Setodemeler.odemetipler)
@@ -34,6 +33,7 @@ Public Class medaxil
             Setodemeler.hereketler.nomreColumn.DefaultValue = AyarBindingSource.Current("medaxilno") + 1
             Me.LabelControl1.Text = ""
             Me.HereketlerBindingSource.AddNew()
+            i = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
