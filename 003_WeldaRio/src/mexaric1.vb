@@ -16,9 +16,6 @@ Public Class mexaric1
     Public Sub yeni()
         Try
 
-            ' Marks the coming row as new, so the next save goes through saxla and advances the
-            ' receipt counter.
-            i = True
             Me.KassalarTableAdapter.Fill(Me.Setodemeler.kassalar)
             Me.CarilerTableAdapter.Fill(Me.Setodemeler.cariler)
             Me.OdemetiplerTableAdapter.Fill(Me.Setodemeler.odemetipler)
@@ -38,6 +35,9 @@ Public Class mexaric1
             Me.LabelControl1.Text = ""
             ' Creates the row with the defaults above and moves the bound editors onto it.
             Me.HereketlerBindingSource.AddNew()
+            ' Marks the new row as new, so the next save goes through saxla and advances the
+            ' receipt counter.
+            i = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
