@@ -49,7 +49,7 @@ Partial Public Class giris
             ' The wait text is written only when the splash form is actually visible, so nothing
             ' touches WaitForm3 when SplashScreenManager1 is Nothing.
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = "Omnitech kassa ilə əlaqə qurulur, lütfən gözləyin..."
+                SplashScreenManager.Default.SetWaitFormDescription("Omnitech kassa ilə əlaqə qurulur, lütfən gözləyin...")
 
             End If
             LabelLogin.Text = "Omnitech kassa ilə əlaqə qurulur, lütfən gözləyin..."
@@ -86,7 +86,7 @@ Partial Public Class giris
             Buttonsales.Enabled = False
             application_version.Text = ""
         Finally
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
+            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
                 SplashScreenManager.CloseForm(False)
             End If
             Me.Enabled = True
@@ -105,6 +105,7 @@ Partial Public Class giris
             ' The version label shows the model and state, for example "Omnitech: <model>
             ' <state>".
             application_version.Text = $"Omnitech: {response.CashRegisterModel} {response.State}"
+            application_version.Show()
 
             Dim sb As New System.Text.StringBuilder()
             sb.AppendLine("Omnitech kassa məlumatları alındı:")
@@ -143,7 +144,7 @@ Partial Public Class giris
                 LabelLogin.ForeColor = Color.Green
                 LabelLogin.Text = LabelLogin.Text & Environment.NewLine & "Növbə açıqdır"
                 If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                    WaitForm3.LabelControl1.Text = "Omnitech növbəsi açıqdır"
+                    SplashScreenManager.Default.SetWaitFormDescription("Omnitech növbəsi açıqdır")
                 End If
             Else
                 ButtonOpenShift.Enabled = True
@@ -153,7 +154,7 @@ Partial Public Class giris
                 LabelLogin.ForeColor = Color.Red
                 LabelLogin.Text = LabelLogin.Text & Environment.NewLine & "Növbə bağlıdır"
                 If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                    WaitForm3.LabelControl1.Text = "Omnitech növbəsi bağlıdır"
+                    SplashScreenManager.Default.SetWaitFormDescription("Omnitech növbəsi bağlıdır")
                 End If
             End If
 

@@ -74,7 +74,7 @@ Partial Public Class giris
         Try
 
             If SplashScreenManager1 IsNot Nothing Then SplashScreenManager.ShowForm(Me, GetType(WaitForm3), True, True, False)
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then WaitForm3.LabelControl1.Text = "NBA kassa ilə əlaqə qurulur, lütfən gözləyin..."
+            If SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then SplashScreenManager.Default.SetWaitFormDescription("NBA kassa ilə əlaqə qurulur, lütfən gözləyin...")
             SetLabelLogin("NBA kassa ilə əlaqə qurulur, lütfən gözləyin...", Color.Black, False)
 
             InitializeNbaRegister()
@@ -113,7 +113,7 @@ Partial Public Class giris
         Finally
             ' The splash is closed only if it is still visible, because it may never have been
             ' shown.
-            If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
+            If SplashScreenManager.Default IsNot Nothing AndAlso SplashScreenManager.Default.IsSplashFormVisible Then
                 SplashScreenManager.CloseForm(False)
             End If
             Me.Enabled = True
@@ -127,6 +127,7 @@ Partial Public Class giris
             Dim info As NbaInfoResponse = Await nbaRegister.GetInfoAsync()
             If info IsNot Nothing Then
                 application_version.Text = "NBA: " & CStr(info.FirmwareVersion) & " " & CStr(info.State)
+                application_version.Show()
                 LabelLogin.Text = "NBA kassa məlumatları alındı:" & Environment.NewLine &
                                   "Vəziyyət: " & CStr(info.State) & Environment.NewLine &
                                   "Firmware: " & CStr(info.FirmwareVersion)
@@ -161,7 +162,7 @@ Partial Public Class giris
             ' it follows the info text from NbaInfo.
             LabelLogin.Text &= Environment.NewLine & If(isOpen, "Növbə açıqdır", "Növbə bağlıdır")
             If SplashScreenManager1 IsNot Nothing AndAlso SplashScreenManager1.IsSplashFormVisible Then
-                WaitForm3.LabelControl1.Text = If(isOpen, "NBA növbəsi açıqdır", "NBA növbəsi bağlıdır")
+                SplashScreenManager.Default.SetWaitFormDescription(If(isOpen, "NBA növbəsi açıqdır", "NBA növbəsi bağlıdır"))
             End If
 
         Catch ex As Exception

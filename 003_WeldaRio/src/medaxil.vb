@@ -16,7 +16,6 @@ Public Class medaxil
     ''' </summary>
     Public Sub yeni()
         Try
-            i = True
             Me.KassalarTableAdapter.Fill(Me.Setodemeler.kassalar)
             Me.CarilerTableAdapter.Fill(Me.Setodemeler.cariler)
             Me.OdemetiplerTableAdapter.Fill(Me.Setodemeler.odemetipler)
@@ -34,6 +33,7 @@ Public Class medaxil
             Setodemeler.hereketler.nomreColumn.DefaultValue = AyarBindingSource.Current("medaxilno") + 1
             Me.LabelControl1.Text = ""
             Me.HereketlerBindingSource.AddNew()
+            i = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -109,7 +109,7 @@ Public Class medaxil
             Else
                 ' This brings the stored counter up to the value yeni proposed, for example 41
                 ' becomes 42. That keeps the next yeni from reusing this receipt's number.
-                AyarBindingSource.Current("medaxilno") += 1
+                AyarBindingSource.Current("medaxilno") = Setodemeler.hereketler.nomreColumn.DefaultValue
                 AyarBindingSource.EndEdit()
                 AyarTableAdapter.Update(Setodemeler.Ayar)
                 ' The displayed amount is copied into the row before EndEdit, so it is written in

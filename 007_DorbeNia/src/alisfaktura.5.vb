@@ -24,20 +24,20 @@ Partial Public Class alisfaktura
                             kgaxtaris()
                         ElseIf TextEdit1.Text.Length > 7 Then
                             ' Only the first seven characters are kept as the lookup code; the
-                            ' last six carry the price.
+                            ' last six carry the weight.
                             Dim barkodHissesi As String = Strings.Left(TextEdit1.EditValue, 7)
                             Dim qiymetHissesi As String = Strings.Right(TextEdit1.EditValue, 6)
-                            ' The first five of the six price digits get a comma at index 2,
+                            ' The first five of the six weight digits get a comma at index 2,
                             ' because the six-character length minus 4 gives 2. For example,
                             ' "2700123001250" gives code "2700123", price part "001250" and value
                             ' "00,125"; the final digit is dropped.
                             Dim moneyValueWithComma As String = Strings.Left(qiymetHissesi, 5).Insert(CInt(CDbl(qiymetHissesi.Length.ToString()) - 4), ",")
 
                             ' The box is rewritten to the short code before kgaxtaris runs, so the
-                            ' lookup sees seven characters and the price already sits in
-                            ' SpinEdit3.
+                            ' lookup sees seven characters and the value already sits in
+                            ' SpinEdit5.
                             TextEdit1.Text = barkodHissesi
-                            SpinEdit3.EditValue = moneyValueWithComma
+                            SpinEdit5.EditValue = moneyValueWithComma
                             kgaxtaris()
                         ElseIf TextEdit1.Text.Length < 7 Then
                             kgaxtaris()
@@ -134,7 +134,7 @@ Partial Public Class alisfaktura
 
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -142,8 +142,7 @@ Partial Public Class alisfaktura
     ''' <summary>
     ''' The save path runs validation, the price-warning refresh with the editor committed,
     ''' persistence, button state and the reloads, in that order. It returns False on a failed check
-    ''' or on an exception that reaches here; nomre, sonid and qiymetsaxla handle their own errors,
-    ''' so those do not stop it.
+    ''' or on an exception that reaches here, including one from nomre, sonid or qiymetsaxla.
     ''' </summary>
     Public Function saxla() As Boolean
         Dim result As Boolean = False
@@ -455,7 +454,7 @@ Partial Public Class alisfaktura
                 GridView1.EndDataUpdate()
             End Try
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -511,7 +510,7 @@ Partial Public Class alisfaktura
             GridView1.RefreshData()
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            Throw
         End Try
 
 

@@ -30,7 +30,7 @@ Partial Public Class alisqaytarma
                 v = False
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -133,7 +133,7 @@ Partial Public Class alisqaytarma
                 GridView1.SetRowCellValue(i, "idqaimetipi", QaimelerBindingSource.Current("idqaimetip"))
             Next
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
 
@@ -182,8 +182,7 @@ Partial Public Class alisqaytarma
                 GridView1.RefreshData()
             Next
         Catch ex As Exception
-
-
+            Throw
         End Try
 
 
@@ -597,7 +596,7 @@ Partial Public Class alisqaytarma
     Private Sub TedarukcuMehsullariniAc()
         Try
 
-            If IdcariSpinEdit.EditValue = 0 Then
+            If IsDBNull(IdcariSpinEdit.EditValue) OrElse IdcariSpinEdit.EditValue = 0 Then
                 MessageBox.Show("Lütfən məhsul aldığınız cari hesabı seçim edin", "")
                 Exit Sub
             End If
@@ -610,7 +609,8 @@ Partial Public Class alisqaytarma
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Tedarukcumehsullar.Dispose()
         End Try
     End Sub
 

@@ -414,6 +414,8 @@ Namespace DevExpress.XtraGrid
         Private Sub SyncCurrentCell()
             ' a grid not yet on screen takes the focused cell when its handle is made (HandleCreated)
             If Not Table.IsHandleCreated Then Return
+            ' no focused row, no current cell: a click on any row then moves the focus to it
+            If _view.FocusedRowHandle = GridControl.InvalidRowHandle AndAlso Table.CurrentCell IsNot Nothing Then Table.CurrentCell = Nothing
             Dim h = RowOf(_view.FocusedRowHandle)
             If h < 0 OrElse h >= Table.RowCount OrElse Table.ColumnCount = 0 Then Return
             Dim ci = Math.Max(0, _columns.IndexOf(_view.FocusedColumn))
@@ -448,14 +450,18 @@ Namespace DevExpress.XtraGrid
             _footer.Invalidate()
         End Sub
 
+        ''' <summary>The visible index (table row, group rows counted) shown at the top.</summary>
         Public ReadOnly Property TopRow As Integer
             Get
-                Return Math.Max(0, HandleAt(Math.Max(0, Table.FirstDisplayedScrollingRowIndex)))
+                Return Math.Max(0, Table.FirstDisplayedScrollingRowIndex)
             End Get
         End Property
 
         Public Sub ScrollTo(rowHandle As Integer)
-            Dim row = RowOf(rowHandle)
+            ScrollToRow(RowOf(rowHandle))
+        End Sub
+
+        Public Sub ScrollToRow(row As Integer)
             If row >= 0 AndAlso row < Table.RowCount Then
                 Try
                     Table.FirstDisplayedScrollingRowIndex = row
@@ -497,7 +503,7 @@ Namespace DevExpress.XtraGrid
         End Function
 
         ''' <summary>The table row that shows a row handle, -1 when it is hidden in a collapsed group.</summary>
-        Private Function RowOf(handle As Integer) As Integer
+        Friend Function RowOf(handle As Integer) As Integer
             If Not _grouped Then Return handle
             Return _display.IndexOf(handle)
         End Function

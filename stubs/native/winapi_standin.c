@@ -7,7 +7,7 @@
  *    enumerates none and PostMessage/SendMessage deliver nothing;
  *  - focus and show calls do nothing and say so (FALSE); GetForegroundWindow has no window;
  *  - CreateRoundRectRgn builds a real rounded-rectangle region in libgdiplus, which is what
- *    Mono's Region.FromHrgn takes;
+ *    Mono's Region.FromHrgn takes (as a copy); DeleteObject frees such a region;
  *  - LoadLibrary loads through dlopen; GetCurrentThreadId / GetCurrentProcessId are the thread's
  *    and the process's ids (Microsoft.Data.SqlClient asks the latter when it sets itself up).
  * Build: gcc -shared -fPIC -O2 -o libwinapi_standin.so winapi_standin.c -ldl -lpthread
@@ -102,6 +102,8 @@ BOOL AttachThreadInput(unsigned int a, unsigned int b, BOOL f) { (void)a; (void)
 BOOL AllowSetForegroundWindow(unsigned int pid) { (void)pid; return 0; }
 BOOL ReleaseCapture(void) { return 1; /* this library holds no mouse capture */ }
 BOOL AnimateWindow(HWND h, int time, int flags) { (void)h; (void)time; (void)flags; return 0; }
+/* No keyboard is read here: every key reads as held, so a key's entry ends with its key-up message. */
+short GetAsyncKeyState(int key) { (void)key; return (short)0x8000; }
 
 /* ---- gdi32: rounded region, built in libgdiplus ---- */
 typedef int (*p_create_path)(int, void **);
@@ -145,6 +147,15 @@ void *CreateRoundRectRgn(int left, int top, int right, int bottom, int ew, int e
     return region;
 }
 
+/* Regions are the only GDI objects made here; Region.FromHrgn takes a copy, so the handle is freed. */
+BOOL DeleteObject(void *obj)
+{
+    void *lib = dlopen("libgdiplus.so.0", RTLD_NOW | RTLD_NOLOAD);
+    if (!lib) lib = dlopen("libgdiplus.so", RTLD_NOW | RTLD_NOLOAD);
+    int (*delete_region)(void *) = lib ? (int (*)(void *))dlsym(lib, "GdipDeleteRegion") : NULL;
+    return obj != NULL && delete_region != NULL && delete_region(obj) == 0;
+}
+
 /* ---- kernel32 ---- */
 unsigned int GetCurrentThreadId(void) { return (unsigned int)syscall(SYS_gettid); }
 unsigned int GetCurrentProcessId(void) { return (unsigned int)getpid(); }
@@ -172,4 +183,9 @@ BOOL Wow64DisableWow64FsRedirection(int64_t *old)
 {
     if (old) *old = 0;
     return 1; /* there is no file-system redirection here to disable */
+}
+BOOL Wow64RevertWow64FsRedirection(void *old)
+{
+    (void)old;
+    return 1; /* nothing was disabled, so nothing to restore */
 }

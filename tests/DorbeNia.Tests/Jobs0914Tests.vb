@@ -178,6 +178,43 @@ Public Class Jobs0914Tests
         Assert.ThrowsAny(Of Exception)(Sub() PermissionTemplateService.CopyUserPermissions(seller, seller))
     End Sub
 
+    ' 007-12: İstifadəçilər → "Icazeni kopyala" (PermissionCopyDialog) opens with the focused user as the source.
+    <Fact>
+    Public Sub Permission_copy_opens_with_the_focused_user_as_the_source()
+        Dim user = CInt(JobsDatabase.Scalar("SELECT MAX(id) FROM istifadeciler"))
+        Dim source As Object = Nothing
+        FormDriver.WhileShown(Of PermissionCopyDialog)(
+            Sub()
+                Using dialog As New PermissionCopyDialog(user)
+                    dialog.ShowDialog()
+                End Using
+            End Sub,
+            Sub(f) source = CType(FormDriver.Field(f, "SourceComboBox"), ComboBox).SelectedValue, DialogResult.Cancel)
+        Assert.Equal(user, CInt(source))
+    End Sub
+
+    ' 007-12: İstifadəçilər → İcazə şablonları (SelahiyetSablonlariForm): after "Yeni", a click on the row that was focused loads it again.
+    <Fact>
+    Public Sub Permission_template_is_loaded_again_when_its_row_is_clicked_after_New()
+        PermissionTemplateService.SaveTemplate(0, Jobs0914Data.Unique("Şablon"), "", True, False, PermissionTemplateService.GetTemplatePermissions(0))
+        Dim shown As String = Nothing, reloaded As String = Nothing
+        FormDriver.WhileShown(Of SelahiyetSablonlariForm)(
+            Sub()
+                Using templates As New SelahiyetSablonlariForm()
+                    templates.ShowDialog()
+                End Using
+            End Sub,
+            Sub(f)
+                shown = Field(f, "NameTextEdit").Text
+                CType(Field(f, "NewButton"), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                Dim table = CType(Field(f, "TemplatesGrid"), Control).Controls.OfType(Of DataGridView)().Single()
+                table.CurrentCell = table.Rows(0).Cells(0)   ' a click on the row
+                reloaded = Field(f, "NameTextEdit").Text
+            End Sub, DialogResult.OK)
+        Assert.NotEmpty(shown)
+        Assert.Equal(shown, reloaded)
+    End Sub
+
     ' 007-12: İstifadəçilər → Yeni (yeniistifadeci): a taken name is refused, a new user is saved and its
     ' Səlahiyyətlər (selahiyetlerform) keep a ticked right.
     <Fact>
@@ -258,6 +295,16 @@ Public Class Jobs0914Tests
         Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsul WHERE idqrub = @p0 AND aktiv = 1", group)))
     End Sub
 
+    ' 007-13: Tapşırıqlar: a full-table delete is rated and described as such, whatever follows it.
+    <Fact>
+    Public Sub Sql_task_warns_of_a_full_delete_after_a_quote_or_before_a_select()
+        Dim tasks As New SqlTaskScriptService()
+        Assert.Equal(SqlTaskRiskLevel.Destructive, tasks.GetRiskLevel("SELECT '--' AS x; DELETE FROM mehsul"))
+        Dim analysis = tasks.AnalyzeImpact("DELETE FROM mehsul; SELECT * FROM cariler WHERE id = 1; INSERT INTO cariler (cariad) SELECT 'x'")
+        Assert.Contains(analysis.Details, Function(d) d.Contains("BÜTÜN"))
+        Assert.DoesNotContain(analysis.Details, Function(d) d.Contains("yeni cədvəl"))
+    End Sub
+
     ' 007-13: Parametr → Parametrlər (ayarlar): the shop's name and the next sale number are saved;
     ' the main form takes the name as its caption.
     <Fact>
@@ -329,6 +376,7 @@ Public Class Jobs0914Tests
                 SqlClient.SqlConnection.ClearAllPools()
                 Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", before)))
                 Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", after)))
+                Assert.False(Directory.Exists(Path.Combine(folder, "extracted")))   ' the restore's unpacked copy is not left behind
             End Sub, DialogResult.Yes)
         f.Close()
     End Sub

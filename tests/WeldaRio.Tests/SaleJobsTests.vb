@@ -82,10 +82,10 @@ Public Class SaleJobsTests
             register.Dispose()
         End Try
 
-        Dim receipts = Table("SELECT id, nomre, idodenistip, nagdodeme, kreditodeme, endirim, yekunmebleg, documentid, documentnumber FROM dbo.Qaimeler WHERE idqaimetip = 5 AND id IN (SELECT idqaime FROM dbo.malhereket WHERE barkod = @p0) ORDER BY id", tea)
+        Dim receipts = Table("SELECT id, nomre, idodenistip, nagdodeme, kreditodeme, endirim, yekunmebleg, odendi, documentid, documentnumber FROM dbo.Qaimeler WHERE idqaimetip = 5 AND id IN (SELECT idqaime FROM dbo.malhereket WHERE barkod = @p0) ORDER BY id", tea)
         Assert.Equal(2, receipts.Rows.Count)
-        Dim saved = receipts.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("nomre"), r("idodenistip"), Money(r("nagdodeme")), Money(r("kreditodeme")), Money(r("endirim")), Money(r("yekunmebleg")), r("documentnumber"))).ToArray()
-        Assert.Equal({$"{number + 1} 1 23.81 0 1 23.81 1", $"{number + 2} 2 0 33 1 33 2"}, saved)
+        Dim saved = receipts.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("nomre"), r("idodenistip"), Money(r("nagdodeme")), Money(r("kreditodeme")), Money(r("endirim")), Money(r("yekunmebleg")), Money(r("odendi")), r("documentnumber"))).ToArray()
+        Assert.Equal({$"{number + 1} 1 23.81 0 1 23.81 23.81 1", $"{number + 2} 2 0 33 1 33 33 2"}, saved)
         Dim cash = receipts.Rows(0)
         Assert.NotEqual("", cash("documentid").ToString())
         Assert.Equal(number + 2, CDec(JobsDatabase.Scalar("SELECT TOP (1) perakendeqebzno FROM dbo.Ayar ORDER BY id")))
@@ -163,6 +163,8 @@ Public Class SaleJobsTests
                 program.WhileShown(Of qaimeqaytarma)(
                     Sub() program.WhileShown(Of qaytarmamenu)(AddressOf sale.qaytarbutton.PerformClick, Sub(menu) menu.SimpleButton1.PerformClick()),
                     Sub(f)
+                        f.TextEdit4.EditValue = "Yox" & tag ' no such receipt: nothing found, the units' names kept
+                        f.Button4.PerformClick()
                         f.TextEdit4.EditValue = sold ' Qəbz Nö
                         f.Button4.PerformClick()
                         Dim found = f.GridView1
@@ -232,6 +234,32 @@ Public Class SaleJobsTests
             End Sub)
         Dim cancelled = Table("SELECT mehsulad, silinme, miqdar FROM dbo.malhereket WHERE qeydler = N'Kassa satış imtina' AND idmal IN (SELECT id FROM dbo.mehsul WHERE barkod IN (@p0, @p1)) ORDER BY mehsulad", tea, sugar)
         Assert.Equal({"Çay 100q 1 0", "Şəkər 1kq 1 0"}, cancelled.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("mehsulad"), Money(r("silinme")), Money(r("miqdar")))))
+    End Sub
+
+    ''' <summary>
+    ''' 003-2 split payment (Fərqli ödəniş, nagdodenis): the whole sale given as cash, then cleared (X),
+    ''' is unpaid again, so finishing (Satışı Bitir) is refused for the retail customer and the sale stays.
+    ''' </summary>
+    <Fact>
+    Public Sub Sale_SplitPaymentClearedThenFinished_Refused()
+        Dim tea = "469" & DateTime.UtcNow.Ticks.ToString().Substring(9)
+        JobsDatabase.Prepare()
+        Product("Çay 100q", tea, 10D)
+        Selling(
+            Sub(program, sale)
+                Scan(sale, tea)
+                program.WhileShown(Of nagdodenis)(AddressOf sale.ferqliButton.PerformClick,
+                    Sub(pay)
+                        pay.odenisspinedit.EditValue = 10D
+                        pay.Button13.PerformClick() ' Nağd
+                        pay.Button10.PerformClick() ' X
+                        pay.qaliqbutton.PerformClick()
+                        Assert.Equal("Pərakəndə müştəriyə nisiyə satış oluna bilməz", pay.LabelControl5.Text)
+                        pay.Button16.PerformClick() ' İmtina
+                    End Sub)
+                Assert.Equal(1, sale.GridView1.RowCount)
+                sale.imtinaButton.PerformClick()
+            End Sub)
     End Sub
 
     ''' <summary>

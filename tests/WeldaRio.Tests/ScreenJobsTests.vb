@@ -77,7 +77,10 @@ Public Class ScreenJobsTests
                                     PosProgram.Raise(list.GridControl1, "OnDoubleClick", EventArgs.Empty)
                                 End Sub)
                             Assert.Equal("Süd " & tag, CStr(menu.TileView1.GetRowCellValue(1, "mehsul")))
-                            PosProgram.Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                            Dim tile = menu.GridControl2.Controls.OfType(Of DataGridView)().Single().GetRowDisplayRectangle(1, False)
+                            PosProgram.Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Right, 1, tile.X + 5, tile.Y + 5, 0))
+                            Assert.Equal({barcodes(0) & " 1"}, Lines(sale))   ' a right click only opens the slot menu
+                            PosProgram.Raise(menu.GridControl2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, tile.X + 5, tile.Y + 5, 0))
                         End Sub)
                     Assert.Equal({barcodes(0) & " 1", barcodes(1) & " 1"}, Lines(sale))
                     sale.imtinaButton.PerformClick() ' the sale cancelled: the screen closes only when empty
@@ -108,10 +111,11 @@ Public Class ScreenJobsTests
                                     program.Run(Sub() card.CariadTextEdit.EditValue = "Orxan " & tag, Function() program.Said.Any(), 5)
                                     Assert.Contains("Cari hesab adı qeyd olunmuyub", program.Said.Single())
                                     card.Tel1TextEdit.EditValue = "0501234567"
+                                    card.QeydlerTextEdit.EditValue = "Qeyd " & tag
                                     card.SimpleButton2.PerformClick() ' saved, and picked for the sale
                                 End Sub)
                         End Sub)
-                    Dim added = CInt(JobsDatabase.Scalar("SELECT id FROM dbo.cariler WHERE cariad = @p0 AND tel1 = N'0501234567'", "Orxan " & tag))
+                    Dim added = CInt(JobsDatabase.Scalar("SELECT id FROM dbo.cariler WHERE cariad = @p0 AND tel1 = N'0501234567' AND qeydler = @p1", "Orxan " & tag, "Qeyd " & tag))
                     Assert.Equal((added, "Orxan " & tag), (CInt(sale.IdcariSpinEdit.EditValue), sale.Label6.Text))
 
                     program.WhileShown(Of perakendecari)(AddressOf sale.partnyorbutton.PerformClick,
@@ -302,6 +306,7 @@ Public Class ScreenJobsTests
                         z.DateEdit4.Value = Date.Today.AddDays(1)
                         Assert.Equal(1, ask())
                         z.ComboBoxEdit1.SelectedIndex = (Date.Today.Month + 10) Mod 12 ' the month before
+                        Assert.Equal(z.DateEdit3.Value.AddMonths(1), z.DateEdit4.Value.AddTicks(1)) ' to the end of its last day
                         Assert.Equal(0, ask())
                         z.DateEdit3.Value = z.DateEdit4.Value.AddDays(1)
                         program.Run(AddressOf z.Guna2Button1.PerformClick, Function() program.Said.Any(), 10)
