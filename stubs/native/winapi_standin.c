@@ -113,11 +113,18 @@ typedef int (*p_close)(void *);
 typedef int (*p_region_path)(void *, void **);
 typedef int (*p_delete_path)(void *);
 
-void *CreateRoundRectRgn(int left, int top, int right, int bottom, int ew, int eh)
+/* libgdiplus, the library Mono's System.Drawing already has loaded */
+static void *gdiplus(void)
 {
     void *lib = dlopen("libgdiplus.so.0", RTLD_NOW | RTLD_NOLOAD);
     if (!lib) lib = dlopen("libgdiplus.so.0", RTLD_NOW);
     if (!lib) lib = dlopen("libgdiplus.so", RTLD_NOW);
+    return lib;
+}
+
+void *CreateRoundRectRgn(int left, int top, int right, int bottom, int ew, int eh)
+{
+    void *lib = gdiplus();
     if (!lib) return NULL;
     p_create_path create_path = (p_create_path)dlsym(lib, "GdipCreatePath");
     p_add_arc add_arc = (p_add_arc)dlsym(lib, "GdipAddPathArc");
@@ -150,8 +157,7 @@ void *CreateRoundRectRgn(int left, int top, int right, int bottom, int ew, int e
 /* Regions are the only GDI objects made here; Region.FromHrgn takes a copy, so the handle is freed. */
 BOOL DeleteObject(void *obj)
 {
-    void *lib = dlopen("libgdiplus.so.0", RTLD_NOW | RTLD_NOLOAD);
-    if (!lib) lib = dlopen("libgdiplus.so", RTLD_NOW | RTLD_NOLOAD);
+    void *lib = gdiplus();
     int (*delete_region)(void *) = lib ? (int (*)(void *))dlsym(lib, "GdipDeleteRegion") : NULL;
     return obj != NULL && delete_region != NULL && delete_region(obj) == 0;
 }
