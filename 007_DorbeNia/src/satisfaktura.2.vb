@@ -16,7 +16,7 @@ Partial Public Class satisfaktura
     ''' On load the grid layout and styling are applied first, then the lookup tables are filled.
     ''' The line summary presenter is attached only after mehsulolcu is filled, because it is handed
     ''' that table. The Ayar row must be loaded before the invoice number below can be read from it.
-    ''' If any step throws, the Catch swallows it, so the remaining steps are skipped and the form
+    ''' If any step throws, the Catch shows the error, so the remaining steps are skipped and the form
     ''' opens anyway.
     ''' </summary>
     Private Sub alisfaktura_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -51,7 +51,7 @@ Partial Public Class satisfaktura
                 LabelControl12.Text = "Qalıq Hesab  " & IdcariSpinEdit.GetColumnValue("qaliq")
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Hata: " & ex.Message, "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
