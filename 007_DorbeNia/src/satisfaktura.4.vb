@@ -192,7 +192,7 @@ Partial Public Class satisfaktura
 
                     ' Qaliq değerini al ve null kontrolü yap
                     Dim qaliqValue As Object = MehsulaxtarBindingSource.Current("qaliq")
-                    If qaliqValue IsNot Nothing Then
+                    If qaliqValue IsNot Nothing AndAlso Not IsDBNull(qaliqValue) Then
                         LabelControl13.Text = mehsulad & "   Qalıq Miqdar  " & qaliqValue.ToString()
                     Else
                         LabelControl13.Text = mehsulad & "   Qalıq Miqdar  0"
@@ -315,8 +315,8 @@ Partial Public Class satisfaktura
                 malhereketler.idmal = GridView1.GetFocusedRow()("idmal")
                 malhereketler.LabelControl4.Text = GridView1.GetFocusedRow()("mehsulad")
                 malhereketler.filtir()
-                ' Uses the balance that qaliqgoster last loaded, which runs when the grid is
-                ' clicked, rather than reloading it for the focused line.
+                ' Reloads the balance through qaliqgoster for the focused line before reading it.
+                qaliqgoster()
                 malhereketler.qaliqSpinEdit2.EditValue = MehsulaxtarBindingSource.Current("qaliq")
                 malhereketler.ShowDialog()
                 malhereketler.Dispose()
@@ -340,7 +340,7 @@ Partial Public Class satisfaktura
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
