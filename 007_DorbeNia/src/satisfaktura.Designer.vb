@@ -1583,7 +1583,7 @@ Partial Class satisfaktura
         Me.GridColumn1.FieldName = "toplama"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
-        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Toplam", "{0:n2}")})
+        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "toplama", "{0:n2}")})
         Me.GridColumn1.UnboundDataType = GetType(Decimal)
         Me.GridColumn1.UnboundExpression = "[miqdar] * [qiymet]"
         Me.GridColumn1.Visible = True
