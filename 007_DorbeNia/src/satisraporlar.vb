@@ -25,8 +25,8 @@ Public Class satisraporlar
     ''' child of the Reports root becomes a group titled by its Name attribute, and each child of a
     ''' group becomes a clickable item. Any failure stops the whole build at that point and shows
     ''' the exception message. Such failures include a missing file, a node without the expected
-    ''' attribute, or an XML comment among the children. Groups added before the failure stay in the
-    ''' menu and later ones are lost.
+    ''' attribute, or an XML comment among a group's items; comments among the groups are skipped.
+    ''' Groups added before the failure stay in the menu and later ones are lost.
     ''' </summary>
     Private Sub LoadAccordionControlFromXML()
         Try
@@ -38,6 +38,7 @@ Public Class satisraporlar
             Dim reportsNode As XmlNode = xmlDoc.SelectSingleNode("Reports")
             If reportsNode IsNot Nothing Then
                 For Each reportNode As XmlNode In reportsNode.ChildNodes
+                    If reportNode.NodeType <> XmlNodeType.Element Then Continue For
                     Dim groupName As String = reportNode.Attributes("Name").Value
                     Dim groupElement As New DevExpress.XtraBars.Navigation.AccordionControlElement With {
                         .Text = groupName,
@@ -189,12 +190,12 @@ Public Class satisraporlar
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
-            ' Prints the pages currently prepared in the preview; any error is discarded without a
+            ' Prints the pages currently prepared in the preview; any error is shown in a
             ' message.
             PreviewControl1.Print()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -206,8 +207,8 @@ Public Class satisraporlar
             saveFileDialog.Filter = "Excel Faylları (*.xlsx)|*.xlsx"
             saveFileDialog.Title = "Excel'e Export"
             ' A cancelled dialog does nothing. Preparing again before the export makes the file
-            ' reflect the template and data currently loaded, and any export error is discarded
-            ' without a message.
+            ' reflect the template and data currently loaded, and any export error is shown in a
+            ' message.
             If saveFileDialog.ShowDialog() = DialogResult.OK Then
                 ' Export etmek üçün raportu prepare edib qeyd olunan exporta export edirik)
                 PreviewControl1.Report.Prepare()
@@ -215,7 +216,7 @@ Public Class satisraporlar
                 Call CustomMessageError.Show("Rapor uğurla Excel'e export edildi")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -227,7 +228,7 @@ Public Class satisraporlar
             saveFileDialog.Filter = "PDF Faylları (*.pdf)|*.pdf"
             saveFileDialog.Title = "PDF'ye Export"
             ' Same steps as the Excel export but with the PDF exporter; errors are likewise
-            ' dropped silently.
+            ' shown in a message.
             If saveFileDialog.ShowDialog() = DialogResult.OK Then
                 ' Export etmek üçün raport prepare edib qeyd olunan exporta export edirik)
                 PreviewControl1.Report.Prepare()
@@ -235,7 +236,7 @@ Public Class satisraporlar
                 CustomMessageError.Show("Rapor uğurla PDF'ə export edildi")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
