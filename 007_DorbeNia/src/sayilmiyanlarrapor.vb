@@ -156,6 +156,7 @@ Public Class sayilmiyanlarrapor
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Sayılmayan məhsullar", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -183,6 +184,7 @@ Public Class sayilmiyanlarrapor
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Sayılmayan məhsullar", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
