@@ -12,7 +12,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' open, create or delete. _loading keeps reloads from overlapping. _restoringLayout stops the
 ''' grid's column events from saving the layout while columns are being built or restored. Opening
 ''' or creating a count shows the sayimfakturam dialog modally and reloads when it closes. The
-''' layout is saved on each column move or resize and again when the control is disposed.
+''' layout is saved on each column move or resize and again when the control's handle is destroyed.
 ''' </summary>
 Public Class sayimUserControl1
     Private ReadOnly _refreshTimer As New System.Windows.Forms.Timer()
@@ -42,11 +42,13 @@ Public Class sayimUserControl1
         Yukle()
     End Sub
 
-    Private Sub sayimUserControl1_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        ' The layout is saved before the timer goes, so the final column state is kept even if the
-        ' user never moved a column.
+    Private Sub sayimUserControl1_HandleDestroyed(sender As Object, e As EventArgs) Handles Me.HandleDestroyed
+        ' The layout is saved while the grid and view still exist, so the final column state is
+        ' kept even if the user never moved a column.
         SaveGridLayout()
+    End Sub
 
+    Private Sub sayimUserControl1_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         _refreshTimer.Stop()
         _refreshTimer.Dispose()
     End Sub
