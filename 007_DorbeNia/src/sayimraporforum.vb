@@ -153,8 +153,8 @@ Public Class sayimraporforum
         LabelControl1.Text = "Ümumi artıq məbləğ"
         LabelControl2.Text = "Ümumi əskik məbləğ"
         ' The quoted ₼ is a literal suffix after the two-decimal number.
-        artiqspinEdit.Properties.DisplayFormat.FormatString = "n2 '₼'"
-        eksikspinEdit.Properties.DisplayFormat.FormatString = "n2 '₼'"
+        artiqspinEdit.Properties.DisplayFormat.FormatString = "#,##0.00 '₼'"
+        eksikspinEdit.Properties.DisplayFormat.FormatString = "#,##0.00 '₼'"
         artiqspinEdit.Properties.Appearance.ForeColor = Color.SeaGreen
         artiqspinEdit.Properties.Appearance.Options.UseForeColor = True
         eksikspinEdit.Properties.Appearance.ForeColor = Color.Firebrick
