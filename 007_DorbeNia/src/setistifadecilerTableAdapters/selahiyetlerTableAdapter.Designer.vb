@@ -1337,6 +1337,7 @@ Namespace setistifadecilerTableAdapters
             Return "SET NOCOUNT ON;" & vbCrLf &
                 "IF (SELECT COUNT_BIG(*) FROM dbo.selahiyetler WHERE idistifadeci = @idistifadeci) > 1" & vbCrLf &
                 "    THROW 51188, 'DUPLICATE_LEGACY_PERMISSION_ROWS', 1;" & vbCrLf &
+                "SET NOCOUNT OFF;" & vbCrLf &
                 "INSERT INTO [dbo].[selahiyetler] (" & insertColumns & ")" & vbCrLf &
                 "SELECT " & insertValues & vbCrLf &
                 "WHERE NOT EXISTS" & vbCrLf &
@@ -1366,7 +1367,7 @@ Namespace setistifadecilerTableAdapters
             parameters.Add(New Global.System.Data.SqlClient.SqlParameter(parameterName, _
                 Global.System.Data.SqlDbType.Bit, 0, _
                 Global.System.Data.ParameterDirection.Input, 0, 0, columnName, _
-                Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
+                Global.System.Data.DataRowVersion.Current, False, Global.System.DBNull.Value, "", "", ""))
         End Sub
 
         Private Shared Function BuildInsertColumns(existingColumns As ISet(Of String)) As String
