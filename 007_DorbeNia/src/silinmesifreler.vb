@@ -5,6 +5,7 @@ Public Class silinmesifreler
             SilinmeparolTableAdapter.Fill(Me.Setistifadeciler.Silinmeparol)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -23,6 +24,7 @@ Public Class silinmesifreler
             TextEdit1.Text = ""
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -40,6 +42,7 @@ Public Class silinmesifreler
                 GridView1.DeleteSelectedRows()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
