@@ -1042,6 +1042,7 @@ Public Class silmeemaliyati
             _scripts.AddRange(_service.GetScripts())
             PopulateScriptList(selectId)
         Catch ex As Exception
+            SetStatus("Skript siyahısı oxunmadı.", Color.Firebrick)
             ShowError("Skript siyahısı oxunmadı.", ex)
         End Try
     End Sub
@@ -1448,8 +1449,8 @@ Public Class silmeemaliyati
     ''' </summary>
     Private Sub RefreshScripts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim selectedId As Integer? = If(_currentScript Is Nothing, CType(Nothing, Integer?), _currentScript.Id)
-        ReloadScripts(selectedId)
         SetStatus("SQL tapşırıqları məlumat bazasından yeniləndi.", PrimaryBlue)
+        ReloadScripts(selectedId)
     End Sub
 
     ''' <summary>
