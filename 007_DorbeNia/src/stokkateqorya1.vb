@@ -13,6 +13,7 @@ Public Class stokkateqorya1
             Me.MehsulkateqroiyaTableAdapter.Fill(Me.Setmehsul.mehsulkateqroiya)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK)
 
         End Try
     End Sub
@@ -42,6 +43,7 @@ Public Class stokkateqorya1
                 yenistok.kateqoryayukle()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK)
 
         End Try
     End Sub
@@ -87,6 +89,7 @@ Public Class stokkateqorya1
                         ' matches without a refill.
                         MehsulkateqroiyaTableAdapter.DeleteQuery(CInt(id))
                         GridView1.DeleteSelectedRows()
+                        Setmehsul.mehsulkateqroiya.AcceptChanges()
 
                     Else
 
