@@ -8,12 +8,13 @@ Public Class stokqrub
 
         Try
             ' Fill reloads the group table into the DataSet, clearing earlier rows first; if
-            ' loading fails, the method returns silently and the grid stays empty.
+            ' loading fails, the error is shown and the grid stays empty.
             MehsulqrubTableAdapter.Fill(Setmehsul.mehsulqrub)
 
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK)
             Exit Sub
         End Try
     End Sub
@@ -48,12 +49,12 @@ Public Class stokqrub
             MehsulqrubTableAdapter.Update(Setmehsul.mehsulqrub)
             TextEdit1.Text = ""
             ' qrubyukle is called only after the insert has been saved; an exception at any
-            ' earlier step skips it without any message.
+            ' earlier step skips it and the error is shown.
             yenistok.qrubyukle()
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK)
         End Try
     End Sub
 
@@ -96,10 +97,10 @@ Public Class stokqrub
 
 
         Try
-            Dim qrubid As String = GridView1.GetFocusedRow()("id")
             If GridView1.RowCount = 0 Then
                 Exit Sub
             End If
+            Dim qrubid As String = GridView1.GetFocusedRow()("id")
 
             ' A nonzero result from qrubvarsa for this id means products still use the group, so
             ' the delete is refused.
@@ -113,12 +114,16 @@ Public Class stokqrub
                 ' then removes it from the grid and local table.
                 MehsulqrubTableAdapter.DeleteQuery(CInt(qrubid))
 
+                Dim qrubrow As System.Data.DataRow = GridView1.GetFocusedDataRow()
                 GridView1.DeleteSelectedRows()
+                If qrubrow IsNot Nothing AndAlso qrubrow.RowState = System.Data.DataRowState.Deleted Then
+                    qrubrow.AcceptChanges()
+                End If
             End If
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK)
         End Try
 
     End Sub
