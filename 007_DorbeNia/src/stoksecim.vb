@@ -55,7 +55,12 @@ Public Class stoksecim
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                ApplyProductPricePermission()
+            Catch
+                ApplyProductPricePermission(False)
+            End Try
         End Try
 
     End Sub
@@ -107,29 +112,29 @@ Public Class stoksecim
 
                     If TypeOf rForm Is alisfaktura Then
 
-                        alisfaktura.TextEdit1.Text = b
-                        alisfaktura.axtaris()
+                        CType(rForm, alisfaktura).TextEdit1.Text = b
+                        CType(rForm, alisfaktura).axtaris()
                         aftobaglan()
                     ElseIf TypeOf rForm Is alisqaytarma Then
 
-                        alisqaytarma.TextEdit1.Text = b
-                        alisqaytarma.axtaris()
+                        CType(rForm, alisqaytarma).TextEdit1.Text = b
+                        CType(rForm, alisqaytarma).axtaris()
                         aftobaglan()
 
                     ElseIf TypeOf rForm Is satisfaktura Then
 
-                        satisfaktura.TextEdit1.Text = b
-                        satisfaktura.axtaris()
+                        CType(rForm, satisfaktura).TextEdit1.Text = b
+                        CType(rForm, satisfaktura).axtaris()
                         aftobaglan()
                     ElseIf TypeOf rForm Is yenisatisfaktura Then
 
-                        yenisatisfaktura.TextEdit1.Text = b
-                        yenisatisfaktura.axtaris()
+                        CType(rForm, yenisatisfaktura).TextEdit1.Text = b
+                        CType(rForm, yenisatisfaktura).axtaris()
                         aftobaglan()
                     ElseIf TypeOf rForm Is satisqaytarma Then
 
-                        satisqaytarma.TextEdit1.Text = b
-                        satisqaytarma.axtaris()
+                        CType(rForm, satisqaytarma).TextEdit1.Text = b
+                        CType(rForm, satisqaytarma).axtaris()
                         aftobaglan()
 
                     ElseIf TypeOf rForm Is sayimfakturam Then
