@@ -82,7 +82,7 @@ Public Class tereziaclas
             Process.Start(ButtonEdit1.Text.Trim)
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -117,7 +117,7 @@ Public Class tereziaclas
             Process.Start(ButtonEdit1.Text.Trim)
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
