@@ -25,6 +25,7 @@ Public Class yeniambar
                 ambarsiyahi.AmbarlarTableAdapter.Fill(ambarsiyahi.Setambar.ambarlar)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "")
 
         End Try
     End Sub
