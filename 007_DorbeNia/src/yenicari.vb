@@ -64,7 +64,7 @@ Public Class yenicari
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "")
         End Try
     End Sub
     Sub yukle()
