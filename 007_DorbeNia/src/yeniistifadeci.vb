@@ -30,7 +30,8 @@ Public Class yeniistifadeci
 
 
         Catch ex As Exception
-
+            MessageBox.Show("Kassa və ambar məlumatları yüklənmədi." & Environment.NewLine & ex.Message,
+                            "Yükləmə xətası", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         UpdateEmailVisibility()
@@ -159,6 +160,8 @@ Public Class yeniistifadeci
                 formSelahiyyet.ShowDialog()
             End Using
         Catch ex As Exception
+            MessageBox.Show("Səlahiyyətlər açılmadı." & Environment.NewLine & ex.Message,
+                            "Səlahiyyətlər", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
