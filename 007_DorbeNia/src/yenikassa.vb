@@ -33,6 +33,7 @@ Public Class yenikassa
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "")
 
         End Try
     End Sub
@@ -51,6 +52,7 @@ Public Class yenikassa
             Dim bookmarkList As String = CStr(KassalarBindingSource.Current("id"))
             kassasiyahi.KassalarBindingSource.Position = kassasiyahi.KassalarBindingSource.Find("id", bookmarkList)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "")
 
         End Try
     End Sub
