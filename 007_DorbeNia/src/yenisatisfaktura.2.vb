@@ -8,7 +8,7 @@ Partial Public Class yenisatisfaktura
     ''' <summary>
     ''' The order matters: settings, customers and units are filled first, then the grid layout is
     ''' restored, then styled, then the summary is attached. All steps share one Try, so an
-    ''' exception in any step skips every step after it with no message.
+    ''' exception in any step skips every step after it and its message is shown.
     ''' </summary>
     Private Sub yenisatisfaktura_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -67,7 +67,7 @@ Partial Public Class yenisatisfaktura
             SpinEdit2.Properties.DisplayFormat.FormatString = "G29"
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
