@@ -257,6 +257,7 @@ Partial Public Class yenisatisfaktura
             ' BeginUpdate stops the grid repainting after each of the many SetRowCellValue calls
             ' until EndUpdate.
             GridView1.BeginUpdate()
+            Try
             ' DataRowCount counts only data rows, so each invoice line is visited exactly once.
             For i As Integer = 0 To GridView1.DataRowCount - 1
 
@@ -280,7 +281,9 @@ Partial Public Class yenisatisfaktura
                 GridView1.SetRowCellValue(i, "idistifadeci", current("idistifadeci"))
             Next
 
-            GridView1.EndUpdate()
+            Finally
+                GridView1.EndUpdate()
+            End Try
         Catch ex As Exception
             Throw
         End Try
@@ -360,6 +363,7 @@ Partial Public Class yenisatisfaktura
             yenistok.Dispose()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -403,6 +407,7 @@ Partial Public Class yenisatisfaktura
             StokAuditLogForm.ShowForProduct(GridView1.GetFocusedRow()("idmal"), GridView1.GetFocusedRow()("mehsulad"), Me)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
