@@ -8,7 +8,7 @@ Partial Public Class yenisatisfaktura
 
         Try
             Dim ofd As New OpenFileDialog()
-            ofd.Filter = "Excel Files|*.xlsx;*.xlsm;*.xls"
+            ofd.Filter = "Excel Files|*.xlsx;*.xlsm"
             ofd.Title = "Excel-dən Barkod Siyahısı Seçin"
 
             If ofd.ShowDialog() <> DialogResult.OK Then Return
