@@ -601,7 +601,7 @@ Partial Public Class yenistok
         End If
 
         productPriceWarningConfigured = True
-        priceWarningLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        priceWarningLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         priceWarningLabel.Location = New Point(12, LayoutControl1.Bottom + 8)
         ' The container width minus 24 px gives a 12 px margin on each side, matching x=12. The
         ' width never drops below 360.
