@@ -268,7 +268,7 @@ Partial Public Class yenistok
             ' list reloads; if there is no current row this throws and nothing is refreshed.
             selectedProductId = Convert.ToString(MehsulBindingSource.Current("id"))
             PublishCurrentProductIdentity()
-            For Each openForm As Form In Application.OpenForms
+            For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
                 If TypeOf openForm Is stoksecim Then
                     stoksecim.MehsulsiyahiTableAdapter.mehsulsecim(stoksecim.Setmehsul.Mehsulsiyahi)
                     stoksecim.MehsulsiyahiBindingSource.Position = stoksecim.MehsulsiyahiBindingSource.Find("id", selectedProductId)
