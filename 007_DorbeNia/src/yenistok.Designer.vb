@@ -411,7 +411,7 @@ Partial Class yenistok
         Me.SpinEdit2.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
         Me.SpinEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.SpinEdit2.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.SpinEdit2.Properties.EditFormat.FormatString = "2"
+        Me.SpinEdit2.Properties.EditFormat.FormatString = "n2"
         Me.SpinEdit2.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.SpinEdit2.Size = New System.Drawing.Size(185, 22)
         Me.SpinEdit2.StyleController = Me.LayoutControl1
