@@ -47,6 +47,7 @@ Public Class yeniteyinat
                 Me.Close()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "")
         End Try
     End Sub
 
