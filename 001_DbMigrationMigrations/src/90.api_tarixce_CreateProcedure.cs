@@ -11,8 +11,8 @@ namespace DbMigration.Migrations
     {
         public override void Up()
         {
-            // The DATE parameters compare as midnight, so if saat holds times of day, movements
-            // after midnight on the end date fall outside the range.
+            // The DATE parameters compare as midnight, so the range runs up to midnight after
+            // the end date, keeping movements at any time of day on the end date.
             string query = @"
 IF OBJECT_ID(N'[dbo].[api_tarixce]') IS NOT NULL
 BEGIN
@@ -36,7 +36,7 @@ BEGIN
         dbo.herekettipler ON dbo.hereketler.idherekettip = dbo.herekettipler.id
     WHERE 
         dbo.hereketler.idherekettip IN (1, 2, 1009, 1010, 1012, 1015, 1016)
-        AND dbo.hereketler.saat BETWEEN @StartDate AND @EndDate
+        AND dbo.hereketler.saat >= @StartDate AND dbo.hereketler.saat < DATEADD(day, 1, @EndDate)
 END
 
 GO
