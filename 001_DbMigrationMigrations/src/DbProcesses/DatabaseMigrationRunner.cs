@@ -1,7 +1,7 @@
 /*
  * Runs FluentMigrator migrations from this assembly against SQL Server while holding a server-side
  * application lock, so only one client migrates a given database at a time. UpdateWithResult
- * forces TrustServerCertificate into the connection string and takes the session-owned lock. Under
+ * sets TrustServerCertificate when the connection string leaves it unset and takes the session-owned lock. Under
  * the lock it reads the highest applied version from dbo.VersionInfo, migrates, reads the version
  * again and returns both numbers. Any failure other than DatabaseMigrationException is wrapped in
  * one that carries the version reached. Downgrade builds the same runner and migrates down to a
@@ -179,11 +179,10 @@ EXEC sys.sp_releaseapplock
                 throw new ArgumentException("Database connection string is empty.", nameof(connectionString));
 
             // The builder parses and rewrites the string, so the returned text is its normalized
-            // form, with TrustServerCertificate=True added or overriding an existing value.
-            var connectionStringBuilder = new SqlConnectionStringBuilder(connectionString)
-            {
-                TrustServerCertificate = true
-            };
+            // form, with TrustServerCertificate=True added only when the string does not set it.
+            var connectionStringBuilder = new SqlConnectionStringBuilder(connectionString);
+            if (!connectionStringBuilder.ShouldSerialize("TrustServerCertificate"))
+                connectionStringBuilder.TrustServerCertificate = true;
             return connectionStringBuilder.ConnectionString;
         }
 
