@@ -1856,7 +1856,7 @@ namespace DbProcesses
 			END
 
 			if @idqaimetipi=1
-			IF UPDATE(satisqiymeti)
+			IF UPDATE(edv)
 			BEGIN
 			  UPDATE       mehsul
 			SET                
@@ -1989,7 +1989,7 @@ namespace DbProcesses
 			INSERT INTO malhereket
 
 									 (idmal, cixan, giren, tarix1, tarix2, saat, idistifadeci, idqaimetipi, mehsulad, barkod)
-			VALUES(@id, @ilkqaliq,0, @tarix1, @tarix2, @saat,1,14, @mehsul, @barkod)
+			VALUES(@id, -@ilkqaliq,0, @tarix1, @tarix2, @saat,1,14, @mehsul, @barkod)
 
 
 			end
