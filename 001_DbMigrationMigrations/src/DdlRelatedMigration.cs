@@ -25,8 +25,8 @@ namespace DbMigration.Migrations
         public override void Up()
         {
             // The GO before create TRIGGER is required because SQL Server accepts CREATE TRIGGER
-            // only as the first statement of a batch. The trigger copies each column from inserted
-            // into a scalar and branches on idqaimetip, and types other than 1, 2, 5 and 6 write
+            // only as the first statement of a batch. The trigger reads each row of inserted
+            // into scalars and branches on idqaimetip, and types other than 1, 2, 5 and 6 write
             // nothing. For type 5 with yekunmebleg 100, nagdodeme 60, kreditodeme 40 and
             // bonusodeme 0, it writes three rows: 100 as mexaric with idherekettip 2, then 60 and
             // 40 as medaxil with idherekettip 3 and idodeme 1 and 2. A NULL payment compares as
@@ -64,25 +64,12 @@ DECLARE @nomre NVARCHAR(50)
 DECLARE @Workperiodid INT
 DECLARE @yekunmebleg NUMERIC(16,3)
 
-SELECT @id = id FROM inserted
-SELECT @idcari = idcari FROM inserted
-SELECT @idistifadeci = idistifadeci FROM inserted
-SELECT @idkart = idkart FROM inserted
-SELECT @tarix1 = tarix1 FROM inserted
-SELECT @tarix2 = tarix2 FROM inserted
-SELECT @saat = saat FROM inserted
-SELECT @nomre = nomre FROM inserted
-SELECT @idambar = idambar FROM inserted
-SELECT @yekunmebleg = yekunmebleg FROM inserted
-SELECT @endiimmebleg = endirim FROM inserted
-SELECT @nagdodeme = nagdodeme FROM inserted
-SELECT @bonusodeme = bonusodeme FROM inserted
-SELECT @kreditodeme = kreditodeme FROM inserted
-SELECT @idemekdas = idemekdas FROM inserted
-SELECT @idkassa = idkassa FROM inserted
-SELECT @idqaimetip = idqaimetip FROM inserted
-SELECT @idodenistip = idodenistip FROM inserted
-SELECT @Workperiodid = Workperiodid FROM inserted
+DECLARE qaime_cursor CURSOR LOCAL FAST_FORWARD FOR
+    SELECT id, idcari, idistifadeci, idkart, tarix1, tarix2, saat, nomre, idambar, yekunmebleg, endirim, nagdodeme, bonusodeme, kreditodeme, idemekdas, idkassa, idqaimetip, idodenistip, Workperiodid FROM inserted
+OPEN qaime_cursor
+FETCH NEXT FROM qaime_cursor INTO @id, @idcari, @idistifadeci, @idkart, @tarix1, @tarix2, @saat, @nomre, @idambar, @yekunmebleg, @endiimmebleg, @nagdodeme, @bonusodeme, @kreditodeme, @idemekdas, @idkassa, @idqaimetip, @idodenistip, @Workperiodid
+WHILE @@FETCH_STATUS = 0
+BEGIN
 
 IF @idqaimetip = 1
 BEGIN
@@ -135,6 +122,11 @@ BEGIN
         INSERT INTO hereketler (idqaime, idodeme, tarix1, tarix2, saat, mexaric, gorunenmebleg, idistifadeci, idherekettip, idcari, nomre, idmenecer, idkassa, idkart, Workperiodid)
         VALUES (@id, 3, @tarix1, @tarix2, @saat, @bonusodeme, @bonusodeme, @idistifadeci, 4, @idcari, @nomre, @idemekdas, @idkassa, @idkart, @Workperiodid)
 END
+
+    FETCH NEXT FROM qaime_cursor INTO @id, @idcari, @idistifadeci, @idkart, @tarix1, @tarix2, @saat, @nomre, @idambar, @yekunmebleg, @endiimmebleg, @nagdodeme, @bonusodeme, @kreditodeme, @idemekdas, @idkassa, @idqaimetip, @idodenistip, @Workperiodid
+END
+CLOSE qaime_cursor
+DEALLOCATE qaime_cursor
 			
 
 GO
@@ -165,7 +157,8 @@ GO
             // Rewrites only the hereketler rows whose idqaime matches the updated invoice id and
             // never inserts or deletes rows, so an invoice gets movement rows only through the
             // insert trigger. Types 1 and 2 keep the stored idherekettip and also set idambar,
-            // while types 5 and 6 force idherekettip to 2 and 1016 on every matching row.
+            // while types 5 and 6 set idherekettip to 2 and 1016 on the invoice row and keep the
+            // type and amounts of payment rows (types 3 and 4).
             // Workperiodid and idodeme are never changed here. The same GO rule as the insert
             // trigger applies.
             var sql = $@"
@@ -267,10 +260,10 @@ BEGIN
         tarix1 = @tarix1,
         tarix2 = @tarix2,
         saat = @saat,
-        mexaric = @yekunmebleg,
-        gorunenmebleg = @yekunmebleg,
+        mexaric = CASE WHEN idherekettip = 3 THEN mexaric ELSE @yekunmebleg END,
+        gorunenmebleg = CASE WHEN idherekettip = 3 THEN gorunenmebleg ELSE @yekunmebleg END,
         idistifadeci = @idistifadeci,
-        idherekettip = 2,
+        idherekettip = CASE WHEN idherekettip = 3 THEN 3 ELSE 2 END,
         idcari = @idcari,
         nomre = @nomre,
         idmenecer = @idemekdas,
@@ -287,10 +280,10 @@ BEGIN
         tarix1 = @tarix1,
         tarix2 = @tarix2,
         saat = @saat,
-        medaxil = @yekunmebleg,
-        gorunenmebleg = @yekunmebleg,
+        medaxil = CASE WHEN idherekettip = 4 THEN medaxil ELSE @yekunmebleg END,
+        gorunenmebleg = CASE WHEN idherekettip = 4 THEN gorunenmebleg ELSE @yekunmebleg END,
         idistifadeci = @idistifadeci,
-        idherekettip = 1016,
+        idherekettip = CASE WHEN idherekettip = 4 THEN 4 ELSE 1016 END,
         idcari = @idcari,
         nomre = @nomre,
         idmenecer = @idemekdas,
@@ -420,7 +413,7 @@ BEGIN
         malhereket.qiymet * (1 - malhereket.endirimfaiz / 100.0) AS qiymet,
         malhereket.saat,
         CASE 
-            WHEN malhereket.idqaimetipi = 5 THEN 'Satış'
+            WHEN malhereket.idqaimetipi = 5 THEN N'Satış'
             WHEN malhereket.idqaimetipi = 6 THEN 'Qaytarma'
         END AS hareket_tipi,
         malhereket.miqdar * malhereket.qiymet * (1 - malhereket.endirimfaiz / 100.0) AS toplam_tutar
@@ -611,8 +604,8 @@ END
         }
 
         /// <summary>
-        /// Drops the procedure instead of restoring the version 98 definition, so rolling back to
-        /// version 98 leaves no satici_satilan_toplamli procedure.
+        /// Restores the version 98 definition, so rolling back to version 98 leaves that
+        /// satici_satilan_toplamli procedure in place.
         /// </summary>
         public override void Down()
         {
@@ -620,6 +613,35 @@ END
 IF OBJECT_ID('dbo.satici_satilan_toplamli', 'P') IS NOT NULL
 BEGIN
     DROP PROCEDURE dbo.satici_satilan_toplamli
+END
+GO
+
+CREATE PROCEDURE satici_satilan_toplamli
+    @StartDate DATE,
+    @EndDate DATE
+AS
+BEGIN
+    SELECT 
+        mehsul.id,
+        mehsul.mehsul,
+        malhereket.idsatici,
+        SUM(CASE 
+            WHEN malhereket.idqaimetipi = 5 THEN malhereket.miqdar
+            WHEN malhereket.idqaimetipi = 6 THEN -malhereket.miqdar
+        END) AS toplam_miqdar
+    FROM 
+        malhereket
+    INNER JOIN 
+        mehsul ON malhereket.idmal = mehsul.id
+    WHERE 
+        malhereket.idqaimetipi IN (5, 6)
+        AND malhereket.tarix1 BETWEEN @StartDate AND @EndDate
+        AND malhereket.idsatici IS NOT NULL
+        AND malhereket.idsatici <> 0
+    GROUP BY 
+        mehsul.id, mehsul.mehsul, malhereket.idsatici
+    ORDER BY 
+        mehsul.mehsul;
 END
 ";
             Execute.Sql(sql);
