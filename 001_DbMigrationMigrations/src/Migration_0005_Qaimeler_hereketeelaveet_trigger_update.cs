@@ -61,24 +61,12 @@ GO
 			declare @saat datetime
 			declare @nomre nvarchar(50)
 			declare @yekunmebleg numeric(16,3)
-			select @id = id from inserted
-			select @idcari = idcari from inserted
-			select @idistifadeci = idistifadeci from inserted
-			select @idkart = idkart from inserted
-			select @tarix1 = tarix1 from inserted
-			select @tarix2 = tarix2 from inserted
-			select @saat = saat from inserted
-			select @nomre = nomre from inserted
-			select @idambar = idambar from inserted
-			select @yekunmebleg = yekunmebleg from inserted
-			select @endiimmebleg = endirim from inserted
-			select @nagdodeme = nagdodeme from inserted
-			select @bonusodeme = bonusodeme from inserted
-			select @kreditodeme = kreditodeme from inserted
-			select @idemekdas = idemekdas from inserted
-			select @idkassa = idkassa from inserted
-			select @idqaimetip = idqaimetip from inserted
-			select @idodenistip = idodenistip from inserted
+			declare qaimecur cursor local fast_forward for
+			select id, idcari, idistifadeci, idkart, tarix1, tarix2, saat, nomre, idambar, yekunmebleg, endirim, nagdodeme, bonusodeme, kreditodeme, idemekdas, idkassa, idqaimetip, idodenistip from inserted
+			open qaimecur
+			fetch next from qaimecur into @id, @idcari, @idistifadeci, @idkart, @tarix1, @tarix2, @saat, @nomre, @idambar, @yekunmebleg, @endiimmebleg, @nagdodeme, @bonusodeme, @kreditodeme, @idemekdas, @idkassa, @idqaimetip, @idodenistip
+			while @@FETCH_STATUS = 0
+			begin
 
 			--SELECT @kompad =@@SERVERNAME from inserted
 
@@ -180,6 +168,10 @@ GO
 			VALUES(@id,3, @tarix1, @tarix2, @saat, @bonusodeme, @bonusodeme, @idistifadeci,4, @idcari, @nomre, @idemekdas, @idkassa, @idkart)
 
 			end
+			fetch next from qaimecur into @id, @idcari, @idistifadeci, @idkart, @tarix1, @tarix2, @saat, @nomre, @idambar, @yekunmebleg, @endiimmebleg, @nagdodeme, @bonusodeme, @kreditodeme, @idemekdas, @idkassa, @idqaimetip, @idodenistip
+			end
+			close qaimecur
+			deallocate qaimecur
 			GO
 ";
 
