@@ -1,6 +1,6 @@
 /*
  * Recreates the AFTER UPDATE trigger on Qaimeler. It carries an edited invoice's values onto the
- * hereketler rows whose idqaime equals the invoice id. It reads the updated row from inserted. For
+ * hereketler rows whose idqaime equals the invoice id. It reads each updated row from inserted. For
  * idqaimetip 1 and 16 it rewrites medaxil, and for 2 and 15 it rewrites mexaric, along with the
  * dates, user, account, number, manager, cash desk, card and warehouse.
  */
@@ -49,24 +49,26 @@ GO
 			declare @saat datetime
 			declare @nomre nvarchar(50)
 			declare @yekunmebleg numeric(16,3)
-			select @id = id from inserted
-			select @idcari = idcari from inserted
-			select @idistifadeci = idistifadeci from inserted
-			select @idkart = idkart from inserted
-			select @tarix1 = tarix1 from inserted
-			select @tarix2 = tarix2 from inserted
-			select @saat = saat from inserted
-			select @nomre = nomre from inserted
-			select @idambar = idambar from inserted
-			select @yekunmebleg = yekunmebleg from inserted
-			select @endiimmebleg = endirim from inserted
-			select @nagdodeme = nagdodeme from inserted
-			select @bonusodeme = bonusodeme from inserted
-			select @kreditodeme = kreditodeme from inserted
-			select @idemekdas = idemekdas from inserted
-			select @idkassa = idkassa from inserted
-			select @idqaimetip = idqaimetip from inserted
-			select @idodenistip = idodenistip from inserted
+			select @id = min(id) from inserted
+			while @id is not null
+			begin
+			select @idcari = idcari from inserted where id = @id
+			select @idistifadeci = idistifadeci from inserted where id = @id
+			select @idkart = idkart from inserted where id = @id
+			select @tarix1 = tarix1 from inserted where id = @id
+			select @tarix2 = tarix2 from inserted where id = @id
+			select @saat = saat from inserted where id = @id
+			select @nomre = nomre from inserted where id = @id
+			select @idambar = idambar from inserted where id = @id
+			select @yekunmebleg = yekunmebleg from inserted where id = @id
+			select @endiimmebleg = endirim from inserted where id = @id
+			select @nagdodeme = nagdodeme from inserted where id = @id
+			select @bonusodeme = bonusodeme from inserted where id = @id
+			select @kreditodeme = kreditodeme from inserted where id = @id
+			select @idemekdas = idemekdas from inserted where id = @id
+			select @idkassa = idkassa from inserted where id = @id
+			select @idqaimetip = idqaimetip from inserted where id = @id
+			select @idodenistip = idodenistip from inserted where id = @id
 
 			--SELECT @kompad =@@SERVERNAME from inserted
 
@@ -123,6 +125,8 @@ GO
 
 			WHERE(idqaime = @id)
 
+			end
+			select @id = min(id) from inserted where id > @id
 			end
 			GO
 ";
