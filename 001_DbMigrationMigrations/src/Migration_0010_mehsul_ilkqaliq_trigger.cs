@@ -1,7 +1,7 @@
 /*
  * Installs an after-insert trigger on mehsul that turns a new product's ilkqaliq into a malhereket
- * stock movement. The trigger first copies the product's id, name and barcode, and the quantity,
- * from inserted into variables. A positive quantity is written to giren with idqaimetipi 13. A
+ * stock movement, one for each product the insert adds, with its id, name, barcode and quantity.
+ * A positive quantity is written to giren with idqaimetipi 13. A
  * negative one is negated into cixan with idqaimetipi 14, so -5 gives cixan 5. A quantity of zero
  * or null adds no row.
  */
@@ -66,20 +66,20 @@ select @barkod=barkod from inserted
 
 --SELECT @kompad=@@SERVERNAME from inserted
 
-if @ilkqaliq>0
+if exists (select 1 from inserted where ilkqaliq>0)
 begin
 INSERT INTO malhereket
                          (idmal,giren,cixan,tarix1,tarix2,saat,idistifadeci,idqaimetipi,mehsulad,barkod,qeydler)
-VALUES        (@id,@ilkqaliq,0,@tarix1,@tarix2,@saat,1,13,@mehsul,@barkod,'İlk sayim')
+SELECT        id,ilkqaliq,0,@tarix1,@tarix2,@saat,1,13,mehsul,barkod,'İlk sayim' FROM inserted WHERE ilkqaliq>0
 
 
 end
 
-if @ilkqaliq<0
+if exists (select 1 from inserted where ilkqaliq<0)
 begin
 INSERT INTO malhereket
                          (idmal,cixan,giren,tarix1,tarix2,saat,idistifadeci,idqaimetipi,mehsulad,barkod,qeydler)
-VALUES        (@id,@ilkqaliq * -1,0,@tarix1,@tarix2,@saat,1,14,@mehsul,@barkod,'Ilk sayim')
+SELECT        id,ilkqaliq * -1,0,@tarix1,@tarix2,@saat,1,14,mehsul,barkod,'Ilk sayim' FROM inserted WHERE ilkqaliq<0
 
 
 end
