@@ -46,20 +46,20 @@ select @idistifadeci=1 from inserted
 select @ilkqaliq=ilkqaliq from inserted
 
 
-if @ilkqaliq>0
+if exists(select 1 from inserted where ilkqaliq>0)
 begin
 INSERT INTO hereketler
                          (idherekettip,medaxil,mexaric,gorunenmebleg,idcari,tarix1,tarix2,saat,qeydler)
-VALUES        (1013,0,@ilkqaliq,@ilkqaliq,@idcari,@tarix1,@tarix2,@saat,'Evvelden Borclu')
+SELECT        1013,0,ilkqaliq,ilkqaliq,id,@tarix1,@tarix2,@saat,'Evvelden Borclu' from inserted where ilkqaliq>0
 
 
 end
 
-if @ilkqaliq<0
+if exists(select 1 from inserted where ilkqaliq<0)
 begin
 INSERT INTO hereketler
                           (idherekettip,medaxil,mexaric,gorunenmebleg,idcari,tarix1,tarix2,saat,qeydler)
-VALUES         (1014,@ilkqaliq*-1,0,@ilkqaliq*-1,@idcari,@tarix1,@tarix2,@saat,'Evvelden Alacaqli')
+SELECT         1014,ilkqaliq*-1,0,ilkqaliq*-1,id,@tarix1,@tarix2,@saat,'Evvelden Alacaqli' from inserted where ilkqaliq<0
 
 
 end
