@@ -71,28 +71,28 @@ CREATE TRIGGER[dbo].[hereketupdate]
 
 
 
-			if @idqaimetip=1
+			if exists (select 1 from inserted where idqaimetip=1)
 			begin
 			update hereketler
 			set
 
 
-									idqaime=@id, tarix1=@tarix1,tarix2=@tarix2,saat=@saat,medaxil=@yekunmebleg,gorunenmebleg=@yekunmebleg,idistifadeci=@idistifadeci,idcari=@idcari,nomre=@nomre,idmenecer=@idemekdas,idkassa=@idkassa,idkart=@idkart,idambar=@idambar
+									idqaime=i.id, tarix1=i.tarix1,tarix2=i.tarix2,saat=i.saat,medaxil=i.yekunmebleg,gorunenmebleg=i.yekunmebleg,idistifadeci=i.idistifadeci,idcari=i.idcari,nomre=i.nomre,idmenecer=i.idemekdas,idkassa=i.idkassa,idkart=i.idkart,idambar=i.idambar
 
-
-			WHERE(idqaime = @id)
+			from hereketler inner join inserted i on (hereketler.idqaime = i.id)
+			WHERE(i.idqaimetip = 1)
 
 			end
-			if @idqaimetip=2
+			if exists (select 1 from inserted where idqaimetip=2)
 			begin
 			update hereketler
 			set
 
 
-								   idqaime=@id,  tarix1=@tarix1,tarix2=@tarix2,saat=@saat,mexaric=@yekunmebleg,gorunenmebleg=@yekunmebleg,idistifadeci=@idistifadeci,idcari=@idcari,nomre=@nomre,idmenecer=@idemekdas,idkassa=@idkassa,idkart=@idkart,idambar=@idambar
+								   idqaime=i.id,  tarix1=i.tarix1,tarix2=i.tarix2,saat=i.saat,mexaric=i.yekunmebleg,gorunenmebleg=i.yekunmebleg,idistifadeci=i.idistifadeci,idcari=i.idcari,nomre=i.nomre,idmenecer=i.idemekdas,idkassa=i.idkassa,idkart=i.idkart,idambar=i.idambar
 
-
-			WHERE(idqaime = @id)
+			from hereketler inner join inserted i on (hereketler.idqaime = i.id)
+			WHERE(i.idqaimetip = 2)
 
 			end
 
