@@ -1,6 +1,6 @@
 /*
  * Recreates the menfetelave trigger on malhereket, which logs profit data into Menfeet after an
- * insert. The trigger reads the columns of inserted into variables and then checks idqaimetipi.
+ * insert. The trigger checks idqaimetipi of each inserted row.
  * Types 5 and 15 record the cixan quantity, while types 6 and 16 record the giren quantity. Any
  * other type writes nothing.
  */
@@ -50,36 +50,36 @@ GO
 
 
 			--SELECT @kompad=@@SERVERNAME from inserted
-			if @idqaimetipi=5
+			if exists(select 1 from inserted where idqaimetipi=5)
 			begin
 
 			INSERT INTO Menfeet
 									 (idmalhereket,tarix,saat,menfetqiymet,satilanqiymet,cixanmiqdar,idmehsul,idmenfettipi)
-			VALUES        (@id,@tarix1,@saat,@menfetqiymet,@endrimsonracixanqiymet,@cixan,@idmal,5)
+			SELECT id,cast(tarix1 as date),saat,menfetqiymet,endrimsonracixanqiymet,cixan,idmal,5 from inserted where idqaimetipi=5
 			end
 
-			if @idqaimetipi=15
+			if exists(select 1 from inserted where idqaimetipi=15)
 			begin
 
 			INSERT INTO Menfeet
 									 (idmalhereket,tarix,saat,menfetqiymet,satilanqiymet,cixanmiqdar,idmehsul,idmenfettipi)
-			VALUES        (@id,@tarix1,@saat,@menfetqiymet,@endrimsonracixanqiymet,@cixan,@idmal,15)
+			SELECT id,cast(tarix1 as date),saat,menfetqiymet,endrimsonracixanqiymet,cixan,idmal,15 from inserted where idqaimetipi=15
 			end
 
-			if @idqaimetipi=6
+			if exists(select 1 from inserted where idqaimetipi=6)
 			begin
 
 			INSERT INTO Menfeet
 									 (idmalhereket,tarix,saat,menfetqiymet,satilanqiymet,cixanmiqdar,idmehsul,idmenfettipi)
-			VALUES        (@id,@tarix1,@saat,@menfetqiymet,@endrimsonracixanqiymet,@giren,@idmal,6)
+			SELECT id,cast(tarix1 as date),saat,menfetqiymet,endrimsonracixanqiymet,giren,idmal,6 from inserted where idqaimetipi=6
 			end
 
-			if @idqaimetipi=16
+			if exists(select 1 from inserted where idqaimetipi=16)
 			begin
 
 			INSERT INTO Menfeet
 									 (idmalhereket,tarix,saat,menfetqiymet,satilanqiymet,cixanmiqdar,idmehsul,idmenfettipi)
-			VALUES        (@id,@tarix1,@saat,@menfetqiymet,@endrimsonracixanqiymet,@giren,@idmal,16)
+			SELECT id,cast(tarix1 as date),saat,menfetqiymet,endrimsonracixanqiymet,giren,idmal,16 from inserted where idqaimetipi=16
 			end
 
 GO
