@@ -38,15 +38,12 @@ GO
 			Declare @saat datetime
 			Declare @MEDAXIL numeric(16, 3)
 			Declare @MEXARIC numeric(16, 3)
-			Select @IDHEREKETTIP=idherekettip from inserted
-			Select @ID=id from inserted
-			Select @IDODEME=idodeme from inserted
-			Select @idkassa=idkassa from inserted
-			Select @IDISTIFADECI=idistifadeci from inserted
-			Select @TARIX1=tarix1 from inserted
-			Select @MEDAXIL=medaxil from inserted
-			Select @MEXARIC=mexaric from inserted
-			Select @saat=saat from inserted
+			Declare hereket_cursor cursor local fast_forward for
+				Select idherekettip, id, idodeme, idkassa, idistifadeci, tarix1, medaxil, mexaric, saat from inserted
+			open hereket_cursor
+			fetch next from hereket_cursor into @IDHEREKETTIP, @ID, @IDODEME, @idkassa, @IDISTIFADECI, @TARIX1, @MEDAXIL, @MEXARIC, @saat
+			while @@FETCH_STATUS = 0
+			begin
 
 			if (@IDHEREKETTIP=3)
 				if (@IDODEME=1)
@@ -65,6 +62,10 @@ GO
 					insert into herekettoplam(idhereket, iduser, tarix,saat, bonusmexaric,idkassa) values (@ID, @IDISTIFADECI, @TARIX1,@saat, @MEXARIC,@idkassa)
 				else print(' ')
 			else print(' ')
+			fetch next from hereket_cursor into @IDHEREKETTIP, @ID, @IDODEME, @idkassa, @IDISTIFADECI, @TARIX1, @MEDAXIL, @MEXARIC, @saat
+			end
+			close hereket_cursor
+			deallocate hereket_cursor
 			end
 
 
