@@ -12,8 +12,8 @@ namespace DbMigration.Migrations
         public override void Up()
         {
 			// Type 6 rows count negatively, so a product sold for 100 and returned for 30 scores
-			// 70. The grouping also includes menfetqiymet, so one product moved at two cost prices
-			// yields two separately ranked rows.
+			// 70. Rows are grouped per product, so one product moved at two cost prices
+			// yields a single ranked row.
 			string query = @"
 IF OBJECT_ID(N'[dbo].[pSatisRapor_en_cok_satan]') IS NOT NULL
 BEGIN
@@ -34,7 +34,8 @@ BEGIN
 	INNER JOIN mehsul me ON me.id=mh.idmal
 	WHERE mh.idqaimetipi IN (5,6)
 		AND mh.saat BETWEEN @ilktarix AND CAST(@sontarix AS DATETIME)
-		GROUP BY mh.idmal, mh.menfetqiymet, me.mehsul,me.barkod
+		GROUP BY mh.idmal, me.mehsul,me.barkod
+		ORDER BY [Sıra]
 	END
 GO
 ";
