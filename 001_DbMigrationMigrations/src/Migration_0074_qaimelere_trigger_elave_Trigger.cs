@@ -61,26 +61,28 @@ GO
 			declare @nomre nvarchar(50)
 			declare @Workperiodid int
 			declare @yekunmebleg numeric(16,3)
-			select @id = id from inserted
-			select @idcari = idcari from inserted
-			select @idistifadeci = idistifadeci from inserted
-			select @idkart = idkart from inserted
-			select @tarix1 = tarix1 from inserted
-			select @tarix2 = tarix2 from inserted
-			select @saat = saat from inserted
-			select @nomre = nomre from inserted
-			select @idambar = idambar from inserted
-			select @yekunmebleg = yekunmebleg from inserted
-			select @endiimmebleg = endirim from inserted
-			select @nagdodeme = nagdodeme from inserted
-			select @bonusodeme = bonusodeme from inserted
-			select @kreditodeme = kreditodeme from inserted
-			select @kredit = kredit from inserted
-			select @idemekdas = idemekdas from inserted
-			select @idkassa = idkassa from inserted
-			select @idqaimetip = idqaimetip from inserted
-			select @idodenistip = idodenistip from inserted
-			select @Workperiodid = Workperiodid from inserted
+			select @id = min(id) from inserted
+			while @id is not null
+			begin
+			select @idcari = idcari from inserted where id = @id
+			select @idistifadeci = idistifadeci from inserted where id = @id
+			select @idkart = idkart from inserted where id = @id
+			select @tarix1 = tarix1 from inserted where id = @id
+			select @tarix2 = tarix2 from inserted where id = @id
+			select @saat = saat from inserted where id = @id
+			select @nomre = nomre from inserted where id = @id
+			select @idambar = idambar from inserted where id = @id
+			select @yekunmebleg = yekunmebleg from inserted where id = @id
+			select @endiimmebleg = endirim from inserted where id = @id
+			select @nagdodeme = nagdodeme from inserted where id = @id
+			select @bonusodeme = bonusodeme from inserted where id = @id
+			select @kreditodeme = kreditodeme from inserted where id = @id
+			select @kredit = kredit from inserted where id = @id
+			select @idemekdas = idemekdas from inserted where id = @id
+			select @idkassa = idkassa from inserted where id = @id
+			select @idqaimetip = idqaimetip from inserted where id = @id
+			select @idodenistip = idodenistip from inserted where id = @id
+			select @Workperiodid = Workperiodid from inserted where id = @id
 
 		if @idqaimetip=1
 			begin
@@ -163,6 +165,9 @@ GO
 										 (idqaime, idodeme, tarix1, tarix2, saat, mexaric, gorunenmebleg, idistifadeci, idherekettip, idcari, nomre, idmenecer, idkassa, idkart,Workperiodid)
 			VALUES(@id,3, @tarix1, @tarix2, @saat, @bonusodeme, @bonusodeme, @idistifadeci,4, @idcari, @nomre, @idemekdas, @idkassa, @idkart,@Workperiodid)
 
+			end
+
+			select @id = min(id) from inserted where id > @id
 			end
 
 GO
