@@ -26,7 +26,7 @@ GO
 create PROCEDURE [dbo].[p_tedarukcu_Satilanmehsullar](@ilktarix DATE, @sontarix DATE, @idtedaukcu INT)
 AS
 BEGIN
-	SELECT ROW_NUMBER() OVER (ORDER BY SUM((CASE WHEN mh.idqaimetipi=6 THEN -1 ELSE 1 END)* mh.miqdar*((mh.qiymet- mh.endirimmebleg))) DESC) AS  [Sıra],
+	SELECT ROW_NUMBER() OVER (ORDER BY SUM((CASE mh.idqaimetipi WHEN 6 THEN -1 WHEN 5 THEN 1 ELSE 0 END)* mh.miqdar*((mh.qiymet- mh.endirimmebleg))) DESC) AS  [Sıra],
 		mh.idmal, me.mehsul, me.barkod,
 		SUM((CASE mh.idqaimetipi WHEN 6 THEN -1 WHEN 5 THEN 1 ELSE 0 END)* mh.miqdar) as miqdar,
 		SUM((CASE mh.idqaimetipi WHEN 6THEN -1 WHEN 5 THEN 1 ELSE 0 END)* mh.miqdar*(mh.qiymet- mh.endirimmebleg)) AS [Toplam Net Satış Tutarı],
@@ -35,7 +35,7 @@ BEGIN
 	FROM  malhereket mh
 	INNER JOIN mehsul me ON me.id=mh.idmal
 	LEFT JOIN cariler cr On cr.id=me.idtedaukcu
-	WHERE mh.tarix1 BETWEEN @ilktarix AND CAST(@sontarix AS DATE)
+	WHERE CAST(mh.tarix1 AS DATE) BETWEEN @ilktarix AND @sontarix
 	AND (@idtedaukcu=0 OR (@idtedaukcu<>0 AND @idtedaukcu=me.idtedaukcu))
 	GROUP BY mh.idmal, me.idtedaukcu, cr.cariad, me.mehsul,me.barkod
 END
