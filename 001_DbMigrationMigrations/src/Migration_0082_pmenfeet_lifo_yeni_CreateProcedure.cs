@@ -48,7 +48,7 @@ BEGIN
         me.mehsul,
         me.barkod,
        
-        (Giren-Cixan) * (mh.qiymet - mh.endirimmebleg) AS [Satış Toplam]
+        (CASE mh.idqaimetipi WHEN 6 THEN -mh.miqdar WHEN 5 THEN mh.miqdar ELSE 0 END) * (mh.qiymet - mh.endirimmebleg) AS [Satış Toplam]
 FROM  malhereket mh
 INNER JOIN  mehsul me ON me.id = mh.idmal
 WHERE mh.idqaimetipi IN (5,6) AND CAST(mh.tarix1 AS DATE) BETWEEN @ilktarix AND @sontarix 
