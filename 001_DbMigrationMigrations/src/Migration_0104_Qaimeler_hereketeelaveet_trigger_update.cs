@@ -113,6 +113,14 @@ BEGIN
 
     END TRY
     BEGIN CATCH
+        DECLARE @ErrorNumber INT = ERROR_NUMBER();
+        DECLARE @ErrorMessage NVARCHAR(4000) = ERROR_MESSAGE();
+        DECLARE @ErrorProcedure NVARCHAR(128) = ERROR_PROCEDURE();
+        DECLARE @ErrorLine INT = ERROR_LINE();
+
+        IF XACT_STATE() <> 0
+            ROLLBACK TRANSACTION;
+
         -- Hata loglama
         INSERT INTO TriggerErrorLog (
             ErrorNumber, 
@@ -122,15 +130,15 @@ BEGIN
             ErrorTime
         )
         VALUES (
-            ERROR_NUMBER(),
-            ERROR_MESSAGE(),
-            ERROR_PROCEDURE(),
-            ERROR_LINE(),
+            @ErrorNumber,
+            @ErrorMessage,
+            @ErrorProcedure,
+            @ErrorLine,
             GETDATE()
         );
 
         -- Hatanın yayılmasını sağlamak için hata fırlatma
-        RAISERROR ('Tetikleyici sırasında bir hata oluştu.', 16, 1);
+        RAISERROR ('%s', 16, 1, @ErrorMessage);
     END CATCH
 END
 
