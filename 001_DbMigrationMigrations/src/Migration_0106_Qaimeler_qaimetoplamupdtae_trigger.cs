@@ -67,6 +67,9 @@ BEGIN
 
     END TRY
     BEGIN CATCH
+        IF XACT_STATE() <> 0
+            ROLLBACK TRANSACTION;
+
         -- Hata loglama
         INSERT INTO TriggerErrorLog (
             ErrorNumber, 
