@@ -28,8 +28,8 @@ namespace DbMigration.Migrations
             // those for 2 and 5 carry it in mexaric; the opposite column is zeroed. For example, a
             // type 5 invoice edited to yekunmebleg 50, nagdodeme 30, kreditodeme 0, bonusodeme 20
             // sets the idherekettip 2 row to mexaric 50, the idodeme 1 row to medaxil 30 and the
-            // idodeme 3 row to medaxil 20. The idodeme 2 row is not matched because the
-            // kreditodeme > 0 filter fails.
+            // idodeme 3 row to medaxil 20. The idodeme 2 row, if it exists, is set to
+            // medaxil 0.
             var sql = @"
 IF OBJECT_ID ('[dbo].[hereketupdate]') IS NOT NULL  
 BEGIN
@@ -103,7 +103,7 @@ BEGIN
     INNER JOIN inserted i ON h.idqaime = i.id
     WHERE i.idqaimetip = 5 AND h.idherekettip = 2;
 
-    -- idqaimetip = 5 ve nagdodeme > 0 için (UPDATE)
+    -- idqaimetip = 5 ve nagdodeme için (UPDATE)
     UPDATE h
     SET 
         h.tarix1 = i.tarix1,
@@ -121,9 +121,9 @@ BEGIN
         h.mexaric = 0
     FROM hereketler h
     INNER JOIN inserted i ON h.idqaime = i.id
-    WHERE i.idqaimetip = 5 AND i.nagdodeme > 0 AND h.idodeme = 1;
+    WHERE i.idqaimetip = 5 AND h.idodeme = 1;
 
-    -- idqaimetip = 5 ve kreditodeme > 0 için (UPDATE)
+    -- idqaimetip = 5 ve kreditodeme için (UPDATE)
     UPDATE h
     SET 
         h.tarix1 = i.tarix1,
@@ -141,9 +141,9 @@ BEGIN
         h.mexaric = 0
     FROM hereketler h
     INNER JOIN inserted i ON h.idqaime = i.id
-    WHERE i.idqaimetip = 5 AND i.kreditodeme > 0 AND h.idodeme = 2;
+    WHERE i.idqaimetip = 5 AND h.idodeme = 2;
 
-    -- idqaimetip = 5 ve bonusodeme > 0 için (UPDATE)
+    -- idqaimetip = 5 ve bonusodeme için (UPDATE)
     UPDATE h
     SET 
         h.tarix1 = i.tarix1,
@@ -161,7 +161,7 @@ BEGIN
         h.mexaric = 0
     FROM hereketler h
     INNER JOIN inserted i ON h.idqaime = i.id
-    WHERE i.idqaimetip = 5 AND i.bonusodeme > 0 AND h.idodeme = 3;
+    WHERE i.idqaimetip = 5 AND h.idodeme = 3;
 
     -- idqaimetip = 6 için ana kayıt (UPDATE)
     UPDATE h
@@ -183,7 +183,7 @@ BEGIN
     INNER JOIN inserted i ON h.idqaime = i.id
     WHERE i.idqaimetip = 6 AND h.idherekettip = 1016;
 
-    -- idqaimetip = 6 ve nagdodeme > 0 için (UPDATE)
+    -- idqaimetip = 6 ve nagdodeme için (UPDATE)
     UPDATE h
     SET 
         h.tarix1 = i.tarix1,
@@ -201,9 +201,9 @@ BEGIN
         h.medaxil = 0
     FROM hereketler h
     INNER JOIN inserted i ON h.idqaime = i.id
-    WHERE i.idqaimetip = 6 AND i.nagdodeme > 0 AND h.idodeme = 1;
+    WHERE i.idqaimetip = 6 AND h.idodeme = 1;
 
-    -- idqaimetip = 6 ve kreditodeme > 0 için (UPDATE)
+    -- idqaimetip = 6 ve kreditodeme için (UPDATE)
     UPDATE h
     SET 
         h.tarix1 = i.tarix1,
@@ -221,9 +221,9 @@ BEGIN
         h.medaxil = 0
     FROM hereketler h
     INNER JOIN inserted i ON h.idqaime = i.id
-    WHERE i.idqaimetip = 6 AND i.kreditodeme > 0 AND h.idodeme = 2;
+    WHERE i.idqaimetip = 6 AND h.idodeme = 2;
 
-    -- idqaimetip = 6 ve bonusodeme > 0 için (UPDATE)
+    -- idqaimetip = 6 ve bonusodeme için (UPDATE)
     UPDATE h
     SET 
         h.tarix1 = i.tarix1,
@@ -241,7 +241,7 @@ BEGIN
         h.medaxil = 0
     FROM hereketler h
     INNER JOIN inserted i ON h.idqaime = i.id
-    WHERE i.idqaimetip = 6 AND i.bonusodeme > 0 AND h.idodeme = 3;
+    WHERE i.idqaimetip = 6 AND h.idodeme = 3;
 
 END
 
