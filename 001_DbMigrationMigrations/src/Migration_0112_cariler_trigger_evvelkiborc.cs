@@ -22,8 +22,8 @@ namespace DbMigration.Migrations
         /// minus medaxil, less the same difference over inserted, gives the balance before this
         /// statement. Example: customer 7 has rows totalling mexaric 100 and medaxil 30, and a row
         /// with mexaric 50 is inserted. TotalSums gives 150 − 30 = 120 and InsertedSums gives 50 −
-        /// 0 = 50, so evvelkiborc becomes 70. SUM skips NULLs, and an all-NULL group yields NULL,
-        /// which ISNULL turns into 0. On delete, customers who still have movements keep their
+        /// 0 = 50, so evvelkiborc becomes 70. SUM skips NULLs, and ISNULL counts an all-NULL sum
+        /// as 0. On delete, customers who still have movements keep their
         /// evvelkiborc.
         /// </summary>
         public override void Up()
@@ -84,8 +84,8 @@ namespace DbMigration.Migrations
                         PreviousBalances AS (
                             SELECT
                                 ts.idcari,
-                                (ts.total_mexaric - ts.total_medaxil) - 
-                                (isum.sum_mexaric - isum.sum_medaxil) AS prev_qaliq
+                                (ISNULL(ts.total_mexaric, 0) - ISNULL(ts.total_medaxil, 0)) - 
+                                (ISNULL(isum.sum_mexaric, 0) - ISNULL(isum.sum_medaxil, 0)) AS prev_qaliq
                             FROM TotalSums ts
                             INNER JOIN InsertedSums isum ON ts.idcari = isum.idcari
                         )
