@@ -1,7 +1,7 @@
 /*
  * Registers a new Sayim invoice type, adds a nullable decimal(16,3) column evvelkiqaliq to
  * malhereket, and inserts a cariler row with the fixed id 0. Down drops the column and deletes the
- * type row.
+ * type row and the cariler row.
  */
 using FluentMigrator;
 
@@ -40,6 +40,7 @@ SET IDENTITY_INSERT cariler OFF;
         {
             Delete.Column("evvelkiqaliq").FromTable("malhereket");
             Delete.FromTable("Qaimetipler").Row(new { qaimetipi = "Sayim" });
+            Delete.FromTable("cariler").Row(new { id = 0 });
         }
     }
 }
