@@ -54,7 +54,7 @@ BEGIN
         me.mehsul,
         me.barkod,
         car.cariad,
-        (Giren-Cixan) * (mh.qiymet - mh.endirimmebleg) AS [Satış Toplam]
+        (CASE mh.idqaimetipi WHEN 6 THEN -mh.miqdar WHEN 5 THEN mh.miqdar ELSE 0 END) * (mh.qiymet - mh.endirimmebleg) AS [Satış Toplam]
 FROM malhereket mh
 INNER JOIN mehsul me ON me.id = mh.idmal
 INNER JOIN cariler car ON car.id = mh.idcari
