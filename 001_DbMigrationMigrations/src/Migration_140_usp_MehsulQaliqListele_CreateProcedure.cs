@@ -69,8 +69,16 @@ BEGIN
                      WHEN h.idqaimetipi=6 THEN -COALESCE(h.giren,0)
                      ELSE 0 END) AS SatisNetQty,
 
-            MAX(CASE WHEN h.idqaimetipi=1 THEN h.girenqiymet END) AS SonAlisQiymeti,
-            MAX(CASE WHEN h.idqaimetipi=5 THEN h.endrimsonracixanqiymet END) AS SonSatisQiymeti
+            (SELECT TOP 1 h2.girenqiymet FROM malhereket h2
+              WHERE h2.idmal = m.id AND h2.idqaimetipi=1 AND h2.girenqiymet IS NOT NULL
+                AND ( (@BasTarix IS NULL OR @SonTarix IS NULL)
+                      OR (h2.tarix1 >= @BasTarix AND h2.tarix1 < DATEADD(DAY,1,@SonTarix)) )
+              ORDER BY h2.tarix1 DESC, h2.id DESC) AS SonAlisQiymeti,
+            (SELECT TOP 1 h3.endrimsonracixanqiymet FROM malhereket h3
+              WHERE h3.idmal = m.id AND h3.idqaimetipi=5 AND h3.endrimsonracixanqiymet IS NOT NULL
+                AND ( (@BasTarix IS NULL OR @SonTarix IS NULL)
+                      OR (h3.tarix1 >= @BasTarix AND h3.tarix1 < DATEADD(DAY,1,@SonTarix)) )
+              ORDER BY h3.tarix1 DESC, h3.id DESC) AS SonSatisQiymeti
         FROM mehsul m
         LEFT JOIN cariler          c  ON m.idtedaukcu   = c.id
         LEFT JOIN mehsulolcu       mo ON m.idolcu       = mo.id
