@@ -18,9 +18,9 @@ IF OBJECT_ID(N'[dbo].[sp_StokDeyerVsDunen]', N'P') IS NOT NULL
     DROP PROCEDURE [dbo].[sp_StokDeyerVsDunen];
 ");
 
-            // @yesterdayEnd is one second before today's midnight, so a run at 14:30 uses 23:59:59
-            // of the previous day. Rows dated after a cut-off, or with a null tarix1, are left out
-            // of that figure. Negative balances add nothing to either total. The percentage is
+            // @yesterdayEnd is today's midnight, used as an exclusive bound, so a run at 14:30 counts
+            // the whole of the previous day. Rows dated after @now, at or after @yesterdayEnd, or with
+            // a null tarix1, are left out of that figure. Negative balances add nothing to either total. The percentage is
             // NULL when yesterday's value is 0, which avoids dividing by zero; a value of 1200
             // today against 1000 yesterday gives 20.00.
             Execute.Sql(@"
@@ -31,7 +31,7 @@ BEGIN
 
     DECLARE @now datetime = GETDATE();
     DECLARE @today0 date = CAST(@now AS date);
-    DECLARE @yesterdayEnd datetime = DATEADD(second, -1, CAST(@today0 AS datetime));
+    DECLARE @yesterdayEnd datetime = CAST(@today0 AS datetime);
 
     ;WITH Q AS
     (
@@ -39,8 +39,8 @@ BEGIN
             mh.idmal,
             GirenNow  = SUM(CASE WHEN mh.tarix1 <= @now THEN ISNULL(mh.giren,0) ELSE 0 END),
             CixanNow  = SUM(CASE WHEN mh.tarix1 <= @now THEN ISNULL(mh.cixan,0) ELSE 0 END),
-            GirenY    = SUM(CASE WHEN mh.tarix1 <= @yesterdayEnd THEN ISNULL(mh.giren,0) ELSE 0 END),
-            CixanY    = SUM(CASE WHEN mh.tarix1 <= @yesterdayEnd THEN ISNULL(mh.cixan,0) ELSE 0 END)
+            GirenY    = SUM(CASE WHEN mh.tarix1 < @yesterdayEnd THEN ISNULL(mh.giren,0) ELSE 0 END),
+            CixanY    = SUM(CASE WHEN mh.tarix1 < @yesterdayEnd THEN ISNULL(mh.cixan,0) ELSE 0 END)
         FROM dbo.malhereket mh
         GROUP BY mh.idmal
     ),
