@@ -94,6 +94,10 @@ BEGIN
         CONSTRAINT UQ_selahiyet_sablon_icazeleri UNIQUE (sablon_id, icaze_kodu)
     );
 END;
+");
+
+        Execute.Sql(@"
+SET NOCOUNT ON;
 
 DECLARE @Templates TABLE
 (
