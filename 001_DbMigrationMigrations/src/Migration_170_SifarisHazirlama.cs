@@ -133,7 +133,7 @@ BEGIN
     IF @MaksimumQaliq < 0 SET @MaksimumQaliq = 0;
     IF @SifarisMiqdari < 1 SET @SifarisMiqdari = 10;
     IF @SonTarix IS NULL SET @SonTarix = GETDATE();
-    IF @BasTarix IS NULL SET @BasTarix = DATEADD(day, -@AnalizGun, @SonTarix);
+    IF @BasTarix IS NULL SET @BasTarix = DATEADD(day, -@AnalizGun, CONVERT(date, @SonTarix));
     IF @BasTarix > @SonTarix
     BEGIN
         DECLARE @TmpTarix datetime = @BasTarix;
@@ -247,7 +247,7 @@ BEGIN
         FROM FilteredRows AS fr
     )
     SELECT
-        ROW_NUMBER() OVER (ORDER BY COALESCE(c.cariad COLLATE DATABASE_DEFAULT, c.firma COLLATE DATABASE_DEFAULT, N'Tedarukcusuz'), fr.Prioritet DESC, fr.MehsulAdi) AS Sira,
+        ROW_NUMBER() OVER (ORDER BY COALESCE(NULLIF(c.cariad COLLATE DATABASE_DEFAULT, N''), NULLIF(c.firma COLLATE DATABASE_DEFAULT, N''), N'Tedarukcusuz / son alis tapilmadi'), fr.Prioritet DESC, fr.MehsulAdi) AS Sira,
         fr.TedarukcuId,
         COALESCE(NULLIF(c.cariad COLLATE DATABASE_DEFAULT, N''), NULLIF(c.firma COLLATE DATABASE_DEFAULT, N''), N'Tedarukcusuz / son alis tapilmadi') AS Tedarukcu,
         fr.TedarukcuMenbeyi,
