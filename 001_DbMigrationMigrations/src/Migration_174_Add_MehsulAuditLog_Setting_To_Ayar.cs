@@ -82,7 +82,10 @@ namespace DbMigration.Migrations
                       AND c.name = N'mehsulauditlogaktiv';
 
                     IF @constraintName IS NOT NULL
-                        EXEC(N'ALTER TABLE dbo.Ayar DROP CONSTRAINT ' + QUOTENAME(@constraintName));
+                    BEGIN
+                        DECLARE @dropSql nvarchar(400) = N'ALTER TABLE dbo.Ayar DROP CONSTRAINT ' + QUOTENAME(@constraintName);
+                        EXEC(@dropSql);
+                    END
 
                     ALTER TABLE dbo.Ayar DROP COLUMN mehsulauditlogaktiv;
                 END
