@@ -151,7 +151,8 @@ namespace DbMigration.Migrations
                 ) AS x(Sahe, SaheAdi, EvvelkiDeyer, YeniDeyer)
                 WHERE (x.EvvelkiDeyer IS NULL AND x.YeniDeyer IS NOT NULL)
                    OR (x.EvvelkiDeyer IS NOT NULL AND x.YeniDeyer IS NULL)
-                   OR (x.EvvelkiDeyer <> x.YeniDeyer);
+                   OR (DATALENGTH(x.EvvelkiDeyer) <> DATALENGTH(x.YeniDeyer))
+                   OR (x.EvvelkiDeyer COLLATE Latin1_General_BIN2 <> x.YeniDeyer COLLATE Latin1_General_BIN2);
             END
             """;
 
