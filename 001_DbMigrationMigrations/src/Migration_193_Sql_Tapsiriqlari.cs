@@ -82,7 +82,7 @@ END;
             // looks at Kod only, so an existing row with a different Kod but the same Ad makes the
             // insert violate UQ_SqlTapsiriqlari_Ad.
             Seed("standard-vat-zero", "Bütün Məhsullara  Ədv  0", "UPDATE mehsul SET mehsul.edv = 0", 10);
-            Seed("standard-vat-rate-zero-to-eighteen", "Bütün Məhsullara  Ədv  Dərəcə 0 = 18%", "UPDATE mehsul \nSET mehsul.edvderece = 6,\n    mehsul.edv = 2", 20);
+            Seed("standard-vat-rate-zero-to-eighteen", "Bütün Məhsullara  Ədv  Dərəcə 0 = 18%", "UPDATE mehsul \nSET mehsul.edvderece = 0,\n    mehsul.edv = 18", 20);
             Seed("standard-vat-rate-one-to-eighteen", "Bütün Məhsullara  Ədv  Dərəcə 1 = 18%", "UPDATE mehsul \nSET mehsul.edvderece = 1,\n    mehsul.edv = 18", 30);
             Seed("standard-vat-eighteen", "Bütün Məhsullara  Ədv 18", "UPDATE mehsul SET mehsul.edv = 18", 40);
             // The stored text holds a SELECT followed by an UPDATE with the same filter, so
