@@ -723,7 +723,10 @@ SELECT TOP (1) id FROM @Inserted;
             AddUpdateColumn(columns, setParts, parameters, "qeyd", "Qeyd", validation.Qeyd);
             AddUpdateColumn(columns, setParts, parameters, "model", "Model", validation.Model);
             AddUpdateColumn(columns, setParts, parameters, "marka", "Marka", validation.Marka);
-            AddUpdateColumn(columns, setParts, parameters, "edv", "Edv", request.Edv ?? 0m);
+            if (request.Edv.HasValue)
+            {
+                AddUpdateColumn(columns, setParts, parameters, "edv", "Edv", request.Edv.Value);
+            }
             AddUpdateColumn(columns, setParts, parameters, "aktiv", "Aktiv", request.Aktiv ?? true);
             AddUpdateColumn(columns, setParts, parameters, "sqiymet2", "Sqiymet2", validation.Sqiymet2);
             AddUpdateColumn(columns, setParts, parameters, "icsay", "Icsay", validation.Icsay);
