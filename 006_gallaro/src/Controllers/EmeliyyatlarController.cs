@@ -273,7 +273,7 @@ namespace gallaro.Controllers
 
             // İş mantığı: ümumi məhsul sayı və miqdar hesablanır
             int ProductCount = emeliyatDetayResults.Count();
-            int TotalSalesAmount = emeliyatDetayResults.Sum(x => Convert.ToInt32(x.Miqdar));
+            decimal TotalSalesAmount = emeliyatDetayResults.Sum(x => (decimal)Convert.ToDecimal(x.Miqdar));
 
             return Ok(new
             {
