@@ -350,7 +350,7 @@ ORDER BY f.RowNumber;
             }
 
             // Without paging, every filtered row is returned and totals are summed in C#. The
-            // balance is taken from the last row in the returned order.
+            // balance is taken from the latest row, whichever the returned order.
             return Ok(new
             {
                 items = rows,
@@ -359,7 +359,7 @@ ORDER BY f.RowNumber;
                     count = rows.Count,
                     medaxil = rows.Sum(x => x.Medaxil),
                     mexaric = rows.Sum(x => x.Mexaric),
-                    bakiye = rows.LastOrDefault()?.Bakiye ?? 0m
+                    bakiye = (descending ? rows.FirstOrDefault() : rows.LastOrDefault())?.Bakiye ?? 0m
                 }
             });
         }
