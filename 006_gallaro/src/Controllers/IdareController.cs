@@ -74,12 +74,12 @@ ORDER BY id;
 SELECT
     id,
     ISNULL(istifadeci, '') AS istifadeci,
-    ISNULL(parol, '') AS parol,
+    CAST('' AS nvarchar(1)) AS parol,
     ISNULL(adsoyad, '') AS adsoyad,
     ISNULL(aktiv, 1) AS aktiv,
     idambar,
     idkassa,
-    ISNULL(pinkod, '') AS pinkod,
+    CAST('' AS nvarchar(1)) AS pinkod,
     ISNULL(adminemail, '') AS adminemail,
     qeydtarix
 FROM dbo.istifadeciler
@@ -270,7 +270,7 @@ WHERE id = @Id;
                     currentUser.Username.Trim(),
                     validation.Username,
                     StringComparison.OrdinalIgnoreCase);
-                var pinChanged = !string.Equals(
+                var pinChanged = validation.PinCode.Length > 0 && !string.Equals(
                     currentUser.PinCode.Trim(),
                     validation.PinCode,
                     StringComparison.Ordinal);
@@ -290,12 +290,12 @@ WHERE id = @Id;
                 const string sql = @"
 UPDATE dbo.istifadeciler
 SET istifadeci = CASE WHEN @Id = 1 THEN istifadeci ELSE @Username END,
-    parol = @Password,
+    parol = CASE WHEN @Password = '' THEN parol ELSE @Password END,
     adsoyad = @FullName,
     aktiv = CASE WHEN @Id = 1 THEN 1 ELSE @Active END,
     idambar = @WarehouseId,
     idkassa = @CashboxId,
-    pinkod = @PinCode,
+    pinkod = CASE WHEN @PinCode = '' THEN pinkod ELSE @PinCode END,
     adminemail = @AdminEmail
 WHERE id = @Id;
 ";
@@ -906,7 +906,7 @@ SELECT CASE WHEN @PinResult >= 0 AND @UserResult >= 0 THEN 1 ELSE 0 END;
             var password = request.Parol?.Trim() ?? string.Empty;
             var pinCode = request.Pinkod?.Trim() ?? string.Empty;
 
-            if (pinCode.Length == 0)
+            if (isCreate && pinCode.Length == 0)
             {
                 return IstifadeciValidation.Invalid("PIN kod qeyd olunmalidir.");
             }
