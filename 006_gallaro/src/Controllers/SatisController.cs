@@ -238,7 +238,7 @@ WHERE id = (SELECT TOP (1) id FROM dbo.Ayar ORDER BY id);",
             }
 
             var start = (startDate ?? DateTime.Today).Date;
-            var end = (endDate ?? start).Date.AddDays(1).AddTicks(-1);
+            var end = (endDate ?? start).Date.AddDays(1);
             var invoiceTypes = ResolveOperationInvoiceTypes(kind);
 
             using var connection = _connectionFactory.CreateConnection(database);
@@ -276,7 +276,7 @@ WHERE id = (SELECT TOP (1) id FROM dbo.Ayar ORDER BY id);",
                 ) d
                 WHERE q.idqaimetip IN @InvoiceTypes
                   AND q.saat >= @StartDate
-                  AND q.saat <= @EndDate
+                  AND q.saat < @EndDate
                 ORDER BY q.saat DESC, q.id DESC;
             ", new { InvoiceTypes = invoiceTypes, StartDate = start, EndDate = end });
 
@@ -697,9 +697,18 @@ WHERE id = @InvoiceId
                     }
                 }
 
-                var requestToken = editingInvoice is null
-                    ? NormalizeRequestToken(request.ClientRequestId)
-                    : null;
+                string? requestToken;
+                try
+                {
+                    requestToken = editingInvoice is null
+                        ? NormalizeRequestToken(request.ClientRequestId)
+                        : null;
+                }
+                catch (ArgumentException ex)
+                {
+                    transaction.Rollback();
+                    return BadRequest(ex.Message);
+                }
                 if (requestToken is not null)
                 {
                     var duplicateLockResult = await connection.ExecuteScalarAsync<int>(@"
@@ -913,7 +922,10 @@ WHERE id IN @ProductIds;",
                                 return BadRequest($"{row.ProductName} məhsulunun qalığı bitib. Satışa icazə verilmir.");
                             }
 
-                            if (line.Miqdar > row.RemainingQuantity)
+                            var requestedQuantity = lines
+                                .Where(x => x.IdMal == line.IdMal)
+                                .Sum(x => x.Miqdar);
+                            if (requestedQuantity > row.RemainingQuantity)
                             {
                                 transaction.Rollback();
                                 return BadRequest(
