@@ -27,7 +27,7 @@ namespace gallaro.Controllers
 
             using var connection = _connectionFactory.CreateConnection(database);
             const int pageSize = 200;
-            int offset = (pageNumber - 1) * pageSize;
+            int offset = (Math.Max(pageNumber, 1) - 1) * pageSize;
 
             const string countQuery = @"
                 SELECT
@@ -80,7 +80,7 @@ namespace gallaro.Controllers
 
             using var connection = _connectionFactory.CreateConnection(database);
             const int pageSize = 200;
-            int offset = (pageNumber - 1) * pageSize;
+            int offset = (Math.Max(pageNumber, 1) - 1) * pageSize;
 
             const string countQuery = @"
                 SELECT
@@ -133,7 +133,7 @@ namespace gallaro.Controllers
 
             using var connection = _connectionFactory.CreateConnection(database);
             const int pageSize = 200;
-            int offset = (pageNumber - 1) * pageSize;
+            int offset = (Math.Max(pageNumber, 1) - 1) * pageSize;
 
             const string countQuery = @"
                 SELECT
@@ -186,7 +186,7 @@ namespace gallaro.Controllers
 
             using var connection = _connectionFactory.CreateConnection(database);
             const int pageSize = 200;
-            int offset = (pageNumber - 1) * pageSize;
+            int offset = (Math.Max(pageNumber, 1) - 1) * pageSize;
 
             const string countQuery = @"
                 SELECT
@@ -238,7 +238,7 @@ namespace gallaro.Controllers
 
             using var connection = _connectionFactory.CreateConnection(database);
             const int pageSize = 200;
-            int offset = (pageNumber - 1) * pageSize;
+            int offset = (Math.Max(pageNumber, 1) - 1) * pageSize;
             var searchPattern = $"%{search}%";
 
             const string countQuery = @"
