@@ -56,16 +56,28 @@ app.UseCors(b => b.AllowAnyHeader()
 // Configure the HTTP request pipeline.
 if (app.Environment.IsDevelopment() || app.Environment.IsProduction())
 {
-    app.UseDeveloperExceptionPage();
-
-    app.UseSwagger();
+    if (app.Environment.IsDevelopment())
+        app.UseDeveloperExceptionPage();
 
     app.UseWhen(ctx => ctx.Request.Path.StartsWithSegments("/swagger"), appBuilder =>
     {
         appBuilder.UseAuthentication();
         appBuilder.UseAuthorization();
+        appBuilder.Use(async (ctx, next) =>
+        {
+            if (app.Environment.IsDevelopment() || ctx.User.Identity?.IsAuthenticated == true)
+            {
+                await next();
+                return;
+            }
+
+            ctx.Response.Headers.WWWAuthenticate = "Basic";
+            await ctx.ChallengeAsync("BasicAuth");
+        });
     }
     );
+
+    app.UseSwagger();
 
     app.UseSwaggerUI(c =>
         c.SwaggerEndpoint("/swagger/v1/swagger.json", "myapi v1"));
