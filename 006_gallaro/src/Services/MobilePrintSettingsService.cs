@@ -912,6 +912,7 @@ public sealed class MobilePrintSettingsService
         // Unlike receipts, labels need an orientation at every schema version.
         var orientationValue = configuration.TryGetProperty(
             "orientation", out var orientationElement)
+            && orientationElement.ValueKind == System.Text.Json.JsonValueKind.String
                 ? orientationElement.GetString()
                 : null;
         if (orientationValue is not ("portrait" or "landscape"))
