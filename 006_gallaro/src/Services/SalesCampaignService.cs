@@ -304,7 +304,9 @@ public sealed class SalesCampaignService
         }
         catch
         {
-            transaction.Rollback();
+            // A committed transaction has no connection left and must not be rolled back.
+            if (transaction.Connection is not null)
+                transaction.Rollback();
             throw;
         }
     }
@@ -677,7 +679,8 @@ public sealed class SalesCampaignService
         // Daily start and end must be given together and must differ; an end earlier than the
         // start is allowed and means the window runs past midnight.
         if ((request.DailyStartTime is null) != (request.DailyEndTime is null) ||
-            request.DailyStartTime == request.DailyEndTime)
+            (request.DailyStartTime is not null &&
+             request.DailyStartTime == request.DailyEndTime))
             throw new ArgumentException("Günlük saat aralığını tam və düzgün seçin.");
         // Minimum quantity, minimum cart amount and the per-product limit must each be greater
         // than zero.
@@ -882,13 +885,13 @@ public sealed class SalesCampaignService
     /// </summary>
     private static bool SchedulesOverlap(OverlapRow row)
     {
-        // The shared range is the later start to the earlier end; when it is empty or the weekday
-        // masks share no bit, there can be no overlap.
+        // The shared range is the later start to the earlier end; when it is empty there can be
+        // no overlap.
         var rangeStart = row.StartsAt > row.CandidateStartsAt
             ? row.StartsAt : row.CandidateStartsAt;
         var rangeEnd = row.EndsAt < row.CandidateEndsAt
             ? row.EndsAt : row.CandidateEndsAt;
-        if (rangeStart >= rangeEnd || (row.WeekDays & row.CandidateWeekDays) == 0)
+        if (rangeStart >= rangeEnd)
             return false;
 
         // Starts one day early so a past-midnight window opened the day before is included. Stops
@@ -898,31 +901,38 @@ public sealed class SalesCampaignService
              day <= rangeEnd.Date && day < rangeStart.Date.AddDays(10);
              day = day.AddDays(1))
         {
-            // A day counts only if both campaigns run on it; a window is tied to the day on which
-            // it starts.
+            // A window is tied to the day on which it starts; the other campaign's windows from
+            // the day before, the same day and the day after are compared, so spill-over past
+            // midnight is seen.
             var flag = DayFlag(day.DayOfWeek);
-            if ((row.WeekDays & flag) != flag ||
-                (row.CandidateWeekDays & flag) != flag)
+            if ((row.WeekDays & flag) != flag)
                 continue;
             // Example: both campaigns run on Monday, one 09:00–12:00 and the other 11:00–14:00.
             // After clipping, 09:00 < 14:00 and 12:00 > 11:00, so they overlap.
             var first = DailyInterval(day, row.DailyStartTime, row.DailyEndTime);
-            var second = DailyInterval(
-                day,
-                row.CandidateDailyStartTime,
-                row.CandidateDailyEndTime);
-            // Each window is cut to the shared range and its own campaign's dates, so a window
-            // before the start or after the end does not count.
-            var firstStart = Max(first.Start, Max(rangeStart, row.StartsAt));
-            var firstEnd = Min(first.End, Min(rangeEnd, row.EndsAt));
-            var secondStart = Max(second.Start, Max(rangeStart, row.CandidateStartsAt));
-            var secondEnd = Min(second.End, Min(rangeEnd, row.CandidateEndsAt));
-            // Both clipped windows must be non-empty and must intersect as half-open intervals;
-            // windows that only touch, such as one ending at 12:00 and one starting at 12:00, do
-            // not overlap.
-            if (firstStart < firstEnd && secondStart < secondEnd &&
-                firstStart < secondEnd && firstEnd > secondStart)
-                return true;
+            for (var offset = -1; offset <= 1; offset++)
+            {
+                var otherDay = day.AddDays(offset);
+                var otherFlag = DayFlag(otherDay.DayOfWeek);
+                if ((row.CandidateWeekDays & otherFlag) != otherFlag)
+                    continue;
+                var second = DailyInterval(
+                    otherDay,
+                    row.CandidateDailyStartTime,
+                    row.CandidateDailyEndTime);
+                // Each window is cut to the shared range and its own campaign's dates, so a window
+                // before the start or after the end does not count.
+                var firstStart = Max(first.Start, Max(rangeStart, row.StartsAt));
+                var firstEnd = Min(first.End, Min(rangeEnd, row.EndsAt));
+                var secondStart = Max(second.Start, Max(rangeStart, row.CandidateStartsAt));
+                var secondEnd = Min(second.End, Min(rangeEnd, row.CandidateEndsAt));
+                // Both clipped windows must be non-empty and must intersect as half-open
+                // intervals; windows that only touch, such as one ending at 12:00 and one starting
+                // at 12:00, do not overlap.
+                if (firstStart < firstEnd && secondStart < secondEnd &&
+                    firstStart < secondEnd && firstEnd > secondStart)
+                    return true;
+            }
         }
         return false;
     }
