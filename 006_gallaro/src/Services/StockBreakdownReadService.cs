@@ -246,7 +246,7 @@ ORDER BY RowNumber;";
                 IdExpression: "CASE WHEN ISNULL(me.idqrub, 0) > 0 THEN me.idqrub ELSE 0 END",
                 NameExpression: "CASE WHEN ISNULL(me.idqrub, 0) > 0 THEN COALESCE(NULLIF(mg.qrubad, N''), N'(Adsız qrup)') ELSE N'(Qrup təyin edilməyib)' END",
                 JoinSql: "LEFT JOIN dbo.mehsulqrub AS mg ON mg.id = me.idqrub",
-                DetailFilterSql: "((@GroupId = 0 AND ISNULL(me.idqrub, 0) = 0) OR (@GroupId > 0 AND me.idqrub = @GroupId))");
+                DetailFilterSql: "((@GroupId = 0 AND ISNULL(me.idqrub, 0) <= 0) OR (@GroupId > 0 AND me.idqrub = @GroupId))");
         }
 
         // The supplier column may exist under either of two names. If both exist, the ORDER BY
