@@ -40,7 +40,7 @@ internal static class StoreAssistantInsightsComposer
         var questions = new List<StoreAssistantInsightQuestion>
         {
             BuildTodaySnapshot(todayAggregate, completedHour),
-            BuildTodayStrongestHour(today, completedHour, hourlyRows),
+            BuildTodayStrongestHour(today, isToday ? completedHour : 24, hourlyRows),
             BuildTodayPaymentMix(todayAggregate),
             BuildLargestSaleFact(todayAggregate),
         };
