@@ -314,7 +314,16 @@ namespace gallaro.Services
                     // A master that is on with no chosen child would show an empty section, so
                     // every child in its group is switched on. Children already set true stay
                     // true.
-                    foreach (var child in group) Set(child.Code);
+                    foreach (var child in group)
+                    {
+                        Set(child.Code);
+                        if (!string.IsNullOrWhiteSpace(child.ParentPermissionCode))
+                        {
+                            Set(child.ParentPermissionCode!);
+                            var parentMaster = Find(child.ParentPermissionCode!)?.RequiredPermissionCode;
+                            if (!string.IsNullOrWhiteSpace(parentMaster)) Set(parentMaster!);
+                        }
+                    }
                 }
             }
 
