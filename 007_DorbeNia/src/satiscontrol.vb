@@ -23,7 +23,7 @@ Public Class satiscontrol
         Try
             Try
                 ' With no permission row, Current is Nothing and the lookup throws. The Catch then
-                ' leaves the delete item as the designer set it, which is enabled.
+                ' disables the delete item.
                 Me.SelahiyetyukleTableAdapter.FillBy(Me.Setistifadeciler.Selahiyetyukle, CInt(Esasform.idselahiyet))
                 If SelahiyetyukleBindingSource.Current("deposatissilme") = True Then
                     SilməkToolStripMenuItem.Enabled = True
@@ -33,7 +33,7 @@ Public Class satiscontrol
                     SilməkToolStripMenuItem.Enabled = False
                 End If
             Catch ex As Exception
-
+                SilməkToolStripMenuItem.Enabled = False
             End Try
 
         Catch ex As Exception
@@ -58,11 +58,11 @@ Public Class satiscontrol
     Public Sub yukle()
         Try
             ' Both tables take the same date pair, so the totals grid always covers the same range
-            ' as the list. Any failure is dropped without a message.
+            ' as the list. Any failure is shown in a message.
             Me.SatissiyahiTableAdapter.Fill(Me.Setsatis.Satissiyahi, DateEdit1.EditValue, DateEdit2.EditValue)
             Me.SatistoplamTableAdapter.Fill(Me.Setsatis.Satistoplam, DateEdit1.EditValue, DateEdit2.EditValue)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub satissiyahisaxla()
@@ -280,8 +280,8 @@ Public Class satiscontrol
                 qebzdetallar.Dispose()
             End If
         Catch ex As Exception
-            ' The only handler in this control that shows an error to the user. All others swallow
-            ' errors silently.
+            ' One of the few handlers in this control that show an error to the user. Most others
+            ' swallow errors silently.
             MsgBox(ex.Message)
         End Try
     End Sub
