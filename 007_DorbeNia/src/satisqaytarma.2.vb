@@ -307,7 +307,7 @@ Partial Public Class satisqaytarma
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
