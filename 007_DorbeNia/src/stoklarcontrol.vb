@@ -436,7 +436,7 @@ Public Class stoklarcontrol
     ''' <summary>
     ''' The order matters. Settings are filled first; the permission columns are prepared before the
     ''' user's permission row is filled; ApplyPermissions needs that row; the products are loaded
-    ''' before the layout is restored. Any exception is swallowed and leaves IsDataLoaded False, so
+    ''' before the layout is restored. Any exception is shown and leaves IsDataLoaded False, so
     ''' a later call tries the whole sequence again.
     ''' </summary>
     Public Sub EnsureDataLoaded()
@@ -455,6 +455,7 @@ Public Class stoklarcontrol
                 Gridyukle()
                 Me.IsDataLoaded = True
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         Finally
             _isDataLoading = False
@@ -953,12 +954,12 @@ Public Class stoklarcontrol
     End Sub
     ''' <summary>
     ''' Saves the current layout on request. When prices are restricted, Layoutsaxla deletes the
-    ''' file instead, yet this message is still shown.
+    ''' file instead, and this message is not shown.
     ''' </summary>
     Private Sub GörünüşüSaxlaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GörünüşüSaxlaToolStripMenuItem.Click
         Try
             Layoutsaxla()
-            MessageBox.Show("Ekran görünüşü ayarladığınız kimi saxlanıldı", "")
+            If _canViewAndEditProductPrices Then MessageBox.Show("Ekran görünüşü ayarladığınız kimi saxlanıldı", "")
         Catch ex As Exception
         End Try
     End Sub
@@ -1212,6 +1213,7 @@ Public Class stoklarcontrol
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
