@@ -11,6 +11,7 @@ Imports System.Drawing
 Partial Public Class yenisatisfaktura
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private satisXetaBasVerdi As Boolean
 
     ''' <summary>
     ''' Copies the values under the keys "endirimmeblegi", "edvtoplam" and "GridColumn15" into
@@ -92,6 +93,7 @@ Partial Public Class yenisatisfaktura
     ''' stops the chain at the failing step, leaving the steps before it already saved.
     ''' </summary>
     Public Sub satissaxla()
+        satisXetaBasVerdi = False
         Try
             nomre()
             ' The header is written before the lines, so the lines are saved after their invoice
@@ -124,6 +126,7 @@ Partial Public Class yenisatisfaktura
             ' from an invoice that already exists in the database.
             btnprinter.Enabled = True
         Catch ex As Exception
+            satisXetaBasVerdi = True
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -290,7 +293,7 @@ Partial Public Class yenisatisfaktura
     End Sub
     ''' <summary>
     ''' Runs the same checks and save as btnsave_Click, then closes the window. Close is reached
-    ''' only if satissaxla returns; satissaxla catches its own errors, so the window also closes
+    ''' only if satissaxla returns; satissaxla catches its own errors, so the window stays open
     ''' after a save that failed partway.
     ''' </summary>
     Private Sub btnsave_close_Click(sender As Object, e As EventArgs) Handles btnsave_close.Click
@@ -308,7 +311,7 @@ Partial Public Class yenisatisfaktura
                 Exit Sub
             End If
             satissaxla()
-
+            If satisXetaBasVerdi Then Exit Sub
 
             Me.Close()
 
@@ -463,6 +466,7 @@ Partial Public Class yenisatisfaktura
                     ' the visible columns are X, GridColumn34 and Y, then X goes to sheet column 1
                     ' and Y to column 2.
                     Dim visibleColumnIndices As New Dictionary(Of Integer, Integer)
+                    Dim lastExportedColumn As GridColumn = Nothing
 
                     ' Sütun başlıqlarını sənəddə yaz və lazımi sütunları tap
                     For colIndex As Integer = 0 To colCount - 1
@@ -490,6 +494,7 @@ Partial Public Class yenisatisfaktura
                         ' The key is the grid's visible-column index, so the data loop can find
                         ' the sheet column for the same grid column.
                         visibleColumnIndices.Add(colIndex, currentColIndex)
+                        lastExportedColumn = column
                         currentColIndex += 1
                     Next
 
@@ -549,8 +554,8 @@ Partial Public Class yenisatisfaktura
                     ' Needs at least two exported columns, because the label goes one column left
                     ' of the last one. For example, with 3 lines the total row is row 10.
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1).Value = "CƏMİ:"
-                    ' The value is the summary text of the last visible column.
-                    worksheet.Cells(summaryRowIndex, lastExcelColIndex).Value = GridView1.VisibleColumns(colCount - 1).SummaryText
+                    ' The value is the summary text of the last grid column exported to the sheet.
+                    worksheet.Cells(summaryRowIndex, lastExcelColIndex).Value = lastExportedColumn.SummaryText
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1, summaryRowIndex, lastExcelColIndex).Style.Font.Bold = True
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1, summaryRowIndex, lastExcelColIndex).Style.Font.Size = 14
                     worksheet.Cells(summaryRowIndex, lastExcelColIndex - 1, summaryRowIndex, lastExcelColIndex).Style.Fill.PatternType = ExcelFillStyle.Solid
