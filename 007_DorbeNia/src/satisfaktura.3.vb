@@ -119,17 +119,17 @@ Partial Public Class satisfaktura
             Dim isdifadeci As Object = QaimelerBindingSource.Current("idistifadeci")
             Dim ambar As Object = QaimelerBindingSource.Current("idambar")
             Dim qaime As Object = QaimelerBindingSource.Current("idqaimetip")
-            ' Row handles 0 to DataRowCount - 1 are the data rows the view currently exposes, and
-            ' each one gets the same header values.
-            For i = 0 To GridView1.DataRowCount - 1
-                GridView1.SetRowCellValue(i, "idqaime", c)
-                GridView1.SetRowCellValue(i, "idcari", d)
-                GridView1.SetRowCellValue(i, "tarix1", tarix1)
-                GridView1.SetRowCellValue(i, "tarix2", tarix2)
-                GridView1.SetRowCellValue(i, "saat", saat)
-                GridView1.SetRowCellValue(i, "idistifadeci", isdifadeci)
-                GridView1.SetRowCellValue(i, "idambar", ambar)
-                GridView1.SetRowCellValue(i, "idqaimetipi", qaime)
+            ' Every line row in the binding source, including rows the grid's filters hide,
+            ' gets the same header values.
+            For Each drv As System.Data.DataRowView In MalhereketBindingSource.List
+                drv.Row("idqaime") = c
+                drv.Row("idcari") = d
+                drv.Row("tarix1") = tarix1
+                drv.Row("tarix2") = tarix2
+                drv.Row("saat") = saat
+                drv.Row("idistifadeci") = isdifadeci
+                drv.Row("idambar") = ambar
+                drv.Row("idqaimetipi") = qaime
 
 
             Next
