@@ -153,6 +153,31 @@ Public Class Jobs0204Tests
         End Using
     End Sub
 
+    ''' <summary>007-02: the sales list of a user who has no permission row offers no "Silmək".</summary>
+    <Fact>
+    Public Sub Sales_list_of_a_user_without_permissions_offers_no_delete()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim user = CInt(JobsDatabase.Scalar("INSERT INTO istifadeciler (istifadeci, parol, adsoyad, aktiv, idambar, idkassa) VALUES (@p0, '1111', @p0, 1, 1, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-user-" & tag))
+        JobsDatabase.Scalar("DELETE FROM selahiyetler WHERE idistifadeci = @p0", user) ' the user's row the trigger made
+        Dim main = DorbeNia.My.MyProject.Forms.Esasform
+        Dim before = main.idselahiyet
+        Dim list As satiscontrol = Nothing
+        Using host As New Form()
+            Try
+                FormDriver.Answering(Sub()
+                                         main.idselahiyet = CStr(user) ' as giris leaves it for this user
+                                         list = New satiscontrol()
+                                         host.Controls.Add(list)
+                                         host.Show()
+                                         host.Hide()
+                                     End Sub, DialogResult.OK)
+            Finally
+                main.idselahiyet = before
+            End Try
+            Assert.False(list.SilməkToolStripMenuItem.Enabled)
+        End Using
+    End Sub
+
     ''' <summary>007-02: Satışlar → "Satışı Qaytarma": without a customer the return is refused; with one, two scanned lines come back as a type 6 invoice, which prints.</summary>
     <Fact>
     Public Sub Sales_return_saves_type_6_refuses_a_missing_customer_and_prints()
