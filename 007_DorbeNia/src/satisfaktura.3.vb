@@ -8,6 +8,8 @@ Imports DevExpress.XtraPrinting.Native.WebClientUIControl
 Partial Public Class satisfaktura
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private saxlaXetaBasVerdi As Boolean
+
     ''' <summary>
     ''' Validates and saves the current invoice, then refreshes everything that depends on it. The
     ''' header (Qaimeler) is written before the lines (malhereket) because sonid copies the header's
@@ -15,6 +17,7 @@ Partial Public Class satisfaktura
     ''' reloaded.
     ''' </summary>
     Public Sub saxla()
+        saxlaXetaBasVerdi = False
 
 
         Try
@@ -79,6 +82,7 @@ Partial Public Class satisfaktura
             End If
 
         Catch ex As Exception
+            saxlaXetaBasVerdi = True
             MessageBox.Show("Hata: " & ex.Message, "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -332,8 +332,9 @@ Partial Public Class satisfaktura
             If GridView1.RowCount = 0 Then
             Else
                 ' With no lines, nothing is saved and the form stays open. After a save the guard
-                ' is cleared so Close skips the confirmation.
+                ' is cleared so Close skips the confirmation; a failed save keeps the form open.
                 saxla()
+                If saxlaXetaBasVerdi Then Exit Sub
                 b = False
                 Me.Close()
 
