@@ -7,6 +7,8 @@ Imports Guna.UI2.WinForms
 Partial Public Class satisqaytarma
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private saxlaXetaBasVerdi As Boolean
+
     ''' <summary>
     ''' The whole load runs inside one Try with an empty Catch, so if any fill fails, every later
     ''' step is skipped and no message is shown.
@@ -334,6 +336,7 @@ Partial Public Class satisqaytarma
     ''' Each failed check shows its own message and nothing is written.
     ''' </summary>
     Sub saxla()
+        saxlaXetaBasVerdi = False
         Try
             If GridView1.RowCount = 0 Then
                 MessageBox.Show("Boş faktura saxlanıla bilməz", "")
@@ -379,6 +382,7 @@ Partial Public Class satisqaytarma
 
 
         Catch ex As Exception
+            saxlaXetaBasVerdi = True
             MessageBox.Show(ex.Message)
         End Try
     End Sub

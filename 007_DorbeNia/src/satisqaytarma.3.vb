@@ -203,7 +203,7 @@ Partial Public Class satisqaytarma
 
     ''' <summary>
     ''' Saves and closes only when there is at least one line and a customer has been entered. If
-    ''' saxla throws, Me.Close is skipped and the form stays open without a message.
+    ''' the save fails, saxla shows why and the form stays open.
     ''' </summary>
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         Try
@@ -219,6 +219,7 @@ Partial Public Class satisqaytarma
                 Return
             End If
             saxla()
+            If saxlaXetaBasVerdi Then Return
             Me.Close()
         Catch ex As Exception
 
