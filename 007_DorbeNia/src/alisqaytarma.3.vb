@@ -8,6 +8,8 @@ Imports DorbeNia.setalisTableAdapters
 Partial Public Class alisqaytarma
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private saxlaXetaBasVerdi As Boolean
+
 
     ''' <summary>
     ''' Advances the purchase-return counter (the alisqaytar field of the current Ayar row) and
@@ -39,6 +41,7 @@ Partial Public Class alisqaytarma
     ''' a message box.
     ''' </summary>
     Sub saxla()
+        saxlaXetaBasVerdi = False
         Try
             ' Each check exits before anything is written, so a rejected attempt uses no document
             ' number.
@@ -89,6 +92,7 @@ Partial Public Class alisqaytarma
 
 
         Catch ex As Exception
+            saxlaXetaBasVerdi = True
             MessageBox.Show(ex.Message)
         End Try
     End Sub

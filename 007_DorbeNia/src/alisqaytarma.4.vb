@@ -149,9 +149,9 @@ Partial Public Class alisqaytarma
     End Sub
     Private Sub SimpleButton1_Click_1(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
-            ' If saxla throws, Close is skipped and the form stays open, with the exception
-            ' discarded by the empty Catch.
+            ' If the save fails, saxla shows why and the form stays open.
             saxla()
+            If saxlaXetaBasVerdi Then Exit Sub
             Me.Close()
         Catch ex As Exception
 
