@@ -10,20 +10,19 @@ Partial Public Class satisqaytarma
         Try
             ' Posts any pending edit in the focused row before the loop writes to the rows.
             GridView1.UpdateCurrentRow()
-            Dim i As Integer
-            ' Data row handles run from 0 to DataRowCount - 1, so three lines are handles 0, 1 and
-            ' 2; group rows and the new-item row are not counted.
-            For i = 0 To GridView1.DataRowCount - 1
-                GridView1.SetRowCellValue(i, "idqaime", QaimelerBindingSource.Current("id"))
-                GridView1.SetRowCellValue(i, "idcari", QaimelerBindingSource.Current("idcari"))
-                GridView1.SetRowCellValue(i, "tarix1", QaimelerBindingSource.Current("tarix1"))
-                GridView1.SetRowCellValue(i, "tarix2", QaimelerBindingSource.Current("tarix2"))
-                GridView1.SetRowCellValue(i, "saat", QaimelerBindingSource.Current("saat"))
-                GridView1.SetRowCellValue(i, "idistifadeci", QaimelerBindingSource.Current("idistifadeci"))
-                GridView1.SetRowCellValue(i, "idambar", QaimelerBindingSource.Current("idambar"))
+            ' Every line row in the binding source, including rows the grid's filters hide, is
+            ' stamped.
+            For Each drv As System.Data.DataRowView In MalhereketBindingSource.List
+                drv.Row("idqaime") = QaimelerBindingSource.Current("id")
+                drv.Row("idcari") = QaimelerBindingSource.Current("idcari")
+                drv.Row("tarix1") = QaimelerBindingSource.Current("tarix1")
+                drv.Row("tarix2") = QaimelerBindingSource.Current("tarix2")
+                drv.Row("saat") = QaimelerBindingSource.Current("saat")
+                drv.Row("idistifadeci") = QaimelerBindingSource.Current("idistifadeci")
+                drv.Row("idambar") = QaimelerBindingSource.Current("idambar")
                 ' The header column is named idqaimetip while the line column is idqaimetipi, so
                 ' the names differ on purpose of mapping here.
-                GridView1.SetRowCellValue(i, "idqaimetipi", QaimelerBindingSource.Current("idqaimetip"))
+                drv.Row("idqaimetipi") = QaimelerBindingSource.Current("idqaimetip")
 
             Next
         Catch ex As Exception
