@@ -440,15 +440,16 @@ Partial Public Class alisfaktura
             ' block makes sure EndDataUpdate runs even when a row fails.
             GridView1.BeginDataUpdate()
             Try
-                For i As Integer = 0 To GridView1.DataRowCount - 1
-                    GridView1.SetRowCellValue(i, "idqaime", row("id"))
-                    GridView1.SetRowCellValue(i, "idcari", row("idcari"))
-                    GridView1.SetRowCellValue(i, "tarix1", row("tarix1"))
-                    GridView1.SetRowCellValue(i, "tarix2", row("tarix2"))
-                    GridView1.SetRowCellValue(i, "saat", row("saat"))
-                    GridView1.SetRowCellValue(i, "idistifadeci", row("idistifadeci"))
-                    GridView1.SetRowCellValue(i, "idambar", row("idambar"))
-                    GridView1.SetRowCellValue(i, "idqaimetipi", row("idqaimetip"))
+                ' Every line row in the binding source, also rows the grid's filters hide.
+                For Each drv As System.Data.DataRowView In MalhereketBindingSource.List
+                    drv.Row("idqaime") = row("id")
+                    drv.Row("idcari") = row("idcari")
+                    drv.Row("tarix1") = row("tarix1")
+                    drv.Row("tarix2") = row("tarix2")
+                    drv.Row("saat") = row("saat")
+                    drv.Row("idistifadeci") = row("idistifadeci")
+                    drv.Row("idambar") = row("idambar")
+                    drv.Row("idqaimetipi") = row("idqaimetip")
                 Next
             Finally
                 GridView1.EndDataUpdate()
