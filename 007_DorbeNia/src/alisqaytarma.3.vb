@@ -121,20 +121,20 @@ Partial Public Class alisqaytarma
     ''' </summary>
     Sub sonid()
         Try
-            ' The row still being edited is committed first, so it counts in DataRowCount and
-            ' receives the header values.
+            ' The row still being edited is committed first, so it receives the header values.
             GridView1.UpdateCurrentRow()
 
-            For i As Integer = 0 To GridView1.DataRowCount - 1 ' Data rows are zero-based index
-                GridView1.SetRowCellValue(i, "idqaime", QaimelerBindingSource.Current("id"))
+            ' Every line row in the binding source, also rows the grid's filters hide.
+            For Each drv As System.Data.DataRowView In MalhereketBindingSource.List
+                drv.Row("idqaime") = QaimelerBindingSource.Current("id")
 
-                GridView1.SetRowCellValue(i, "idcari", QaimelerBindingSource.Current("idcari"))
-                GridView1.SetRowCellValue(i, "tarix1", QaimelerBindingSource.Current("tarix1"))
-                GridView1.SetRowCellValue(i, "tarix2", QaimelerBindingSource.Current("tarix2"))
-                GridView1.SetRowCellValue(i, "saat", QaimelerBindingSource.Current("saat"))
-                GridView1.SetRowCellValue(i, "idistifadeci", QaimelerBindingSource.Current("idistifadeci"))
-                GridView1.SetRowCellValue(i, "idambar", QaimelerBindingSource.Current("idambar"))
-                GridView1.SetRowCellValue(i, "idqaimetipi", QaimelerBindingSource.Current("idqaimetip"))
+                drv.Row("idcari") = QaimelerBindingSource.Current("idcari")
+                drv.Row("tarix1") = QaimelerBindingSource.Current("tarix1")
+                drv.Row("tarix2") = QaimelerBindingSource.Current("tarix2")
+                drv.Row("saat") = QaimelerBindingSource.Current("saat")
+                drv.Row("idistifadeci") = QaimelerBindingSource.Current("idistifadeci")
+                drv.Row("idambar") = QaimelerBindingSource.Current("idambar")
+                drv.Row("idqaimetipi") = QaimelerBindingSource.Current("idqaimetip")
             Next
         Catch ex As Exception
             Throw
