@@ -209,6 +209,35 @@ Public Class Jobs0204Tests
         Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 
+    ''' <summary>007-02: a return saved while the grid's search shows one of its two lines saves both lines with the return.</summary>
+    <Fact>
+    Public Sub Sales_return_saves_the_lines_a_search_hides()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        FormDriver.Said.Clear()
+        Dim list As satiscontrol = Nothing, shown = -1
+        FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
+        FormDriver.WhileShown(Of satisqaytarma)(
+            Sub() list.SatışıQaytarmaToolStripMenuItem.PerformClick(),
+            Sub(f)
+                ScanLines(f.SpinEdit5, f.TextEdit1, barcodes)
+                FormDriver.Enter(f.IdcariSpinEdit, cari)
+                f.GridView1.FindFilterText = "Jobs-goods-" & tag & "-1"
+                shown = f.GridView1.DataRowCount
+                f.SimpleButton2.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.Equal(1, shown)
+        Dim invoice = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, idcari, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice)
+        Assert.True(ids.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal")))), String.Join(" | ", FormDriver.Said))
+        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
+                                                      Assert.Equal(cari, CInt(r("idcari")))
+                                                      Assert.Equal(6, CInt(r("idqaimetipi")))
+                                                  End Sub)
+    End Sub
+
     ''' <summary>Satışlar → "Yeni Satış Faktura": two scanned lines (quantities 2 and 3) saved for the customer, whose balance the form then shows; with refuse, a save without customer first.</summary>
     Private Shared Sub NewSalesInvoice(list As satiscontrol, barcodes As String(), cari As Integer, refuse As Boolean)
         FormDriver.WhileShown(Of yenisatisfaktura)(
