@@ -23,8 +23,7 @@ Public Class alislarcontrol
 
     ''' <summary>
     ''' The list is loaded before the permission lookup. The inner Try means a failed permission
-    ''' lookup still leaves the list loaded. In that case the delete item keeps whatever Enabled
-    ''' state it already had.
+    ''' lookup still leaves the list loaded. In that case the delete item is disabled.
     ''' </summary>
     Private Sub alislarcontrol_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -42,6 +41,7 @@ Public Class alislarcontrol
                     SilməkToolStripMenuItem.Enabled = False
                 End If
             Catch ex As Exception
+                SilməkToolStripMenuItem.Enabled = False
             End Try
         Catch ex As Exception
         End Try
