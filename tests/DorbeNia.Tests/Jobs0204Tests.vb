@@ -238,6 +238,42 @@ Public Class Jobs0204Tests
                                                   End Sub)
     End Sub
 
+    ''' <summary>007-02: a type 15 sales invoice opened from a product's movements ("Hərəkətlərinə baxmaq") shows and saves its lines' sum (2 × 4 + 3 × 5) as its amount.</summary>
+    <Fact>
+    Public Sub Sales_invoice_from_the_movements_shows_and_saves_its_lines_sum()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        Dim invoice = CInt(JobsDatabase.Scalar("INSERT INTO Qaimeler (idqaimetip, satistipid, idcari, idambar, tarix1, tarix2, saat, nomre) VALUES (15, 1, @p0, (SELECT MIN(id) FROM ambarlar), @p1, @p1, @p1, @p2); SELECT CAST(SCOPE_IDENTITY() AS int)", cari, Date.Today, "SF" & tag))
+        For i = 0 To 1
+            JobsDatabase.Scalar("INSERT INTO malhereket (idqaime, idmal, idqaimetipi, idcari, idambar, miqdar, cixan, giren, qiymet, tarix1, tarix2, saat) VALUES (@p0, @p1, 15, @p2, (SELECT MIN(id) FROM ambarlar), @p3, @p3, 0, @p4, @p5, @p5, @p5)", invoice, ids(i), cari, 2D + i, 4D + i, Date.Today)
+        Next
+        FormDriver.Said.Clear()
+        Dim list As stoklarcontrol = Nothing, amount As Object = Nothing
+        FormDriver.Answering(Sub()
+                                 DorbeNia.My.MyProject.Forms.Esasform.idselahiyet = CStr(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+                                 list = New stoklarcontrol()
+                                 list.EnsureDataLoaded()
+                             End Sub, DialogResult.OK)
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", ids(0))
+        FormDriver.WhileShown(Of malhereketler)(
+            Sub() CType(FormDriver.Member(list, "HərəkətlərnəBaxmaqToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(m)
+                m.GridView1.FocusedRowHandle = m.GridView1.LocateByValue("idqaime", invoice)
+                FormDriver.WhileShown(Of satisfaktura)(
+                    Sub() m.SimpleButton5.PerformClick(),
+                    Sub(f)
+                        f.GridControl1.Refresh() ' the grid drawn as the screen shows it
+                        Application.DoEvents()
+                        amount = f.SpinEdit1.EditValue
+                        f.SimpleButton2.PerformClick()
+                    End Sub, DialogResult.OK)
+            End Sub, DialogResult.OK)
+
+        Assert.True(23D = CDec(amount), String.Join(" | ", FormDriver.Said))
+        Assert.Equal(23D, CDec(JobsDatabase.Scalar("SELECT mebleg FROM Qaimeler WHERE id = @p0", invoice)))
+    End Sub
+
     ''' <summary>Satışlar → "Yeni Satış Faktura": two scanned lines (quantities 2 and 3) saved for the customer, whose balance the form then shows; with refuse, a save without customer first.</summary>
     Private Shared Sub NewSalesInvoice(list As satiscontrol, barcodes As String(), cari As Integer, refuse As Boolean)
         FormDriver.WhileShown(Of yenisatisfaktura)(
