@@ -40,6 +40,7 @@ Public Class silinmesifreler
                 ' drops it from the grid.
                 SilinmeparolTableAdapter.DeleteQuery(CInt(id))
                 GridView1.DeleteSelectedRows()
+                Setistifadeciler.Silinmeparol.AcceptChanges()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
