@@ -395,7 +395,7 @@ Public Class nbaodenis
         ' appends the manat sign while the edit format stays plain n2, so the sign never appears
         ' in the text being typed.
         editor.Properties.Buttons.Clear()
-        editor.Properties.DisplayFormat.FormatString = "n2 '₼'"
+        editor.Properties.DisplayFormat.FormatString = "#,##0.00 '₼'"
         editor.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         editor.Properties.EditFormat.FormatString = "n2"
         editor.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
