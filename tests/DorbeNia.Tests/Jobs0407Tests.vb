@@ -153,6 +153,44 @@ Public Class Jobs0407Tests
         Assert.True("jobs-qrub-" & tag & "-yeni" = CStr(JobsDatabase.Scalar("SELECT qrubad FROM mehsulqrub WHERE id = @p0", group)), String.Join(" | ", FormDriver.Said))
     End Sub
 
+    ''' <summary>007-04: the product card's group and category lists: one deleted, then another added in the same list, is saved.</summary>
+    <Fact>
+    Public Sub Group_and_category_added_after_a_delete_in_the_same_list_are_saved()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of stokqrub)(
+            Sub()
+                DorbeNia.My.MyProject.Forms.stokqrub.ShowDialog()
+                DorbeNia.My.MyProject.Forms.stokqrub.Dispose()
+            End Sub,
+            Sub(groups)
+                groups.TextEdit1.Text = "jobs-qrub-" & tag & "-a"
+                groups.Button1.PerformClick()
+                groups.GridView1.FocusedRowHandle = groups.GridView1.LocateByValue("qrubad", "jobs-qrub-" & tag & "-a")
+                groups.Button2.PerformClick()
+                groups.TextEdit1.Text = "jobs-qrub-" & tag & "-b"
+                groups.Button1.PerformClick()
+            End Sub, DialogResult.Yes)
+        FormDriver.WhileShown(Of stokkateqorya1)(
+            Sub()
+                DorbeNia.My.MyProject.Forms.stokkateqorya1.ShowDialog()
+                DorbeNia.My.MyProject.Forms.stokkateqorya1.Dispose()
+            End Sub,
+            Sub(categories)
+                categories.TextEdit1.Text = "jobs-kat-" & tag & "-a"
+                categories.Button1.PerformClick()
+                categories.GridView1.FocusedRowHandle = categories.GridView1.LocateByValue("kateqoriyad", "jobs-kat-" & tag & "-a")
+                categories.Button2.PerformClick()
+                categories.TextEdit1.Text = "jobs-kat-" & tag & "-b"
+                categories.Button1.PerformClick()
+            End Sub, DialogResult.Yes)
+        Dim said = String.Join(" | ", FormDriver.Said)
+        Assert.True(0 = CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE qrubad = @p0", "jobs-qrub-" & tag & "-a")), said)
+        Assert.True(1 = CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE qrubad = @p0", "jobs-qrub-" & tag & "-b")), said)
+        Assert.True(0 = CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulkateqroiya WHERE kateqoriyad = @p0", "jobs-kat-" & tag & "-a")), said)
+        Assert.True(1 = CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulkateqroiya WHERE kateqoriyad = @p0", "jobs-kat-" & tag & "-b")), said)
+    End Sub
+
     ''' <summary>007-04: Məhsullar → Silmək ▸ "Passiv Et" (on Yes) turns a product off under the user's audit session; "Qiymət Tarixcə" shows that change by Admin, and is refused while Ayar keeps the log off.</summary>
     <Fact>
     Public Sub Passivating_a_product_shows_in_its_audit_log_which_Ayar_can_switch_off()

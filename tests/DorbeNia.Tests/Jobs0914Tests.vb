@@ -254,9 +254,14 @@ Public Class Jobs0914Tests
         Dim users As New istifadecicontrol()
         FormDriver.WhileShown(Of silinmesifreler)(Sub() users.SimpleButton1.PerformClick(),
             Sub(f)
+                f.TextEdit1.Text = password & "old"
+                f.SimpleButton1.PerformClick()
+                f.GridView1.FocusedRowHandle = f.GridView1.LocateByValue("silparol", password & "old")
+                f.SimpleButton2.PerformClick() ' deleted, then another added in the same window
                 f.TextEdit1.Text = password
                 f.SimpleButton1.PerformClick()
             End Sub)
+        Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM Silinmeparol WHERE silparol = @p0", password & "old")))
         Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM Silinmeparol WHERE silparol = @p0", password)))
 
         Dim opened = False
