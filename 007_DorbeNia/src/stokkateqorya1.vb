@@ -75,10 +75,10 @@ Public Class stokkateqorya1
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
 
-            Dim id As String = CStr(GridView1.GetFocusedRow("id"))
             If GridView1.RowCount = 0 Then
 
             Else
+                Dim id As String = CStr(GridView1.GetFocusedRow("id"))
                 ' A nonzero result from kateqoryavarsa for this id blocks the delete.
                 Dim mehsulvar As Integer = MehsulTableAdapter.kateqoryavarsa(Setmehsul.mehsul, CInt(id))
                 If mehsulvar <> 0 Then
@@ -98,7 +98,7 @@ Public Class stokkateqorya1
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK)
         End Try
     End Sub
 
