@@ -290,7 +290,7 @@ Public Class caricontrol
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
