@@ -148,6 +148,7 @@ Public Class bonsuXtraUserControl
                 GridView1.DeleteSelectedRows()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub ExcelYaradToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExcelYaradToolStripMenuItem.Click
