@@ -84,7 +84,7 @@ Partial Public Class alisfaktura
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -475,7 +475,7 @@ Partial Public Class alisfaktura
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
