@@ -369,7 +369,7 @@ Partial Public Class alisfaktura
                 StokAuditLogForm.ShowForProduct(GridView1.GetFocusedRow()("idmal"), GridView1.GetFocusedRow()("mehsulad"), Me)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
