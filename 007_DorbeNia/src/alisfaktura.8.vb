@@ -14,7 +14,7 @@ Partial Public Class alisfaktura
     Private Sub LinkLabel7_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
         Try
             Dim op As New OpenFileDialog With {
-                .Filter = "Excel Files|*.xlsx;*.xlsm;*.xls",
+                .Filter = "Excel Files|*.xlsx;*.xlsm",
                 .Title = "Excel-dən Alış İdxalı"
             }
             If op.ShowDialog() <> DialogResult.OK Then Exit Sub
