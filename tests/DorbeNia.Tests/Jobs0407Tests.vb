@@ -350,6 +350,34 @@ Public Class Jobs0407Tests
         Assert.Equal(13D, CDec(JobsDatabase.Scalar("SELECT mexaric FROM hereketler WHERE id = @p0", id)))
     End Sub
 
+    ''' <summary>
+    ''' 007-07: Parametr → Kassalar → "Düzəliş Et" on a register that another user renamed meanwhile: the
+    ''' database refuses the edit, and the dialog says so instead of passing it over in silence.
+    ''' </summary>
+    <Fact>
+    Public Sub Register_edit_the_database_refuses_is_reported()
+        Dim name = "jobs-kassa-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO kassalar (kassaad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+        FormDriver.Said.Clear()
+        FormDriver.WhileShown(Of kassasiyahi)(
+            Sub()
+                DorbeNia.My.MyProject.Forms.kassasiyahi.ShowDialog()
+                DorbeNia.My.MyProject.Forms.kassasiyahi.Dispose()
+            End Sub,
+            Sub(registers)
+                registers.GridView1.FocusedRowHandle = registers.GridView1.LocateByValue("id", id)
+                FormDriver.WhileShown(Of yenikassa)(
+                    Sub() registers.DüzəlişEtToolStripMenuItem.PerformClick(),
+                    Sub(f)
+                        JobsDatabase.Scalar("UPDATE kassalar SET kassaad = @p0 WHERE id = @p1", name & "-b", id)
+                        FormDriver.Enter(f.KassaadTextEdit, name & "-a")
+                        f.Button1.PerformClick()
+                    End Sub, DialogResult.OK)
+            End Sub, DialogResult.OK)
+        Assert.Contains(FormDriver.Said, Function(s) s.Contains("oncurrency"))
+        Assert.Equal(name & "-b", CStr(JobsDatabase.Scalar("SELECT kassaad FROM kassalar WHERE id = @p0", id)))
+    End Sub
+
     ''' <summary>007-06: Parametr → Satıcılar → "Yeni Satıcı": a seller without a name is refused, one is added; "Düzəliş Et" → "Sil" deletes it on Yes.</summary>
     <Fact>
     Public Sub Seller_is_added_refused_without_a_name_and_deleted()
