@@ -121,6 +121,31 @@ Public Class Jobs0508Tests
         Assert.Equal({1013}, statement.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idherekettip"))).ToArray())
     End Sub
 
+    ''' <summary>007-06: Carilər → "Dəyişdir" (card) on a customer that another user renamed meanwhile: the database refuses the save, and the card says so.</summary>
+    <Fact>
+    Public Sub Customer_save_the_database_refuses_is_reported()
+        Dim name = "jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+        FormDriver.Said.Clear()
+        ' "Dəyişdir" sits behind the licence check: the test opens the card as deyis does after it.
+        FormDriver.WhileShown(Of yenicari)(
+            Sub()
+                Dim opened = DorbeNia.My.MyProject.Forms.yenicari
+                opened.CarilerTableAdapter.Fill(opened.Setcariler.cariler)
+                opened.CarilerBindingSource.Position = opened.CarilerBindingSource.Find("id", id)
+                opened.ShowDialog()
+                opened.Dispose()
+            End Sub,
+            Sub(card)
+                JobsDatabase.Scalar("UPDATE cariler SET cariad = @p0 WHERE id = @p1", name & "-b", id)
+                FormDriver.Enter(card.CariadTextEdit, name & "-a")
+                card.SimpleButton5.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.NotEmpty(FormDriver.Said)
+        Assert.Equal(name & "-b", CStr(JobsDatabase.Scalar("SELECT cariad FROM cariler WHERE id = @p0", id)))
+    End Sub
+
     ''' <summary>007-05: Sayım → "Yeni", in the program's az-Latn-AZ culture: scans count one product twice and another once, an unknown barcode is refused;
     ''' "Saxla" keeps the lines, "Sayımı tamamla" sets the stock to the count (pMobilSayimTamamla).</summary>
     <Fact>
