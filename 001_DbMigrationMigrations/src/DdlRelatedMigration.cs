@@ -154,7 +154,7 @@ GO
     {
         public override void Up()
         {
-            // Rewrites only the hereketler rows whose idqaime matches the updated invoice id and
+            // Rewrites only the hereketler rows whose idqaime matches an updated invoice id and
             // never inserts or deletes rows, so an invoice gets movement rows only through the
             // insert trigger. Types 1 and 2 keep the stored idherekettip and also set idambar,
             // while types 5 and 6 set idherekettip to 2 and 1016 on the invoice row and keep the
@@ -193,24 +193,12 @@ DECLARE @saat DATETIME
 DECLARE @nomre NVARCHAR(50)
 DECLARE @yekunmebleg NUMERIC(16,3)
 
-SELECT @id = id FROM inserted
-SELECT @idcari = idcari FROM inserted
-SELECT @idistifadeci = idistifadeci FROM inserted
-SELECT @idkart = idkart FROM inserted
-SELECT @tarix1 = tarix1 FROM inserted
-SELECT @tarix2 = tarix2 FROM inserted
-SELECT @saat = saat FROM inserted
-SELECT @nomre = nomre FROM inserted
-SELECT @idambar = idambar FROM inserted
-SELECT @yekunmebleg = yekunmebleg FROM inserted
-SELECT @endiimmebleg = endirim FROM inserted
-SELECT @nagdodeme = nagdodeme FROM inserted
-SELECT @bonusodeme = bonusodeme FROM inserted
-SELECT @kreditodeme = kreditodeme FROM inserted
-SELECT @idemekdas = idemekdas FROM inserted
-SELECT @idkassa = idkassa FROM inserted
-SELECT @idqaimetip = idqaimetip FROM inserted
-SELECT @idodenistip = idodenistip FROM inserted
+DECLARE qaime_cursor CURSOR LOCAL FAST_FORWARD FOR
+    SELECT id, idcari, idistifadeci, idkart, tarix1, tarix2, saat, nomre, idambar, yekunmebleg, endirim, nagdodeme, bonusodeme, kreditodeme, idemekdas, idkassa, idqaimetip, idodenistip FROM inserted
+OPEN qaime_cursor
+FETCH NEXT FROM qaime_cursor INTO @id, @idcari, @idistifadeci, @idkart, @tarix1, @tarix2, @saat, @nomre, @idambar, @yekunmebleg, @endiimmebleg, @nagdodeme, @bonusodeme, @kreditodeme, @idemekdas, @idkassa, @idqaimetip, @idodenistip
+WHILE @@FETCH_STATUS = 0
+BEGIN
 
 IF @idqaimetip = 1
 BEGIN
@@ -291,6 +279,11 @@ BEGIN
         idkart = @idkart
     WHERE idqaime = @id
 END
+
+    FETCH NEXT FROM qaime_cursor INTO @id, @idcari, @idistifadeci, @idkart, @tarix1, @tarix2, @saat, @nomre, @idambar, @yekunmebleg, @endiimmebleg, @nagdodeme, @bonusodeme, @kreditodeme, @idemekdas, @idkassa, @idqaimetip, @idodenistip
+END
+CLOSE qaime_cursor
+DEALLOCATE qaime_cursor
 
 GO
 ";
