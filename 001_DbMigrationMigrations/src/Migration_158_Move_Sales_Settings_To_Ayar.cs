@@ -53,7 +53,10 @@ BEGIN
       AND c.name = '" + columnName + @"';
 
     IF @constraintName IS NOT NULL
-        EXEC(N'ALTER TABLE dbo.Ayar DROP CONSTRAINT ' + QUOTENAME(@constraintName));
+    BEGIN
+        DECLARE @dropSql nvarchar(400) = N'ALTER TABLE dbo.Ayar DROP CONSTRAINT ' + QUOTENAME(@constraintName);
+        EXEC(@dropSql);
+    END
 
     ALTER TABLE dbo.Ayar DROP COLUMN " + columnName + @";
 END
