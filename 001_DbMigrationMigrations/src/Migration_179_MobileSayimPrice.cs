@@ -131,7 +131,10 @@ namespace DbMigration.Migrations
                       AND c.name = N'Qiymet';
 
                     IF @constraintName IS NOT NULL
-                        EXEC(N'ALTER TABLE dbo.MobilSayimSetir DROP CONSTRAINT ' + QUOTENAME(@constraintName));
+                    BEGIN
+                        DECLARE @dropSql nvarchar(400) = N'ALTER TABLE dbo.MobilSayimSetir DROP CONSTRAINT ' + QUOTENAME(@constraintName);
+                        EXEC(@dropSql);
+                    END
 
                     EXEC(N'ALTER TABLE dbo.MobilSayimSetir DROP COLUMN Qiymet;');
                 END;
