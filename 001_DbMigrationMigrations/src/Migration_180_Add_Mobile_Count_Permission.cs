@@ -230,7 +230,10 @@ BEGIN
       AND c.name = N'mobilsayim';
 
     IF @DefaultConstraint IS NOT NULL
-        EXEC(N'ALTER TABLE dbo.selahiyetler DROP CONSTRAINT ' + QUOTENAME(@DefaultConstraint));
+    BEGIN
+        DECLARE @dropSql nvarchar(400) = N'ALTER TABLE dbo.selahiyetler DROP CONSTRAINT ' + QUOTENAME(@DefaultConstraint);
+        EXEC(@dropSql);
+    END
 
     EXEC(N'ALTER TABLE dbo.selahiyetler DROP COLUMN [mobilsayim];');
 END;
