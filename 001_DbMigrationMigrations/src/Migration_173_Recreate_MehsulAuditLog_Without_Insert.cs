@@ -136,7 +136,7 @@ BEGIN
     ) AS x(Sahe, SaheAdi, EvvelkiDeyer, YeniDeyer)
     WHERE (x.EvvelkiDeyer IS NULL AND x.YeniDeyer IS NOT NULL)
        OR (x.EvvelkiDeyer IS NOT NULL AND x.YeniDeyer IS NULL)
-       OR (x.EvvelkiDeyer <> x.YeniDeyer);
+       OR ((x.EvvelkiDeyer + N'|') COLLATE Latin1_General_BIN2 <> (x.YeniDeyer + N'|') COLLATE Latin1_General_BIN2);
 END
 ";
 
