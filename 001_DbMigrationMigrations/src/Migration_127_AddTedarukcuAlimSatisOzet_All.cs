@@ -43,7 +43,7 @@ BEGIN
     (
         SELECT
             me.idtedaukcu,
-            ISNULL(cr.cariad,'(Ted. adı yok)')            AS Tedaukcu,
+            ISNULL(cr.cariad,N'(Ted. adı yok)')            AS Tedaukcu,
 
             /* -------- NET ALIŞ -------- */
             SUM(CASE WHEN mh.idqaimetipi = 1 THEN  mh.miqdar
