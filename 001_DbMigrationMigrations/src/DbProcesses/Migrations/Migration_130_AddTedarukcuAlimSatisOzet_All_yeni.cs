@@ -44,7 +44,7 @@ BEGIN
     (
         SELECT
             me.idtedaukcu,
-            ISNULL(cr.cariad,'(Ted. adı yox)') AS Tedaukcu,
+            ISNULL(cr.cariad,N'(Ted. adı yox)') AS Tedaukcu,
 
             /* NET ALIŞ */
             SUM(CASE WHEN mh.idqaimetipi = 1 THEN  mh.miqdar
