@@ -85,6 +85,49 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         Assert.Contains("Id", ColumnNames(_migrated, "SELECT * FROM MobilSifaris"));
     }
 
+    [Fact]
+    public void Api_tarixce_lists_the_movements_of_its_end_day()
+    {
+        var id = Convert.ToInt32(StandInDatabase.Scalar(_migrated,
+            "INSERT INTO hereketler (idherekettip, saat, tarix1, medaxil, gorunenmebleg) VALUES (1, @saat, @saat, 25, 25); SELECT SCOPE_IDENTITY()",
+            ("@saat", new DateTime(2024, 4, 10, 15, 30, 0))));
+
+        var rows = Procedure(_migrated, "dbo.api_tarixce", ("@StartDate", new DateTime(2024, 4, 10)), ("@EndDate", new DateTime(2024, 4, 10)));
+
+        Assert.Single(rows.Rows.Cast<DataRow>(), r => Convert.ToInt32(r["İd"]) == id);
+    }
+
+    [Fact]
+    public void Usp_MehsulQaliq_Listele_gives_the_latest_purchase_and_sale_prices()
+    {
+        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @barkod); SELECT SCOPE_IDENTITY()", ("@ad", "SonQiymet"), ("@barkod", "SQ-1")));
+        const string line = "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, girenqiymet, endrimsonracixanqiymet) VALUES (@m, @tip, @d, 1, @alis, @satis)";
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 1), ("@d", new DateTime(2024, 5, 1)), ("@alis", 10m), ("@satis", DBNull.Value));
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 5), ("@d", new DateTime(2024, 5, 2)), ("@alis", DBNull.Value), ("@satis", 9m));
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 1), ("@d", new DateTime(2024, 5, 3)), ("@alis", 6m), ("@satis", DBNull.Value));
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 5), ("@d", new DateTime(2024, 5, 4)), ("@alis", DBNull.Value), ("@satis", 7m));
+
+        var rows = Procedure(_migrated, "dbo.usp_MehsulQaliq_Listele", ("@BasTarix", new DateTime(2024, 5, 1)), ("@SonTarix", new DateTime(2024, 5, 31)));
+
+        var row = rows.Rows.Cast<DataRow>().Single(r => Convert.ToInt32(r["id"]) == product);
+        Assert.Equal(6m, Convert.ToDecimal(row["SonAlisQiymeti"]));
+        Assert.Equal(7m, Convert.ToDecimal(row["SonSatisQiymeti"]));
+    }
+
+    [Fact]
+    public async Task The_seeded_task_for_vat_rate_zero_sets_rate_code_zero_and_vat_eighteen()
+    {
+        var database = await StandInDatabase.CreateAsync("tasks");
+        DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(database));
+        var product = Convert.ToInt32(StandInDatabase.Scalar(database, "INSERT INTO mehsul (mehsul, barkod, edv, edvderece) VALUES (@ad, @barkod, 0, 1); SELECT SCOPE_IDENTITY()", ("@ad", "Edv"), ("@barkod", "EDV-1")));
+
+        var task = (string)StandInDatabase.Scalar(database, "SELECT SqlMetni FROM dbo.SqlTapsiriqlari WHERE Kod = @kod", ("@kod", "standard-vat-rate-zero-to-eighteen"));
+        StandInDatabase.Scalar(database, task);
+
+        Assert.Equal(0m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT edvderece FROM mehsul WHERE id = @id", ("@id", product))));
+        Assert.Equal(18m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT edv FROM mehsul WHERE id = @id", ("@id", product))));
+    }
+
     private static DataTable Procedure(string database, string name, params (string name, object value)[] parameters)
     {
         using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
