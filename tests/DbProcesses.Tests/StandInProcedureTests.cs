@@ -37,6 +37,19 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public async Task The_base_triggers_keep_a_negative_initial_stock_and_a_purchase_lines_vat()
+    {
+        var database = await StandInDatabase.CreateAsync("basetrg");
+        var product = Convert.ToInt32(StandInDatabase.Scalar(database, "INSERT INTO mehsul (mehsul, barkod, ilkqaliq, edv) VALUES (@ad, @barkod, -5, 18); SELECT SCOPE_IDENTITY()", ("@ad", "Menfi"), ("@barkod", "NEG-1")));
+
+        Assert.Equal(-5m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT SUM(giren) - SUM(cixan) FROM malhereket WHERE idmal = @id", ("@id", product))));
+
+        var line = Convert.ToInt32(StandInDatabase.Scalar(database, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, edv) VALUES (@m, 1, @d, 1, 18); SELECT SCOPE_IDENTITY()", ("@m", product), ("@d", new DateTime(2024, 1, 5))));
+        StandInDatabase.Scalar(database, "UPDATE malhereket SET edv = 0 WHERE id = @id", ("@id", line));
+        Assert.Equal(0m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT edv FROM mehsul WHERE id = @id", ("@id", product))));
+    }
+
+    [Fact]
     public void YuruyenBakiye_gives_the_running_balance_of_a_customer()
     {
         var cari = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO cariler (cariad) VALUES (@ad); SELECT SCOPE_IDENTITY()", ("@ad", "Balans")));
