@@ -141,6 +141,21 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         Assert.Equal(18m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT edv FROM mehsul WHERE id = @id", ("@id", product))));
     }
 
+    [Fact]
+    public void P_Sifaris_Teklifleri_without_a_start_counts_the_whole_first_day()
+    {
+        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @barkod); SELECT SCOPE_IDENTITY()", ("@ad", "Sifaris"), ("@barkod", "SIF-1")));
+        var end = new DateTime(2024, 6, 30, 14, 0, 0);
+        var days = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "SELECT ISNULL(NULLIF(MAX(analiz_gun_sayi), 0), 60) FROM dbo.sifaris_ayar WHERE id = 1"));
+        StandInDatabase.Scalar(_migrated, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, idqaime) VALUES (@m, 5, @d, 2, NULL)",
+            ("@m", product), ("@d", end.Date.AddDays(-days).AddHours(10)));
+
+        var rows = Procedure(_migrated, "dbo.p_Sifaris_Teklifleri", ("@SonTarix", end), ("@TedarukcusuzDaxil", true), ("@YalnizCoxSatilan", false));
+
+        var row = rows.Rows.Cast<DataRow>().Single(r => Convert.ToInt32(r["idmehsul"]) == product);
+        Assert.Equal(2m, Convert.ToDecimal(row["SatilanMiqdar"]));
+    }
+
     private static DataTable Procedure(string database, string name, params (string name, object value)[] parameters)
     {
         using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
