@@ -77,6 +77,51 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public void Products_and_customers_inserted_together_each_get_their_opening_movement()
+    {
+        var products = Ids(_migrated, "INSERT INTO mehsul (mehsul, barkod, ilkqaliq) VALUES (N'Ilk A', N'ILK-A', 5), (N'Ilk B', N'ILK-B', -3); SELECT id FROM mehsul WHERE barkod LIKE N'ILK-%' ORDER BY barkod");
+        var customers = Ids(_migrated, "INSERT INTO cariler (cariad, ilkqaliq) VALUES (N'Ilk X', 200), (N'Ilk Y', -50); SELECT id FROM cariler WHERE cariad LIKE N'Ilk %' ORDER BY cariad");
+
+        Assert.Equal(5m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT giren FROM malhereket WHERE idmal = @id AND idqaimetipi = 13", ("@id", products[0]))));
+        Assert.Equal(3m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT cixan FROM malhereket WHERE idmal = @id AND idqaimetipi = 14", ("@id", products[1]))));
+        Assert.Equal(200m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT mexaric FROM hereketler WHERE idcari = @id AND idherekettip = 1013", ("@id", customers[0]))));
+        Assert.Equal(50m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT medaxil FROM hereketler WHERE idcari = @id AND idherekettip = 1014", ("@id", customers[1]))));
+    }
+
+    [Fact]
+    public void A_sale_edited_to_cash_only_leaves_no_credit_in_its_ledger()
+    {
+        var id = Convert.ToInt32(StandInDatabase.Scalar(_migrated,
+            "INSERT INTO Qaimeler (idqaimetip, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, tarix1, tarix2, saat, idcari, idistifadeci, idkassa) " +
+            "VALUES (5, 100, 100, 60, 40, 0, @t, @t, @t, 1, 1, 1); SELECT SCOPE_IDENTITY()", ("@t", new DateTime(2024, 4, 10, 10, 0, 0))));
+        StandInDatabase.Scalar(_migrated, "UPDATE Qaimeler SET nagdodeme = 100, kreditodeme = 0 WHERE id = @id", ("@id", id));
+
+        Assert.Equal(100m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT SUM(medaxil) FROM hereketler WHERE idqaime = @id AND idherekettip = 3", ("@id", id))));
+        Assert.Equal(0m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT medaxil FROM hereketler WHERE idqaime = @id AND idodeme = 2", ("@id", id))));
+    }
+
+    [Fact]
+    public void Sales_reports_rank_a_product_once_by_its_net_sales_up_to_the_end_day()
+    {
+        var twoCosts = Product("Iki maya");
+        var bought = Product("Alinan");
+        var sold = Product("Satilan");
+        Movement(twoCosts, 5, 1, 6, new DateTime(2024, 5, 1, 9, 0, 0));
+        Movement(twoCosts, 5, 2, 7, new DateTime(2024, 5, 1, 11, 0, 0));
+        Movement(bought, 1, 100, 0, new DateTime(2024, 6, 1, 9, 0, 0));
+        Movement(bought, 5, 1, 6, new DateTime(2024, 6, 1, 10, 0, 0));
+        Movement(sold, 5, 5, 6, new DateTime(2024, 6, 2, 15, 0, 0));
+
+        var best = Procedure(_migrated, "dbo.pSatisRapor_en_cok_satan", ("@ilktarix", new DateTime(2024, 5, 1)), ("@sontarix", new DateTime(2024, 5, 1, 23, 59, 59)));
+        var line = Assert.Single(best.Rows.Cast<DataRow>(), r => Convert.ToInt32(r["idmal"]) == twoCosts);
+        Assert.Equal(3m, Convert.ToDecimal(line["miqdar"]));
+        Assert.Equal(30m, Convert.ToDecimal(line["Toplam Net Satış Tutarı"]));
+
+        var ranked = Procedure(_migrated, "dbo.p_tedarukcu_Satilanmehsullar", ("@ilktarix", new DateTime(2024, 6, 1)), ("@sontarix", new DateTime(2024, 6, 2)), ("@idtedaukcu", 0));
+        Assert.Equal(sold, Convert.ToInt32(ranked.Rows.Cast<DataRow>().Single(r => Convert.ToInt64(r["Sıra"]) == 1)["idmal"]));
+    }
+
+    [Fact]
     public void P_MehsulAuditLog_lists_the_changes_the_audit_trigger_recorded()
     {
         var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod, sqiymet) VALUES (@ad, @barkod, 5); SELECT SCOPE_IDENTITY()", ("@ad", "Audit"), ("@barkod", "AUD-1")));
@@ -164,6 +209,25 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         var table = new DataTable();
         new SqlDataAdapter(command).Fill(table);
         return table;
+    }
+
+    private int Product(string name) =>
+        Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @ad); SELECT SCOPE_IDENTITY()", ("@ad", name)));
+
+    private void Movement(int product, int type, decimal quantity, decimal cost, DateTime at) =>
+        StandInDatabase.Scalar(_migrated, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, saat, miqdar, qiymet, endirimmebleg, menfetqiymet, giren, cixan) " +
+            "VALUES (@m, @tip, @t, @t, @q, 10, 0, @maya, CASE WHEN @tip = 1 THEN @q ELSE 0 END, CASE WHEN @tip = 5 THEN @q ELSE 0 END)",
+            ("@m", product), ("@tip", type), ("@t", at), ("@q", quantity), ("@maya", cost));
+
+    private static List<int> Ids(string database, string sql)
+    {
+        using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
+        using var command = new SqlCommand(sql, connection);
+        connection.Open();
+        using var reader = command.ExecuteReader();
+        var ids = new List<int>();
+        while (reader.Read()) ids.Add(reader.GetInt32(0));
+        return ids;
     }
 
     private static string[] ColumnNames(string database, string sql)
