@@ -46,7 +46,7 @@ BEGIN
     INNER JOIN 
         kassalar ON Qaimeler.idkassa = kassalar.id
     WHERE 
-        malhereket.tarix1 BETWEEN @baslangicTarix AND @bitisTarix
+        CAST(malhereket.tarix1 AS DATE) BETWEEN @baslangicTarix AND @bitisTarix
     GROUP BY 
         mehsul.mehsul, 
         mehsul.barkod;
