@@ -47,7 +47,7 @@ BEGIN
     LEFT OUTER JOIN dbo.Qaimetipler qt ON mh.idqaimetipi = qt.id
     WHERE
         mh.idqaimetipi IN (1, 2)
-        AND mh.tarix1 BETWEEN @startDate AND @endDate
+        AND CAST(mh.tarix1 AS DATE) BETWEEN @startDate AND @endDate
     GROUP BY
         m.mehsul,
         mh.tarix1,
