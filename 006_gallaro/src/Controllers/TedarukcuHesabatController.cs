@@ -226,7 +226,7 @@ ORDER BY COALESCE(NULLIF(cariad, ''), NULLIF(firma, ''), N'(Adsız tədarükçü
     /// treated as 0, meaning all suppliers.
     /// </summary>
     [HttpGet("AlimSatis")]
-    public async Task<IActionResult> GetAlimSatis([FromRoute] string database, string ilktarix, string sontarix, bool butunDovr = false, int idTedarukcu = 0)
+    public async Task<IActionResult> GetAlimSatis([FromRoute] string database, string? ilktarix, string? sontarix, bool butunDovr = false, int idTedarukcu = 0)
     {
         if (string.IsNullOrWhiteSpace(database))
             return BadRequest("Verilənlər bazası adı tələb olunur.");
