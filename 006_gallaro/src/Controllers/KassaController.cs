@@ -71,7 +71,7 @@ public class KassaController : ControllerBase
         }
 
         var start = (startDate ?? DateTime.Today).Date;
-        var end = (endDate ?? start).Date.AddDays(1).AddTicks(-1);
+        var end = (endDate ?? start).Date.AddDays(1);
         var effectivePage = Math.Max(1, page ?? 1);
         var effectivePageSize = Math.Clamp(pageSize, 20, 200);
         var offset = (effectivePage - 1) * effectivePageSize;
@@ -124,7 +124,7 @@ public class KassaController : ControllerBase
                        OR (@Tab = 'paid' AND h.idherekettip = 1010)
                        OR (@Tab = 'cash' AND h.idherekettip IN (1011, 1012)))
                   AND h.saat >= @StartDate
-                  AND h.saat <= @EndDate
+                  AND h.saat < @EndDate
                   AND (@Search = ''
                        OR ht.herekettip LIKE @Pattern
                        OR k.kassaad LIKE @Pattern
