@@ -33,8 +33,8 @@ namespace gallaro.Controllers
                 return BadRequest("Verilənlər bazası adı tələb olunur.");
 
             using var connection = _connectionFactory.CreateConnection(database);
-            // Convert endDate to include the entire day
-            endDate = endDate.Date.AddDays(1).AddTicks(-1);
+            // Convert endDate to the next midnight, compared with <, to include the entire day
+            endDate = endDate.Date.AddDays(1);
 
             // Kassa totals
             string kassaQuery = @"
@@ -44,7 +44,7 @@ namespace gallaro.Controllers
                     SUM(CASE q.idqaimetip WHEN 5 THEN ISNULL(q.bonusodeme, 0) WHEN 6 THEN -ISNULL(q.bonusodeme, 0) ELSE 0 END) AS kassa_bonus
                 FROM dbo.Qaimeler AS q
                 WHERE q.tarix1 >= @StartDate
-                  AND q.tarix1 <= @EndDate
+                  AND q.tarix1 < @EndDate
                   AND q.idqaimetip IN (5, 6);
             ";
             var kassaTotals = await connection.QueryFirstOrDefaultAsync(kassaQuery, new { StartDate = startDate, EndDate = endDate });
@@ -61,7 +61,7 @@ namespace gallaro.Controllers
                     FROM dbo.Qaimeler q
                     INNER JOIN dbo.kassalar k ON q.idkassa = k.id
                     WHERE q.tarix1 >= @StartDate
-                      AND q.tarix1 <= @EndDate
+                      AND q.tarix1 < @EndDate
                       AND q.idqaimetip IN (5, 6)
                     GROUP BY k.id, k.kassaad
                 ),
@@ -72,7 +72,7 @@ namespace gallaro.Controllers
                     FROM dbo.Qaimeler
                     WHERE dbo.Qaimeler.idqaimetip IN (5, 6)
                       AND dbo.Qaimeler.tarix1 >= @StartDate
-                      AND dbo.Qaimeler.tarix1 <= @EndDate
+                      AND dbo.Qaimeler.tarix1 < @EndDate
                     GROUP BY dbo.Qaimeler.idkassa
                 )
                 SELECT
@@ -94,7 +94,7 @@ namespace gallaro.Controllers
                 FROM dbo.Qaimeler q
                 WHERE q.idqaimetip IN (5, 6)
                   AND q.tarix1 >= @StartDate
-                  AND q.tarix1 <= @EndDate;
+                  AND q.tarix1 < @EndDate;
             ";
             int musteriSayi = await connection.ExecuteScalarAsync<int>(
                 musteriSayiQuery, new { StartDate = startDate, EndDate = endDate });
@@ -117,12 +117,12 @@ namespace gallaro.Controllers
                 LEFT JOIN dbo.cariler ON dbo.hereketler.idcari = dbo.cariler.id
                 LEFT JOIN dbo.kassalar ON dbo.hereketler.idkassa = dbo.kassalar.id
                 WHERE dbo.hereketler.idherekettip IN (1, 2, 1009, 1010, 1012, 1015, 1016) 
-                  AND dbo.hereketler.saat BETWEEN @StartDate AND @EndDate
+                  AND dbo.hereketler.saat >= @StartDate AND dbo.hereketler.saat < @EndDate
                 ORDER BY dbo.hereketler.saat DESC, dbo.hereketler.id DESC;
             ";
             int historyTake = Math.Clamp(historyLimit, 1, 100);
             var tarixceResults = await connection.QueryAsync(tarixceQueryWithPagination, new { StartDate = startDate, EndDate = endDate, HistoryLimit = historyTake });
-            var profit = await _profitReportDataService.GetTotalsAsync(database, startDate, endDate, HttpContext.RequestAborted);
+            var profit = await _profitReportDataService.GetTotalsAsync(database, startDate, endDate.AddDays(-1), HttpContext.RequestAborted);
 
             string message = "";
             message = $"Satış: {profit.NetSales:0.00}    Mənfəət: {profit.Profit:0.00}";
