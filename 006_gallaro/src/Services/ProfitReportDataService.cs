@@ -93,7 +93,7 @@ public sealed class ProfitReportDataService
     LEFT JOIN dbo.mehsulqrub productGroup ON productGroup.id = product.idqrub
     WHERE (@HasDateFilter = 0 OR (movement.OccurredAt >= @StartDate AND movement.OccurredAt < @EndExclusive))
       AND (@GroupId IS NULL OR
-           (@GroupId = 0 AND ISNULL(product.idqrub, 0) = 0) OR
+           (@GroupId = 0 AND ISNULL(product.idqrub, 0) <= 0) OR
            (@GroupId > 0 AND product.idqrub = @GroupId))
     GROUP BY
         CASE WHEN ISNULL(product.idqrub, 0) > 0 THEN product.idqrub ELSE 0 END,
@@ -174,7 +174,7 @@ ORDER BY NetSalesAmount DESC, GroupName, GroupId;";
     FROM CanonicalMovements movement
     INNER JOIN dbo.mehsul product ON product.id = movement.ProductId
     WHERE (@HasDateFilter = 0 OR (movement.OccurredAt >= @StartDate AND movement.OccurredAt < @EndExclusive))
-      AND ((@GroupId = 0 AND ISNULL(product.idqrub, 0) = 0) OR (@GroupId > 0 AND product.idqrub = @GroupId))
+      AND ((@GroupId = 0 AND ISNULL(product.idqrub, 0) <= 0) OR (@GroupId > 0 AND product.idqrub = @GroupId))
       AND (@Search = N'' OR ISNULL(product.mehsul, N'') LIKE @SearchPattern
            OR ISNULL(product.barkod, N'') LIKE @SearchPattern
            OR ISNULL(product.kod, N'') LIKE @SearchPattern)
@@ -604,7 +604,7 @@ ORDER BY y.[Year] DESC, months.code;";
     /// same placeholder name the summary query uses.
     /// </summary>
     private const string GroupSalesOptionsSql = @"SELECT 0 AS Id, N'(Qrup təyin edilməyib)' AS Name
-WHERE EXISTS (SELECT 1 FROM dbo.mehsul WHERE ISNULL(idqrub, 0) = 0)
+WHERE EXISTS (SELECT 1 FROM dbo.mehsul WHERE ISNULL(idqrub, 0) <= 0)
 UNION ALL
 SELECT id, COALESCE(NULLIF(qrubad, N''), N'(Adsız qrup)') AS Name
 FROM dbo.mehsulqrub
