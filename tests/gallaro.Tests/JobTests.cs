@@ -38,6 +38,10 @@ public class JobTests(ApiFixture api)
         Assert.Equal(JsonValueKind.String, change.GetProperty("tarix").ValueKind);
         Assert.StartsWith("10", change.GetProperty("kohneDeyer").GetString());
         Assert.NotEqual("", change.GetProperty("istifadeci").GetString());
+
+        var vatId = (await api.SendJsonAsync(HttpMethod.Post, "Barkod/mehsul", new { Mehsul = name + "V", Barkod = barcode + "1", Aqiymet = 6m, Sqiymet = 10m, Idolcu = 1, Idqrub = 1, Edv = 18m })).GetProperty("productId").GetInt32();
+        await api.SendJsonAsync(HttpMethod.Put, $"Barkod/mehsul/{vatId}", new { Mehsul = name + "V", Barkod = barcode + "1", Aqiymet = 6m, Sqiymet = 11m, Idolcu = 1, Idqrub = 1 });
+        Assert.Equal(18m, await api.SqlAsync<decimal>("SELECT edv FROM dbo.mehsul WHERE id = @Id;", new { Id = vatId }));
     }
 
     [Fact]
@@ -70,6 +74,11 @@ public class JobTests(ApiFixture api)
         var dashboard = await api.GetJsonAsync($"Emeliyyatlar/Emeliyatlar?startDate={Today}&endDate={Today}");
         Assert.True(dashboard.GetProperty("musteriSayi").GetInt32() >= 1);
         Assert.True(dashboard.GetProperty("kassaStatus").GetProperty("kassa_nagd").GetDecimal() >= 20m);
+
+        var weighedId = await api.SellAsync(productId, 1.5m, 10m);
+        Assert.Equal(1.5m, (await api.GetJsonAsync($"Emeliyyatlar/Emeliyatdetallar?idQaime={weighedId}")).GetProperty("miqdarSayı").GetDecimal());
+        var yesterday = DateTime.Today.AddDays(-1).ToString("yyyy-MM-dd");
+        Assert.Equal(0, (await api.GetJsonAsync($"Emeliyyatlar/Emeliyatlar?startDate={yesterday}&endDate={yesterday}")).GetProperty("musteriSayi").GetInt32());
     }
 
     [Fact]
@@ -80,6 +89,7 @@ public class JobTests(ApiFixture api)
         await api.SellAsync(productId, 1, 10m);
         Assert.Contains("\"groupId\":1", (await api.GetJsonAsync($"GroupSales/summary?startDate={Today}&endDate={Today}")).GetRawText());
         Assert.Contains(name, (await api.GetJsonAsync($"GroupSales/groups/1/products?startDate={Today}&endDate={Today}")).GetRawText());
+        Assert.Contains("\"groupId\":1", (await api.GetJsonAsync("GroupSales/summary?allTime=true")).GetRawText());
     }
 
     [Fact]
@@ -89,6 +99,9 @@ public class JobTests(ApiFixture api)
         await api.SendJsonAsync(HttpMethod.Post, "Cari/odenis", new { Tip = "medaxil", IdCari = customerId, IdKassa = 1, IdOdeme = 1, IdIstifadeci = 1, Mebleg = 7.5m });
         var ledger = await api.GetJsonAsync($"HereketHesabat/cari-hereketleri?idcari={customerId}&hamisi=true");
         Assert.Equal(7.5m, ledger.GetProperty("totals").GetProperty("medaxil").GetDecimal());
+        await api.SendJsonAsync(HttpMethod.Post, "Cari/odenis", new { Tip = "medaxil", IdCari = customerId, IdKassa = 1, IdOdeme = 1, IdIstifadeci = 1, Mebleg = 2.5m });
+        var latestFirst = await api.GetJsonAsync($"HereketHesabat/cari-hereketleri?idcari={customerId}&hamisi=true&descending=true");
+        Assert.Equal(-10m, latestFirst.GetProperty("totals").GetProperty("bakiye").GetDecimal());
 
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Stk"), ApiFixture.Unique("23"));
         await api.SellAsync(productId, 3, 10m);
@@ -108,6 +121,11 @@ public class JobTests(ApiFixture api)
         var edited = (await api.GetJsonAsync("Idare/istifadeciler")).EnumerateArray().Single(user => user.GetProperty("id").GetInt32() == id);
         Assert.Equal(username + "E", edited.GetProperty("adsoyad").GetString());
         Assert.False(edited.GetProperty("aktiv").GetBoolean());
+        Assert.Equal("", edited.GetProperty("parol").GetString());
+        Assert.Equal("", edited.GetProperty("pinkod").GetString());
+        await api.SendJsonAsync(HttpMethod.Put, $"Idare/istifadeciler/{id}", new { Istifadeci = username, Parol = "", Adsoyad = username, Aktiv = true, Pinkod = "", Idambar = 1, Idkassa = 1 });
+        await api.LoginAsync(username, "pw");
+        Assert.False((await api.GetJsonAsync($"Idare/pin-yoxla?pin={pin}")).GetProperty("available").GetBoolean());
 
         var template = ApiFixture.Unique("Tmpl");
         var templateId = (await api.SendJsonAsync(HttpMethod.Post, "Idare/icaze-sablonlari", new { Name = template, Permissions = new[] { new { Code = "MobilSatisEtme", Allowed = true } } })).GetProperty("id").GetInt32();
@@ -197,6 +215,9 @@ public class JobTests(ApiFixture api)
         var saved = await api.SendJsonAsync(HttpMethod.Post, "SatisKampaniyalari", Campaign(name, productId, 10m));
         Assert.True(saved.GetProperty("id").GetInt32() > 0);
         Assert.Contains(name, (await api.GetJsonAsync($"SatisKampaniyalari?search={name}")).GetRawText());
+
+        var allDay = await api.SendJsonAsync(HttpMethod.Post, "SatisKampaniyalari", new { Name = ApiFixture.Unique("Day"), UserId = 1, TargetType = 2, DiscountType = 1, DiscountValue = 5m, StartsAt = DateTime.Now.AddHours(-1), EndsAt = DateTime.Now.AddDays(7), WeekDays = 127, Priority = 1, TargetKeys = new[] { productId.ToString() } });
+        Assert.True(allDay.GetProperty("id").GetInt32() > 0);
     }
 
     internal static object Campaign(string name, int productId, decimal percent) => new
@@ -252,6 +273,9 @@ public class JobTests(ApiFixture api)
         Assert.True(groups.GetProperty("totalRemainingQty").GetDecimal() >= 3m);
         var products = await api.GetJsonAsync("StockBreakdown/groups/1/products?balance=positive");
         Assert.Contains($"\"productId\":{productId}", products.GetRawText());
+        var ungrouped = await api.CreateProductAsync(ApiFixture.Unique("Brk"), ApiFixture.Unique("32"));
+        await api.SqlAsync<int>("UPDATE dbo.mehsul SET giren = 2, idqrub = -1 WHERE id = @Id;", new { Id = ungrouped });
+        Assert.Contains($"\"productId\":{ungrouped}", (await api.GetJsonAsync("StockBreakdown/groups/0/products?balance=positive")).GetRawText());
     }
 
     [Fact]
@@ -281,6 +305,7 @@ public class JobTests(ApiFixture api)
         var row = report.GetProperty("items")[0];
         Assert.Equal(12m, row.GetProperty("qalanMalDeyeri").GetDecimal());
         Assert.True(row.GetProperty("hesabaTesirYoxlanildi").GetBoolean());
+        Assert.Equal(12m, (await api.GetJsonAsync($"TedarukcuHesabat/AlimSatis?butunDovr=true&idTedarukcu={supplierId}")).GetProperty("items")[0].GetProperty("qalanMalDeyeri").GetDecimal());
     }
 
     [Fact]
@@ -290,6 +315,7 @@ public class JobTests(ApiFixture api)
         await api.CreateProductAsync(name, ApiFixture.Unique("34"));
         Assert.Contains(name, (await api.GetJsonAsync($"mehsul/axtarmehsul?search={name}")).GetRawText());
         Assert.Equal(JsonValueKind.Object, (await api.GetJsonAsync("mehsul/butunmehsullar")).ValueKind);
+        Assert.Equal(JsonValueKind.Object, (await api.GetJsonAsync("mehsul/butunmehsullar?pageNumber=0")).ValueKind);
     }
 
     [Fact]

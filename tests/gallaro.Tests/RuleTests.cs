@@ -111,6 +111,52 @@ public class RuleTests(ApiFixture api)
     }
 
     [Fact]
+    public async Task Campaign_running_past_midnight_blocks_one_on_the_next_morning()
+    {
+        var productId = await api.CreateProductAsync(ApiFixture.Unique("Ngt"), ApiFixture.Unique("45"));
+        async Task<HttpResponseMessage> PublishAsync(byte weekDays, string from, string to)
+        {
+            var saved = await api.SendJsonAsync(HttpMethod.Post, "SatisKampaniyalari", new
+            {
+                Name = ApiFixture.Unique("Night"), UserId = 1, TargetType = 2, DiscountType = 1, DiscountValue = 5m,
+                StartsAt = DateTime.Now.AddHours(-1), EndsAt = DateTime.Now.AddDays(8), WeekDays = weekDays,
+                DailyStartTime = from, DailyEndTime = to, Priority = 1, TargetKeys = new[] { productId.ToString() }
+            });
+            return await api.Client.PostAsJsonAsync($"SatisKampaniyalari/{saved.GetProperty("id").GetInt32()}/yayinla",
+                new { UserId = 1, RowVersion = saved.GetProperty("rowVersion").GetString() });
+        }
+
+        Assert.Equal(HttpStatusCode.NoContent, (await PublishAsync(1, "22:00:00", "02:00:00")).StatusCode);
+        Assert.Equal(HttpStatusCode.Conflict, (await PublishAsync(2, "01:00:00", "03:00:00")).StatusCode);
+    }
+
+    [Fact]
+    public async Task Out_of_stock_guard_adds_up_one_product_sold_by_two_sellers()
+    {
+        var productId = await api.CreateProductAsync(ApiFixture.Unique("Stk"), ApiFixture.Unique("46"));
+        await api.SqlAsync<int>("UPDATE dbo.mehsul SET giren = 3 WHERE id = @Id;", new { Id = productId });
+        var sellers = new int[2];
+        for (var i = 0; i < 2; i++)
+            sellers[i] = (await api.SendJsonAsync(HttpMethod.Post, "Idare/saticilar", new { Saticiadsoyad = ApiFixture.Unique("Sel"), AutoGenerateCode = true })).GetProperty("id").GetInt32();
+
+        await api.SendJsonAsync(HttpMethod.Put, "Satis/ayarlar", new { BlockOutOfStockSales = true });
+        try
+        {
+            var response = await api.Client.PostAsJsonAsync("Satis/satis", new
+            {
+                IdCari = 1, IdKassa = 1, IdIstifadeci = 1, IdQaimetip = 5, NagdOdeme = 40m, ClientRequestId = Guid.NewGuid().ToString("N"),
+                Items = sellers.Select(seller => new { IdMal = productId, IdSatici = seller, Miqdar = 2m, Qiymet = 10m }).ToArray()
+            });
+            Assert.Equal(HttpStatusCode.BadRequest, response.StatusCode);
+        }
+        finally
+        {
+            await api.SendJsonAsync(HttpMethod.Put, "Satis/ayarlar", new { BlockOutOfStockSales = false });
+        }
+        Assert.Equal(3m, await api.SqlAsync<decimal>("SELECT ISNULL(qalan, 0) FROM dbo.mehsul WHERE id = @Id;", new { Id = productId }));
+    }
+
+    [Fact]
     public async Task Payment_sent_twice_with_one_ClientRequestId_is_stored_once()
     {
         var customerId = (await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = ApiFixture.Unique("Pay"), IdIstifadeci = 1 })).GetProperty("id").GetInt32();
