@@ -58,5 +58,10 @@ public class PermissionCatalogTests
         Assert.All(PermissionCatalog.ResourceValues(values, PermissionCatalog.ReportResourceType), item => Assert.True(item.Value));
         Assert.False(values["MobilSatisSenediSil"]);
         Assert.Empty(PermissionCatalog.NormalizeMobilePermissionValues(new Dictionary<string, bool>()));
+
+        var sale = PermissionCatalog.NormalizeMobilePermissionValues(new Dictionary<string, bool> { [PermissionCatalog.MakeSalePermissionCode] = true });
+        Assert.True(sale["MobilEmeliyyatSenetRedakte"]);
+        Assert.True(sale["MobilEmeliyyatAlisSiyahisi"]);
+        Assert.True(sale[PermissionCatalog.ViewOperationsPermissionCode]);
     }
 }
