@@ -237,7 +237,7 @@ Namespace setcarilerTableAdapters
                 "(@IsNull_qeydtarix = 1 AND [qeydtarix] IS NULL) OR ([qeydtarix] = @Original_qeyd"& _ 
                 "tarix)) AND ((@IsNull_satisqiymet2 = 1 AND [satisqiymet2] IS NULL) OR ([satisqiy"& _ 
                 "met2] = @Original_satisqiymet2)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, idqrub, kodu, cariad, adso"& _ 
-                "yad, firma, tel1, tel2, email1, email2, unvan, qeydler, aktiv, qeydtarix, satisqi"& _ 
+                "yad, firma, tel1, tel2, email1, email2, unvan, qeydler, aktiv, qeydtarix, satisqiy"& _ 
                 "met2 FROM cariler WHERE (id = @id)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@idqrub", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "idqrub", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
