@@ -121,6 +121,30 @@ Public Class Jobs0508Tests
         Assert.Equal({1013}, statement.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idherekettip"))).ToArray())
     End Sub
 
+    ''' <summary>007-06: Carilər → "Dəyişdir" (card): the renamed customer is saved.</summary>
+    <Fact>
+    Public Sub Customer_edited_on_its_card_is_saved()
+        Dim name = "Jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
+        FormDriver.Said.Clear()
+        ' "Dəyişdir" sits behind the licence check: the test opens the card as deyis does after it.
+        FormDriver.WhileShown(Of yenicari)(
+            Sub()
+                Dim opened = DorbeNia.My.MyProject.Forms.yenicari
+                opened.CarilerTableAdapter.Fill(opened.Setcariler.cariler)
+                opened.CarilerBindingSource.Position = opened.CarilerBindingSource.Find("id", id)
+                opened.ShowDialog()
+                opened.Dispose()
+            End Sub,
+            Sub(card)
+                FormDriver.Enter(card.CariadTextEdit, name & "-a")
+                card.SimpleButton5.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.Empty(FormDriver.Said)
+        Assert.Equal(name & "-a", CStr(JobsDatabase.Scalar("SELECT cariad FROM cariler WHERE id = @p0", id)))
+    End Sub
+
     ''' <summary>007-06: Carilər → "Dəyişdir" (card) on a customer that another user renamed meanwhile: the database refuses the save, and the card says so.</summary>
     <Fact>
     Public Sub Customer_save_the_database_refuses_is_reported()
