@@ -381,8 +381,8 @@ GO
             // miqdar 3 then gives toplam_tutar 54. The 100.0 literal stops the percentage from
             // being cut to zero by integer division when endirimfaiz is an integer. Returns keep a
             // positive miqdar here and are told apart only by hareket_tipi, which is never NULL
-            // because the WHERE admits only types 5 and 6. BETWEEN includes both dates, and
-            // @EndDate is taken at midnight.
+            // because the WHERE admits only types 5 and 6. BETWEEN includes both dates, each
+            // whole, as tarix1 is cast to DATE.
             var sql = @"
 IF OBJECT_ID('dbo.psaticisatilanmehsullar', 'P') IS NOT NULL
 BEGIN
@@ -416,7 +416,7 @@ BEGIN
         mehsul ON malhereket.idmal = mehsul.id
     WHERE 
         malhereket.idqaimetipi IN (5, 6)
-        AND malhereket.tarix1 BETWEEN @StartDate AND @EndDate
+        AND CAST(malhereket.tarix1 AS DATE) BETWEEN @StartDate AND @EndDate
         AND malhereket.idsatici IS NOT NULL
         AND malhereket.idsatici <> 0
     ORDER BY 
@@ -584,7 +584,7 @@ BEGIN
         mehsul ON malhereket.idmal = mehsul.id
     WHERE 
         malhereket.idqaimetipi IN (5, 6)
-        AND malhereket.tarix1 BETWEEN @StartDate AND @EndDate
+        AND CAST(malhereket.tarix1 AS DATE) BETWEEN @StartDate AND @EndDate
         AND malhereket.idsatici IS NOT NULL
         AND malhereket.idsatici <> 0
     GROUP BY 
