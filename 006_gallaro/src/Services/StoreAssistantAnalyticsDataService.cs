@@ -146,10 +146,10 @@ public sealed class StoreAssistantAnalyticsDataService
         var previousStart = analysisDate.AddDays(-59);
         var monthStart = new DateTime(analysisDate.Year, analysisDate.Month, 1);
         // The month range runs from the first of the month to the end of the analysis day.
-        // monthEndInclusive is the last tick before midnight, for the stored procedures that take
-        // an inclusive end.
+        // monthEndInclusive is the last datetime value before midnight, for the stored procedures
+        // that take an inclusive end (a last tick would round up to the next midnight).
         var monthEndExclusive = analysisDate.AddDays(1);
-        var monthEndInclusive = monthEndExclusive.AddTicks(-1);
+        var monthEndInclusive = monthEndExclusive.AddMilliseconds(-3);
         // The wait comes before the report-service calls start, so those calls also count against
         // the four-load limit.
         await QueryGate.WaitAsync(cancellationToken);
