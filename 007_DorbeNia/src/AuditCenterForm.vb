@@ -646,7 +646,7 @@ Public Class AuditCenterForm
         Dim errors As New List(Of String)
 
         Try
-            ' Start and end are both today. The loader widens the end to the last tick of the day,
+            ' Start and end are both today. The loader widens the end to the day's last datetime value,
             ' so the whole day is covered.
             LoadDeletedDocuments(Date.Today, Date.Today)
             _deletedCard.SetValue(_deletedData.silinenhereketler.Rows.Count, "sənəd")
@@ -813,9 +813,9 @@ Public Class AuditCenterForm
         ' Both tables are cleared first, so only this load's rows remain in them.
         _deletedData.silinenhereketler.Clear()
         _deletedData.silinensatislar.Clear()
-        ' The end day becomes its last tick: an end day D is passed as D at 23:59:59.9999999. Rows
+        ' The end day becomes its last datetime value: an end day D is passed as D at 23:59:59.997. Rows
         ' stamped late on D still match, while the following midnight does not.
-        _deletedDocumentsAdapter.FillBy(_deletedData.silinenhereketler, startDate.Date, endDate.Date.AddDays(1).AddTicks(-1))
+        _deletedDocumentsAdapter.FillBy(_deletedData.silinenhereketler, startDate.Date, endDate.Date.AddDays(1).AddMilliseconds(-3))
         _deletedLinesAdapter.Fill(_deletedData.silinensatislar)
         _deletedGrid.DataSource = _deletedData.silinenhereketler
         ConfigureDeletedColumns()
