@@ -149,11 +149,11 @@ Public Class DashboardService
         Dim dateFrom = Date.Today
         Dim dateFrom_Yestarday = dateFrom.AddDays(-1)
         Dim todayStart = dateFrom
-        ' AddDays(1) gives tomorrow's midnight, and subtracting one tick gives the last instant of
-        ' today. The stored procedure's window therefore covers the whole day.
-        Dim todayEnd = dateFrom.AddDays(1).AddTicks(-1)
+        ' Tomorrow's midnight less 3 ms is today's last datetime value (23:59:59.997), so the stored
+        ' procedure's window covers the whole day and not the next midnight.
+        Dim todayEnd = dateFrom.AddDays(1).AddMilliseconds(-3)
         Dim yestardayStart = dateFrom_Yestarday
-        Dim yestardayEnd = dateFrom_Yestarday.AddDays(1).AddTicks(-1)
+        Dim yestardayEnd = dateFrom_Yestarday.AddDays(1).AddMilliseconds(-3)
 
         ' GetTotals receives the same date for both ends, one call per day. Only ProfitTotal from
         ' these results is used below.
