@@ -89,9 +89,9 @@ Partial Public Class homeusercontrol
         Dim cultureAz As CultureInfo = CultureInfo.GetCultureInfo("az-Latn-AZ")
 
         Dim dateBegin As Date = Date.Today
-        ' The day's end is one tick before the next midnight, so the range covers all of today
-        ' inclusively.
-        Dim dateFinish As Date = Date.Today.AddDays(1).AddTicks(-1)
+        ' The day's end is the last datetime value before the next midnight (23:59:59.997), so the
+        ' inclusive range covers all of today and not the next midnight.
+        Dim dateFinish As Date = Date.Today.AddDays(1).AddMilliseconds(-3)
 
         Dim currentDate As Date = Date.Now
         Dim nowMonthStart As New Date(currentDate.Year, currentDate.Month, 1)
@@ -103,7 +103,7 @@ Partial Public Class homeusercontrol
         ' of last month. On March 31 it is clipped to the last day of February, because February
         ' has only 28 or 29 days.
         Dim lastDayPrev As Integer = Math.Min(Date.Today.Day, Date.DaysInMonth(prevMonthStart.Year, prevMonthStart.Month))
-        Dim prevMonthFinish As Date = New Date(prevMonthStart.Year, prevMonthStart.Month, lastDayPrev).AddDays(1).AddTicks(-1)
+        Dim prevMonthFinish As Date = New Date(prevMonthStart.Year, prevMonthStart.Month, lastDayPrev).AddDays(1).AddMilliseconds(-3)
 
         Try
             ' The three ranges are queried in parallel on the thread pool. The token only stops a
@@ -164,13 +164,13 @@ Partial Public Class homeusercontrol
     Private Async Function LoadTodayCustomerCountAsync(ct As CancellationToken, animate As Boolean) As Task
         Dim cultureAz As CultureInfo = CultureInfo.GetCultureInfo("az-Latn-AZ")
         Dim dateBegin As Date = Date.Today
-        Dim dateFinish As Date = Date.Today.AddDays(1).AddTicks(-1)
+        Dim dateFinish As Date = Date.Today.AddDays(1).AddMilliseconds(-3)
         Dim currentDate As Date = Date.Now
         Dim nowMonthStart As New Date(currentDate.Year, currentDate.Month, 1)
         Dim nowMonthFinish As Date = dateFinish
         Dim prevMonthStart As Date = nowMonthStart.AddMonths(-1)
         Dim lastDayPrev As Integer = Math.Min(Date.Today.Day, Date.DaysInMonth(prevMonthStart.Year, prevMonthStart.Month))
-        Dim prevMonthFinish As Date = New Date(prevMonthStart.Year, prevMonthStart.Month, lastDayPrev).AddDays(1).AddTicks(-1)
+        Dim prevMonthFinish As Date = New Date(prevMonthStart.Year, prevMonthStart.Month, lastDayPrev).AddDays(1).AddMilliseconds(-3)
         Try
             Dim tToday = Task.Run(Function() Me.TodayLoadCustumerInfoFastReport(dateBegin, dateFinish), ct)
             Dim tNowMonth = Task.Run(Function() Me.TodayLoadCustumerInfoFastReport(nowMonthStart, nowMonthFinish), ct)
