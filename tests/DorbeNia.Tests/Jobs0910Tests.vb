@@ -293,7 +293,7 @@ Public Class Jobs0910Tests
     End Sub
 
     ''' <summary>007-09: Cəld Menü → Nəzarət və arxiv: today's deleted sale document, cancelled till line, retail return and product card change
-    ''' each in their section; a reversed range is refused.</summary>
+    ''' each in their section (a document deleted at the next midnight is not today's); a reversed range is refused.</summary>
     <Fact>
     Public Sub Audit_centre_shows_todays_deleted_cancelled_returned_and_changed_records()
         Dim tag = NewTag()
@@ -303,6 +303,9 @@ Public Class Jobs0910Tests
         Dim product = NewId("INSERT INTO mehsul (mehsul, barkod, aqiymet, sqiymet) VALUES (@p0, @p0, 2, 4)", "Audit " & tag)
         Dim sale = NewId("INSERT INTO hereketler (idherekettip, idcari, idistifadeci, mexaric, tarix1, qeydler) VALUES (2, @p0, @p1, 25, @p2, @p3)", customer, admin, Date.Now, tag)
         JobsDatabase.Scalar("DELETE FROM hereketler WHERE id = @p0", sale)
+        Dim lateSale = NewId("INSERT INTO hereketler (idherekettip, idcari, idistifadeci, mexaric, tarix1, qeydler) VALUES (2, @p0, @p1, 30, @p2, @p3)", customer, admin, Date.Now, tag)
+        JobsDatabase.Scalar("DELETE FROM hereketler WHERE id = @p0", lateSale)
+        JobsDatabase.Scalar("UPDATE silinenhereketler SET silinmesaat = @p0 WHERE idhereket = @p1", Date.Today.AddDays(1), lateSale) ' deleted at the next midnight
         JobsDatabase.Scalar("INSERT INTO malhereket (idmal, silinme, idkassasilinme, idistifadeci, qiymet, tarix1) VALUES (@p0, 1, @p1, @p2, 4, @p3)", product, till, admin, Date.Now)
         JobsDatabase.Scalar("INSERT INTO malhereket (idmal, idqaimetipi, miqdar, giren, qiymet, idistifadeci, tarix1) VALUES (@p0, 6, 2, 2, 3.5, @p1, @p2)", product, admin, Date.Now)
         JobsDatabase.Scalar("UPDATE mehsul SET sqiymet = 5 WHERE id = @p0", product)
@@ -323,6 +326,7 @@ Public Class Jobs0910Tests
 
         Assert.Single(sections("_deletedGrid").Select("idhereket = " & sale))
         Assert.Equal(25D, CDec(sections("_deletedGrid").Select("idhereket = " & sale)(0)("mexaric")))
+        Assert.Empty(sections("_deletedGrid").Select("idhereket = " & lateSale))
         Assert.Single(sections("_cancelledGrid").Select("idmal = " & product))
         Assert.Equal(2D, CDec(sections("_returnsGrid").Select("Mehsul = 'Audit " & tag & "'")(0)("QaytarilanMiqdar")))
         Assert.NotEmpty(sections("_stockGrid").Rows.Cast(Of DataRow)().Where(Function(r) r.ItemArray.Any(Function(v) Convert.ToString(v).Contains(tag))))
