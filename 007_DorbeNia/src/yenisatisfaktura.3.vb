@@ -254,31 +254,32 @@ Partial Public Class yenisatisfaktura
         Try
             Dim current As Object
             current = QaimelerBindingSource.Current
-            ' BeginUpdate stops the grid repainting after each of the many SetRowCellValue calls
+            ' BeginUpdate stops the grid repainting after each of the many row writes
             ' until EndUpdate.
             GridView1.BeginUpdate()
             Try
-            ' DataRowCount counts only data rows, so each invoice line is visited exactly once.
-            For i As Integer = 0 To GridView1.DataRowCount - 1
+            ' Every line row in the binding source, including rows the grid's filters hide, is
+            ' visited exactly once.
+            For Each drv As System.Data.DataRowView In PerakendemalhereketBindingSource.List
 
-                GridView1.SetRowCellValue(i, "idqaime", current("id"))
+                drv.Row("idqaime") = current("id")
                 ' Satır dizininde "idqaimetipi" sütununun değerini 5 olarak ayarla
-                GridView1.SetRowCellValue(i, "idqaimetipi", 5)
+                drv.Row("idqaimetipi") = 5
 
                 ' Satır dizininde "idambar" sütununun değerini 1 olarak ayarla
-                GridView1.SetRowCellValue(i, "idambar", 1)
+                drv.Row("idambar") = 1
 
                 ' Satır dizininde "nomre" sütununun değerini qaimelerBindingSource'ta bulunan nomre ile aynı olarak ayarla
-                GridView1.SetRowCellValue(i, "nomre", current("nomre"))
+                drv.Row("nomre") = current("nomre")
 
                 ' Diğer sütunlar için aynı şekilde yap
-                GridView1.SetRowCellValue(i, "tarix1", current("tarix1"))
-                GridView1.SetRowCellValue(i, "tarix2", current("tarix2"))
-                GridView1.SetRowCellValue(i, "saat", current("saat"))
-                GridView1.SetRowCellValue(i, "idcari", current("idcari"))
+                drv.Row("tarix1") = current("tarix1")
+                drv.Row("tarix2") = current("tarix2")
+                drv.Row("saat") = current("saat")
+                drv.Row("idcari") = current("idcari")
 
 
-                GridView1.SetRowCellValue(i, "idistifadeci", current("idistifadeci"))
+                drv.Row("idistifadeci") = current("idistifadeci")
             Next
 
             Finally
