@@ -171,6 +171,7 @@ Partial Public Class satisfaktura
             ' BeginUpdate suspends repainting while many cells change. This keeps RowCellStyle,
             ' and the hesabla it calls, from running for every single write.
             GridView1.BeginUpdate()
+            Try
 
             For i = 0 To GridView1.DataRowCount - 1
 
@@ -184,7 +185,9 @@ Partial Public Class satisfaktura
                 GridView1.SetRowCellValue(i, "edvmebleg", edvtoplam)
                 GridView1.SetRowCellValue(i, "endrimsonracixanqiymet", GridColumn15)
             Next
-            GridView1.EndUpdate()
+            Finally
+                GridView1.EndUpdate()
+            End Try
             GridView1.RefreshData()
         Catch ex As Exception
             Throw
