@@ -25,6 +25,7 @@ Partial Public Class yenisatisfaktura
             ' BeginUpdate suspends repainting while every row is written; EndUpdate below resumes
             ' it once after the loop instead of once per cell.
             GridView1.BeginUpdate()
+            Try
             ' Row handles 0 to DataRowCount - 1 cover only data rows, so a new-item row still
             ' being typed is skipped.
             For rowIndex As Integer = 0 To GridView1.DataRowCount - 1
@@ -38,7 +39,9 @@ Partial Public Class yenisatisfaktura
                 GridView1.SetRowCellValue(rowIndex, "endrimsonracixanqiymet", gridColumn15ss)
             Next
 
-            GridView1.EndUpdate()
+            Finally
+                GridView1.EndUpdate()
+            End Try
             ' RefreshData makes the grid reread the source, so the copied values appear in place
             ' of the ones shown before the loop.
             GridView1.RefreshData()
