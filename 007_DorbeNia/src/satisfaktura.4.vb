@@ -102,7 +102,7 @@ Partial Public Class satisfaktura
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
