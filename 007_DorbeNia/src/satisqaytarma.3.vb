@@ -251,7 +251,7 @@ Partial Public Class satisqaytarma
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
