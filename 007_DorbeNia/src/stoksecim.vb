@@ -249,7 +249,7 @@ Public Class stoksecim
             yenistok.Dispose()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
