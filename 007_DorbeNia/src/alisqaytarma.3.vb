@@ -406,7 +406,7 @@ Partial Public Class alisqaytarma
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
