@@ -523,7 +523,7 @@ Partial Public Class Esasform
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
