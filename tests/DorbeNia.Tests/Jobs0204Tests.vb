@@ -238,6 +238,35 @@ Public Class Jobs0204Tests
                                                   End Sub)
     End Sub
 
+    ''' <summary>007-02: a sales invoice saved while the grid's search shows one of its two lines saves both lines with the invoice.</summary>
+    <Fact>
+    Public Sub Sales_invoice_saves_the_lines_a_search_hides()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        FormDriver.Said.Clear()
+        Dim list As satiscontrol = Nothing, shown = -1
+        FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
+        FormDriver.WhileShown(Of yenisatisfaktura)(
+            Sub() list.YeniSatışFakturaToolStripMenuItem.PerformClick(),
+            Sub(f)
+                ScanLines(f.SpinEdit2, f.TextEdit1, barcodes)
+                FormDriver.Enter(f.idcarispinedit, cari)
+                f.GridView1.FindFilterText = "Jobs-goods-" & tag & "-1"
+                shown = f.GridView1.DataRowCount
+                f.btnsave.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.Equal(1, shown)
+        Dim invoice = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, idcari, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice)
+        Assert.True(ids.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal")))), String.Join(" | ", FormDriver.Said))
+        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
+                                                      Assert.Equal(cari, CInt(r("idcari")))
+                                                      Assert.Equal(5, CInt(r("idqaimetipi")))
+                                                  End Sub)
+    End Sub
+
     ''' <summary>007-02: a type 15 sales invoice opened from a product's movements ("Hərəkətlərinə baxmaq") shows and saves its lines' sum (2 × 4 + 3 × 5) as its amount.</summary>
     <Fact>
     Public Sub Sales_invoice_from_the_movements_shows_and_saves_its_lines_sum()
