@@ -8,6 +8,8 @@ Imports DevExpress.XtraPrinting.Native.WebClientUIControl
 Partial Public Class satisfaktura
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private saxlaXetaBasVerdi As Boolean
+
     ''' <summary>
     ''' Validates and saves the current invoice, then refreshes everything that depends on it. The
     ''' header (Qaimeler) is written before the lines (malhereket) because sonid copies the header's
@@ -15,6 +17,7 @@ Partial Public Class satisfaktura
     ''' reloaded.
     ''' </summary>
     Public Sub saxla()
+        saxlaXetaBasVerdi = False
 
 
         Try
@@ -79,6 +82,7 @@ Partial Public Class satisfaktura
             End If
 
         Catch ex As Exception
+            saxlaXetaBasVerdi = True
             MessageBox.Show("Hata: " & ex.Message, "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -119,17 +123,17 @@ Partial Public Class satisfaktura
             Dim isdifadeci As Object = QaimelerBindingSource.Current("idistifadeci")
             Dim ambar As Object = QaimelerBindingSource.Current("idambar")
             Dim qaime As Object = QaimelerBindingSource.Current("idqaimetip")
-            ' Row handles 0 to DataRowCount - 1 are the data rows the view currently exposes, and
-            ' each one gets the same header values.
-            For i = 0 To GridView1.DataRowCount - 1
-                GridView1.SetRowCellValue(i, "idqaime", c)
-                GridView1.SetRowCellValue(i, "idcari", d)
-                GridView1.SetRowCellValue(i, "tarix1", tarix1)
-                GridView1.SetRowCellValue(i, "tarix2", tarix2)
-                GridView1.SetRowCellValue(i, "saat", saat)
-                GridView1.SetRowCellValue(i, "idistifadeci", isdifadeci)
-                GridView1.SetRowCellValue(i, "idambar", ambar)
-                GridView1.SetRowCellValue(i, "idqaimetipi", qaime)
+            ' Every line row in the binding source, including rows the grid's filters hide,
+            ' gets the same header values.
+            For Each drv As System.Data.DataRowView In MalhereketBindingSource.List
+                drv.Row("idqaime") = c
+                drv.Row("idcari") = d
+                drv.Row("tarix1") = tarix1
+                drv.Row("tarix2") = tarix2
+                drv.Row("saat") = saat
+                drv.Row("idistifadeci") = isdifadeci
+                drv.Row("idambar") = ambar
+                drv.Row("idqaimetipi") = qaime
 
 
             Next
@@ -167,6 +171,7 @@ Partial Public Class satisfaktura
             ' BeginUpdate suspends repainting while many cells change. This keeps RowCellStyle,
             ' and the hesabla it calls, from running for every single write.
             GridView1.BeginUpdate()
+            Try
 
             For i = 0 To GridView1.DataRowCount - 1
 
@@ -180,7 +185,9 @@ Partial Public Class satisfaktura
                 GridView1.SetRowCellValue(i, "edvmebleg", edvtoplam)
                 GridView1.SetRowCellValue(i, "endrimsonracixanqiymet", GridColumn15)
             Next
-            GridView1.EndUpdate()
+            Finally
+                GridView1.EndUpdate()
+            End Try
             GridView1.RefreshData()
         Catch ex As Exception
             Throw
@@ -337,7 +344,7 @@ Partial Public Class satisfaktura
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>

@@ -102,7 +102,7 @@ Partial Public Class satisfaktura
             yenistok.ShowDialog()
             yenistok.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -192,7 +192,7 @@ Partial Public Class satisfaktura
 
                     ' Qaliq değerini al ve null kontrolü yap
                     Dim qaliqValue As Object = MehsulaxtarBindingSource.Current("qaliq")
-                    If qaliqValue IsNot Nothing Then
+                    If qaliqValue IsNot Nothing AndAlso Not IsDBNull(qaliqValue) Then
                         LabelControl13.Text = mehsulad & "   Qalıq Miqdar  " & qaliqValue.ToString()
                     Else
                         LabelControl13.Text = mehsulad & "   Qalıq Miqdar  0"
@@ -315,8 +315,8 @@ Partial Public Class satisfaktura
                 malhereketler.idmal = GridView1.GetFocusedRow()("idmal")
                 malhereketler.LabelControl4.Text = GridView1.GetFocusedRow()("mehsulad")
                 malhereketler.filtir()
-                ' Uses the balance that qaliqgoster last loaded, which runs when the grid is
-                ' clicked, rather than reloading it for the focused line.
+                ' Reloads the balance through qaliqgoster for the focused line before reading it.
+                qaliqgoster()
                 malhereketler.qaliqSpinEdit2.EditValue = MehsulaxtarBindingSource.Current("qaliq")
                 malhereketler.ShowDialog()
                 malhereketler.Dispose()
@@ -332,15 +332,16 @@ Partial Public Class satisfaktura
             If GridView1.RowCount = 0 Then
             Else
                 ' With no lines, nothing is saved and the form stays open. After a save the guard
-                ' is cleared so Close skips the confirmation.
+                ' is cleared so Close skips the confirmation; a failed save keeps the form open.
                 saxla()
+                If saxlaXetaBasVerdi Then Exit Sub
                 b = False
                 Me.Close()
 
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -5,6 +5,7 @@ Public Class silinmesifreler
             SilinmeparolTableAdapter.Fill(Me.Setistifadeciler.Silinmeparol)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -23,6 +24,7 @@ Public Class silinmesifreler
             TextEdit1.Text = ""
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -38,8 +40,10 @@ Public Class silinmesifreler
                 ' drops it from the grid.
                 SilinmeparolTableAdapter.DeleteQuery(CInt(id))
                 GridView1.DeleteSelectedRows()
+                Setistifadeciler.Silinmeparol.AcceptChanges()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -37,6 +37,19 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public async Task The_base_triggers_keep_a_negative_initial_stock_and_a_purchase_lines_vat()
+    {
+        var database = await StandInDatabase.CreateAsync("basetrg");
+        var product = Convert.ToInt32(StandInDatabase.Scalar(database, "INSERT INTO mehsul (mehsul, barkod, ilkqaliq, edv) VALUES (@ad, @barkod, -5, 18); SELECT SCOPE_IDENTITY()", ("@ad", "Menfi"), ("@barkod", "NEG-1")));
+
+        Assert.Equal(-5m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT SUM(giren) - SUM(cixan) FROM malhereket WHERE idmal = @id", ("@id", product))));
+
+        var line = Convert.ToInt32(StandInDatabase.Scalar(database, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, edv) VALUES (@m, 1, @d, 1, 18); SELECT SCOPE_IDENTITY()", ("@m", product), ("@d", new DateTime(2024, 1, 5))));
+        StandInDatabase.Scalar(database, "UPDATE malhereket SET edv = 0 WHERE id = @id", ("@id", line));
+        Assert.Equal(0m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT edv FROM mehsul WHERE id = @id", ("@id", product))));
+    }
+
+    [Fact]
     public void YuruyenBakiye_gives_the_running_balance_of_a_customer()
     {
         var cari = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO cariler (cariad) VALUES (@ad); SELECT SCOPE_IDENTITY()", ("@ad", "Balans")));
@@ -64,6 +77,51 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public void Products_and_customers_inserted_together_each_get_their_opening_movement()
+    {
+        var products = Ids(_migrated, "INSERT INTO mehsul (mehsul, barkod, ilkqaliq) VALUES (N'Ilk A', N'ILK-A', 5), (N'Ilk B', N'ILK-B', -3); SELECT id FROM mehsul WHERE barkod LIKE N'ILK-%' ORDER BY barkod");
+        var customers = Ids(_migrated, "INSERT INTO cariler (cariad, ilkqaliq) VALUES (N'Ilk X', 200), (N'Ilk Y', -50); SELECT id FROM cariler WHERE cariad LIKE N'Ilk %' ORDER BY cariad");
+
+        Assert.Equal(5m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT giren FROM malhereket WHERE idmal = @id AND idqaimetipi = 13", ("@id", products[0]))));
+        Assert.Equal(3m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT cixan FROM malhereket WHERE idmal = @id AND idqaimetipi = 14", ("@id", products[1]))));
+        Assert.Equal(200m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT mexaric FROM hereketler WHERE idcari = @id AND idherekettip = 1013", ("@id", customers[0]))));
+        Assert.Equal(50m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT medaxil FROM hereketler WHERE idcari = @id AND idherekettip = 1014", ("@id", customers[1]))));
+    }
+
+    [Fact]
+    public void A_sale_edited_to_cash_only_leaves_no_credit_in_its_ledger()
+    {
+        var id = Convert.ToInt32(StandInDatabase.Scalar(_migrated,
+            "INSERT INTO Qaimeler (idqaimetip, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, tarix1, tarix2, saat, idcari, idistifadeci, idkassa) " +
+            "VALUES (5, 100, 100, 60, 40, 0, @t, @t, @t, 1, 1, 1); SELECT SCOPE_IDENTITY()", ("@t", new DateTime(2024, 4, 10, 10, 0, 0))));
+        StandInDatabase.Scalar(_migrated, "UPDATE Qaimeler SET nagdodeme = 100, kreditodeme = 0 WHERE id = @id", ("@id", id));
+
+        Assert.Equal(100m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT SUM(medaxil) FROM hereketler WHERE idqaime = @id AND idherekettip = 3", ("@id", id))));
+        Assert.Equal(0m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT medaxil FROM hereketler WHERE idqaime = @id AND idodeme = 2", ("@id", id))));
+    }
+
+    [Fact]
+    public void Sales_reports_rank_a_product_once_by_its_net_sales_up_to_the_end_day()
+    {
+        var twoCosts = Product("Iki maya");
+        var bought = Product("Alinan");
+        var sold = Product("Satilan");
+        Movement(twoCosts, 5, 1, 6, new DateTime(2024, 5, 1, 9, 0, 0));
+        Movement(twoCosts, 5, 2, 7, new DateTime(2024, 5, 1, 11, 0, 0));
+        Movement(bought, 1, 100, 0, new DateTime(2024, 6, 1, 9, 0, 0));
+        Movement(bought, 5, 1, 6, new DateTime(2024, 6, 1, 10, 0, 0));
+        Movement(sold, 5, 5, 6, new DateTime(2024, 6, 2, 15, 0, 0));
+
+        var best = Procedure(_migrated, "dbo.pSatisRapor_en_cok_satan", ("@ilktarix", new DateTime(2024, 5, 1)), ("@sontarix", new DateTime(2024, 5, 1, 23, 59, 59)));
+        var line = Assert.Single(best.Rows.Cast<DataRow>(), r => Convert.ToInt32(r["idmal"]) == twoCosts);
+        Assert.Equal(3m, Convert.ToDecimal(line["miqdar"]));
+        Assert.Equal(30m, Convert.ToDecimal(line["Toplam Net Satış Tutarı"]));
+
+        var ranked = Procedure(_migrated, "dbo.p_tedarukcu_Satilanmehsullar", ("@ilktarix", new DateTime(2024, 6, 1)), ("@sontarix", new DateTime(2024, 6, 2)), ("@idtedaukcu", 0));
+        Assert.Equal(sold, Convert.ToInt32(ranked.Rows.Cast<DataRow>().Single(r => Convert.ToInt64(r["Sıra"]) == 1)["idmal"]));
+    }
+
+    [Fact]
     public void P_MehsulAuditLog_lists_the_changes_the_audit_trigger_recorded()
     {
         var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod, sqiymet) VALUES (@ad, @barkod, 5); SELECT SCOPE_IDENTITY()", ("@ad", "Audit"), ("@barkod", "AUD-1")));
@@ -85,6 +143,64 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         Assert.Contains("Id", ColumnNames(_migrated, "SELECT * FROM MobilSifaris"));
     }
 
+    [Fact]
+    public void Api_tarixce_lists_the_movements_of_its_end_day()
+    {
+        var id = Convert.ToInt32(StandInDatabase.Scalar(_migrated,
+            "INSERT INTO hereketler (idherekettip, saat, tarix1, medaxil, gorunenmebleg) VALUES (1, @saat, @saat, 25, 25); SELECT SCOPE_IDENTITY()",
+            ("@saat", new DateTime(2024, 4, 10, 15, 30, 0))));
+
+        var rows = Procedure(_migrated, "dbo.api_tarixce", ("@StartDate", new DateTime(2024, 4, 10)), ("@EndDate", new DateTime(2024, 4, 10)));
+
+        Assert.Single(rows.Rows.Cast<DataRow>(), r => Convert.ToInt32(r["İd"]) == id);
+    }
+
+    [Fact]
+    public void Usp_MehsulQaliq_Listele_gives_the_latest_purchase_and_sale_prices()
+    {
+        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @barkod); SELECT SCOPE_IDENTITY()", ("@ad", "SonQiymet"), ("@barkod", "SQ-1")));
+        const string line = "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, girenqiymet, endrimsonracixanqiymet) VALUES (@m, @tip, @d, 1, @alis, @satis)";
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 1), ("@d", new DateTime(2024, 5, 1)), ("@alis", 10m), ("@satis", DBNull.Value));
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 5), ("@d", new DateTime(2024, 5, 2)), ("@alis", DBNull.Value), ("@satis", 9m));
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 1), ("@d", new DateTime(2024, 5, 3)), ("@alis", 6m), ("@satis", DBNull.Value));
+        StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 5), ("@d", new DateTime(2024, 5, 4)), ("@alis", DBNull.Value), ("@satis", 7m));
+
+        var rows = Procedure(_migrated, "dbo.usp_MehsulQaliq_Listele", ("@BasTarix", new DateTime(2024, 5, 1)), ("@SonTarix", new DateTime(2024, 5, 31)));
+
+        var row = rows.Rows.Cast<DataRow>().Single(r => Convert.ToInt32(r["id"]) == product);
+        Assert.Equal(6m, Convert.ToDecimal(row["SonAlisQiymeti"]));
+        Assert.Equal(7m, Convert.ToDecimal(row["SonSatisQiymeti"]));
+    }
+
+    [Fact]
+    public async Task The_seeded_task_for_vat_rate_zero_sets_rate_code_zero_and_vat_eighteen()
+    {
+        var database = await StandInDatabase.CreateAsync("tasks");
+        DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(database));
+        var product = Convert.ToInt32(StandInDatabase.Scalar(database, "INSERT INTO mehsul (mehsul, barkod, edv, edvderece) VALUES (@ad, @barkod, 0, 1); SELECT SCOPE_IDENTITY()", ("@ad", "Edv"), ("@barkod", "EDV-1")));
+
+        var task = (string)StandInDatabase.Scalar(database, "SELECT SqlMetni FROM dbo.SqlTapsiriqlari WHERE Kod = @kod", ("@kod", "standard-vat-rate-zero-to-eighteen"));
+        StandInDatabase.Scalar(database, task);
+
+        Assert.Equal(0m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT edvderece FROM mehsul WHERE id = @id", ("@id", product))));
+        Assert.Equal(18m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT edv FROM mehsul WHERE id = @id", ("@id", product))));
+    }
+
+    [Fact]
+    public void P_Sifaris_Teklifleri_without_a_start_counts_the_whole_first_day()
+    {
+        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @barkod); SELECT SCOPE_IDENTITY()", ("@ad", "Sifaris"), ("@barkod", "SIF-1")));
+        var end = new DateTime(2024, 6, 30, 14, 0, 0);
+        var days = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "SELECT ISNULL(NULLIF(MAX(analiz_gun_sayi), 0), 60) FROM dbo.sifaris_ayar WHERE id = 1"));
+        StandInDatabase.Scalar(_migrated, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, idqaime) VALUES (@m, 5, @d, 2, NULL)",
+            ("@m", product), ("@d", end.Date.AddDays(-days).AddHours(10)));
+
+        var rows = Procedure(_migrated, "dbo.p_Sifaris_Teklifleri", ("@SonTarix", end), ("@TedarukcusuzDaxil", true), ("@YalnizCoxSatilan", false));
+
+        var row = rows.Rows.Cast<DataRow>().Single(r => Convert.ToInt32(r["idmehsul"]) == product);
+        Assert.Equal(2m, Convert.ToDecimal(row["SatilanMiqdar"]));
+    }
+
     private static DataTable Procedure(string database, string name, params (string name, object value)[] parameters)
     {
         using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
@@ -93,6 +209,25 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
         var table = new DataTable();
         new SqlDataAdapter(command).Fill(table);
         return table;
+    }
+
+    private int Product(string name) =>
+        Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @ad); SELECT SCOPE_IDENTITY()", ("@ad", name)));
+
+    private void Movement(int product, int type, decimal quantity, decimal cost, DateTime at) =>
+        StandInDatabase.Scalar(_migrated, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, saat, miqdar, qiymet, endirimmebleg, menfetqiymet, giren, cixan) " +
+            "VALUES (@m, @tip, @t, @t, @q, 10, 0, @maya, CASE WHEN @tip = 1 THEN @q ELSE 0 END, CASE WHEN @tip = 5 THEN @q ELSE 0 END)",
+            ("@m", product), ("@tip", type), ("@t", at), ("@q", quantity), ("@maya", cost));
+
+    private static List<int> Ids(string database, string sql)
+    {
+        using var connection = new SqlConnection(StandInDatabase.ConnectionString(database));
+        using var command = new SqlCommand(sql, connection);
+        connection.Open();
+        using var reader = command.ExecuteReader();
+        var ids = new List<int>();
+        while (reader.Read()) ids.Add(reader.GetInt32(0));
+        return ids;
     }
 
     private static string[] ColumnNames(string database, string sql)

@@ -153,6 +153,31 @@ Public Class Jobs0204Tests
         End Using
     End Sub
 
+    ''' <summary>007-02: the sales list of a user who has no permission row offers no "Silmək".</summary>
+    <Fact>
+    Public Sub Sales_list_of_a_user_without_permissions_offers_no_delete()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim user = CInt(JobsDatabase.Scalar("INSERT INTO istifadeciler (istifadeci, parol, adsoyad, aktiv, idambar, idkassa) VALUES (@p0, '1111', @p0, 1, 1, 1); SELECT CAST(SCOPE_IDENTITY() AS int)", "jobs-user-" & tag))
+        JobsDatabase.Scalar("DELETE FROM selahiyetler WHERE idistifadeci = @p0", user) ' the user's row the trigger made
+        Dim main = DorbeNia.My.MyProject.Forms.Esasform
+        Dim before = main.idselahiyet
+        Dim list As satiscontrol = Nothing
+        Using host As New Form()
+            Try
+                FormDriver.Answering(Sub()
+                                         main.idselahiyet = CStr(user) ' as giris leaves it for this user
+                                         list = New satiscontrol()
+                                         host.Controls.Add(list)
+                                         host.Show()
+                                         host.Hide()
+                                     End Sub, DialogResult.OK)
+            Finally
+                main.idselahiyet = before
+            End Try
+            Assert.False(list.SilməkToolStripMenuItem.Enabled)
+        End Using
+    End Sub
+
     ''' <summary>007-02: Satışlar → "Satışı Qaytarma": without a customer the return is refused; with one, two scanned lines come back as a type 6 invoice, which prints.</summary>
     <Fact>
     Public Sub Sales_return_saves_type_6_refuses_a_missing_customer_and_prints()
@@ -182,6 +207,100 @@ Public Class Jobs0204Tests
         Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(6, CInt(r("idqaimetipi"))))
         Assert.Contains("Jobs-goods-" & tag & "-1", document)
         Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
+    End Sub
+
+    ''' <summary>007-02: a return saved while the grid's search shows one of its two lines saves both lines with the return.</summary>
+    <Fact>
+    Public Sub Sales_return_saves_the_lines_a_search_hides()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        FormDriver.Said.Clear()
+        Dim list As satiscontrol = Nothing, shown = -1
+        FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
+        FormDriver.WhileShown(Of satisqaytarma)(
+            Sub() list.SatışıQaytarmaToolStripMenuItem.PerformClick(),
+            Sub(f)
+                ScanLines(f.SpinEdit5, f.TextEdit1, barcodes)
+                FormDriver.Enter(f.IdcariSpinEdit, cari)
+                f.GridView1.FindFilterText = "Jobs-goods-" & tag & "-1"
+                shown = f.GridView1.DataRowCount
+                f.SimpleButton2.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.Equal(1, shown)
+        Dim invoice = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, idcari, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice)
+        Assert.True(ids.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal")))), String.Join(" | ", FormDriver.Said))
+        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
+                                                      Assert.Equal(cari, CInt(r("idcari")))
+                                                      Assert.Equal(6, CInt(r("idqaimetipi")))
+                                                  End Sub)
+    End Sub
+
+    ''' <summary>007-02: a sales invoice saved while the grid's search shows one of its two lines saves both lines with the invoice.</summary>
+    <Fact>
+    Public Sub Sales_invoice_saves_the_lines_a_search_hides()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        FormDriver.Said.Clear()
+        Dim list As satiscontrol = Nothing, shown = -1
+        FormDriver.Answering(Sub() list = New satiscontrol(), DialogResult.OK)
+        FormDriver.WhileShown(Of yenisatisfaktura)(
+            Sub() list.YeniSatışFakturaToolStripMenuItem.PerformClick(),
+            Sub(f)
+                ScanLines(f.SpinEdit2, f.TextEdit1, barcodes)
+                FormDriver.Enter(f.idcarispinedit, cari)
+                f.GridView1.FindFilterText = "Jobs-goods-" & tag & "-1"
+                shown = f.GridView1.DataRowCount
+                f.btnsave.PerformClick()
+            End Sub, DialogResult.OK)
+
+        Assert.Equal(1, shown)
+        Dim invoice = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, idcari, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice)
+        Assert.True(ids.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal")))), String.Join(" | ", FormDriver.Said))
+        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
+                                                      Assert.Equal(cari, CInt(r("idcari")))
+                                                      Assert.Equal(5, CInt(r("idqaimetipi")))
+                                                  End Sub)
+    End Sub
+
+    ''' <summary>007-02: a type 15 sales invoice opened from a product's movements ("Hərəkətlərinə baxmaq") shows and saves its lines' sum (2 × 4 + 3 × 5) as its amount.</summary>
+    <Fact>
+    Public Sub Sales_invoice_from_the_movements_shows_and_saves_its_lines_sum()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cari As Integer, barcodes As String() = Nothing
+        Dim ids = Goods(tag, cari, barcodes)
+        Dim invoice = CInt(JobsDatabase.Scalar("INSERT INTO Qaimeler (idqaimetip, satistipid, idcari, idambar, tarix1, tarix2, saat, nomre) VALUES (15, 1, @p0, (SELECT MIN(id) FROM ambarlar), @p1, @p1, @p1, @p2); SELECT CAST(SCOPE_IDENTITY() AS int)", cari, Date.Today, "SF" & tag))
+        For i = 0 To 1
+            JobsDatabase.Scalar("INSERT INTO malhereket (idqaime, idmal, idqaimetipi, idcari, idambar, miqdar, cixan, giren, qiymet, tarix1, tarix2, saat) VALUES (@p0, @p1, 15, @p2, (SELECT MIN(id) FROM ambarlar), @p3, @p3, 0, @p4, @p5, @p5, @p5)", invoice, ids(i), cari, 2D + i, 4D + i, Date.Today)
+        Next
+        FormDriver.Said.Clear()
+        Dim list As stoklarcontrol = Nothing, amount As Object = Nothing
+        FormDriver.Answering(Sub()
+                                 DorbeNia.My.MyProject.Forms.Esasform.idselahiyet = CStr(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = N'Admin'"))
+                                 list = New stoklarcontrol()
+                                 list.EnsureDataLoaded()
+                             End Sub, DialogResult.OK)
+        list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", ids(0))
+        FormDriver.WhileShown(Of malhereketler)(
+            Sub() CType(FormDriver.Member(list, "HərəkətlərnəBaxmaqToolStripMenuItem"), ToolStripMenuItem).PerformClick(),
+            Sub(m)
+                m.GridView1.FocusedRowHandle = m.GridView1.LocateByValue("idqaime", invoice)
+                FormDriver.WhileShown(Of satisfaktura)(
+                    Sub() m.SimpleButton5.PerformClick(),
+                    Sub(f)
+                        f.GridControl1.Refresh() ' the grid drawn as the screen shows it
+                        Application.DoEvents()
+                        amount = f.SpinEdit1.EditValue
+                        f.SimpleButton2.PerformClick()
+                    End Sub, DialogResult.OK)
+            End Sub, DialogResult.OK)
+
+        Assert.True(23D = CDec(amount), String.Join(" | ", FormDriver.Said))
+        Assert.Equal(23D, CDec(JobsDatabase.Scalar("SELECT mebleg FROM Qaimeler WHERE id = @p0", invoice)))
     End Sub
 
     ''' <summary>Satışlar → "Yeni Satış Faktura": two scanned lines (quantities 2 and 3) saved for the customer, whose balance the form then shows; with refuse, a save without customer first.</summary>
