@@ -253,12 +253,14 @@ namespace DbProcesses
                                  DECLARE @dbname sysname;
                                  SET @dbname = @DatabaseName;
                                  DECLARE @spid int;
+                                 DECLARE @killSql nvarchar(30);
 
                                  SELECT @spid = MIN(spid) FROM master.dbo.sysprocesses WHERE dbid = DB_ID(@dbname);
                                  
                                  WHILE @spid IS NOT NULL
                                  BEGIN
-                                     EXEC ('KILL ' + CAST(@spid AS varchar(10)));
+                                     SET @killSql = N'KILL ' + CAST(@spid AS nvarchar(10));
+                                     EXEC (@killSql);
                                      SELECT @spid = MIN(spid) FROM master.dbo.sysprocesses WHERE dbid = DB_ID(@dbname) AND spid > @spid;
                                  END";
                     using (SqlCommand command = new SqlCommand(cmd, conn))
