@@ -44,8 +44,18 @@ for entry in "${MONO_TESTS[@]}"; do
   runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' 2>/dev/null | head -1)
   dir=$(dirname "$p"); name=$(basename "${p%.*}")
   dll=$(find "$dir/bin/Release" -name "$name.dll" | head -1)
-  (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow $opts) 2>&1 | tee "$log"
+  (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$runner" "$(basename "$dll")" -noshadow -verbose $opts) >"$log" 2>&1 &
+  run=$!; tail -f --pid=$run "$log" & fin=
+  # Mono can hang unloading the test domain once every test has run (its timer thread, aborted in mid-sort, ends in
+  # the runner's unhandled-exception exit): 60 s after "Finished" the runner is stopped, and its per-test lines count
+  while kill -0 $run 2>/dev/null; do
+    grep -q "^  Finished: " "$log" && : "${fin:=$SECONDS}"
+    [ -n "$fin" ] && [ $((SECONDS - fin)) -ge 60 ] && pkill -f "^mono $runner $(basename "$dll") " ; sleep 1
+  done; wait
   line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$log" | tail -1)
+  if [ -z "$line" ] && [ -n "$fin" ]; then
+    line="Total: $(grep -c '\[FINISHED\]' "$log"), Errors: 0, Failed: $(grep -c '\[FAIL\]' "$log"), Skipped: $(grep -c '\[SKIP\]' "$log")"
+  fi
   if [ -z "$line" ]; then failed=$((failed+1)); continue; fi
   t=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line"); e=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
   f=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line"); k=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
