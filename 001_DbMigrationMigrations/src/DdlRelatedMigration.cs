@@ -494,7 +494,11 @@ END
             // Nets the quantity per product and seller: within a group, sales add miqdar and
             // returns subtract it, so 5 sold and 2 returned gives toplam_miqdar 3. A group made
             // only of returns comes out negative. Rows are ordered by product name, not by seller.
-            var sql = @"
+            Execute.Sql(Sql);
+        }
+
+        /// <summary>The version 98 definition; migration 99's Down restores it too.</summary>
+        internal const string Sql = @"
 IF OBJECT_ID('dbo.satici_satilan_toplamli', 'P') IS NOT NULL
 BEGIN
     DROP PROCEDURE dbo.satici_satilan_toplamli
@@ -529,8 +533,6 @@ BEGIN
         mehsul.mehsul;
 END
 ";
-            Execute.Sql(sql);
-        }
 
         public override void Down()
         {
@@ -602,42 +604,7 @@ END
         /// </summary>
         public override void Down()
         {
-            var sql = @"
-IF OBJECT_ID('dbo.satici_satilan_toplamli', 'P') IS NOT NULL
-BEGIN
-    DROP PROCEDURE dbo.satici_satilan_toplamli
-END
-GO
-
-CREATE PROCEDURE satici_satilan_toplamli
-    @StartDate DATE,
-    @EndDate DATE
-AS
-BEGIN
-    SELECT 
-        mehsul.id,
-        mehsul.mehsul,
-        malhereket.idsatici,
-        SUM(CASE 
-            WHEN malhereket.idqaimetipi = 5 THEN malhereket.miqdar
-            WHEN malhereket.idqaimetipi = 6 THEN -malhereket.miqdar
-        END) AS toplam_miqdar
-    FROM 
-        malhereket
-    INNER JOIN 
-        mehsul ON malhereket.idmal = mehsul.id
-    WHERE 
-        malhereket.idqaimetipi IN (5, 6)
-        AND malhereket.tarix1 BETWEEN @StartDate AND @EndDate
-        AND malhereket.idsatici IS NOT NULL
-        AND malhereket.idsatici <> 0
-    GROUP BY 
-        mehsul.id, mehsul.mehsul, malhereket.idsatici
-    ORDER BY 
-        mehsul.mehsul;
-END
-";
-            Execute.Sql(sql);
+            Execute.Sql(Migration_0098_CreateProcedure_satici_satilan_toplamli.Sql);
         }
     }
     [Migration(101, TransactionBehavior.None)]
