@@ -910,6 +910,10 @@ public sealed class SalesCampaignService
             // Example: both campaigns run on Monday, one 09:00–12:00 and the other 11:00–14:00.
             // After clipping, 09:00 < 14:00 and 12:00 > 11:00, so they overlap.
             var first = DailyInterval(day, row.DailyStartTime, row.DailyEndTime);
+            // Each window is cut to the shared range and its own campaign's dates, so a window
+            // before the start or after the end does not count.
+            var firstStart = Max(first.Start, Max(rangeStart, row.StartsAt));
+            var firstEnd = Min(first.End, Min(rangeEnd, row.EndsAt));
             for (var offset = -1; offset <= 1; offset++)
             {
                 var otherDay = day.AddDays(offset);
@@ -920,10 +924,6 @@ public sealed class SalesCampaignService
                     otherDay,
                     row.CandidateDailyStartTime,
                     row.CandidateDailyEndTime);
-                // Each window is cut to the shared range and its own campaign's dates, so a window
-                // before the start or after the end does not count.
-                var firstStart = Max(first.Start, Max(rangeStart, row.StartsAt));
-                var firstEnd = Min(first.End, Min(rangeEnd, row.EndsAt));
                 var secondStart = Max(second.Start, Max(rangeStart, row.CandidateStartsAt));
                 var secondEnd = Min(second.End, Min(rangeEnd, row.CandidateEndsAt));
                 // Both clipped windows must be non-empty and must intersect as half-open
