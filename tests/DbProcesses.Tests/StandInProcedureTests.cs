@@ -158,7 +158,7 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     [Fact]
     public void Usp_MehsulQaliq_Listele_gives_the_latest_purchase_and_sale_prices()
     {
-        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @barkod); SELECT SCOPE_IDENTITY()", ("@ad", "SonQiymet"), ("@barkod", "SQ-1")));
+        var product = Product("SonQiymet");
         const string line = "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, girenqiymet, endrimsonracixanqiymet) VALUES (@m, @tip, @d, 1, @alis, @satis)";
         StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 1), ("@d", new DateTime(2024, 5, 1)), ("@alis", 10m), ("@satis", DBNull.Value));
         StandInDatabase.Scalar(_migrated, line, ("@m", product), ("@tip", 5), ("@d", new DateTime(2024, 5, 2)), ("@alis", DBNull.Value), ("@satis", 9m));
@@ -189,7 +189,7 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     [Fact]
     public void P_Sifaris_Teklifleri_without_a_start_counts_the_whole_first_day()
     {
-        var product = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO mehsul (mehsul, barkod) VALUES (@ad, @barkod); SELECT SCOPE_IDENTITY()", ("@ad", "Sifaris"), ("@barkod", "SIF-1")));
+        var product = Product("Sifaris");
         var end = new DateTime(2024, 6, 30, 14, 0, 0);
         var days = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "SELECT ISNULL(NULLIF(MAX(analiz_gun_sayi), 0), 60) FROM dbo.sifaris_ayar WHERE id = 1"));
         StandInDatabase.Scalar(_migrated, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar, idqaime) VALUES (@m, 5, @d, 2, NULL)",

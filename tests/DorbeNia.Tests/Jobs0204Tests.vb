@@ -229,13 +229,7 @@ Public Class Jobs0204Tests
             End Sub, DialogResult.OK)
 
         Assert.Equal(1, shown)
-        Dim invoice = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
-        Dim lines = JobsDatabase.Rows("SELECT idmal, idcari, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice)
-        Assert.True(ids.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal")))), String.Join(" | ", FormDriver.Said))
-        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
-                                                      Assert.Equal(cari, CInt(r("idcari")))
-                                                      Assert.Equal(6, CInt(r("idqaimetipi")))
-                                                  End Sub)
+        AssertLinesSaved(cari, ids, 6)
     End Sub
 
     ''' <summary>007-02: a sales invoice saved while the grid's search shows one of its two lines saves both lines with the invoice.</summary>
@@ -258,13 +252,7 @@ Public Class Jobs0204Tests
             End Sub, DialogResult.OK)
 
         Assert.Equal(1, shown)
-        Dim invoice = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
-        Dim lines = JobsDatabase.Rows("SELECT idmal, idcari, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice)
-        Assert.True(ids.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal")))), String.Join(" | ", FormDriver.Said))
-        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
-                                                      Assert.Equal(cari, CInt(r("idcari")))
-                                                      Assert.Equal(5, CInt(r("idqaimetipi")))
-                                                  End Sub)
+        AssertLinesSaved(cari, ids, 5)
     End Sub
 
     ''' <summary>007-02: a type 15 sales invoice opened from a product's movements ("Hərəkətlərinə baxmaq") shows and saves its lines' sum (2 × 4 + 3 × 5) as its amount.</summary>
@@ -314,6 +302,17 @@ Public Class Jobs0204Tests
                 f.btnsave.PerformClick()
                 Assert.Equal("Qalıq Hesab  " & CStr(JobsDatabase.Scalar("SELECT SUM(mexaric) - SUM(medaxil) FROM hereketler WHERE idcari = @p0", cari)), f.LabelControl12.Text)
             End Sub, DialogResult.OK)
+    End Sub
+
+    ''' <summary>The customer's one invoice holds each of ids as a line of its own, with the customer and the invoice type.</summary>
+    Private Shared Sub AssertLinesSaved(cari As Integer, ids As Integer(), type As Integer)
+        Dim invoice = CInt(JobsDatabase.Scalar("SELECT id FROM Qaimeler WHERE idcari = @p0", cari))
+        Dim lines = JobsDatabase.Rows("SELECT idmal, idcari, idqaimetipi FROM malhereket WHERE idqaime = @p0 ORDER BY idmal", invoice)
+        Assert.True(ids.SequenceEqual(lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idmal")))), String.Join(" | ", FormDriver.Said))
+        Assert.All(lines.Rows.Cast(Of DataRow)(), Sub(r)
+                                                      Assert.Equal(cari, CInt(r("idcari")))
+                                                      Assert.Equal(type, CInt(r("idqaimetipi")))
+                                                  End Sub)
     End Sub
 
     ''' <summary>The barcodes scanned with quantities 2 and 3 (typed into the quantity box first).</summary>

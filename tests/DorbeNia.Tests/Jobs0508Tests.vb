@@ -85,15 +85,7 @@ Public Class Jobs0508Tests
         FormDriver.Said.Clear()
         Dim list As caricontrol = Nothing ' the debt dialog reloads the main form's own list
         FormDriver.Answering(Sub() list = DorbeNia.My.MyProject.Forms.Esasform.Caricontrol1, DialogResult.OK)
-        ' "Dəyişdir" sits behind the licence check: the test opens the card as deyis does after it.
-        FormDriver.WhileShown(Of yenicari)(
-            Sub()
-                Dim opened = DorbeNia.My.MyProject.Forms.yenicari
-                opened.CarilerTableAdapter.Fill(opened.Setcariler.cariler)
-                opened.CarilerBindingSource.Position = opened.CarilerBindingSource.Find("id", id)
-                opened.ShowDialog()
-                opened.Dispose()
-            End Sub,
+        OnCustomerCard(id,
             Sub(card) FormDriver.WhileShown(Of ilkinqaliqborclu)(
                 Sub() card.BarButtonItem1.PerformClick(),
                 Sub(f)
@@ -101,7 +93,7 @@ Public Class Jobs0508Tests
                     f.SimpleButton1.PerformClick()
                     FormDriver.Enter(f.SpinEdit1, 100D)
                     f.SimpleButton1.PerformClick()
-                End Sub, DialogResult.OK), DialogResult.OK)
+                End Sub, DialogResult.OK))
 
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Məbləğ sıfır ola bilməz"))
         Dim saved = JobsDatabase.Rows("SELECT idherekettip, gorunenmebleg FROM hereketler WHERE idcari = @p0", id)
@@ -127,19 +119,11 @@ Public Class Jobs0508Tests
         Dim name = "Jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim id = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
         FormDriver.Said.Clear()
-        ' "Dəyişdir" sits behind the licence check: the test opens the card as deyis does after it.
-        FormDriver.WhileShown(Of yenicari)(
-            Sub()
-                Dim opened = DorbeNia.My.MyProject.Forms.yenicari
-                opened.CarilerTableAdapter.Fill(opened.Setcariler.cariler)
-                opened.CarilerBindingSource.Position = opened.CarilerBindingSource.Find("id", id)
-                opened.ShowDialog()
-                opened.Dispose()
-            End Sub,
+        OnCustomerCard(id,
             Sub(card)
                 FormDriver.Enter(card.CariadTextEdit, name & "-a")
                 card.SimpleButton5.PerformClick()
-            End Sub, DialogResult.OK)
+            End Sub)
 
         Assert.Empty(FormDriver.Said)
         Assert.Equal(name & "-a", CStr(JobsDatabase.Scalar("SELECT cariad FROM cariler WHERE id = @p0", id)))
@@ -151,20 +135,12 @@ Public Class Jobs0508Tests
         Dim name = "jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim id = CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
         FormDriver.Said.Clear()
-        ' "Dəyişdir" sits behind the licence check: the test opens the card as deyis does after it.
-        FormDriver.WhileShown(Of yenicari)(
-            Sub()
-                Dim opened = DorbeNia.My.MyProject.Forms.yenicari
-                opened.CarilerTableAdapter.Fill(opened.Setcariler.cariler)
-                opened.CarilerBindingSource.Position = opened.CarilerBindingSource.Find("id", id)
-                opened.ShowDialog()
-                opened.Dispose()
-            End Sub,
+        OnCustomerCard(id,
             Sub(card)
                 JobsDatabase.Scalar("UPDATE cariler SET cariad = @p0 WHERE id = @p1", name & "-b", id)
                 FormDriver.Enter(card.CariadTextEdit, name & "-a")
                 card.SimpleButton5.PerformClick()
-            End Sub, DialogResult.OK)
+            End Sub)
 
         Assert.NotEmpty(FormDriver.Said)
         Assert.Equal(name & "-b", CStr(JobsDatabase.Scalar("SELECT cariad FROM cariler WHERE id = @p0", id)))
@@ -204,5 +180,17 @@ Public Class Jobs0508Tests
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Sayım saxlanıldı."))
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Sayım tamamlandı"))
         Assert.Equal({2D, 1D}, codes.Select(Function(c) CDec(JobsDatabase.Scalar("SELECT qalan FROM mehsul WHERE barkod = @p0", c))).ToArray())
+    End Sub
+
+    ''' <summary>"Dəyişdir" sits behind the licence check: the customer's card is opened as deyis does after it, and work runs on it.</summary>
+    Private Shared Sub OnCustomerCard(id As Integer, work As Action(Of yenicari))
+        FormDriver.WhileShown(Of yenicari)(
+            Sub()
+                Dim opened = DorbeNia.My.MyProject.Forms.yenicari
+                opened.CarilerTableAdapter.Fill(opened.Setcariler.cariler)
+                opened.CarilerBindingSource.Position = opened.CarilerBindingSource.Find("id", id)
+                opened.ShowDialog()
+                opened.Dispose()
+            End Sub, work, DialogResult.OK)
     End Sub
 End Class
