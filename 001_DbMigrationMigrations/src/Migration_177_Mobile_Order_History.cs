@@ -69,8 +69,7 @@ namespace DbMigration.Migrations
             // Skips past the start marker and trims, so 'x -- <MIGRATION_BODY>\nSELECT 1;\n--
             // </MIGRATION_BODY>' returns 'SELECT 1;'.
             start += BodyStart.Length;
-            var body = content.Substring(start, end - start).Trim();
-            return body;
+            return content.Substring(start, end - start).Trim();
         }
     }
 }

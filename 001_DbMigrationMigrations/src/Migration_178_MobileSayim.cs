@@ -69,8 +69,7 @@ namespace DbMigration.Migrations
 
             start += BodyStart.Length;
             // Trim drops the newlines left beside the markers.
-            var body = content.Substring(start, end - start).Trim();
-            return body;
+            return content.Substring(start, end - start).Trim();
         }
     }
 }

@@ -78,8 +78,7 @@ namespace DbMigration.Migrations
             int end = content.IndexOf(BodyEnd, StringComparison.Ordinal);
             if (start < 0 || end <= start) throw new InvalidOperationException("Migration SQL body markers are missing: " + resourceSuffix);
             start += BodyStart.Length;
-            string body = content.Substring(start, end - start).Trim();
-            return body;
+            return content.Substring(start, end - start).Trim();
         }
     }
 }
