@@ -6,7 +6,8 @@ using Xunit;
 
 namespace DbProcesses.Mono.Tests
 {
-    // 001-1 through 001's net48 build and Mono's System.Data.SqlClient, as 007 prepares a database.
+    // Creating a database with SqlDbGenerator through 001's net48 build and Mono's System.Data.SqlClient, as 007 prepares
+    // a database.
     public class SqlDbGeneratorMonoTests
     {
         private static readonly string Server = Environment.GetEnvironmentVariable("STANDIN_SQL_CONNECTION")

@@ -2,7 +2,7 @@ using System.Data.SqlClient;
 
 namespace DbProcesses.Tests;
 
-// 001-4: BackupOperations.RestoreDatabase from a backup that the SQL Server stand-in made (BACKUP DATABASE as 007 sends it).
+// BackupOperations.RestoreDatabase from a backup that the SQL Server stand-in made (BACKUP DATABASE as 007 sends it).
 public class BackupOperationsTests
 {
     [Fact]

@@ -1,7 +1,7 @@
 namespace DbProcesses.Tests;
 
-// 001-2 and 001-3 through DatabaseMigrationRunner on the SQL Server stand-in: a new database reaches 194, the last
-// migration.
+// Migrating and downgrading through DatabaseMigrationRunner on the SQL Server stand-in: a new database reaches 194,
+// the last migration.
 public class DatabaseMigrationRunnerTests
 {
     private const long LastReachable = 194;

@@ -3,7 +3,7 @@ using DbProcesses;
 
 namespace DbProcesses.Tests;
 
-// 001-1 through the SQL Server stand-in (STANDIN_SQL_CONNECTION, or 127.0.0.1,1433).
+// Creating a database with SqlDbGenerator on the SQL Server stand-in (STANDIN_SQL_CONNECTION, or 127.0.0.1,1433).
 public class SqlDbGeneratorTests
 {
     private static readonly string Server = Environment.GetEnvironmentVariable("STANDIN_SQL_CONNECTION")
