@@ -334,7 +334,7 @@ namespace ExcelToSQL
             int ExcelSatir = 1;
             string Log = string.Empty;
             // Set when the mehsul, barkod or cariad field has a column mapped.
-            Boolean vucuda = false, bcdmedx = false, caridmedx = false;
+            Boolean mehsulSecildi = false, barkodSecildi = false, cariadSecildi = false;
 
             string SQLSChema, SQLValues;
             SQLSChema = SQLValues = string.Empty;
@@ -364,7 +364,7 @@ namespace ExcelToSQL
                         {
                             // Product loads need mehsul and barkod mapped, and customer loads need
                             // cariad; the checks below report the first one missing.
-                            if (rbMehsul.Checked && t.Text == "mehsul") vucuda = true; else if (rbMehsul.Checked && t.Text == "barkod") bcdmedx = true; else if (rbCari.Checked && t.Text == "cariad") caridmedx = true;
+                            if (rbMehsul.Checked && t.Text == "mehsul") mehsulSecildi = true; else if (rbMehsul.Checked && t.Text == "barkod") barkodSecildi = true; else if (rbCari.Checked && t.Text == "cariad") cariadSecildi = true;
                         }
                     }
                     else if (c is ComboBox)
@@ -376,15 +376,15 @@ namespace ExcelToSQL
                     }
                 }
                 //--------------------------------------------------------------------------------------
-                if (rbMehsul.Checked && !vucuda)
+                if (rbMehsul.Checked && !mehsulSecildi)
                 {
                     msgBx("Xəta Baş Verdi!", "Yükləmək üçün MƏHSUL sütünü seçməlisiniz !", MessageBoxIcon.Error);
                 }
-                else if (rbMehsul.Checked && !bcdmedx)  
+                else if (rbMehsul.Checked && !barkodSecildi)  
                 {
                     msgBx("Xəta Baş Verdi!", "Yükləmək üçün BARKOD sütünü seçməlisiniz !", MessageBoxIcon.Error);
                 }
-                else if (rbCari.Checked && !caridmedx)
+                else if (rbCari.Checked && !cariadSecildi)
                 {
                     msgBx("Xəta Baş Verdi!", "Yükləmək üçün CARIAD sütünü seçməlisiniz !", MessageBoxIcon.Error);
                 }
