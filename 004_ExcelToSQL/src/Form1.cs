@@ -428,7 +428,7 @@ namespace ExcelToSQL
                         }
                         SQLSChema += ")";
                         SQLValues += ")";
-                        Boolean youAreReady = false;
+                        Boolean satirHatali = false;
                         try
                         {
                             SqlConnection vCon = new SqlConnection(con);
@@ -443,13 +443,13 @@ namespace ExcelToSQL
                         catch (Exception ex)
                         {
                             BasarySiz = BasarySiz + 1;
-                            youAreReady = true;
+                            satirHatali = true;
                             // Each failure adds one line with the sheet row number, formatted with
                             // group separators (for example 1,234), and the server's message.
                             Log += string.Format("{0:#,##0}. sətirdə: {1}\n", ExcelSatir, ex.Message);
                         }
-                        // youAreReady is set only in the catch block, so it marks a failed row.
-                        if (!youAreReady) Basary = Basary + 1;
+                        // satirHatali is set only in the catch block, so it marks a failed row.
+                        if (!satirHatali) Basary = Basary + 1;
                     }
 
                     // Clears the mapping controls, so another transfer needs a fresh load.
