@@ -203,7 +203,7 @@ namespace ExcelToSQL
                     //*** TextBox ***
                     TextBox txt = new TextBox();
                     txt.Name = string.Format("textBox{0}", I);
-                    txt.Text = veriTabaniAlan[I].ToString();
+                    txt.Text = veriTabaniAlan[I];
                     txt.Top = top;
                     txt.Width = 100;
                     txt.Height = 20;
@@ -220,7 +220,7 @@ namespace ExcelToSQL
                     cmb.Height = 20;
                     // Tab order follows the list of fields from top to bottom.
                     cmb.TabIndex = I;
-                    for (int x = 0; x < excelAlan.Count; x++) cmb.Items.Add(excelAlan[x].ToString());
+                    for (int x = 0; x < excelAlan.Count; x++) cmb.Items.Add(excelAlan[x]);
                     cmb.AutoCompleteSource = AutoCompleteSource.ListItems;
                     // DropDownList allows only listed items, so SelectedIndex is always a column
                     // ordinal or -1.
