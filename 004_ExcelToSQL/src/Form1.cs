@@ -539,8 +539,7 @@ namespace ExcelToSQL
                 this.Close();
                 return;
             }
-            string conString = File.ReadLines(configFile).First();
-            con = conString;
+            con = File.ReadLines(configFile).First();
             //***showing form1 to maximize size or fill the screen if resulation small***
             this.FormBorderStyle = FormBorderStyle.None;
             this.WindowState = FormWindowState.Maximized;
