@@ -30,7 +30,7 @@ namespace ExcelToSQL.Tests
             File.Delete("mehsullar.xlsx");
         }
 
-        // 004-1: the first line of the connection file is the connection; the table's fields are listed.
+        // The first line of the connection file is the connection; the table's fields are listed.
         [Fact]
         public void Load_reads_the_connection_file_and_lists_the_fields()
         {
@@ -60,7 +60,7 @@ namespace ExcelToSQL.Tests
             }
         }
 
-        // 004-2: "Excel Fayldan Yüklə", the workbook chosen in the file dialog; its sheet's header row gives
+        // "Excel Fayldan Yüklə", the workbook chosen in the file dialog; its sheet's header row gives
         // the columns each field of mehsul can be mapped to.
         [Fact]
         public void Load_reads_the_chosen_workbook_and_offers_its_columns_for_each_field()
@@ -78,7 +78,7 @@ namespace ExcelToSQL.Tests
             Assert.Equal(new object[] { "Test B", "T004-2", 2.0 }, sheet.Rows[1].ItemArray);
         }
 
-        // 004-3: three rows mapped to mehsul, barkod and sqiymet2; the third row has no sqiymet2 (NOT NULL),
+        // Three rows mapped to mehsul, barkod and sqiymet2; the third row has no sqiymet2 (NOT NULL),
         // so the server refuses it and the others go in.
         [Fact]
         public void Transfer_inserts_each_row_counts_failures_and_writes_the_log()

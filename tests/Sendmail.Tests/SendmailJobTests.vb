@@ -3,8 +3,8 @@ Imports System.Windows.Forms
 Imports Sendmail
 
 ''' <summary>
-''' Jobs 002-1 to 002-4. The settings file lives where MailAgent keeps it (machine-wide); each test
-''' puts back whatever was there before.
+''' The mailer's settings, its day report, the /auto run and the settings window. The settings file
+''' lives where MailAgent keeps it (machine-wide); each test puts back whatever was there before.
 ''' </summary>
 Public Class SendmailJobTests
     Implements IDisposable
