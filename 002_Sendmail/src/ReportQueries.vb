@@ -71,17 +71,17 @@ Public Class ReportQueries
             Return "<div class='section'><h2>Mənfəət Analizi</h2><p>Mənfəət məlumatı yoxdur.</p></div>"
         End If
 
-        Dim toplamStoredProcedure As Decimal = 0
+        Dim toplamSatisOncesiAlis As Decimal = 0
         Dim toplamSatış As Decimal = 0
         Dim toplamKazanc As Decimal = 0
 
         For Each row As DataRow In dt.Rows
-            toplamStoredProcedure += If(IsDBNull(row("Satis Oncesi Alis Tutar")), 0, Convert.ToDecimal(row("Satis Oncesi Alis Tutar")))
+            toplamSatisOncesiAlis += If(IsDBNull(row("Satis Oncesi Alis Tutar")), 0, Convert.ToDecimal(row("Satis Oncesi Alis Tutar")))
             toplamSatış += If(IsDBNull(row("Satış Toplam")), 0, Convert.ToDecimal(row("Satış Toplam")))
             toplamKazanc += If(IsDBNull(row("Kar-Zarar")), 0, Convert.ToDecimal(row("Kar-Zarar")))
         Next
 
-        Dim faiz As Decimal = If(toplamStoredProcedure > 0, toplamKazanc * 100 / toplamStoredProcedure, 0)
+        Dim faiz As Decimal = If(toplamSatisOncesiAlis > 0, toplamKazanc * 100 / toplamSatisOncesiAlis, 0)
 
         Dim html As String = String.Format("<div class='section'>
   <h2>Mənfəət Analizi</h2>
@@ -94,7 +94,7 @@ Public Class ReportQueries
       <tr class='total'><td><b>Mənfəət Faizi</b></td><td><b>{3:N2}%</b></td></tr>
     </table>
   </div>
-</div>", toplamStoredProcedure, toplamSatış, toplamKazanc, faiz)
+</div>", toplamSatisOncesiAlis, toplamSatış, toplamKazanc, faiz)
 
         Return html
     End Function
