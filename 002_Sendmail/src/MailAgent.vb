@@ -253,8 +253,7 @@ Public Class MailAgent
         Dim qaytarilanMehsullarHtml = reports.GetQaytarilanMehsullarHtml()
         Dim saticilarHesabatiHtml = reports.GetSaticilarHesabatiHtml()
 
-        Dim html As String =
-        "<html>" & vbCrLf &
+        Return "<html>" & vbCrLf &
         "<head>" & vbCrLf &
         "<meta name='viewport' content='width=device-width, initial-scale=1'>" & vbCrLf &
         "<style>" & vbCrLf &
@@ -332,8 +331,6 @@ Public Class MailAgent
         "  </div>" & vbCrLf &
         "</body>" & vbCrLf &
         "</html>"
-
-        Return html
     End Function
 
 #End Region

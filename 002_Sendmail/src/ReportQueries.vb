@@ -83,7 +83,7 @@ Public Class ReportQueries
 
         Dim faiz As Decimal = If(toplamSatisOncesiAlis > 0, toplamKazanc * 100 / toplamSatisOncesiAlis, 0)
 
-        Dim html As String = String.Format("<div class='section'>
+        Return String.Format("<div class='section'>
   <h2>Mənfəət Analizi</h2>
   <div style='overflow-x:auto;'>
     <table class='data-table'>
@@ -95,8 +95,6 @@ Public Class ReportQueries
     </table>
   </div>
 </div>", toplamSatisOncesiAlis, toplamSatış, toplamKazanc, faiz)
-
-        Return html
     End Function
 
     ' 2. Lisenziya Məlumatı
@@ -337,7 +335,7 @@ FROM Qaliq
         Dim toplamSatis As Decimal = If(IsDBNull(row("ToplamSatis")), 0, Convert.ToDecimal(row("ToplamSatis")))
         Dim toplamSatis2 As Decimal = If(IsDBNull(row("ToplamSatis2")), 0, Convert.ToDecimal(row("ToplamSatis2")))
 
-        Dim html As String = $"
+        Return $"
 <div class='section'>
   <h2>Anbar Hesabatı</h2>
   <div style='overflow-x:auto;'>
@@ -354,8 +352,6 @@ FROM Qaliq
     </p>
   </div>
 </div>"
-
-        Return html
     End Function
 
     ' 5. Satış Hesabatı (Bu gün)
@@ -421,7 +417,7 @@ WHERE (idherekettip IN (1, 2, 1016, 3, 4, 1012, 1015, 1010) AND tarix1 BETWEEN @
         Dim kassaToplamKart As Decimal = CDec(If(IsDBNull(row("Kassa_Toplam_Kart")), 0, row("Kassa_Toplam_Kart")))
 
         ' HTML çıxış hissəsi
-        Dim html As String = String.Format("
+        Return String.Format("
 <div class='section'>
   <h2>Satış Hesabatı</h2>
   <div style='overflow-x:auto;'>
@@ -444,8 +440,6 @@ WHERE (idherekettip IN (1, 2, 1016, 3, 4, 1012, 1015, 1010) AND tarix1 BETWEEN @
         toplamSatış, toplamSatisQaytarma, yekunSatış,
         toplamNagSatış, toplamKartSatış, toplamBonusSatış,
         odenilmeyenMebleg, kassaToplamNagd, kassaToplamKart)
-
-        Return html
     End Function
 
 
