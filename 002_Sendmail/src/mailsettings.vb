@@ -65,8 +65,7 @@ Partial Public Class mailsettings
             ' 09:30. If it cannot be parsed, the picker keeps its current value.
             Dim ts As TimeSpan
             If TimeSpan.TryParse(Agent.DailyTime, ts) Then
-                Dim baz As DateTime = DateTime.Today.Add(ts)
-                dtSendTime.Value = baz
+                dtSendTime.Value = DateTime.Today.Add(ts)
             End If
 
             autocheckbox.Checked = Agent.AutoEnabled
