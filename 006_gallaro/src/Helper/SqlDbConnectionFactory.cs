@@ -23,8 +23,8 @@ public class SqlDbConnectionFactory : IDbConnectionFactory
 
     public IDbConnection CreateConnection(string databaseName)
     {
-        var connectionString1 = _configuration.GetConnectionString("DefaultConnectionBase");
-        var builder = new SqlConnectionStringBuilder(connectionString1)
+        var connectionString = _configuration.GetConnectionString("DefaultConnectionBase");
+        var builder = new SqlConnectionStringBuilder(connectionString)
         {
             InitialCatalog = databaseName
         };

@@ -897,9 +897,9 @@ public sealed class MobilePrintSettingsService
         // Label width must be 20–120 mm and height 10–100 mm, checked below. The values are also
         // kept as the bounds for element placement.
         var width = RequiredNumber(configuration, "labelWidthMm");
-        var height2 = RequiredNumber(configuration, "labelHeightMm");
+        var labelHeight = RequiredNumber(configuration, "labelHeightMm");
         var copies = RequiredInt(configuration, "defaultCopies");
-        if (width is < 20 or > 120 || height2 is < 10 or > 100)
+        if (width is < 20 or > 120 || labelHeight is < 10 or > 100)
         {
             throw new MobilePrintValidationException(
                 "Etiket ölçüsü icazə verilən aralıqda deyil.");
@@ -931,7 +931,7 @@ public sealed class MobilePrintSettingsService
         // From schema 3, every placed element must fit inside the label size checked above.
         if (schemaVersion >= 3)
         {
-            ValidateBarcodeElements(configuration, width, height2);
+            ValidateBarcodeElements(configuration, width, labelHeight);
         }
     }
 

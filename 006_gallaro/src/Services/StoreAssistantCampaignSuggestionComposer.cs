@@ -591,8 +591,8 @@ internal static class StoreAssistantCampaignSuggestionComposer
     /// </summary>
     private static int WeekDayMask(DayOfWeek day)
     {
-        var monday0 = ((int)day + 6) % 7;
-        return 1 << monday0;
+        var mondayOffset = ((int)day + 6) % 7;
+        return 1 << mondayOffset;
     }
 
     /// <summary>
