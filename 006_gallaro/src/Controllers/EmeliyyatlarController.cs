@@ -292,7 +292,7 @@ namespace gallaro.Controllers
 
             using var connection = _connectionFactory.CreateConnection(database);
 
-            string emeliyatatQuery = @"
+            string emeliyyatQuery = @"
                 SELECT
                     dbo.hereketler.id,
                     dbo.herekettipler.herekettip,
@@ -310,12 +310,12 @@ namespace gallaro.Controllers
                     dbo.hereketler.idherekettip IN (1009, 1010, 1012) AND dbo.hereketler.id = @Param1;
             ";
 
-            var emeliyatat = await connection.QueryFirstOrDefaultAsync(emeliyatatQuery, new { Param1 = id });
+            var emeliyyat = await connection.QueryFirstOrDefaultAsync(emeliyyatQuery, new { Param1 = id });
 
-            if (emeliyatat == null)
+            if (emeliyyat == null)
                 return NotFound("Məlumat tapılmadı.");
 
-            return Ok(emeliyatat);
+            return Ok(emeliyyat);
         }
 
         [HttpGet("EnCoxSatilanMehsullar")]
