@@ -8,9 +8,7 @@ public class ConnectionStringService
         try
         {
             // fayldan məlumatları oxuyur
-            string connectionString = System.IO.File.ReadAllText(filePath).Trim();
-
-            return connectionString;
+            return System.IO.File.ReadAllText(filePath).Trim();
         }
         catch (Exception ex)
         {
