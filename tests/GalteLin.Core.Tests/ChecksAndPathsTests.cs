@@ -1,6 +1,6 @@
 namespace GalteLin.Core.Tests;
 
-// 005-4: checks and paths. Off Windows the Program Files folder is empty, so the checker looks
+// Checks and paths. Off Windows the Program Files folder is empty, so the checker looks
 // for a "dotnet" folder in the current one.
 public class ChecksAndPathsTests : IDisposable
 {

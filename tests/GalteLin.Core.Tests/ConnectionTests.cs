@@ -3,7 +3,7 @@ using System.Text.Json.Nodes;
 
 namespace GalteLin.Core.Tests;
 
-// 005-3: connection strings. Off Windows the default path C:\Miterodb\miterodata.txt is a file of
+// Connection strings. Off Windows the default path C:\Miterodb\miterodata.txt is a file of
 // that literal name in the current folder.
 public class ConnectionTests : IDisposable
 {

@@ -1,6 +1,6 @@
 namespace GalteLin.Core.Tests;
 
-// 005-1: hosting settings (defaults, validation, load and save, URLs).
+// Hosting settings (defaults, validation, load and save, URLs).
 public class HostingSettingsTests : IDisposable
 {
     private readonly string _root = Directory.CreateTempSubdirectory("galtelin").FullName;

@@ -1,6 +1,6 @@
 namespace GalteLin.Core.Tests;
 
-// 005-5: log retention.
+// Log retention.
 public class LogRetentionPolicyTests : IDisposable
 {
     private readonly string _logs = Directory.CreateTempSubdirectory("galtelin-logs").FullName;

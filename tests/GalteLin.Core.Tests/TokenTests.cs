@@ -1,6 +1,6 @@
 namespace GalteLin.Core.Tests;
 
-// 005-2: tunnel token and secrets.
+// Tunnel token and secrets.
 public class TokenTests
 {
     private static readonly string Token = "eyJ" + new string('a', 80) + ".b-c_d=";

@@ -1,6 +1,6 @@
 namespace gallaro.Services.Tests;
 
-// 008-1: permission catalog lookups, as 006 and 007 call them.
+// Permission catalog lookups, as 006 and 007 call them.
 public class PermissionCatalogTests
 {
     [Fact]
