@@ -91,7 +91,7 @@ public class RuleTests(ApiFixture api)
     {
         var target = await api.CreateProductAsync(ApiFixture.Unique("Cmp"), ApiFixture.Unique("42"));
         var other = await api.CreateProductAsync(ApiFixture.Unique("Oth"), ApiFixture.Unique("43"));
-        var saved = await api.SendJsonAsync(HttpMethod.Post, "SatisKampaniyalari", JobTests.Campaign(ApiFixture.Unique("Ten"), target, 10m));
+        var saved = await api.SendJsonAsync(HttpMethod.Post, "SatisKampaniyalari", ControllerTests.Campaign(ApiFixture.Unique("Ten"), target, 10m));
         var id = saved.GetProperty("id").GetInt32();
         await api.SendJsonAsync(HttpMethod.Post, $"SatisKampaniyalari/{id}/yayinla",
             new { UserId = 1, RowVersion = saved.GetProperty("rowVersion").GetString() });

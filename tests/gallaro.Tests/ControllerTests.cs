@@ -4,16 +4,16 @@ using System.Text.Json;
 namespace gallaro.Tests;
 
 /// <summary>
-/// One test per job 006-01..006-24: each calls the controller's main read and, where it has one,
+/// One test per controller: each calls the controller's main read and, where it has one,
 /// its main write, on data the test writes first.
 /// </summary>
 [Collection("api")]
-public class JobTests(ApiFixture api)
+public class ControllerTests(ApiFixture api)
 {
     private static readonly string Today = DateTime.Today.ToString("yyyy-MM-dd");
 
     [Fact]
-    public async Task J01_Auth_ping_and_login_give_token_and_permissions()
+    public async Task Auth_ping_and_login_give_token_and_permissions()
     {
         Assert.Equal(HttpStatusCode.NoContent, (await api.Client.GetAsync("Auth/ping")).StatusCode);
         var login = await api.SendJsonAsync(HttpMethod.Post, "Auth/login", new { Username = "Admin", Password = "1234" });
@@ -22,7 +22,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J02_Barkod_creates_a_product_finds_it_by_barcode_and_logs_its_edit()
+    public async Task Barkod_creates_a_product_finds_it_by_barcode_and_logs_its_edit()
     {
         var name = ApiFixture.Unique("Prod");
         var barcode = ApiFixture.Unique("20");
@@ -45,7 +45,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J03_CapAyarlari_saves_the_store_profile()
+    public async Task CapAyarlari_saves_the_store_profile()
     {
         var snapshot = await api.GetJsonAsync("CapAyarlari");
         var version = snapshot.GetProperty("businessProfile").GetProperty("version").GetInt32();
@@ -55,7 +55,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J04_Cari_creates_a_customer_and_searches_it()
+    public async Task Cari_creates_a_customer_and_searches_it()
     {
         var name = ApiFixture.Unique("Cust");
         var created = await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = name, Tel1 = "050", IdIstifadeci = 1 });
@@ -64,7 +64,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J05_Emeliyyatlar_shows_the_dashboard_and_the_sale_lines()
+    public async Task Emeliyyatlar_shows_the_dashboard_and_the_sale_lines()
     {
         var name = ApiFixture.Unique("Emel");
         var productId = await api.CreateProductAsync(name, ApiFixture.Unique("21"));
@@ -82,7 +82,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J06_GroupSales_lists_the_sold_product_under_its_group()
+    public async Task GroupSales_lists_the_sold_product_under_its_group()
     {
         var name = ApiFixture.Unique("Grp");
         var productId = await api.CreateProductAsync(name, ApiFixture.Unique("22"));
@@ -93,7 +93,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J07_HereketHesabat_gives_the_customer_and_stock_ledgers()
+    public async Task HereketHesabat_gives_the_customer_and_stock_ledgers()
     {
         var customerId = (await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = ApiFixture.Unique("Led"), IdIstifadeci = 1 })).GetProperty("id").GetInt32();
         await api.SendJsonAsync(HttpMethod.Post, "Cari/odenis", new { Tip = "medaxil", IdCari = customerId, IdKassa = 1, IdOdeme = 1, IdIstifadeci = 1, Mebleg = 7.5m });
@@ -110,7 +110,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J08_Idare_creates_and_edits_a_user_and_a_permission_template()
+    public async Task Idare_creates_and_edits_a_user_and_a_permission_template()
     {
         var username = ApiFixture.Unique("user");
         var pin = Random.Shared.Next(100000, 999999).ToString();
@@ -135,7 +135,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J09_IsMerkezi_search_finds_products_and_customers()
+    public async Task IsMerkezi_search_finds_products_and_customers()
     {
         var name = ApiFixture.Unique("Srch");
         await api.CreateProductAsync(name + "P", ApiFixture.Unique("24"));
@@ -146,7 +146,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J10_Kassa_records_a_cash_out_and_lists_it()
+    public async Task Kassa_records_a_cash_out_and_lists_it()
     {
         var choices = await api.GetJsonAsync("Kassa/secimler");
         var purpose = choices.GetProperty("kateqoriyalar")[0].GetProperty("id").GetInt32();
@@ -156,7 +156,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J11_License_status_stays_in_force_when_the_date_cannot_be_read()
+    public async Task License_status_stays_in_force_when_the_date_cannot_be_read()
     {
         await api.SqlAsync<int>("INSERT INTO dbo.lisenziya (title, sontarix) VALUES (@Title, @Value);",
             new { Title = "Test", Value = Convert.ToBase64String(new byte[] { 1, 2, 3 }) });
@@ -165,7 +165,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J12_MagazaKomekcisi_answers_from_the_day_sales()
+    public async Task MagazaKomekcisi_answers_from_the_day_sales()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Asst"), ApiFixture.Unique("25"));
         await api.SellAsync(productId, 1, 10m);
@@ -177,7 +177,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J13_MuhasibatXulasesi_sums_the_period()
+    public async Task MuhasibatXulasesi_sums_the_period()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Acc"), ApiFixture.Unique("26"));
         await api.SellAsync(productId, 1, 10m);
@@ -187,7 +187,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J14_PwAMehsul_finds_the_product_with_its_stock()
+    public async Task PwAMehsul_finds_the_product_with_its_stock()
     {
         var name = ApiFixture.Unique("Pwa");
         var barcode = ApiFixture.Unique("27");
@@ -196,7 +196,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J15_Satis_sells_and_reads_the_invoice_back()
+    public async Task Satis_sells_and_reads_the_invoice_back()
     {
         var choices = await api.GetJsonAsync("Satis/secimler");
         Assert.Equal(JsonValueKind.Object, choices.ValueKind);
@@ -208,7 +208,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J16_SatisKampaniyalari_saves_and_lists_a_campaign()
+    public async Task SatisKampaniyalari_saves_and_lists_a_campaign()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Kmp"), ApiFixture.Unique("29"));
         var name = ApiFixture.Unique("Camp");
@@ -237,7 +237,7 @@ public class JobTests(ApiFixture api)
     };
 
     [Fact]
-    public async Task J17_Sayim_counts_a_product_and_completes()
+    public async Task Sayim_counts_a_product_and_completes()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Cnt"), ApiFixture.Unique("30"));
         var count = await api.SendJsonAsync(HttpMethod.Post, "Sayim", new { Ad = ApiFixture.Unique("Count"), IdIstifadeci = 1 });
@@ -249,7 +249,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J18_Sifaris_saves_an_order_and_shows_it_in_history()
+    public async Task Sifaris_saves_an_order_and_shows_it_in_history()
     {
         var supplier = await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = ApiFixture.Unique("Sup"), IdIstifadeci = 1 });
         var supplierId = supplier.GetProperty("id").GetInt32();
@@ -265,7 +265,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J19_StockBreakdown_totals_stock_by_group()
+    public async Task StockBreakdown_totals_stock_by_group()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Brk"), ApiFixture.Unique("32"));
         await api.SqlAsync<int>("UPDATE dbo.mehsul SET giren = 3 WHERE id = @Id;", new { Id = productId });
@@ -279,7 +279,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J20_SystemCheck_runs_the_report()
+    public async Task SystemCheck_runs_the_report()
     {
         var report = await api.GetJsonAsync($"Rapor/sistem-yoxlamasi?tarix={Today}&forceRefresh=true");
         Assert.Equal(JsonValueKind.Object, report.ValueKind);
@@ -287,7 +287,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J21_SystemInfo_reports_the_migrated_version()
+    public async Task SystemInfo_reports_the_migrated_version()
     {
         var version = await api.GetJsonAsync("System/version");
         Assert.Equal(4, version.GetProperty("contractVersion").GetInt32());
@@ -295,7 +295,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J22_TedarukcuHesabat_reports_a_supplier()
+    public async Task TedarukcuHesabat_reports_a_supplier()
     {
         var name = ApiFixture.Unique("Ted");
         var supplierId = (await api.SendJsonAsync(HttpMethod.Post, "Cari/cari", new { Cariad = name, IdIstifadeci = 1 })).GetProperty("id").GetInt32();
@@ -309,7 +309,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J23_mehsul_pages_all_products()
+    public async Task mehsul_pages_all_products()
     {
         var name = ApiFixture.Unique("All");
         await api.CreateProductAsync(name, ApiFixture.Unique("34"));
@@ -319,7 +319,7 @@ public class JobTests(ApiFixture api)
     }
 
     [Fact]
-    public async Task J24_AdminSilme_deletes_an_unused_product_with_a_token()
+    public async Task AdminSilme_deletes_an_unused_product_with_a_token()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Del"), ApiFixture.Unique("35"));
         var token = await api.LoginAsync();
