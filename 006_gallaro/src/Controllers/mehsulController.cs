@@ -62,8 +62,7 @@ namespace gallaro.Controllers
                 OFFSET @Offset ROWS
                 FETCH NEXT @PageSize ROWS ONLY;
             ";
-            var data = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
-            var products = data as IEnumerable<dynamic> ?? data;
+            var products = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
 
             return products.Any()
                 ? Ok(new { Totals = totals, Products = products })
@@ -115,8 +114,7 @@ namespace gallaro.Controllers
                 OFFSET @Offset ROWS
                 FETCH NEXT @PageSize ROWS ONLY;
             ";
-            var data = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
-            var products = data as IEnumerable<dynamic> ?? data;
+            var products = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
 
             return products.Any()
                 ? Ok(new { Totals = totals, Products = products })
@@ -168,8 +166,7 @@ namespace gallaro.Controllers
                 OFFSET @Offset ROWS
                 FETCH NEXT @PageSize ROWS ONLY;
             ";
-            var data = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
-            var products = data as IEnumerable<dynamic> ?? data;
+            var products = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
 
             return products.Any()
                 ? Ok(new { Totals = totals, Products = products })
@@ -220,8 +217,7 @@ namespace gallaro.Controllers
                 OFFSET @Offset ROWS
                 FETCH NEXT @PageSize ROWS ONLY;
             ";
-            var data = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
-            var products = data as IEnumerable<dynamic> ?? data;
+            var products = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize });
 
             return products.Any()
                 ? Ok(new { Totals = totals, Products = products })
@@ -275,8 +271,7 @@ namespace gallaro.Controllers
                 OFFSET @Offset ROWS
                 FETCH NEXT @PageSize ROWS ONLY;
             ";
-            var data = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize, SearchPattern = searchPattern });
-            var products = data as IEnumerable<dynamic> ?? data;
+            var products = await connection.QueryAsync(dataQuery, new { Offset = offset, PageSize = pageSize, SearchPattern = searchPattern });
 
             return products.Any()
                 ? Ok(new { Totals = totals, Products = products })
