@@ -20,8 +20,8 @@ MONO_TESTS=(
   tests/ExcelToSQL.Tests/ExcelToSQL.Tests.csproj
   tests/DbProcesses.Mono.Tests/DbProcesses.Mono.Tests.csproj
   # the switch of database ends with the program's restart (Application.Exit): a process of its own
-  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-noclass DorbeNia.Tests.Jobs13SwitchDatabaseTests"
-  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-class DorbeNia.Tests.Jobs13SwitchDatabaseTests"
+  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-noclass DorbeNia.Tests.SwitchDatabaseTests"
+  "tests/DorbeNia.Tests/DorbeNia.Tests.vbproj|-class DorbeNia.Tests.SwitchDatabaseTests"
 )
 passed=0; failed=0; log=$(mktemp)
 # Mono's file dialog opens in the folder it last showed (kept in ~/.mono/mwf_config); a folder since deleted (an earlier

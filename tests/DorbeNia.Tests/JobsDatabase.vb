@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' The database jobs 007-02..08 work on: the start's catalog (StartDatabase), made and migrated on
+''' The database the forms' tests work on: the start's catalog (StartDatabase), made and migrated on
 ''' the SQL Server stand-in by 001's example, named in the connection file the program reads; the
 ''' logged-in user is Admin, as giris leaves it for the forms.
 ''' </summary>

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Job 007-01 through the program's own start: the splash reads the connection file, prepares the
+''' The program's own start: the splash reads the connection file, prepares the
 ''' database, then opens the login (giris) that lists the users; logging in opens the main form
 ''' with that user's permissions and, with no licence snapshot on this machine, locked.
 ''' </summary>

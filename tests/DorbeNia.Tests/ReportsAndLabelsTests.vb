@@ -3,11 +3,11 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Jobs 007-05 (count reports), 007-09 (reports) and 007-10 (labels) through the menus and
+''' Count reports, reports and labels through the menus and
 ''' forms the program joins them with, on rows each test writes; the printed documents are read
 ''' back from the FastReport preview the job opens (exported as the preview's own Excel export).
 ''' </summary>
-Public Class Jobs0910Tests
+Public Class ReportsAndLabelsTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
 
     Public Sub New(db As JobsDatabase)
@@ -17,7 +17,7 @@ Public Class Jobs0910Tests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-10: Cəld Menü → Toplu Etiket: the searched products are added one by one (double-click), a count under 1 is refused; the label window previews two labels of each.</summary>
+    ''' <summary>Cəld Menü → Toplu Etiket: the searched products are added one by one (double-click), a count under 1 is refused; the label window previews two labels of each.</summary>
     <Fact>
     Public Sub Bulk_labels_print_each_product_as_often_as_asked_and_refuse_a_count_under_one()
         Dim tag = NewTag()
@@ -53,7 +53,7 @@ Public Class Jobs0910Tests
         Assert.Equal(4, labels.Where(Function(t) t.EndsWith(" AZN")).Count())
     End Sub
 
-    ''' <summary>007-10: Məhsullar → "Seçilən Məhsul Üçün Etiket" (SingleProductLabelPrint opens etiket): the label previews the focused product.</summary>
+    ''' <summary>Məhsullar → "Seçilən Məhsul Üçün Etiket" (SingleProductLabelPrint opens etiket): the label previews the focused product.</summary>
     <Fact>
     Public Sub Single_label_previews_the_focused_product()
         Dim name = "Tek etiket " & NewTag()
@@ -77,7 +77,7 @@ Public Class Jobs0910Tests
         Assert.Contains(name, label)
     End Sub
 
-    ''' <summary>007-05: Cəld Menü → Sayım → Sayım Hesabatları: a completed count's surplus and shortage with their cost; a reversed range is refused;
+    ''' <summary>Cəld Menü → Sayım → Sayım Hesabatları: a completed count's surplus and shortage with their cost; a reversed range is refused;
     ''' Sayılmıyan məhsullar lists the product left out.</summary>
     <Fact>
     Public Sub Count_report_shows_surplus_and_shortage_at_cost_and_refuses_a_reversed_range()
@@ -125,7 +125,7 @@ Public Class Jobs0910Tests
         Assert.Equal({"Sayim yox " & tag}, uncounted.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("mehsul"))).Where(Function(n) n.EndsWith(tag)).ToArray())
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Gün Hesabatı on a day of its own: sales, cash and card payments, an expense; a reversed range is refused; "Çap" previews the cards.</summary>
+    ''' <summary>Cəld Menü → Gün Hesabatı on a day of its own: sales, cash and card payments, an expense; a reversed range is refused; "Çap" previews the cards.</summary>
     <Fact>
     Public Sub Day_report_sums_the_days_sales_payments_and_expenses_and_prints_them()
         Dim day = OwnDay()
@@ -150,7 +150,7 @@ Public Class Jobs0910Tests
         Assert.Contains(printed, Function(t) t.Contains("30.00"))
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Cari Hesabat and Mühasibat Hesabatı on a day of their own: a customer owing more, a supplier owed; the period's sales and purchases.</summary>
+    ''' <summary>Cəld Menü → Cari Hesabat and Mühasibat Hesabatı on a day of their own: a customer owing more, a supplier owed; the period's sales and purchases.</summary>
     <Fact>
     Public Sub Customer_and_accounting_reports_show_the_days_balances_and_totals()
         Dim day = OwnDay()
@@ -186,7 +186,7 @@ Public Class Jobs0910Tests
         Assert.StartsWith("30.00", shown("Nağd satış"))
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Mənfəət Paneli → Mənfəət Analizi (pmenfeet_lifo) on a day of its own: a line sold under its recorded cost is warned
+    ''' <summary>Cəld Menü → Mənfəət Paneli → Mənfəət Analizi (pmenfeet_lifo) on a day of its own: a line sold under its recorded cost is warned
     ''' about; "fix" takes the cost from the stock card (malhereket.menfetqiymet) and the profit is recomputed; Cari Mənfəət counts one customer's lines.</summary>
     <Fact>
     Public Sub Profit_panel_sums_the_days_profit_and_fixes_a_cost_above_the_sale_price_from_the_stock_card()
@@ -235,7 +235,7 @@ Public Class Jobs0910Tests
         Assert.Equal(18D, customerProfit)
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Sifaris hazirlama (p_Sifaris_Teklifleri): a supplier's product at or under the stock limit is proposed, one above it is not.</summary>
+    ''' <summary>Cəld Menü → Sifaris hazirlama (p_Sifaris_Teklifleri): a supplier's product at or under the stock limit is proposed, one above it is not.</summary>
     <Fact>
     Public Sub Order_preparation_proposes_the_suppliers_low_stock_product_only()
         Dim tag = NewTag()
@@ -260,7 +260,7 @@ Public Class Jobs0910Tests
         Assert.Equal(10D, CDec(ours(0)("SifarisMiqdari")))
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Tədarükçü qalan məhsullar, pressed through with the wizard's own İrəli: one chosen supplier's products in stock
+    ''' <summary>Cəld Menü → Tədarükçü qalan məhsullar, pressed through with the wizard's own İrəli: one chosen supplier's products in stock
     ''' with their values; moving on with no supplier chosen is refused.</summary>
     <Fact>
     Public Sub Supplier_stock_wizard_lists_the_chosen_suppliers_products_in_stock()
@@ -292,7 +292,7 @@ Public Class Jobs0910Tests
         Assert.Equal({3D, 6D, 15D}, {CDec(listed.Rows(0)("QalanMiqdar")), CDec(listed.Rows(0)("AlisDeyeri")), CDec(listed.Rows(0)("SatisDeyeri"))})
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Nəzarət və arxiv: today's deleted sale document, cancelled till line, retail return and product card change
+    ''' <summary>Cəld Menü → Nəzarət və arxiv: today's deleted sale document, cancelled till line, retail return and product card change
     ''' each in their section (a document deleted at the next midnight is not today's); a reversed range is refused.</summary>
     <Fact>
     Public Sub Audit_centre_shows_todays_deleted_cancelled_returned_and_changed_records()
@@ -333,7 +333,7 @@ Public Class Jobs0910Tests
         Assert.Contains("İlk tarix son tarixdən böyük ola bilməz", refused)
     End Sub
 
-    ''' <summary>007-09: the Əsas tab's figures (DashboardService, which the dashboard asks for today) on a day of their own: receipts,
+    ''' <summary>The Əsas tab's figures (DashboardService, which the dashboard asks for today) on a day of their own: receipts,
     ''' quantity sold, profit (pmenfeet_lifo), best and weakest sellers.</summary>
     <Fact>
     Public Sub Dashboard_figures_count_the_days_receipts_quantities_profit_and_sellers()
@@ -356,7 +356,7 @@ Public Class Jobs0910Tests
         Assert.Equal({names(1)}, figures.GetWeakSoldProductSales(day, day, 1).Select(Function(p) p.Mehsul).ToArray())
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Raportlar (locked without a licence: the test opens the catalogue as the menu does after its check);
+    ''' <summary>Cəld Menü → Raportlar (locked without a licence: the test opens the catalogue as the menu does after its check);
     ''' "Satılan toplamlı" previews the products sold in the chosen days with their totals.</summary>
     <Fact>
     Public Sub Report_catalogue_previews_the_products_sold_in_the_chosen_days()
@@ -388,7 +388,7 @@ Public Class Jobs0910Tests
         Assert.Contains("7.5", printed)
     End Sub
 
-    ''' <summary>007-09: Cəld Menü → Məhsul qalıq → Ambarda qalıq məhsullar (usp_MehsulQaliq_Listele): a product's purchases and sales
+    ''' <summary>Cəld Menü → Məhsul qalıq → Ambarda qalıq məhsullar (usp_MehsulQaliq_Listele): a product's purchases and sales
     ''' in the chosen days give its balance and values; movements outside them don't count; a reversed range is refused.</summary>
     <Fact>
     Public Sub Stock_balance_list_counts_the_chosen_days_movements()

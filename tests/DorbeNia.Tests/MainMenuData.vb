@@ -6,12 +6,12 @@ Imports DorbeNia
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The database of the jobs 007-09..14 tests: the same catalog and connection file the start uses,
-''' migrated as for jobs 007-02..08 and prepared by the program's own call; the rows each test
+''' The database of the main menu's dialog tests: the same catalog and connection file the start uses,
+''' migrated as for the forms' tests (JobsDatabase) and prepared by the program's own call; the rows each test
 ''' needs are written by it with new names. Message boxes the program raises on any test thread
 ''' (MsgBox after an export, the main form the audit context opens) are closed as they appear.
 ''' </summary>
-Public Class Jobs0914Data
+Public Class MainMenuData
     Implements IDisposable
 
     Private ReadOnly closer As New Threading.Timer(AddressOf CloseModalDialogs, Nothing, 300, 300)

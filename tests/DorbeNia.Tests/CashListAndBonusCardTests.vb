@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports DorbeNia
 
-''' <summary>Jobs 007-07 and 007-08: the cash list's totals, a bonus card added at the default percent.</summary>
-Public Class Jobs0708CashCardTests
+''' <summary>The cash list's totals, a bonus card added at the default percent.</summary>
+Public Class CashListAndBonusCardTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
 
     Public Sub New(db As JobsDatabase)
@@ -12,7 +12,7 @@ Public Class Jobs0708CashCardTests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-07: Kassa list: the totals grid's footer sums the income of the day's cash entries.</summary>
+    ''' <summary>Kassa list: the totals grid's footer sums the income of the day's cash entries.</summary>
     <Fact>
     Public Sub Cash_list_totals_footer_sums_the_income()
         Dim day = New Date(2031, 3, 3)
@@ -26,7 +26,7 @@ Public Class Jobs0708CashCardTests
         Assert.Equal("7", list.colExpr1.SummaryText)
     End Sub
 
-    ''' <summary>007-08: Bonus Kart → "Yeni": a card added with the percent left at its default 0 is saved active.</summary>
+    ''' <summary>Bonus Kart → "Yeni": a card added with the percent left at its default 0 is saved active.</summary>
     <Fact>
     Public Sub Bonus_card_added_at_the_default_percent_is_saved_active()
         Dim card = "jobs-bonus-active-" & Guid.NewGuid().ToString("N").Substring(0, 6)

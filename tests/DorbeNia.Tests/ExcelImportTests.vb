@@ -6,10 +6,10 @@ Imports DorbeNia
 Imports OfficeOpenXml
 
 ''' <summary>
-''' Job 007-13's Excel import (Parametr → "Excel-dən import"): a workbook the test writes with
+''' The Excel import (Parametr → "Excel-dən import"): a workbook the test writes with
 ''' EPPlus goes through the import wizard's pages into mehsul or cariler, on the stand-in.
 ''' </summary>
-Public Class Jobs13ExcelImportTests
+Public Class ExcelImportTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
 
     Public Sub New(db As JobsDatabase)
@@ -61,7 +61,7 @@ Public Class Jobs13ExcelImportTests
                 Pick(combo, nameColumn)
                 shown = Descendants(combo).OfType(Of TextBox)().Single(Function(t) t.Visible).Text
                 Press(f, NextCaption)
-                Jobs0914Data.Until(Function() Field(f, "preparedPlan") IsNot Nothing AndAlso Not CBool(Field(f, "operationRunning")))
+                MainMenuData.Until(Function() Field(f, "preparedPlan") IsNot Nothing AndAlso Not CBool(Field(f, "operationRunning")))
                 review = Field(f, "reviewDetailsMemo").Text
                 Press(f, NextCaption)
                 f.yuklebutton.PerformClick()
@@ -82,7 +82,7 @@ Public Class Jobs13ExcelImportTests
         combo.ClosePopup()
     End Sub
 
-    ''' <summary>007-13: two products of the workbook land in mehsul with their name, barcode and sale price (ölçü vahidi from its default); a row repeating a barcode of the file and a row without a name are left out and reported.</summary>
+    ''' <summary>Two products of the workbook land in mehsul with their name, barcode and sale price (ölçü vahidi from its default); a row repeating a barcode of the file and a row without a name are left out and reported.</summary>
     <Fact>
     Public Sub Excel_import_adds_two_products_and_reports_a_repeated_barcode_and_a_missing_name()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -100,7 +100,7 @@ Public Class Jobs13ExcelImportTests
                      saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0}:{1}:{2:0.00}:{3}", r.ItemArray)).ToArray())
     End Sub
 
-    ''' <summary>007-13: a numbering column headed "№" matches no field, so the customer's code is not taken from it.</summary>
+    ''' <summary>A numbering column headed "№" matches no field, so the customer's code is not taken from it.</summary>
     <Fact>
     Public Sub Excel_import_maps_no_field_to_a_numbering_column()
         Dim name = "Excel nömrəli " & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -108,7 +108,7 @@ Public Class Jobs13ExcelImportTests
         Assert.Equal("", CStr(JobsDatabase.Scalar("SELECT COALESCE(kodu, '') FROM cariler WHERE cariad = @p0", name)))
     End Sub
 
-    ''' <summary>007-13, the wizard's second target: two customers land in cariler with their phone and earlier debt; a row without a name is left out and reported.</summary>
+    ''' <summary>The wizard's second target: two customers land in cariler with their phone and earlier debt; a row without a name is left out and reported.</summary>
     <Fact>
     Public Sub Excel_import_adds_two_customers_and_reports_a_missing_name()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)

@@ -4,32 +4,32 @@ Imports DorbeNia
 Imports Newtonsoft.Json.Linq
 
 ''' <summary>
-''' Jobs 007-09..14 through the classes the (locked) menus open, on the SQL Server stand-in.
+''' Reports, labels and scales, campaigns, users and permissions, settings and tools, mobile hosting through the classes the (locked) menus open, on the SQL Server stand-in.
 ''' </summary>
-Public Class Jobs0914Tests
-    Implements IClassFixture(Of Jobs0914Data)
+Public Class MainMenuDialogTests
+    Implements IClassFixture(Of MainMenuData)
 
-    Public Sub New(data As Jobs0914Data)
+    Public Sub New(data As MainMenuData)
     End Sub
 
-    ' 007-09: Cəld Menü → "Qrupa görə qalan" (MehsulQrupQaliqWizardForm) pressed through with its own İrəli: all groups' positive
+    ' Cəld Menü → "Qrupa görə qalan" (MehsulQrupQaliqWizardForm) pressed through with its own İrəli: all groups' positive
     ' balances sum the group's products; back with Geri, the chosen group with every balance lists both products.
     <Fact>
     Public Sub Group_stock_wizard_sums_a_groups_products_and_lists_them_for_the_chosen_group()
-        Dim group = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Qalıq qrupu"))
-        Jobs0914Data.AddProduct(Jobs0914Data.Unique("Un"), group, 5D, 8D)
-        Jobs0914Data.AddProduct(Jobs0914Data.Unique("Şəkər"), group, 10D, 12D)
+        Dim group = MainMenuData.AddGroup(MainMenuData.Unique("Qalıq qrupu"))
+        MainMenuData.AddProduct(MainMenuData.Unique("Un"), group, 5D, 8D)
+        MainMenuData.AddProduct(MainMenuData.Unique("Şəkər"), group, 10D, 12D)
         JobsDatabase.Scalar("UPDATE mehsul SET giren = 3 WHERE idqrub = @p0", group)
 
         Dim summary As DataRow = Nothing, products As DataTable = Nothing
         FormDriver.WhileShown(Of MehsulQrupQaliqWizardForm)(
-            Sub() FindItem(Jobs0914Data.MainForm().BarSubItem2, "QrupQaliqMenuItem").PerformClick(),
+            Sub() FindItem(MainMenuData.MainForm().BarSubItem2, "QrupQaliqMenuItem").PerformClick(),
             Sub(f)
                 Dim wizard = Field(f, "ReportWizard")
-                Jobs0914Data.Until(Function() CObj(Field(f, "entityLookup")).Properties.DataSource IsNot Nothing)
+                MainMenuData.Until(Function() CObj(Field(f, "entityLookup")).Properties.DataSource IsNot Nothing)
                 Press(f, "İrəli")
                 Press(f, "İrəli")
-                Jobs0914Data.Until(Function() wizard.SelectedPage Is Field(f, "resultPage"))
+                MainMenuData.Until(Function() wizard.SelectedPage Is Field(f, "resultPage"))
                 summary = DirectCast(CObj(Field(f, "ResultGrid")).DataSource, DataTable).Select("QrupId = " & group).Single()
                 Press(f, "Geri")
                 Press(f, "Geri")
@@ -38,7 +38,7 @@ Public Class Jobs0914Tests
                 Press(f, "İrəli")
                 CObj(Field(f, "balanceChoice")).SelectedIndex = 3
                 Press(f, "İrəli")
-                Jobs0914Data.Until(Function() wizard.SelectedPage Is Field(f, "resultPage"))
+                MainMenuData.Until(Function() wizard.SelectedPage Is Field(f, "resultPage"))
                 products = DirectCast(CObj(Field(f, "ResultGrid")).DataSource, DataTable)
             End Sub, DialogResult.OK)
 
@@ -46,14 +46,14 @@ Public Class Jobs0914Tests
         Assert.Equal(2, products.Rows.Count)
     End Sub
 
-    ' 007-10: Məhsullar → Tərəziyə Göndər → Aclas / Rongto: both write the weighed products' files;
+    ' Məhsullar → Tərəziyə Göndər → Aclas / Rongto: both write the weighed products' files;
     ' without the loader's path nothing is written.
     <Fact>
     Public Sub Scale_exports_write_the_weighed_products_for_Aclas_and_Rongto()
-        Dim names = {Jobs0914Data.Unique("Pendir"), Jobs0914Data.Unique("Kolbasa")}
-        Dim group = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Çəki"))
+        Dim names = {MainMenuData.Unique("Pendir"), MainMenuData.Unique("Kolbasa")}
+        Dim group = MainMenuData.AddGroup(MainMenuData.Unique("Çəki"))
         For Each productName In names
-            Dim id = Jobs0914Data.AddProduct(productName, group, 4D, 9.5D)
+            Dim id = MainMenuData.AddProduct(productName, group, 4D, 9.5D)
             JobsDatabase.Scalar("UPDATE mehsul SET idolcu = 1, plu = 90000 + (@p0 % 9000) WHERE id = @p0", id)
         Next
         Directory.CreateDirectory("Terezi")
@@ -82,25 +82,25 @@ Public Class Jobs0914Tests
         End Using
     End Sub
 
-    ' 007-11: Cəld Menü → Satış kampaniyaları → "Yeni kampaniya": the wizard (an empty name refused) makes a campaign of two
+    ' Cəld Menü → Satış kampaniyaları → "Yeni kampaniya": the wizard (an empty name refused) makes a campaign of two
     ' chosen products, saves and publishes it; the list stops it, and deletes a draft made the same way with its products.
     <Fact>
     Public Sub Campaign_of_two_products_is_made_in_the_wizard_published_stopped_and_a_draft_deleted()
-        Dim tag = Jobs0914Data.Unique("Kampaniya")
-        Dim group = Jobs0914Data.AddGroup(tag)
-        Dim products = {Jobs0914Data.AddProduct(tag & " A", group, 2D, 4D), Jobs0914Data.AddProduct(tag & " B", group, 3D, 6D)}
+        Dim tag = MainMenuData.Unique("Kampaniya")
+        Dim group = MainMenuData.AddGroup(tag)
+        Dim products = {MainMenuData.AddProduct(tag & " A", group, 2D, 4D), MainMenuData.AddProduct(tag & " B", group, 3D, 6D)}
         FormDriver.Said.Clear()
         FormDriver.WhileShown(Of frmSatisKampaniyalari)(
-            Sub() FindItem(Jobs0914Data.MainForm().BarSubItem2, "SatisKampaniyalariMenuItem").PerformClick(),
+            Sub() FindItem(MainMenuData.MainForm().BarSubItem2, "SatisKampaniyalariMenuItem").PerformClick(),
             Sub(list)
                 MakeCampaign(list, tag & " yay", tag, True)
                 MakeCampaign(list, tag & " qaralama", tag, False)
                 ChooseCampaign(list, tag & " yay")
                 Press(list, "Dayandır")
-                Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
+                MainMenuData.Until(Function() Not CBool(Field(list, "_busy")))
                 ChooseCampaign(list, tag & " qaralama")
                 Press(list, "Sil")
-                Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
+                MainMenuData.Until(Function() Not CBool(Field(list, "_busy")))
             End Sub)
 
         For Each message In {"Kampaniya adı boş qala bilməz", "Kampaniya uğurla yayımlandı", "Kampaniya dayandırıldı", "Kampaniya silindi"}
@@ -124,10 +124,10 @@ Public Class Jobs0914Tests
                 Dim kinds = CType(Field(w, "_targetTypeCombo"), ComboBox)
                 kinds.SelectedItem = kinds.Items.Cast(Of SatisKampaniyaSecimElementi)().First(Function(k) k.Deyer = SatisKampaniyaHedefNovu.SecilmisMehsullar)
                 Dim chooser = Field(w, "_targetSelector")
-                Jobs0914Data.Until(Function() CType(Field(chooser, "_options"), IList).Count > 0)
+                MainMenuData.Until(Function() CType(Field(chooser, "_options"), IList).Count > 0)
                 CObj(Field(chooser, "_searchEdit")).EditValue = search
                 Dim found = CType(Field(chooser, "_availableGrid"), DataGridView)
-                Jobs0914Data.Until(Function() found.Rows.Count = 2)
+                MainMenuData.Until(Function() found.Rows.Count = 2)
                 For Each row As DataGridViewRow In found.Rows
                     row.Cells("Secildi").Value = True
                 Next
@@ -135,15 +135,15 @@ Public Class Jobs0914Tests
                     Press(w, "İrəli")
                 Next
                 Press(w, "Yadda saxla")
-                Jobs0914Data.Until(Function() CBool(Field(w, "_saved")) AndAlso Not CBool(Field(w, "_busy")))
+                MainMenuData.Until(Function() CBool(Field(w, "_saved")) AndAlso Not CBool(Field(w, "_busy")))
                 If publish Then
                     Press(w, "Yayımla")
-                    Jobs0914Data.Until(Function() w.DialogResult = DialogResult.OK)
+                    MainMenuData.Until(Function() w.DialogResult = DialogResult.OK)
                 Else
                     Press(w, "Bağla")
                 End If
             End Sub)
-        Jobs0914Data.Until(Function() Not CBool(Field(list, "_busy")))
+        MainMenuData.Until(Function() Not CBool(Field(list, "_busy")))
     End Sub
 
     ''' <summary>The campaign's row made current in the list, as the user clicks it.</summary>
@@ -153,12 +153,12 @@ Public Class Jobs0914Tests
         grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
     End Sub
 
-    ' 007-12: Parametr → İstifadəçilər → Səlahiyyətlər (mobile through 008's catalog), templates, copy.
+    ' Parametr → İstifadəçilər → Səlahiyyətlər (mobile through 008's catalog), templates, copy.
     <Fact>
     Public Sub Permissions_are_saved_applied_from_a_template_and_copied_but_Admin_stays()
-        Dim seller = Jobs0914Data.AddUser(Jobs0914Data.Unique("Satici"))
-        Dim fromTemplate = Jobs0914Data.AddUser(Jobs0914Data.Unique("Sablonlu"))
-        Dim copied = Jobs0914Data.AddUser(Jobs0914Data.Unique("Kopya"))
+        Dim seller = MainMenuData.AddUser(MainMenuData.Unique("Satici"))
+        Dim fromTemplate = MainMenuData.AddUser(MainMenuData.Unique("Sablonlu"))
+        Dim copied = MainMenuData.AddUser(MainMenuData.Unique("Kopya"))
 
         Dim permissions = MobilePermissionManagementService.LoadUserPermissions(seller)
         For Each row As DataRow In permissions.Rows
@@ -169,7 +169,7 @@ Public Class Jobs0914Tests
         Dim saved = GrantedCodes(seller)
         Assert.Equal(permissions.Rows.Count, saved.Count)
 
-        Dim templateId = PermissionTemplateService.SaveTemplate(0, Jobs0914Data.Unique("Kassir şablonu"), "", True, False, permissions)
+        Dim templateId = PermissionTemplateService.SaveTemplate(0, MainMenuData.Unique("Kassir şablonu"), "", True, False, permissions)
         PermissionTemplateService.ApplyTemplateToUser(templateId, fromTemplate)
         Assert.Equal(saved, GrantedCodes(fromTemplate))
 
@@ -178,7 +178,7 @@ Public Class Jobs0914Tests
         Assert.ThrowsAny(Of Exception)(Sub() PermissionTemplateService.CopyUserPermissions(seller, seller))
     End Sub
 
-    ' 007-12: İstifadəçilər → "Icazeni kopyala" (PermissionCopyDialog) opens with the focused user as the source.
+    ' İstifadəçilər → "Icazeni kopyala" (PermissionCopyDialog) opens with the focused user as the source.
     <Fact>
     Public Sub Permission_copy_opens_with_the_focused_user_as_the_source()
         Dim user = CInt(JobsDatabase.Scalar("SELECT MAX(id) FROM istifadeciler"))
@@ -193,10 +193,10 @@ Public Class Jobs0914Tests
         Assert.Equal(user, CInt(source))
     End Sub
 
-    ' 007-12: İstifadəçilər → İcazə şablonları (SelahiyetSablonlariForm): after "Yeni", a click on the row that was focused loads it again.
+    ' İstifadəçilər → İcazə şablonları (SelahiyetSablonlariForm): after "Yeni", a click on the row that was focused loads it again.
     <Fact>
     Public Sub Permission_template_is_loaded_again_when_its_row_is_clicked_after_New()
-        PermissionTemplateService.SaveTemplate(0, Jobs0914Data.Unique("Şablon"), "", True, False, PermissionTemplateService.GetTemplatePermissions(0))
+        PermissionTemplateService.SaveTemplate(0, MainMenuData.Unique("Şablon"), "", True, False, PermissionTemplateService.GetTemplatePermissions(0))
         Dim shown As String = Nothing, reloaded As String = Nothing
         FormDriver.WhileShown(Of SelahiyetSablonlariForm)(
             Sub()
@@ -215,11 +215,11 @@ Public Class Jobs0914Tests
         Assert.Equal(shown, reloaded)
     End Sub
 
-    ' 007-12: İstifadəçilər → Yeni (yeniistifadeci): a taken name is refused, a new user is saved and its
+    ' İstifadəçilər → Yeni (yeniistifadeci): a taken name is refused, a new user is saved and its
     ' Səlahiyyətlər (selahiyetlerform) keep a ticked right.
     <Fact>
     Public Sub User_is_added_refused_under_a_taken_name_and_given_a_right()
-        Dim name = Jobs0914Data.Unique("Yeni").Replace(" ", "")
+        Dim name = MainMenuData.Unique("Yeni").Replace(" ", "")
         Dim users As New istifadecicontrol()
         FormDriver.Said.Clear()
         FormDriver.WhileShown(Of yeniistifadeci)(Sub() users.SimpleButton2.PerformClick(),
@@ -246,11 +246,11 @@ Public Class Jobs0914Tests
             Where(Function(r) CBool(r("icazelidir"))).Select(Function(r) CStr(r("code"))).OrderBy(Function(c) c).ToList()
     End Function
 
-    ' 007-12: İstifadəçilər → "Şifrələr" keeps a deletion password; Parametr → Tapşırıqlar asks for one
+    ' İstifadəçilər → "Şifrələr" keeps a deletion password; Parametr → Tapşırıqlar asks for one
     ' (tapsiriqparol) before the SQL tasks window opens: a wrong one is refused.
     <Fact>
     Public Sub Deletion_password_is_kept_and_opens_the_SQL_tasks_where_a_wrong_one_is_refused()
-        Dim password = Jobs0914Data.Unique("sil").Replace(" ", "")
+        Dim password = MainMenuData.Unique("sil").Replace(" ", "")
         Dim users As New istifadecicontrol()
         FormDriver.WhileShown(Of silinmesifreler)(Sub() users.SimpleButton1.PerformClick(),
             Sub(f)
@@ -266,7 +266,7 @@ Public Class Jobs0914Tests
 
         Dim opened = False
         FormDriver.Said.Clear()
-        FormDriver.WhileShown(Of tapsiriqparol)(Sub() Jobs0914Data.MainForm().BarButtonItem13.PerformClick(),
+        FormDriver.WhileShown(Of tapsiriqparol)(Sub() MainMenuData.MainForm().BarButtonItem13.PerformClick(),
             Sub(f)
                 f.TextEdit1.Text = password & "x"
                 f.SimpleButton1.PerformClick()
@@ -278,12 +278,12 @@ Public Class Jobs0914Tests
         Assert.True(opened)
     End Sub
 
-    ' 007-13: Parametr → Tapşırıqlar → silmeemaliyati: a saved SQL task runs; a bulk price change.
+    ' Parametr → Tapşırıqlar → silmeemaliyati: a saved SQL task runs; a bulk price change.
     <Fact>
     Public Sub Sql_task_runs_and_bulk_price_change_raises_a_groups_sale_prices()
-        Dim group = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Qrup"))
-        Dim first = Jobs0914Data.AddProduct(Jobs0914Data.Unique("Çay"), group, 5D, 10D)
-        Dim second = Jobs0914Data.AddProduct(Jobs0914Data.Unique("Qəhvə"), group, 10D, 20D)
+        Dim group = MainMenuData.AddGroup(MainMenuData.Unique("Qrup"))
+        Dim first = MainMenuData.AddProduct(MainMenuData.Unique("Çay"), group, 5D, 10D)
+        Dim second = MainMenuData.AddProduct(MainMenuData.Unique("Qəhvə"), group, 10D, 20D)
 
         Dim prices As New ProductBulkPriceService()
         Dim result = prices.Apply(New ProductBulkPriceRequest With {.Operation = ProductBulkPriceOperation.IncreaseSaleByPercent, .Value = 10D, .GroupId = group})
@@ -293,14 +293,14 @@ Public Class Jobs0914Tests
         Assert.Throws(Of InvalidOperationException)(Sub() prices.Apply(New ProductBulkPriceRequest With {.Operation = ProductBulkPriceOperation.IncreaseSaleByPercent, .Value = 10D, .GroupId = -1}))
 
         Dim tasks As New SqlTaskScriptService()
-        Dim script = tasks.SaveScript(Jobs0914Data.Unique("Passiv et"), "UPDATE mehsul SET aktiv = 0 WHERE idqrub = " & group, True)
+        Dim script = tasks.SaveScript(MainMenuData.Unique("Passiv et"), "UPDATE mehsul SET aktiv = 0 WHERE idqrub = " & group, True)
         Assert.Contains(tasks.GetScripts(), Function(s) s.Name = script.Name)
         Dim run = tasks.Execute(tasks.ReadScript(script))
         Assert.Equal(2, run.AffectedRows)
         Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsul WHERE idqrub = @p0 AND aktiv = 1", group)))
     End Sub
 
-    ' 007-13: Tapşırıqlar: a full-table delete is rated and described as such, whatever follows it.
+    ' Tapşırıqlar: a full-table delete is rated and described as such, whatever follows it.
     <Fact>
     Public Sub Sql_task_warns_of_a_full_delete_after_a_quote_or_before_a_select()
         Dim tasks As New SqlTaskScriptService()
@@ -310,14 +310,14 @@ Public Class Jobs0914Tests
         Assert.DoesNotContain(analysis.Details, Function(d) d.Contains("yeni cədvəl"))
     End Sub
 
-    ' 007-13: Parametr → Parametrlər (ayarlar): the shop's name and the next sale number are saved;
+    ' Parametr → Parametrlər (ayarlar): the shop's name and the next sale number are saved;
     ' the main form takes the name as its caption.
     <Fact>
     Public Sub Company_settings_are_saved_and_the_main_form_takes_the_name()
-        Dim shop = Jobs0914Data.Unique("Mağaza")
+        Dim shop = MainMenuData.Unique("Mağaza")
         Dim nextSale = 7000 + New Random().Next(1000)
         FormDriver.Said.Clear()
-        FormDriver.WhileShown(Of ayarlar)(Sub() Jobs0914Data.MainForm().BarButtonItem6.PerformClick(),
+        FormDriver.WhileShown(Of ayarlar)(Sub() MainMenuData.MainForm().BarButtonItem6.PerformClick(),
             Sub(f)
                 f.TabControl1.SelectedTab = f.TabPage2
                 FormDriver.Enter(f.SirketadTextEdit, shop)
@@ -329,10 +329,10 @@ Public Class Jobs0914Tests
         Assert.True(shop = CStr(JobsDatabase.Scalar("SELECT sirketad FROM sirket")), String.Join(" | ", FormDriver.Said))
         Assert.Equal("1234567890", CStr(JobsDatabase.Scalar("SELECT voen FROM sirket")))
         Assert.Equal(nextSale, CInt(JobsDatabase.Scalar("SELECT satisno FROM Ayar")))
-        Assert.Equal(shop, Jobs0914Data.MainForm().Text)
+        Assert.Equal(shop, MainMenuData.MainForm().Text)
     End Sub
 
-    ' 007-13: Parametr → Sürətli menyu ayarları (QuickMenuSettingsForm): the POS quick panel's
+    ' Parametr → Sürətli menyu ayarları (QuickMenuSettingsForm): the POS quick panel's
     ' switch and grid are saved to Ayar and read back when the form opens again.
     <Fact>
     Public Sub Quick_menu_settings_are_saved_and_read_back()
@@ -354,11 +354,11 @@ Public Class Jobs0914Tests
         End Using
     End Sub
 
-    ' 007-13: Parametr → Verilənlər Bazası Nüsxələmə (Form1, which the locked menu opens): a backup is
+    ' Parametr → Verilənlər Bazası Nüsxələmə (Form1, which the locked menu opens): a backup is
     ' zipped into the backup folder; restoring it brings back the data of that moment.
     <Fact>
     Public Sub Backup_is_zipped_and_restoring_it_brings_back_that_moment()
-        Dim before = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Nüsxədən əvvəl"))
+        Dim before = MainMenuData.AddGroup(MainMenuData.Unique("Nüsxədən əvvəl"))
         Dim f = DorbeNia.My.MyProject.Forms.Form1
         FormDriver.Said.Clear()
         FormDriver.Answering(
@@ -367,16 +367,16 @@ Public Class Jobs0914Tests
                 Dim folder = f.txtfolderpath.Text
                 Dim zips = Directory.GetFiles(folder, "*.zip")
                 f.btnNewBackup.PerformClick()
-                Jobs0914Data.Until(Function() f.processLabel.Text.Contains("tamamlandı") OrElse f.processLabel.Text.Contains("dayandırıldı"))
+                MainMenuData.Until(Function() f.processLabel.Text.Contains("tamamlandı") OrElse f.processLabel.Text.Contains("dayandırıldı"))
                 Dim made = Directory.GetFiles(folder, "*.zip").Except(zips).Single()
                 Assert.Empty(Directory.GetFiles(folder, "*.bak"))
 
-                Dim after = Jobs0914Data.AddGroup(Jobs0914Data.Unique("Nüsxədən sonra"))
+                Dim after = MainMenuData.AddGroup(MainMenuData.Unique("Nüsxədən sonra"))
                 Dim view = DirectCast(f.GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                 view.FocusedRowHandle = view.LocateByValue("FilePath", made)
                 f.processLabel.Text = ""
                 f.btnRestore.PerformClick()
-                Jobs0914Data.Until(Function() f.processLabel.Text.Contains("tamamlandı") OrElse f.processLabel.Text.Contains("dayandırıldı"))
+                MainMenuData.Until(Function() f.processLabel.Text.Contains("tamamlandı") OrElse f.processLabel.Text.Contains("dayandırıldı"))
                 Assert.True(f.processLabel.Text.Contains("tamamlandı"), String.Join(" | ", FormDriver.Said))
                 SqlClient.SqlConnection.ClearAllPools()
                 Assert.Equal(1, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulqrub WHERE id = @p0", before)))
@@ -386,10 +386,10 @@ Public Class Jobs0914Tests
         f.Close()
     End Sub
 
-    ' 007-14: Kömək → Mobil tətbiq: the wizard's settings validated and saved, the API's appsettings.json written.
+    ' Kömək → Mobil tətbiq: the wizard's settings validated and saved, the API's appsettings.json written.
     <Fact>
     Public Sub Hosting_settings_are_validated_saved_and_the_api_settings_get_the_database()
-        Dim root = Path.Combine(Path.GetTempPath(), Jobs0914Data.Unique("hosting").Replace(" ", "_"))
+        Dim root = Path.Combine(Path.GetTempPath(), MainMenuData.Unique("hosting").Replace(" ", "_"))
         Dim api = Path.Combine(root, "HostedApi")
         Dim settings As New HostingSettings With {.ContentRootPath = api, .LocalPort = 0}
         Dim refused = settings.Validate()
@@ -414,7 +414,7 @@ Public Class Jobs0914Tests
         Assert.Throws(Of DirectoryNotFoundException)(Sub() HostingApiSettingsSyncService.SyncFromMiteroStore(Path.Combine(root, "yoxdur")))
     End Sub
 
-    ' 007-14: the connection QR (the panel's ready page, which this machine does not reach: Jobs14HostingTests)
+    ' The connection QR (the panel's ready page, which this machine does not reach: MobileHostingTests)
     ' carries the public URL and the catalog.
     <Fact>
     Public Sub Connection_QR_payload_names_the_public_url_and_the_catalog()

@@ -3,16 +3,16 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Jobs 007-02..08 through the forms as the main form's tabs open them (the tabs sit behind the
+''' Cash entries, customer deletion and register transfers through the forms as the main form's tabs open them (the tabs sit behind the
 ''' licence lock: each test opens the tab's control or the form its menu opens), on the stand-in.
 ''' </summary>
-Public Class Jobs0208Tests
+Public Class CashCustomersAndTransfersTests
     Implements IClassFixture(Of JobsDatabase)
 
     Public Sub New(db As JobsDatabase)
     End Sub
 
-    ''' <summary>007-07: Kassa → "Kassaya Mədaxil": an amount of zero is refused, two entries are saved with numbers from Ayar.</summary>
+    ''' <summary>Kassa → "Kassaya Mədaxil": an amount of zero is refused, two entries are saved with numbers from Ayar.</summary>
     <Fact>
     Public Sub Cash_in_saves_two_entries_numbered_from_Ayar_and_refuses_zero()
         JobsDatabase.Scalar("DELETE FROM hereketler WHERE qeydler LIKE 'jobs-cash-in-%'")
@@ -66,7 +66,7 @@ Public Class Jobs0208Tests
         Assert.Equal(0, CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM cariler WHERE id = @p0", unused)))
     End Sub
 
-    ''' <summary>007-07: a transfer to a register whose name holds " - " opens for editing with the user's note alone, and saving keeps it.</summary>
+    ''' <summary>A transfer to a register whose name holds " - " opens for editing with the user's note alone, and saving keeps it.</summary>
     <Fact>
     Public Sub Transfer_to_a_register_named_with_a_dash_is_edited_with_its_own_note()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -99,7 +99,7 @@ Public Class Jobs0208Tests
         Assert.Equal("jobs - " & tag & " kassasına transfer olundu - " & note, CStr(JobsDatabase.Scalar("SELECT qeydler FROM hereketler WHERE id = @p0", outgoing)))
     End Sub
 
-    ''' <summary>007-07: Kassa → "Kassalar arası transfer": the same register on both sides is refused; a transfer writes both legs.</summary>
+    ''' <summary>Kassa → "Kassalar arası transfer": the same register on both sides is refused; a transfer writes both legs.</summary>
     <Fact>
     Public Sub Transfer_between_registers_writes_both_legs_and_refuses_the_same_register()
         Dim note = "jobs-transfer-" & Guid.NewGuid().ToString("N").Substring(0, 6)

@@ -3,11 +3,11 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Jobs 007-04, 06 and 07 (stock corrections and movements, customer analysis and statement print,
+''' Products, customers and cash (stock corrections and movements, customer analysis and statement print,
 ''' payments, expenses, registers) and the rules they rest on, through the forms their tabs' menus
 ''' open (the tabs sit behind the licence lock: each test opens the tab's control), on the stand-in.
 ''' </summary>
-Public Class Jobs0407Tests
+Public Class StockPaymentsAndRegistersTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
 
     Public Sub New(db As JobsDatabase)
@@ -26,7 +26,7 @@ Public Class Jobs0407Tests
         Return CInt(JobsDatabase.Scalar("INSERT INTO cariler (cariad) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", name))
     End Function
 
-    ''' <summary>007-04: Məhsullar → "Miqdar Düzəliş" on a product bought 10: no quantity is refused; 2 out, then 5 in, are saved as types 14 and 13 with the stock before each; "Hərəkətlərinə baxmaq" shows the movements with the running balance 10, 8, 13.</summary>
+    ''' <summary>Məhsullar → "Miqdar Düzəliş" on a product bought 10: no quantity is refused; 2 out, then 5 in, are saved as types 14 and 13 with the stock before each; "Hərəkətlərinə baxmaq" shows the movements with the running balance 10, 8, 13.</summary>
     <Fact>
     Public Sub Quantity_correction_shows_in_movements_with_running_balance()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -63,7 +63,7 @@ Public Class Jobs0407Tests
         Assert.Equal({10D, 8D, 13D}, Rows(movements).Select(Function(r) CDec(r("bakiye"))).ToArray())
     End Sub
 
-    ''' <summary>007-04: Cəld Menü → "Anbarda qalan məhsullar": a product bought 10 two days ago and sold 4 today has 6 on hand, 10 as of yesterday; a future day is refused.</summary>
+    ''' <summary>Cəld Menü → "Anbarda qalan məhsullar": a product bought 10 two days ago and sold 4 today has 6 on hand, 10 as of yesterday; a future day is refused.</summary>
     <Fact>
     Public Sub Stock_on_hand_today_and_as_of_a_past_day_refuses_a_future_day()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -103,7 +103,7 @@ Public Class Jobs0407Tests
         Assert.Contains(FormDriver.Said, Function(s) s.Contains("Gələcək tarix üçün qalıq göstərilə bilməz"))
     End Sub
 
-    ''' <summary>007-04: Məhsullar → "Qiymət Gör": a scanned barcode shows the product with the sale price its last purchase set and its stock (10 bought, 4 sold); an unknown one is marked "Barkod tapılmadı".</summary>
+    ''' <summary>Məhsullar → "Qiymət Gör": a scanned barcode shows the product with the sale price its last purchase set and its stock (10 bought, 4 sold); an unknown one is marked "Barkod tapılmadı".</summary>
     <Fact>
     Public Sub Price_check_shows_a_scanned_product_and_marks_an_unknown_barcode()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -127,7 +127,7 @@ Public Class Jobs0407Tests
         Assert.Equal("jobs-qiymet-" & tag & "-none  Barkod tapılmadı", unknown)
     End Sub
 
-    ''' <summary>007-04: the product card's group list → "Dəyişdir": an empty name is refused, a new one is saved.</summary>
+    ''' <summary>The product card's group list → "Dəyişdir": an empty name is refused, a new one is saved.</summary>
     <Fact>
     Public Sub Product_group_is_renamed_and_an_empty_name_refused()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -153,7 +153,7 @@ Public Class Jobs0407Tests
         Assert.True("jobs-qrub-" & tag & "-yeni" = CStr(JobsDatabase.Scalar("SELECT qrubad FROM mehsulqrub WHERE id = @p0", group)), String.Join(" | ", FormDriver.Said))
     End Sub
 
-    ''' <summary>007-04: the product card's group and category lists: one deleted, then another added in the same list, is saved.</summary>
+    ''' <summary>The product card's group and category lists: one deleted, then another added in the same list, is saved.</summary>
     <Fact>
     Public Sub Group_and_category_added_after_a_delete_in_the_same_list_are_saved()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -191,7 +191,7 @@ Public Class Jobs0407Tests
         Assert.True(1 = CInt(JobsDatabase.Scalar("SELECT COUNT(*) FROM mehsulkateqroiya WHERE kateqoriyad = @p0", "jobs-kat-" & tag & "-b")), said)
     End Sub
 
-    ''' <summary>007-04: Məhsullar → Silmək ▸ "Passiv Et" (on Yes) turns a product off under the user's audit session; "Qiymət Tarixcə" shows that change by Admin, and is refused while Ayar keeps the log off.</summary>
+    ''' <summary>Məhsullar → Silmək ▸ "Passiv Et" (on Yes) turns a product off under the user's audit session; "Qiymət Tarixcə" shows that change by Admin, and is refused while Ayar keeps the log off.</summary>
     <Fact>
     Public Sub Passivating_a_product_shows_in_its_audit_log_which_Ayar_can_switch_off()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -226,7 +226,7 @@ Public Class Jobs0407Tests
     End Sub
 
     ''' <summary>
-    ''' 007-07 and 007-06: Carilər → "Ödəniş Almaq" (no amount refused) takes 30 from one account,
+    ''' Carilər → "Ödəniş Almaq" (no amount refused) takes 30 from one account,
     ''' "Ödəniş Etmək" pays 50 to another; the second's statement prints its payment and balance
     ''' (carihereketler.frx through the report engine); "Ümumi cariler hesabatı" refuses a missing
     ''' date and shows the first as creditor, the second as debtor.
@@ -292,7 +292,7 @@ Public Class Jobs0407Tests
     End Sub
 
     ''' <summary>
-    ''' 007-07: Parametr → Kassalar → "Yeni Kassa" refuses a register without a name and adds one;
+    ''' Parametr → Kassalar → "Yeni Kassa" refuses a register without a name and adds one;
     ''' Kassa → "Sair Xərclərə Ödəniş" refuses an expense without a purpose and pays 12 from the
     ''' new register, numbered from Ayar.mexaricno. Opened again with "Detallara Baxmaq" after
     ''' another user changed it, the expense's edit is refused and the other user's amount stays.
@@ -351,7 +351,7 @@ Public Class Jobs0407Tests
     End Sub
 
     ''' <summary>
-    ''' 007-07: Parametr → Kassalar → "Düzəliş Et" on a register that another user renamed meanwhile: the
+    ''' Parametr → Kassalar → "Düzəliş Et" on a register that another user renamed meanwhile: the
     ''' database refuses the edit, and the dialog says so instead of passing it over in silence.
     ''' </summary>
     <Fact>
@@ -378,7 +378,7 @@ Public Class Jobs0407Tests
         Assert.Equal(name & "-b", CStr(JobsDatabase.Scalar("SELECT kassaad FROM kassalar WHERE id = @p0", id)))
     End Sub
 
-    ''' <summary>007-06: Parametr → Satıcılar → "Yeni Satıcı": a seller without a name is refused, one is added; "Düzəliş Et" → "Sil" deletes it on Yes.</summary>
+    ''' <summary>Parametr → Satıcılar → "Yeni Satıcı": a seller without a name is refused, one is added; "Düzəliş Et" → "Sil" deletes it on Yes.</summary>
     <Fact>
     Public Sub Seller_is_added_refused_without_a_name_and_deleted()
         Dim name = "jobs-satici-" & Guid.NewGuid().ToString("N").Substring(0, 6), added = 0

@@ -3,17 +3,17 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Job 007-13's switch of database (double-click on "Şöbə :" → DbDeyisdir): the program writes the
+''' The switch of database (double-click on "Şöbə :" → DbDeyisdir): the program writes the
 ''' chosen connection and restarts itself (Application.Exit), so test.sh runs this class in a
 ''' process of its own.
 ''' </summary>
-Public Class Jobs13SwitchDatabaseTests
+Public Class SwitchDatabaseTests
     Implements IClassFixture(Of JobsDatabase)
 
     Public Sub New(db As JobsDatabase)
     End Sub
 
-    ''' <summary>007-13: of the saved connections one naming a missing database is refused and removed from the list; the other database is written to the connection file and the program restarts.</summary>
+    ''' <summary>Of the saved connections one naming a missing database is refused and removed from the list; the other database is written to the connection file and the program restarts.</summary>
     <Fact>
     Public Sub Switching_database_writes_the_chosen_connection_and_restarts_after_refusing_a_missing_one()
         Dim other = StartDatabase.Name & "_sobe"
@@ -35,7 +35,7 @@ Public Class Jobs13SwitchDatabaseTests
                 Dim choose = Sub(row As Integer)
                                  grid.CurrentCell = grid.Rows(row).Cells("Name")
                                  CObj(Field(f, "SimpleButton1")).PerformClick()
-                                 Jobs0914Data.Until(Function() CObj(Field(f, "SimpleButton1")).Enabled)
+                                 MainMenuData.Until(Function() CObj(Field(f, "SimpleButton1")).Enabled)
                              End Sub
                 choose(1)
                 Assert.True(f.Visible)

@@ -3,16 +3,16 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Jobs 007-02..04 (sales, purchases, products) through the forms their tabs' menus open (the tabs
+''' Sales, purchases and products through the forms their tabs' menus open (the tabs
 ''' sit behind the licence lock: each test opens the tab's control), on the stand-in.
 ''' </summary>
-Public Class Jobs0204Tests
+Public Class SalesPurchasesAndProductsTests
     Implements IClassFixture(Of JobsDatabase)
 
     Public Sub New(db As JobsDatabase)
     End Sub
 
-    ''' <summary>007-04: Məhsullar → "Yeni Məhsul": a card without a name is refused; two cards are saved with barcode, group and category.</summary>
+    ''' <summary>Məhsullar → "Yeni Məhsul": a card without a name is refused; two cards are saved with barcode, group and category.</summary>
     <Fact>
     Public Sub Product_cards_save_barcode_group_and_category_and_refuse_a_missing_name()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -69,7 +69,7 @@ Public Class Jobs0204Tests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
-    ''' <summary>007-02: Satışlar → "Yeni Satış Faktura": without a customer the invoice is refused; with one, two scanned lines are saved as a type 5 invoice.</summary>
+    ''' <summary>Satışlar → "Yeni Satış Faktura": without a customer the invoice is refused; with one, two scanned lines are saved as a type 5 invoice.</summary>
     <Fact>
     Public Sub Sales_invoice_saves_two_lines_and_refuses_a_missing_customer()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -99,7 +99,7 @@ Public Class Jobs0204Tests
     End Sub
 
     ''' <summary>
-    ''' 007-02: a saved invoice (the middle of three) opened from the main form's sales list with "Satış Faktura Düzəliş" takes a
+    ''' A saved invoice (the middle of three) opened from the main form's sales list with "Satış Faktura Düzəliş" takes a
     ''' new quantity and prints (the template filled with its lines); the saves say nothing and refresh the main form's
     ''' customer and product lists; "Silmək" deletes it only on Yes.
     ''' </summary>
@@ -153,7 +153,7 @@ Public Class Jobs0204Tests
         End Using
     End Sub
 
-    ''' <summary>007-02: the sales list of a user who has no permission row offers no "Silmək".</summary>
+    ''' <summary>The sales list of a user who has no permission row offers no "Silmək".</summary>
     <Fact>
     Public Sub Sales_list_of_a_user_without_permissions_offers_no_delete()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -178,7 +178,7 @@ Public Class Jobs0204Tests
         End Using
     End Sub
 
-    ''' <summary>007-02: Satışlar → "Satışı Qaytarma": without a customer the return is refused; with one, two scanned lines come back as a type 6 invoice, which prints.</summary>
+    ''' <summary>Satışlar → "Satışı Qaytarma": without a customer the return is refused; with one, two scanned lines come back as a type 6 invoice, which prints.</summary>
     <Fact>
     Public Sub Sales_return_saves_type_6_refuses_a_missing_customer_and_prints()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -209,7 +209,7 @@ Public Class Jobs0204Tests
         Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 
-    ''' <summary>007-02: a return saved while the grid's search shows one of its two lines saves both lines with the return.</summary>
+    ''' <summary>A return saved while the grid's search shows one of its two lines saves both lines with the return.</summary>
     <Fact>
     Public Sub Sales_return_saves_the_lines_a_search_hides()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -232,7 +232,7 @@ Public Class Jobs0204Tests
         AssertLinesSaved(cari, ids, 6)
     End Sub
 
-    ''' <summary>007-02: a sales invoice saved while the grid's search shows one of its two lines saves both lines with the invoice.</summary>
+    ''' <summary>A sales invoice saved while the grid's search shows one of its two lines saves both lines with the invoice.</summary>
     <Fact>
     Public Sub Sales_invoice_saves_the_lines_a_search_hides()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -255,7 +255,7 @@ Public Class Jobs0204Tests
         AssertLinesSaved(cari, ids, 5)
     End Sub
 
-    ''' <summary>007-02: a type 15 sales invoice opened from a product's movements ("Hərəkətlərinə baxmaq") shows and saves its lines' sum (2 × 4 + 3 × 5) as its amount.</summary>
+    ''' <summary>A type 15 sales invoice opened from a product's movements ("Hərəkətlərinə baxmaq") shows and saves its lines' sum (2 × 4 + 3 × 5) as its amount.</summary>
     <Fact>
     Public Sub Sales_invoice_from_the_movements_shows_and_saves_its_lines_sum()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -366,7 +366,7 @@ Public Class Jobs0204Tests
         Return document
     End Function
 
-    ''' <summary>007-03: Alışlar → "Yeni Alış": without a supplier the invoice is refused; with one, two scanned lines with sale prices set ("Satış qiymətini təyin et") are saved as a type 1 invoice, which prints.</summary>
+    ''' <summary>Alışlar → "Yeni Alış": without a supplier the invoice is refused; with one, two scanned lines with sale prices set ("Satış qiymətini təyin et") are saved as a type 1 invoice, which prints.</summary>
     <Fact>
     Public Sub Purchase_invoice_sets_sale_prices_refuses_a_missing_supplier_and_prints()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -422,7 +422,7 @@ Public Class Jobs0204Tests
         Assert.Contains("№ " & CStr(invoice.Rows(0)("nomre")), document)
     End Sub
 
-    ''' <summary>007-03: "Alışı Qaytarma": a quantity typed before a scan applies to that scan only.</summary>
+    ''' <summary>"Alışı Qaytarma": a quantity typed before a scan applies to that scan only.</summary>
     <Fact>
     Public Sub Purchase_return_quantity_applies_to_the_next_scan_only()
         Dim cari As Integer, barcodes As String() = Nothing, quantities As Decimal() = Nothing
@@ -440,7 +440,7 @@ Public Class Jobs0204Tests
         Assert.Equal({3D, 1D}, quantities)
     End Sub
 
-    ''' <summary>007-03: Alışlar → "Alışı Qaytarma": without a supplier the return is refused; with one, two scanned lines go out as a type 2 invoice, which prints.</summary>
+    ''' <summary>Alışlar → "Alışı Qaytarma": without a supplier the return is refused; with one, two scanned lines go out as a type 2 invoice, which prints.</summary>
     <Fact>
     Public Sub Purchase_return_saves_type_2_refuses_a_missing_supplier_and_prints()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)

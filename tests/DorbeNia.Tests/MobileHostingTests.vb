@@ -2,13 +2,13 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Job 007-14 from the program's menu: Kömək → Mobil tətbiq opens the hosting panel for the admin
+''' Mobile hosting from the program's menu: Kömək → Mobil tətbiq opens the hosting panel for the admin
 ''' the login signed in. The build lays HostedApi (006) beside the program and the host's .NET 8
 ''' ASP.NET Core runtime in dotnet/ of the working folder (Program Files under Mono); the Windows
 ''' service manager has no service installed (stubs/ServiceProcess) and the hosting service
 ''' GalteLin.Service.exe is not there, so the wizard's install step ends at the missing service.
 ''' </summary>
-Public Class Jobs14HostingTests
+Public Class MobileHostingTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
 
     Public Sub New(db As JobsDatabase)
@@ -22,7 +22,7 @@ Public Class Jobs14HostingTests
                              End Sub, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-14: the wizard's checks pass (database on the stand-in, runtime, HostedApi), the tunnel mode and its settings are taken with no tunnel service listed, install ends at the missing hosting service; diagnostics show the service not installed, the print agent's link finds no browser.</summary>
+    ''' <summary>The wizard's checks pass (database on the stand-in, runtime, HostedApi), the tunnel mode and its settings are taken with no tunnel service listed, install ends at the missing hosting service; diagnostics show the service not installed, the print agent's link finds no browser.</summary>
     <Fact>
     Public Sub Mobile_panel_wizard_runs_to_the_install_which_reports_the_missing_service()
         Dim main = LogIn("Admin", "1234")
@@ -61,7 +61,7 @@ Public Class Jobs14HostingTests
                 Assert.StartsWith("5/5", page())
                 Assert.Contains("Bağlantı: https://magaza.example", CType(Field(f, "_installSummaryLabel"), Label).Text)
                 Press(Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Quraşdır və başlat"))
-                Jobs0914Data.Until(Function() Not CBool(Field(f, "_isBusy")))
+                MainMenuData.Until(Function() Not CBool(Field(f, "_isBusy")))
                 Application.DoEvents() ' what the install reported meanwhile has arrived
                 Assert.Equal("Hosting service executable was not found.", CType(Field(f, "_installProgressLabel"), Label).Text)
 
@@ -69,7 +69,7 @@ Public Class Jobs14HostingTests
                     Sub() Press(Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Diaqnostika")),
                     Sub(d)
                         Dim grid = CType(Field(d, "_grid"), DataGridView)
-                        Jobs0914Data.Until(Function() grid.Rows.Count > 0 AndAlso Not CBool(Field(d, "_isBusy")))
+                        MainMenuData.Until(Function() grid.Rows.Count > 0 AndAlso Not CBool(Field(d, "_isBusy")))
                         Dim summary = Function(component As String) CStr(grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Component").Value) = component).Cells("Summary").Value)
                         Assert.Equal("Hosting servisi quraşdırılmayıb.", summary("Hosting Windows servisi"))
                         Assert.Equal("SQL server və baza cavab verir.", summary("Verilənlər bazası"))
@@ -94,7 +94,7 @@ Public Class Jobs14HostingTests
 
     ''' <summary>The user's click, once the button can be clicked (a box of the main form's start may cover the panel meanwhile).</summary>
     Private Shared Sub Press(button As ButtonBase)
-        Jobs0914Data.Until(Function() button.CanSelect)
+        MainMenuData.Until(Function() button.CanSelect)
         Assert.True(button.CanSelect, button.Text & " can't be clicked")
         CObj(button).PerformClick()
     End Sub

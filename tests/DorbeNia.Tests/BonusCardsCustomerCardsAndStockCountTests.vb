@@ -3,10 +3,10 @@ Imports System.Windows.Forms
 Imports DorbeNia
 
 ''' <summary>
-''' Jobs 007-05, 06 and 08 through the forms their tabs open (the tabs sit behind the licence lock:
+''' Stock counts, customer cards and bonus cards through the forms their tabs open (the tabs sit behind the licence lock:
 ''' each test opens the tab's control, or the form its menu opens), on the stand-in.
 ''' </summary>
-Public Class Jobs0508Tests
+Public Class BonusCardsCustomerCardsAndStockCountTests
     Implements IClassFixture(Of JobsDatabase), IDisposable
 
     Public Sub New(db As JobsDatabase)
@@ -17,7 +17,7 @@ Public Class Jobs0508Tests
         FormDriver.Answering(Sub() DorbeNia.My.MyProject.Forms.Esasform = Nothing, DialogResult.OK)
     End Sub
 
-    ''' <summary>007-08: Bonus Kart → "Yeni": two cards are saved, a saved card's number is refused, one is edited; "Kart Hərəkətləri" shows its movements.</summary>
+    ''' <summary>Bonus Kart → "Yeni": two cards are saved, a saved card's number is refused, one is edited; "Kart Hərəkətləri" shows its movements.</summary>
     <Fact>
     Public Sub Bonus_cards_are_added_a_saved_number_is_refused_edited_and_movements_show()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -77,7 +77,7 @@ Public Class Jobs0508Tests
         Assert.Equal(1D, CDec(row("qaliq")))
     End Sub
 
-    ''' <summary>007-06: Carilər → "Dəyişdir" (card) → opening debt: zero is refused, 100 is saved as type 1013; "Hərəkətlərinə Bax" shows it.</summary>
+    ''' <summary>Carilər → "Dəyişdir" (card) → opening debt: zero is refused, 100 is saved as type 1013; "Hərəkətlərinə Bax" shows it.</summary>
     <Fact>
     Public Sub Customer_opening_debt_is_saved_refuses_zero_and_shows_in_the_statement()
         Dim name = "jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -113,7 +113,7 @@ Public Class Jobs0508Tests
         Assert.Equal({1013}, statement.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idherekettip"))).ToArray())
     End Sub
 
-    ''' <summary>007-06: Carilər → "Dəyişdir" (card): the renamed customer is saved.</summary>
+    ''' <summary>Carilər → "Dəyişdir" (card): the renamed customer is saved.</summary>
     <Fact>
     Public Sub Customer_edited_on_its_card_is_saved()
         Dim name = "Jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -129,7 +129,7 @@ Public Class Jobs0508Tests
         Assert.Equal(name & "-a", CStr(JobsDatabase.Scalar("SELECT cariad FROM cariler WHERE id = @p0", id)))
     End Sub
 
-    ''' <summary>007-06: Carilər → "Dəyişdir" (card) on a customer that another user renamed meanwhile: the database refuses the save, and the card says so.</summary>
+    ''' <summary>Carilər → "Dəyişdir" (card) on a customer that another user renamed meanwhile: the database refuses the save, and the card says so.</summary>
     <Fact>
     Public Sub Customer_save_the_database_refuses_is_reported()
         Dim name = "jobs-cari-" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -146,7 +146,7 @@ Public Class Jobs0508Tests
         Assert.Equal(name & "-b", CStr(JobsDatabase.Scalar("SELECT cariad FROM cariler WHERE id = @p0", id)))
     End Sub
 
-    ''' <summary>007-05: Sayım → "Yeni", in the program's az-Latn-AZ culture: scans count one product twice and another once, an unknown barcode is refused;
+    ''' <summary>Sayım → "Yeni", in the program's az-Latn-AZ culture: scans count one product twice and another once, an unknown barcode is refused;
     ''' "Saxla" keeps the lines, "Sayımı tamamla" sets the stock to the count (pMobilSayimTamamla).</summary>
     <Fact>
     Public Sub Stock_count_is_scanned_saved_refuses_an_unknown_barcode_and_completion_sets_the_stock()
