@@ -61,17 +61,17 @@ Partial Public Class alisfaktura
                     Dim startRow = 2 : Dim endRow = ws.Dimension.End.Row
                     Dim insertedCount = 0 : Dim updatedCount = 0 : Dim skippedCount = 0
 
-                    ' The row loop (u.yy) runs on the UI thread from the dialog's Shown event and
+                    ' The row loop (ExcelImportRowLoop.ImportRows) runs on the UI thread from the dialog's Shown event and
                     ' fills the counters, so they are final once ShowDialog below returns.
-                    Dim state As New u With {.ye = hBarkod, .yf = hQiymet, .yg = hSatis, .yh = hEdv,
-                                             .yi = startRow, .yj = endRow, .yk = barkodCol,
-                                             .ym = qiymetCol, .yn = satisCol, .yo = edvCol, .yp = miqdarCol,
-                                             .ys = New z(Nothing) With {.yz = ws, .za = Me}}
-                    Using prg As New ImportProgressAlisForm(endRow - startRow + 1, "Alış idxalı gedir...", AddressOf state.yy)
+                    Dim state As New ExcelImportRowLoop With {.BarcodeHeader = hBarkod, .PurchasePriceHeader = hQiymet, .SalePriceHeader = hSatis, .VatHeader = hEdv,
+                                             .StartRow = startRow, .EndRow = endRow, .BarcodeColumn = barkodCol,
+                                             .PurchasePriceColumn = qiymetCol, .SalePriceColumn = satisCol, .VatColumn = edvCol, .QuantityColumn = miqdarCol,
+                                             .Target = New ExcelImportTarget(Nothing) With {.Worksheet = ws, .Invoice = Me}}
+                    Using prg As New ImportProgressAlisForm(endRow - startRow + 1, "Alış idxalı gedir...", AddressOf state.ImportRows)
                         ' Blocks until the loop has run and the dialog closed.
                         prg.ShowDialog(Me)
                     End Using
-                    insertedCount = state.yq : updatedCount = state.yr : skippedCount = state.yl
+                    insertedCount = state.InsertedCount : updatedCount = state.UpdatedCount : skippedCount = state.SkippedCount
 
                     MessageBox.Show($"İdxal tamamlandı.{Environment.NewLine}Əlavə: {insertedCount}{Environment.NewLine}Yenilənən: {updatedCount}{Environment.NewLine}Atlanan: {skippedCount}",
                                     "Alış idxalı", MessageBoxButtons.OK, MessageBoxIcon.Information)
