@@ -30,7 +30,7 @@ Partial Public Class alisqaytarma
     ''' Public flag that starts as False. Any code holding a reference to this form can read or
     ''' change it, so its value is not controlled by the form alone.
     ''' </summary>
-    Public v As Boolean
+    Public IsNewInvoice As Boolean
     ''' <summary>
     ''' Holds an InvoiceLineSummaryPresenter instance. It is Nothing until the form creates or
     ''' receives one, so members must not be called on it before that point.

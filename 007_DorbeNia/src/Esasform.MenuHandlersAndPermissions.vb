@@ -575,7 +575,7 @@ Partial Public Class Esasform
             SuperTabControl1.SelectedTabIndex = 2
             ' v is set on the default instance before the defaults and the new rows, so the form
             ' sees it when ShowDialog runs.
-            alisqaytarma.v = True
+            alisqaytarma.IsNewInvoice = True
             alisqaytarma.Setalis.Qaimeler.tarix1Column.DefaultValue = Date.Today
             alisqaytarma.Setalis.Qaimeler.tarix2Column.DefaultValue = Date.Today
             alisqaytarma.Setalis.Qaimeler.saatColumn.DefaultValue = Date.Now

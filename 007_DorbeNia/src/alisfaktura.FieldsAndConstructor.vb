@@ -16,8 +16,8 @@ Partial Public Class alisfaktura
     ''' the executable's folder.
     ''' </summary>
     Private alisfakturasi As String = "xml\alisfakturasi.xml"
-    Public v As Boolean = True
-    Public b As Boolean = True
+    Public IsNewInvoice As Boolean = True
+    Public ConfirmOnClose As Boolean = True
     ''' <summary>
     ''' ReadOnly fixes only which control each field refers to; the controls' own properties can
     ''' still change.

@@ -89,7 +89,7 @@ Partial Public Class alisfaktura
             ' The + binds tighter than &, so alisno is incremented before the text is joined. For
             ' example, an alisno of 41 gives "AL42". With no Ayar row, Current is Nothing and the
             ' exception ends the Load steps.
-            If v = True Then ButtonEdit1.Text = "AL" & AyarBindingSource.Current("alisno") + 1
+            If IsNewInvoice = True Then ButtonEdit1.Text = "AL" & AyarBindingSource.Current("alisno") + 1
             ' A value of 0 clears the label. Any other value shows the qaliq column of the row
             ' IdcariSpinEdit resolves for that value.
             If IdcariSpinEdit.EditValue = 0 Then

@@ -13,14 +13,14 @@ Partial Public Class alisfaktura
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' The block runs only while v is False and sets it to True before anything else, so a repeated
+    ''' The block runs only while IsNewInvoice is False and sets it to True before anything else, so a repeated
     ''' click skips it. Both buttons are disabled and the old invoice lines in malhereket are
     ''' cleared before the new header row is added.
     ''' </summary>
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         Try
-            If Not v Then
-                v = True
+            If Not IsNewInvoice Then
+                IsNewInvoice = True
 
                 SimpleButton3.Enabled = False
                 SimpleButton4.Enabled = False
@@ -529,9 +529,9 @@ Partial Public Class alisfaktura
 
     Private Sub alisfaktura_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' The close is questioned only when b is True and HasUnsavedInvoiceChanges finds
+            ' The close is questioned only when ConfirmOnClose is True and HasUnsavedInvoiceChanges finds
             ' changes. Cancelling the dialog cancels the close.
-            If b AndAlso Me.HasUnsavedInvoiceChanges() Then
+            If ConfirmOnClose AndAlso Me.HasUnsavedInvoiceChanges() Then
                 Using dialog As New UnsavedInvoiceCloseDialog()
                     If dialog.ShowDialog(Me) <> DialogResult.OK Then
                         e.Cancel = True
@@ -539,12 +539,12 @@ Partial Public Class alisfaktura
                     End If
 
                     ' On SaveAndClose, saxla runs inside a wait scope given SimpleButton2 and
-                    ' SimpleButton1. Success sets b to False and lets the form close, and failure
+                    ' SimpleButton1. Success sets ConfirmOnClose to False and lets the form close, and failure
                     ' keeps it open. Any other OK action closes without saving.
                     If dialog.SelectedAction = UnsavedInvoiceCloseAction.SaveAndClose Then
                         Using FormWaitScope.Show(Me, "Alış fakturası saxlanılır", Me.SimpleButton2, Me.SimpleButton1)
                             If Me.saxla() Then
-                                b = False
+                                ConfirmOnClose = False
                             Else
                                 e.Cancel = True
                             End If
@@ -553,7 +553,7 @@ Partial Public Class alisfaktura
                 End Using
             End If
         Catch ex As Exception
-            ' If the check or the save throws, the same dialog is shown without testing b or
+            ' If the check or the save throws, the same dialog is shown without testing ConfirmOnClose or
             ' changes, so the user still decides between closing and saving.
             Using dialog As New UnsavedInvoiceCloseDialog()
                 If dialog.ShowDialog(Me) <> DialogResult.OK Then
@@ -564,7 +564,7 @@ Partial Public Class alisfaktura
                 If dialog.SelectedAction = UnsavedInvoiceCloseAction.SaveAndClose Then
                     Using FormWaitScope.Show(Me, "Alış fakturası saxlanılır", Me.SimpleButton2, Me.SimpleButton1)
                         If Me.saxla() Then
-                            b = False
+                            ConfirmOnClose = False
                         Else
                             e.Cancel = True
                         End If

@@ -411,7 +411,7 @@ Partial Public Class alisfaktura
 
                 Using FormWaitScope.Show(Me, "Alış fakturası saxlanılır", SimpleButton2, SimpleButton1)
                     If saxla() Then
-                        b = False
+                        ConfirmOnClose = False
                         Close()
 
 

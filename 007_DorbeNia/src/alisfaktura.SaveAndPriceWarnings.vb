@@ -116,20 +116,20 @@ Partial Public Class alisfaktura
 
 
     ''' <summary>
-    ''' The shared flag v decides whether the purchase number in the Ayar settings row is raised by
+    ''' The shared flag IsNewInvoice decides whether the purchase number in the Ayar settings row is raised by
     ''' one and written back; the flag is always cleared afterwards, so a second call within the
     ''' same save does nothing.
     ''' </summary>
     Public Sub nomre()
 
         Try
-            If v = True Then
+            If IsNewInvoice = True Then
                 Me.AyarBindingSource.Current("alisno") += 1
                 Me.AyarBindingSource.EndEdit()
                 Me.AyarTableAdapter.Update(Me.Setalis.Ayar)
-                v = False
+                IsNewInvoice = False
             Else
-                v = False
+                IsNewInvoice = False
             End If
 
 
@@ -226,9 +226,9 @@ Partial Public Class alisfaktura
         SimpleButton3.Enabled = True
         SimpleButton4.Enabled = True
         SimpleButton5.Enabled = True
-        ' Clearing v here means nomre will not raise the number again until the flag is set once
+        ' Clearing IsNewInvoice here means nomre will not raise the number again until the flag is set once
         ' more.
-        v = False
+        IsNewInvoice = False
     End Sub
 
     Private Sub RefreshAfterInvoiceSave()

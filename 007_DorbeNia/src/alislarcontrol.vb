@@ -128,7 +128,7 @@ Public Class alislarcontrol
 
     Private Sub YeniAlışıQaytarmaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YeniAlışıQaytarmaToolStripMenuItem.Click
         Try
-            alisqaytarma.v = True
+            alisqaytarma.IsNewInvoice = True
             alisqaytarma.Setalis.Qaimeler.tarix1Column.DefaultValue = Date.Today
             alisqaytarma.Setalis.Qaimeler.tarix2Column.DefaultValue = Date.Today
             alisqaytarma.Setalis.Qaimeler.saatColumn.DefaultValue = Date.Now
@@ -181,7 +181,7 @@ Public Class alislarcontrol
                 ' dialog opens. Types other than 1 and 2 do nothing.
                 Select Case qtip
                     Case 1
-                        alisfaktura.v = False
+                        alisfaktura.IsNewInvoice = False
                         alisfaktura.QaimelerTableAdapter.FillBy(alisfaktura.Setalis.Qaimeler, CInt(id))
                         alisfaktura.MalhereketTableAdapter.FillBy(alisfaktura.Setalis.malhereket, CInt(id))
                         alisfaktura.SimpleButton3.Enabled = True
@@ -192,7 +192,7 @@ Public Class alislarcontrol
                         alisfaktura.ShowDialog()
                         alisfaktura.Dispose()
                     Case 2
-                        alisqaytarma.v = False
+                        alisqaytarma.IsNewInvoice = False
                         alisqaytarma.QaimelerTableAdapter.FillBy(alisqaytarma.Setalis.Qaimeler, CInt(id))
                         alisqaytarma.MalhereketTableAdapter.FillBy(alisqaytarma.Setalis.malhereket, CInt(id))
                         alisqaytarma.SimpleButton3.Enabled = True

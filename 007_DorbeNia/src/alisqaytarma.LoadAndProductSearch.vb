@@ -38,7 +38,7 @@ Partial Public Class alisqaytarma
             ' The next number is the "alisqaytar" counter of the current Ayar row plus one,
             ' prefixed "ALQ", so a counter of 41 gives "ALQ42"; the counter itself is not changed
             ' here. Any failure during loading is shown in a message, and the form still opens.
-            If v = True Then
+            If IsNewInvoice = True Then
                 ButtonEdit1.Text = "ALQ" & (AyarBindingSource.Current("alisqaytar") + 1)
             End If
         Catch ex As Exception

@@ -19,7 +19,7 @@ Partial Public Class alisqaytarma
     ''' </summary>
     Sub nomre()
         Try
-            If v = True Then
+            If IsNewInvoice = True Then
                 AyarBindingSource.Current("alisqaytar") = AyarBindingSource.Current("alisqaytar") + 1
                 AyarBindingSource.EndEdit()
                 AyarTableAdapter.Update(Setalis.Ayar)
@@ -27,9 +27,9 @@ Partial Public Class alisqaytarma
 
                 ' Cleared here so that a second save of the same document does not advance the
                 ' counter again.
-                v = False
+                IsNewInvoice = False
             Else
-                v = False
+                IsNewInvoice = False
             End If
         Catch ex As Exception
             Throw
@@ -81,7 +81,7 @@ Partial Public Class alisqaytarma
             SimpleButton4.Enabled = True
             SimpleButton5.Enabled = True
 
-            v = False
+            IsNewInvoice = False
             ' Reloads the purchase list, accounts and stock in the main form, so their balances
             ' include this return.
             yukleme()
@@ -340,13 +340,13 @@ Partial Public Class alisqaytarma
     End Sub
 
     ''' <summary>
-    ''' Starts a new return document. While one is already open (v True), a click does nothing.
+    ''' Starts a new return document. While one is already open (IsNewInvoice True), a click does nothing.
     ''' </summary>
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
 
         Try
-            If v = False Then
-                v = True
+            If IsNewInvoice = False Then
+                IsNewInvoice = True
 
                 SimpleButton3.Enabled = False
                 SimpleButton4.Enabled = False

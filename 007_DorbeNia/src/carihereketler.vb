@@ -275,7 +275,7 @@ Public Class carihereketler
 
 
             If idhernovu = 1015 Then
-                alisqaytarma.v = False
+                alisqaytarma.IsNewInvoice = False
                 ' The header and line tables are both filtered by the same invoice id, so the
                 ' dialog shows that single document.
                 alisqaytarma.QaimelerTableAdapter.FillBy(alisqaytarma.Setalis.Qaimeler, qaimeid)
@@ -286,7 +286,7 @@ Public Class carihereketler
                 alisqaytarma.Dispose()
 
             ElseIf idhernovu = 1 Then
-                alisfaktura.v = False
+                alisfaktura.IsNewInvoice = False
                 alisfaktura.QaimelerTableAdapter.FillBy(alisfaktura.Setalis.Qaimeler, qaimeid)
                 alisfaktura.MalhereketTableAdapter.FillBy(alisfaktura.Setalis.malhereket, qaimeid)
                 alisfaktura.SimpleButton3.Enabled = True
@@ -294,7 +294,7 @@ Public Class carihereketler
                 alisfaktura.ShowDialog()
                 alisfaktura.Dispose()
             ElseIf idhernovu = 2 Then
-                yenisatisfaktura.v = False
+                yenisatisfaktura.IsNewInvoice = False
                 yenisatisfaktura.QaimelerTableAdapter.FillBy(yenisatisfaktura.Setperakende.Qaimeler, qaimeid)
                 yenisatisfaktura.PerakendemalhereketTableAdapter.FillBy3(yenisatisfaktura.Setperakende.Perakendemalhereket, qaimeid)
                 yenisatisfaktura.SimpleButton3.Enabled = True
@@ -303,7 +303,7 @@ Public Class carihereketler
                 yenisatisfaktura.Dispose()
 
             ElseIf idhernovu = 1016 Then
-                satisqaytarma.v = False
+                satisqaytarma.IsNewInvoice = False
                 satisqaytarma.QaimelerTableAdapter.FillBy(satisqaytarma.Setalis.Qaimeler, qaimeid)
                 satisqaytarma.MalhereketTableAdapter.FillBy(satisqaytarma.Setalis.malhereket, qaimeid)
                 satisqaytarma.SimpleButton3.Enabled = True

@@ -606,7 +606,7 @@ Public Class malhereketler
             ElseIf qaimetipi = 2 Then
 
 
-                alisqaytarma.v = False
+                alisqaytarma.IsNewInvoice = False
                 alisqaytarma.QaimelerTableAdapter.FillBy(alisqaytarma.Setalis.Qaimeler, idqaime)
                 alisqaytarma.MalhereketTableAdapter.FillBy(alisqaytarma.Setalis.malhereket, idqaime)
                 alisqaytarma.SimpleButton3.Enabled = True

@@ -142,7 +142,7 @@ Public Class satiscontrol
 
     Private Sub YeniSatışToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Try
-            satisfaktura.v = True
+            satisfaktura.IsNewInvoice = True
             satisfaktura.Setalis.Qaimeler.tarix1Column.DefaultValue = Date.Today
             satisfaktura.Setalis.Qaimeler.tarix2Column.DefaultValue = Date.Today
             satisfaktura.Setalis.Qaimeler.saatColumn.DefaultValue = Date.Now
@@ -165,7 +165,7 @@ Public Class satiscontrol
     ''' </summary>
     Private Sub SatışıQaytarmaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SatışıQaytarmaToolStripMenuItem.Click
         Try
-            satisqaytarma.v = True
+            satisqaytarma.IsNewInvoice = True
             satisqaytarma.Setalis.Qaimeler.tarix1Column.DefaultValue = Date.Today
             satisqaytarma.Setalis.Qaimeler.tarix2Column.DefaultValue = Date.Today
             satisqaytarma.Setalis.Qaimeler.saatColumn.DefaultValue = Date.Now
@@ -245,7 +245,7 @@ Public Class satiscontrol
                 yenisatisfaktura.btnsave_close.Enabled = aktiv
                 yenisatisfaktura.btnprinter.Enabled = True
                 yenisatisfaktura.SimpleButton3.Enabled = True
-                yenisatisfaktura.v = False
+                yenisatisfaktura.IsNewInvoice = False
                 yenisatisfaktura.ShowDialog()
                 yenisatisfaktura.Dispose()
             ElseIf deyer = 6 And GridView1.GetFocusedRow("satistipid") = 1 Then
@@ -430,7 +430,7 @@ Public Class satiscontrol
     ''' </summary>
     Private Sub YeniSatışFakturaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YeniSatışFakturaToolStripMenuItem.Click
         Try
-            yenisatisfaktura.v = True
+            yenisatisfaktura.IsNewInvoice = True
             yenisatisfaktura.Setperakende.Qaimeler.tarix1Column.DefaultValue = Date.Today
             yenisatisfaktura.Setperakende.Qaimeler.tarix2Column.DefaultValue = Date.Today
             yenisatisfaktura.Setperakende.Qaimeler.saatColumn.DefaultValue = Date.Now

@@ -160,7 +160,7 @@ Partial Public Class satisfaktura
         Try
             ' The confirmation is shown only while the close guard is set. Otherwise closing goes
             ' ahead with no question.
-            If b = True Then
+            If ConfirmOnClose = True Then
                 Dim result As DialogResult = MessageBox.Show("Çıxmaq istədiyinizdən əminsniz ?", "",
                                              MessageBoxButtons.YesNo)
                 If result = DialogResult.No Then
@@ -335,7 +335,7 @@ Partial Public Class satisfaktura
                 ' is cleared so Close skips the confirmation; a failed save keeps the form open.
                 saxla()
                 If saxlaXetaBasVerdi Then Exit Sub
-                b = False
+                ConfirmOnClose = False
                 Me.Close()
 
 

@@ -36,10 +36,10 @@ Partial Public Class satisfaktura
             Me.AyarTableAdapter.Fill(Me.Setalis.Ayar)
             _invoiceSummaryPresenter = InvoiceLineSummaryPresenter.Attach(PanelControl3, TableLayoutPanel6, GridView1, MalhereketBindingSource, Setalis.mehsulolcu)
 
-            ' When v is True, the shown number is "ST" plus the next satisno. In VB, + binds
+            ' When IsNewInvoice is True, the shown number is "ST" plus the next satisno. In VB, + binds
             ' tighter than &, so a stored satisno of 41 shows as ST42. nomre later stores that
             ' increment.
-            If v = True Then
+            If IsNewInvoice = True Then
                 ButtonEdit1.Text = "ST" & Me.AyarBindingSource.Current("satisno") + 1
             End If
 
@@ -361,17 +361,17 @@ Partial Public Class satisfaktura
         End Try
     End Sub
     ''' <summary>
-    ''' Uses up the invoice number shown at load. While v is True, satisno is raised by one and
-    ''' written back through the table adapter, then v is cleared so repeat calls change nothing.
+    ''' Uses up the invoice number shown at load. While IsNewInvoice is True, satisno is raised by one and
+    ''' written back through the table adapter, then IsNewInvoice is cleared so repeat calls change nothing.
     ''' For example, a stored 41 becomes 42, matching the ST42 shown on the form.
     ''' </summary>
     Public Sub nomre()
         Try
-            If v = True Then
+            If IsNewInvoice = True Then
                 Me.AyarBindingSource.Current("satisno") = Convert.ToInt32(Me.AyarBindingSource.Current("satisno")) + 1
                 Me.AyarBindingSource.EndEdit()
                 Me.AyarTableAdapter.Update(Me.Setalis.Ayar)
-                v = False
+                IsNewInvoice = False
             End If
 
         Catch ex As Exception

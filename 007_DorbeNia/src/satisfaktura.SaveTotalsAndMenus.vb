@@ -60,7 +60,7 @@ Partial Public Class satisfaktura
                 SimpleButton3.Enabled = True
                 SimpleButton4.Enabled = True
 
-                v = False
+                IsNewInvoice = False
 
 
                 yukleme()
@@ -281,14 +281,14 @@ Partial Public Class satisfaktura
 
     ''' <summary>
     ''' Starts a new purchase invoice. Column defaults are set before AddNew so the new header row
-    ''' picks them up. The v flag and the disabled buttons stop a second new row until saxla
+    ''' picks them up. The IsNewInvoice flag and the disabled buttons stop a second new row until saxla
     ''' finishes.
     ''' </summary>
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         Try
             'menimsedir
-            If v = False Then
-                v = True
+            If IsNewInvoice = False Then
+                IsNewInvoice = True
                 SimpleButton3.Enabled = False
                 SimpleButton4.Enabled = False
                 ' Clears the line table so the new invoice starts with no lines.

@@ -39,8 +39,8 @@ Partial Public Class satisfaktura
     ''' text changes every use of it here at once.
     ''' </summary>
     Private Const InvoiceLayoutSchemaVersion As String = "sales-invoice-grid-v2"
-    Public v As Boolean
-    Public b As Boolean
+    Public IsNewInvoice As Boolean
+    Public ConfirmOnClose As Boolean
     ''' <summary>
     ''' This field starts as Nothing and its declaration creates no instance. It must be assigned
     ''' before any member is called on it, or a NullReferenceException is thrown.

@@ -37,7 +37,7 @@ Partial Public Class satisqaytarma
             ' Previews the number as "STQ" plus the stored counter plus one; for example, a
             ' counter of 41 shows STQ42. The counter itself is only written in nomre, at save
             ' time.
-            If v = True Then
+            If IsNewInvoice = True Then
                 ButtonEdit1.Text = "STQ" & AyarBindingSource.Current("satisqaytar") + 1
             End If
 
@@ -314,17 +314,17 @@ Partial Public Class satisqaytarma
     End Sub
     ''' <summary>
     ''' Takes a document number only for a new return. The stored counter is increased, written back
-    ''' to Ayar, and v is cleared, so a second save of the same form does not use up another number.
+    ''' to Ayar, and IsNewInvoice is cleared, so a second save of the same form does not use up another number.
     ''' </summary>
     Sub nomre()
         Try
-            If v = True Then
+            If IsNewInvoice = True Then
                 AyarBindingSource.Current("satisqaytar") = AyarBindingSource.Current("satisqaytar") + 1
                 AyarBindingSource.EndEdit()
                 AyarTableAdapter.Update(Setalis.Ayar)
-                v = False
+                IsNewInvoice = False
             Else
-                v = False
+                IsNewInvoice = False
             End If
         Catch ex As Exception
             Throw
@@ -367,9 +367,9 @@ Partial Public Class satisqaytarma
                     SimpleButton1.Enabled = True
 
 
-                    ' Clearing v means saving again updates the same document, without the
+                    ' Clearing IsNewInvoice means saving again updates the same document, without the
                     ' new-document path.
-                    v = False
+                    IsNewInvoice = False
 
 
                     ' Refreshes the main form's sales list, customer list and stock list so that

@@ -23,10 +23,10 @@ Partial Public Class satisqaytarma
     ''' </summary>
     Private Const InvoiceLayoutSchemaVersion As String = "sales-return-grid-v2"
     ''' <summary>
-    ''' v is a Public field with no property wrapper, so other code can set it at any time without
+    ''' IsNewInvoice is a Public field with no property wrapper, so other code can set it at any time without
     ''' the form being notified; it starts as False.
     ''' </summary>
-    Public v As Boolean
+    Public IsNewInvoice As Boolean
     ''' <summary>
     ''' The presenter starts as Nothing, and its declaration does not create it, so it has to be
     ''' assigned before any member dereferences it.

@@ -42,9 +42,9 @@ Partial Public Class yenisatisfaktura
             ' Removes any sort the restored layout carried, so rows appear in data-source order
             ' and the indicator numbers follow that order.
             GridView1.ClearSorting()
-            ' The invoice number is proposed only when v is True. Otherwise txtqaime keeps its
+            ' The invoice number is proposed only when IsNewInvoice is True. Otherwise txtqaime keeps its
             ' text.
-            If v = True Then
+            If IsNewInvoice = True Then
 
                 ' + binds tighter than &, so the number is incremented before being joined. For
                 ' example, satisno 41 gives "ST" & 42, which is "ST42".

@@ -69,21 +69,21 @@ Partial Public Class yenisatisfaktura
     End Sub
     ''' <summary>
     ''' Advances the "satisno" counter on the current settings row by one and writes it back through
-    ''' AyarTableAdapter, but only when v is True. For example, with a stored value of 41 the next
+    ''' AyarTableAdapter, but only when IsNewInvoice is True. For example, with a stored value of 41 the next
     ''' save stores 42. An error here stops the save.
     ''' </summary>
     Public Sub nomre()
         Try
-            If v = True Then
+            If IsNewInvoice = True Then
                 AyarBindingSource.Current("satisno") = AyarBindingSource.Current("satisno") + 1
                 ' EndEdit commits the pending change to the DataRow first, because the table
                 ' adapter writes only committed changes.
                 AyarBindingSource.EndEdit()
                 AyarTableAdapter.Update(Me.Setperakende.Ayar)
 
-                v = False
+                IsNewInvoice = False
             Else
-                v = False
+                IsNewInvoice = False
             End If
         Catch ex As Exception
             Throw
@@ -115,7 +115,7 @@ Partial Public Class yenisatisfaktura
             qaimeyukle()
 
             ' Cleared again here in case the flag was set while the save was running.
-            v = False
+            IsNewInvoice = False
 
 
             ' Refills the customer table so the lookup's "qaliq" column shows the balance after

@@ -117,7 +117,7 @@ Partial Class yenisatisfaktura
     ''' A public field with no property around it, so any code holding the form can change it
     ''' without the form being told. It starts as False.
     ''' </summary>
-    Public v As Boolean
+    Public IsNewInvoice As Boolean
     ''' <summary>
     ''' Starts as Nothing. It must be assigned before any call goes through it, or that call throws
     ''' NullReferenceException.
