@@ -20,7 +20,7 @@ Partial Public Class alisqaytarma
     ''' <summary>
     ''' The file the grid layout is kept in (xml\ beside the program), read in Load and written on close.
     ''' </summary>
-    Private pn As String = "xml\alisqaytarma.xml"
+    Private gridLayoutPath As String = "xml\alisqaytarma.xml"
     ''' <summary>
     ''' A Const is fixed at compile time and is inlined wherever it is used. Being Private, it is
     ''' visible to every partial part of alisqaytarma but to nothing outside the class.

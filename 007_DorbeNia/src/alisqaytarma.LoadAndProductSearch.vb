@@ -18,7 +18,7 @@ Partial Public Class alisqaytarma
             GridControl1.ForceInitialize()
             ' The grid must be initialized first so the saved layout has columns to apply to; the
             ' listed columns are the ones passed in for the default layout.
-            SafeGridLayoutManager.RestoreOrDefault(GridView1, pn, InvoiceLayoutSchemaVersion, New String() {"idmal", "barkod", "miqdar", "qiymet"})
+            SafeGridLayoutManager.RestoreOrDefault(GridView1, gridLayoutPath, InvoiceLayoutSchemaVersion, New String() {"idmal", "barkod", "miqdar", "qiymet"})
             InvoiceVisualStyle.ApplyFormAndGrid(Me, GridView1)
             InvoiceVisualStyle.ApplyInvoiceGridPolicy(GridView1)
 
@@ -52,17 +52,17 @@ Partial Public Class alisqaytarma
     ''' </summary>
     Sub axtaris()
         Try
-            Dim qb As String
-            qb = TextEdit1.Text.ToString()
+            Dim scannedBarcode As String
+            scannedBarcode = TextEdit1.Text.ToString()
 
             ' FillBy returns the number of matching products; zero means the barcode is unknown,
             ' and more than one match falls through without adding anything.
-            If MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, qb) = 0 Then
+            If MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, scannedBarcode) = 0 Then
                 TextEdit1.Text = ""
                 TextEdit1.Focus()
                 MessageBox.Show("Barkod tapılmadı", "")
 
-            ElseIf MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, qb) = 1 Then
+            ElseIf MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, scannedBarcode) = 1 Then
                 ' With CheckEdit2 unchecked, every scan adds a separate line, even if the same
                 ' barcode is already on the return.
                 If CheckEdit2.Checked = False Then
@@ -87,7 +87,7 @@ Partial Public Class alisqaytarma
                 ElseIf CheckEdit2.Checked = True Then
                     ' With CheckEdit2 checked, lines are merged by barcode: Find returns -1 only
                     ' when no line has this barcode yet.
-                    If MalhereketBindingSource.Find("barkod", qb) = -1 Then
+                    If MalhereketBindingSource.Find("barkod", scannedBarcode) = -1 Then
                         GridView1.AddNewRow()
                         GridView1.GetFocusedRow()("idmal") = MehsulaxtarBindingSource.Current("id")
                         GridView1.GetFocusedRow()("barkod") = MehsulaxtarBindingSource.Current("barkod")
@@ -105,7 +105,7 @@ Partial Public Class alisqaytarma
                         TextEdit1.Text = ""
                         ' Moving the binding position also moves the grid focus, so GetFocusedRow
                         ' below returns the matching line rather than the last one.
-                        MalhereketBindingSource.Position = CInt(MalhereketBindingSource.Find("barkod", qb).ToString())
+                        MalhereketBindingSource.Position = CInt(MalhereketBindingSource.Find("barkod", scannedBarcode).ToString())
                         GridView1.UpdateCurrentRow()
                         Dim axcem As String = GridView1.GetFocusedRow()("miqdar").ToString
                         ' The scanned quantity is added to the line's current quantity; for
@@ -129,19 +129,19 @@ Partial Public Class alisqaytarma
     ''' </summary>
     Sub kgaxtaris()
         Try
-            Dim qb As String
+            Dim scannedBarcode As String
             ' The text reaching here is either the whole code or, for long codes, just the first
             ' seven characters set by the Enter handler.
-            qb = TextEdit1.EditValue.ToString
+            scannedBarcode = TextEdit1.EditValue.ToString
 
-            If MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, qb) = 0 Then
-                MessageBox.Show(qb + " Barkod məlumat bazasında  yoxdur", "Xəbərdarlıq", MessageBoxButtons.OK)
+            If MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, scannedBarcode) = 0 Then
+                MessageBox.Show(scannedBarcode + " Barkod məlumat bazasında  yoxdur", "Xəbərdarlıq", MessageBoxButtons.OK)
                 TextEdit1.Text = ""
                 SpinEdit5.EditValue = 1
-            ElseIf MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, qb) = 1 Then
+            ElseIf MehsulaxtarTableAdapter.FillBy(Me.Setalis.mehsulaxtar, scannedBarcode) = 1 Then
                 ' A barcode not yet on the return always gets a new line; only an existing barcode
                 ' consults CheckEdit2.
-                If MalhereketBindingSource.Find("barkod", qb) = -1 Then
+                If MalhereketBindingSource.Find("barkod", scannedBarcode) = -1 Then
                     GridView1.AddNewRow()
                     GridView1.GetFocusedRow()("idmal") = MehsulaxtarBindingSource.Current("id")
                     GridView1.GetFocusedRow()("barkod") = MehsulaxtarBindingSource.Current("barkod")
@@ -159,7 +159,7 @@ Partial Public Class alisqaytarma
                     ' reset to 1, so a multiplier set with * applies to one scan only.
                     If CheckEdit2.Checked = True Then
                         TextEdit1.Text = ""
-                        MalhereketBindingSource.Position = CInt(MalhereketBindingSource.Find("barkod", qb).ToString())
+                        MalhereketBindingSource.Position = CInt(MalhereketBindingSource.Find("barkod", scannedBarcode).ToString())
                         GridView1.UpdateCurrentRow()
                         Dim axcem As String = GridView1.GetFocusedRow()("miqdar").ToString
                         GridView1.GetFocusedRow()("miqdar") = axcem + SpinEdit5.EditValue

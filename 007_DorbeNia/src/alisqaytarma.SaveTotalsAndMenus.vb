@@ -386,7 +386,7 @@ Partial Public Class alisqaytarma
             GridView1.FindFilterText = ""
 
             GridView1.ClearDocument()
-            SafeGridLayoutManager.Save(GridView1, pn, InvoiceLayoutSchemaVersion)
+            SafeGridLayoutManager.Save(GridView1, gridLayoutPath, InvoiceLayoutSchemaVersion)
         Catch ex As Exception
 
         End Try

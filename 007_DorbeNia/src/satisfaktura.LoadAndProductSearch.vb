@@ -26,7 +26,7 @@ Partial Public Class satisfaktura
             ' ForceInitialize builds the grid's columns before the saved layout and the style
             ' policy are applied to them.
             GridControl1.ForceInitialize()
-            SafeGridLayoutManager.RestoreOrDefault(GridView1, xb, InvoiceLayoutSchemaVersion, "idmal", "barkod", "miqdar", "qiymet")
+            SafeGridLayoutManager.RestoreOrDefault(GridView1, gridLayoutPath, InvoiceLayoutSchemaVersion, "idmal", "barkod", "miqdar", "qiymet")
             InvoiceVisualStyle.ApplyInvoiceGridPolicy(GridView1)
             Me.AmbarlarTableAdapter.Fill(Me.Setalis.ambarlar)
             MehsulolcuTableAdapter.Fill(Setalis.mehsulolcu)

@@ -95,11 +95,11 @@ Partial Public Class satisfaktura
         Try
 
 
-            Dim c As String = QaimelerBindingSource.Current("id").ToString
+            Dim qaimeId As String = QaimelerBindingSource.Current("id").ToString
 
             Esasform.Satiscontrol1.yukle()
 
-            Esasform.Satiscontrol1.SatissiyahiBindingSource.Position = Esasform.Satiscontrol1.SatissiyahiBindingSource.Find("id", c)
+            Esasform.Satiscontrol1.SatissiyahiBindingSource.Position = Esasform.Satiscontrol1.SatissiyahiBindingSource.Find("id", qaimeId)
         Catch ex As Exception
             MessageBox.Show("Hata: " & ex.Message, "Hata", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -115,8 +115,8 @@ Partial Public Class satisfaktura
             'bundan sonraki kimini asagidaki
             GridView1.UpdateCurrentRow()
 
-            Dim c As Object = QaimelerBindingSource.Current("id")
-            Dim d As Object = QaimelerBindingSource.Current("idcari")
+            Dim qaimeId As Object = QaimelerBindingSource.Current("id")
+            Dim cariId As Object = QaimelerBindingSource.Current("idcari")
             Dim tarix1 As Object = QaimelerBindingSource.Current("tarix1")
             Dim tarix2 As Object = QaimelerBindingSource.Current("tarix2")
             Dim saat As Object = QaimelerBindingSource.Current("saat")
@@ -126,8 +126,8 @@ Partial Public Class satisfaktura
             ' Every line row in the binding source, including rows the grid's filters hide,
             ' gets the same header values.
             For Each drv As System.Data.DataRowView In MalhereketBindingSource.List
-                drv.Row("idqaime") = c
-                drv.Row("idcari") = d
+                drv.Row("idqaime") = qaimeId
+                drv.Row("idcari") = cariId
                 drv.Row("tarix1") = tarix1
                 drv.Row("tarix2") = tarix2
                 drv.Row("saat") = saat
@@ -321,7 +321,7 @@ Partial Public Class satisfaktura
             GridView1.FindFilterText = ""
 
             GridView1.ClearDocument()
-            SafeGridLayoutManager.Save(GridView1, xb, InvoiceLayoutSchemaVersion)
+            SafeGridLayoutManager.Save(GridView1, gridLayoutPath, InvoiceLayoutSchemaVersion)
         Catch ex As Exception
 
         End Try

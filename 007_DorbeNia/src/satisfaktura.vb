@@ -33,7 +33,7 @@ Partial Public Class satisfaktura
     Friend WithEvents RepositoryItemSpinEdit10 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
     Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
 
-    Dim xb As String = "xml\satisfaktura.xml"
+    Dim gridLayoutPath As String = "xml\satisfaktura.xml"
     ''' <summary>
     ''' A Private Const is fixed at compile time and visible only inside this class, so changing its
     ''' text changes every use of it here at once.

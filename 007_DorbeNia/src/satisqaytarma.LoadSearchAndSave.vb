@@ -21,7 +21,7 @@ Partial Public Class satisqaytarma
             GridControl1.ForceInitialize()
             ' The grid has to be initialized before its saved layout can be restored onto its
             ' columns.
-            SafeGridLayoutManager.RestoreOrDefault(GridView1, xc, InvoiceLayoutSchemaVersion, "idmal", "barkod", "miqdar", "qiymet")
+            SafeGridLayoutManager.RestoreOrDefault(GridView1, gridLayoutPath, InvoiceLayoutSchemaVersion, "idmal", "barkod", "miqdar", "qiymet")
             InvoiceVisualStyle.ApplyInvoiceGridPolicy(GridView1)
 
             ' Fills the lookup tables that the warehouse, customer and unit editors and the

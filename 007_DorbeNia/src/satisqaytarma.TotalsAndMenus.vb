@@ -234,7 +234,7 @@ Partial Public Class satisqaytarma
             GridView1.ActiveFilter.Clear()
             GridView1.FindFilterText = ""
             GridView1.ClearDocument()
-            SafeGridLayoutManager.Save(GridView1, xc, InvoiceLayoutSchemaVersion)
+            SafeGridLayoutManager.Save(GridView1, gridLayoutPath, InvoiceLayoutSchemaVersion)
         Catch ex As Exception
 
         End Try

@@ -16,7 +16,7 @@ Partial Public Class satisqaytarma
     ''' <summary>
     ''' The file the grid layout is kept in (xml\ beside the program), read in Load and written on close.
     ''' </summary>
-    Dim xc As String = "xml\satisqaytarma.xml"
+    Dim gridLayoutPath As String = "xml\satisqaytarma.xml"
     ''' <summary>
     ''' A Const String is substituted into each use at compile time and can never be reassigned, so
     ''' every reader sees the same value for the life of the process.

@@ -331,15 +331,15 @@ Partial Public Class yenisatisfaktura
     Private Sub btnprinter_Click(sender As Object, e As EventArgs) Handles btnprinter.Click
         Try
 
-            Dim aaa As String = QaimelerBindingSource.Current("id")
-            Dim bbb As String = Me.idcarispinedit.EditValue.ToString()
+            Dim qaimeId As String = QaimelerBindingSource.Current("id")
+            Dim cariId As String = Me.idcarispinedit.EditValue.ToString()
 
 
             ' Header and lines are filled with the same id, so the printed lines always belong to
             ' the printed header.
-            satiscapetme.RaporqaimeTableAdapter.FillBy(satiscapetme.Set_satisrapor.Raporqaime, aaa)
-            satiscapetme.RapormalhereketTableAdapter.FillBy(satiscapetme.Set_satisrapor.Rapormalhereket, aaa)
-            satiscapetme.CarisiyahiTableAdapter.Fill(satiscapetme.Set_satisrapor.Carisiyahi, bbb)
+            satiscapetme.RaporqaimeTableAdapter.FillBy(satiscapetme.Set_satisrapor.Raporqaime, qaimeId)
+            satiscapetme.RapormalhereketTableAdapter.FillBy(satiscapetme.Set_satisrapor.Rapormalhereket, qaimeId)
+            satiscapetme.CarisiyahiTableAdapter.Fill(satiscapetme.Set_satisrapor.Carisiyahi, cariId)
 
             satiscapetme.ShowDialog()
             satiscapetme.Dispose()
