@@ -163,8 +163,7 @@ Public Module DbConnectionStore
 
     Public Function ReadDbConnectionsJson(ByVal path As String) As String
         ' Passes False, so a plain JSON file is returned as-is and left unencrypted on disk.
-        Dim rawJson = ReadProtectedTextFile(path, False)
-        Return rawJson
+        Return ReadProtectedTextFile(path, False)
     End Function
 
     Public Sub WriteDbConnectionsJson(ByVal path As String, ByVal json As String)

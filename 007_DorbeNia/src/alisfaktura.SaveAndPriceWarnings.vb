@@ -31,7 +31,7 @@ Partial Public Class alisfaktura
                             ' because the six-character length minus 4 gives 2. For example,
                             ' "2700123001250" gives code "2700123", price part "001250" and value
                             ' "00,125"; the final digit is dropped.
-                            Dim moneyValueWithComma As String = Strings.Left(qiymetHissesi, 5).Insert(CInt(CDbl(qiymetHissesi.Length.ToString()) - 4), ",")
+                            Dim moneyValueWithComma As String = Strings.Left(qiymetHissesi, 5).Insert(qiymetHissesi.Length - 4, ",")
 
                             ' The box is rewritten to the short code before kgaxtaris runs, so the
                             ' lookup sees seven characters and the value already sits in

@@ -105,7 +105,7 @@ Partial Public Class alisqaytarma
                         TextEdit1.Text = ""
                         ' Moving the binding position also moves the grid focus, so GetFocusedRow
                         ' below returns the matching line rather than the last one.
-                        MalhereketBindingSource.Position = CInt(MalhereketBindingSource.Find("barkod", scannedBarcode).ToString())
+                        MalhereketBindingSource.Position = MalhereketBindingSource.Find("barkod", scannedBarcode)
                         GridView1.UpdateCurrentRow()
                         Dim axcem As String = GridView1.GetFocusedRow()("miqdar").ToString
                         ' The scanned quantity is added to the line's current quantity; for
@@ -159,7 +159,7 @@ Partial Public Class alisqaytarma
                     ' reset to 1, so a multiplier set with * applies to one scan only.
                     If CheckEdit2.Checked = True Then
                         TextEdit1.Text = ""
-                        MalhereketBindingSource.Position = CInt(MalhereketBindingSource.Find("barkod", scannedBarcode).ToString())
+                        MalhereketBindingSource.Position = MalhereketBindingSource.Find("barkod", scannedBarcode)
                         GridView1.UpdateCurrentRow()
                         Dim axcem As String = GridView1.GetFocusedRow()("miqdar").ToString
                         GridView1.GetFocusedRow()("miqdar") = axcem + SpinEdit5.EditValue
@@ -240,7 +240,7 @@ Partial Public Class alisqaytarma
                             ' The weight is built from the last six characters: for
                             ' "2712345001234" they are "001234", the first five are "00123", and a
                             ' comma inserted at index 6-4=2 gives "00,123".
-                            Dim cekikg = Microsoft.VisualBasic.Left(xetkod, 5).Insert(CInt(CDbl(xetkod.Length.ToString()) - 4), ",")
+                            Dim cekikg = Microsoft.VisualBasic.Left(xetkod, 5).Insert(xetkod.Length - 4, ",")
                             TextEdit1.Text = ilkh
                             ' The parsed weight goes into SpinEdit5 before the lookup, and
                             ' TextEdit1 now holds only the seven-character product code.

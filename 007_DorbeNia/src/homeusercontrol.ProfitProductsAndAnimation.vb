@@ -155,7 +155,7 @@ Partial Public Class homeusercontrol
 
         While sw.ElapsedMilliseconds < durationMs
             ct.ThrowIfCancellationRequested()
-            Dim t As Double = CDbl(sw.ElapsedMilliseconds) / CDbl(durationMs)
+            Dim t As Double = sw.ElapsedMilliseconds / durationMs
             If t < 0 Then t = 0
             If t > 1 Then t = 1
             ' Cubic ease-out that moves fast at first and slows near the end; t = 0.5 gives 0.875.
@@ -164,7 +164,7 @@ Partial Public Class homeusercontrol
             Dim frameCents As Long = CLng(fromCents + eased * (toCents - fromCents))
             If frameCents <> lastDrawn Then
                 lastDrawn = frameCents
-                onTick(CDec(frameCents) / 100D)
+                onTick(frameCents / 100D)
             End If
             ' Waits about 15 ms between frames; cancellation during the wait throws and skips the
             ' final tick.
@@ -172,7 +172,7 @@ Partial Public Class homeusercontrol
         End While
 
         ' Always draws the exact target once, because the loop can end before t reaches 1.
-        onTick(CDec(toCents) / 100D)
+        onTick(toCents / 100D)
     End Function
 
     ''' <summary>
@@ -187,7 +187,7 @@ Partial Public Class homeusercontrol
 
         While sw.ElapsedMilliseconds < durationMs
             ct.ThrowIfCancellationRequested()
-            Dim t As Double = CDbl(sw.ElapsedMilliseconds) / CDbl(durationMs)
+            Dim t As Double = sw.ElapsedMilliseconds / durationMs
             If t < 0 Then t = 0
             If t > 1 Then t = 1
             Dim eased As Double = 1.0 - Math.Pow(1.0 - t, 3.0)
@@ -216,7 +216,7 @@ Partial Public Class homeusercontrol
 
         While sw.ElapsedMilliseconds < durationMs
             ct.ThrowIfCancellationRequested()
-            Dim t As Double = CDbl(sw.ElapsedMilliseconds) / CDbl(durationMs)
+            Dim t As Double = sw.ElapsedMilliseconds / durationMs
             If t < 0 Then t = 0
             If t > 1 Then t = 1
             Dim eased As Double = 1.0 - Math.Pow(1.0 - t, 3.0)
