@@ -1,6 +1,6 @@
 ' Stand-in for System.Windows.Forms.BindingSource, compiled into 003 and 007 as linked source (a source type takes
 ' precedence over the framework's of the same name). Not the framework's code: the framework's BindingSource
-' (through BindingSourceBase, beside this file) with the two members the programs' jobs rest on as .NET has them,
+' (through BindingSourceBase, beside this file) with the two members the programs rest on as .NET has them,
 ' where Mono's differ:
 ' - AddNew makes the new item the current one (Mono's leaves Position where it was: "Yeni" refilled the row before);
 ' - EndEdit first writes into the current item the bound controls' values changed since the item was shown, as .NET's

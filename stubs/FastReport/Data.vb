@@ -1,4 +1,4 @@
-' Stand-in for FastReport's data dictionary (not the vendor's code): the data sources a job
+' Stand-in for FastReport's data dictionary (not the vendor's code): the data sources a program
 ' registers (DataSet tables, DataTables, BindingSources, lists), the report parameters it sets and
 ' the totals a layout declares. Written from the calls of 003 and 007.
 Imports System.ComponentModel
@@ -57,7 +57,7 @@ Namespace FastReport.Data
             Return If(p Is Nothing, Nothing, p.GetValue(item))
         End Function
 
-        ''' <summary>Rows of whatever a job hands RegisterData.</summary>
+        ''' <summary>Rows of whatever a program hands RegisterData.</summary>
         Friend Shared Function RowsOf(data As Object) As IList
             If data Is Nothing Then Return New ArrayList()
             Dim t = TryCast(data, DataTable)

@@ -1,10 +1,10 @@
 ' Stand-in for FastReport's Report component (not the vendor's code), written from the calls of
-' 003 and 007. It loads the .frx layout the job names (or the layout string a designer sets),
-' takes the job's data and parameters, and Prepare lays the bands out into pages: title and page
+' 003 and 007. It loads the .frx layout the program names (or the layout string a designer sets),
+' takes the program's data and parameters, and Prepare lays the bands out into pages: title and page
 ' header, one data-band row per data row with its header and footer, summary and page footer,
 ' text objects filled from [Table.Column], [Parameter], [Total], [Page#], [TotalPages#] and
 ' [Date]. The prepared pages are shown in a PreviewControl, printed through
-' System.Drawing.Printing to the printer the job names, or exported (PDF, Excel).
+' System.Drawing.Printing to the printer the program names, or exported (PDF, Excel).
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports System.Globalization
