@@ -607,8 +607,7 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Overrides ReadOnly Property DisplayRectangle As Rectangle
             Get
-                Dim r = MyBase.DisplayRectangle
-                Return r
+                Return MyBase.DisplayRectangle
             End Get
         End Property
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
