@@ -672,7 +672,7 @@ Namespace DevExpress.XtraBars
         Private Function DockFor(style As BarDockStyle) As Control
             Dim want = If(style = BarDockStyle.Bottom, DockStyle.Bottom, If(style = BarDockStyle.Left, DockStyle.Left, If(style = BarDockStyle.Right, DockStyle.Right, DockStyle.Top)))
             Dim dc = DockControls.FirstOrDefault(Function(d) d.Dock = want)
-            Return If(dc, CType(_form, Control))
+            Return If(dc, _form)
         End Function
 
         Private Sub BuildAll()
