@@ -79,13 +79,13 @@ Namespace DevExpress.XtraTab
             Set(value As DefaultBoolean)
                 _showHeader = value
                 If value = DefaultBoolean.False Then
-                    Appearance2 = TabAppearance.FlatButtons
+                    BaseAppearance = TabAppearance.FlatButtons
                     ItemSize = New Size(0, 1)
                     SizeMode = TabSizeMode.Fixed
                 End If
             End Set
         End Property
-        Private Property Appearance2 As TabAppearance
+        Private Property BaseAppearance As TabAppearance
             Get
                 Return MyBase.Appearance
             End Get
