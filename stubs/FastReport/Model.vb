@@ -65,10 +65,10 @@ Namespace FastReport
 
         Friend Overridable Sub WriteXml(e As XElement)
             e.SetAttributeValue("Name", Name)
-            If Left <> 0 Then e.SetAttributeValue("Left", F(Left))
-            If Top <> 0 Then e.SetAttributeValue("Top", F(Top))
-            e.SetAttributeValue("Width", F(Width))
-            e.SetAttributeValue("Height", F(Height))
+            If Left <> 0 Then e.SetAttributeValue("Left", NumberText(Left))
+            If Top <> 0 Then e.SetAttributeValue("Top", NumberText(Top))
+            e.SetAttributeValue("Width", NumberText(Width))
+            e.SetAttributeValue("Height", NumberText(Height))
             If Not Visible Then e.SetAttributeValue("Visible", "false")
         End Sub
     End Class
@@ -97,7 +97,7 @@ Namespace FastReport
             If Border.Lines <> BorderLines.None Then
                 e.SetAttributeValue("Border.Lines", Border.Lines.ToString())
                 e.SetAttributeValue("Border.Color", ColorText(Border.Color))
-                e.SetAttributeValue("Border.Width", F(Border.Width))
+                e.SetAttributeValue("Border.Width", NumberText(Border.Width))
             End If
             If FillColor <> Color.Transparent Then e.SetAttributeValue("Fill.Color", ColorText(FillColor))
             If CanGrow Then e.SetAttributeValue("CanGrow", "true")
@@ -368,12 +368,12 @@ Namespace FastReport
         Friend Overrides Sub WriteXml(e As XElement)
             e.SetAttributeValue("Name", Name)
             If Landscape Then e.SetAttributeValue("Landscape", "true")
-            e.SetAttributeValue("PaperWidth", F(PaperWidth))
-            e.SetAttributeValue("PaperHeight", F(PaperHeight))
-            e.SetAttributeValue("LeftMargin", F(LeftMargin))
-            e.SetAttributeValue("TopMargin", F(TopMargin))
-            e.SetAttributeValue("RightMargin", F(RightMargin))
-            e.SetAttributeValue("BottomMargin", F(BottomMargin))
+            e.SetAttributeValue("PaperWidth", NumberText(PaperWidth))
+            e.SetAttributeValue("PaperHeight", NumberText(PaperHeight))
+            e.SetAttributeValue("LeftMargin", NumberText(LeftMargin))
+            e.SetAttributeValue("TopMargin", NumberText(TopMargin))
+            e.SetAttributeValue("RightMargin", NumberText(RightMargin))
+            e.SetAttributeValue("BottomMargin", NumberText(BottomMargin))
             If UnlimitedHeight Then e.SetAttributeValue("UnlimitedHeight", "true")
         End Sub
     End Class
@@ -407,7 +407,7 @@ Namespace FastReport
             Return s.Equals("true", StringComparison.OrdinalIgnoreCase)
         End Function
 
-        Friend Function F(v As Single) As String
+        Friend Function NumberText(v As Single) As String
             Return v.ToString("0.##", Inv)
         End Function
 
