@@ -9,7 +9,7 @@ Namespace FastReport
 
     Friend Class Engine
 
-        Private Const MmToUnits As Single = 3.78F
+        Private Const MmToUnits As Single = Utils.Units.Millimeters
         Private Const TotalPagesMark As String = ChrW(1) & "TP" & ChrW(1)
 
         Private ReadOnly _report As Report

@@ -75,8 +75,8 @@ Namespace FastReport.Export.Pdf
             text("<< /Type /Pages /Kids [" & kids & "] /Count " & count & " >>" & vbLf & "endobj" & vbLf)
             For i = 0 To count - 1
                 Dim page = pages.GetPage(i)
-                Dim w = (page.Width * 72.0F / 96.0F).ToString("0.##", CultureInfo.InvariantCulture)
-                Dim h = (page.Height * 72.0F / 96.0F).ToString("0.##", CultureInfo.InvariantCulture)
+                Dim w = (page.Width * 72.0F / Utils.Units.Inches).ToString("0.##", CultureInfo.InvariantCulture)
+                Dim h = (page.Height * 72.0F / Utils.Units.Inches).ToString("0.##", CultureInfo.InvariantCulture)
                 Dim jpeg As Byte(), pw, ph As Integer
                 Using bmp = pages.Render(i, Dpi), ms As New MemoryStream()
                     bmp.Save(ms, ImageFormat.Jpeg)
@@ -146,7 +146,7 @@ Namespace FastReport.Export.Pdf
             For Each it In page.Items
                 If (it.Kind <> ItemKind.Text AndAlso it.Kind <> ItemKind.Barcode) OrElse String.IsNullOrEmpty(it.Text) Then Continue For
                 Dim font = If(it.Font, New Font("Arial", 10.0F))
-                Dim size = font.SizeInPoints * 96.0F / 72.0F
+                Dim size = font.SizeInPoints * Utils.Units.Inches / 72.0F
                 Dim r = it.Bounds, h = it.HorzAlign, v = it.VertAlign
                 If it.Kind = ItemKind.Barcode Then
                     h = HorzAlign.Center : v = VertAlign.Center

@@ -214,7 +214,7 @@ Namespace FastReport
 
         Public Sub New()
             Objects = New ReportComponentCollection(Me)
-            Height = 37.8F
+            Height = Utils.Units.Centimeters
         End Sub
 
         Public ReadOnly Property Objects As ReportComponentCollection

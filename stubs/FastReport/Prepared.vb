@@ -67,7 +67,7 @@ Namespace FastReport
                     End If
                 Case ItemKind.Barcode
                     If it.Bars IsNot Nothing AndAlso it.Bars.Length > 0 Then
-                        Dim textH = If(it.Text <> "", it.Font.SizeInPoints * 96.0F / 72.0F * 1.4F, 0.0F)
+                        Dim textH = If(it.Text <> "", it.Font.SizeInPoints * Utils.Units.Inches / 72.0F * 1.4F, 0.0F)
                         Dim w = r.Width / it.Bars.Length
                         For i = 0 To it.Bars.Length - 1
                             If it.Bars(i) Then g.FillRectangle(Brushes.Black, r.X + i * w, r.Y, w, r.Height - textH)
@@ -93,11 +93,11 @@ Namespace FastReport
         ''' <summary>The page as a picture at the given resolution (the PDF export and the printer use it,
         ''' so they show what the preview shows).</summary>
         Friend Function ToBitmap(dpi As Single) As Bitmap
-            Dim bmp As New Bitmap(Math.Max(1, CInt(Width * dpi / 96.0F)), Math.Max(1, CInt(Height * dpi / 96.0F)))
+            Dim bmp As New Bitmap(Math.Max(1, CInt(Width * dpi / Utils.Units.Inches)), Math.Max(1, CInt(Height * dpi / Utils.Units.Inches)))
             bmp.SetResolution(dpi, dpi)
             Using g = Graphics.FromImage(bmp)
                 g.PageUnit = GraphicsUnit.Pixel
-                g.ScaleTransform(dpi / 96.0F, dpi / 96.0F)
+                g.ScaleTransform(dpi / Utils.Units.Inches, dpi / Utils.Units.Inches)
                 Draw(g)
             End Using
             Return bmp
@@ -115,7 +115,7 @@ Namespace FastReport
 
         ''' <summary>Fonts are in points; the page is in 1/96 inch, so sizes are turned into units.</summary>
         Friend Shared Function UnitFont(f As Font) As Font
-            Return New Font(f.FontFamily, f.SizeInPoints * 96.0F / 72.0F, f.Style, GraphicsUnit.World)
+            Return New Font(f.FontFamily, f.SizeInPoints * Utils.Units.Inches / 72.0F, f.Style, GraphicsUnit.World)
         End Function
 
         Private Shared Sub DrawText(g As Graphics, text As String, font As Font, color As Color, r As RectangleF, h As HorzAlign, v As VertAlign, wrap As Boolean)

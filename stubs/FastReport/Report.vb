@@ -356,14 +356,14 @@ Namespace FastReport
                         Dim p = pages(index)
                         e.PageSettings.Landscape = False
                         e.PageSettings.Margins = New Margins(0, 0, 0, 0)
-                        e.PageSettings.PaperSize = New PaperSize("Report", CInt(p.Width / 96.0F * 100), CInt(p.Height / 96.0F * 100))
+                        e.PageSettings.PaperSize = New PaperSize("Report", CInt(p.Width / Utils.Units.Inches * 100), CInt(p.Height / Utils.Units.Inches * 100))
                     End Sub
                 AddHandler doc.PrintPage,
                     Sub(s, e)
                         Dim p = pages(index)
                         Using bmp = p.ToBitmap(300.0F)
                             e.Graphics.PageUnit = GraphicsUnit.Display
-                            e.Graphics.DrawImage(bmp, 0.0F, 0.0F, p.Width / 96.0F * 100.0F, p.Height / 96.0F * 100.0F)
+                            e.Graphics.DrawImage(bmp, 0.0F, 0.0F, p.Width / Utils.Units.Inches * 100.0F, p.Height / Utils.Units.Inches * 100.0F)
                         End Using
                         index += 1
                         e.HasMorePages = index < pages.Count
