@@ -1,7 +1,7 @@
 Imports WeldaRio
 
 ''' <summary>
-''' Job 003-8 from the login, for each fiscal register provider chosen in the settings: terminal.mdb's
+''' The fiscal register, from the login, for each provider chosen in the settings: terminal.mdb's
 ''' register row points at the register stand-in (stubs/fiscal) on 127.0.0.1; the seed PIN logs in,
 ''' which logs in to the register and reads its shift; then the register tab's open shift, X report
 ''' and close shift; then the register stops and the screen says the shift could not be opened.

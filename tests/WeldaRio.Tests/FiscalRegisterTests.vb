@@ -1,4 +1,4 @@
-' 003-8 fiscal cash register: for each provider, through 003's own client class and the register
+' The fiscal cash register: for each provider, through 003's own client class and the register
 ' stand-in (stubs/fiscal, started on a free 127.0.0.1 port): login, info, open shift, sale, money back,
 ' receipt copy, X report, close shift; then a reply the register refuses, as the client reports it.
 Imports System.Net

@@ -1,14 +1,14 @@
 Imports System.Data
 
 ''' <summary>
-''' The quick menu editor's data service (003-4), which the sale screen's slots read, against the
+''' The quick menu editor's data service, which the sale screen's slots read, against the
 ''' migrated database on the SQL Server stand-in.
 ''' </summary>
 <Collection("jobs")>
 Public Class JobsTests
 
     ''' <summary>
-    ''' 003-4 (quick menu): products found by the editor's search are put on two slots, the sale
+    ''' The quick menu: products found by the editor's search are put on two slots, the sale
     ''' screen's slots show the product's current price, a cleared slot is empty; a slot outside
     ''' 1-80 and a product without a barcode are refused.
     ''' </summary>

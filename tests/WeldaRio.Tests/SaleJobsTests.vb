@@ -4,14 +4,14 @@ Imports System.Windows.Forms
 Imports WeldaRio
 
 ''' <summary>
-''' Jobs 003-2 and 003-3 from the login with the seed PIN, through the sale screen perakendesatis as
+''' Sales, discounts, returns and held sales from the login with the seed PIN, through the sale screen perakendesatis as
 ''' giris's sale button opens it and the screen's own buttons and dialogs, on the database JobsDatabase
 ''' makes; the licence is set valid in the test code, as FiscalLoginTests does.
 ''' </summary>
 Public Class SaleJobsTests
 
     ''' <summary>
-    ''' 003-2 with the CashPOS register (stubs/fiscal) and the receipt printer terminal.mdb names (the CUPS
+    ''' A cash and a card sale with the CashPOS register (stubs/fiscal) and the receipt printer terminal.mdb names (the CUPS
     ''' printer PDF, receipts printed as files in ~/PDF): a cash sale (Nağd, then the receipt button of the
     ''' payment window) and a card sale (Bank) of two products each, the cheese by a weighed barcode (its
     ''' EAN-13 holds the weight), are sent to the register and saved with their lines, numbered from
@@ -103,7 +103,7 @@ Public Class SaleJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-3 (line and total discount, seller, bonus card, return): two products scanned, 10 % off the
+    ''' Line and total discount, seller, bonus card, return: two products scanned, 10 % off the
     ''' tea (M/Endirim), 2.00 off the whole sale (S/Endirim, Məbləğ), the seller chosen (Satıcılar) and a
     ''' new bonus card made from the card search (Bonus: the card is not found yet; Yeni Kart refuses it
     ''' without a bonus percent, then saves it and puts it on the sale); paid in cash; then the receipt is
@@ -191,7 +191,7 @@ Public Class SaleJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-3 (held, recalled and cancelled sale): with two products on the screen the basket (Səbət) does
+    ''' A held, recalled and cancelled sale: with two products on the screen the basket (Səbət) does
     ''' not open; the sale is held (Gözləmə, with a note) and the screen emptied; the basket brings it back
     ''' (Satışa Göndər) and forgets it; then the sale is cancelled (İmtina), its lines logged as cancelled.
     ''' </summary>
@@ -237,7 +237,7 @@ Public Class SaleJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-2 split payment (Fərqli ödəniş, nagdodenis): the whole sale given as cash, then cleared (X),
+    ''' A split payment (Fərqli ödəniş, nagdodenis): the whole sale given as cash, then cleared (X),
     ''' is unpaid again, so finishing (Satışı Bitir) is refused for the retail customer and the sale stays.
     ''' </summary>
     <Fact>

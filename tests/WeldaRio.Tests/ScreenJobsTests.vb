@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports WeldaRio
 
 ''' <summary>
-''' Jobs 003-4 to 003-7 and 003-9 from the login with the seed PIN, through the buttons a cashier
+''' Price check, customers, history, reports and settings from the login with the seed PIN, through the buttons a cashier
 ''' presses (giris's menu, the sale screen's buttons), on the SQL Server stand-in.
 ''' </summary>
 Public Class ScreenJobsTests
@@ -35,7 +35,7 @@ Public Class ScreenJobsTests
     End Function
 
     ''' <summary>
-    ''' 003-4 on the sale screen: the price check shows each scanned product's name, price and stock
+    ''' On the sale screen: the price check shows each scanned product's name, price and stock
     ''' (10 in, 3 out) and says an unknown barcode is not found; the product list finds both by name
     ''' and sends the double-clicked one to the sale, whose photo the line's menu shows; the quick
     ''' menu puts the other on a slot picked from the product list, and its tile sells it.
@@ -90,7 +90,7 @@ Public Class ScreenJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-5 on the sale screen's customer list: a new customer without a name is refused, one with
+    ''' On the sale screen's customer list: a new customer without a name is refused, one with
     ''' a name and phone is saved and picked for the sale; then another customer found by name gets
     ''' a cash in (a zero amount refused; saved with the next number) and a cash out, and is
     ''' picked by a double click.
@@ -158,7 +158,7 @@ Public Class ScreenJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-6 from the login's history button: today's sale and return are listed (found by their
+    ''' From the login's history button: today's sale and return are listed (found by their
     ''' number), the sale's receipt is shown, and its copy refused while the till has no receipt
     ''' printer; the previous day lists that day's receipt; the pending sales list a sale the
     ''' register did not take, with its lines.
@@ -234,7 +234,7 @@ Public Class ScreenJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-7 from the login's reports button: the tab lists the templates, and for a day of a cash
+    ''' From the login's reports button: the tab lists the templates, and for a day of a cash
     ''' sale, a card sale with a line discount and a cash return of the first sale's product the
     ''' sales report totals them, the products report lists the product still sold and the
     ''' discounted sales report the discounted line, also when pressed a second time.
@@ -278,7 +278,7 @@ Public Class ScreenJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-7 from the register tab with the NBA register (stubs/fiscal), whose shift is opened and
+    ''' From the register tab with the NBA register (stubs/fiscal), whose shift is opened and
     ''' closed: the periodic Z report for these days has that Z, for the month before none, and a
     ''' range that ends before it starts is refused.
     ''' </summary>
@@ -317,7 +317,7 @@ Public Class ScreenJobsTests
     End Sub
 
     ''' <summary>
-    ''' 003-9 from the login's settings button (Parametrlər): the register's name (terminal.mdb) and
+    ''' From the login's settings button (Parametrlər): the register's name (terminal.mdb) and
     ''' split payment (dbo.Ayar) saved; NBA chosen as the fiscal provider with the register's ip and
     ''' port (terminal.mdb nbaayar), refused while its password is empty; the receipt printer and a
     ''' second receipt template saved (terminal.mdb ayar), refused without a printer; all read back

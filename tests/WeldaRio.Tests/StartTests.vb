@@ -5,7 +5,7 @@ Imports WeldaRio
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Job 003-1 through the program's own start: the splash opens the login, which migrates the
+''' The program's own start: the splash opens the login, which migrates the
 ''' database (001's runner, 0 -> 194) and reads terminal.mdb; a wrong PIN is refused and the seed
 ''' user's PIN logs in to the main page (no fiscal register chosen), whose licence check finds no
 ''' licence on this machine.
