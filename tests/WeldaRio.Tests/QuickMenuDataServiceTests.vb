@@ -5,7 +5,7 @@ Imports System.Data
 ''' migrated database on the SQL Server stand-in.
 ''' </summary>
 <Collection("jobs")>
-Public Class JobsTests
+Public Class QuickMenuDataServiceTests
 
     ''' <summary>
     ''' The quick menu: products found by the editor's search are put on two slots, the sale
