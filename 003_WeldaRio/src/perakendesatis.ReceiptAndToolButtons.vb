@@ -22,15 +22,15 @@ Partial Public Class perakendesatis
                     Exit Sub
                 End If
 
-                ' Despite its name, username holds the receipt template path; it is only written
-                ' to the log here and is not passed to the report.
-                Dim username As String = outputSettings.TemplatePath
-                PerakendeSatisLogger.Info("RECEIPT_PRINT_STARTED", "TraceId=" & ActiveSaleTraceIdText() & "; QaimeId=" & CurrentQaimeText("id") & "; QebzNo=" & CurrentQaimeText("nomre") & "; Printer=" & outputSettings.PrinterName & "; ReportFile=" & Convert.ToString(username))
+                ' The receipt template path is only written to the log here and is not passed to
+                ' the report.
+                Dim templatePath As String = outputSettings.TemplatePath
+                PerakendeSatisLogger.Info("RECEIPT_PRINT_STARTED", "TraceId=" & ActiveSaleTraceIdText() & "; QaimeId=" & CurrentQaimeText("id") & "; QebzNo=" & CurrentQaimeText("nomre") & "; Printer=" & outputSettings.PrinterName & "; ReportFile=" & templatePath)
 
                 ' idkart may be absent or DBNull when no bonus card is attached to the sale; both
                 ' cases become 0 before being passed to the report.
-                Dim iii As Object = QaimelerBindingSource.Current("idkart")
-                Dim al As Integer = If(iii Is Nothing OrElse Convert.IsDBNull(iii), 0, Convert.ToInt32(iii))
+                Dim idkartValue As Object = QaimelerBindingSource.Current("idkart")
+                Dim idkart As Integer = If(idkartValue Is Nothing OrElse Convert.IsDBNull(idkartValue), 0, Convert.ToInt32(idkartValue))
 
                 ' Using disposes the report even when loading or printing throws, so a failed
                 ' print does not leave the report object open.
@@ -38,7 +38,7 @@ Partial Public Class perakendesatis
                     ' The report receives the sale id from the current QaimelerBindingSource row,
                     ' the card id (0 when there is none) and the campaign text for the receipt, so
                     ' the binding source must already be positioned on the saved sale.
-                    qrd.LoadSaleReceipt(Convert.ToInt32(QaimelerBindingSource.Current("id")), al, CariSatisKampaniyaQebzMetni())
+                    qrd.LoadSaleReceipt(Convert.ToInt32(QaimelerBindingSource.Current("id")), idkart, CariSatisKampaniyaQebzMetni())
                     qrd.PrintLocalReceipt()
                 End Using
 
