@@ -134,8 +134,7 @@ Class wizarpos_cashregister
     Private Function GenerateToken(dt As String, nonce As String) As String
         Dim hash1 As String = ComputeSHA256Hash(dt)
         Dim combinedString As String = $"{hash1}:{nonce}:{_key}"
-        Dim token As String = ComputeSHA256Hash(combinedString)
-        Return token
+        Return ComputeSHA256Hash(combinedString)
     End Function
 
     ''' <summary>
