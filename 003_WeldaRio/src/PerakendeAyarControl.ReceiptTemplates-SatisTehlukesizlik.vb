@@ -221,7 +221,7 @@ Partial Public Class PerakendeAyarControl
     Private Sub SaveReceiptOutputSettings()
         Dim terminalId As Integer = ReceiptOutputSettingsRepository.Load(0).TerminalId
         Dim templatePath As String = ReceiptOutputSettingsRepository.NormalizeTemplatePath(Convert.ToString(TextEdit2.EditValue))
-        Dim printerName As String = Convert.ToString(ComboBox1.Text).Trim()
+        Dim printerName As String = ComboBox1.Text.Trim()
 
         Dim saved As ReceiptOutputSettings = ReceiptOutputSettingsRepository.Save(terminalId, templatePath, printerName)
         ApplyReceiptOutputSettings(saved)
@@ -281,7 +281,7 @@ Partial Public Class PerakendeAyarControl
         ' here.
         Dim selectedPath As String = Convert.ToString(TextEdit2.EditValue).Trim()
         Dim templateName As String = If(String.IsNullOrWhiteSpace(selectedPath), "Şablon seçilməyib", Path.GetFileNameWithoutExtension(selectedPath))
-        Dim printerName As String = Convert.ToString(ComboBox1.Text).Trim()
+        Dim printerName As String = ComboBox1.Text.Trim()
         ' Both flags are computed before printerName is replaced by its placeholder, so the
         ' placeholder never counts as a chosen printer.
         Dim hasSelectedTemplate As Boolean = Not String.IsNullOrWhiteSpace(selectedPath)

@@ -471,8 +471,8 @@ Partial Public Class PerakendeAyarControl
     ''' </summary>
     Private Sub InitializeCashRegister()
         Try
-            Dim ipAddress As String = TextBoxEndpoint.Text.ToString()
-            Dim portNumber As Integer = Integer.Parse(TextBoxPort.Text.ToString())
+            Dim ipAddress As String = TextBoxEndpoint.Text
+            Dim portNumber As Integer = Integer.Parse(TextBoxPort.Text)
             Dim PinCode As String = NbaayarBindingSource.Current("userpin").ToString()
             ' wizarpos_cashregister sınıfından nesneyi başlat
             cashRegister = wizarpos_cashregister.GetInstance(ipAddress, portNumber, PinCode)

@@ -458,7 +458,7 @@ Public Class nagdodenis
             Dim ksd As String
             ' Text is used rather than EditValue, so the caption shows the value in the editor's
             ' "n" display format.
-            ksd = qaliqSpinEdit.Text.ToString
+            ksd = qaliqSpinEdit.Text
 
             qaliqbutton.Text = "Satışı Bitir   Qalıq Ödəniş  " & (ksd)
 

@@ -246,7 +246,7 @@ Partial Public Class perakendesatis
             If GridView1.RowCount = 0 Then
                 TextEdit1.Text = ""
             Else
-                Dim saticiad As String = TextEdit1.Text.ToString
+                Dim saticiad As String = TextEdit1.Text
                 ' The typed text is used as the seller lookup value. On a match, the first
                 ' matching seller's id and full name are written into the focused sale line, and
                 ' the input box is cleared in every branch.

@@ -420,7 +420,7 @@ Partial Public Class perakendesatis
         End Try
 
         Try
-            Dim userName As String = Convert.ToString(giris.istifadeci).Trim()
+            Dim userName As String = giris.istifadeci.Trim()
             If userName <> "" Then
                 Return userName
             End If

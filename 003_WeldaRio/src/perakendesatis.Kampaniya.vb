@@ -203,7 +203,7 @@ Partial Public Class perakendesatis
         ' Stays Nothing when the logged-in user id does not parse as an integer.
         Dim istifadeciId As Integer?
         Dim istifadeciParsed As Integer
-        If Integer.TryParse(Convert.ToString(giris.istifadeciid), istifadeciParsed) Then
+        If Integer.TryParse(giris.istifadeciid, istifadeciParsed) Then
             istifadeciId = istifadeciParsed
         End If
 
@@ -360,7 +360,7 @@ Partial Public Class perakendesatis
         Dim qaimeId = Convert.ToInt32(DecimalFromObject(QaimelerBindingSource.Current.item("id")))
         Dim istifadeciId As Integer?
         Dim istifadeciParsed As Integer
-        If Integer.TryParse(Convert.ToString(giris.istifadeciid), istifadeciParsed) Then
+        If Integer.TryParse(giris.istifadeciid, istifadeciParsed) Then
             istifadeciId = istifadeciParsed
         End If
 

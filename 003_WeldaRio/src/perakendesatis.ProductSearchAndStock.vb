@@ -45,7 +45,7 @@ Partial Public Class perakendesatis
     Public Sub axtaris()
         Try
 
-            Dim barkod As String = TextEdit1.Text.ToString
+            Dim barkod As String = TextEdit1.Text
             Dim hasQaliq As Boolean = False
             ' Stock is read before the product lookup, and hasQaliq as it stands after this call
             ' decides whether any stock limit applies below.

@@ -666,7 +666,7 @@ Partial Public Class perakendesatis
         If _customerHeaderLabel Is Nothing Then Return
 
         ' An empty or whitespace name falls back to the default retail-customer label.
-        Dim customerName As String = Convert.ToString(Label6.Text).Trim()
+        Dim customerName As String = Label6.Text.Trim()
         If String.IsNullOrWhiteSpace(customerName) Then
             customerName = "Pərakəndə Müştəri"
         End If
@@ -689,7 +689,7 @@ Partial Public Class perakendesatis
     Private Sub UpdateSalePriceLabel()
         If _salePriceLabel Is Nothing Then Return
 
-        Dim salePriceName As String = Convert.ToString(LabelControl12.Text).Trim()
+        Dim salePriceName As String = LabelControl12.Text.Trim()
         If String.IsNullOrWhiteSpace(salePriceName) Then
             salePriceName = "Satış Qiyməti 1"
         End If

@@ -290,7 +290,7 @@ Partial Public Class perakendesatis
                         "TraceId=" & ActiveSaleTraceIdText() &
                         "; DB save committed. QaimeId=" & CurrentQaimeText("id") &
                         "; QebzNo=" & CurrentQaimeText("nomre") &
-                        "; PaymentType=" & Convert.ToString(idodeme) &
+                        "; PaymentType=" & idodeme &
                         "; QaimelerRows=" & qaimeRows.ToString() &
                         "; MalHereketRows=" & salesRows.ToString())
                     Return New QaimeSaveResult() With {.QaimelerRows = qaimeRows, .MalHereketRows = salesRows}

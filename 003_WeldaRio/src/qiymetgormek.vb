@@ -52,7 +52,7 @@ Public Class qiymetgormek
     Sub axtaris()
         Try
 
-            Dim barkodd = TextEdit1.Text.ToString
+            Dim barkodd = TextEdit1.Text
             ' FillBy returns the row count, and ClearBeforeFill leaves only rows for this barcode;
             ' zero means not found, so every field is cleared and the message shown.
             If Me.MehsulsiyahiTableAdapter.FillBy(Me.Setqiymetgor.Mehsulsiyahi, barkodd) = 0 Then
