@@ -39,7 +39,7 @@ Public Class celdmenu
     Private Sub ƏlavəEtToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ƏlavəEtToolStripMenuItem.Click
         Try
             ' The dialog is shown modally, so Dispose runs only after it closes.
-            perakendemehsul.i = False
+            perakendemehsul.forSale = False
             perakendemehsul.CheckEdit1.Hide()
             perakendemehsul.ShowDialog()
             perakendemehsul.Dispose()

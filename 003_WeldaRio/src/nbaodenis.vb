@@ -5,7 +5,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 
 ''' <summary>
-''' Cash payment form whose fields _isCompleting, _success, _paymentResultLogged and b are read
+''' Cash payment form whose fields _isCompleting, _success, _paymentResultLogged and remainingPaid are read
 ''' together by FormClosing to decide whether the window may close. Every step writes a
 ''' PAYMENT_WINDOW entry through LogPaymentWindow. The actual sale is saved by calls into
 ''' perakendesatis.
@@ -22,7 +22,7 @@ Public Class nbaodenis
     ''' remaining payment. Both the success path and the error path of ExecuteTransactionAsync set
     ''' it back to True.
     ''' </summary>
-    Public b As Boolean = True
+    Public remainingPaid As Boolean = True
     Public Property PaymentTraceId As String
     Public Property LaunchSource As String
 
@@ -789,7 +789,7 @@ Public Class nbaodenis
 
     ''' <summary>
     ''' Checks run in this order. A shutdown bypass or a completed sale closes freely. A running
-    ''' save, or b = False, cancels the close with a message. Otherwise the close proceeds and is
+    ''' save, or remainingPaid = False, cancels the close with a message. Otherwise the close proceeds and is
     ''' logged as a cancellation if no result was recorded.
     ''' </summary>
     Private Sub nagdodenis_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
@@ -802,7 +802,7 @@ Public Class nbaodenis
                 LogPaymentWindow("CloseBlocked", "Reason=PaymentCompleting; CloseReason=" & e.CloseReason.ToString())
                 e.Cancel = True
             Else
-                If b = False Then
+                If remainingPaid = False Then
                     msglabel.Text = "Lütfən qalıq ödənişi tamamlayın."
                     msglabel.Show()
                     LogPaymentWindow("CloseBlocked", "Reason=RemainingPaymentIncomplete; CloseReason=" & e.CloseReason.ToString())
@@ -1177,7 +1177,7 @@ Public Class nbaodenis
             ' the deferred Close, so that close passes FormClosing without being blocked.
             _success = True
             _isCompleting = False
-            b = True
+            remainingPaid = True
             msglabel.Text = "Ödəmə uğurla tamamlandı."
             msglabel.Show()
             MarkPaymentResult("Completed", "Button=OK; QebzVar=" & isQebzVar.ToString() & "; Source=" & submitSource)
@@ -1192,7 +1192,7 @@ Public Class nbaodenis
             UnlockUi()
             _success = False
             _isCompleting = False
-            b = True
+            remainingPaid = True
             ' The generic error box appears only while PaymentErrorShown is still False. Setting
             ' it prevents a repeat within the same payment flow.
             If Not perakendesatis.PaymentErrorShown Then

@@ -7,7 +7,7 @@ Public Class perakendemehsul
     ''' Not assigned in this class; gonder reads it to pick the mode: True sends the focused product
     ''' to the sale, False writes it into the current quick-menu row. It defaults to False.
     ''' </summary>
-    Public i As Boolean
+    Public forSale As Boolean
     ''' <summary>
     ''' A relative path, resolved against the process working directory; FormClosed saves to the
     ''' same path.
@@ -82,7 +82,7 @@ Public Class perakendemehsul
         Try
             ' Nothing to send when the search matches no rows.
             If GridView1.RowCount = 0 Then Exit Sub
-            If i = True Then
+            If forSale = True Then
                 If SpinEdit1.EditValue < 0 Then Exit Sub
                 If SpinEdit1.EditValue = 0 Then Exit Sub
                 Dim b As String = GridView1.GetFocusedRow("barkod").ToString()
@@ -100,7 +100,7 @@ Public Class perakendemehsul
 
                 End If
 
-            ElseIf i = False Then
+            ElseIf forSale = False Then
                 Dim barkod As String = GridView1.GetFocusedRow("barkod")
                 Dim idmehsul As String = GridView1.GetFocusedRow("id")
                 Dim mehsul As String = GridView1.GetFocusedRow("mehsul")

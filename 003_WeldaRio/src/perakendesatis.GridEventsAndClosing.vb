@@ -250,7 +250,7 @@ Partial Public Class perakendesatis
     Private Sub ƏlavəEtToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Try
             ' The flag is set before ShowDialog, so it is already in place while the dialog runs.
-            perakendemehsul.i = False
+            perakendemehsul.forSale = False
             perakendemehsul.ShowDialog()
             perakendemehsul.Dispose()
         Catch ex As Exception

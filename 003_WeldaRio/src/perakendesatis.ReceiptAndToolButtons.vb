@@ -172,7 +172,7 @@ Partial Public Class perakendesatis
         Try
             ' The flag is set on the product form before it opens so the dialog starts in that
             ' mode.
-            perakendemehsul.i = True
+            perakendemehsul.forSale = True
             TextEdit1.Text = ""
             TextEdit1.Focus()
             perakendemehsul.ShowDialog()

@@ -5,7 +5,7 @@ Imports DevExpress.XtraEditors
 Imports System.Drawing.Drawing2D
 
 Public Class tarixce
-    Public i As Boolean
+    Public thisRegisterOnly As Boolean
     Dim tarixcesatislar As String = "xml\tarixcesatislar.xml"
     Dim cashRegister As wizarpos_cashregister
     Dim kasInfo As KasInfoData
@@ -22,7 +22,7 @@ Public Class tarixce
 
     End Sub
     ''' <summary>
-    ''' Used when i is True. Unlike butunkasayukle, it fetches every receipt of one register and
+    ''' Used when thisRegisterOnly is True. Unlike butunkasayukle, it fetches every receipt of one register and
     ''' narrows it down afterwards, so the amount of data fetched does not depend on the date range.
     ''' </summary>
     Public Sub bukassayukle()
@@ -56,7 +56,7 @@ Public Class tarixce
 
     Private Sub tarixce_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            i = True
+            thisRegisterOnly = True
             terminalyukle()
             ' Both terminal tables are filled before any receipt is loaded, because the notes,
             ' register and cash register handlers read the Current rows of these binding sources.
@@ -175,7 +175,7 @@ Public Class tarixce
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
         Try
-            i = False
+            thisRegisterOnly = False
             butunkasayukle()
 
         Catch ex As Exception
@@ -185,7 +185,7 @@ Public Class tarixce
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
         Try
-            i = True
+            thisRegisterOnly = True
             bukassayukle()
 
         Catch ex As Exception
