@@ -279,7 +279,7 @@ Public Class QuickMenuGridControl
 
         Dim button As New QuickMenuProductButton() With {
             .Dock = DockStyle.Fill,
-            .Margin = New Padding(4),
+            .Margin = New Padding(GridCellMargin),
             .Font = New Font("Segoe UI", 9.2F, If(isAssigned, FontStyle.Bold, FontStyle.Regular)),
             .Cursor = If(isAssigned OrElse SelectionEnabled, Cursors.Hand, Cursors.Default),
             .Tag = item,
