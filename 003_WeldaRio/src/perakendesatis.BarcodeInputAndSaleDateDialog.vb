@@ -406,9 +406,9 @@ Partial Public Class perakendesatis
             If GridView1.CustomizationForm Is Nothing OrElse Not GridView1.CustomizationForm.Visible Then
                 GridView1.ShowCustomization()
                 GridView1.CustomizationForm.Text = "Sütun Seçimi"
-                ' Each opening creates a chooser form and attaches ks to its FormClosed, so
+                ' Each opening creates a chooser form and attaches ClearBarcodeInput to its FormClosed, so
                 ' closing it clears the input and puts focus back on it.
-                AddHandler GridView1.CustomizationForm.FormClosed, AddressOf ks
+                AddHandler GridView1.CustomizationForm.FormClosed, AddressOf ClearBarcodeInput
             Else
                 GridView1.DestroyCustomization()
                 TextEdit1.Text = ""
@@ -462,7 +462,7 @@ Partial Public Class perakendesatis
     ''' <summary>
     ''' Has no parameters; VB relaxed delegate conversion lets it be attached to FormClosed anyway.
     ''' </summary>
-    Private Sub ks()
+    Private Sub ClearBarcodeInput()
 
         TextEdit1.Text = ""
         TextEdit1.Focus()
