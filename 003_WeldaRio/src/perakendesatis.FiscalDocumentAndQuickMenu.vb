@@ -254,7 +254,7 @@ Partial Public Class perakendesatis
     Private Sub InitializeEmbeddedQuickMenu()
         ' Declared outside the Try so that Catch and Finally can restore the layout. A gridOrder
         ' of -1 means the child index was never captured.
-        Dim grid As Control = Nothing
+        Dim gridParent As Control = Nothing
         Dim gridOrder As Integer = -1
         Try
             If _embeddedQuickMenuHost IsNot Nothing Then
@@ -267,26 +267,26 @@ Partial Public Class perakendesatis
                 Return
             End If
 
-            ' Despite its name, this holds GridControl1's parent container, not a grid.
-            grid = GridControl1.Parent
-            If grid Is Nothing Then
+            ' GridControl1's parent container.
+            gridParent = GridControl1.Parent
+            If gridParent Is Nothing Then
                 Return
             End If
 
             ' The index is captured before removal so the host panel takes the grid's old slot in
             ' z-order and docking does not change for the other controls.
-            gridOrder = grid.Controls.GetChildIndex(GridControl1)
-            ' Only reached once grid is set, and Finally resumes layout only when grid is set, so
+            gridOrder = gridParent.Controls.GetChildIndex(GridControl1)
+            ' Only reached once gridParent is set, and Finally resumes layout only when gridParent is set, so
             ' Suspend and Resume stay paired on the early returns.
-            grid.SuspendLayout()
-            grid.Controls.Remove(GridControl1)
+            gridParent.SuspendLayout()
+            gridParent.Controls.Remove(GridControl1)
             _embeddedQuickMenuHost = New Panel With {
                 .Name = "EmbeddedQuickMenuHost",
                 .Dock = DockStyle.Fill,
                 .BackColor = Color.White
             }
-            grid.Controls.Add(_embeddedQuickMenuHost)
-            grid.Controls.SetChildIndex(_embeddedQuickMenuHost, gridOrder)
+            gridParent.Controls.Add(_embeddedQuickMenuHost)
+            gridParent.Controls.SetChildIndex(_embeddedQuickMenuHost, gridOrder)
             GridControl1.Dock = DockStyle.Fill
             _embeddedQuickMenuHost.Controls.Add(GridControl1)
 
@@ -323,11 +323,11 @@ Partial Public Class perakendesatis
                 If _embeddedQuickMenuHost IsNot Nothing Then
                     ' If the failure came after the host was created, the container is recovered
                     ' from the host's parent.
-                    If grid Is Nothing Then
-                        grid = _embeddedQuickMenuHost.Parent
+                    If gridParent Is Nothing Then
+                        gridParent = _embeddedQuickMenuHost.Parent
                     End If
-                    If grid IsNot Nothing AndAlso gridOrder < 0 Then
-                        gridOrder = grid.Controls.GetChildIndex(_embeddedQuickMenuHost)
+                    If gridParent IsNot Nothing AndAlso gridOrder < 0 Then
+                        gridOrder = gridParent.Controls.GetChildIndex(_embeddedQuickMenuHost)
                     End If
 
                     ' The grid is taken out of the host before the host is disposed. Otherwise
@@ -347,10 +347,10 @@ Partial Public Class perakendesatis
 
                 ' Puts the grid back under the container only if it is not already there. The
                 ' saved index is checked against the current control count before it is used.
-                If grid IsNot Nothing AndAlso GridControl1.Parent IsNot grid Then
-                    grid.Controls.Add(GridControl1)
-                    If gridOrder >= 0 AndAlso gridOrder < grid.Controls.Count Then
-                        grid.Controls.SetChildIndex(GridControl1, gridOrder)
+                If gridParent IsNot Nothing AndAlso GridControl1.Parent IsNot gridParent Then
+                    gridParent.Controls.Add(GridControl1)
+                    If gridOrder >= 0 AndAlso gridOrder < gridParent.Controls.Count Then
+                        gridParent.Controls.SetChildIndex(GridControl1, gridOrder)
                     End If
                     GridControl1.Dock = DockStyle.Fill
                 End If
@@ -368,8 +368,8 @@ Partial Public Class perakendesatis
             ' place.
             PerakendeSatisLogger.Write(ex, "Sürətli menyu paneli yüklənmədi; satış ekranı köhnə qaydada davam edir.")
         Finally
-            If grid IsNot Nothing Then
-                grid.ResumeLayout(True)
+            If gridParent IsNot Nothing Then
+                gridParent.ResumeLayout(True)
             End If
         End Try
     End Sub
