@@ -262,21 +262,21 @@ Public Class nagdodenis
 
         Try
 
-            Dim gtq As Single
+            Dim remainingBalance As Single
             ' The remaining balance is parsed from the displayed text into a Single. The entry, a
             ' Decimal EditValue, is then compared with it late-bound.
-            gtq = qaliqSpinEdit.Text
+            remainingBalance = qaliqSpinEdit.Text
 
             If odenisspinedit.EditValue = 0 Then
 
 
             Else
 
-                If odenisspinedit.EditValue > gtq Then
+                If odenisspinedit.EditValue > remainingBalance Then
 
                     ' The rejection message goes to LabelControl5 on this form and the entry is
                     ' reset to zero, but focus is not moved back.
-                    LabelControl5.Text = "Ödənilən məbləğ maksimim " & CStr(gtq) + " olmalıdır"
+                    LabelControl5.Text = "Ödənilən məbləğ maksimim " & CStr(remainingBalance) + " olmalıdır"
                     LogPaymentWindow("ValidationFailed", "Type=Cash; Reason=AmountGreaterThanRemaining")
                     odenisspinedit.EditValue = 0
 
@@ -309,8 +309,8 @@ Public Class nagdodenis
 
         Try
 
-            Dim gtq As Single
-            gtq = qaliqSpinEdit.Text
+            Dim remainingBalance As Single
+            remainingBalance = qaliqSpinEdit.Text
 
 
             If odenisspinedit.EditValue = 0 Then
@@ -318,9 +318,9 @@ Public Class nagdodenis
 
             Else
 
-                If odenisspinedit.EditValue > gtq Then
+                If odenisspinedit.EditValue > remainingBalance Then
 
-                    LabelControl5.Text = "Ödənilən məbləğ maksimim " & CStr(gtq) + " olmalıdır"
+                    LabelControl5.Text = "Ödənilən məbləğ maksimim " & CStr(remainingBalance) + " olmalıdır"
                     LogPaymentWindow("ValidationFailed", "Type=Bank; Reason=AmountGreaterThanRemaining")
                     odenisspinedit.EditValue = 0
 
@@ -354,8 +354,8 @@ Public Class nagdodenis
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         Try
 
-            Dim gtq As Single
-            gtq = qaliqSpinEdit.Text
+            Dim remainingBalance As Single
+            remainingBalance = qaliqSpinEdit.Text
 
             If odenisspinedit.EditValue = 0 Then
 
@@ -375,9 +375,9 @@ Public Class nagdodenis
 
                 Else
 
-                    If odenisspinedit.EditValue > gtq Then
+                    If odenisspinedit.EditValue > remainingBalance Then
 
-                        LabelControl5.Text = "Ödənilən məbləğ maksimim " & CStr(gtq) + " olmalıdır"
+                        LabelControl5.Text = "Ödənilən məbləğ maksimim " & CStr(remainingBalance) + " olmalıdır"
                         LogPaymentWindow("ValidationFailed", "Type=Bonus; Reason=AmountGreaterThanRemaining")
                         odenisspinedit.EditValue = 0
 
@@ -532,13 +532,13 @@ Public Class nagdodenis
     ''' the fiscal call when a register is enabled; returns (type 6) save through nbiadesaxla.
     ''' </summary>
     Private Async Sub Button17_Click(sender As Object, e As EventArgs) Handles qaliqbutton.Click
-        Dim gtq As Single
+        Dim remainingBalance As Single
         Dim flowLabel As String
 
         Try
             ' Read once at the start, so every branch below compares against the same remaining
             ' value.
-            gtq = qaliqSpinEdit.Text
+            remainingBalance = qaliqSpinEdit.Text
             LogPaymentWindow("FinishClicked", "Button=OK")
 
             If perakendesatis.IdcariSpinEdit.EditValue = 1 Then
@@ -547,7 +547,7 @@ Public Class nagdodenis
                         ' The label comes from the provider name for FiscalRegisterProvider.None
                         ' and is used only in the log details.
                         flowLabel = FiscalRegisterSettings.ProviderName(FiscalRegisterProvider.None)
-                        If gtq = 0 Then
+                        If remainingBalance = 0 Then
                             perakendesatis.bonusspinedit.EditValue = (bonusspinedit.EditValue)
                             perakendesatis.nagdSpinEdit.EditValue = (nagdspinedit.EditValue)
                             perakendesatis.bankSpinEdit.EditValue = (bankspinedit.EditValue)
@@ -576,7 +576,7 @@ Public Class nagdodenis
 
                         End If
                     Else
-                        If gtq = 0 Then
+                        If remainingBalance = 0 Then
 
 
                             perakendesatis.bonusspinedit.EditValue = (bonusspinedit.EditValue)
@@ -607,7 +607,7 @@ Public Class nagdodenis
                     ' only produces the FinishClicked log.
                     If perakendesatis.IdtipSpinEdit.EditValue = 6 Then
 
-                        If gtq = 0 Then
+                        If remainingBalance = 0 Then
 
 
                             perakendesatis.bonusspinedit.EditValue = (bonusspinedit.EditValue)
@@ -645,7 +645,7 @@ Public Class nagdodenis
                     perakendesatis.bankSpinEdit.EditValue = (bankspinedit.EditValue)
 
                     ' The paid amount is set to the full sale total even when the three amounts do
-                    ' not add up to it, because gtq is not checked for these customers.
+                    ' not add up to it, because remainingBalance is not checked for these customers.
                     perakendesatis.odenenSpinEdit.EditValue = Convert.ToDecimal(perakendesatis.LabelControl5.Text)
 
 

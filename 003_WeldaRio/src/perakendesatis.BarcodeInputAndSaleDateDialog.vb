@@ -158,8 +158,8 @@ Partial Public Class perakendesatis
                 Else
                     e.SuppressKeyPress = True
                     e.Handled = True
-                    Dim itt = PerakendeSatisInteractionSettingsService.Load()
-                    TriggerCashPaymentShortcut(itt.CashPaymentShortcut)
+                    Dim interactionSettings = PerakendeSatisInteractionSettingsService.Load()
+                    TriggerCashPaymentShortcut(interactionSettings.CashPaymentShortcut)
                 End If
             ElseIf e.KeyCode = Keys.Space Then
                 ' Reaching this branch means Space is not the configured cash shortcut. It is

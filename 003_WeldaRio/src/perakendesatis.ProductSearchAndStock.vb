@@ -53,23 +53,23 @@ Partial Public Class perakendesatis
             ' Fill returns the number of product rows found for the barcode. Only a count of
             ' exactly 1 is handled, so a barcode matching several products falls through every
             ' branch and nothing is added.
-            Dim a As Integer = MehsulaxtarTableAdapter.Fill(Setperakende.mehsulaxtar, barkod)
+            Dim foundCount As Integer = MehsulaxtarTableAdapter.Fill(Setperakende.mehsulaxtar, barkod)
 
-            If a = 0 Then
+            If foundCount = 0 Then
                 ses()
 
                 TextEdit1.Focus()
                 TextEdit1.Text = ""
                 CustomMessageError.Show("Barkod tapılmadı")
 
-            ElseIf a = 1 AndAlso MehsulaxtarBindingSource.Current("aktiv") = 0 Then
+            ElseIf foundCount = 1 AndAlso MehsulaxtarBindingSource.Current("aktiv") = 0 Then
 
                 ses()
                 TextEdit1.Focus()
                 TextEdit1.Text = ""
                 CustomMessageError.Show(MehsulaxtarBindingSource.Current("mehsul") & "  Satışa İcazə Yoxdur")
 
-            ElseIf a = 1 Then
+            ElseIf foundCount = 1 Then
                 Dim satiqiymet As Decimal
                 satiqiymet = Convert.ToDecimal(MehsulaxtarBindingSource.Current("sqiymet"))
                 If satiqiymet = 0 Then
@@ -404,16 +404,16 @@ Partial Public Class perakendesatis
             Dim hasQaliq As Boolean = False
             Dim qaliqVal As Decimal = TryGetQaliq(son7, hasQaliq)
 
-            Dim afa As Integer = MehsulaxtarTableAdapter.Fill(Setperakende.mehsulaxtar, son7)
+            Dim foundCount As Integer = MehsulaxtarTableAdapter.Fill(Setperakende.mehsulaxtar, son7)
 
-            If afa = 0 Then
+            If foundCount = 0 Then
 
                 ses()
                 TextEdit1.Text = ""
                 TextEdit1.Focus()
                 CustomMessageError.Show("Barkod tapılmadı")
 
-            ElseIf afa = 1 AndAlso MehsulaxtarBindingSource.Current("aktiv") = 0 Then
+            ElseIf foundCount = 1 AndAlso MehsulaxtarBindingSource.Current("aktiv") = 0 Then
                 ses()
                 TextEdit1.Text = ""
                 TextEdit1.Focus()
@@ -421,7 +421,7 @@ Partial Public Class perakendesatis
 
             Else
 
-                If afa = 1 Then
+                If foundCount = 1 Then
 
                     Dim satiqiymet As Decimal
                     satiqiymet = Convert.ToDecimal(MehsulaxtarBindingSource.Current("sqiymet"))
