@@ -20,7 +20,7 @@ Public Class PosProgram
     Private ReadOnly previousConnection As String
     Private ReadOnly driven As New List(Of Type) ' the forms a test is working on: the closer leaves them
 
-    ''' <summary>A new database with 001's base schema and seed (version 0), as 001-1 makes it; returns its connection string.</summary>
+    ''' <summary>A new database with 001's base schema and seed (version 0), as SqlDbGenerator.CreateDatabaseIfNotExist makes it; returns its connection string.</summary>
     Public Shared Function NewDatabase(prefix As String) As String
         Dim server = Environment.GetEnvironmentVariable("STANDIN_SQL_CONNECTION")
         If String.IsNullOrWhiteSpace(server) Then server = "Data Source=127.0.0.1,1433;User ID=sa;Password=standin;Encrypt=False;"
