@@ -1,9 +1,9 @@
 ''' <summary>
-''' Records one cash payment per entry, in two phases tracked by the i flag. yeni reloads the lookup
+''' Records one cash payment per entry, in two phases tracked by the isNewEntry flag. yeni reloads the lookup
 ''' tables and Ayar, sets column defaults on hereketler (including the next expense number) and adds
 ''' a blank row through HereketlerBindingSource. The first save (saxla) validates the fields,
 ''' writes the movement row, then advances Ayar's mexaricno counter and writes Ayar, and switches
-''' i to False. Later saves of the same row go through deyisensaxla, which writes the row without
+''' isNewEntry to False. Later saves of the same row go through deyisensaxla, which writes the row without
 ''' touching the counter. Both saves end in yukle, which refreshes and positions the receipts list
 ''' on the saved row; a row must have been added by yeni before any save.
 ''' </summary>
@@ -12,7 +12,7 @@ Public Class kassacixis
     ''' True until the current row is first saved, so Save takes the counter-advancing path; False
     ''' afterwards, so Save only updates the row.
     ''' </summary>
-    Public i As Boolean = True
+    Public isNewEntry As Boolean = True
     Private Sub HereketlerBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
         Me.HereketlerBindingSource.EndEdit()
@@ -43,7 +43,7 @@ Public Class kassacixis
             Button4.Enabled = False
             Button5.Enabled = False
             HereketlerBindingSource.AddNew()
-            i = True
+            isNewEntry = True
 
 
         Catch ex As Exception
@@ -69,9 +69,9 @@ Public Class kassacixis
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             ' Chooses first save versus re-save of the same row.
-            If i = True Then
+            If isNewEntry = True Then
                 saxla()
-            ElseIf i = False Then
+            ElseIf isNewEntry = False Then
                 deyisensaxla()
             End If
         Catch ex As Exception
@@ -118,7 +118,7 @@ Public Class kassacixis
                 Button5.Enabled = True
                 ' Must run while the saved row is still current, since yukle reads its id.
                 yukle()
-                i = False
+                isNewEntry = False
             End If
         Catch ex As Exception
             ' Errors are shown to the user.
@@ -153,7 +153,7 @@ Public Class kassacixis
                 Button4.Enabled = True
                 Button5.Enabled = True
                 yukle()
-                i = False
+                isNewEntry = False
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -204,7 +204,7 @@ Public Class kassacixis
     End Sub
 
     ''' <summary>
-    ''' Starts a fresh entry and resets i to first-save mode.
+    ''' Starts a fresh entry and resets isNewEntry to first-save mode.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try

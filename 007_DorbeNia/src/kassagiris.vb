@@ -4,7 +4,7 @@ Public Class kassagiris
     ''' routines set it to False afterwards, so later presses go to deyisensaxla and re-save the
     ''' same row.
     ''' </summary>
-    Public i As Boolean = True
+    Public isNewEntry As Boolean = True
     Private Sub HereketlerBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
         Me.Validate()
         Me.HereketlerBindingSource.EndEdit()
@@ -33,7 +33,7 @@ Public Class kassagiris
             Button4.Enabled = False
             Button5.Enabled = False
             HereketlerBindingSource.AddNew()
-            i = True
+            isNewEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -59,9 +59,9 @@ Public Class kassagiris
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
-            If i = True Then
+            If isNewEntry = True Then
                 saxla()
-            ElseIf i = False Then
+            ElseIf isNewEntry = False Then
                 deyisensaxla()
             End If
         Catch ex As Exception
@@ -103,7 +103,7 @@ Public Class kassagiris
                 Button5.Enabled = True
                 ' Refreshes the receipt list, then switches later saves to the edit path.
                 Me.yukle()
-                i = False
+                isNewEntry = False
             End If
         Catch exc As Exception
             MsgBox(exc.Message)
@@ -136,7 +136,7 @@ Public Class kassagiris
                 Button4.Enabled = True
                 Button5.Enabled = True
                 Me.yukle()
-                i = False
+                isNewEntry = False
             End If
         Catch exc As Exception
             MsgBox(exc.Message)

@@ -7,7 +7,7 @@ Imports DevExpress.XtraEditors.Repository
 ''' Code-behind for the receipt form: yeni reloads the lookup tables, sets column defaults and adds
 ''' a blank movement row that the bound editors show. Button3 sends the first save of that row to
 ''' saxla, which also advances the receipt counter kept in Ayar, and later saves of the same row to
-''' deyisen, which only rewrites it. The flag i shared by these methods decides which path runs.
+''' deyisen, which only rewrites it. The flag isNewEntry shared by these methods decides which path runs.
 ''' After either save, yukle reloads the account list on Esasform and moves it to the saved account.
 ''' </summary>
 Public Class medaxil
@@ -15,7 +15,7 @@ Public Class medaxil
     ''' True while the current row has never been stored; saxla and deyisen set it False after a
     ''' successful save, and yeni sets it True again.
     ''' </summary>
-    Public i As Boolean = True
+    Public isNewEntry As Boolean = True
     Public Sub yeni()
         Try
             Me.KassalarTableAdapter.Fill(Me.Setodemeler.kassalar)
@@ -44,7 +44,7 @@ Public Class medaxil
             Me.Button4.Enabled = False
             ' AddNew runs after the defaults are set so that the new row picks them up.
             Me.HereketlerBindingSource.AddNew()
-            i = True
+            isNewEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -53,9 +53,9 @@ Public Class medaxil
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         Try
-            If i = True Then
+            If isNewEntry = True Then
                 saxla()
-            ElseIf i = False Then
+            ElseIf isNewEntry = False Then
 
                 deyisen()
 
@@ -99,7 +99,7 @@ Public Class medaxil
                 Me.Button4.Enabled = True
                 yukle()
                 Me.LabelControl1.Text = "Uğurlu əməliyyat"
-                i = False
+                isNewEntry = False
             End If
 
         Catch ex As Exception
@@ -137,7 +137,7 @@ Public Class medaxil
                 Me.Button4.Enabled = True
                 Me.LabelControl1.Text = "Uğurlu əməliyyat"
                 yukle()
-                i = False
+                isNewEntry = False
             End If
 
         Catch ex As Exception

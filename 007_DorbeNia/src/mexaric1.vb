@@ -5,7 +5,7 @@ Public Class mexaric1
     ''' True while the bound row is a new receipt, so Save goes to saxla; a successful save sets it
     ''' to False, and later Saves go to deyisen for the same row until yeni sets it back to True.
     ''' </summary>
-    Public i As Boolean = True
+    Public isNewEntry As Boolean = True
 
     ''' <summary>
     ''' Prepares a blank receipt. The column defaults are set before AddNew because a DataTable
@@ -36,7 +36,7 @@ Public Class mexaric1
             ' Yeni stays disabled until saxla or deyisen succeeds and enables it again.
             Button4.Enabled = False
             HereketlerBindingSource.AddNew()
-            i = True
+            isNewEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -44,11 +44,11 @@ Public Class mexaric1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
-            ' While i is False, the comparison with 0 is true, so an already saved receipt is
+            ' While isNewEntry is False, the comparison with 0 is true, so an already saved receipt is
             ' saved again through deyisen.
-            If i Then
+            If isNewEntry Then
                 saxla()
-            ElseIf i = 0 Then
+            ElseIf isNewEntry = 0 Then
                 deyisen()
             End If
         Catch ex As Exception
@@ -102,7 +102,7 @@ Public Class mexaric1
                 LabelControl1.Text = "Uğurlu əməliyyat"
                 ' This is reached only after both updates succeed, so a failed save still leaves
                 ' the form in insert mode.
-                i = False
+                isNewEntry = False
             End If
         Catch ex As Exception
             MsgBox("Xəta baş verdi: " & ex.Message)
@@ -142,7 +142,7 @@ Public Class mexaric1
                 Button4.Enabled = True
                 LabelControl1.Text = "Uğurlu əməliyyat"
                 yukle()
-                i = False
+                isNewEntry = False
             End If
         Catch ex As Exception
             MsgBox("Xəta baş verdi: " & ex.Message)
@@ -188,7 +188,7 @@ Public Class mexaric1
     End Sub
 
     ''' <summary>
-    ''' Starts the next receipt through yeni, which resets i so that the next Save inserts.
+    ''' Starts the next receipt through yeni, which resets isNewEntry so that the next Save inserts.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Try
