@@ -7,7 +7,7 @@ Imports DbProcesses
 ''' and restores the grid layout from an XML file when the form opens and saves it when the form
 ''' closes. The caller sets idcari before showing the form. The grid stays empty until "show all"
 ''' loads every row for that account, or the filter button loads only the rows between the two date
-''' editors. Each load records in t which mode was used, and the print handler reads t to choose the
+''' editors. Each load records in showsAll which mode was used, and the print handler reads showsAll to choose the
 ''' statement wording and parameters. Excel export and printing both use whatever rows the grid
 ''' currently holds, and a double-click opens the focused row's source document in another form.
 ''' </summary>
@@ -26,7 +26,7 @@ Public Class carihereketler
     ''' True after the show-all load and False after a date-filtered load; it starts False, so
     ''' printing uses the date-range wording until show-all has been used.
     ''' </summary>
-    Public t As Boolean
+    Public showsAll As Boolean
     ''' <summary>
     ''' Must be set before any load, because both fill queries receive it as the account key.
     ''' </summary>
@@ -62,7 +62,7 @@ Public Class carihereketler
         Try
             ' Print reads this flag to describe the statement as the full history rather than a
             ' date range.
-            t = True
+            showsAll = True
             DateEdit1.EditValue = tarix1
             DateEdit2.EditValue = tarix2
             ' ClearBeforeFill is set in the designer, so this replaces the earlier rows instead of
@@ -76,8 +76,8 @@ Public Class carihereketler
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Try
-            t = False
-            ' The editors' values are passed unchanged, together with idcari; t is cleared first
+            showsAll = False
+            ' The editors' values are passed unchanged, together with idcari; showsAll is cleared first
             ' so a later print uses the date-range wording.
             CarihereketqaliqTableAdapter.FillBy1(Setcarihereket.Carihereketqaliq, DateEdit1.EditValue, DateEdit2.EditValue, idcari)
         Catch ex As Exception
@@ -183,7 +183,7 @@ Public Class carihereketler
                     End If
 
 
-                    If t = True Then
+                    If showsAll = True Then
                         ' In show-all mode the start date comes from the first row, not from the
                         ' editors, which were reset to today.
                         Dim tarix1 As Date = Convert.ToDateTime(GridView1.GetRowCellValue(0, "tarix1"))
