@@ -9,7 +9,7 @@ Imports System.Windows.Forms
 ''' the form and re-hosts that same hyperlink inside a four-row layout: header, description with
 ''' area chips, website row, and version with a close button. It then picks the link text from a
 ''' runtime snapshot and writes it into the hyperlink. Clicking the hyperlink turns its text into an
-''' absolute URL and hands it to the shell, and the close button calls wu.
+''' absolute URL and hands it to the shell, and the close button calls CloseWindow.
 ''' </summary>
 Public Class haqqinda
     ''' <summary>
@@ -197,8 +197,8 @@ Public Class haqqinda
         closeButton.Appearance.Font = New Font("Segoe UI", 9.5F, FontStyle.Bold)
         closeButton.Appearance.Options.UseFont = True
         ' The handler is wired here because the button exists only in code. VB's relaxed delegate
-        ' conversion lets the parameterless wu handle Click.
-        AddHandler closeButton.Click, AddressOf Me.wu
+        ' conversion lets the parameterless CloseWindow handle Click.
+        AddHandler closeButton.Click, AddressOf Me.CloseWindow
 
         footer.Controls.Add(versionLabel, 0, 0)
         footer.Controls.Add(closeButton, 1, 0)
@@ -279,7 +279,7 @@ Public Class haqqinda
     ''' <summary>
     ''' The close button's handler and the window's only in-form way to close.
     ''' </summary>
-    Private Sub wu()
+    Private Sub CloseWindow()
         Me.Close()
     End Sub
 End Class
