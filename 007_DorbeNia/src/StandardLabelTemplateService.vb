@@ -153,14 +153,14 @@ Public Module StandardLabelTemplateService
         Dim createdAt As String = DateTime.Now.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture)
         ' The band's DataSource must equal the TableDataSource name that CreateDictionary writes.
         ' Both come from the same binding, so they always agree.
-        Dim dataBand As New XElement("DataBand", New XAttribute("Name", "Data1"), New XAttribute("Width", F(pageWidth)), New XAttribute("Height", F(pageHeight)), New XAttribute("DataSource", binding.TableName), New XAttribute("Border.Lines", "All"))
+        Dim dataBand As New XElement("DataBand", New XAttribute("Name", "Data1"), New XAttribute("Width", FormatMeasure(pageWidth)), New XAttribute("Height", FormatMeasure(pageHeight)), New XAttribute("DataSource", binding.TableName), New XAttribute("Border.Lines", "All"))
 
         AddLayoutObjects(dataBand, spec, binding, pageWidth, pageHeight)
 
         ' The StandardTemplateVersion attribute is what ShouldRegenerateExistingTemplate reads
         ' back later. PaperWidth and PaperHeight take millimetres, whereas the band and its
         ' objects use converted report units.
-        Dim document As New XDocument(New XDeclaration("1.0", "utf-8", Nothing), New XElement("Report", New XAttribute("ScriptLanguage", "Vb"), New XAttribute("ReportInfo.Created", createdAt), New XAttribute("ReportInfo.Modified", createdAt), New XAttribute("ReportInfo.CreatorVersion", "2024.2.0.0"), New XAttribute("ReportInfo.Description", "Standard premium clean label"), New XAttribute("ReportInfo.StandardTemplateName", spec.Name), New XAttribute("ReportInfo.StandardTemplateVersion", GetTemplateVersion(spec)), New XAttribute("PrintSettings.ShowDialog", "false"), CreateDictionary(binding), New XElement("ReportPage", New XAttribute("Name", "Page1"), New XAttribute("PaperWidth", F(spec.WidthMm)), New XAttribute("PaperHeight", F(spec.HeightMm)), New XAttribute("LeftMargin", "0"), New XAttribute("TopMargin", "0"), New XAttribute("RightMargin", "0"), New XAttribute("BottomMargin", "0"), New XAttribute("Watermark.Font", "Arial, 60pt"), dataBand)))
+        Dim document As New XDocument(New XDeclaration("1.0", "utf-8", Nothing), New XElement("Report", New XAttribute("ScriptLanguage", "Vb"), New XAttribute("ReportInfo.Created", createdAt), New XAttribute("ReportInfo.Modified", createdAt), New XAttribute("ReportInfo.CreatorVersion", "2024.2.0.0"), New XAttribute("ReportInfo.Description", "Standard premium clean label"), New XAttribute("ReportInfo.StandardTemplateName", spec.Name), New XAttribute("ReportInfo.StandardTemplateVersion", GetTemplateVersion(spec)), New XAttribute("PrintSettings.ShowDialog", "false"), CreateDictionary(binding), New XElement("ReportPage", New XAttribute("Name", "Page1"), New XAttribute("PaperWidth", FormatMeasure(spec.WidthMm)), New XAttribute("PaperHeight", FormatMeasure(spec.HeightMm)), New XAttribute("LeftMargin", "0"), New XAttribute("TopMargin", "0"), New XAttribute("RightMargin", "0"), New XAttribute("BottomMargin", "0"), New XAttribute("Watermark.Font", "Arial, 60pt"), dataBand)))
         document.Save(reportPath)
     End Sub
 
@@ -325,7 +325,7 @@ Public Module StandardLabelTemplateService
     ''' added only when given, so plain text objects keep the report defaults.
     ''' </summary>
     Private Function CreateText(name As String, left As Double, top As Double, width As Double, height As Double, text As String, font As String, horzAlign As String, vertAlign As String, Optional fillColor As String = Nothing, Optional textFillColor As String = Nothing) As XElement
-        Dim textObject As New XElement("TextObject", New XAttribute("Name", name), New XAttribute("Left", F(left)), New XAttribute("Top", F(top)), New XAttribute("Width", F(width)), New XAttribute("Height", F(height)), New XAttribute("Text", text), New XAttribute("HorzAlign", horzAlign), New XAttribute("VertAlign", vertAlign), New XAttribute("WordWrap", "true"), New XAttribute("Trimming", "EllipsisCharacter"), New XAttribute("Font", font))
+        Dim textObject As New XElement("TextObject", New XAttribute("Name", name), New XAttribute("Left", FormatMeasure(left)), New XAttribute("Top", FormatMeasure(top)), New XAttribute("Width", FormatMeasure(width)), New XAttribute("Height", FormatMeasure(height)), New XAttribute("Text", text), New XAttribute("HorzAlign", horzAlign), New XAttribute("VertAlign", vertAlign), New XAttribute("WordWrap", "true"), New XAttribute("Trimming", "EllipsisCharacter"), New XAttribute("Font", font))
         If Not String.IsNullOrWhiteSpace(fillColor) Then
             textObject.Add(New XAttribute("Fill.Color", fillColor))
         End If
@@ -342,7 +342,7 @@ Public Module StandardLabelTemplateService
     ''' computed box. The symbology is Code128 with automatic encoding.
     ''' </summary>
     Private Function CreateBarcode(name As String, left As Double, top As Double, width As Double, height As Double, dataColumn As String) As XElement
-        Return New XElement("BarcodeObject", New XAttribute("Name", name), New XAttribute("Left", F(left)), New XAttribute("Top", F(top)), New XAttribute("Width", F(width)), New XAttribute("Height", F(height)), New XAttribute("AutoSize", "false"), New XAttribute("DataColumn", dataColumn), New XAttribute("AllowExpressions", "true"), New XAttribute("ShowText", "false"), New XAttribute("Barcode", "Code128"), New XAttribute("Barcode.AutoEncode", "true"))
+        Return New XElement("BarcodeObject", New XAttribute("Name", name), New XAttribute("Left", FormatMeasure(left)), New XAttribute("Top", FormatMeasure(top)), New XAttribute("Width", FormatMeasure(width)), New XAttribute("Height", FormatMeasure(height)), New XAttribute("AutoSize", "false"), New XAttribute("DataColumn", dataColumn), New XAttribute("AllowExpressions", "true"), New XAttribute("ShowText", "false"), New XAttribute("Barcode", "Code128"), New XAttribute("Barcode.AutoEncode", "true"))
     End Function
 
     ''' <summary>
@@ -408,14 +408,14 @@ Public Module StandardLabelTemplateService
     ''' </summary>
     Private Function FontSize(pageHeight As Double, minimum As Double, maximum As Double, ratio As Double) As String
         Dim size As Double = Math.Min(maximum, Math.Max(minimum, pageHeight * ratio))
-        Return F(size)
+        Return FormatMeasure(size)
     End Function
 
     ''' <summary>
     ''' Invariant culture guarantees a dot as the decimal separator in the XML whatever the regional
     ''' settings. Up to two decimals are kept, so 51.408 becomes "51.41" and 48 becomes "48".
     ''' </summary>
-    Private Function F(value As Double) As String
+    Private Function FormatMeasure(value As Double) As String
         Return value.ToString("0.##", CultureInfo.InvariantCulture)
     End Function
 
