@@ -42,7 +42,7 @@ Friend Class MobilSayimQuantityForm
         _quantity.Properties.MinValue = 0D
         _quantity.Properties.MaxValue = Decimal.MaxValue
         ' The n3 mask allows up to three decimals, for example 12.345.
-        CType(_quantity.Properties, RepositoryItemTextEdit).Mask.EditMask = "n3"
+        _quantity.Properties.Mask.EditMask = "n3"
         _quantity.EditValue = counted
         Dim q2 = New LabelControl With {.Text = "Maya qiyməti", .Location = New Drawing.Point(20, 95)}
         _price.Location = New Drawing.Point(160, 90)
@@ -50,7 +50,7 @@ Friend Class MobilSayimQuantityForm
         _price.Properties.MinValue = 0D
         _price.Properties.MaxValue = Decimal.MaxValue
         ' Cost price allows four decimals, for example 1.2500.
-        CType(_price.Properties, RepositoryItemTextEdit).Mask.EditMask = "n4"
+        _price.Properties.Mask.EditMask = "n4"
         _price.EditValue = price
 
         ' Each button's DialogResult closes the modal dialog with that result, and

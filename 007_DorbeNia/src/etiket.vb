@@ -233,7 +233,7 @@ Public Class etiket
         Try
 
             If ListBoxControl1.ItemCount = 0 Then Exit Sub
-            Dim oldName As String = System.IO.Path.Combine("Raport\barkod", CType(ListBoxControl1.SelectedItem, Object).ToString)
+            Dim oldName As String = System.IO.Path.Combine("Raport\barkod", ListBoxControl1.SelectedItem.ToString)
 
 
         Catch ex As Exception
@@ -248,7 +248,7 @@ Public Class etiket
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
         Try
             If ListBoxControl1.ItemCount = 0 Then Exit Sub
-            Dim reportPath As String = System.IO.Path.Combine(TemplateDefaultKey, CType(ListBoxControl1.SelectedItem, Object).ToString)
+            Dim reportPath As String = System.IO.Path.Combine(TemplateDefaultKey, ListBoxControl1.SelectedItem.ToString)
 
             Report1.Load(reportPath & ".frx")
             Report1.Design()
@@ -439,7 +439,7 @@ Public Class etiket
             ListBoxControl1.SelectedIndex = 0
         End If
 
-        Return System.IO.Path.Combine(TemplateDefaultKey, CType(ListBoxControl1.SelectedItem, Object).ToString & ".frx")
+        Return System.IO.Path.Combine(TemplateDefaultKey, ListBoxControl1.SelectedItem.ToString & ".frx")
     End Function
 
 End Class

@@ -89,7 +89,7 @@ Public Class sayilmiyanlarrapor
         _summaryLabel.Dock = DockStyle.Fill
         _summaryLabel.Padding = New Padding(14, 0, 0, 0)
         _summaryLabel.Appearance.Font = New System.Drawing.Font("Segoe UI", 10.5!, System.Drawing.FontStyle.Bold)
-        _summaryLabel.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer))
+        _summaryLabel.Appearance.ForeColor = System.Drawing.Color.FromArgb(155, 35, 35)
         _summaryLabel.Appearance.Options.UseFont = True
         _summaryLabel.Appearance.Options.UseForeColor = True
         _summaryLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None

@@ -1060,7 +1060,7 @@ Public Class stoklarcontrol
     ''' </summary>
     Private Sub GridView_ShowCustomizationForm(sender As Object, e As EventArgs) Handles GridView1.ShowCustomizationForm
         Dim grid As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-        AddHandler CType(grid.CustomizationForm, Form).FormClosing, Sub() Layoutsaxla()
+        AddHandler grid.CustomizationForm.FormClosing, Sub() Layoutsaxla()
     End Sub
     ''' <summary>
     ''' Each column move or resize saves the layout at once, so the file always matches the last
