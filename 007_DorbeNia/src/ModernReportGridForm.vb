@@ -1340,8 +1340,7 @@ Public MustInherit Class ModernReportGridForm
             Return rowView.Row
         End If
 
-        Dim directRow As DataRow = TryCast(rowObject, DataRow)
-        Return directRow
+        Return TryCast(rowObject, DataRow)
     End Function
 
     ''' <summary>
