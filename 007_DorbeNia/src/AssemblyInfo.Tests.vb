@@ -1,2 +1,2 @@
-' The jobs' tests (tests/DorbeNia.Tests) call the Friend services the tool windows use.
+' The tests in tests/DorbeNia.Tests call the Friend services the tool windows use.
 <Assembly: Runtime.CompilerServices.InternalsVisibleTo("DorbeNia.Tests")>
