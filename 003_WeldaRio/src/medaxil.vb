@@ -2,14 +2,14 @@ Imports System.Convert
 ''' <summary>
 ''' Each entry is a new or existing row of hereketler, edited through controls bound to
 ''' HereketlerBindingSource. yeni prepares a new row. The Save and Save-and-receipt buttons both go
-''' through SaveCurrent, which picks saxla or deyisen according to the flag isNewRow.
+''' through SaveCurrent, which picks saxla or deyisen according to the flag isNewEntry.
 ''' </summary>
 Public Class medaxil
     ''' <summary>
     ''' True while the current row has not been saved yet. A successful saxla or deyisen sets it to
     ''' False, and yeni sets it back to True.
     ''' </summary>
-    Public isNewRow As Boolean = True
+    Public isNewEntry As Boolean = True
     ''' <summary>
     ''' The column defaults must be set before AddNew, because the new row takes its initial values
     ''' from them. Any exception is shown in a message box, and then no row is added.
@@ -33,7 +33,7 @@ Public Class medaxil
             Setodemeler.hereketler.nomreColumn.DefaultValue = AyarBindingSource.Current("medaxilno") + 1
             Me.LabelControl1.Text = ""
             Me.HereketlerBindingSource.AddNew()
-            isNewRow = True
+            isNewEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -53,7 +53,7 @@ Public Class medaxil
     ''' depend on that result.
     ''' </summary>
     Private Function SaveCurrent() As Boolean
-        If isNewRow Then
+        If isNewEntry Then
             Return saxla()
         Else
             Return deyisen()
@@ -124,7 +124,7 @@ Public Class medaxil
                 LabelControl1.Text = "Uğurlu əməliyyat"
                 ' From here on, saving the same row goes through deyisen, so the receipt counter
                 ' is advanced only once per new entry.
-                isNewRow = False
+                isNewEntry = False
                 Return True
             End If
         Catch ex As Exception
@@ -161,7 +161,7 @@ Public Class medaxil
                 Setodemeler.AcceptChanges()
                 LabelControl1.Text = "Uğurlu əməliyyat"
                 yukle()
-                isNewRow = False
+                isNewEntry = False
                 Return True
             End If
         Catch ex As Exception

@@ -37,7 +37,7 @@ Public Class mexaric1
             Me.HereketlerBindingSource.AddNew()
             ' Marks the new row as new, so the next save goes through saxla and advances the
             ' receipt counter.
-            isNewRow = True
+            isNewEntry = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -46,7 +46,7 @@ Public Class mexaric1
     ''' True while the current row has never been saved. saxla sets it to False, so later saves of
     ''' the same row go to deyisen and do not advance the counter again.
     ''' </summary>
-    Public isNewRow As Boolean = True
+    Public isNewEntry As Boolean = True
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
             SaveCurrent()
@@ -56,11 +56,11 @@ Public Class mexaric1
     End Sub
 
     ''' <summary>
-    ''' Picks the insert path or the edit path from isNewRow. It returns True only when validation passed
+    ''' Picks the insert path or the edit path from isNewEntry. It returns True only when validation passed
     ''' and the write succeeded.
     ''' </summary>
     Private Function SaveCurrent() As Boolean
-        If isNewRow Then Return saxla() Else Return deyisen()
+        If isNewEntry Then Return saxla() Else Return deyisen()
     End Function
     Private Sub ButtonQebz_Click(sender As Object, e As EventArgs) Handles ButtonQebz.Click
         Try
@@ -112,7 +112,7 @@ Public Class mexaric1
                 Call yukle()
                 Me.LabelControl1.Text = "Uğurlu əməliyyat"
                 ' From now on, further clicks edit this saved row instead of inserting a new one.
-                isNewRow = False
+                isNewEntry = False
                 Return True
             End If
 
@@ -149,7 +149,7 @@ Public Class mexaric1
                 Me.Setodemeler.AcceptChanges()
                 Me.LabelControl1.Text = "Uğurlu əməliyyat"
                 Call yukle()
-                isNewRow = False
+                isNewEntry = False
                 Return True
             End If
         Catch ex As Exception
