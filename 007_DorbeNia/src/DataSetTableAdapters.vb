@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
-' The table adapters whose DataTables the typed DataSets hold but whose adapter classes were
-' missing. Each names its select (the same shape as its DataTable) and the queries its callers use.
+' Table adapters of typed DataSets whose designer files hold the DataTable but not its adapter.
+' Each names its select (the same shape as its DataTable) and the queries its callers use.
 
 Namespace SETETIKETTableAdapters
     Partial Public Class MehsulaxtarTableAdapter
