@@ -573,7 +573,7 @@ Partial Public Class Esasform
     Private Sub BarButtonItem23_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem23.ItemClick
         Try
             SuperTabControl1.SelectedTabIndex = 2
-            ' v is set on the default instance before the defaults and the new rows, so the form
+            ' IsNewInvoice is set on the default instance before the defaults and the new rows, so the form
             ' sees it when ShowDialog runs.
             alisqaytarma.IsNewInvoice = True
             alisqaytarma.Setalis.Qaimeler.tarix1Column.DefaultValue = Date.Today

@@ -237,7 +237,7 @@ Public Class satiscontrol
             End If
             If deyer = 5 And GridView1.GetFocusedRow("satistipid") = 1 Then
 
-                ' Loads the invoice header and its lines by id into the editor's own dataset. v is
+                ' Loads the invoice header and its lines by id into the editor's own dataset. IsNewInvoice is
                 ' set False here, whereas the new-invoice path sets it True.
                 yenisatisfaktura.QaimelerTableAdapter.FillBy(yenisatisfaktura.Setperakende.Qaimeler, id)
                 yenisatisfaktura.PerakendemalhereketTableAdapter.FillBy2(yenisatisfaktura.Setperakende.Perakendemalhereket, id)
