@@ -53,7 +53,7 @@ Partial Public Class alisqaytarma
     Sub axtaris()
         Try
             Dim scannedBarcode As String
-            scannedBarcode = TextEdit1.Text.ToString()
+            scannedBarcode = TextEdit1.Text
 
             ' FillBy returns the number of matching products; zero means the barcode is unknown,
             ' and more than one match falls through without adding anything.

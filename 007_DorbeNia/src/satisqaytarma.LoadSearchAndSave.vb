@@ -53,7 +53,7 @@ Partial Public Class satisqaytarma
     Sub axtaris()
         Try
             Dim brk As String
-            brk = TextEdit1.Text.ToString
+            brk = TextEdit1.Text
             ' FillBy returns the number of product rows found for the barcode. A match of more
             ' than one row fits neither branch, so nothing is added.
             If MehsulaxtarTableAdapter.FillBy(Setalis.mehsulaxtar, brk) = 0 Then

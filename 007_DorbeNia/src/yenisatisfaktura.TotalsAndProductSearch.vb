@@ -102,7 +102,7 @@ Partial Public Class yenisatisfaktura
     ''' </summary>
     Sub axtaris()
         Try
-            Dim sure As String = Me.TextEdit1.Text.ToString()
+            Dim sure As String = Me.TextEdit1.Text
             Me.MehsulqaliqTableAdapter.Fill(Me.Setperakende.mehsulqaliq, sure)
             Dim exist As Integer
             exist = Me.MehsulaxtarTableAdapter.Fill(Me.Setperakende.mehsulaxtar, sure)
