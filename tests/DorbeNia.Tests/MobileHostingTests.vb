@@ -88,6 +88,9 @@ Public Class MobileHostingTests
                                  form.LookUpEdit1.EditValue = CInt(JobsDatabase.Scalar("SELECT id FROM istifadeciler WHERE istifadeci = @p0", user))
                                  form.TextEdit1.Text = password
                                  form.SimpleButton1.PerformClick()
+                                 ' The main form's Shown goes on after a delay with the licence check: it ends here, in this
+                                 ' class, and not during the next class's test.
+                                 MainMenuData.Until(Function() DorbeNia.My.MyProject.Forms.Esasform.lisencelabel.Text <> "Lisenziya")
                              End Sub, DialogResult.OK)
         Return DorbeNia.My.MyProject.Forms.Esasform
     End Function
