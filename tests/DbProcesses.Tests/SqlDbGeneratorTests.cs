@@ -31,4 +31,15 @@ public class SqlDbGeneratorTests
         insert.Parameters.AddWithValue("@barkod", "T001-1");
         Assert.Equal(0m, Convert.ToDecimal(insert.ExecuteScalar()));
     }
+
+    [Fact]
+    public async Task A_database_name_with_brackets_is_created_under_that_name()
+    {
+        var name = "dbgen_" + Guid.NewGuid().ToString("N")[..8] + " [filial]";
+        var master = new SqlConnectionStringBuilder(Server) { InitialCatalog = "master" };
+
+        await SqlDbGenerator.CreateDatabaseIfNotExist(new SqlConnectionStringBuilder(Server), name);
+
+        Assert.True(await SqlDbGenerator.IsDbExist(master, name));
+    }
 }

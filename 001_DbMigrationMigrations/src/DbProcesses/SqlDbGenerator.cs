@@ -35,7 +35,7 @@ namespace DbProcesses
             using (SqlConnection conn = new SqlConnection(connStringBuilder.ConnectionString))
             {
                 conn.Open();
-                var createTemplateCommand = string.Format(SqlScriptTemplate_CreateDbCommand, databaseName);
+                var createTemplateCommand = string.Format(SqlScriptTemplate_CreateDbCommand, databaseName.Replace("]", "]]"));
                 SqlCommand command = new SqlCommand(createTemplateCommand, conn);
                 await command.ExecuteNonQueryAsync();
                 conn.Close();
@@ -48,7 +48,7 @@ namespace DbProcesses
             using (SqlConnection conn = new SqlConnection(connStringBuilder.ConnectionString))
             {
                 conn.Open();
-                var sqlCommandFullText = string.Format(SqlScriptTemplate_CreateDbSchemaCommand, databaseName);
+                var sqlCommandFullText = string.Format(SqlScriptTemplate_CreateDbSchemaCommand, databaseName.Replace("]", "]]"));
                 var sqlCommandTextPartList = sqlCommandFullText.Split(new string[] { "GO" }, System.StringSplitOptions.RemoveEmptyEntries);
                 for (int i = 0; i < sqlCommandTextPartList.Count(); i++)
                 {
