@@ -333,15 +333,17 @@ AS
 	
 	declare @girenqiymet decimal (16,2)
 	
-	select @id=id from inserted
-	select @idmal=idmal from inserted
-	select @qiymet=qiymet from inserted
-	select @satisqiymeti=satisqiymeti from inserted
-	select @cixanqiymet=cixanqiymet from inserted
-	select @idqaimetipi=idqaimetipi from inserted
-	select @idcari=idcari from inserted
-	select @edv=edv from inserted
-	select @girenqiymet=girenqiymet from inserted
+	select @id = min(id) from inserted
+	while @id is not null
+	begin
+	select @idmal=idmal from inserted where id = @id
+	select @qiymet=qiymet from inserted where id = @id
+	select @satisqiymeti=satisqiymeti from inserted where id = @id
+	select @cixanqiymet=cixanqiymet from inserted where id = @id
+	select @idqaimetipi=idqaimetipi from inserted where id = @id
+	select @idcari=idcari from inserted where id = @id
+	select @edv=edv from inserted where id = @id
+	select @girenqiymet=girenqiymet from inserted where id = @id
 
 	IF @idqaimetipi=1
 	BEGIN
@@ -355,7 +357,7 @@ AS
 
 
 		DECLARE @girenqiymet_mevcut NUMERIC(16,3);
-		SELECT @girenqiymet_mevcut = girenqiymet from deleted
+		SELECT @girenqiymet_mevcut = girenqiymet from deleted where id = @id
 
 		IF UPDATE(girenqiymet) AND UPDATE(satisqiymeti)
 		BEGIN
@@ -382,6 +384,8 @@ AS
 			WHERE (id = @idmal)
 		END
 	END
+	select @id = min(id) from inserted where id > @id
+	end
 GO
 ";
 

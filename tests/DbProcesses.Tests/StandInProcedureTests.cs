@@ -50,6 +50,22 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public async Task An_update_of_several_purchase_lines_carries_each_ones_price_onto_its_product()
+    {
+        var database = await StandInDatabase.CreateAsync("pricetrg");
+        var products = Ids(database, "INSERT INTO mehsul (mehsul, barkod) VALUES (N'Qiymet A', N'QYM-A'), (N'Qiymet B', N'QYM-B'); SELECT id FROM mehsul WHERE barkod LIKE N'QYM-%' ORDER BY barkod");
+        StandInDatabase.Scalar(database, "INSERT INTO malhereket (idmal, idqaimetipi, tarix1, miqdar) VALUES (@a, 1, @d, 1), (@b, 1, @d, 1)", ("@a", products[0]), ("@b", products[1]), ("@d", new DateTime(2024, 7, 1)));
+        const string repriced = "SELECT COUNT(*) FROM mehsul WHERE barkod LIKE N'QYM-%' AND sqiymet = @q";
+
+        StandInDatabase.Scalar(database, "UPDATE malhereket SET satisqiymeti = 9 WHERE idqaimetipi = 1 AND idmal IN (@a, @b)", ("@a", products[0]), ("@b", products[1]));
+        Assert.Equal(2, Convert.ToInt32(StandInDatabase.Scalar(database, repriced, ("@q", 9m))));
+
+        DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(database), 2);
+        StandInDatabase.Scalar(database, "UPDATE malhereket SET satisqiymeti = 11 WHERE idqaimetipi = 1 AND idmal IN (@a, @b)", ("@a", products[0]), ("@b", products[1]));
+        Assert.Equal(2, Convert.ToInt32(StandInDatabase.Scalar(database, repriced, ("@q", 11m))));
+    }
+
+    [Fact]
     public void YuruyenBakiye_gives_the_running_balance_of_a_customer()
     {
         var cari = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO cariler (cariad) VALUES (@ad); SELECT SCOPE_IDENTITY()", ("@ad", "Balans")));

@@ -1812,14 +1812,16 @@ namespace DbProcesses
 			declare @edv numeric (16,2)
 			declare @satisqiymeti decimal (16,2)
 			declare @cixanqiymet decimal
-			select @id=id from inserted
-			select @idmal=idmal from inserted
-			select @qiymet=qiymet from inserted
-			select @satisqiymeti=satisqiymeti from inserted
-			select @cixanqiymet=cixanqiymet from inserted
-			select @idqaimetipi=idqaimetipi from inserted
-			select @idcari=idcari from inserted
-			select @edv=edv from inserted
+			select @id = min(id) from inserted
+			while @id is not null
+			begin
+			select @idmal=idmal from inserted where id = @id
+			select @qiymet=qiymet from inserted where id = @id
+			select @satisqiymeti=satisqiymeti from inserted where id = @id
+			select @cixanqiymet=cixanqiymet from inserted where id = @id
+			select @idqaimetipi=idqaimetipi from inserted where id = @id
+			select @idcari=idcari from inserted where id = @id
+			select @edv=edv from inserted where id = @id
 			--select @id=id from inserted
 
 			--SELECT @kompad=@@SERVERNAME from inserted
@@ -1866,6 +1868,8 @@ namespace DbProcesses
 
 			end
 
+			select @id = min(id) from inserted where id > @id
+			end
 			GO
 			/****** Object:  Trigger [dbo].[menfetelave]    Script Date: 2/28/2023 12:36:49 AM ******/
 			SET ANSI_NULLS ON
