@@ -442,7 +442,7 @@ AS
 	SELECT @id = id, @aqiymet = aqiymet, @sqiymet = sqiymet FROM inserted
 
 	INSERT INTO mehsulhistory(idmehsul, evvelaqiymet, evvelsqiymet, alisqiymet, satisqiymet, tarix, notlar)
-	VALUES(@id, 0, 0, @aqiymet, @sqiymet, CURRENT_TIMESTAMP, 'Yeni Mehsul')
+	SELECT id, 0, 0, aqiymet, sqiymet, CURRENT_TIMESTAMP, 'Yeni Mehsul' FROM inserted
 GO
 ";
 
@@ -470,10 +470,14 @@ AS
 
 	DECLARE @not NVARCHAR(50) = '';
 
+	SELECT @id = MIN(id) FROM inserted
+	WHILE @id IS NOT NULL
+	BEGIN
+	SET @not = ''
 	-- Evvela eski ve yeni bilgileri alıyoruz.
-	SELECT @evvelaqiymet = aqiymet, @evvelsqiymet = sqiymet from deleted
+	SELECT @evvelaqiymet = aqiymet, @evvelsqiymet = sqiymet from deleted WHERE id = @id
 
-	SELECT @id = id, @aqiymet = aqiymet, @sqiymet = sqiymet FROM inserted
+	SELECT @aqiymet = aqiymet, @sqiymet = sqiymet FROM inserted WHERE id = @id
 	
 
 
@@ -493,6 +497,9 @@ AS
 	IF (@not <> '')
 		INSERT INTO mehsulhistory(idmehsul, evvelaqiymet, evvelsqiymet, alisqiymet, satisqiymet, tarix, notlar)
 		VALUES(@id, @evvelaqiymet, @evvelsqiymet, @aqiymet, @sqiymet, CURRENT_TIMESTAMP, @not)
+
+	SELECT @id = MIN(id) FROM inserted WHERE id > @id
+	END
 GO
 ";
 

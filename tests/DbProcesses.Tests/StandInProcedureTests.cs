@@ -66,6 +66,20 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public async Task Migration_3_logs_the_prices_of_each_product_one_statement_adds_or_changes()
+    {
+        var database = await StandInDatabase.CreateAsync("history");
+        DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(database), 3);
+        var products = Ids(database, "INSERT INTO mehsul (mehsul, barkod, sqiymet) VALUES (N'Tarix A', N'TRX-A', 5), (N'Tarix B', N'TRX-B', 7); SELECT id FROM mehsul WHERE barkod LIKE N'TRX-%' ORDER BY barkod");
+
+        StandInDatabase.Scalar(database, "UPDATE mehsul SET sqiymet = sqiymet + 1 WHERE barkod LIKE N'TRX-%'");
+
+        const string history = "SELECT CONCAT(COUNT(*), '|', SUM(evvelsqiymet), '|', SUM(satisqiymet)) FROM mehsulhistory WHERE idmehsul = @id";
+        Assert.Equal("2|5.00|11.00", StandInDatabase.Scalar(database, history, ("@id", products[0])));
+        Assert.Equal("2|7.00|15.00", StandInDatabase.Scalar(database, history, ("@id", products[1])));
+    }
+
+    [Fact]
     public void YuruyenBakiye_gives_the_running_balance_of_a_customer()
     {
         var cari = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO cariler (cariad) VALUES (@ad); SELECT SCOPE_IDENTITY()", ("@ad", "Balans")));
