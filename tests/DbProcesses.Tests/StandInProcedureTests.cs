@@ -80,6 +80,17 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public void A_cards_bonus_balance_is_the_bonus_its_sales_earned()
+    {
+        var card = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO Kartlar (kartno, faiz) VALUES (@no, 5); SELECT SCOPE_IDENTITY()", ("@no", "BON-1")));
+        StandInDatabase.Scalar(_migrated,
+            "INSERT INTO Qaimeler (idqaimetip, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, bonusfaiz, idkart, tarix1, tarix2, saat, idcari, idistifadeci, idkassa) " +
+            "VALUES (5, 100, 100, 100, 0, 0, 5, @kart, @t, @t, @t, 1, 1, 1)", ("@kart", card), ("@t", new DateTime(2024, 7, 1, 10, 0, 0)));
+
+        Assert.Equal(5m, Convert.ToDecimal(StandInDatabase.Scalar(_migrated, "SELECT qaliq FROM Kartbonusqaliq WHERE id = @id", ("@id", card))));
+    }
+
+    [Fact]
     public void YuruyenBakiye_gives_the_running_balance_of_a_customer()
     {
         var cari = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO cariler (cariad) VALUES (@ad); SELECT SCOPE_IDENTITY()", ("@ad", "Balans")));

@@ -1247,7 +1247,7 @@ namespace DbProcesses
 			GO
 			CREATE VIEW [dbo].[Kartbonusqaliq]
 			AS
-			SELECT        dbo.Kartlar.kartno, dbo.Kartlar.id, COALESCE (SUM(dbo.Katbonushereket.cixanbonus), 0) - COALESCE (SUM(dbo.Katbonushereket.girenbonus), 0) AS qaliq, COALESCE (SUM(dbo.Katbonushereket.cixanbonus), 0) 
+			SELECT        dbo.Kartlar.kartno, dbo.Kartlar.id, COALESCE (SUM(dbo.Katbonushereket.girenbonus), 0) - COALESCE (SUM(dbo.Katbonushereket.cixanbonus), 0) AS qaliq, COALESCE (SUM(dbo.Katbonushereket.cixanbonus), 0) 
 									 AS cixan, COALESCE (SUM(dbo.Katbonushereket.girenbonus), 0) AS giren
 			FROM            dbo.Katbonushereket RIGHT OUTER JOIN
 									 dbo.Kartlar ON dbo.Katbonushereket.idkart = dbo.Kartlar.id
