@@ -13,7 +13,7 @@ namespace DbMigration.Migrations
         public override void Up()
         {
             // The positive-balance check applies to the grand total, not to each product. The
-            // count includes a product when any single movement row has giren above cixan.
+            // count includes a product when its movement rows' giren, summed, is above their cixan.
             string query = @"
 IF OBJECT_ID(N'[dbo].[api_Toplammehsulqaliq]') IS NOT NULL
 BEGIN
@@ -35,7 +35,8 @@ BEGIN
             THEN SUM((ISNULL(mh.giren, 0) - ISNULL(mh.cixan, 0)) * me.sqiymet) 
             ELSE 0 
         END) AS NUMERIC(18, 2)) AS [satistoplam],
-        COUNT(DISTINCT CASE WHEN ISNULL(mh.giren, 0) - ISNULL(mh.cixan, 0) > 0 THEN me.id END) AS [Cesid say]
+        (SELECT COUNT(*) FROM (SELECT q.idmal FROM malhereket AS q INNER JOIN mehsul AS qm ON qm.id = q.idmal GROUP BY q.idmal
+            HAVING SUM(ISNULL(q.giren, 0) - ISNULL(q.cixan, 0)) > 0) AS qaliqli) AS [Cesid say]
     FROM    
         mehsul AS me
     LEFT OUTER JOIN 

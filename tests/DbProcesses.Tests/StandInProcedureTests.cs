@@ -185,6 +185,21 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public void Api_Toplammehsulqaliq_counts_a_product_sold_out_in_another_movement_as_out_of_stock()
+    {
+        const string count = "Cesid say";
+        var before = Convert.ToInt32(Procedure(_migrated, "dbo.api_Toplammehsulqaliq").Rows[0][count]);
+        var soldOut = Product("Bitmis");
+        var left = Product("Qalan");
+        Movement(soldOut, 1, 5, 6, new DateTime(2024, 7, 1, 9, 0, 0));
+        Movement(soldOut, 5, 5, 6, new DateTime(2024, 7, 2, 9, 0, 0));
+        Movement(left, 1, 5, 6, new DateTime(2024, 7, 1, 9, 0, 0));
+        Movement(left, 5, 2, 6, new DateTime(2024, 7, 2, 9, 0, 0));
+
+        Assert.Equal(before + 1, Convert.ToInt32(Procedure(_migrated, "dbo.api_Toplammehsulqaliq").Rows[0][count]));
+    }
+
+    [Fact]
     public void Api_tarixce_lists_the_movements_of_its_end_day()
     {
         var id = Convert.ToInt32(StandInDatabase.Scalar(_migrated,
