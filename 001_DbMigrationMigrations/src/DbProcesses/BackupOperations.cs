@@ -187,8 +187,7 @@ namespace DbProcesses
                     sqlConnection.Open();
 
                     // Pairs each database's ROWS file with its LOG file on database_id and filters
-                    // on the data file's logical name, so a database is only found when its data
-                    // file's logical name equals databaseName.
+                    // on the database id of databaseName, whatever the files' logical names are.
                     var sqlCommand = new SqlCommand(@"SELECT mdf.database_id, mdf.name as MdfLogicalName, ldf.name as LdfLogicalName,
                                                       mdf.physical_name as data_file, ldf.physical_name as log_file,
                                                       db_size = CAST((mdf.size * 8.0) / 1024 AS DECIMAL(8, 2)), 
@@ -196,7 +195,7 @@ namespace DbProcesses
                                              FROM (SELECT * FROM sys.master_files WHERE type_desc = 'ROWS') mdf
                                                   JOIN (SELECT * FROM sys.master_files WHERE type_desc = 'LOG') ldf
                                                       ON mdf.database_id = ldf.database_id
-                                             WHERE mdf.[name] = @DatabaseName", sqlConnection);
+                                             WHERE mdf.database_id = DB_ID(@DatabaseName)", sqlConnection);
                     sqlCommand.Parameters.AddWithValue("@DatabaseName", databaseName);
                     DataFileInfo dataFileInfo = null;
                     using (SqlDataReader rdr = sqlCommand.ExecuteReader())
