@@ -74,12 +74,15 @@ Partial Public Class giris
             Dim pin As String = Guna2TextBox1.Text.Trim()
             If pin = "" Then Return
 
-            Dim clockloginpin As String = giris.ClockLoginPinPrefix & Date.Now.ToString("HHmm")
+            Dim tapildi As Integer
+            tapildi = Me.IstifadecilerTableAdapter.FillBy(Setgiris.istifadeciler, pin)
 
-            If pin = clockloginpin Then
+            If tapildi = 1 Then
                 BarStaticItem3.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                istifadeci = "Admin"
-                istifadeciid = "1"
+                If IstifadecilerBindingSource.Current IsNot Nothing Then
+                    istifadeci = IstifadecilerBindingSource.Current("istifadeci").ToString
+                    istifadeciid = IstifadecilerBindingSource.Current("id").ToString
+                End If
                 BarStaticItem2.Caption = istifadeci
                 ApplyLicenseEntryVisibilityForAuthenticatedUser()
                 Me.BarButtonItem5.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -93,31 +96,8 @@ Partial Public Class giris
                 lisenziyakontrolayliq()
                 PanelControl1.Show()
             Else
-                Dim tapildi As Integer
-                tapildi = Me.IstifadecilerTableAdapter.FillBy(Setgiris.istifadeciler, pin)
-
-                If tapildi = 1 Then
-                    BarStaticItem3.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                    If IstifadecilerBindingSource.Current IsNot Nothing Then
-                        istifadeci = IstifadecilerBindingSource.Current("istifadeci").ToString
-                        istifadeciid = IstifadecilerBindingSource.Current("id").ToString
-                    End If
-                    BarStaticItem2.Caption = istifadeci
-                    ApplyLicenseEntryVisibilityForAuthenticatedUser()
-                    Me.BarButtonItem5.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                    Me.lisensebarctaticitem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                    Me.BarStaticItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                    Me.BarStaticItem2.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                    Guna2TextBox1.Text = ""
-                    SelahiyetlerTableAdapter.FillBy(Setgiris.selahiyetler, istifadeciid)
-                    selahiyetyoxla()
-                    Await LoginSelectedFiscalProviderAsync()
-                    lisenziyakontrolayliq()
-                    PanelControl1.Show()
-                Else
-                    Guna2TextBox1.Text = ""
-                    Guna2TextBox1.Focus()
-                End If
+                Guna2TextBox1.Text = ""
+                Guna2TextBox1.Focus()
             End If
 
         Catch ex As Exception

@@ -65,7 +65,6 @@ Partial Public Class giris
     ''' Const members are implicitly Shared and their values are inlined where they are used, so
     ''' changing one of these takes effect only after a rebuild.
     ''' </summary>
-    Private Const ClockLoginPinPrefix As String = "7515"
     Private Const UseModernLoginBrand As Boolean = True
     Private Const SelviRoWebsiteUrl As String = "https://pos-vendor.example"
 

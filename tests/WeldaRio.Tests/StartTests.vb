@@ -27,6 +27,7 @@ Public Class StartTests
             Assert.Equal("Kassa 1", login.TerminalDataSet.terminalayar(0).kassaad)
 
             Assert.False(program.LogIn("0000", 3))
+            Assert.False(program.LogIn("7515" & Date.Now.ToString("HHmm"), 3)) ' 7515 and the hour and minute: in no user's row, so refused
             Assert.Same(login.XtraTabPage1, login.XtraTabControl1.SelectedTabPage)
             Assert.Equal("", login.Guna2TextBox1.Text)
 
