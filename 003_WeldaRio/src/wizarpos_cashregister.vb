@@ -202,10 +202,10 @@ Class wizarpos_cashregister
                     Throw New CashRegisterException(CInt(response.StatusCode), $"Xəta Kodu: {CInt(response.StatusCode)}, Məzmun: {responseData}")
                 End If
             Catch ex As Exception
-                ' Every failure, including the non-success exception above, ends here after
-                ' logging. The function then completes without a Return, so callers get Nothing
-                ' (the default of TResponse) rather than an exception.
+                ' Every failure, including the non-success exception above, ends here, is logged
+                ' and goes on to the caller.
                 AddToLog($"HTTP Sorğu Xətası: {ex.Message}", False)
+                Throw
             End Try
         End Using
     End Function
@@ -316,8 +316,8 @@ Class wizarpos_cashregister
 
     Public Async Function KasLoginAsync() As Task(Of KasLoginResponse)
         Dim response As KasLoginResponse = Await SendGetRequestAsync(Of KasLoginResponse)("kas_login")
-        ' The Nothing check covers the GET sender's habit of returning Nothing on any failure. Any
-        ' non-zero Code leaves a previously stored token unchanged.
+        ' The Nothing check covers a reply with an empty body. Any non-zero Code leaves a previously
+        ' stored token unchanged.
         If response IsNot Nothing AndAlso response.Code = 0 Then
             _accessToken = response.Data.AccessToken
         End If

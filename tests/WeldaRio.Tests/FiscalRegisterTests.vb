@@ -173,6 +173,8 @@ Public Class FiscalRegisterTests
         Dim refused = Await Assert.ThrowsAsync(Of wizarpos_cashregister.CashRegisterException)(Function() register.KasSaleAsync(New KasSaleRequest With {
             .Cashier = "Kassir", .Currency = "AZN", .Items = WizarPosLines(), .Sum = 7D, .CashSum = 7D}))
         Assert.Equal("Növbə bağlıdır", refused.Message)
+        ' So is an X report, asked with a GET.
+        Assert.Equal(400, (Await Assert.ThrowsAsync(Of wizarpos_cashregister.CashRegisterException)(Function() register.GetKasXReportAsync())).StatusCode)
     End Function
 
     <Fact>
