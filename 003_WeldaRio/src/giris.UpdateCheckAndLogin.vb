@@ -101,6 +101,7 @@ Partial Public Class giris
             End If
 
         Catch ex As Exception
+            CustomMessageError.Show("Giriş zamanı xəta baş verdi: " & ex.Message)
         End Try
     End Sub
     Public Async Function loginol() As Task
