@@ -139,11 +139,11 @@ Partial Public Class giris
             End If
         End If
 
-        Dim loginCommand As New CashRegisterCommand(Of LoginParameters)("toLogin", ipAddress, portNumber, False)
-
-        loginCommand.Data = New LoginParameters With {.CashregisterFactoryNumber = CashregisterFactoryNumber, .password = password, .username = userName}
-
         Try
+            Dim loginCommand As New CashRegisterCommand(Of LoginParameters)("toLogin", ipAddress, portNumber, False)
+
+            loginCommand.Data = New LoginParameters With {.CashregisterFactoryNumber = CashregisterFactoryNumber, .password = password, .username = userName}
+
             ' Timeout of 10 seconds
             Dim response = Await loginCommand.ExecuteAsync(Of LoginResponseData)(10)
 

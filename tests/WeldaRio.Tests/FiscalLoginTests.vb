@@ -4,7 +4,8 @@ Imports WeldaRio
 ''' The fiscal register, from the login, for each provider chosen in the settings: terminal.mdb's
 ''' register row points at the register stand-in (stubs/fiscal) on 127.0.0.1; the seed PIN logs in,
 ''' which logs in to the register and reads its shift; then the register tab's open shift, X report
-''' and close shift; then the register stops and the screen says the shift could not be opened.
+''' and close shift; then the register stops and the screen says the shift could not be opened. A register
+''' port that is no number is said at the login, which stays usable.
 ''' </summary>
 Public Class FiscalLoginTests
 
@@ -52,6 +53,28 @@ Public Class FiscalLoginTests
         Finally
             If Not stopped Then register.Dispose()
             WeldaRio.My.MySettings.Default(provider) = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CashPos_PortNotANumber_LoginSaysSoAndStaysUsable()
+        For Each setting In {"cashpos", "wizarpos", "datapay", "omnitech", "nba"}
+            WeldaRio.My.MySettings.Default(setting) = (setting = "cashpos")
+        Next
+        Try
+            PosProgram.SetRegister("67x3", "kassir", "5555", "")
+            Using program As New PosProgram(JobsDatabase.Prepare())
+                Dim login = program.LoginForm
+                program.Run(Sub()
+                                login.Guna2TextBox1.Text = "1234"
+                                login.btnLoginPasswordEnter.PerformClick()
+                            End Sub, Function() program.Said.Any(), 30)
+                Assert.Contains("Kassaya giriş zamanı xəta baş verdi", program.Said.Single())
+                Assert.True(program.Run(Sub()
+                                        End Sub, Function() login.Enabled, 10))
+            End Using
+        Finally
+            WeldaRio.My.MySettings.Default("cashpos") = False
         End Try
     End Sub
 End Class
