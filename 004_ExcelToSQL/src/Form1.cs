@@ -431,13 +431,15 @@ namespace ExcelToSQL
                         Boolean satirHatali = false;
                         try
                         {
-                            SqlConnection vCon = new SqlConnection(con);
-                            vCon.Open();
-                            SqlCommand cmd = new SqlCommand(SQLSChema + " " + SQLValues, vCon);
-                            cmd.Parameters.AddRange(Parametreler.ToArray());
-                            cmd.ExecuteNonQuery();
-                            cmd.Dispose();
-                            vCon.Close();
+                            using (SqlConnection vCon = new SqlConnection(con))
+                            {
+                                vCon.Open();
+                                using (SqlCommand cmd = new SqlCommand(SQLSChema + " " + SQLValues, vCon))
+                                {
+                                    cmd.Parameters.AddRange(Parametreler.ToArray());
+                                    cmd.ExecuteNonQuery();
+                                }
+                            }
                             progressBar1.Value = progressBar1.Value + 1;
                         }
                         catch (Exception ex)

@@ -15,7 +15,7 @@ namespace ExcelToSQL.Tests
 {
     public class Form1Tests : IDisposable
     {
-        private readonly Form1 form = new Form1();
+        private Form1 form = new Form1();
 
         public Form1Tests()
         {
@@ -104,6 +104,26 @@ namespace ExcelToSQL.Tests
             Assert.Contains(said[0], log);
             var panel = Get<Panel>(form, "panel1");
             Assert.Equal(said[0].Replace("\n", Environment.NewLine), Assert.Single(panel.Controls.Find("txLog", false)).Text);
+        }
+
+        // A refused row gives its connection back: with a pool of one, the next row still goes in.
+        [Fact]
+        public void Transfer_goes_on_after_a_refused_row_with_a_pool_of_one_connection()
+        {
+            Scalar("DELETE FROM mehsul WHERE barkod LIKE @p", new SqlParameter("@p", "T004-%"));
+            form.Dispose();
+            WriteConfig(new SqlConnectionStringBuilder(ConnectionString) { MaxPoolSize = 1, ConnectTimeout = 2 }.ConnectionString);
+            form = new Form1();
+            Assert.Empty(Answering(() => { form.Show(); Application.DoEvents(); }));
+            Assert.Empty(Load(("Test E", "T004-5", null), ("Test F", "T004-6", 3)));
+            Map("mehsul", "Ad");
+            Map("barkod", "Barkod");
+            Map("sqiymet2", "Qiymet");
+
+            var said = Answering(() => Get<Button>(form, "btAktar").PerformClick());
+
+            Assert.StartsWith("Yükləmə zamanı 1 sətir yüklənmədi !\n2. sətirdə: ", Assert.Single(said));
+            Assert.Equal("Test F", Scalar("SELECT mehsul FROM mehsul WHERE barkod = @p", new SqlParameter("@p", "T004-6")));
         }
 
         [Fact]
