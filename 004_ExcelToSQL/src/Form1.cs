@@ -354,7 +354,7 @@ namespace ExcelToSQL
                 // Check Secim for mehsul
                 foreach (Control c in panel1.Controls)
                 {
-                    if (c is TextBox)
+                    if (c is TextBox && c.Name.StartsWith("textBox"))
                     {
                         TextBox t = c as TextBox;
                         // The partner combo is found by renaming the prefix, for example textBox4

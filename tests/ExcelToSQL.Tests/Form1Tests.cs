@@ -126,6 +126,23 @@ namespace ExcelToSQL.Tests
             Assert.Equal("Test F", Scalar("SELECT mehsul FROM mehsul WHERE barkod = @p", new SqlParameter("@p", "T004-6")));
         }
 
+        // After a transfer the panel holds only the summary; a second click asks for the mapping again.
+        [Fact]
+        public void Transfer_clicked_again_after_a_transfer_asks_for_the_mehsul_mapping()
+        {
+            Scalar("DELETE FROM mehsul WHERE barkod LIKE @p", new SqlParameter("@p", "T004-%"));
+            Assert.Empty(Load(("Test G", "T004-7", 4)));
+            Map("mehsul", "Ad");
+            Map("barkod", "Barkod");
+            Map("sqiymet2", "Qiymet");
+            Answering(() => Get<Button>(form, "btAktar").PerformClick());
+
+            var said = Answering(() => Get<Button>(form, "btAktar").PerformClick());
+
+            Assert.Equal(new[] { "Yükləmək üçün MƏHSUL sütünü seçməlisiniz !" }, said);
+            Assert.Equal(1, Convert.ToInt32(Scalar("SELECT COUNT(*) FROM mehsul WHERE barkod = @p", new SqlParameter("@p", "T004-7"))));
+        }
+
         [Fact]
         public void Transfer_is_refused_without_the_barkod_mapping()
         {
