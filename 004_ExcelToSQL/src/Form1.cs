@@ -140,7 +140,7 @@ namespace ExcelToSQL
             dialog.Filter = "Excel Fayılı|*.xlsx| Excel Fayılı|*.xls";
             dialog.FilterIndex = 1;
             dialog.RestoreDirectory = true;
-            dialog.CheckFileExists = false;
+            dialog.CheckFileExists = true;
             dialog.Title = "Excel faylını seçin";
             dialog.ShowDialog();
             fileName = dialog.SafeFileName;

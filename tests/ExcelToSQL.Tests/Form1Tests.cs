@@ -78,6 +78,16 @@ namespace ExcelToSQL.Tests
             Assert.Equal(new object[] { "Test B", "T004-2", 2.0 }, sheet.Rows[1].ItemArray);
         }
 
+        // A name typed into the file dialog that names no file is not taken as the workbook.
+        [Fact]
+        public void Load_of_a_file_that_does_not_exist_reads_no_workbook()
+        {
+            var said = Answering(() => Get<Button>(form, "btYukle").PerformClick(), Path.GetFullPath("yoxdur.xlsx"));
+
+            Assert.Equal("Excel fayılı seçilmiyib..", said.Last());
+            Assert.Empty(Get<Panel>(form, "panel1").Controls.OfType<ComboBox>().SelectMany(combo => combo.Items.Cast<object>()));
+        }
+
         // Three rows mapped to mehsul, barkod and sqiymet2; the third row has no sqiymet2 (NOT NULL),
         // so the server refuses it and the others go in.
         [Fact]

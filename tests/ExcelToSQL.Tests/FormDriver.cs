@@ -97,7 +97,8 @@ namespace ExcelToSQL.Tests
                         var dialog = Field(box, "owner");
                         ((Control)Field(dialog, "fileNameComboBox")).Text = file;
                         file = null;
-                        ((Button)Field(dialog, "openSaveButton")).PerformClick();
+                        // clicked after this tick, so a box the click opens is answered too
+                        box.BeginInvoke((Action)((Button)Field(dialog, "openSaveButton")).PerformClick);
                     }
                     else box.DialogResult = DialogResult.Cancel;
                 }
