@@ -57,10 +57,12 @@ public sealed class ApiFixture : IAsyncLifetime
         return await ReadOkAsync(response);
     }
 
-    public async Task<JsonElement> SendJsonAsync(HttpMethod method, string path, object body)
+    /// <summary>Sends the body as JSON, with the login's admin action token where one is given.</summary>
+    public async Task<JsonElement> SendJsonAsync(HttpMethod method, string path, object? body, string? token = null)
     {
-        var response = await Client.SendAsync(new HttpRequestMessage(method, path) { Content = JsonContent.Create(body) });
-        return await ReadOkAsync(response);
+        var request = new HttpRequestMessage(method, path) { Content = body is null ? null : JsonContent.Create(body) };
+        if (token is not null) request.Headers.Add("X-Admin-Action-Token", token);
+        return await ReadOkAsync(await Client.SendAsync(request));
     }
 
     public static async Task<JsonElement> ReadOkAsync(HttpResponseMessage response)

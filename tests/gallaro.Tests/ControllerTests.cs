@@ -240,12 +240,21 @@ public class ControllerTests(ApiFixture api)
     public async Task Sayim_counts_a_product_and_completes()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Cnt"), ApiFixture.Unique("30"));
-        var count = await api.SendJsonAsync(HttpMethod.Post, "Sayim", new { Ad = ApiFixture.Unique("Count"), IdIstifadeci = 1 });
+        var token = await api.LoginAsync();
+        var count = await api.SendJsonAsync(HttpMethod.Post, "Sayim", new { Ad = ApiFixture.Unique("Count"), IdIstifadeci = 1 }, token);
         var id = count.GetProperty("id").GetInt64();
-        await api.SendJsonAsync(HttpMethod.Post, $"Sayim/{id}/items", new { IdMal = productId, SayilanMiqdar = 4m, IdIstifadeci = 1 });
-        var done = await api.SendJsonAsync(HttpMethod.Post, $"Sayim/{id}/complete", new { IdIstifadeci = 1 });
+        await api.SendJsonAsync(HttpMethod.Post, $"Sayim/{id}/items", new { IdMal = productId, SayilanMiqdar = 4m, IdIstifadeci = 1 }, token);
+        var done = await api.SendJsonAsync(HttpMethod.Post, $"Sayim/{id}/complete", new { IdIstifadeci = 1 }, token);
         Assert.Equal(1, done.GetProperty("productCount").GetInt32());
         Assert.Equal(4m, await api.SqlAsync<decimal>("SELECT ISNULL(qalan, 0) FROM dbo.mehsul WHERE id = @Id;", new { Id = productId }));
+        Assert.Contains(id.ToString(), (await api.SendJsonAsync(HttpMethod.Get, "Sayim?userId=1", null, token)).GetRawText());
+    }
+
+    [Fact]
+    public async Task Sayim_is_refused_for_a_user_id_sent_without_that_users_login()
+    {
+        var response = await api.Client.GetAsync("Sayim?userId=1");
+        Assert.Equal(HttpStatusCode.Forbidden, response.StatusCode);
     }
 
     [Fact]

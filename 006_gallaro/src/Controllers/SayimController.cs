@@ -13,13 +13,16 @@ public sealed class SayimController : ControllerBase
 {
     private readonly IDbConnectionFactory _connectionFactory;
     private readonly MobileActionAuthorizationService _authorization;
+    private readonly AdminActionTokenService _tokens;
 
     public SayimController(
         IDbConnectionFactory connectionFactory,
-        MobileActionAuthorizationService authorization)
+        MobileActionAuthorizationService authorization,
+        AdminActionTokenService tokens)
     {
         _connectionFactory = connectionFactory;
         _authorization = authorization;
+        _tokens = tokens;
     }
 
     [HttpGet]
@@ -536,7 +539,7 @@ SELECT CASE WHEN OBJECT_ID(N'dbo.MobilSayim', N'U') IS NOT NULL
     private async Task<IActionResult?> RequireMobileCountPermission(IDbConnection connection, int? userId)
     {
         var effectiveUserId = userId ?? 0;
-        if (effectiveUserId <= 0)
+        if (effectiveUserId <= 0 || !IsSignedInUser(effectiveUserId))
         {
             return StatusCode(StatusCodes.Status403Forbidden,
                 new { Message = "Mobil sayım üçün istifadəçi məlumatı tələb olunur." });
@@ -555,7 +558,7 @@ SELECT CASE WHEN OBJECT_ID(N'dbo.MobilSayim', N'U') IS NOT NULL
     private async Task<IActionResult?> RequireMobileReportPermission(IDbConnection connection, int? userId)
     {
         var effectiveUserId = userId ?? 0;
-        if (effectiveUserId <= 0)
+        if (effectiveUserId <= 0 || !IsSignedInUser(effectiveUserId))
         {
             return StatusCode(StatusCodes.Status403Forbidden,
                 new { Message = "Sayım hesabatı üçün istifadəçi məlumatı tələb olunur." });
@@ -570,6 +573,11 @@ SELECT CASE WHEN OBJECT_ID(N'dbo.MobilSayim', N'U') IS NOT NULL
 
         return null;
     }
+
+    private bool IsSignedInUser(int userId)
+        => _tokens.TryValidate(Request.Headers[MobileActionAuthorizationService.TokenHeaderName].FirstOrDefault(),
+               RouteData.Values["database"] as string, out var tokenUserId)
+           && tokenUserId == userId;
 
     private ObjectResult SchemaMissing()
         => Conflict(new { Message = "Toplu sayım üçün database migration hələ tətbiq edilməyib." });
