@@ -144,12 +144,12 @@ Public NotInheritable Class ReportEmailService
     ''' </summary>
     Private Shared Async Function SendWithFallbackAsync(msg As MailMessage) As Task
 
-        ' Order matters: first port 587 in plain mode, then 587 with SSL enabled, then 465 with
-        ' SSL.
+        ' Order matters: first port 587 with SSL enabled, then 465 with SSL, and only then 587 in
+        ' plain mode, so the login is never sent in clear text while an encrypted option works.
         Dim options As SmtpOption() = {
-            New SmtpOption(SmtpPort, False),
             New SmtpOption(SmtpPort, True),
-            New SmtpOption(465, True)
+            New SmtpOption(465, True),
+            New SmtpOption(SmtpPort, False)
         }
 
         Dim lastError As Exception = Nothing
