@@ -139,8 +139,8 @@ Public Class BackupManager
 
     ''' <summary>
     ''' Appends one line per successful backup to backup.txt, in the form day.month.year
-    ''' hours:minutes:seconds. First it grants the built-in Users group inheritable read, write,
-    ''' append and delete rights on the folder, so the log is writable from any Windows account.
+    ''' hours:minutes:seconds. First it grants the current Windows account inheritable read, write,
+    ''' append and delete rights on the folder, so the log is writable from that account.
     ''' </summary>
     Private Sub LogBackupTime()
         Try
@@ -155,9 +155,9 @@ Public Class BackupManager
             ' İcazələri təyin et
             Dim directoryInfo As New DirectoryInfo(logDirectory)
             Dim directorySecurity As DirectorySecurity = directoryInfo.GetAccessControl()
-            Dim usersSid As New SecurityIdentifier(WellKnownSidType.BuiltinUsersSid, Nothing)
-            ' AddAccessRule merges these rights with any existing allow rule for Users. Repeating
-            ' the call on every backup leaves the ACL unchanged.
+            Dim usersSid As SecurityIdentifier = WindowsIdentity.GetCurrent().User
+            ' AddAccessRule merges these rights with any existing allow rule for that account.
+            ' Repeating the call on every backup leaves the ACL unchanged.
             directorySecurity.AddAccessRule(New FileSystemAccessRule(usersSid,
                                                                      FileSystemRights.ReadData Or FileSystemRights.WriteData Or FileSystemRights.AppendData Or
                                                                      FileSystemRights.ReadExtendedAttributes Or FileSystemRights.WriteExtendedAttributes Or
@@ -274,8 +274,8 @@ Public Class BackupManager
     End Sub
 
     ''' <summary>
-    ''' Creates the folder that holds the path file and log, and adds an inheritable Users allow
-    ''' rule before the path file is read.
+    ''' Creates the folder that holds the path file and log, and adds an inheritable allow rule
+    ''' for the current Windows account before the path file is read.
     ''' </summary>
     Private Sub EnsureBackupFolderAcl()
         Try
@@ -286,12 +286,12 @@ Public Class BackupManager
                 Directory.CreateDirectory(backupDirPath)
             End If
 
-            ' Qovluğun ACL-ni yoxla və qrafik istifadəçilərə yazı icazəsi ver
+            ' Qovluğun ACL-ni yoxla və cari istifadəçiyə yazı icazəsi ver
             Dim directoryInfo As New DirectoryInfo(backupDirPath)
             Dim directorySecurity As DirectorySecurity = directoryInfo.GetAccessControl()
-            Dim usersSid As New SecurityIdentifier(WellKnownSidType.BuiltinUsersSid, Nothing)
+            Dim usersSid As SecurityIdentifier = WindowsIdentity.GetCurrent().User
 
-            ' Users qrupuna create və write icazələri ver
+            ' Cari istifadəçiyə create və write icazələri ver
             Dim accessRule As New FileSystemAccessRule(usersSid,
                                                        FileSystemRights.ReadData Or FileSystemRights.WriteData Or FileSystemRights.AppendData Or
                                                        FileSystemRights.ReadExtendedAttributes Or FileSystemRights.WriteExtendedAttributes Or
@@ -302,8 +302,8 @@ Public Class BackupManager
                                                        AccessControlType.Allow)
 
             Dim accessModified As Boolean = False
-            ' With AccessControlModification.Add the rule merges into any existing Users rule
-            ' rather than replacing it. accessModified reports the result but is not checked.
+            ' With AccessControlModification.Add the rule merges into any existing rule for that
+            ' account rather than replacing it. accessModified reports the result but is not checked.
             directorySecurity.ModifyAccessRule(AccessControlModification.Add, accessRule, accessModified)
 
             ' ACL dəyişikliklərini saxla

@@ -402,9 +402,8 @@ Partial Public Class Form1
             Dim folderInfo As New DirectoryInfo(logDirectory)
             Dim folderSecurity As DirectorySecurity = folderInfo.GetAccessControl()
 
-            ' SID istifadə edərək hamı üçün tam giriş icazələri əlavə edin
-            Dim everyoneSID As New SecurityIdentifier(WellKnownSidType.WorldSid, Nothing)
-            Dim accessRule As New FileSystemAccessRule(everyoneSID, FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow)
+            ' Cari istifadəçi üçün dəyişiklik icazəsi əlavə edin
+            Dim accessRule As New FileSystemAccessRule(WindowsIdentity.GetCurrent().User, FileSystemRights.Modify, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow)
             folderSecurity.AddAccessRule(accessRule)
 
             ' Dəyişikliyi qovluğun icazələrinə tətbiq edin
