@@ -59,10 +59,9 @@ Public NotInheritable Class HostingSettingsStore
         If settings.TokenTunnel Is Nothing Then
             settings.TokenTunnel = New TokenTunnelSettings()
         End If
-        ' Both token fields are blanked on the caller's own object before serializing, so the
-        ' caller loses them too and config.json is written without either token.
+        ' The plain token is blanked on the caller's own object before serializing, so the caller
+        ' loses it too and config.json is written without it; the protected token is kept.
         settings.TokenTunnel.TunnelToken = ""
-        settings.TokenTunnel.ProtectedTunnelToken = ""
         Dim json As String = JsonConvert.SerializeObject(settings, Formatting.Indented)
         WriteAtomically(_paths.ConfigFile, json)
     End Sub

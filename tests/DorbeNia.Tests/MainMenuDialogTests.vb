@@ -399,12 +399,14 @@ Public Class MainMenuDialogTests
         Directory.CreateDirectory(api)
         settings.LocalPort = 5090
         settings.TokenTunnel.PublicHostname = "magaza.example"
+        settings.TokenTunnel.ProtectedTunnelToken = "qorunan"
         Assert.True(settings.Validate().IsValid)
         Dim store As New HostingSettingsStore(New HostingPaths(root))
         store.Save(settings)
         Dim loaded = store.Load()
         Assert.Equal(5090, loaded.LocalPort)
         Assert.Equal("https://magaza.example", loaded.PublicUrl)
+        Assert.Equal("qorunan", loaded.TokenTunnel.ProtectedTunnelToken)   ' the saved tunnel token is kept
 
         HostingApiSettingsSyncService.SyncFromMiteroStore(api)
         Dim json = JObject.Parse(File.ReadAllText(Path.Combine(api, "appsettings.json")))
