@@ -270,7 +270,7 @@ Public Class carihereketler
             ' These values are read as strings and compared with numbers below, which relies on
             ' Visual Basic's implicit conversion.
             Dim idhernovu As String = GridView1.GetFocusedRow()("idherekettip")
-            Dim qaimeid As String = GridView1.GetFocusedRow()("idqaime")
+            Dim qaimeid As String = Convert.ToString(GridView1.GetFocusedRow()("idqaime"))
             Dim idhereket As String = GridView1.GetFocusedRow()("id")
 
 

@@ -228,8 +228,9 @@ Public Class StockPaymentsAndRegistersTests
     ''' <summary>
     ''' Carilər → "Ödəniş Almaq" (no amount refused) takes 30 from one account,
     ''' "Ödəniş Etmək" pays 50 to another; the second's statement prints its payment and balance
-    ''' (carihereketler.frx through the report engine); "Ümumi cariler hesabatı" refuses a missing
-    ''' date and shows the first as creditor, the second as debtor.
+    ''' (carihereketler.frx through the report engine), and a double-click opens the payment, also
+    ''' one with no invoice id; "Ümumi cariler hesabatı" refuses a missing date and shows the first
+    ''' as creditor, the second as debtor.
     ''' </summary>
     <Fact>
     Public Sub Payments_show_in_the_printed_statement_and_the_overall_analysis()
@@ -259,6 +260,7 @@ Public Class StockPaymentsAndRegistersTests
         Assert.Equal({"1009:30.000:0.000"}, Rows(JobsDatabase.Rows("SELECT idherekettip, medaxil, mexaric FROM hereketler WHERE idcari = @p0", paying)).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
         Assert.Equal({"1010:0.000:50.000"}, Rows(JobsDatabase.Rows("SELECT idherekettip, medaxil, mexaric FROM hereketler WHERE idcari = @p0", paid)).Select(Function(r) String.Join(":", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
 
+        JobsDatabase.Scalar("UPDATE hereketler SET idqaime = NULL WHERE idcari = @p0", paid) ' a payment written with no invoice id
         list.yukle()
         list.GridView1.FocusedRowHandle = list.GridView1.LocateByValue("id", paid)
         Dim document As String = Nothing
@@ -268,6 +270,9 @@ Public Class StockPaymentsAndRegistersTests
                 f.SimpleButton1.PerformClick()
                 Assert.True(ClosingPreview(Sub() f.SimpleButton3.PerformClick()), "no preview: " & String.Join(" | ", FormDriver.Said))
                 document = FormDriver.Exported(f.Report1)
+                FormDriver.WhileShown(Of mexaric1)( ' a double-click on the payment opens it
+                    Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GridControl1, {EventArgs.Empty}),
+                    Sub(m) Assert.Equal(50D, CDec(m.MexaricSpinEdit.EditValue)), DialogResult.OK)
             End Sub, DialogResult.OK)
         Assert.Contains("jobs-pay-" & tag & "-b", document)
         Assert.Contains("Cəmi məxaric: 50.00", document)
