@@ -317,9 +317,8 @@ Partial Public Class alisfaktura
         Next
 
 
-        ' Cashier is appended to each copy's id to make the id distinct. For example, an id of 12
-        ' with Cashier at 501 gives "12501", stored as 12501. CInt throws if the joined digits
-        ' exceed the Integer range.
+        ' Each copy takes the negative of Cashier as its id, so the id is distinct. For example,
+        ' the first copy's id is -501, which no loaded id has.
         Dim Cashier As Integer = 500
         Dim index As Integer = 0
         ' index tracks the insert position in rapormalhereket. For row 0 with miqdar 3, index
@@ -342,8 +341,7 @@ Partial Public Class alisfaktura
                 Dim newRow As DataRow = aliscapetme.Set_alisrapor.rapormalhereket.NewRow()
                 newRow.ItemArray = TryCast(row.ItemArray.Clone(), Object()) ' Sətirləri kopyalayın
 
-                Dim yeniid As String = CStr(newRow("id")) & Cashier
-                newRow("id") = CInt(yeniid)
+                newRow("id") = -Cashier
                 aliscapetme.Set_alisrapor.rapormalhereket.Rows.InsertAt(newRow, index)
                 index += 1
 

@@ -261,8 +261,8 @@ Partial Public Class satisfaktura
             yeniDataTable.Rows.Add(newRow)
         Next
 
-        ' Counter appended to the original id to make ids for the copies. It starts at 500 and
-        ' only grows, so every copy across all lines gets a different suffix.
+        ' Counter whose negative is the id of each copy. It starts at 500 and only grows, so every
+        ' copy across all lines gets a different id, which no loaded id has.
         Dim blabla As Integer = 500
         Dim loop11 As Integer = 0
 
@@ -278,10 +278,7 @@ Partial Public Class satisfaktura
                 blabla += 1
                 Dim newRow As DataRow = aliscapetme.Set_alisrapor.rapormalhereket.NewRow()
                 newRow.ItemArray = row.ItemArray.Clone()
-                ' The id is built by joining text, not by adding numbers. An id of 12 with a
-                ' counter of 501 becomes "12501" and then the integer 12501.
-                Dim yeniId As String = newRow("id") & blabla
-                newRow("id") = CInt(yeniId)
+                newRow("id") = -blabla
                 ' loop11 tracks where the copies go. For the first line it is 1, so two copies
                 ' land at positions 1 and 2, right after row 0. It then becomes 4, which is just
                 ' past the shifted second original, so each line's copies stay grouped behind it.
