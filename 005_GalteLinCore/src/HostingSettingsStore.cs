@@ -44,10 +44,9 @@ public sealed class HostingSettingsStore
     public void Save(HostingSettings settings)
     {
         _paths.EnsureDirectories();
-        // Both token fields are cleared on the caller's own object, so after Save the in-memory
-        // settings no longer carry the token either.
+        // The plain token is cleared on the caller's own object, so after Save the in-memory
+        // settings no longer carry it either; the protected token is kept.
         settings.TokenTunnel.TunnelToken = string.Empty;
-        settings.TokenTunnel.ProtectedTunnelToken = string.Empty;
         var json = JsonSerializer.Serialize(settings, JsonOptions);
         WriteAtomically(_paths.ConfigFile, json);
     }

@@ -32,7 +32,7 @@ public class HostingSettingsTests : IDisposable
         Assert.Equal("http://0.0.0.0:5090", loaded.BindingUrl);
         Assert.Equal("http://203.0.113.10", loaded.PublicUrl);
         Assert.Equal("https://api.example.com", loaded.TokenTunnel.PublicUrl);
-        Assert.False(loaded.TokenTunnel.HasTunnelToken);
+        Assert.Equal("xyz", loaded.TokenTunnel.ProtectedTunnelToken);
         Assert.True(loaded.Validate().IsValid);
 
         store.SaveStatus(new HostingStatus { ServiceRunning = true, Message = "ok" });
