@@ -435,12 +435,6 @@ GO
 CREATE TRIGGER [dbo].[yenieklendiyinde] ON [dbo].[mehsul]
 AFTER INSERT 
 AS
-	DECLARE @id INT,
-			@aqiymet NUMERIC(16,2),
-			@sqiymet NUMERIC(16,2);
-
-	SELECT @id = id, @aqiymet = aqiymet, @sqiymet = sqiymet FROM inserted
-
 	INSERT INTO mehsulhistory(idmehsul, evvelaqiymet, evvelsqiymet, alisqiymet, satisqiymet, tarix, notlar)
 	SELECT id, 0, 0, aqiymet, sqiymet, CURRENT_TIMESTAMP, 'Yeni Mehsul' FROM inserted
 GO
