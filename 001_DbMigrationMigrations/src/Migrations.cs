@@ -503,6 +503,12 @@ GO
 
         public override void Down()
         {
+            Execute.Sql(@"
+IF OBJECT_ID ('[dbo].[yenieklendiyinde]') IS NOT NULL DROP TRIGGER yenieklendiyinde
+GO
+IF OBJECT_ID ('[dbo].[degistirildiyinde]') IS NOT NULL DROP TRIGGER degistirildiyinde
+GO
+");
             Delete.Table("mehsulhistory");
         }
     }

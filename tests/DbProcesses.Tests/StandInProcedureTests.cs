@@ -80,6 +80,19 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public async Task Products_can_be_added_and_repriced_after_migration_3_is_rolled_back()
+    {
+        var database = await StandInDatabase.CreateAsync("historydown");
+        DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(database), 3);
+        DatabaseMigrationRunner.Downgrade(StandInDatabase.ConnectionString(database), 2);
+
+        var product = Convert.ToInt32(StandInDatabase.Scalar(database, "INSERT INTO mehsul (mehsul, barkod, sqiymet) VALUES (@ad, @barkod, 5); SELECT SCOPE_IDENTITY()", ("@ad", "Geri"), ("@barkod", "GERI-1")));
+        StandInDatabase.Scalar(database, "UPDATE mehsul SET sqiymet = 6 WHERE id = @id", ("@id", product));
+
+        Assert.Equal(6m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT sqiymet FROM mehsul WHERE id = @id", ("@id", product))));
+    }
+
+    [Fact]
     public void A_cards_bonus_balance_is_the_bonus_its_sales_earned()
     {
         var card = Convert.ToInt32(StandInDatabase.Scalar(_migrated, "INSERT INTO Kartlar (kartno, faiz) VALUES (@no, 5); SELECT SCOPE_IDENTITY()", ("@no", "BON-1")));
