@@ -27,8 +27,7 @@ namespace DbMigration.Migrations
 			// yekunmebleg 100, nagdodeme 60 and kreditodeme 40 books a mexaric row of 100 with
 			// herekettip 2. It then books medaxil rows of 60 with idodeme 1 and 40 with idodeme 2,
 			// both with herekettip 3. Type 6 mirrors this: it books the total as medaxil with
-			// herekettip 1016, and the payments as mexaric with herekettip 4. Type 6 books no row
-			// for kredit.
+			// herekettip 1016, and the payments, kredit among them, as mexaric with herekettip 4.
 			string query = @"
 IF OBJECT_ID ('[dbo].[hereketeelaveet]') IS NOT NULL  
 BEGIN
@@ -158,6 +157,11 @@ GO
 			INSERT INTO hereketler
 										 (idqaime, idodeme, tarix1, tarix2, saat, mexaric, gorunenmebleg, idistifadeci, idherekettip, idcari, nomre, idmenecer, idkassa, idkart,Workperiodid)
 			VALUES(@id,2, @tarix1, @tarix2, @saat, @kreditodeme, @kreditodeme, @idistifadeci,4, @idcari, @nomre, @idemekdas, @idkassa, @idkart,@Workperiodid)
+
+			if @kredit>0
+			INSERT INTO hereketler
+										 (idqaime, idodeme, tarix1, tarix2, saat, mexaric, gorunenmebleg, idistifadeci, idherekettip, idcari, nomre, idmenecer, idkassa, idkart,Workperiodid)
+			VALUES(@id,5, @tarix1, @tarix2, @saat, @kredit, @kredit, @idistifadeci,4, @idcari, @nomre, @idemekdas, @idkassa, @idkart,@Workperiodid)
 
 			if @bonusodeme>0
 			--begin

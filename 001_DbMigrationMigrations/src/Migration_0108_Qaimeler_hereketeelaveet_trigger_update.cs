@@ -29,8 +29,8 @@ namespace DbMigration.Migrations
             // 6 invoice with yekunmebleg 100, nagdodeme 60, kreditodeme 0 and bonusodeme 40
             // produces three rows: idherekettip 1016 with medaxil 100, idodeme 1 with mexaric 60,
             // and idodeme 3 with mexaric 40, the last two with idherekettip 4. Type 5 payment rows
-            // use idherekettip 3, and type 5 also gets an idodeme 5 row when kredit is above zero.
-            // Types 1 and 2 store idambar, while 5 and 6 store Workperiodid instead.
+            // use idherekettip 3, and types 5 and 6 also get an idodeme 5 row when kredit is above
+            // zero. Types 1 and 2 store idambar, while 5 and 6 store Workperiodid instead.
             var sql = @"
 IF OBJECT_ID ('[dbo].[hereketeelaveet]') IS NOT NULL  
 BEGIN
@@ -304,6 +304,32 @@ BEGIN
         0 AS medaxil           -- medaxil her zaman 0
     FROM inserted i
     WHERE i.idqaimetip = 6 AND i.kreditodeme > 0;
+
+    -- idqaimetip = 6 ve kredit > 0 için (medaxil = 0)
+    INSERT INTO hereketler (
+        idqaime, idodeme, tarix1, tarix2, saat, mexaric, gorunenmebleg,
+        idistifadeci, idherekettip, idcari, nomre, idmenecer,
+        idkassa, idkart, Workperiodid, medaxil
+    )
+    SELECT
+        i.id, 
+        5, 
+        i.tarix1, 
+        i.tarix2, 
+        i.saat, 
+        i.kredit, 
+        i.kredit,
+        i.idistifadeci, 
+        4, 
+        i.idcari, 
+        i.nomre, 
+        i.idemekdas,
+        i.idkassa, 
+        i.idkart, 
+        i.Workperiodid, 
+        0 AS medaxil           -- medaxil her zaman 0
+    FROM inserted i
+    WHERE i.idqaimetip = 6 AND i.kredit > 0;
 
     -- idqaimetip = 6 ve bonusodeme > 0 için (medaxil = 0)
     INSERT INTO hereketler (

@@ -155,6 +155,22 @@ public class StandInProcedureTests : IClassFixture<StandInProcedureTests.Migrate
     }
 
     [Fact]
+    public async Task A_return_books_its_credit_part_back_so_its_movements_balance()
+    {
+        var database = await StandInDatabase.CreateAsync("creditreturn");
+        foreach (var version in new long?[] { 74, null })
+        {
+            DatabaseMigrationRunner.UpdateWithResult(StandInDatabase.ConnectionString(database), version);
+            var id = Convert.ToInt32(StandInDatabase.Scalar(database,
+                "INSERT INTO Qaimeler (idqaimetip, mebleg, yekunmebleg, nagdodeme, kreditodeme, bonusodeme, kredit, tarix1, tarix2, saat, idcari, idistifadeci, idkassa) " +
+                "VALUES (6, 100, 100, 60, 0, 0, 40, @t, @t, @t, 1, 1, 1); SELECT SCOPE_IDENTITY()", ("@t", new DateTime(2024, 4, 11, 10, 0, 0))));
+
+            Assert.Equal(40m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT mexaric FROM hereketler WHERE idqaime = @id AND idodeme = 5 AND idherekettip = 4", ("@id", id))));
+            Assert.Equal(0m, Convert.ToDecimal(StandInDatabase.Scalar(database, "SELECT SUM(medaxil) - SUM(mexaric) FROM hereketler WHERE idqaime = @id", ("@id", id))));
+        }
+    }
+
+    [Fact]
     public void Sales_reports_rank_a_product_once_by_its_net_sales_up_to_the_end_day()
     {
         var twoCosts = Product("Iki maya");
