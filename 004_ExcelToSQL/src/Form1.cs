@@ -149,8 +149,8 @@ namespace ExcelToSQL
         }
 
         /// <summary>
-        /// Fills dt and excelAlan from the chosen file. With no file or no data rows, excelAlan
-        /// stays empty, so the combos that yukle builds afterwards have no items.
+        /// Fills dt and excelAlan from the chosen file. With no file, an unreadable one or no data
+        /// rows, excelAlan stays empty, so the combos that yukle builds afterwards have no items.
         /// </summary>
         private void yukle_excel()
         {
@@ -162,7 +162,15 @@ namespace ExcelToSQL
             }
             else
             {
-                dt = ReadExcelFile(filePath);
+                try
+                {
+                    dt = ReadExcelFile(filePath);
+                }
+                catch (Exception ex)
+                {
+                    msgBx("Xəta Baş Verdi!", ex.Message, MessageBoxIcon.Error);
+                    return;
+                }
                 // The file name is kept as the DataTable name for the log header written by
                 // logSave.
                 dt.TableName = fileName;
@@ -290,7 +298,7 @@ namespace ExcelToSQL
         {
             DataTable dt = new DataTable();
             string ExcelCon = @"Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + path + ";" +
-                            "Extended Properties='Excel 12.0 Xml;HDR=YES;IMEX=1;MAXSCANROWS=0'";
+                            "Extended Properties='" + (path.EndsWith(".xls", StringComparison.OrdinalIgnoreCase) ? "Excel 8.0" : "Excel 12.0 Xml") + ";HDR=YES;IMEX=1;MAXSCANROWS=0'";
             using (OleDbConnection objConn = new OleDbConnection(ExcelCon))
             {
                 objConn.Open();

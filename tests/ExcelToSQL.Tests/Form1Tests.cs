@@ -88,6 +88,20 @@ namespace ExcelToSQL.Tests
             Assert.Empty(Get<Panel>(form, "panel1").Controls.OfType<ComboBox>().SelectMany(combo => combo.Items.Cast<object>()));
         }
 
+        // A file named .xlsx that holds no workbook: the error is shown and the form stays, with no columns to map.
+        [Fact]
+        public void Load_of_a_file_that_is_no_workbook_says_so_and_reads_no_columns()
+        {
+            var book = Path.GetFullPath("mehsullar.xlsx");
+            File.WriteAllText(book, "Ad;Barkod;Qiymet\nTest A;T004-1;1.5\n");
+
+            var said = Answering(() => Get<Button>(form, "btYukle").PerformClick(), book);
+
+            Assert.Single(said);
+            Assert.False(form.IsDisposed);
+            Assert.Empty(Get<Panel>(form, "panel1").Controls.OfType<ComboBox>().SelectMany(combo => combo.Items.Cast<object>()));
+        }
+
         // Three rows mapped to mehsul, barkod and sqiymet2; the third row has no sqiymet2 (NOT NULL),
         // so the server refuses it and the others go in.
         [Fact]
