@@ -183,7 +183,7 @@ Public Class satiscontrol
 
     ''' <summary>
     ''' An empty grid does nothing. Otherwise the id is taken from the focused row, and a
-    ''' non-numeric id fails in CInt without a message.
+    ''' non-numeric id fails in CInt; any error is shown in a message.
     ''' </summary>
     Private Sub SilməkToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SilməkToolStripMenuItem.Click
         Try
@@ -195,11 +195,14 @@ Public Class satiscontrol
 
                 If CustomMessageBox.Show("Silmək istədiyinizdən əminsiniz ?") = Windows.Forms.DialogResult.Yes Then
                     ' The related records are removed by invoice id first, and the invoice row
-                    ' itself last.
-                    Me.SatissiyahiTableAdapter.mallarsil(CInt(id))
-                    Me.SatissiyahiTableAdapter.hereketsil(CInt(id))
-                    Me.SatissiyahiTableAdapter.qaimetoplamsil(CInt(id))
-                    Me.SatissiyahiTableAdapter.qaimesil(id)
+                    ' itself last, all four in one transaction.
+                    Using scope As New Transactions.TransactionScope()
+                        Me.SatissiyahiTableAdapter.mallarsil(CInt(id))
+                        Me.SatissiyahiTableAdapter.hereketsil(CInt(id))
+                        Me.SatissiyahiTableAdapter.qaimetoplamsil(CInt(id))
+                        Me.SatissiyahiTableAdapter.qaimesil(id)
+                        scope.Complete()
+                    End Using
                     ' The row is removed only from the local grid, not by refilling the list. The
                     ' stock and account views are reloaded because the deletion changes them, and
                     ' only the totals table is refilled.
@@ -213,7 +216,7 @@ Public Class satiscontrol
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
