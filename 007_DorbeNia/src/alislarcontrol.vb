@@ -250,19 +250,25 @@ Public Class alislarcontrol
                 Dim nomre As String = GridView1.GetFocusedRow()("id").ToString
                 Dim idqaimetip As Integer = Convert.ToInt32(GridView1.GetFocusedRow()("idqaimetip"))
                 If idqaimetip = 1 Then
-                    ' Nothing is deleted unless the user answers Yes. If any adapter query throws,
-                    ' the remaining queries and the grid row removal are skipped.
+                    ' Nothing is deleted unless the user answers Yes. The three queries run in one
+                    ' transaction: if any throws, none of them is kept and the grid row stays.
                     If CustomMessageBox.Show("Alış qaiməsini silmək istədiyinizdən əminsiniz ?") = Windows.Forms.DialogResult.Yes Then
-                        AlissiyahiTableAdapter.mallarsil(CInt(nomre))
-                        AlissiyahiTableAdapter.hereketsil(CInt(nomre))
-                        AlissiyahiTableAdapter.qaimesil(CInt(nomre))
+                        Using scope As New Transactions.TransactionScope()
+                            AlissiyahiTableAdapter.mallarsil(CInt(nomre))
+                            AlissiyahiTableAdapter.hereketsil(CInt(nomre))
+                            AlissiyahiTableAdapter.qaimesil(CInt(nomre))
+                            scope.Complete()
+                        End Using
                         GridView1.DeleteSelectedRows()
                     End If
                 ElseIf idqaimetip = 2 Then
                     If CustomMessageBox.Show("Alış qaytarma qaiməsini silmək istədiyinizdən əminsiniz ?") = Windows.Forms.DialogResult.Yes Then
-                        AlissiyahiTableAdapter.qaimesil(CInt(nomre))
-                        AlissiyahiTableAdapter.hereketsil(CInt(nomre))
-                        AlissiyahiTableAdapter.mallarsil(CInt(nomre))
+                        Using scope As New Transactions.TransactionScope()
+                            AlissiyahiTableAdapter.qaimesil(CInt(nomre))
+                            AlissiyahiTableAdapter.hereketsil(CInt(nomre))
+                            AlissiyahiTableAdapter.mallarsil(CInt(nomre))
+                            scope.Complete()
+                        End Using
                         GridView1.DeleteSelectedRows()
                         ' After a return is deleted, the main form's stock and account lists are
                         ' reloaded. The purchase branch above does not do this.
