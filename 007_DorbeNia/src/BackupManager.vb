@@ -155,10 +155,10 @@ Public Class BackupManager
             ' İcazələri təyin et
             Dim directoryInfo As New DirectoryInfo(logDirectory)
             Dim directorySecurity As DirectorySecurity = directoryInfo.GetAccessControl()
-            Dim usersSid As SecurityIdentifier = WindowsIdentity.GetCurrent().User
+            Dim accountSid As SecurityIdentifier = WindowsIdentity.GetCurrent().User
             ' AddAccessRule merges these rights with any existing allow rule for that account.
             ' Repeating the call on every backup leaves the ACL unchanged.
-            directorySecurity.AddAccessRule(New FileSystemAccessRule(usersSid,
+            directorySecurity.AddAccessRule(New FileSystemAccessRule(accountSid,
                                                                      FileSystemRights.ReadData Or FileSystemRights.WriteData Or FileSystemRights.AppendData Or
                                                                      FileSystemRights.ReadExtendedAttributes Or FileSystemRights.WriteExtendedAttributes Or
                                                                      FileSystemRights.ExecuteFile Or FileSystemRights.ReadAttributes Or FileSystemRights.WriteAttributes Or
@@ -289,10 +289,10 @@ Public Class BackupManager
             ' Qovluğun ACL-ni yoxla və cari istifadəçiyə yazı icazəsi ver
             Dim directoryInfo As New DirectoryInfo(backupDirPath)
             Dim directorySecurity As DirectorySecurity = directoryInfo.GetAccessControl()
-            Dim usersSid As SecurityIdentifier = WindowsIdentity.GetCurrent().User
+            Dim accountSid As SecurityIdentifier = WindowsIdentity.GetCurrent().User
 
             ' Cari istifadəçiyə create və write icazələri ver
-            Dim accessRule As New FileSystemAccessRule(usersSid,
+            Dim accessRule As New FileSystemAccessRule(accountSid,
                                                        FileSystemRights.ReadData Or FileSystemRights.WriteData Or FileSystemRights.AppendData Or
                                                        FileSystemRights.ReadExtendedAttributes Or FileSystemRights.WriteExtendedAttributes Or
                                                        FileSystemRights.ExecuteFile Or FileSystemRights.ReadAttributes Or FileSystemRights.WriteAttributes Or

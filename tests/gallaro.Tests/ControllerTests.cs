@@ -331,10 +331,7 @@ public class ControllerTests(ApiFixture api)
     public async Task AdminSilme_deletes_an_unused_product_with_a_token()
     {
         var productId = await api.CreateProductAsync(ApiFixture.Unique("Del"), ApiFixture.Unique("35"));
-        var token = await api.LoginAsync();
-        var request = new HttpRequestMessage(HttpMethod.Delete, $"AdminSilme/mehsullar/{productId}");
-        request.Headers.Add("X-Admin-Action-Token", token);
-        await ApiFixture.ReadOkAsync(await api.Client.SendAsync(request));
+        await api.SendJsonAsync(HttpMethod.Delete, $"AdminSilme/mehsullar/{productId}", null, await api.LoginAsync());
         Assert.Equal(0, await api.SqlAsync<int>("SELECT COUNT(1) FROM dbo.mehsul WHERE id = @Id;", new { Id = productId }));
     }
 }
