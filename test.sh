@@ -36,7 +36,9 @@ for p in "${DOTNET_TESTS[@]}"; do
   f=$(sed -E 's/.*Failed: +([0-9]+).*/\1/' <<<"$line"); s=$(sed -E 's/.*Passed: +([0-9]+).*/\1/' <<<"$line")
   passed=$((passed+s)); failed=$((failed+f))
 done
-for entry in "${MONO_TESTS[@]}"; do
+i=0; retried=
+while [ $i -lt ${#MONO_TESTS[@]} ]; do
+  entry=${MONO_TESTS[$i]}; i=$((i+1))
   p=${entry%%|*}; opts=""; [[ "$entry" == *"|"* ]] && opts=${entry#*|}
   echo "== mono xunit $p"
   dotnet build "$p" -c Release -nologo -v quiet -clp:ErrorsOnly || { failed=$((failed+1)); continue; }
@@ -50,8 +52,12 @@ for entry in "${MONO_TESTS[@]}"; do
   # the runner's unhandled-exception exit): 60 s after "Finished" the runner is stopped, and its per-test lines count
   while kill -0 $run 2>/dev/null; do
     grep -q "^  Finished: " "$log" && : "${fin:=$SECONDS}"
-    [ -n "$fin" ] && [ $((SECONDS - fin)) -ge 60 ] && pkill -f "^mono $runner $(basename "$dll") " ; sleep 1
+    [ -n "$fin" ] && [ $((SECONDS - fin)) -ge 60 ] && pkill -f "^mono $runner $(basename "$dll") "
+    # a native crash (seen once: libgdiplus freeing a font twice from the finalizer thread) leaves the runner hanging in
+    # Mono's crash reporter: it is stopped at once, and the first entry that crashes so runs once more
+    grep -q "Native Crash Reporting" "$log" && pkill -9 -f "^mono $runner $(basename "$dll") " ; sleep 1
   done; wait
+  if grep -q "Native Crash Reporting" "$log" && [ -z "$retried" ]; then retried=1; MONO_TESTS+=("$entry"); continue; fi
   line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$log" | tail -1)
   if [ -z "$line" ] && [ -n "$fin" ]; then
     line="Total: $(grep -c '\[FINISHED\]' "$log"), Errors: 0, Failed: $(grep -c '\[FAIL\]' "$log"), Skipped: $(grep -c '\[SKIP\]' "$log")"
